@@ -1,0 +1,93 @@
+Imports Telerik.Reporting
+
+Namespace Relatorios.Alunos
+Partial Public Class AN11_2021
+    Inherits Telerik.Reporting.Report
+
+    Private WithEvents TextBox229 As TextBox
+    Friend WithEvents TextBox227 As TextBox
+    Private WithEvents TextBox230 As TextBox
+    Friend WithEvents TextBox243 As TextBox
+    Friend WithEvents TextBox244 As TextBox
+    Private WithEvents TextBox222 As TextBox
+    Private WithEvents TextBox250 As TextBox
+    Private WithEvents TextBox251 As TextBox
+    Private WithEvents TextBox256 As TextBox
+    Private WithEvents TextBox267 As TextBox
+    Friend WithEvents TextBox265 As TextBox
+    Friend WithEvents TextBox263 As TextBox
+    Friend WithEvents TextBox260 As TextBox
+    Private WithEvents TextBox254 As TextBox
+    Private WithEvents TextBox259 As TextBox
+    Private WithEvents TextBox221 As TextBox
+    Private WithEvents TextBox228 As TextBox
+    Private WithEvents TextBox245 As TextBox
+    Private WithEvents TextBox255 As TextBox
+    Private WithEvents TextBox258 As TextBox
+    Private WithEvents TextBox253 As TextBox
+    Private WithEvents TextBox257 As TextBox
+    Private WithEvents TextBox266 As TextBox
+    Private WithEvents TextBox268 As TextBox
+    Private WithEvents Table5 As Table
+    Private WithEvents TextBox270 As TextBox
+    Private WithEvents TextBox271 As TextBox
+    Private WithEvents TextBox272 As TextBox
+    Private WithEvents TextBox275 As TextBox
+    Private WithEvents TextBox309 As TextBox
+    Private WithEvents TextBox310 As TextBox
+    Private WithEvents TextBox311 As TextBox
+    Private WithEvents TextBox317 As TextBox
+    Private WithEvents TextBox318 As TextBox
+    Private WithEvents TextBox319 As TextBox
+    Private WithEvents TextBox320 As TextBox
+    Private WithEvents TextBox321 As TextBox
+    Private WithEvents TextBox322 As TextBox
+    Private WithEvents TextBox323 As TextBox
+    Private WithEvents TextBox324 As TextBox
+    Private WithEvents TextBox327 As TextBox
+    Private WithEvents TextBox328 As TextBox
+    Private WithEvents TextBox329 As TextBox
+    Private WithEvents TextBox330 As TextBox
+    Private WithEvents TextBox333 As TextBox
+    Private WithEvents TextBox334 As TextBox
+    Private WithEvents TextBox335 As TextBox
+    Private WithEvents TextBox336 As TextBox
+    Private WithEvents TextBox337 As TextBox
+    Private WithEvents TextBox338 As TextBox
+    Private WithEvents TextBox351 As TextBox
+    Private WithEvents TextBox352 As TextBox
+    Friend WithEvents TextBox331 As TextBox
+    Private WithEvents TextBox353 As TextBox
+    Friend WithEvents TextBox312 As TextBox
+    Friend WithEvents TextBox354 As TextBox
+    Friend WithEvents TextBox355 As TextBox
+    Private WithEvents TextBox356 As TextBox
+    Private WithEvents TextBox357 As TextBox
+    Private WithEvents TextBox358 As TextBox
+    Friend WithEvents TextBox273 As TextBox
+    Private WithEvents TextBox359 As TextBox
+    Friend WithEvents TextBox325 As TextBox
+    Friend WithEvents TextBox360 As TextBox
+    Friend WithEvents TextBox361 As TextBox
+    Private WithEvents TextBox362 As TextBox
+    Private WithEvents TextBox363 As TextBox
+    Private WithEvents TextBox364 As TextBox
+    Friend WithEvents TextBox314 As TextBox
+    Private WithEvents TextBox365 As TextBox
+    Friend WithEvents TextBox339 As TextBox
+    Friend WithEvents TextBox366 As TextBox
+    Friend WithEvents TextBox367 As TextBox
+    Private WithEvents TextBox368 As TextBox
+    Private WithEvents TextBox369 As TextBox
+    Private WithEvents TextBox370 As TextBox
+    Friend WithEvents TextBox341 As TextBox
+    Private WithEvents TextBox371 As TextBox
+    Friend WithEvents TextBox343 As TextBox
+    Friend WithEvents TextBox372 As TextBox
+    Friend WithEvents TextBox373 As TextBox
+    Private WithEvents TextBox374 As TextBox
+    Private WithEvents TextBox375 As TextBox
+    Private WithEvents Table1 As Table
+    Private WithEvents TextBox1 As TextBox
+End Class
+End Namespace

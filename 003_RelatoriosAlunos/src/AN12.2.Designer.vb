@@ -1,0 +1,73 @@
+Namespace Relatorios.Alunos
+Partial Class AN12
+
+    Inherits Telerik.Reporting.Report
+    Private WithEvents pageHeaderSection1 As Telerik.Reporting.PageHeaderSection
+    Private WithEvents detail As Telerik.Reporting.DetailSection
+    Private WithEvents pbLogoEsquerda As Telerik.Reporting.PictureBox
+    Private WithEvents pbLogoDireita As Telerik.Reporting.PictureBox
+    Private WithEvents txtNomeEscola As Telerik.Reporting.TextBox
+    Private WithEvents pbLogoCentral As Telerik.Reporting.PictureBox
+    Private WithEvents TextBox2 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox32 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox33 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox35 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox37 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox38 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox80 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox119 As Telerik.Reporting.TextBox
+    Private WithEvents Group1 As Telerik.Reporting.Group
+    Private WithEvents GroupFooterSection1 As Telerik.Reporting.GroupFooterSection
+    Private WithEvents GroupHeaderSection1 As Telerik.Reporting.GroupHeaderSection
+    Private WithEvents TextBox235 As Telerik.Reporting.TextBox
+    Private WithEvents Group2 As Telerik.Reporting.Group
+    Private WithEvents GroupFooterSection2 As Telerik.Reporting.GroupFooterSection
+    Private WithEvents GroupHeaderSection2 As Telerik.Reporting.GroupHeaderSection
+    Private WithEvents TextBox112 As Telerik.Reporting.TextBox
+    Private WithEvents ObjectDataSource1 As Telerik.Reporting.ObjectDataSource
+    Private WithEvents Table3 As Telerik.Reporting.Table
+    Private WithEvents TextBox13 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox90 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox92 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox104 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox110 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox139 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox264 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox315 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox316 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox323 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox327 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox331 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox339 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox382 As Telerik.Reporting.TextBox
+    Private WithEvents Group3 As Telerik.Reporting.Group
+    Private WithEvents GroupFooterSection3 As Telerik.Reporting.GroupFooterSection
+    Private WithEvents GroupHeaderSection3 As Telerik.Reporting.GroupHeaderSection
+    Private WithEvents Group4 As Telerik.Reporting.Group
+    Private WithEvents GroupFooterSection4 As Telerik.Reporting.GroupFooterSection
+    Private WithEvents GroupHeaderSection4 As Telerik.Reporting.GroupHeaderSection
+    Private WithEvents Table1 As Telerik.Reporting.Table
+    Private WithEvents TextBox15 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox16 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox122 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox18 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox12 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox115 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox117 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox132 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox134 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox146 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox121 As Telerik.Reporting.TextBox
+    Private WithEvents PageFooterSection1 As Telerik.Reporting.PageFooterSection
+    Private WithEvents TextBox7 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox6 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox5 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox4 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox9 As Telerik.Reporting.TextBox
+    Private WithEvents txtTitulo As Telerik.Reporting.TextBox
+    Private WithEvents TextBox3 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox233 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox261 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox335 As Telerik.Reporting.TextBox
+End Class
+End Namespace

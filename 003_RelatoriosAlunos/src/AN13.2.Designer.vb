@@ -1,0 +1,76 @@
+Namespace Relatorios.Alunos
+Partial Public Class AN13
+    Inherits Telerik.Reporting.Report
+
+    Private WithEvents pageHeaderSection1 As Telerik.Reporting.PageHeaderSection
+    Private WithEvents detail As Telerik.Reporting.DetailSection
+    Private WithEvents pbLogoEsquerda As Telerik.Reporting.PictureBox
+    Private WithEvents pbLogoDireita As Telerik.Reporting.PictureBox
+    Private WithEvents txtNomeEscola As Telerik.Reporting.TextBox
+    Private WithEvents pbLogoCentral As Telerik.Reporting.PictureBox
+    Private WithEvents TextBox2 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox32 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox33 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox35 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox37 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox38 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox80 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox119 As Telerik.Reporting.TextBox
+    Private WithEvents Group1 As Telerik.Reporting.Group
+    Private WithEvents GroupFooterSection1 As Telerik.Reporting.GroupFooterSection
+    Private WithEvents GroupHeaderSection1 As Telerik.Reporting.GroupHeaderSection
+    Private WithEvents Group2 As Telerik.Reporting.Group
+    Private WithEvents GroupFooterSection2 As Telerik.Reporting.GroupFooterSection
+    Private WithEvents GroupHeaderSection2 As Telerik.Reporting.GroupHeaderSection
+    Private WithEvents TextBox112 As Telerik.Reporting.TextBox
+    Private WithEvents ObjectDataSource1 As Telerik.Reporting.ObjectDataSource
+    Private WithEvents Table3 As Telerik.Reporting.Table
+    Private WithEvents TextBox90 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox316 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox324 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox328 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox332 As Telerik.Reporting.TextBox
+    Private WithEvents Group3 As Telerik.Reporting.Group
+    Private WithEvents GroupFooterSection3 As Telerik.Reporting.GroupFooterSection
+    Private WithEvents GroupHeaderSection3 As Telerik.Reporting.GroupHeaderSection
+    Private WithEvents Group4 As Telerik.Reporting.Group
+    Private WithEvents GroupFooterSection4 As Telerik.Reporting.GroupFooterSection
+    Private WithEvents GroupHeaderSection4 As Telerik.Reporting.GroupHeaderSection
+    Private WithEvents TextBox5 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox4 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox9 As Telerik.Reporting.TextBox
+    Private WithEvents txtTitulo As Telerik.Reporting.TextBox
+    Private WithEvents TextBox3 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox186 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox180 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox187 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox179 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox320 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox6 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox1 As Telerik.Reporting.TextBox
+    Private WithEvents Table1 As Telerik.Reporting.Table
+    Private WithEvents TextBox10 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox11 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox12 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox13 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox14 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox17 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox18 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox19 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox20 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox21 As Telerik.Reporting.TextBox
+    Private WithEvents Table2 As Telerik.Reporting.Table
+    Private WithEvents TextBox22 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox23 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox24 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox25 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox26 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox29 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox30 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox31 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox34 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox36 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox66 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox164 As Telerik.Reporting.TextBox
+End Class
+End Namespace

@@ -1,0 +1,12 @@
+Namespace Relatorios.Alunos
+Partial Public Class AN27CR
+    Inherits Telerik.Reporting.Report
+
+    ''' <summary>
+    ''' Source is Private and not WithEvents, unlike the controls above: only code in this class can
+    ''' reach it, and no Handles clause can bind to its events.
+    ''' </summary>
+    Private Source As Relatorios.Alunos.AN27.Formula
+
+End Class
+End Namespace

@@ -1,0 +1,36 @@
+Option Strict Off
+Option Explicit On
+Namespace Relatorios.Alunos.DetalhesNotas3
+Public Class Formula
+    Public Property Disciplina_1() As String
+    Public Property Disciplina_2() As String
+    Public Property Disciplina_3() As String
+    Public Property Disciplina_4() As String
+    Public Property Disciplina_5() As String
+    Public Property Disciplina_6() As String
+    Public Property NIF_Disc1() As String
+    Public Property NIF_Disc2() As String
+    Public Property NIF_Disc3() As String
+    Public Property NIF_Disc4() As String
+    Public Property NIF_Disc5() As String
+    Public Property NIF_Disc6() As String
+    Public Property NumModulo_Disc1() As String
+    Public Property NumModulo_Disc2() As String
+    Public Property NumModulo_Disc3() As String
+    Public Property NumModulo_Disc4() As String
+    Public Property NumModulo_Disc5() As String
+    Public Property NumModulo_Disc6() As String
+    Public Property ClassificacaoModulo_Disc1() As String
+    Public Property ClassificacaoModulo_Disc2() As String
+    Public Property ClassificacaoModulo_Disc3() As String
+    Public Property ClassificacaoModulo_Disc4() As String
+    Public Property ClassificacaoModulo_Disc5() As String
+    Public Property ClassificacaoModulo_Disc6() As String
+    Public Property DataModulo_Disc1() As String
+    Public Property DataModulo_Disc2() As String
+    Public Property DataModulo_Disc3() As String
+    Public Property DataModulo_Disc4() As String
+    Public Property DataModulo_Disc5() As String
+    Public Property DataModulo_Disc6() As String
+End Class
+End Namespace

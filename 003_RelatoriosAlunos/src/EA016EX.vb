@@ -1,0 +1,5 @@
+Namespace Relatorios.Alunos
+Partial Public Class EA016EX
+    Inherits Telerik.Reporting.Report
+End Class
+End Namespace

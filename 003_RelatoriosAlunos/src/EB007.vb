@@ -1,0 +1,252 @@
+Option Explicit On
+Option Strict On
+Namespace Relatorios.Alunos
+Partial Public Class EB007
+    Inherits Telerik.Reporting.Report
+
+    Private WithEvents TextBox10 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox42 As Telerik.Reporting.TextBox
+
+    Public Sub New()
+
+        InitializeComponent()
+        ' This runs after InitializeComponent so the designer items already exist when the shared
+        ' settings reach them.
+        Utils.SetDadosComuns(Me)
+    End Sub
+
+    Public Sub SetFormula(form As Formula)
+
+        ' An empty or null footer date falls back to the current local date as day-month-year,
+        ' with hyphens.
+        If String.IsNullOrEmpty(form.DataRodape) Then
+            Me.txtData.Value = Now.ToString("dd-MM-yyyy")
+        Else
+            Me.txtData.Value = form.DataRodape
+        End If
+
+        ' These lines overwrite the Contacto* fields on the caller's object, so any value set
+        ' there beforehand is lost. Example: "210000000" and "910000000" give "210000000 /
+        ' 910000000". An empty phone gives just the mobile.
+        If String.IsNullOrEmpty(form.TelefoneAluno) Then
+            form.ContactoTelefonicoAluno = form.TelemovelAluno
+
+        ElseIf String.IsNullOrEmpty(form.TelemovelAluno) Then
+            form.ContactoTelefonicoAluno = form.TelefoneAluno
+
+        Else
+            form.ContactoTelefonicoAluno = form.TelefoneAluno & " / " & form.TelemovelAluno
+        End If
+
+        If String.IsNullOrEmpty(form.TelefoneAlunoNovo) Then
+            form.ContactoTelefonicoAlunoNovo = form.TelemovelAlunoNovo
+
+        ElseIf String.IsNullOrEmpty(form.TelemovelAlunoNovo) Then
+            form.ContactoTelefonicoAlunoNovo = form.TelefoneAlunoNovo
+
+        Else
+            form.ContactoTelefonicoAlunoNovo = form.TelefoneAlunoNovo & " / " & form.TelemovelAlunoNovo
+        End If
+
+        ' The mobile is tested first here, but the result matches the pupil case. One number alone
+        ' is used as is, and two are joined as "Phone / Mobile". If both are empty, the result is
+        ' whatever empty value the phone holds.
+        If String.IsNullOrEmpty(form.TelemovelEE) Then
+            form.ContactoTelefonicoEE = form.TelefoneEE
+
+        ElseIf String.IsNullOrEmpty(form.TelefoneEE) Then
+            form.ContactoTelefonicoEE = form.TelemovelEE
+
+        Else
+            form.ContactoTelefonicoEE = form.TelefoneEE & " / " & form.TelemovelEE
+        End If
+
+        If String.IsNullOrEmpty(form.TelefoneEENovo) Then
+            form.ContactoTelefonicoEENovo = form.TelemovelEENovo
+
+        ElseIf String.IsNullOrEmpty(form.TelemovelEENovo) Then
+            form.ContactoTelefonicoEENovo = form.TelefoneEENovo
+
+        Else
+            form.ContactoTelefonicoEENovo = form.TelefoneEENovo & " / " & form.TelemovelEENovo
+        End If
+
+        ' Each table is a data item with its own data source, so it is bound to the same form
+        ' object as the report.
+        DirectCast(tbAluno, Telerik.Reporting.DataItem).DataSource = form
+        DirectCast(tbEE, Telerik.Reporting.DataItem).DataSource = form
+
+        Me.DataSource = form
+
+        ' The vaccination sub-report is attached on every call, whatever the suppression flags
+        ' say.
+        SetSubReportBoletimVacinas()
+
+        ' When suppressed, the sub-report item is left as the designer built it, with no report
+        ' assigned here.
+        If form.SuprimeMoral = False Then
+            SetSubReportDisciplinaFacultativa(form.moral)
+        End If
+
+        If form.SuprimeAutorizacaoSaidaEscola = False Then
+            SetSubReportAutorizacaoSaidaEscola(form.AutorizacaoSaida)
+        End If
+
+        ' Hiding the data-update columns also hides this text box.
+        If form.SuprimeAtualizacaoDados Then
+            Me.HtmlTextBox4.Visible = False
+
+            ' A column group is hidden by a filter whose expression always yields False and so
+            ' never equals "True". This drops every row of the group. It applies only if the
+            ' designer group still has this name; after a rename, nothing is hidden.
+            Dim gAluno = tbAluno.ColumnGroups.FirstOrDefault(Function(x) x.Name = "group6")
+            If gAluno IsNot Nothing Then
+                ' The body column at index 2 takes the width of the hidden group. The width is
+                ' added, not set, so each call widens it again.
+                Dim c = DirectCast(tbAluno.Body.Columns(2), Telerik.Reporting.TableBodyColumn)
+                c.Width += New Telerik.Reporting.Drawing.Unit(8.9, Telerik.Reporting.Drawing.UnitType.Cm)
+
+                gAluno.Filters.Add(New Telerik.Reporting.Filter("= False", Telerik.Reporting.FilterOperator.Equal, "True"))
+            End If
+
+            ' The same hiding is applied to the guardian table, for group "group19" and body
+            ' column 3.
+            Dim gEE = tbEE.ColumnGroups.FirstOrDefault(Function(x) x.Name = "group19")
+            If gEE IsNot Nothing Then
+                Dim c = DirectCast(tbEE.Body.Columns(3), Telerik.Reporting.TableBodyColumn)
+                c.Width += New Telerik.Reporting.Drawing.Unit(8.88, Telerik.Reporting.Drawing.UnitType.Cm)
+
+                gEE.Filters.Add(New Telerik.Reporting.Filter("= False", Telerik.Reporting.FilterOperator.Equal, "True"))
+            End If
+        End If
+
+        ' If this is not to be filled, both boxes stay unchecked so the choice can be marked by
+        ' hand.
+        If form.PreencherMudancaEscola Then
+            chkMudarEscola_Nao.Value = form.MudarDeEscola
+            chkMudarEscola_Sim.Value = Not form.MudarDeEscola
+        Else
+            chkMudarEscola_Nao.Value = False
+            chkMudarEscola_Sim.Value = False
+        End If
+
+        ' Only the Else branch acts. Limiting the form to pupil and guardian data hides these two
+        ' sections.
+        If form.ApenasDadosAlunoEE = False Then
+
+        Else
+            Me.groupHeaderSection2.Visible = False
+            Me.groupFooterSection6.Visible = False
+        End If
+    End Sub
+
+    Private Sub SetSubReportBoletimVacinas()
+
+        Utils.SetSubReport(Me.subBoletimVacinas, New SubBoletimVacinas())
+
+    End Sub
+
+    Private Sub SetSubReportDisciplinaFacultativa(form As SubEducacaoMoralReligiosa.Formula)
+
+        Dim s As New SubEducacaoMoralReligiosa_NoHeader
+        s.SetFormula(form)
+
+        Utils.SetSubReport(Me.subReportDisciplinaFacultativa, s)
+    End Sub
+
+    Private Sub SetSubReportAutorizacaoSaidaEscola(form As SubAutorizacaoSaidaDaEscola.Formula)
+
+        Dim report As New SubAutorizacaoSaidaDaEscola
+
+        report.SetFormula(form)
+
+        Utils.SetSubReport(Me.subAutorizacaoSaidaEscola, report)
+    End Sub
+
+#Region "Classe de dados"
+    Partial Public Class Formula
+
+
+        Public Property Id As String
+        Public Property Comentario As String
+        Public Property BoletimNoTitulo As Boolean
+        Public Property AlunoNEE As Boolean
+        Public Property AlunoNEENovo As Boolean
+        Public Property AnoAnterior As String
+        Public Property TurmaAnterior As String
+        Public Property PreencherMudancaEscola As Boolean
+        Public Property MudarDeEscola As Boolean
+        Public Property AnoLectivoCorrente As String
+        Public Property AnoLectivoSeguinte As String
+        Public Property NomeAluno As String
+        Public Property EmailAluno As String
+        Public Property LocalidadeAluno As String
+        Public Property ResidenciaAluno As String
+        Public Property TelefoneAluno As String
+        Public Property TelemovelAluno As String
+        Public Property ContactoTelefonicoAluno As String
+        Public Property LocalidadeAlunoNovo As String
+        Public Property ResidenciaAlunoNovo As String
+        Public Property TelefoneAlunoNovo As String
+        Public Property TelemovelAlunoNovo As String
+        Public Property ContactoTelefonicoAlunoNovo As String
+        Public Property EmailAlunoNovo As String
+        Public Property NomeEE As String
+        Public Property EmailEE As String
+        Public Property LocalidadeEE As String
+        Public Property ResidenciaEE As String
+        Public Property TelefoneEE As String
+        Public Property TelemovelEE As String
+        Public Property ContactoTelefonicoEE As String
+        Public Property NIFEE As String
+        Public Property NomeEENovo As String
+        Public Property EmailEENovo As String
+        Public Property LocalidadeEENovo As String
+        Public Property ResidenciaEENovo As String
+        Public Property TelefoneEENovo As String
+        Public Property TelemovelEENovo As String
+        Public Property ContactoTelefonicoEENovo As String
+        Public Property NIFEENovo As String
+        Public Property PreEscolar As Boolean
+        Public Property MudarEscola1 As String
+        Public Property MudarEscola2 As String
+        Public Property MudarEscola3 As String
+        Public Property MudarEscola4 As String
+        Public Property MudarEscola5 As String
+        Public Property NumProcesso As String
+        Public Property TextoRodape As String
+        Public Property TituloTextoRodape As String
+        Public Property Observacoes As String
+        Public Property TituloObservacoes As String
+        Public Property Foto As Byte()
+        Public Property DistritoNaturalidade As String
+        Public Property ConcelhoNaturalidade As String
+        Public Property FreguesiaNaturalidade As String
+        Public Property DistritoNaturalidadeNovo As String
+        Public Property ConcelhoNaturalidadeNovo As String
+        Public Property FreguesiaNaturalidadeNovo As String
+        Public Property SuprimeMoral As Boolean
+        Public Property PriAno As Boolean
+        Public Property SegAno As Boolean
+        Public Property TerAno As Boolean
+        Public Property SuprimeAEC As Boolean
+        Public Property ApenasDadosAlunoEE As Boolean
+        Public Property EscolaIrmao As String
+        Public Property NomeIrmao As String
+        Public Property AnoEscolaridadeIrmao As String
+        Public Property IdadeIrmao As String
+        Public Property TemIrmaoNasEscolas As Boolean
+        Public Property AnoFrequenta As String
+        Public Property NivelFrequenta As String
+
+        Public Property AutorizacaoSaida As SubAutorizacaoSaidaDaEscola.Formula
+        Public Property SuprimeAutorizacaoSaidaEscola As Boolean
+        Public Property SuprimeAtualizacaoDados As Boolean
+        Public Property TituloExtra As String
+        Public Property NRSIGO As String
+        Public Property DataRodape As String
+        Public Property moral As SubEducacaoMoralReligiosa.Formula
+    End Class
+#End Region
+End Class
+End Namespace

@@ -1,0 +1,94 @@
+Imports Telerik.Reporting
+Imports Telerik.Reporting.Drawing
+
+Namespace Relatorios.Alunos
+Partial Public Class EB031_EX_PautaFinal
+    Inherits Telerik.Reporting.Report
+    Private WithEvents TextBox702 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox703 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox704 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox705 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox706 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox707 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox708 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox709 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox710 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox711 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox712 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox713 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox714 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox715 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox716 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox717 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox718 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox719 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox720 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox721 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox722 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox723 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox724 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox725 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox726 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox727 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox728 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox729 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox730 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox731 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox732 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox733 As Telerik.Reporting.TextBox
+    Private WithEvents Table4 As Telerik.Reporting.Table
+    Private WithEvents TextBox479 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox480 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox481 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox482 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox483 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox484 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox485 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox486 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox487 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox488 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox489 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox490 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox491 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox492 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox493 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox494 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox495 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox496 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox497 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox498 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox499 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox500 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox501 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox502 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox503 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox504 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox505 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox506 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox507 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox508 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox509 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox510 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox511 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox512 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox513 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox514 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox515 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox516 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox517 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox518 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox519 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox520 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox521 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox522 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox523 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox524 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox525 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox526 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox527 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox528 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox529 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox530 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox531 As Telerik.Reporting.TextBox
+End Class
+End Namespace

@@ -1,0 +1,5 @@
+Namespace Relatorios.Alunos
+Partial Class EB067_HLT
+    Inherits Telerik.Reporting.Report
+End Class
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Relatorios.Alunos
+Partial Class EB087
+    Inherits Telerik.Reporting.Report
+
+End Class
+End Namespace

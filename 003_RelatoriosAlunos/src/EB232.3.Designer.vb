@@ -1,0 +1,72 @@
+Namespace Relatorios.Alunos
+Partial Class EB232
+    Inherits Telerik.Reporting.Report
+
+    Private WithEvents pageHeaderSection1 As Telerik.Reporting.PageHeaderSection
+    Private WithEvents detail As Telerik.Reporting.DetailSection
+    Private WithEvents pageFooterSection1 As Telerik.Reporting.PageFooterSection
+    Private WithEvents ReportHeaderSection1 As Telerik.Reporting.ReportHeaderSection
+    Private WithEvents ReportFooterSection1 As Telerik.Reporting.ReportFooterSection
+    Private WithEvents ObjectDataSource1 As Telerik.Reporting.ObjectDataSource
+    Private WithEvents pbLogoEsquerda As Telerik.Reporting.PictureBox
+    Private WithEvents pbLogoCentral As Telerik.Reporting.PictureBox
+    Private WithEvents pbLogoDireita As Telerik.Reporting.PictureBox
+    Private WithEvents txtNomeEscola As Telerik.Reporting.TextBox
+    Private WithEvents Shape1 As Telerik.Reporting.Shape
+    Private WithEvents Shape2 As Telerik.Reporting.Shape
+    Private WithEvents Shape3 As Telerik.Reporting.Shape
+    Private WithEvents txtEncEducacao As Telerik.Reporting.TextBox
+    Private WithEvents txtMorada As Telerik.Reporting.TextBox
+    Private WithEvents txtLocalidade As Telerik.Reporting.TextBox
+    Private WithEvents txtCodigoPostal As Telerik.Reporting.TextBox
+    Private WithEvents TextBox27 As Telerik.Reporting.TextBox
+    Private WithEvents GroupHeaderSection1 As Telerik.Reporting.GroupHeaderSection
+    Private WithEvents TextBox7 As Telerik.Reporting.TextBox
+    Private WithEvents txtCicloEnsino As Telerik.Reporting.TextBox
+    Private WithEvents txtAnoLetivoPeriodo As Telerik.Reporting.TextBox
+    Private WithEvents TextBox10 As Telerik.Reporting.TextBox
+    Private WithEvents txtNomeAluno As Telerik.Reporting.TextBox
+    Private WithEvents lblNumeroAluno As Telerik.Reporting.TextBox
+    Private WithEvents txtNProcesso As Telerik.Reporting.TextBox
+    Private WithEvents htmlTurma As Telerik.Reporting.HtmlTextBox
+    Private WithEvents GroupHeaderSection5 As Telerik.Reporting.GroupHeaderSection
+    Private WithEvents GroupFooterSection5 As Telerik.Reporting.GroupFooterSection
+    Private WithEvents groupHeaderSection As Telerik.Reporting.GroupHeaderSection
+    Private WithEvents groupFooterSection As Telerik.Reporting.GroupFooterSection
+    Private WithEvents GroupHeaderSection2 As Telerik.Reporting.GroupHeaderSection
+    Private WithEvents GroupFooterSection2 As Telerik.Reporting.GroupFooterSection
+    Private WithEvents txtLblSinteses As Telerik.Reporting.TextBox
+    Private WithEvents GroupHeaderSection6 As Telerik.Reporting.GroupHeaderSection
+    Private WithEvents txtDominio As Telerik.Reporting.TextBox
+    Private WithEvents txtClassDominio As Telerik.Reporting.TextBox
+    Private WithEvents GroupFooterSection1 As Telerik.Reporting.GroupFooterSection
+    Private WithEvents TextBox_AvalFinalLabel As Telerik.Reporting.TextBox
+    Private WithEvents txtTransita As Telerik.Reporting.TextBox
+    Private WithEvents txtMoradaEscola As Telerik.Reporting.TextBox
+    Private WithEvents txtTelfEscola As Telerik.Reporting.TextBox
+    Private WithEvents txtFaxEscola As Telerik.Reporting.TextBox
+    Private WithEvents txtEmailEscola As Telerik.Reporting.TextBox
+    Private WithEvents txtIDRelatorio As Telerik.Reporting.TextBox
+    Private WithEvents TextBox66 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox164 As Telerik.Reporting.TextBox
+    Private WithEvents txtVal_3P As Telerik.Reporting.TextBox
+    Private WithEvents txtVal_2P As Telerik.Reporting.TextBox
+    Private WithEvents txtVal_1P As Telerik.Reporting.TextBox
+    Private WithEvents txtValI As Telerik.Reporting.TextBox
+    Private WithEvents txtValJ As Telerik.Reporting.TextBox
+    Private WithEvents txtDiscNome As Telerik.Reporting.TextBox
+    Private WithEvents txtS_1P As Telerik.Reporting.TextBox
+    Private WithEvents htmlSintese1P As Telerik.Reporting.HtmlTextBox
+    Private WithEvents txtS_2P As Telerik.Reporting.TextBox
+    Private WithEvents htmlSintese2P As Telerik.Reporting.HtmlTextBox
+    Private WithEvents txtS_3P As Telerik.Reporting.TextBox
+    Private WithEvents htmlSintese3P As Telerik.Reporting.HtmlTextBox
+    Private WithEvents txtSuperHdrAvaliacao As Telerik.Reporting.TextBox
+    Private WithEvents txt_3P As Telerik.Reporting.TextBox
+    Private WithEvents txt_2P As Telerik.Reporting.TextBox
+    Private WithEvents txt_1P As Telerik.Reporting.TextBox
+    Private WithEvents TextBox_FaltasHdr As Telerik.Reporting.TextBox
+    Private WithEvents TextBox2 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox1 As Telerik.Reporting.TextBox
+End Class
+End Namespace

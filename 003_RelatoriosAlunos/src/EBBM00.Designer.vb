@@ -1,0 +1,91 @@
+Imports System.Windows.Forms
+Imports Telerik.Reporting
+Imports Telerik.Reporting.Drawing
+Namespace Relatorios.Alunos
+Partial Public Class EBBM00
+    Inherits Telerik.Reporting.Report
+    Private WithEvents detail As Telerik.Reporting.DetailSection
+    Private WithEvents pageFooterSection1 As Telerik.Reporting.PageFooterSection
+    Private WithEvents TextBox35 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox52 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox7 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox12 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox13 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox16 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox17 As Telerik.Reporting.TextBox
+    Private WithEvents txt_MoradaAlunoAtualizacao As Telerik.Reporting.TextBox
+    Private WithEvents txt_TelefoneAlunoAtualizacao As Telerik.Reporting.TextBox
+    Private WithEvents TextBox26 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox28 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox9 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox14 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox15 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox18 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox23 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox34 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox33 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox91 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox94 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox96 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox97 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox98 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox99 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox123 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox131 As Telerik.Reporting.TextBox
+    Private WithEvents groupHeaderSection As Telerik.Reporting.GroupHeaderSection
+    Private WithEvents groupFooterSection As Telerik.Reporting.GroupFooterSection
+    Private WithEvents groupHeaderSection1 As Telerik.Reporting.GroupHeaderSection
+    Private WithEvents groupFooterSection1 As Telerik.Reporting.GroupFooterSection
+    Private WithEvents grpAEC As Telerik.Reporting.GroupHeaderSection
+    Private WithEvents grpSaidaEscola As Telerik.Reporting.GroupHeaderSection
+    Private WithEvents groupFooterSection4 As Telerik.Reporting.GroupFooterSection
+    Private WithEvents txtMoradaEscola As Telerik.Reporting.TextBox
+    Private WithEvents txtIDRelatorio As Telerik.Reporting.TextBox
+    Private WithEvents txtEmailEscola As Telerik.Reporting.TextBox
+    Private WithEvents txtFaxEscola As Telerik.Reporting.TextBox
+    Private WithEvents txtTelfEscola As Telerik.Reporting.TextBox
+    Private WithEvents grpAutorizacaoSaidaExtra As Telerik.Reporting.GroupHeaderSection
+    Private WithEvents groupFooterSection5 As Telerik.Reporting.GroupFooterSection
+    Private WithEvents pAssinaturaDT As Telerik.Reporting.Panel
+    Private WithEvents Shape6 As Telerik.Reporting.Shape
+    Private WithEvents pAssinaturaEE As Telerik.Reporting.Panel
+    Private WithEvents Shape7 As Telerik.Reporting.Shape
+    Private WithEvents txtFrequentou As Telerik.Reporting.HtmlTextBox
+    Private WithEvents groupToWhitePage As Telerik.Reporting.GroupFooterSection
+    Private WithEvents groupFooterSection3 As Telerik.Reporting.GroupFooterSection
+    Private WithEvents groupFooterSection2 As Telerik.Reporting.GroupFooterSection
+    Private WithEvents grpTransferencia As Telerik.Reporting.GroupHeaderSection
+    Private WithEvents groupHeaderSection2 As Telerik.Reporting.GroupHeaderSection
+    Friend WithEvents txt_Impressao As Telerik.Reporting.TextBox
+    Friend WithEvents txtData As Telerik.Reporting.TextBox
+    Friend WithEvents grpEnsinoArticulado As Telerik.Reporting.GroupHeaderSection
+    Friend WithEvents groupFooterSection8 As Telerik.Reporting.GroupFooterSection
+    Friend WithEvents SubReportQuestionario As Telerik.Reporting.SubReport
+    Private WithEvents TextBox32 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox37 As Telerik.Reporting.TextBox
+    Friend WithEvents Panel1 As Telerik.Reporting.Panel
+    Friend WithEvents PLinhaFreqNEE As Telerik.Reporting.Panel
+    Friend WithEvents PFreq As Telerik.Reporting.Panel
+    Friend WithEvents SubRepSitMatricula As Telerik.Reporting.SubReport
+    Friend WithEvents PHeaderID As Telerik.Reporting.Panel
+    Friend WithEvents PLinhaNomeNascido As Telerik.Reporting.Panel
+    Friend WithEvents PNome As Telerik.Reporting.Panel
+    Friend WithEvents PNascido As Telerik.Reporting.Panel
+    Friend WithEvents PLinhaBINISSNIF As Telerik.Reporting.Panel
+    Friend WithEvents PNDoc As Telerik.Reporting.Panel
+    Friend WithEvents PDataValidade As Telerik.Reporting.Panel
+    Friend WithEvents PNiSS As Telerik.Reporting.Panel
+    Friend WithEvents PNIF As Telerik.Reporting.Panel
+    Friend WithEvents PFregResidencia As Telerik.Reporting.Panel
+    Private WithEvents TextBox100 As Telerik.Reporting.TextBox
+    Friend WithEvents PFiliacao As Telerik.Reporting.Panel
+    Friend WithEvents PPAi As Telerik.Reporting.Panel
+    Friend WithEvents PMae As Telerik.Reporting.Panel
+    Friend WithEvents PMorada As Telerik.Reporting.Panel
+    Friend WithEvents PLinhaCPTelEmail As Telerik.Reporting.Panel
+    Friend WithEvents PCP As Telerik.Reporting.Panel
+    Friend WithEvents PTelefone As Telerik.Reporting.Panel
+    Private WithEvents TextBox29 As Telerik.Reporting.TextBox
+
+End Class
+End Namespace

@@ -1,0 +1,7 @@
+Namespace Relatorios.Alunos.RelatorioS003F_PFE_alineas
+Partial Public Class Relatorio
+
+    Inherits Telerik.Reporting.Report
+
+End Class
+End Namespace

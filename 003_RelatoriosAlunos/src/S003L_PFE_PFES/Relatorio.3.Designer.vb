@@ -1,0 +1,586 @@
+Namespace Relatorios.Alunos.S003L_PFE_PFES
+Partial Public Class Relatorio
+    Inherits Telerik.Reporting.Report
+    Private Sub InitializeComponentPart4()
+        Dim formattingRule44 As New Telerik.Reporting.Drawing.FormattingRule()
+        formattingRule44.Filters.Add(New Telerik.Reporting.Filter("= ReportItem.parent.parent.DataObject.ComSombreado", Telerik.Reporting.FilterOperator.Equal, "true"))
+        formattingRule44.Filters.Add(New Telerik.Reporting.Filter("= RowNumber() % 2", Telerik.Reporting.FilterOperator.Equal, "0"))
+        formattingRule44.Style.BackgroundColor = System.Drawing.Color.LightGray
+        Me.TextBox138.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule44})
+        Me.TextBox138.Name = "TextBox138"
+        Me.TextBox138.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(1.0814280509948731R), Telerik.Reporting.Drawing.Unit.Cm(0.39999991655349731R))
+        Me.TextBox138.Style.BorderColor.Default = System.Drawing.Color.Silver
+        Me.TextBox138.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
+        Me.TextBox138.Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.None
+        Me.TextBox138.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Solid
+        Me.TextBox138.Style.BorderWidth.Default = Telerik.Reporting.Drawing.Unit.Point(0.5R)
+        Me.TextBox138.Style.Font.Name = "Arial"
+        Me.TextBox138.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(7.0R)
+        Me.TextBox138.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
+        Me.TextBox138.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
+        Me.TextBox138.Value = "=Fields.NMatricula"
+        Me.TextBox140.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule44})
+        Me.TextBox140.Name = "TextBox140"
+        Me.TextBox140.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(4.3627696037292481R), Telerik.Reporting.Drawing.Unit.Cm(0.39999991655349731R))
+        Me.TextBox140.Style.BorderColor.Default = System.Drawing.Color.Silver
+        Me.TextBox140.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
+        Me.TextBox140.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Solid
+        Me.TextBox140.Style.BorderWidth.Default = Telerik.Reporting.Drawing.Unit.Point(0.5R)
+        Me.TextBox140.Style.Font.Name = "Arial"
+        Me.TextBox140.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(7.0R)
+        Me.TextBox140.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
+        Me.TextBox140.Value = "=Fields.Nome"
+        Me.TextBox126.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule44})
+        Me.TextBox126.Name = "TextBox126"
+        Me.TextBox126.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.60036826133728027R), Telerik.Reporting.Drawing.Unit.Cm(0.39999991655349731R))
+        Me.TextBox126.Style.BackgroundColor = System.Drawing.Color.Transparent
+        Me.TextBox126.Style.BorderColor.Default = System.Drawing.Color.Silver
+        Me.TextBox126.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
+        Me.TextBox126.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
+        Me.TextBox126.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Solid
+        Me.TextBox126.Style.BorderWidth.Default = Telerik.Reporting.Drawing.Unit.Point(0.5R)
+        Me.TextBox126.Style.Color = System.Drawing.Color.Black
+        Me.TextBox126.Style.Font.Name = "Arial"
+        Me.TextBox126.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(7.0R)
+        Me.TextBox126.Style.Padding.Left = Telerik.Reporting.Drawing.Unit.Point(0.0R)
+        Me.TextBox126.Style.Padding.Right = Telerik.Reporting.Drawing.Unit.Point(0.0R)
+        Me.TextBox126.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
+        Me.TextBox126.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
+        Me.TextBox126.Value = "= Fields.FJ1"
+        Me.TextBox125.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule44})
+        Me.TextBox125.Name = "TextBox125"
+        Me.TextBox125.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.60036838054656982R), Telerik.Reporting.Drawing.Unit.Cm(0.39999991655349731R))
+        Me.TextBox125.Style.BackgroundColor = System.Drawing.Color.Transparent
+        Me.TextBox125.Style.BorderColor.Default = System.Drawing.Color.Silver
+        Me.TextBox125.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
+        Me.TextBox125.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
+        Me.TextBox125.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Solid
+        Me.TextBox125.Style.BorderWidth.Default = Telerik.Reporting.Drawing.Unit.Point(0.5R)
+        Me.TextBox125.Style.Color = System.Drawing.Color.Black
+        Me.TextBox125.Style.Font.Name = "Arial"
+        Me.TextBox125.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(7.0R)
+        Me.TextBox125.Style.Padding.Left = Telerik.Reporting.Drawing.Unit.Point(0.0R)
+        Me.TextBox125.Style.Padding.Right = Telerik.Reporting.Drawing.Unit.Point(0.0R)
+        Me.TextBox125.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
+        Me.TextBox125.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
+        Me.TextBox125.Value = "= Fields.FI1"
+        Me.TextBox124.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule44})
+        Me.TextBox124.Name = "TextBox124"
+        Me.TextBox124.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.60036838054656982R), Telerik.Reporting.Drawing.Unit.Cm(0.39999991655349731R))
+        Me.TextBox124.Style.BackgroundColor = System.Drawing.Color.Transparent
+        Me.TextBox124.Style.BorderColor.Default = System.Drawing.Color.Silver
+        Me.TextBox124.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
+        Me.TextBox124.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
+        Me.TextBox124.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Solid
+        Me.TextBox124.Style.BorderWidth.Default = Telerik.Reporting.Drawing.Unit.Point(0.5R)
+        Me.TextBox124.Style.Color = System.Drawing.Color.Black
+        Me.TextBox124.Style.Font.Name = "Arial"
+        Me.TextBox124.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(7.0R)
+        Me.TextBox124.Style.Padding.Left = Telerik.Reporting.Drawing.Unit.Point(0.0R)
+        Me.TextBox124.Style.Padding.Right = Telerik.Reporting.Drawing.Unit.Point(0.0R)
+        Me.TextBox124.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
+        Me.TextBox124.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
+        Me.TextBox124.Value = "= Fields.CF1"
+        Me.TextBox113.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule44})
+        Me.TextBox113.Name = "TextBox113"
+        Me.TextBox113.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.60036826133728027R), Telerik.Reporting.Drawing.Unit.Cm(0.39999991655349731R))
+        Me.TextBox113.Style.BackgroundColor = System.Drawing.Color.Transparent
+        Me.TextBox113.Style.BorderColor.Default = System.Drawing.Color.Silver
+        Me.TextBox113.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
+        Me.TextBox113.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
+        Me.TextBox113.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Solid
+        Me.TextBox113.Style.BorderWidth.Default = Telerik.Reporting.Drawing.Unit.Point(0.5R)
+        Me.TextBox113.Style.Color = System.Drawing.Color.Black
+        Me.TextBox113.Style.Font.Name = "Arial"
+        Me.TextBox113.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(7.0R)
+        Me.TextBox113.Style.Padding.Left = Telerik.Reporting.Drawing.Unit.Point(0.0R)
+        Me.TextBox113.Style.Padding.Right = Telerik.Reporting.Drawing.Unit.Point(0.0R)
+        Me.TextBox113.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
+        Me.TextBox113.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
+        Me.TextBox113.Value = "= Fields.FJ2"
+        Me.TextBox114.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule44})
+        Me.TextBox114.Name = "TextBox114"
+        Me.TextBox114.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.60036826133728027R), Telerik.Reporting.Drawing.Unit.Cm(0.39999991655349731R))
+        Me.TextBox114.Style.BackgroundColor = System.Drawing.Color.Transparent
+        Me.TextBox114.Style.BorderColor.Default = System.Drawing.Color.Silver
+        Me.TextBox114.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
+        Me.TextBox114.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
+        Me.TextBox114.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Solid
+        Me.TextBox114.Style.BorderWidth.Default = Telerik.Reporting.Drawing.Unit.Point(0.5R)
+        Me.TextBox114.Style.Color = System.Drawing.Color.Black
+        Me.TextBox114.Style.Font.Name = "Arial"
+        Me.TextBox114.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(7.0R)
+        Me.TextBox114.Style.Padding.Left = Telerik.Reporting.Drawing.Unit.Point(0.0R)
+        Me.TextBox114.Style.Padding.Right = Telerik.Reporting.Drawing.Unit.Point(0.0R)
+        Me.TextBox114.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
+        Me.TextBox114.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
+        Me.TextBox114.Value = "= Fields.FI2"
+        Me.TextBox115.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule44})
+        Me.TextBox115.Name = "TextBox115"
+        Me.TextBox115.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.60036826133728027R), Telerik.Reporting.Drawing.Unit.Cm(0.39999991655349731R))
+        Me.TextBox115.Style.BackgroundColor = System.Drawing.Color.Transparent
+        Me.TextBox115.Style.BorderColor.Default = System.Drawing.Color.Silver
+        Me.TextBox115.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
+        Me.TextBox115.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
+        Me.TextBox115.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Solid
+        Me.TextBox115.Style.BorderWidth.Default = Telerik.Reporting.Drawing.Unit.Point(0.5R)
+        Me.TextBox115.Style.Color = System.Drawing.Color.Black
+        Me.TextBox115.Style.Font.Name = "Arial"
+        Me.TextBox115.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(7.0R)
+        Me.TextBox115.Style.Padding.Left = Telerik.Reporting.Drawing.Unit.Point(0.0R)
+        Me.TextBox115.Style.Padding.Right = Telerik.Reporting.Drawing.Unit.Point(0.0R)
+        Me.TextBox115.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
+        Me.TextBox115.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
+        Me.TextBox115.Value = "= Fields.CF2"
+        Me.TextBox163.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule44})
+        Me.TextBox163.Name = "TextBox163"
+        Me.TextBox163.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.60036784410476685R), Telerik.Reporting.Drawing.Unit.Cm(0.39999991655349731R))
+        Me.TextBox163.Style.BackgroundColor = System.Drawing.Color.Transparent
+        Me.TextBox163.Style.BorderColor.Default = System.Drawing.Color.Silver
+        Me.TextBox163.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
+        Me.TextBox163.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
+        Me.TextBox163.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Solid
+        Me.TextBox163.Style.BorderWidth.Default = Telerik.Reporting.Drawing.Unit.Point(0.5R)
+        Me.TextBox163.Style.Color = System.Drawing.Color.Black
+        Me.TextBox163.Style.Font.Name = "Arial"
+        Me.TextBox163.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(7.0R)
+        Me.TextBox163.Style.Padding.Left = Telerik.Reporting.Drawing.Unit.Point(0.0R)
+        Me.TextBox163.Style.Padding.Right = Telerik.Reporting.Drawing.Unit.Point(0.0R)
+        Me.TextBox163.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
+        Me.TextBox163.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
+        Me.TextBox163.Value = "= Fields.FJ3"
+        Me.TextBox153.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule44})
+        Me.TextBox153.Name = "TextBox153"
+        Me.TextBox153.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.60036826133728027R), Telerik.Reporting.Drawing.Unit.Cm(0.39999991655349731R))
+        Me.TextBox153.Style.BackgroundColor = System.Drawing.Color.Transparent
+        Me.TextBox153.Style.BorderColor.Default = System.Drawing.Color.Silver
+        Me.TextBox153.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
+        Me.TextBox153.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
+        Me.TextBox153.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Solid
+        Me.TextBox153.Style.BorderWidth.Default = Telerik.Reporting.Drawing.Unit.Point(0.5R)
+        Me.TextBox153.Style.Color = System.Drawing.Color.Black
+        Me.TextBox153.Style.Font.Name = "Arial"
+        Me.TextBox153.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(7.0R)
+        Me.TextBox153.Style.Padding.Left = Telerik.Reporting.Drawing.Unit.Point(0.0R)
+        Me.TextBox153.Style.Padding.Right = Telerik.Reporting.Drawing.Unit.Point(0.0R)
+        Me.TextBox153.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
+        Me.TextBox153.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
+        Me.TextBox153.Value = "= Fields.FI3"
+        Me.TextBox158.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule44})
+        Me.TextBox158.Name = "TextBox158"
+        Me.TextBox158.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.60036826133728027R), Telerik.Reporting.Drawing.Unit.Cm(0.39999991655349731R))
+        Me.TextBox158.Style.BackgroundColor = System.Drawing.Color.Transparent
+        Me.TextBox158.Style.BorderColor.Default = System.Drawing.Color.Silver
+        Me.TextBox158.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
+        Me.TextBox158.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
+        Me.TextBox158.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Solid
+        Me.TextBox158.Style.BorderWidth.Default = Telerik.Reporting.Drawing.Unit.Point(0.5R)
+        Me.TextBox158.Style.Color = System.Drawing.Color.Black
+        Me.TextBox158.Style.Font.Name = "Arial"
+        Me.TextBox158.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(7.0R)
+        Me.TextBox158.Style.Padding.Left = Telerik.Reporting.Drawing.Unit.Point(0.0R)
+        Me.TextBox158.Style.Padding.Right = Telerik.Reporting.Drawing.Unit.Point(0.0R)
+        Me.TextBox158.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
+        Me.TextBox158.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
+        Me.TextBox158.Value = "= Fields.CF3"
+        Me.TextBox166.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule44})
+        Me.TextBox166.Name = "TextBox166"
+        Me.TextBox166.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.60036826133728027R), Telerik.Reporting.Drawing.Unit.Cm(0.39999991655349731R))
+        Me.TextBox166.Style.BackgroundColor = System.Drawing.Color.Transparent
+        Me.TextBox166.Style.BorderColor.Default = System.Drawing.Color.Silver
+        Me.TextBox166.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
+        Me.TextBox166.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
+        Me.TextBox166.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Solid
+        Me.TextBox166.Style.BorderWidth.Default = Telerik.Reporting.Drawing.Unit.Point(0.5R)
+        Me.TextBox166.Style.Color = System.Drawing.Color.Black
+        Me.TextBox166.Style.Font.Name = "Arial"
+        Me.TextBox166.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(7.0R)
+        Me.TextBox166.Style.Padding.Left = Telerik.Reporting.Drawing.Unit.Point(0.0R)
+        Me.TextBox166.Style.Padding.Right = Telerik.Reporting.Drawing.Unit.Point(0.0R)
+        Me.TextBox166.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
+        Me.TextBox166.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
+        Me.TextBox166.Value = "= Fields.FJ4"
+        Me.TextBox169.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule44})
+        Me.TextBox169.Name = "TextBox169"
+        Me.TextBox169.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.60036784410476685R), Telerik.Reporting.Drawing.Unit.Cm(0.39999991655349731R))
+        Me.TextBox169.Style.BackgroundColor = System.Drawing.Color.Transparent
+        Me.TextBox169.Style.BorderColor.Default = System.Drawing.Color.Silver
+        Me.TextBox169.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
+        Me.TextBox169.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
+        Me.TextBox169.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Solid
+        Me.TextBox169.Style.BorderWidth.Default = Telerik.Reporting.Drawing.Unit.Point(0.5R)
+        Me.TextBox169.Style.Color = System.Drawing.Color.Black
+        Me.TextBox169.Style.Font.Name = "Arial"
+        Me.TextBox169.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(7.0R)
+        Me.TextBox169.Style.Padding.Left = Telerik.Reporting.Drawing.Unit.Point(0.0R)
+        Me.TextBox169.Style.Padding.Right = Telerik.Reporting.Drawing.Unit.Point(0.0R)
+        Me.TextBox169.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
+        Me.TextBox169.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
+        Me.TextBox169.Value = "= Fields.FI4"
+        Me.TextBox173.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule44})
+        Me.TextBox173.Name = "TextBox173"
+        Me.TextBox173.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.60036784410476685R), Telerik.Reporting.Drawing.Unit.Cm(0.39999991655349731R))
+        Me.TextBox173.Style.BackgroundColor = System.Drawing.Color.Transparent
+        Me.TextBox173.Style.BorderColor.Default = System.Drawing.Color.Silver
+        Me.TextBox173.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
+        Me.TextBox173.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
+        Me.TextBox173.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Solid
+        Me.TextBox173.Style.BorderWidth.Default = Telerik.Reporting.Drawing.Unit.Point(0.5R)
+        Me.TextBox173.Style.Color = System.Drawing.Color.Black
+        Me.TextBox173.Style.Font.Name = "Arial"
+        Me.TextBox173.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(7.0R)
+        Me.TextBox173.Style.Padding.Left = Telerik.Reporting.Drawing.Unit.Point(0.0R)
+        Me.TextBox173.Style.Padding.Right = Telerik.Reporting.Drawing.Unit.Point(0.0R)
+        Me.TextBox173.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
+        Me.TextBox173.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
+        Me.TextBox173.Value = "= Fields.CF4"
+        Me.TextBox227.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule44})
+        Me.TextBox227.Name = "TextBox227"
+        Me.TextBox227.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(2.1027755737304688R), Telerik.Reporting.Drawing.Unit.Cm(0.39999991655349731R))
+        Me.TextBox227.Style.BackgroundColor = System.Drawing.Color.Transparent
+        Me.TextBox227.Style.BorderColor.Default = System.Drawing.Color.Silver
+        Me.TextBox227.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
+        Me.TextBox227.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Solid
+        Me.TextBox227.Style.BorderWidth.Default = Telerik.Reporting.Drawing.Unit.Point(0.5R)
+        Me.TextBox227.Style.Font.Name = "Arial"
+        Me.TextBox227.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(7.0R)
+        Me.TextBox227.Style.Padding.Left = Telerik.Reporting.Drawing.Unit.Point(0.0R)
+        Me.TextBox227.Style.Padding.Right = Telerik.Reporting.Drawing.Unit.Point(0.0R)
+        Me.TextBox227.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
+        Me.TextBox227.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
+        Me.TextBox227.Value = "= Fields.Averbamentos"
+        Me.TextBox231.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule44})
+        Me.TextBox231.Name = "TextBox231"
+        Me.TextBox231.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.94124323129653931R), Telerik.Reporting.Drawing.Unit.Cm(0.39999991655349731R))
+        Me.TextBox231.Style.BackgroundColor = System.Drawing.Color.Transparent
+        Me.TextBox231.Style.BorderColor.Default = System.Drawing.Color.Silver
+        Me.TextBox231.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
+        Me.TextBox231.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.None
+        Me.TextBox231.Style.BorderWidth.Default = Telerik.Reporting.Drawing.Unit.Point(0.5R)
+        Me.TextBox231.Style.Font.Name = "Arial"
+        Me.TextBox231.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(7.0R)
+        Me.TextBox231.Style.Padding.Left = Telerik.Reporting.Drawing.Unit.Point(0.0R)
+        Me.TextBox231.Style.Padding.Right = Telerik.Reporting.Drawing.Unit.Point(0.0R)
+        Me.TextBox231.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
+        Me.TextBox231.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
+        Me.TextBox231.Value = "= Fields.NProcesso"
+        Me.TextBox40.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule44})
+        Me.TextBox40.Name = "TextBox40"
+        Me.TextBox40.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.60036826133728027R), Telerik.Reporting.Drawing.Unit.Cm(0.39999991655349731R))
+        Me.TextBox40.Style.BackgroundColor = System.Drawing.Color.Transparent
+        Me.TextBox40.Style.BorderColor.Default = System.Drawing.Color.Silver
+        Me.TextBox40.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
+        Me.TextBox40.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
+        Me.TextBox40.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Solid
+        Me.TextBox40.Style.BorderWidth.Default = Telerik.Reporting.Drawing.Unit.Point(0.5R)
+        Me.TextBox40.Style.Color = System.Drawing.Color.Black
+        Me.TextBox40.Style.Font.Name = "Arial"
+        Me.TextBox40.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(7.0R)
+        Me.TextBox40.Style.Padding.Left = Telerik.Reporting.Drawing.Unit.Point(0.0R)
+        Me.TextBox40.Style.Padding.Right = Telerik.Reporting.Drawing.Unit.Point(0.0R)
+        Me.TextBox40.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
+        Me.TextBox40.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
+        Me.TextBox40.Value = "= Fields.FJ5"
+        Me.TextBox14.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule44})
+        Me.TextBox14.Name = "TextBox14"
+        Me.TextBox14.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.60036826133728027R), Telerik.Reporting.Drawing.Unit.Cm(0.39999991655349731R))
+        Me.TextBox14.Style.BackgroundColor = System.Drawing.Color.Transparent
+        Me.TextBox14.Style.BorderColor.Default = System.Drawing.Color.Silver
+        Me.TextBox14.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
+        Me.TextBox14.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
+        Me.TextBox14.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Solid
+        Me.TextBox14.Style.BorderWidth.Default = Telerik.Reporting.Drawing.Unit.Point(0.5R)
+        Me.TextBox14.Style.Color = System.Drawing.Color.Black
+        Me.TextBox14.Style.Font.Name = "Arial"
+        Me.TextBox14.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(7.0R)
+        Me.TextBox14.Style.Padding.Left = Telerik.Reporting.Drawing.Unit.Point(0.0R)
+        Me.TextBox14.Style.Padding.Right = Telerik.Reporting.Drawing.Unit.Point(0.0R)
+        Me.TextBox14.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
+        Me.TextBox14.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
+        Me.TextBox14.Value = "= Fields.FI5"
+        Me.TextBox24.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule44})
+        Me.TextBox24.Name = "TextBox24"
+        Me.TextBox24.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.60036826133728027R), Telerik.Reporting.Drawing.Unit.Cm(0.39999991655349731R))
+        Me.TextBox24.Style.BackgroundColor = System.Drawing.Color.Transparent
+        Me.TextBox24.Style.BorderColor.Default = System.Drawing.Color.Silver
+        Me.TextBox24.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
+        Me.TextBox24.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
+        Me.TextBox24.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Solid
+        Me.TextBox24.Style.BorderWidth.Default = Telerik.Reporting.Drawing.Unit.Point(0.5R)
+        Me.TextBox24.Style.Color = System.Drawing.Color.Black
+        Me.TextBox24.Style.Font.Name = "Arial"
+        Me.TextBox24.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(7.0R)
+        Me.TextBox24.Style.Padding.Left = Telerik.Reporting.Drawing.Unit.Point(0.0R)
+        Me.TextBox24.Style.Padding.Right = Telerik.Reporting.Drawing.Unit.Point(0.0R)
+        Me.TextBox24.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
+        Me.TextBox24.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
+        Me.TextBox24.Value = "= Fields.CF5"
+        Me.TextBox45.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule44})
+        Me.TextBox45.Name = "TextBox45"
+        Me.TextBox45.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.60036826133728027R), Telerik.Reporting.Drawing.Unit.Cm(0.39999991655349731R))
+        Me.TextBox45.Style.BackgroundColor = System.Drawing.Color.Transparent
+        Me.TextBox45.Style.BorderColor.Default = System.Drawing.Color.Silver
+        Me.TextBox45.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
+        Me.TextBox45.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
+        Me.TextBox45.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Solid
+        Me.TextBox45.Style.BorderWidth.Default = Telerik.Reporting.Drawing.Unit.Point(0.5R)
+        Me.TextBox45.Style.Color = System.Drawing.Color.Black
+        Me.TextBox45.Style.Font.Name = "Arial"
+        Me.TextBox45.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(7.0R)
+        Me.TextBox45.Style.Padding.Left = Telerik.Reporting.Drawing.Unit.Point(0.0R)
+        Me.TextBox45.Style.Padding.Right = Telerik.Reporting.Drawing.Unit.Point(0.0R)
+        Me.TextBox45.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
+        Me.TextBox45.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
+        Me.TextBox45.Value = "= Fields.FJ6"
+        Me.TextBox47.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule44})
+        Me.TextBox47.Name = "TextBox47"
+        Me.TextBox47.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.60036826133728027R), Telerik.Reporting.Drawing.Unit.Cm(0.39999991655349731R))
+        Me.TextBox47.Style.BackgroundColor = System.Drawing.Color.Transparent
+        Me.TextBox47.Style.BorderColor.Default = System.Drawing.Color.Silver
+        Me.TextBox47.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
+        Me.TextBox47.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
+        Me.TextBox47.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Solid
+        Me.TextBox47.Style.BorderWidth.Default = Telerik.Reporting.Drawing.Unit.Point(0.5R)
+        Me.TextBox47.Style.Color = System.Drawing.Color.Black
+        Me.TextBox47.Style.Font.Name = "Arial"
+        Me.TextBox47.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(7.0R)
+        Me.TextBox47.Style.Padding.Left = Telerik.Reporting.Drawing.Unit.Point(0.0R)
+        Me.TextBox47.Style.Padding.Right = Telerik.Reporting.Drawing.Unit.Point(0.0R)
+        Me.TextBox47.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
+        Me.TextBox47.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
+        Me.TextBox47.Value = "= Fields.FI6"
+        Me.TextBox48.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule44})
+        Me.TextBox48.Name = "TextBox48"
+        Me.TextBox48.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.60036826133728027R), Telerik.Reporting.Drawing.Unit.Cm(0.39999991655349731R))
+        Me.TextBox48.Style.BackgroundColor = System.Drawing.Color.Transparent
+        Me.TextBox48.Style.BorderColor.Default = System.Drawing.Color.Silver
+        Me.TextBox48.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
+        Me.TextBox48.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
+        Me.TextBox48.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Solid
+        Me.TextBox48.Style.BorderWidth.Default = Telerik.Reporting.Drawing.Unit.Point(0.5R)
+        Me.TextBox48.Style.Color = System.Drawing.Color.Black
+        Me.TextBox48.Style.Font.Name = "Arial"
+        Me.TextBox48.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(7.0R)
+        Me.TextBox48.Style.Padding.Left = Telerik.Reporting.Drawing.Unit.Point(0.0R)
+        Me.TextBox48.Style.Padding.Right = Telerik.Reporting.Drawing.Unit.Point(0.0R)
+        Me.TextBox48.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
+        Me.TextBox48.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
+        Me.TextBox48.Value = "= Fields.CF6"
+        Me.TextBox55.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule44})
+        Me.TextBox55.Name = "TextBox55"
+        Me.TextBox55.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.60036826133728027R), Telerik.Reporting.Drawing.Unit.Cm(0.39999991655349731R))
+        Me.TextBox55.Style.BackgroundColor = System.Drawing.Color.Transparent
+        Me.TextBox55.Style.BorderColor.Default = System.Drawing.Color.Silver
+        Me.TextBox55.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
+        Me.TextBox55.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
+        Me.TextBox55.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Solid
+        Me.TextBox55.Style.BorderWidth.Default = Telerik.Reporting.Drawing.Unit.Point(0.5R)
+        Me.TextBox55.Style.Color = System.Drawing.Color.Black
+        Me.TextBox55.Style.Font.Name = "Arial"
+        Me.TextBox55.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(7.0R)
+        Me.TextBox55.Style.Padding.Left = Telerik.Reporting.Drawing.Unit.Point(0.0R)
+        Me.TextBox55.Style.Padding.Right = Telerik.Reporting.Drawing.Unit.Point(0.0R)
+        Me.TextBox55.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
+        Me.TextBox55.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
+        Me.TextBox55.Value = "= Fields.FJ7"
+        Me.TextBox56.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule44})
+        Me.TextBox56.Name = "TextBox56"
+        Me.TextBox56.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.60036826133728027R), Telerik.Reporting.Drawing.Unit.Cm(0.39999991655349731R))
+        Me.TextBox56.Style.BackgroundColor = System.Drawing.Color.Transparent
+        Me.TextBox56.Style.BorderColor.Default = System.Drawing.Color.Silver
+        Me.TextBox56.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
+        Me.TextBox56.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
+        Me.TextBox56.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Solid
+        Me.TextBox56.Style.BorderWidth.Default = Telerik.Reporting.Drawing.Unit.Point(0.5R)
+        Me.TextBox56.Style.Color = System.Drawing.Color.Black
+        Me.TextBox56.Style.Font.Name = "Arial"
+        Me.TextBox56.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(7.0R)
+        Me.TextBox56.Style.Padding.Left = Telerik.Reporting.Drawing.Unit.Point(0.0R)
+        Me.TextBox56.Style.Padding.Right = Telerik.Reporting.Drawing.Unit.Point(0.0R)
+        Me.TextBox56.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
+        Me.TextBox56.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
+        Me.TextBox56.Value = "= Fields.FI7"
+        Me.TextBox99.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule44})
+        Me.TextBox99.Name = "TextBox99"
+        Me.TextBox99.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.60036826133728027R), Telerik.Reporting.Drawing.Unit.Cm(0.39999991655349731R))
+        Me.TextBox99.Style.BackgroundColor = System.Drawing.Color.Transparent
+        Me.TextBox99.Style.BorderColor.Default = System.Drawing.Color.Silver
+        Me.TextBox99.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
+        Me.TextBox99.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
+        Me.TextBox99.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Solid
+        Me.TextBox99.Style.BorderWidth.Default = Telerik.Reporting.Drawing.Unit.Point(0.5R)
+        Me.TextBox99.Style.Color = System.Drawing.Color.Black
+        Me.TextBox99.Style.Font.Name = "Arial"
+        Me.TextBox99.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(7.0R)
+        Me.TextBox99.Style.Padding.Left = Telerik.Reporting.Drawing.Unit.Point(0.0R)
+        Me.TextBox99.Style.Padding.Right = Telerik.Reporting.Drawing.Unit.Point(0.0R)
+        Me.TextBox99.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
+        Me.TextBox99.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
+        Me.TextBox99.Value = "= Fields.CF7"
+        Me.TextBox60.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule44})
+        Me.TextBox60.Name = "TextBox60"
+        Me.TextBox60.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.60036826133728027R), Telerik.Reporting.Drawing.Unit.Cm(0.39999991655349731R))
+        Me.TextBox60.Style.BackgroundColor = System.Drawing.Color.Transparent
+        Me.TextBox60.Style.BorderColor.Default = System.Drawing.Color.Silver
+        Me.TextBox60.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
+        Me.TextBox60.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
+        Me.TextBox60.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Solid
+        Me.TextBox60.Style.BorderWidth.Default = Telerik.Reporting.Drawing.Unit.Point(0.5R)
+        Me.TextBox60.Style.Color = System.Drawing.Color.Black
+        Me.TextBox60.Style.Font.Name = "Arial"
+        Me.TextBox60.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(7.0R)
+        Me.TextBox60.Style.Padding.Left = Telerik.Reporting.Drawing.Unit.Point(0.0R)
+        Me.TextBox60.Style.Padding.Right = Telerik.Reporting.Drawing.Unit.Point(0.0R)
+        Me.TextBox60.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
+        Me.TextBox60.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
+        Me.TextBox60.Value = "= Fields.FJ8"
+        Me.TextBox61.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule44})
+        Me.TextBox61.Name = "TextBox61"
+        Me.TextBox61.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.60036873817443848R), Telerik.Reporting.Drawing.Unit.Cm(0.39999991655349731R))
+        Me.TextBox61.Style.BackgroundColor = System.Drawing.Color.Transparent
+        Me.TextBox61.Style.BorderColor.Default = System.Drawing.Color.Silver
+        Me.TextBox61.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
+        Me.TextBox61.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
+        Me.TextBox61.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Solid
+        Me.TextBox61.Style.BorderWidth.Default = Telerik.Reporting.Drawing.Unit.Point(0.5R)
+        Me.TextBox61.Style.Color = System.Drawing.Color.Black
+        Me.TextBox61.Style.Font.Name = "Arial"
+        Me.TextBox61.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(7.0R)
+        Me.TextBox61.Style.Padding.Left = Telerik.Reporting.Drawing.Unit.Point(0.0R)
+        Me.TextBox61.Style.Padding.Right = Telerik.Reporting.Drawing.Unit.Point(0.0R)
+        Me.TextBox61.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
+        Me.TextBox61.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
+        Me.TextBox61.Value = "= Fields.FI8"
+        Me.TextBox62.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule44})
+        Me.TextBox62.Name = "TextBox62"
+        Me.TextBox62.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.60036873817443848R), Telerik.Reporting.Drawing.Unit.Cm(0.39999991655349731R))
+        Me.TextBox62.Style.BackgroundColor = System.Drawing.Color.Transparent
+        Me.TextBox62.Style.BorderColor.Default = System.Drawing.Color.Silver
+        Me.TextBox62.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
+        Me.TextBox62.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
+        Me.TextBox62.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Solid
+        Me.TextBox62.Style.BorderWidth.Default = Telerik.Reporting.Drawing.Unit.Point(0.5R)
+        Me.TextBox62.Style.Color = System.Drawing.Color.Black
+        Me.TextBox62.Style.Font.Name = "Arial"
+        Me.TextBox62.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(7.0R)
+        Me.TextBox62.Style.Padding.Left = Telerik.Reporting.Drawing.Unit.Point(0.0R)
+        Me.TextBox62.Style.Padding.Right = Telerik.Reporting.Drawing.Unit.Point(0.0R)
+        Me.TextBox62.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
+        Me.TextBox62.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
+        Me.TextBox62.Value = "= Fields.CF8"
+        Me.TextBox34.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule44})
+        Me.TextBox34.Name = "TextBox34"
+        Me.TextBox34.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.60036826133728027R), Telerik.Reporting.Drawing.Unit.Cm(0.39999991655349731R))
+        Me.TextBox34.Style.BackgroundColor = System.Drawing.Color.Transparent
+        Me.TextBox34.Style.BorderColor.Default = System.Drawing.Color.Silver
+        Me.TextBox34.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
+        Me.TextBox34.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Solid
+        Me.TextBox34.Style.BorderWidth.Default = Telerik.Reporting.Drawing.Unit.Point(0.5R)
+        Me.TextBox34.Style.Font.Name = "Arial"
+        Me.TextBox34.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(7.0R)
+        Me.TextBox34.Style.Padding.Left = Telerik.Reporting.Drawing.Unit.Point(0.0R)
+        Me.TextBox34.Style.Padding.Right = Telerik.Reporting.Drawing.Unit.Point(0.0R)
+        Me.TextBox34.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
+        Me.TextBox34.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
+        Me.TextBox34.StyleName = ""
+        Me.TextBox34.Value = "= Fields.AL1"
+        Me.TextBox44.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule44})
+        Me.TextBox44.Name = "TextBox44"
+        Me.TextBox44.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.60036826133728027R), Telerik.Reporting.Drawing.Unit.Cm(0.39999991655349731R))
+        Me.TextBox44.Style.BackgroundColor = System.Drawing.Color.Transparent
+        Me.TextBox44.Style.BorderColor.Default = System.Drawing.Color.Silver
+        Me.TextBox44.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
+        Me.TextBox44.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Solid
+        Me.TextBox44.Style.BorderWidth.Default = Telerik.Reporting.Drawing.Unit.Point(0.5R)
+        Me.TextBox44.Style.Font.Name = "Arial"
+        Me.TextBox44.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(7.0R)
+        Me.TextBox44.Style.Padding.Left = Telerik.Reporting.Drawing.Unit.Point(0.0R)
+        Me.TextBox44.Style.Padding.Right = Telerik.Reporting.Drawing.Unit.Point(0.0R)
+        Me.TextBox44.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
+        Me.TextBox44.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
+        Me.TextBox44.StyleName = ""
+        Me.TextBox44.Value = "= Fields.AL2"
+        Me.TextBox53.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule44})
+        Me.TextBox53.Name = "TextBox53"
+        Me.TextBox53.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.60036826133728027R), Telerik.Reporting.Drawing.Unit.Cm(0.39999991655349731R))
+        Me.TextBox53.Style.BackgroundColor = System.Drawing.Color.Transparent
+        Me.TextBox53.Style.BorderColor.Default = System.Drawing.Color.Silver
+        Me.TextBox53.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
+        Me.TextBox53.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Solid
+        Me.TextBox53.Style.BorderWidth.Default = Telerik.Reporting.Drawing.Unit.Point(0.5R)
+        Me.TextBox53.Style.Font.Name = "Arial"
+        Me.TextBox53.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(7.0R)
+        Me.TextBox53.Style.Padding.Left = Telerik.Reporting.Drawing.Unit.Point(0.0R)
+        Me.TextBox53.Style.Padding.Right = Telerik.Reporting.Drawing.Unit.Point(0.0R)
+        Me.TextBox53.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
+        Me.TextBox53.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
+        Me.TextBox53.StyleName = ""
+        Me.TextBox53.Value = "= Fields.AL3"
+        Me.TextBox63.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule44})
+        Me.TextBox63.Name = "TextBox63"
+        Me.TextBox63.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.60036784410476685R), Telerik.Reporting.Drawing.Unit.Cm(0.39999991655349731R))
+        Me.TextBox63.Style.BackgroundColor = System.Drawing.Color.Transparent
+        Me.TextBox63.Style.BorderColor.Default = System.Drawing.Color.Silver
+        Me.TextBox63.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
+        Me.TextBox63.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Solid
+        Me.TextBox63.Style.BorderWidth.Default = Telerik.Reporting.Drawing.Unit.Point(0.5R)
+        Me.TextBox63.Style.Font.Name = "Arial"
+        Me.TextBox63.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(7.0R)
+        Me.TextBox63.Style.Padding.Left = Telerik.Reporting.Drawing.Unit.Point(0.0R)
+        Me.TextBox63.Style.Padding.Right = Telerik.Reporting.Drawing.Unit.Point(0.0R)
+        Me.TextBox63.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
+        Me.TextBox63.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
+        Me.TextBox63.StyleName = ""
+        Me.TextBox63.Value = "= Fields.AL4"
+        Me.TextBox72.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule44})
+        Me.TextBox72.Name = "TextBox72"
+        Me.TextBox72.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.60036826133728027R), Telerik.Reporting.Drawing.Unit.Cm(0.39999991655349731R))
+        Me.TextBox72.Style.BackgroundColor = System.Drawing.Color.Transparent
+        Me.TextBox72.Style.BorderColor.Default = System.Drawing.Color.Silver
+        Me.TextBox72.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
+        Me.TextBox72.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Solid
+        Me.TextBox72.Style.BorderWidth.Default = Telerik.Reporting.Drawing.Unit.Point(0.5R)
+        Me.TextBox72.Style.Font.Name = "Arial"
+        Me.TextBox72.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(7.0R)
+        Me.TextBox72.Style.Padding.Left = Telerik.Reporting.Drawing.Unit.Point(0.0R)
+        Me.TextBox72.Style.Padding.Right = Telerik.Reporting.Drawing.Unit.Point(0.0R)
+        Me.TextBox72.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
+        Me.TextBox72.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
+        Me.TextBox72.StyleName = ""
+        Me.TextBox72.Value = "= Fields.AL5"
+        Me.TextBox87.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule44})
+        Me.TextBox87.Name = "TextBox87"
+        Me.TextBox87.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.60036784410476685R), Telerik.Reporting.Drawing.Unit.Cm(0.39999991655349731R))
+        Me.TextBox87.Style.BackgroundColor = System.Drawing.Color.Transparent
+        Me.TextBox87.Style.BorderColor.Default = System.Drawing.Color.Silver
+        Me.TextBox87.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
+        Me.TextBox87.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Solid
+        Me.TextBox87.Style.BorderWidth.Default = Telerik.Reporting.Drawing.Unit.Point(0.5R)
+        Me.TextBox87.Style.Font.Name = "Arial"
+        Me.TextBox87.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(7.0R)
+        Me.TextBox87.Style.Padding.Left = Telerik.Reporting.Drawing.Unit.Point(0.0R)
+        Me.TextBox87.Style.Padding.Right = Telerik.Reporting.Drawing.Unit.Point(0.0R)
+        Me.TextBox87.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
+        Me.TextBox87.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
+        Me.TextBox87.StyleName = ""
+        Me.TextBox87.Value = "= Fields.AL6"
+        Me.TextBox94.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule44})
+        Me.TextBox94.Name = "TextBox94"
+        Me.TextBox94.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.60036826133728027R), Telerik.Reporting.Drawing.Unit.Cm(0.39999991655349731R))
+        Me.TextBox94.Style.BackgroundColor = System.Drawing.Color.Transparent
+        Me.TextBox94.Style.BorderColor.Default = System.Drawing.Color.Silver
+        Me.TextBox94.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
+        Me.TextBox94.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Solid
+        Me.TextBox94.Style.BorderWidth.Default = Telerik.Reporting.Drawing.Unit.Point(0.5R)
+        Me.TextBox94.Style.Font.Name = "Arial"
+        Me.TextBox94.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(7.0R)
+        Me.TextBox94.Style.Padding.Left = Telerik.Reporting.Drawing.Unit.Point(0.0R)
+        Me.TextBox94.Style.Padding.Right = Telerik.Reporting.Drawing.Unit.Point(0.0R)
+        Me.TextBox94.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
+        Me.TextBox94.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
+        Me.TextBox94.StyleName = ""
+        Me.TextBox94.Value = "= Fields.AL7"
+        Me.TextBox100.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule44})
+    End Sub
+End Class
+End Namespace

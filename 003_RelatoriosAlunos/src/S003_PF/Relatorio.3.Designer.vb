@@ -1,0 +1,470 @@
+Namespace Relatorios.Alunos.S003_PF
+Partial Class Relatorio
+    Inherits Telerik.Reporting.Report
+
+    '''<summary>
+    ''' Required method for telerik Reporting designer support
+    ''' - do not modify the contents of this method with the code editor.
+    '''</summary>
+    Private Sub InitializeComponentPart4()
+        Dim tableGroup As Telerik.Reporting.TableGroup = New Telerik.Reporting.TableGroup()
+        Dim tableGroup1 As Telerik.Reporting.TableGroup = New Telerik.Reporting.TableGroup()
+        Dim tableGroup2 As Telerik.Reporting.TableGroup = New Telerik.Reporting.TableGroup()
+        Dim group2 As Telerik.Reporting.TableGroup = New Telerik.Reporting.TableGroup()
+        Dim group5 As Telerik.Reporting.TableGroup = New Telerik.Reporting.TableGroup()
+        Dim group3 As Telerik.Reporting.TableGroup = New Telerik.Reporting.TableGroup()
+        Dim group7 As Telerik.Reporting.TableGroup = New Telerik.Reporting.TableGroup()
+        Dim group As Telerik.Reporting.TableGroup = New Telerik.Reporting.TableGroup()
+        Dim group1 As Telerik.Reporting.TableGroup = New Telerik.Reporting.TableGroup()
+        Dim group4 As Telerik.Reporting.TableGroup = New Telerik.Reporting.TableGroup()
+        Dim group9 As Telerik.Reporting.TableGroup = New Telerik.Reporting.TableGroup()
+        Dim group14 As Telerik.Reporting.TableGroup = New Telerik.Reporting.TableGroup()
+        Dim group6 As Telerik.Reporting.TableGroup = New Telerik.Reporting.TableGroup()
+        Dim group8 As Telerik.Reporting.TableGroup = New Telerik.Reporting.TableGroup()
+        Dim group11 As Telerik.Reporting.TableGroup = New Telerik.Reporting.TableGroup()
+        Dim group17 As Telerik.Reporting.TableGroup = New Telerik.Reporting.TableGroup()
+        Dim group23 As Telerik.Reporting.TableGroup = New Telerik.Reporting.TableGroup()
+        Dim group12 As Telerik.Reporting.TableGroup = New Telerik.Reporting.TableGroup()
+        Dim group15 As Telerik.Reporting.TableGroup = New Telerik.Reporting.TableGroup()
+        Dim group20 As Telerik.Reporting.TableGroup = New Telerik.Reporting.TableGroup()
+        Dim group26 As Telerik.Reporting.TableGroup = New Telerik.Reporting.TableGroup()
+        Dim group32 As Telerik.Reporting.TableGroup = New Telerik.Reporting.TableGroup()
+        Dim group21 As Telerik.Reporting.TableGroup = New Telerik.Reporting.TableGroup()
+        Dim group24 As Telerik.Reporting.TableGroup = New Telerik.Reporting.TableGroup()
+        Dim group30 As Telerik.Reporting.TableGroup = New Telerik.Reporting.TableGroup()
+        Dim group38 As Telerik.Reporting.TableGroup = New Telerik.Reporting.TableGroup()
+        Dim group42 As Telerik.Reporting.TableGroup = New Telerik.Reporting.TableGroup()
+        Dim group56 As Telerik.Reporting.TableGroup = New Telerik.Reporting.TableGroup()
+        Dim group57 As Telerik.Reporting.TableGroup = New Telerik.Reporting.TableGroup()
+        Dim group58 As Telerik.Reporting.TableGroup = New Telerik.Reporting.TableGroup()
+        Dim group61 As Telerik.Reporting.TableGroup = New Telerik.Reporting.TableGroup()
+        Dim group64 As Telerik.Reporting.TableGroup = New Telerik.Reporting.TableGroup()
+        Dim group77 As Telerik.Reporting.TableGroup = New Telerik.Reporting.TableGroup()
+        Dim group78 As Telerik.Reporting.TableGroup = New Telerik.Reporting.TableGroup()
+        Dim group79 As Telerik.Reporting.TableGroup = New Telerik.Reporting.TableGroup()
+        Dim group82 As Telerik.Reporting.TableGroup = New Telerik.Reporting.TableGroup()
+        Dim group85 As Telerik.Reporting.TableGroup = New Telerik.Reporting.TableGroup()
+        Dim group10 As Telerik.Reporting.TableGroup = New Telerik.Reporting.TableGroup()
+        Dim group13 As Telerik.Reporting.TableGroup = New Telerik.Reporting.TableGroup()
+        Dim group16 As Telerik.Reporting.TableGroup = New Telerik.Reporting.TableGroup()
+        Dim group22 As Telerik.Reporting.TableGroup = New Telerik.Reporting.TableGroup()
+        Dim group28 As Telerik.Reporting.TableGroup = New Telerik.Reporting.TableGroup()
+        Dim group29 As Telerik.Reporting.TableGroup = New Telerik.Reporting.TableGroup()
+        Dim group31 As Telerik.Reporting.TableGroup = New Telerik.Reporting.TableGroup()
+        Dim group34 As Telerik.Reporting.TableGroup = New Telerik.Reporting.TableGroup()
+        Dim group40 As Telerik.Reporting.TableGroup = New Telerik.Reporting.TableGroup()
+        Dim group46 As Telerik.Reporting.TableGroup = New Telerik.Reporting.TableGroup()
+        Dim group47 As Telerik.Reporting.TableGroup = New Telerik.Reporting.TableGroup()
+        Dim group48 As Telerik.Reporting.TableGroup = New Telerik.Reporting.TableGroup()
+        Dim group49 As Telerik.Reporting.TableGroup = New Telerik.Reporting.TableGroup()
+        Dim group52 As Telerik.Reporting.TableGroup = New Telerik.Reporting.TableGroup()
+        Dim group55 As Telerik.Reporting.TableGroup = New Telerik.Reporting.TableGroup()
+        Dim group98 As Telerik.Reporting.TableGroup = New Telerik.Reporting.TableGroup()
+        Dim group101 As Telerik.Reporting.TableGroup = New Telerik.Reporting.TableGroup()
+        Dim detailTableGroup As Telerik.Reporting.TableGroup = New Telerik.Reporting.TableGroup()
+        '
+        'Table1.Body
+        '
+        Me.Table1.Body.Columns.Add(New Telerik.Reporting.TableBodyColumn(Telerik.Reporting.Drawing.Unit.Mm(6.50000524520874)))
+        Me.Table1.Body.Columns.Add(New Telerik.Reporting.TableBodyColumn(Telerik.Reporting.Drawing.Unit.Mm(6.499999046325684)))
+        Me.Table1.Body.Columns.Add(New Telerik.Reporting.TableBodyColumn(Telerik.Reporting.Drawing.Unit.Mm(6.499999046325684)))
+        Me.Table1.Body.Columns.Add(New Telerik.Reporting.TableBodyColumn(Telerik.Reporting.Drawing.Unit.Mm(6.499999046325684)))
+        Me.Table1.Body.Columns.Add(New Telerik.Reporting.TableBodyColumn(Telerik.Reporting.Drawing.Unit.Mm(6.499999046325684)))
+        Me.Table1.Body.Columns.Add(New Telerik.Reporting.TableBodyColumn(Telerik.Reporting.Drawing.Unit.Mm(6.499994277954102)))
+        Me.Table1.Body.Columns.Add(New Telerik.Reporting.TableBodyColumn(Telerik.Reporting.Drawing.Unit.Mm(6.499994277954102)))
+        Me.Table1.Body.Columns.Add(New Telerik.Reporting.TableBodyColumn(Telerik.Reporting.Drawing.Unit.Mm(6.499994277954102)))
+        Me.Table1.Body.Columns.Add(New Telerik.Reporting.TableBodyColumn(Telerik.Reporting.Drawing.Unit.Mm(6.499999046325684)))
+        Me.Table1.Body.Columns.Add(New Telerik.Reporting.TableBodyColumn(Telerik.Reporting.Drawing.Unit.Mm(6.499999046325684)))
+        Me.Table1.Body.Columns.Add(New Telerik.Reporting.TableBodyColumn(Telerik.Reporting.Drawing.Unit.Mm(6.499999046325684)))
+        Me.Table1.Body.Columns.Add(New Telerik.Reporting.TableBodyColumn(Telerik.Reporting.Drawing.Unit.Mm(6.499999046325684)))
+        Me.Table1.Body.Columns.Add(New Telerik.Reporting.TableBodyColumn(Telerik.Reporting.Drawing.Unit.Mm(6.499999046325684)))
+        Me.Table1.Body.Columns.Add(New Telerik.Reporting.TableBodyColumn(Telerik.Reporting.Drawing.Unit.Mm(6.499999046325684)))
+        Me.Table1.Body.Columns.Add(New Telerik.Reporting.TableBodyColumn(Telerik.Reporting.Drawing.Unit.Mm(6.499999046325684)))
+        Me.Table1.Body.Columns.Add(New Telerik.Reporting.TableBodyColumn(Telerik.Reporting.Drawing.Unit.Mm(6.499999046325684)))
+        Me.Table1.Body.Columns.Add(New Telerik.Reporting.TableBodyColumn(Telerik.Reporting.Drawing.Unit.Mm(6.499999046325684)))
+        Me.Table1.Body.Columns.Add(New Telerik.Reporting.TableBodyColumn(Telerik.Reporting.Drawing.Unit.Mm(6.499999046325684)))
+        Me.Table1.Body.Columns.Add(New Telerik.Reporting.TableBodyColumn(Telerik.Reporting.Drawing.Unit.Mm(6.500002384185791)))
+        Me.Table1.Body.Columns.Add(New Telerik.Reporting.TableBodyColumn(Telerik.Reporting.Drawing.Unit.Mm(6.499999046325684)))
+        Me.Table1.Body.Columns.Add(New Telerik.Reporting.TableBodyColumn(Telerik.Reporting.Drawing.Unit.Mm(6.499999046325684)))
+        Me.Table1.Body.Columns.Add(New Telerik.Reporting.TableBodyColumn(Telerik.Reporting.Drawing.Unit.Mm(6.499999046325684)))
+        Me.Table1.Body.Columns.Add(New Telerik.Reporting.TableBodyColumn(Telerik.Reporting.Drawing.Unit.Mm(6.499999046325684)))
+        Me.Table1.Body.Columns.Add(New Telerik.Reporting.TableBodyColumn(Telerik.Reporting.Drawing.Unit.Mm(6.499999046325684)))
+        Me.Table1.Body.Columns.Add(New Telerik.Reporting.TableBodyColumn(Telerik.Reporting.Drawing.Unit.Mm(6.499999046325684)))
+        Me.Table1.Body.Columns.Add(New Telerik.Reporting.TableBodyColumn(Telerik.Reporting.Drawing.Unit.Mm(6.499999046325684)))
+        Me.Table1.Body.Columns.Add(New Telerik.Reporting.TableBodyColumn(Telerik.Reporting.Drawing.Unit.Mm(6.499999046325684)))
+        Me.Table1.Body.Columns.Add(New Telerik.Reporting.TableBodyColumn(Telerik.Reporting.Drawing.Unit.Mm(21.014867782592773)))
+        Me.Table1.Body.Columns.Add(New Telerik.Reporting.TableBodyColumn(Telerik.Reporting.Drawing.Unit.Mm(9.406661987304688)))
+        Me.Table1.Body.Rows.Add(New Telerik.Reporting.TableBodyRow(Telerik.Reporting.Drawing.Unit.Cm(0.3999999463558197)))
+        Me.Table1.Body.SetCellContent(0, 0, Me.TextBox138)
+        Me.Table1.Body.SetCellContent(0, 1, Me.TextBox140)
+        Me.Table1.Body.SetCellContent(0, 2, Me.TextBox126)
+        Me.Table1.Body.SetCellContent(0, 3, Me.TextBox125)
+        Me.Table1.Body.SetCellContent(0, 4, Me.TextBox124)
+        Me.Table1.Body.SetCellContent(0, 5, Me.TextBox113)
+        Me.Table1.Body.SetCellContent(0, 6, Me.TextBox114)
+        Me.Table1.Body.SetCellContent(0, 7, Me.TextBox115)
+        Me.Table1.Body.SetCellContent(0, 8, Me.TextBox163)
+        Me.Table1.Body.SetCellContent(0, 9, Me.TextBox153)
+        Me.Table1.Body.SetCellContent(0, 10, Me.TextBox158)
+        Me.Table1.Body.SetCellContent(0, 11, Me.TextBox166)
+        Me.Table1.Body.SetCellContent(0, 12, Me.TextBox169)
+        Me.Table1.Body.SetCellContent(0, 13, Me.TextBox173)
+        Me.Table1.Body.SetCellContent(0, 32, Me.TextBox227)
+        Me.Table1.Body.SetCellContent(0, 33, Me.TextBox231)
+        Me.Table1.Body.SetCellContent(0, 14, Me.TextBox40)
+        Me.Table1.Body.SetCellContent(0, 15, Me.TextBox14)
+        Me.Table1.Body.SetCellContent(0, 16, Me.TextBox24)
+        Me.Table1.Body.SetCellContent(0, 17, Me.TextBox45)
+        Me.Table1.Body.SetCellContent(0, 18, Me.TextBox47)
+        Me.Table1.Body.SetCellContent(0, 19, Me.TextBox48)
+        Me.Table1.Body.SetCellContent(0, 20, Me.TextBox55)
+        Me.Table1.Body.SetCellContent(0, 21, Me.TextBox56)
+        Me.Table1.Body.SetCellContent(0, 22, Me.TextBox99)
+        Me.Table1.Body.SetCellContent(0, 23, Me.TextBox60)
+        Me.Table1.Body.SetCellContent(0, 26, Me.TextBox34)
+        Me.Table1.Body.SetCellContent(0, 29, Me.TextBox53)
+        Me.Table1.Body.SetCellContent(0, 24, Me.TextBox61)
+        Me.Table1.Body.SetCellContent(0, 27, Me.TextBox42)
+        Me.Table1.Body.SetCellContent(0, 30, Me.TextBox59)
+        Me.Table1.Body.SetCellContent(0, 25, Me.TextBox62)
+        Me.Table1.Body.SetCellContent(0, 28, Me.TextBox49)
+        Me.Table1.Body.SetCellContent(0, 31, Me.TextBox63)
+        '
+        'Table1
+        '
+        tableGroup.Name = "tableGroup"
+        tableGroup.ReportItem = Me.TextBox143
+        tableGroup1.Name = "tableGroup1"
+        tableGroup1.ReportItem = Me.TextBox137
+        '
+        'group5
+        '
+        group5.Name = "group5"
+        group5.ReportItem = Me.TextBox20
+        '
+        'group3
+        '
+        group3.Name = "group3"
+        group3.ReportItem = Me.TextBox30
+        '
+        'group7
+        '
+        group7.Name = "group7"
+        group7.ReportItem = Me.TextBox31
+        '
+        'group2
+        '
+        group2.ChildGroups.Add(group5)
+        group2.ChildGroups.Add(group3)
+        group2.ChildGroups.Add(group7)
+        group2.Name = "group2"
+        group2.ReportItem = Me.TextBox12
+        '
+        'tableGroup2
+        '
+        tableGroup2.ChildGroups.Add(group2)
+        tableGroup2.Name = "tableGroup2"
+        tableGroup2.ReportItem = Me.TextBox11
+        '
+        'group4
+        '
+        group4.Name = "group4"
+        group4.ReportItem = Me.TextBox141
+        '
+        'group9
+        '
+        group9.Name = "group9"
+        group9.ReportItem = Me.TextBox142
+        '
+        'group14
+        '
+        group14.Name = "group14"
+        group14.ReportItem = Me.TextBox145
+        '
+        'group1
+        '
+        group1.ChildGroups.Add(group4)
+        group1.ChildGroups.Add(group9)
+        group1.ChildGroups.Add(group14)
+        group1.Name = "group1"
+        group1.ReportItem = Me.TextBox139
+        '
+        'group
+        '
+        group.ChildGroups.Add(group1)
+        group.Name = "group"
+        group.ReportItem = Me.TextBox144
+        '
+        'group11
+        '
+        group11.Name = "group11"
+        group11.ReportItem = Me.TextBox150
+        '
+        'group17
+        '
+        group17.Name = "group17"
+        group17.ReportItem = Me.TextBox156
+        '
+        'group23
+        '
+        group23.Name = "group23"
+        group23.ReportItem = Me.TextBox152
+        '
+        'group8
+        '
+        group8.ChildGroups.Add(group11)
+        group8.ChildGroups.Add(group17)
+        group8.ChildGroups.Add(group23)
+        group8.Name = "group8"
+        group8.ReportItem = Me.TextBox154
+        '
+        'group6
+        '
+        group6.ChildGroups.Add(group8)
+        group6.Name = "group6"
+        group6.ReportItem = Me.TextBox151
+        '
+        'group20
+        '
+        group20.Name = "group20"
+        group20.ReportItem = Me.TextBox170
+        '
+        'group26
+        '
+        group26.Name = "group26"
+        group26.ReportItem = Me.TextBox168
+        '
+        'group32
+        '
+        group32.Name = "group32"
+        group32.ReportItem = Me.TextBox171
+        '
+        'group15
+        '
+        group15.ChildGroups.Add(group20)
+        group15.ChildGroups.Add(group26)
+        group15.ChildGroups.Add(group32)
+        group15.Name = "group15"
+        group15.ReportItem = Me.TextBox176
+        '
+        'group12
+        '
+        group12.ChildGroups.Add(group15)
+        group12.Name = "group12"
+        group12.ReportItem = Me.TextBox167
+        '
+        'group30
+        '
+        group30.Name = "group30"
+        group30.ReportItem = Me.TextBox78
+        '
+        'group38
+        '
+        group38.Name = "group38"
+        group38.ReportItem = Me.TextBox80
+        '
+        'group42
+        '
+        group42.Name = "group42"
+        group42.ReportItem = Me.TextBox82
+        '
+        'group24
+        '
+        group24.ChildGroups.Add(group30)
+        group24.ChildGroups.Add(group38)
+        group24.ChildGroups.Add(group42)
+        group24.Name = "group24"
+        group24.ReportItem = Me.TextBox36
+        '
+        'group21
+        '
+        group21.ChildGroups.Add(group24)
+        group21.Name = "group21"
+        group21.ReportItem = Me.TextBox15
+        '
+        'group58
+        '
+        group58.Name = "group58"
+        group58.ReportItem = Me.TextBox13
+        '
+        'group61
+        '
+        group61.Name = "group61"
+        group61.ReportItem = Me.TextBox23
+        '
+        'group64
+        '
+        group64.Name = "group64"
+        group64.ReportItem = Me.TextBox38
+        '
+        'group57
+        '
+        group57.ChildGroups.Add(group58)
+        group57.ChildGroups.Add(group61)
+        group57.ChildGroups.Add(group64)
+        group57.Name = "group57"
+        group57.ReportItem = Me.TextBox10
+        '
+        'group56
+        '
+        group56.ChildGroups.Add(group57)
+        group56.Name = "group56"
+        group56.ReportItem = Me.TextBox9
+        '
+        'group79
+        '
+        group79.Name = "group79"
+        group79.ReportItem = Me.TextBox79
+        '
+        'group82
+        '
+        group82.Name = "group82"
+        group82.ReportItem = Me.TextBox81
+        '
+        'group85
+        '
+        group85.Name = "group85"
+        group85.ReportItem = Me.TextBox83
+        '
+        'group78
+        '
+        group78.ChildGroups.Add(group79)
+        group78.ChildGroups.Add(group82)
+        group78.ChildGroups.Add(group85)
+        group78.Name = "group78"
+        group78.ReportItem = Me.TextBox37
+        '
+        'group77
+        '
+        group77.ChildGroups.Add(group78)
+        group77.Name = "group77"
+        group77.ReportItem = Me.TextBox22
+        '
+        'group16
+        '
+        group16.Name = "group16"
+        group16.ReportItem = Me.TextBox50
+        '
+        'group22
+        '
+        group22.Name = "group22"
+        group22.ReportItem = Me.TextBox52
+        '
+        'group28
+        '
+        group28.Name = "group28"
+        group28.ReportItem = Me.TextBox57
+        '
+        'group13
+        '
+        group13.ChildGroups.Add(group16)
+        group13.ChildGroups.Add(group22)
+        group13.ChildGroups.Add(group28)
+        group13.Name = "group13"
+        group13.ReportItem = Me.TextBox43
+        '
+        'group10
+        '
+        group10.ChildGroups.Add(group13)
+        group10.Name = "group10"
+        group10.ReportItem = Me.TextBox35
+        '
+        'group34
+        '
+        group34.Name = "group34"
+        group34.ReportItem = Me.TextBox33
+        '
+        'group40
+        '
+        group40.Name = "group40"
+        group40.ReportItem = Me.TextBox41
+        '
+        'group46
+        '
+        group46.Name = "group46"
+        group46.ReportItem = Me.TextBox46
+        '
+        'group31
+        '
+        group31.ChildGroups.Add(group34)
+        group31.ChildGroups.Add(group40)
+        group31.ChildGroups.Add(group46)
+        group31.Name = "group31"
+        group31.ReportItem = Me.TextBox32
+        '
+        'group29
+        '
+        group29.ChildGroups.Add(group31)
+        group29.Name = "group29"
+        group29.ReportItem = Me.TextBox29
+        '
+        'group49
+        '
+        group49.Name = "group49"
+        group49.ReportItem = Me.TextBox51
+        '
+        'group52
+        '
+        group52.Name = "group52"
+        group52.ReportItem = Me.TextBox54
+        '
+        'group55
+        '
+        group55.Name = "group55"
+        group55.ReportItem = Me.TextBox58
+        '
+        'group48
+        '
+        group48.ChildGroups.Add(group49)
+        group48.ChildGroups.Add(group52)
+        group48.ChildGroups.Add(group55)
+        group48.Name = "group48"
+        group48.ReportItem = Me.TextBox44
+        '
+        'group47
+        '
+        group47.ChildGroups.Add(group48)
+        group47.Name = "group47"
+        group47.ReportItem = Me.TextBox39
+        '
+        'group98
+        '
+        group98.Name = "group98"
+        group98.ReportItem = Me.TextBox8
+        '
+        'group101
+        '
+        group101.Name = "group101"
+        group101.ReportItem = Me.TextBox16
+        '
+        'Table1
+        '
+        Me.Table1.ColumnGroups.Add(tableGroup)
+        Me.Table1.ColumnGroups.Add(tableGroup1)
+        Me.Table1.ColumnGroups.Add(tableGroup2)
+        Me.Table1.ColumnGroups.Add(group)
+        Me.Table1.ColumnGroups.Add(group6)
+        Me.Table1.ColumnGroups.Add(group12)
+        Me.Table1.ColumnGroups.Add(group21)
+        Me.Table1.ColumnGroups.Add(group56)
+        Me.Table1.ColumnGroups.Add(group77)
+        Me.Table1.ColumnGroups.Add(group10)
+        Me.Table1.ColumnGroups.Add(group29)
+        Me.Table1.ColumnGroups.Add(group47)
+        Me.Table1.ColumnGroups.Add(group98)
+        Me.Table1.ColumnGroups.Add(group101)
+        Me.Table1.ColumnHeadersPrintOnEveryPage = True
+        Me.Table1.Docking = Telerik.Reporting.DockingStyle.Top
+        Me.Table1.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.TextBox138, Me.TextBox140, Me.TextBox126, Me.TextBox125, Me.TextBox124, Me.TextBox113, Me.TextBox114, Me.TextBox115, Me.TextBox163, Me.TextBox153, Me.TextBox158, Me.TextBox166, Me.TextBox169, Me.TextBox173, Me.TextBox227, Me.TextBox231, Me.TextBox40, Me.TextBox14, Me.TextBox24, Me.TextBox45, Me.TextBox47, Me.TextBox48, Me.TextBox55, Me.TextBox56, Me.TextBox99, Me.TextBox60, Me.TextBox34, Me.TextBox53, Me.TextBox61, Me.TextBox42, Me.TextBox59, Me.TextBox62, Me.TextBox49, Me.TextBox63, Me.TextBox143, Me.TextBox137, Me.TextBox11, Me.TextBox12, Me.TextBox20, Me.TextBox30, Me.TextBox31, Me.TextBox144, Me.TextBox139, Me.TextBox141, Me.TextBox142, Me.TextBox145, Me.TextBox151, Me.TextBox154, Me.TextBox150, Me.TextBox156, Me.TextBox152, Me.TextBox167, Me.TextBox176, Me.TextBox170, Me.TextBox168, Me.TextBox171, Me.TextBox15, Me.TextBox36, Me.TextBox78, Me.TextBox80, Me.TextBox82, Me.TextBox9, Me.TextBox10, Me.TextBox13, Me.TextBox23, Me.TextBox38, Me.TextBox22, Me.TextBox37, Me.TextBox79, Me.TextBox81, Me.TextBox83, Me.TextBox35, Me.TextBox43, Me.TextBox50, Me.TextBox52, Me.TextBox57, Me.TextBox29, Me.TextBox32, Me.TextBox33, Me.TextBox41, Me.TextBox46, Me.TextBox39, Me.TextBox44, Me.TextBox51, Me.TextBox54, Me.TextBox58, Me.TextBox8, Me.TextBox16})
+        Me.Table1.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0R), Telerik.Reporting.Drawing.Unit.Cm(0R))
+        Me.Table1.Name = "Table1"
+        detailTableGroup.Groupings.Add(New Telerik.Reporting.Grouping(Nothing))
+        detailTableGroup.Name = "detailTableGroup"
+        Me.Table1.RowGroups.Add(detailTableGroup)
+        Me.Table1.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Mm(276.91973876953125), Telerik.Reporting.Drawing.Unit.Cm(1.299999713897705))
+        Me.Table1.Style.BorderColor.Default = System.Drawing.Color.Silver
+        Me.Table1.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Double
+        Me.Table1.Style.BorderWidth.Default = Telerik.Reporting.Drawing.Unit.Point(0.5R)
+    End Sub
+End Class
+End Namespace

@@ -1,0 +1,5 @@
+Namespace Relatorios.Alunos.S22
+Partial Public Class Relatorio
+    Inherits Telerik.Reporting.Report
+End Class
+End Namespace

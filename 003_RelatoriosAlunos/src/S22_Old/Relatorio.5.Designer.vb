@@ -1,0 +1,6 @@
+Namespace Relatorios.Alunos.S22_Old
+Partial Class Relatorio
+    Inherits Telerik.Reporting.Report
+
+End Class
+End Namespace

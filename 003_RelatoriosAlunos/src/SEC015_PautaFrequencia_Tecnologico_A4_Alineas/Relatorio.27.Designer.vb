@@ -1,0 +1,6 @@
+Namespace Relatorios.Alunos.SEC015_PautaFrequencia_Tecnologico_A4_Alineas
+Partial Public Class Relatorio
+    Inherits Telerik.Reporting.Report
+
+End Class
+End Namespace

@@ -1,0 +1,524 @@
+Namespace Relatorios.Alunos.SEC015_PautaFrequencia_Tecnologico_A4_Alineas
+Partial Public Class Relatorio
+    Inherits Telerik.Reporting.Report
+    Private Sub InitializeComponentPart2()
+
+        '[TextBox616]
+        Me.TextBox616.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(7.0R)
+        Me.TextBox616.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
+        Me.TextBox616.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
+        Me.TextBox616.Value = "= Fields.TipoFormacao1"
+        '[TextBox617]
+        Me.TextBox617.Name = "TextBox617"
+        Me.TextBox617.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.4000000059604645R), Telerik.Reporting.Drawing.Unit.Cm(0.5000000596046448R))
+        Me.TextBox617.Style.BackgroundColor = System.Drawing.Color.Silver
+        Me.TextBox617.Style.BorderColor.Default = System.Drawing.Color.Silver
+        Me.TextBox617.Style.BorderColor.Left = System.Drawing.Color.White
+        Me.TextBox617.Style.BorderColor.Right = System.Drawing.Color.White
+        Me.TextBox617.Style.BorderColor.Top = System.Drawing.Color.White
+        Me.TextBox617.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
+        Me.TextBox617.Style.Color = System.Drawing.Color.Navy
+        Me.TextBox617.Style.Font.Name = "Arial"
+        Me.TextBox617.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(7.0R)
+        Me.TextBox617.Style.Padding.Left = Telerik.Reporting.Drawing.Unit.Point(0R)
+        Me.TextBox617.Style.Padding.Right = Telerik.Reporting.Drawing.Unit.Point(0R)
+        Me.TextBox617.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
+        Me.TextBox617.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
+        Me.TextBox617.Value = "FJ"
+        '[TextBox618]
+        Me.TextBox618.Name = "TextBox618"
+        Me.TextBox618.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.4000000059604645R), Telerik.Reporting.Drawing.Unit.Cm(0.5000000596046448R))
+        Me.TextBox618.Style.BackgroundColor = System.Drawing.Color.Silver
+        Me.TextBox618.Style.BorderColor.Default = System.Drawing.Color.Silver
+        Me.TextBox618.Style.BorderColor.Left = System.Drawing.Color.White
+        Me.TextBox618.Style.BorderColor.Right = System.Drawing.Color.White
+        Me.TextBox618.Style.BorderColor.Top = System.Drawing.Color.White
+        Me.TextBox618.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
+        Me.TextBox618.Style.Color = System.Drawing.Color.Navy
+        Me.TextBox618.Style.Font.Name = "Arial"
+        Me.TextBox618.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(7.0R)
+        Me.TextBox618.Style.Padding.Left = Telerik.Reporting.Drawing.Unit.Point(0R)
+        Me.TextBox618.Style.Padding.Right = Telerik.Reporting.Drawing.Unit.Point(0R)
+        Me.TextBox618.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
+        Me.TextBox618.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
+        Me.TextBox618.Value = "FI"
+        '[TextBox619]
+        Me.TextBox619.Name = "TextBox619"
+        Me.TextBox619.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.3999999761581421R), Telerik.Reporting.Drawing.Unit.Cm(0.5000000596046448R))
+        Me.TextBox619.Style.BackgroundColor = System.Drawing.Color.Silver
+        Me.TextBox619.Style.BorderColor.Default = System.Drawing.Color.Silver
+        Me.TextBox619.Style.BorderColor.Left = System.Drawing.Color.White
+        Me.TextBox619.Style.BorderColor.Right = System.Drawing.Color.White
+        Me.TextBox619.Style.BorderColor.Top = System.Drawing.Color.White
+        Me.TextBox619.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
+        Me.TextBox619.Style.Color = System.Drawing.Color.Navy
+        Me.TextBox619.Style.Font.Name = "Arial"
+        Me.TextBox619.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(7.0R)
+        Me.TextBox619.Style.Padding.Left = Telerik.Reporting.Drawing.Unit.Point(0R)
+        Me.TextBox619.Style.Padding.Right = Telerik.Reporting.Drawing.Unit.Point(0R)
+        Me.TextBox619.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
+        Me.TextBox619.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
+        Me.TextBox619.Value = "CF"
+        '[TextBox620]
+        Me.TextBox620.Name = "TextBox620"
+        Me.TextBox620.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.4000000059604645R), Telerik.Reporting.Drawing.Unit.Cm(0.5000000596046448R))
+        Me.TextBox620.Style.BackgroundColor = System.Drawing.Color.Silver
+        Me.TextBox620.Style.BorderColor.Default = System.Drawing.Color.Silver
+        Me.TextBox620.Style.BorderColor.Left = System.Drawing.Color.White
+        Me.TextBox620.Style.BorderColor.Right = System.Drawing.Color.White
+        Me.TextBox620.Style.BorderColor.Top = System.Drawing.Color.White
+        Me.TextBox620.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
+        Me.TextBox620.Style.Color = System.Drawing.Color.Navy
+        Me.TextBox620.Style.Font.Name = "Arial"
+        Me.TextBox620.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(7.0R)
+        Me.TextBox620.Style.Padding.Left = Telerik.Reporting.Drawing.Unit.Point(0R)
+        Me.TextBox620.Style.Padding.Right = Telerik.Reporting.Drawing.Unit.Point(0R)
+        Me.TextBox620.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
+        Me.TextBox620.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
+        Me.TextBox620.Value = "CI"
+        '[TextBox621]
+        Me.TextBox621.Name = "TextBox621"
+        Me.TextBox621.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.3999999761581421R), Telerik.Reporting.Drawing.Unit.Cm(0.5000000596046448R))
+        Me.TextBox621.Style.BackgroundColor = System.Drawing.Color.Silver
+        Me.TextBox621.Style.BorderColor.Default = System.Drawing.Color.Silver
+        Me.TextBox621.Style.BorderColor.Left = System.Drawing.Color.White
+        Me.TextBox621.Style.BorderColor.Right = System.Drawing.Color.White
+        Me.TextBox621.Style.BorderColor.Top = System.Drawing.Color.White
+        Me.TextBox621.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
+        Me.TextBox621.Style.Color = System.Drawing.Color.Navy
+        Me.TextBox621.Style.Font.Name = "Arial"
+        Me.TextBox621.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(7.0R)
+        Me.TextBox621.Style.Padding.Left = Telerik.Reporting.Drawing.Unit.Point(0R)
+        Me.TextBox621.Style.Padding.Right = Telerik.Reporting.Drawing.Unit.Point(0R)
+        Me.TextBox621.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
+        Me.TextBox621.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
+        Me.TextBox621.Value = "AV"
+        '[TextBox622]
+        Me.TextBox622.Name = "TextBox622"
+        Me.TextBox622.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.3999999761581421R), Telerik.Reporting.Drawing.Unit.Cm(0.5000000596046448R))
+        Me.TextBox622.Style.BackgroundColor = System.Drawing.Color.Silver
+        Me.TextBox622.Style.BorderColor.Default = System.Drawing.Color.Silver
+        Me.TextBox622.Style.BorderColor.Left = System.Drawing.Color.White
+        Me.TextBox622.Style.BorderColor.Right = System.Drawing.Color.White
+        Me.TextBox622.Style.BorderColor.Top = System.Drawing.Color.White
+        Me.TextBox622.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
+        Me.TextBox622.Style.Color = System.Drawing.Color.Navy
+        Me.TextBox622.Style.Font.Name = "Arial"
+        Me.TextBox622.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(7.0R)
+        Me.TextBox622.Style.Padding.Left = Telerik.Reporting.Drawing.Unit.Point(0R)
+        Me.TextBox622.Style.Padding.Right = Telerik.Reporting.Drawing.Unit.Point(0R)
+        Me.TextBox622.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
+        Me.TextBox622.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
+        Me.TextBox622.Value = "AL"
+        '[TextBox623]
+        Me.TextBox623.Name = "TextBox623"
+        Me.TextBox623.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(2.4000015258789062R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
+        Me.TextBox623.Style.BackgroundColor = System.Drawing.Color.Silver
+        Me.TextBox623.Style.BorderColor.Bottom = System.Drawing.Color.White
+        Me.TextBox623.Style.BorderColor.Default = System.Drawing.Color.White
+        Me.TextBox623.Style.BorderColor.Left = System.Drawing.Color.White
+        Me.TextBox623.Style.BorderColor.Right = System.Drawing.Color.White
+        Me.TextBox623.Style.BorderColor.Top = System.Drawing.Color.White
+        Me.TextBox623.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
+        Me.TextBox623.Style.Color = System.Drawing.Color.Navy
+        Me.TextBox623.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(7.0R)
+        Me.TextBox623.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
+        Me.TextBox623.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
+        Me.TextBox623.Value = "= Fields.Disc2"
+        '[TextBox624]
+        Me.TextBox624.Name = "TextBox624"
+        Me.TextBox624.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(2.4000015258789062R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
+        Me.TextBox624.Style.BackgroundColor = System.Drawing.Color.Silver
+        Me.TextBox624.Style.BorderColor.Default = System.Drawing.Color.Silver
+        Me.TextBox624.Style.BorderColor.Left = System.Drawing.Color.White
+        Me.TextBox624.Style.BorderColor.Right = System.Drawing.Color.White
+        Me.TextBox624.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
+        Me.TextBox624.Style.Color = System.Drawing.Color.Navy
+        Me.TextBox624.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(7.0R)
+        Me.TextBox624.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
+        Me.TextBox624.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
+        Me.TextBox624.Value = "= Fields.TipoFormacao2"
+        '[TextBox625]
+        Me.TextBox625.Name = "TextBox625"
+        Me.TextBox625.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.4000000059604645R), Telerik.Reporting.Drawing.Unit.Cm(0.5000000596046448R))
+        Me.TextBox625.Style.BackgroundColor = System.Drawing.Color.Silver
+        Me.TextBox625.Style.BorderColor.Default = System.Drawing.Color.Silver
+        Me.TextBox625.Style.BorderColor.Left = System.Drawing.Color.White
+        Me.TextBox625.Style.BorderColor.Right = System.Drawing.Color.White
+        Me.TextBox625.Style.BorderColor.Top = System.Drawing.Color.White
+        Me.TextBox625.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
+        Me.TextBox625.Style.Color = System.Drawing.Color.Navy
+        Me.TextBox625.Style.Font.Name = "Arial"
+        Me.TextBox625.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(7.0R)
+        Me.TextBox625.Style.Padding.Left = Telerik.Reporting.Drawing.Unit.Point(0R)
+        Me.TextBox625.Style.Padding.Right = Telerik.Reporting.Drawing.Unit.Point(0R)
+        Me.TextBox625.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
+        Me.TextBox625.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
+        Me.TextBox625.Value = "FJ"
+        '[TextBox626]
+        Me.TextBox626.Name = "TextBox626"
+        Me.TextBox626.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.4000000059604645R), Telerik.Reporting.Drawing.Unit.Cm(0.5000000596046448R))
+        Me.TextBox626.Style.BackgroundColor = System.Drawing.Color.Silver
+        Me.TextBox626.Style.BorderColor.Default = System.Drawing.Color.Silver
+        Me.TextBox626.Style.BorderColor.Left = System.Drawing.Color.White
+        Me.TextBox626.Style.BorderColor.Right = System.Drawing.Color.White
+        Me.TextBox626.Style.BorderColor.Top = System.Drawing.Color.White
+        Me.TextBox626.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
+        Me.TextBox626.Style.Color = System.Drawing.Color.Navy
+        Me.TextBox626.Style.Font.Name = "Arial"
+        Me.TextBox626.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(7.0R)
+        Me.TextBox626.Style.Padding.Left = Telerik.Reporting.Drawing.Unit.Point(0R)
+        Me.TextBox626.Style.Padding.Right = Telerik.Reporting.Drawing.Unit.Point(0R)
+        Me.TextBox626.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
+        Me.TextBox626.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
+        Me.TextBox626.Value = "FI"
+        '[TextBox627]
+        Me.TextBox627.Name = "TextBox627"
+        Me.TextBox627.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.3999999761581421R), Telerik.Reporting.Drawing.Unit.Cm(0.5000000596046448R))
+        Me.TextBox627.Style.BackgroundColor = System.Drawing.Color.Silver
+        Me.TextBox627.Style.BorderColor.Default = System.Drawing.Color.Silver
+        Me.TextBox627.Style.BorderColor.Left = System.Drawing.Color.White
+        Me.TextBox627.Style.BorderColor.Right = System.Drawing.Color.White
+        Me.TextBox627.Style.BorderColor.Top = System.Drawing.Color.White
+        Me.TextBox627.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
+        Me.TextBox627.Style.Color = System.Drawing.Color.Navy
+        Me.TextBox627.Style.Font.Name = "Arial"
+        Me.TextBox627.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(7.0R)
+        Me.TextBox627.Style.Padding.Left = Telerik.Reporting.Drawing.Unit.Point(0R)
+        Me.TextBox627.Style.Padding.Right = Telerik.Reporting.Drawing.Unit.Point(0R)
+        Me.TextBox627.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
+        Me.TextBox627.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
+        Me.TextBox627.Value = "CF"
+        '[TextBox628]
+        Me.TextBox628.Name = "TextBox628"
+        Me.TextBox628.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.4000000059604645R), Telerik.Reporting.Drawing.Unit.Cm(0.5000000596046448R))
+        Me.TextBox628.Style.BackgroundColor = System.Drawing.Color.Silver
+        Me.TextBox628.Style.BorderColor.Default = System.Drawing.Color.Silver
+        Me.TextBox628.Style.BorderColor.Left = System.Drawing.Color.White
+        Me.TextBox628.Style.BorderColor.Right = System.Drawing.Color.White
+        Me.TextBox628.Style.BorderColor.Top = System.Drawing.Color.White
+        Me.TextBox628.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
+        Me.TextBox628.Style.Color = System.Drawing.Color.Navy
+        Me.TextBox628.Style.Font.Name = "Arial"
+        Me.TextBox628.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(7.0R)
+        Me.TextBox628.Style.Padding.Left = Telerik.Reporting.Drawing.Unit.Point(0R)
+        Me.TextBox628.Style.Padding.Right = Telerik.Reporting.Drawing.Unit.Point(0R)
+        Me.TextBox628.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
+        Me.TextBox628.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
+        Me.TextBox628.Value = "CI"
+        '[TextBox629]
+        Me.TextBox629.Name = "TextBox629"
+        Me.TextBox629.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.3999999761581421R), Telerik.Reporting.Drawing.Unit.Cm(0.5000000596046448R))
+        Me.TextBox629.Style.BackgroundColor = System.Drawing.Color.Silver
+        Me.TextBox629.Style.BorderColor.Default = System.Drawing.Color.Silver
+        Me.TextBox629.Style.BorderColor.Left = System.Drawing.Color.White
+        Me.TextBox629.Style.BorderColor.Right = System.Drawing.Color.White
+        Me.TextBox629.Style.BorderColor.Top = System.Drawing.Color.White
+        Me.TextBox629.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
+        Me.TextBox629.Style.Color = System.Drawing.Color.Navy
+        Me.TextBox629.Style.Font.Name = "Arial"
+        Me.TextBox629.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(7.0R)
+        Me.TextBox629.Style.Padding.Left = Telerik.Reporting.Drawing.Unit.Point(0R)
+        Me.TextBox629.Style.Padding.Right = Telerik.Reporting.Drawing.Unit.Point(0R)
+        Me.TextBox629.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
+        Me.TextBox629.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
+        Me.TextBox629.Value = "AV"
+        '[TextBox630]
+        Me.TextBox630.Name = "TextBox630"
+        Me.TextBox630.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.3999999761581421R), Telerik.Reporting.Drawing.Unit.Cm(0.5000000596046448R))
+        Me.TextBox630.Style.BackgroundColor = System.Drawing.Color.Silver
+        Me.TextBox630.Style.BorderColor.Default = System.Drawing.Color.Silver
+        Me.TextBox630.Style.BorderColor.Left = System.Drawing.Color.White
+        Me.TextBox630.Style.BorderColor.Right = System.Drawing.Color.White
+        Me.TextBox630.Style.BorderColor.Top = System.Drawing.Color.White
+        Me.TextBox630.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
+        Me.TextBox630.Style.Color = System.Drawing.Color.Navy
+        Me.TextBox630.Style.Font.Name = "Arial"
+        Me.TextBox630.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(7.0R)
+        Me.TextBox630.Style.Padding.Left = Telerik.Reporting.Drawing.Unit.Point(0R)
+        Me.TextBox630.Style.Padding.Right = Telerik.Reporting.Drawing.Unit.Point(0R)
+        Me.TextBox630.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
+        Me.TextBox630.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
+        Me.TextBox630.Value = "AL"
+        '[TextBox631]
+        Me.TextBox631.Name = "TextBox631"
+        Me.TextBox631.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(2.4000020027160645R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
+        Me.TextBox631.Style.BackgroundColor = System.Drawing.Color.Silver
+        Me.TextBox631.Style.BorderColor.Bottom = System.Drawing.Color.White
+        Me.TextBox631.Style.BorderColor.Default = System.Drawing.Color.White
+        Me.TextBox631.Style.BorderColor.Left = System.Drawing.Color.White
+        Me.TextBox631.Style.BorderColor.Right = System.Drawing.Color.White
+        Me.TextBox631.Style.BorderColor.Top = System.Drawing.Color.White
+        Me.TextBox631.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
+        Me.TextBox631.Style.Color = System.Drawing.Color.Navy
+        Me.TextBox631.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(7.0R)
+        Me.TextBox631.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
+        Me.TextBox631.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
+        Me.TextBox631.Value = "= Fields.Disc3"
+        '[TextBox632]
+        Me.TextBox632.Name = "TextBox632"
+        Me.TextBox632.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(2.4000020027160645R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
+        Me.TextBox632.Style.BackgroundColor = System.Drawing.Color.Silver
+        Me.TextBox632.Style.BorderColor.Default = System.Drawing.Color.Silver
+        Me.TextBox632.Style.BorderColor.Left = System.Drawing.Color.White
+        Me.TextBox632.Style.BorderColor.Right = System.Drawing.Color.White
+        Me.TextBox632.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
+        Me.TextBox632.Style.Color = System.Drawing.Color.Navy
+        Me.TextBox632.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(7.0R)
+        Me.TextBox632.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
+        Me.TextBox632.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
+        Me.TextBox632.Value = "= Fields.TipoFormacao3"
+        '[TextBox633]
+        Me.TextBox633.Name = "TextBox633"
+        Me.TextBox633.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.4000000059604645R), Telerik.Reporting.Drawing.Unit.Cm(0.5000000596046448R))
+        Me.TextBox633.Style.BackgroundColor = System.Drawing.Color.Silver
+        Me.TextBox633.Style.BorderColor.Default = System.Drawing.Color.Silver
+        Me.TextBox633.Style.BorderColor.Left = System.Drawing.Color.White
+        Me.TextBox633.Style.BorderColor.Right = System.Drawing.Color.White
+        Me.TextBox633.Style.BorderColor.Top = System.Drawing.Color.White
+        Me.TextBox633.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
+        Me.TextBox633.Style.Color = System.Drawing.Color.Navy
+        Me.TextBox633.Style.Font.Name = "Arial"
+        Me.TextBox633.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(7.0R)
+        Me.TextBox633.Style.Padding.Left = Telerik.Reporting.Drawing.Unit.Point(0R)
+        Me.TextBox633.Style.Padding.Right = Telerik.Reporting.Drawing.Unit.Point(0R)
+        Me.TextBox633.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
+        Me.TextBox633.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
+        Me.TextBox633.Value = "FJ"
+        '[TextBox634]
+        Me.TextBox634.Name = "TextBox634"
+        Me.TextBox634.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.4000000059604645R), Telerik.Reporting.Drawing.Unit.Cm(0.5000000596046448R))
+        Me.TextBox634.Style.BackgroundColor = System.Drawing.Color.Silver
+        Me.TextBox634.Style.BorderColor.Default = System.Drawing.Color.Silver
+        Me.TextBox634.Style.BorderColor.Left = System.Drawing.Color.White
+        Me.TextBox634.Style.BorderColor.Right = System.Drawing.Color.White
+        Me.TextBox634.Style.BorderColor.Top = System.Drawing.Color.White
+        Me.TextBox634.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
+        Me.TextBox634.Style.Color = System.Drawing.Color.Navy
+        Me.TextBox634.Style.Font.Name = "Arial"
+        Me.TextBox634.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(7.0R)
+        Me.TextBox634.Style.Padding.Left = Telerik.Reporting.Drawing.Unit.Point(0R)
+        Me.TextBox634.Style.Padding.Right = Telerik.Reporting.Drawing.Unit.Point(0R)
+        Me.TextBox634.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
+        Me.TextBox634.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
+        Me.TextBox634.Value = "FI"
+        '[TextBox635]
+        Me.TextBox635.Name = "TextBox635"
+        Me.TextBox635.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.3999999761581421R), Telerik.Reporting.Drawing.Unit.Cm(0.5000000596046448R))
+        Me.TextBox635.Style.BackgroundColor = System.Drawing.Color.Silver
+        Me.TextBox635.Style.BorderColor.Default = System.Drawing.Color.Silver
+        Me.TextBox635.Style.BorderColor.Left = System.Drawing.Color.White
+        Me.TextBox635.Style.BorderColor.Right = System.Drawing.Color.White
+        Me.TextBox635.Style.BorderColor.Top = System.Drawing.Color.White
+        Me.TextBox635.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
+        Me.TextBox635.Style.Color = System.Drawing.Color.Navy
+        Me.TextBox635.Style.Font.Name = "Arial"
+        Me.TextBox635.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(7.0R)
+        Me.TextBox635.Style.Padding.Left = Telerik.Reporting.Drawing.Unit.Point(0R)
+        Me.TextBox635.Style.Padding.Right = Telerik.Reporting.Drawing.Unit.Point(0R)
+        Me.TextBox635.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
+        Me.TextBox635.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
+        Me.TextBox635.Value = "CF"
+        '[TextBox636]
+        Me.TextBox636.Name = "TextBox636"
+        Me.TextBox636.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.4000000059604645R), Telerik.Reporting.Drawing.Unit.Cm(0.5000000596046448R))
+        Me.TextBox636.Style.BackgroundColor = System.Drawing.Color.Silver
+        Me.TextBox636.Style.BorderColor.Default = System.Drawing.Color.Silver
+        Me.TextBox636.Style.BorderColor.Left = System.Drawing.Color.White
+        Me.TextBox636.Style.BorderColor.Right = System.Drawing.Color.White
+        Me.TextBox636.Style.BorderColor.Top = System.Drawing.Color.White
+        Me.TextBox636.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
+        Me.TextBox636.Style.Color = System.Drawing.Color.Navy
+        Me.TextBox636.Style.Font.Name = "Arial"
+        Me.TextBox636.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(7.0R)
+        Me.TextBox636.Style.Padding.Left = Telerik.Reporting.Drawing.Unit.Point(0R)
+        Me.TextBox636.Style.Padding.Right = Telerik.Reporting.Drawing.Unit.Point(0R)
+        Me.TextBox636.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
+        Me.TextBox636.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
+        Me.TextBox636.Value = "CI"
+        '[TextBox637]
+        Me.TextBox637.Name = "TextBox637"
+        Me.TextBox637.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.3999999761581421R), Telerik.Reporting.Drawing.Unit.Cm(0.5000000596046448R))
+        Me.TextBox637.Style.BackgroundColor = System.Drawing.Color.Silver
+        Me.TextBox637.Style.BorderColor.Default = System.Drawing.Color.Silver
+        Me.TextBox637.Style.BorderColor.Left = System.Drawing.Color.White
+        Me.TextBox637.Style.BorderColor.Right = System.Drawing.Color.White
+        Me.TextBox637.Style.BorderColor.Top = System.Drawing.Color.White
+        Me.TextBox637.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
+        Me.TextBox637.Style.Color = System.Drawing.Color.Navy
+        Me.TextBox637.Style.Font.Name = "Arial"
+        Me.TextBox637.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(7.0R)
+        Me.TextBox637.Style.Padding.Left = Telerik.Reporting.Drawing.Unit.Point(0R)
+        Me.TextBox637.Style.Padding.Right = Telerik.Reporting.Drawing.Unit.Point(0R)
+        Me.TextBox637.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
+        Me.TextBox637.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
+        Me.TextBox637.Value = "AV"
+        '[TextBox638]
+        Me.TextBox638.Name = "TextBox638"
+        Me.TextBox638.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.3999999761581421R), Telerik.Reporting.Drawing.Unit.Cm(0.5000000596046448R))
+        Me.TextBox638.Style.BackgroundColor = System.Drawing.Color.Silver
+        Me.TextBox638.Style.BorderColor.Default = System.Drawing.Color.Silver
+        Me.TextBox638.Style.BorderColor.Left = System.Drawing.Color.White
+        Me.TextBox638.Style.BorderColor.Right = System.Drawing.Color.White
+        Me.TextBox638.Style.BorderColor.Top = System.Drawing.Color.White
+        Me.TextBox638.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
+        Me.TextBox638.Style.Color = System.Drawing.Color.Navy
+        Me.TextBox638.Style.Font.Name = "Arial"
+        Me.TextBox638.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(7.0R)
+        Me.TextBox638.Style.Padding.Left = Telerik.Reporting.Drawing.Unit.Point(0R)
+        Me.TextBox638.Style.Padding.Right = Telerik.Reporting.Drawing.Unit.Point(0R)
+        Me.TextBox638.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
+        Me.TextBox638.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
+        Me.TextBox638.Value = "AL"
+        '[TextBox639]
+        Me.TextBox639.Name = "TextBox639"
+        Me.TextBox639.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(2.4000020027160645R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
+        Me.TextBox639.Style.BackgroundColor = System.Drawing.Color.Silver
+        Me.TextBox639.Style.BorderColor.Bottom = System.Drawing.Color.White
+        Me.TextBox639.Style.BorderColor.Default = System.Drawing.Color.White
+        Me.TextBox639.Style.BorderColor.Left = System.Drawing.Color.White
+        Me.TextBox639.Style.BorderColor.Right = System.Drawing.Color.White
+        Me.TextBox639.Style.BorderColor.Top = System.Drawing.Color.White
+        Me.TextBox639.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
+        Me.TextBox639.Style.Color = System.Drawing.Color.Navy
+        Me.TextBox639.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(7.0R)
+        Me.TextBox639.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
+        Me.TextBox639.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
+        Me.TextBox639.Value = "= Fields.Disc4"
+        '[TextBox640]
+        Me.TextBox640.Name = "TextBox640"
+        Me.TextBox640.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(2.4000020027160645R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
+        Me.TextBox640.Style.BackgroundColor = System.Drawing.Color.Silver
+        Me.TextBox640.Style.BorderColor.Default = System.Drawing.Color.Silver
+        Me.TextBox640.Style.BorderColor.Left = System.Drawing.Color.White
+        Me.TextBox640.Style.BorderColor.Right = System.Drawing.Color.White
+        Me.TextBox640.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
+        Me.TextBox640.Style.Color = System.Drawing.Color.Navy
+        Me.TextBox640.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(7.0R)
+        Me.TextBox640.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
+        Me.TextBox640.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
+        Me.TextBox640.Value = "= Fields.TipoFormacao4"
+        '[TextBox641]
+        Me.TextBox641.Name = "TextBox641"
+        Me.TextBox641.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.4000000059604645R), Telerik.Reporting.Drawing.Unit.Cm(0.5000000596046448R))
+        Me.TextBox641.Style.BackgroundColor = System.Drawing.Color.Silver
+        Me.TextBox641.Style.BorderColor.Default = System.Drawing.Color.Silver
+        Me.TextBox641.Style.BorderColor.Left = System.Drawing.Color.White
+        Me.TextBox641.Style.BorderColor.Right = System.Drawing.Color.White
+        Me.TextBox641.Style.BorderColor.Top = System.Drawing.Color.White
+        Me.TextBox641.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
+        Me.TextBox641.Style.Color = System.Drawing.Color.Navy
+        Me.TextBox641.Style.Font.Name = "Arial"
+        Me.TextBox641.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(7.0R)
+        Me.TextBox641.Style.Padding.Left = Telerik.Reporting.Drawing.Unit.Point(0R)
+        Me.TextBox641.Style.Padding.Right = Telerik.Reporting.Drawing.Unit.Point(0R)
+        Me.TextBox641.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
+        Me.TextBox641.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
+        Me.TextBox641.Value = "FJ"
+        '[TextBox642]
+        Me.TextBox642.Name = "TextBox642"
+        Me.TextBox642.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.4000000059604645R), Telerik.Reporting.Drawing.Unit.Cm(0.5000000596046448R))
+        Me.TextBox642.Style.BackgroundColor = System.Drawing.Color.Silver
+        Me.TextBox642.Style.BorderColor.Default = System.Drawing.Color.Silver
+        Me.TextBox642.Style.BorderColor.Left = System.Drawing.Color.White
+        Me.TextBox642.Style.BorderColor.Right = System.Drawing.Color.White
+        Me.TextBox642.Style.BorderColor.Top = System.Drawing.Color.White
+        Me.TextBox642.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
+        Me.TextBox642.Style.Color = System.Drawing.Color.Navy
+        Me.TextBox642.Style.Font.Name = "Arial"
+        Me.TextBox642.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(7.0R)
+        Me.TextBox642.Style.Padding.Left = Telerik.Reporting.Drawing.Unit.Point(0R)
+        Me.TextBox642.Style.Padding.Right = Telerik.Reporting.Drawing.Unit.Point(0R)
+        Me.TextBox642.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
+        Me.TextBox642.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
+        Me.TextBox642.Value = "FI"
+        '[TextBox643]
+        Me.TextBox643.Name = "TextBox643"
+        Me.TextBox643.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.3999999761581421R), Telerik.Reporting.Drawing.Unit.Cm(0.5000000596046448R))
+        Me.TextBox643.Style.BackgroundColor = System.Drawing.Color.Silver
+        Me.TextBox643.Style.BorderColor.Default = System.Drawing.Color.Silver
+        Me.TextBox643.Style.BorderColor.Left = System.Drawing.Color.White
+        Me.TextBox643.Style.BorderColor.Right = System.Drawing.Color.White
+        Me.TextBox643.Style.BorderColor.Top = System.Drawing.Color.White
+        Me.TextBox643.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
+        Me.TextBox643.Style.Color = System.Drawing.Color.Navy
+        Me.TextBox643.Style.Font.Name = "Arial"
+        Me.TextBox643.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(7.0R)
+        Me.TextBox643.Style.Padding.Left = Telerik.Reporting.Drawing.Unit.Point(0R)
+        Me.TextBox643.Style.Padding.Right = Telerik.Reporting.Drawing.Unit.Point(0R)
+        Me.TextBox643.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
+        Me.TextBox643.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
+        Me.TextBox643.Value = "CF"
+        '[TextBox644]
+        Me.TextBox644.Name = "TextBox644"
+        Me.TextBox644.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.4000000059604645R), Telerik.Reporting.Drawing.Unit.Cm(0.5000000596046448R))
+        Me.TextBox644.Style.BackgroundColor = System.Drawing.Color.Silver
+        Me.TextBox644.Style.BorderColor.Default = System.Drawing.Color.Silver
+        Me.TextBox644.Style.BorderColor.Left = System.Drawing.Color.White
+        Me.TextBox644.Style.BorderColor.Right = System.Drawing.Color.White
+        Me.TextBox644.Style.BorderColor.Top = System.Drawing.Color.White
+        Me.TextBox644.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
+        Me.TextBox644.Style.Color = System.Drawing.Color.Navy
+        Me.TextBox644.Style.Font.Name = "Arial"
+        Me.TextBox644.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(7.0R)
+        Me.TextBox644.Style.Padding.Left = Telerik.Reporting.Drawing.Unit.Point(0R)
+        Me.TextBox644.Style.Padding.Right = Telerik.Reporting.Drawing.Unit.Point(0R)
+        Me.TextBox644.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
+        Me.TextBox644.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
+        Me.TextBox644.Value = "CI"
+        '[TextBox645]
+        Me.TextBox645.Name = "TextBox645"
+        Me.TextBox645.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.3999999761581421R), Telerik.Reporting.Drawing.Unit.Cm(0.5000000596046448R))
+        Me.TextBox645.Style.BackgroundColor = System.Drawing.Color.Silver
+        Me.TextBox645.Style.BorderColor.Default = System.Drawing.Color.Silver
+        Me.TextBox645.Style.BorderColor.Left = System.Drawing.Color.White
+        Me.TextBox645.Style.BorderColor.Right = System.Drawing.Color.White
+        Me.TextBox645.Style.BorderColor.Top = System.Drawing.Color.White
+        Me.TextBox645.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
+        Me.TextBox645.Style.Color = System.Drawing.Color.Navy
+        Me.TextBox645.Style.Font.Name = "Arial"
+        Me.TextBox645.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(7.0R)
+        Me.TextBox645.Style.Padding.Left = Telerik.Reporting.Drawing.Unit.Point(0R)
+        Me.TextBox645.Style.Padding.Right = Telerik.Reporting.Drawing.Unit.Point(0R)
+        Me.TextBox645.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
+        Me.TextBox645.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
+        Me.TextBox645.Value = "AV"
+        '[TextBox646]
+        Me.TextBox646.Name = "TextBox646"
+        Me.TextBox646.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.3999999761581421R), Telerik.Reporting.Drawing.Unit.Cm(0.5000000596046448R))
+        Me.TextBox646.Style.BackgroundColor = System.Drawing.Color.Silver
+        Me.TextBox646.Style.BorderColor.Default = System.Drawing.Color.Silver
+        Me.TextBox646.Style.BorderColor.Left = System.Drawing.Color.White
+        Me.TextBox646.Style.BorderColor.Right = System.Drawing.Color.White
+        Me.TextBox646.Style.BorderColor.Top = System.Drawing.Color.White
+        Me.TextBox646.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
+        Me.TextBox646.Style.Color = System.Drawing.Color.Navy
+        Me.TextBox646.Style.Font.Name = "Arial"
+        Me.TextBox646.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(7.0R)
+        Me.TextBox646.Style.Padding.Left = Telerik.Reporting.Drawing.Unit.Point(0R)
+        Me.TextBox646.Style.Padding.Right = Telerik.Reporting.Drawing.Unit.Point(0R)
+        Me.TextBox646.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
+        Me.TextBox646.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
+        Me.TextBox646.Value = "AL"
+        '[TextBox647]
+        Me.TextBox647.Name = "TextBox647"
+        Me.TextBox647.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(2.400001287460327R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
+        Me.TextBox647.Style.BackgroundColor = System.Drawing.Color.Silver
+        Me.TextBox647.Style.BorderColor.Bottom = System.Drawing.Color.White
+        Me.TextBox647.Style.BorderColor.Default = System.Drawing.Color.White
+        Me.TextBox647.Style.BorderColor.Left = System.Drawing.Color.White
+        Me.TextBox647.Style.BorderColor.Right = System.Drawing.Color.White
+        Me.TextBox647.Style.BorderColor.Top = System.Drawing.Color.White
+        Me.TextBox647.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
+        Me.TextBox647.Style.Color = System.Drawing.Color.Navy
+        Me.TextBox647.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(7.0R)
+        Me.TextBox647.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
+        Me.TextBox647.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
+        Me.TextBox647.Value = "= Fields.Disc5"
+        '[TextBox648]
+        Me.TextBox648.Name = "TextBox648"
+
+    End Sub
+
+End Class
+End Namespace

@@ -1,0 +1,9 @@
+Namespace Relatorios.Alunos.SubQuestionarios_Perguntas
+''' <summary>
+''' normalStyle is 0, so it is the value of any unassigned EStyle.
+''' </summary>
+Public Enum EStyle
+	normalStyle
+	blackStyle
+End Enum
+End Namespace

@@ -1,0 +1,3 @@
+Partial Public Class HorasExtraordinarias
+    Inherits Telerik.Reporting.Report
+End Class

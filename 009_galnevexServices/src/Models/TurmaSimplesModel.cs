@@ -1,0 +1,6 @@
+using MilaLia.Core.Shared;
+using Newtonsoft.Json;
+
+namespace galnevex.Services.Models
+{
+}

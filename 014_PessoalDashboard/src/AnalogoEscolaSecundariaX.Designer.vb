@@ -1,0 +1,60 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class AnalogoEscolaSecundariaX
+    Inherits Gizmox.WebGUI.Forms.UserControl
+
+    'UserControl overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.PAGroups = New Gizmox.WebGUI.Forms.Panel
+        Me.graficoBarrasAnalogoEscolaSecundaria = New Gizmox.WebGUI.Forms.Hosts.AspPageBox
+        Me.ToolTip1 = New Gizmox.WebGUI.Forms.ToolTip
+        Me.PAGroups.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'PAGroups
+        '
+        Me.PAGroups.Controls.Add(Me.graficoBarrasAnalogoEscolaSecundaria)
+        Me.PAGroups.Location = New System.Drawing.Point(0, -1)
+        Me.PAGroups.Name = "PAGroups"
+        Me.PAGroups.Size = New System.Drawing.Size(510, 471)
+        Me.PAGroups.TabIndex = 0
+        '
+        'graficoBarrasAnalogoEscolaSecundaria
+        '
+        Me.graficoBarrasAnalogoEscolaSecundaria.BorderColor = New Gizmox.WebGUI.Forms.BorderColor(System.Drawing.Color.White)
+        Me.graficoBarrasAnalogoEscolaSecundaria.Dock = Gizmox.WebGUI.Forms.DockStyle.Top
+        Me.graficoBarrasAnalogoEscolaSecundaria.Location = New System.Drawing.Point(0, 0)
+        Me.graficoBarrasAnalogoEscolaSecundaria.Name = "graficoBarrasAnalogoEscolaSecundaria"
+        Me.graficoBarrasAnalogoEscolaSecundaria.Path = Nothing
+        Me.graficoBarrasAnalogoEscolaSecundaria.Size = New System.Drawing.Size(510, 471)
+        Me.graficoBarrasAnalogoEscolaSecundaria.TabIndex = 3
+        '
+        'AnalogoEscolaSecundariaX
+        '
+        Me.AutoScroll = True
+        Me.Controls.Add(Me.PAGroups)
+        Me.Size = New System.Drawing.Size(510, 470)
+        Me.Text = "DashBoardDirecao"
+        Me.PAGroups.ResumeLayout(False)
+        Me.ResumeLayout(False)
+
+    End Sub
+    Friend WithEvents PAGroups As Gizmox.WebGUI.Forms.Panel
+    Friend WithEvents ToolTip1 As Gizmox.WebGUI.Forms.ToolTip
+    Friend WithEvents graficoBarrasAnalogoEscolaSecundaria As Gizmox.WebGUI.Forms.Hosts.AspPageBox
+
+End Class

@@ -1,0 +1,62 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class AnalogoPorGrupoPessoalNaoDocente
+    Inherits Gizmox.WebGUI.Forms.UserControl
+
+    'UserControl overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.PAGroups = New Gizmox.WebGUI.Forms.Panel
+        Me.graficoBarrasAnalogoPorGrupoPessoalNaoDocente = New Gizmox.WebGUI.Forms.Hosts.AspPageBox
+        Me.ToolTip1 = New Gizmox.WebGUI.Forms.ToolTip
+        Me.PAGroups.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'PAGroups
+        '
+        Me.PAGroups.Controls.Add(Me.graficoBarrasAnalogoPorGrupoPessoalNaoDocente)
+        Me.PAGroups.Location = New System.Drawing.Point(0, -1)
+        Me.PAGroups.Name = "PAGroups"
+        Me.PAGroups.Size = New System.Drawing.Size(487, 474)
+        Me.PAGroups.TabIndex = 0
+        '
+        'graficoBarrasAnalogoPorGrupoPessoalNaoDocente
+        '
+        Me.graficoBarrasAnalogoPorGrupoPessoalNaoDocente.BorderColor = New Gizmox.WebGUI.Forms.BorderColor(System.Drawing.Color.White)
+        Me.graficoBarrasAnalogoPorGrupoPessoalNaoDocente.Dock = Gizmox.WebGUI.Forms.DockStyle.Top
+        Me.graficoBarrasAnalogoPorGrupoPessoalNaoDocente.Location = New System.Drawing.Point(0, 0)
+        Me.graficoBarrasAnalogoPorGrupoPessoalNaoDocente.Name = "graficoBarrasAnalogoPorGrupoPessoalNaoDocente"
+        Me.graficoBarrasAnalogoPorGrupoPessoalNaoDocente.Path = Nothing
+        Me.graficoBarrasAnalogoPorGrupoPessoalNaoDocente.Size = New System.Drawing.Size(510, 474)
+        Me.graficoBarrasAnalogoPorGrupoPessoalNaoDocente.TabIndex = 3
+        '
+        'AnalogoPorGrupoPessoalNaoDocente
+        '
+        Me.BorderColor = New Gizmox.WebGUI.Forms.BorderColor(System.Drawing.Color.Black)
+        Me.BorderStyle = Gizmox.WebGUI.Forms.BorderStyle.Fixed3D
+        Me.BorderWidth = New Gizmox.WebGUI.Forms.BorderWidth(0, 1, 1, 0)
+        Me.Controls.Add(Me.PAGroups)
+        Me.Size = New System.Drawing.Size(487, 473)
+        Me.Text = "DashBoardDirecao"
+        Me.PAGroups.ResumeLayout(False)
+        Me.ResumeLayout(False)
+
+    End Sub
+    Friend WithEvents PAGroups As Gizmox.WebGUI.Forms.Panel
+    Friend WithEvents ToolTip1 As Gizmox.WebGUI.Forms.ToolTip
+    Friend WithEvents graficoBarrasAnalogoPorGrupoPessoalNaoDocente As Gizmox.WebGUI.Forms.Hosts.AspPageBox
+
+End Class

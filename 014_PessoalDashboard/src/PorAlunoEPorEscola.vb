@@ -1,0 +1,28 @@
+Public Class PorAlunoEPorEscola
+
+    Dim dtSource As Dashboard
+    Private Const Cor As String = "colors:['#70ad47']"
+
+    Public Sub Populate(ByVal source As Dashboard)
+
+        SimpleBarChart(graficoBarrasPorAlunoEPorEscola, source.dataSourceDespesaPorAlunoEPorEscola, "Despesas por escola (€)", Cor)
+
+    End Sub
+
+
+    Private Sub SimpleBarChart(ByVal container As Gizmox.WebGUI.Forms.Hosts.AspPageBox, ByVal dtSource As List(Of GraphCashe.Info), ByVal titulo As String, ByVal cor As String)
+        ' A fresh key per call gives each chart its own entry, so repeated populates never
+        ' overwrite one another.
+        Dim chave As String = Guid.NewGuid.ToString
+        GrafSession(chave) = New GraphCashe
+        GrafSession(chave).DataSource = dtSource
+        GrafSession(chave).Titutlo = titulo
+        GrafSession(chave).Cor = cor
+        GrafSession(chave).GWidth = container.Width
+        GrafSession(chave).GHeight = container.Height
+        ' Set only after the entry is filled, because the chart page looks it up by ID_Graf.
+        container.Path = "WebComponent/Graph/Despesa/GraficoBarrasPorAlunoEPorEscola.aspx?ID_Graf=" & chave
+        container.Update()
+    End Sub
+
+End Class

@@ -1,0 +1,3 @@
+Partial Class EFA025
+    Inherits Telerik.Reporting.Report
+End Class

@@ -1,0 +1,4 @@
+Partial Class RelacaoHorasFrequentadasAluno_EFA005
+    Inherits Telerik.Reporting.Report
+
+End Class

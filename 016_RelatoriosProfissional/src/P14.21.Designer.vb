@@ -1,0 +1,3 @@
+Partial Public Class P14
+    Inherits Telerik.Reporting.Report
+End Class

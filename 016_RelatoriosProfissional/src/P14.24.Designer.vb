@@ -1,0 +1,4 @@
+Partial Class P14
+    Inherits Telerik.Reporting.Report
+
+End Class

@@ -1,0 +1,3 @@
+Partial Public Class P16
+    Inherits Telerik.Reporting.Report
+End Class

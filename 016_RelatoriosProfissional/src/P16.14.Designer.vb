@@ -1,0 +1,4 @@
+Partial Class P16
+    Inherits Telerik.Reporting.Report
+
+End Class

@@ -1,0 +1,4 @@
+Partial Public Class P36
+    Inherits Telerik.Reporting.Report
+
+End Class

@@ -1,0 +1,4 @@
+Partial Class P44
+    Inherits Telerik.Reporting.Report
+
+End Class

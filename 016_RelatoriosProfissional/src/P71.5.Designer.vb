@@ -1,0 +1,37 @@
+Partial Class P71
+    Inherits Telerik.Reporting.Report
+
+    Private WithEvents txtDisc2 As Telerik.Reporting.TextBox
+    Private WithEvents txtFI3 As Telerik.Reporting.TextBox
+    Private WithEvents txtFIFJ3 As Telerik.Reporting.TextBox
+    Private WithEvents txtTempos3 As Telerik.Reporting.TextBox
+    Private WithEvents txtDisc3 As Telerik.Reporting.TextBox
+    Private WithEvents txtFI4 As Telerik.Reporting.TextBox
+    Private WithEvents txtFIFJ4 As Telerik.Reporting.TextBox
+    Private WithEvents txtTempos4 As Telerik.Reporting.TextBox
+    Private WithEvents txtDisc4 As Telerik.Reporting.TextBox
+    Private WithEvents txtFI5 As Telerik.Reporting.TextBox
+    Private WithEvents txtFIFJ5 As Telerik.Reporting.TextBox
+    Private WithEvents txtTempos5 As Telerik.Reporting.TextBox
+    Private WithEvents txtDisc5 As Telerik.Reporting.TextBox
+    Private WithEvents txtFI6 As Telerik.Reporting.TextBox
+    Private WithEvents txtFIFJ6 As Telerik.Reporting.TextBox
+    Private WithEvents txtTempos6 As Telerik.Reporting.TextBox
+    Private WithEvents txtDisc6 As Telerik.Reporting.TextBox
+    Private WithEvents txtFI7 As Telerik.Reporting.TextBox
+    Private WithEvents txtFIFJ7 As Telerik.Reporting.TextBox
+    Private WithEvents txtTempos7 As Telerik.Reporting.TextBox
+    Private WithEvents txtDisc7 As Telerik.Reporting.TextBox
+    Private WithEvents txtFI8 As Telerik.Reporting.TextBox
+    Private WithEvents txtFIFJ8 As Telerik.Reporting.TextBox
+    Private WithEvents txtTempos8 As Telerik.Reporting.TextBox
+    Private WithEvents txtDisc8 As Telerik.Reporting.TextBox
+    Private WithEvents txtFI9 As Telerik.Reporting.TextBox
+    Private WithEvents txtFIFJ9 As Telerik.Reporting.TextBox
+    Private WithEvents txtTempos9 As Telerik.Reporting.TextBox
+    Private WithEvents txtDisc9 As Telerik.Reporting.TextBox
+    Private WithEvents txtFI10 As Telerik.Reporting.TextBox
+    Private WithEvents txtFIFJ10 As Telerik.Reporting.TextBox
+    Private WithEvents txtTempos10 As Telerik.Reporting.TextBox
+    Private WithEvents txtDisc10 As Telerik.Reporting.TextBox
+End Class

@@ -1,0 +1,5 @@
+Partial Class P71
+
+    Inherits Telerik.Reporting.Report
+
+End Class

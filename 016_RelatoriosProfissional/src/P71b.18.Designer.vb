@@ -1,0 +1,4 @@
+Partial Class P71b
+    Inherits Telerik.Reporting.Report
+
+End Class

@@ -1,0 +1,3 @@
+Partial Class P71b
+    Inherits Telerik.Reporting.Report
+End Class
