@@ -9,8 +9,6 @@ Partial Public Class AN15
     Private WithEvents TextBox93 As Telerik.Reporting.TextBox
     Private WithEvents TextBox94 As Telerik.Reporting.TextBox
     Private WithEvents TextBox106 As Telerik.Reporting.TextBox
-    Private Property TextBox92 As Telerik.Reporting.TextBox
-    Private Property TextBox122 As Telerik.Reporting.TextBox
     Private Property txtTitulo As Telerik.Reporting.TextBox
     Private Property TextBox68 As Telerik.Reporting.TextBox
 
@@ -468,9 +466,6 @@ Partial Public Class AN15
             Private _CAP18 As String
 
 
-            Public Property Averbamentos As String
-            Public Property Num_Matricula As String
-            Public Property Nome As String
         End Class
     End Class
    Public Sub SetCabecalhoDaTabela(ByVal item As Formula.Nota)

@@ -10,9 +10,6 @@ Partial Public Class AN15F
         Partial Public Class Nota
             Inherits Formula.Disciplina
 
-            Public Property Averbamentos As String
-            Public Property Num_Matricula As String
-            Public Property Nome As String
 
             Public Property CAP16 As String
                 Get

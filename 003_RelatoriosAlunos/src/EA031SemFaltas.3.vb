@@ -18,7 +18,6 @@ Partial Public Class EA031SemFaltas
     Private WithEvents TextBox117 As Telerik.Reporting.TextBox
     Private WithEvents TextBox122 As Telerik.Reporting.TextBox
     Private WithEvents TextBox126 As Telerik.Reporting.TextBox
-    Private Property TextBox92 As Telerik.Reporting.TextBox
 
     ''' <summary>
     ''' valorSeVazio goes to the Shared field, not to this instance, and is used later by

@@ -3,7 +3,6 @@ Partial Public Class EB017
 	Inherits Telerik.Reporting.Report
 
 	Partial Public Class Formula
-		Property BoletimNoTitulo as Boolean
 		Property DataValidade as String
 		Property Email as String
 		Property LocalidadeAluno as String

@@ -83,7 +83,6 @@ Partial Public Class EB030
     End Class
 
     Friend Property MySource As New Source
-    Private Property EscondeRepetente As Boolean
 
     Public Sub New(dados As Construtor)
 

@@ -23,12 +23,6 @@ Partial Public Class EB030
     Friend WithEvents TextBox262 As Telerik.Reporting.TextBox
 
     ''' <summary>
-    ''' An auto-implemented property starts as Nothing, so MySource stays Nothing until something
-    ''' assigns it. Reading any member through it before then throws NullReferenceException.
-    ''' </summary>
-    Private Property MySource As Source
-
-    ''' <summary>
     ''' Esconde os repetentes se nenhum aluno da turma está repetente. Caso contrário, a semelhança do documento físico aparecem todos os alunos da turma (repetentes e não-repetentes)
     ''' com uma marquinha indicando a condição de repetente.
     ''' </summary>

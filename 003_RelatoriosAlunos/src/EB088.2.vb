@@ -6,29 +6,6 @@ Namespace Relatorios.Alunos
     Partial Public Class EB088
         Inherits Report
 
-        Private Shared Property txtDia1 As TextBox
-        Private Shared Property txtDia2 As TextBox
-        Private Shared Property txtDia3 As TextBox
-        Private Shared Property txtDia4 As TextBox
-        Private Shared Property txtDia5 As TextBox
-        Private Shared Property txtDia6 As TextBox
-        Private Shared Property txtDia7 As TextBox
-        Private Shared Property txtDia8 As TextBox
-        Private Shared Property txtDia9 As TextBox
-        Private Shared Property txtDia10 As TextBox
-        Private Shared Property txtDia11 As TextBox
-        Private Shared Property txtDia12 As TextBox
-        Private Shared Property txtDia13 As TextBox
-        Private Shared Property txtDia14 As TextBox
-        Private Shared Property txtDia15 As TextBox
-        Private Shared Property txtDia16 As TextBox
-        Private Shared Property txtDia17 As TextBox
-        Private Shared Property txtDia18 As TextBox
-        Private Shared Property txtDia19 As TextBox
-        Private Shared Property txtDia20 As TextBox
-        Private Shared Property txtDia21 As TextBox
-        Private Shared Property txtDia22 As TextBox
-        Private Shared Property txtDia23 As TextBox
 
         ''' <summary>
         ''' Builds a new list on each call, in day order: index 0 is txtDia1 and index 22 is

@@ -3,7 +3,6 @@ Partial Class EB100
     Inherits Telerik.Reporting.Report
 
     Partial Public Class Formula
-        Public Property BoletimNoTitulo As Boolean
         Public Property Curso10Ano3 As String
         Public Property Curso10Ano4 As String
         Public Property LinguaEstrangeira As String

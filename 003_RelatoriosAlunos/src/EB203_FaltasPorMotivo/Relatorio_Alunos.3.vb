@@ -4,7 +4,6 @@ Namespace Relatorios.Alunos.EB203_FaltasPorMotivo
 Partial Public Class Relatorio_Alunos
     Inherits Telerik.Reporting.Report
 
-    Friend Property MySource As Relatorios.Alunos.EB203_FaltasPorMotivo.Relatorio_Alunos.Source
 
     ''' <summary>
     ''' Expects a non-null Construtor; a Nothing argument throws a NullReferenceException at the

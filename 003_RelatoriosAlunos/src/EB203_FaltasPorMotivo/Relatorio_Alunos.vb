@@ -95,11 +95,6 @@ Partial Public Class Relatorio_Alunos
     Friend WithEvents txtNumProcesso31 As Telerik.Reporting.TextBox
     Friend WithEvents txtAluno31 As Telerik.Reporting.TextBox
 
-    ''' <summary>
-    ''' Numero de Colunas disponiveis para introduzir Disciplinas. 
-    ''' Caso aumente ou retire este valor nao esquecer de alterar o Designer para acrescentar ou remover colunas
-    ''' </summary>
-    Public Const NumeroColunasDisponiveis As Integer = 31
 
 End Class
 End Namespace

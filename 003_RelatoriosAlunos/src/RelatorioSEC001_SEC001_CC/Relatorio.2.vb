@@ -9,7 +9,6 @@ Partial Public Class Relatorio
     Private WithEvents Shape1 As Telerik.Reporting.Shape
     Private WithEvents Shape2 As Telerik.Reporting.Shape
     Private WithEvents txtNomeEscola As Telerik.Reporting.TextBox
-    Private Property txtIDRelatorio As Telerik.Reporting.TextBox
 
     ''' <summary>
     ''' Relatório SEC001

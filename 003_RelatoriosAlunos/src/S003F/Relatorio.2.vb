@@ -26,11 +26,6 @@ Partial Public Class Relatorio
     Private WithEvents TextBox714 As Telerik.Reporting.TextBox
     Private WithEvents TextBox715 As Telerik.Reporting.TextBox
 
-    ''' <summary>
-    ''' The {0} slot takes the layout-specific extra abbreviation. The constructor fills it with "AL
-    ''' - Alínea;" for the alínea layouts and with an empty string otherwise.
-    ''' </summary>
-    Private Const legendaComCIF As String = "FJ - Faltas Justificadas; FI - Faltas Injustificadas; CF - Classificação Final; CIF - Classificação Interna Final; CIF - Classificação Interna Final; AV - Averbamento Disciplina; {0} AM - Anulou Matricula; TR - Transferido; MT - Mudou de Turma; EF - Excluido por Faltas; RF - Retido por Faltas; AS - Assistente; SP - Situação Pendente; P - Progride; NP - Não Progride; A - Aprovado; NA - Não Aprovado; AE - Admitido Exame;"
 
     ''' <summary>
     ''' Each layout makes only its own group header and footer pair visible. Every other section

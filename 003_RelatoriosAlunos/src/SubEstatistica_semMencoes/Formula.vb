@@ -15,12 +15,6 @@ Partial Public Class Relatorio
             Property Disc2doCabecalho As String
             Property Disc3doCabecalho As String
             Property Disc4doCabecalho As String
-            Property Disc5doCabecalho As String
-            Property Disc6doCabecalho As String
-            Property Disc7doCabecalho As String
-            Property Disc8doCabecalho As String
-            Property Disc9doCabecalho As String
-            Property Disc10doCabecalho As String
         End Class
     End Class
 
