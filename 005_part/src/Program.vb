@@ -9,13 +9,20 @@ Public Module Program
             Console.Error.WriteLine("Uso: AfterUpdate <web.config>")
             Return 1
         End If
-        AfterUpdate(args(0))
+        Try
+            AfterUpdate(args(0))
+        Catch ex As Exception
+            ' A step that fails leaves its version unrecorded, so the next run starts from it again.
+            Console.Error.WriteLine(ex.Message)
+            Return 1
+        End Try
         Console.WriteLine("Versão: " & VersionHelper.GetVersion(args(0)))
         Return 0
     End Function
 
     ''' <summary>
-    ''' Runs every IUpdate step of this assembly on the file, in Version order.
+    ''' Runs every IUpdate step of this assembly on the file, in Version order; the first step
+    ''' that throws stops the run.
     ''' </summary>
     Public Sub AfterUpdate(path As String)
         Dim steps = Assembly.GetExecutingAssembly().GetTypes().
