@@ -6,6 +6,7 @@ namespace MilaLia.Core.Shared
     public enum AppItem
     {
         SISTEMA,
+        Basico,
         Inovar_Basico,
         InovarSIGE10,
         PESSOAL,

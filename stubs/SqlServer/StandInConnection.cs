@@ -1,0 +1,68 @@
+// Stand-in for SQL Server (see StandIn.cs): a connection to one database file that attaches the
+// other databases of the same directory when a statement names them (db.dbo.Table).
+using System;
+using System.Collections.Generic;
+using System.Data;
+using System.Data.Common;
+using Mono.Data.Sqlite;
+
+namespace SqlServerStandIn
+{
+    public class StandInConnection : DbConnection
+    {
+        private readonly string _directory;
+        private readonly string _catalog;
+        private readonly HashSet<string> _attached = new HashSet<string>(StringComparer.OrdinalIgnoreCase);
+        internal readonly SqliteConnection Inner;
+
+        public StandInConnection(string directory, string catalog, string connectionString)
+        {
+            _directory = directory;
+            _catalog = catalog;
+            ConnectionString = connectionString;
+            Inner = new SqliteConnection("Data Source=" + StandIn.FileOf(directory, catalog));
+        }
+
+        public override string ConnectionString { get; set; }
+        public override string Database { get { return _catalog; } }
+        public override string DataSource { get { return StandIn.Prefix + _directory; } }
+        public override string ServerVersion { get { return Inner.ServerVersion; } }
+        public override ConnectionState State { get { return Inner.State; } }
+
+        public override void Open()
+        {
+            Inner.Open();
+            _attached.Clear();
+        }
+
+        public override void Close() { Inner.Close(); }
+        public override void ChangeDatabase(string databaseName) { throw new NotSupportedException(); }
+        protected override DbTransaction BeginDbTransaction(IsolationLevel isolationLevel) { return Inner.BeginTransaction(isolationLevel); }
+        protected override DbCommand CreateDbCommand() { return new StandInCommand(this); }
+
+        protected override void Dispose(bool disposing)
+        {
+            if (disposing) Inner.Dispose();
+            base.Dispose(disposing);
+        }
+
+        /// <summary>The statement as SQLite runs it, with the databases it names attached.</summary>
+        internal string Prepare(string sql)
+        {
+            var names = new HashSet<string>(StringComparer.OrdinalIgnoreCase);
+            var text = StandIn.Rewrite(sql, _catalog, names);
+            foreach (var name in names)
+            {
+                if (_attached.Contains(name)) continue;
+                using (var cmd = Inner.CreateCommand())
+                {
+                    cmd.CommandText = "ATTACH DATABASE @file AS [" + name.Replace("]", "") + "]";
+                    cmd.Parameters.Add(new SqliteParameter("@file", StandIn.FileOf(_directory, name)));
+                    cmd.ExecuteNonQuery();
+                }
+                _attached.Add(name);
+            }
+            return text;
+        }
+    }
+}
