@@ -10,24 +10,6 @@ Partial Public Class AE017
     Private WithEvents TextBox24 As Telerik.Reporting.TextBox
     Private WithEvents TextBox40 As Telerik.Reporting.TextBox
 
-    Private Property pageHeaderSection1 As Telerik.Reporting.PageHeaderSection
-    Private Property detail As Telerik.Reporting.DetailSection
-    Private Property pageFooterSection1 As Telerik.Reporting.PageFooterSection
-    Private Property groupHeaderSection As Telerik.Reporting.GroupHeaderSection
-    Private Property groupFooterSection As Telerik.Reporting.GroupFooterSection
-    Private Property groupHeaderSection1 As Telerik.Reporting.GroupHeaderSection
-    Private Property groupFooterSection1 As Telerik.Reporting.GroupFooterSection
-    Private Property groupHeaderSection3 As Telerik.Reporting.GroupHeaderSection
-    Private Property groupHeaderSection4 As Telerik.Reporting.GroupHeaderSection
-    Private Property groupFooterSection4 As Telerik.Reporting.GroupFooterSection
-    Private Property groupHeaderSection5 As Telerik.Reporting.GroupHeaderSection
-    Private Property groupFooterSection5 As Telerik.Reporting.GroupFooterSection
-    Private Property txtFrequentou As Telerik.Reporting.HtmlTextBox
-    Private Property groupToWhitePage As Telerik.Reporting.GroupFooterSection
-    Private Property groupFooterSection3 As Telerik.Reporting.GroupFooterSection
-    Private Property groupFooterSection2 As Telerik.Reporting.GroupFooterSection
-    Private Property groupHeaderSection8 As Telerik.Reporting.GroupHeaderSection
-    Private Property groupHeaderSection2 As Telerik.Reporting.GroupHeaderSection
 
     Public Sub New()
         Me.InitializeComponent()

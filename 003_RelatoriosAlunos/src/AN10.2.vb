@@ -36,7 +36,6 @@ Partial Public Class AN10
     Private WithEvents TextBox1 As Telerik.Reporting.TextBox
     Private WithEvents TextBox8 As Telerik.Reporting.TextBox
 
-    Private Property TextBox122 As Telerik.Reporting.TextBox
 
     Partial Public Class Formula
 

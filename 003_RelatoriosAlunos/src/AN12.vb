@@ -22,9 +22,6 @@ Partial Public Class AN12
     Private WithEvents TextBox68 As Telerik.Reporting.TextBox
     Private WithEvents TextBox70 As Telerik.Reporting.TextBox
 
-    Private Property TextBox92 As Telerik.Reporting.TextBox
-    Private Property TextBox122 As Telerik.Reporting.TextBox
-    Private Property txtTitulo As Telerik.Reporting.TextBox
 
     Public Sub New(ByVal idrelatorio As String, ByVal anoLetivo As String, ByVal ano As String, ByVal escola As String, ByVal periodo As String, ByVal turma As String,
                    ByVal legenda As String, tituloSecretario As String, secretario As String,

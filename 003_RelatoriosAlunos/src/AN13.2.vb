@@ -2,7 +2,6 @@ Namespace Relatorios.Alunos
 Partial Public Class AN13
     Inherits Telerik.Reporting.Report
 
-    Private Property txtTitulo As Telerik.Reporting.TextBox
     Private WithEvents txtIDRelatorio As Telerik.Reporting.TextBox
     Private WithEvents txtTelfEscola As Telerik.Reporting.TextBox
     Private WithEvents txtFaxEscola As Telerik.Reporting.TextBox

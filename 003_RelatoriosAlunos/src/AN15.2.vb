@@ -9,8 +9,6 @@ Partial Public Class AN15
     Private WithEvents TextBox93 As Telerik.Reporting.TextBox
     Private WithEvents TextBox94 As Telerik.Reporting.TextBox
     Private WithEvents TextBox106 As Telerik.Reporting.TextBox
-    Private Property txtTitulo As Telerik.Reporting.TextBox
-    Private Property TextBox68 As Telerik.Reporting.TextBox
 
     Public Sub New(ByVal idrelatorio As String, ByVal anoLetivo As String, ByVal ano As String, ByVal escola As String, _
                    ByVal periodo As String, ByVal turma As String, ByVal legenda As String, ByVal tituloSecretario As String, _

@@ -3,19 +3,6 @@ Namespace Relatorios.Alunos
 Partial Public Class AN21
     Inherits Telerik.Reporting.Report
 
-    Private Property txtAnoLetivo As Telerik.Reporting.TextBox
-    Private Property txtEstEnsino As Telerik.Reporting.TextBox
-    Private Property txtNome As Telerik.Reporting.TextBox
-    Private Property txtNumProcesso As Telerik.Reporting.TextBox
-    Private Property txtBI_Celula As Telerik.Reporting.TextBox
-    Private Property txtNaturalidade As Telerik.Reporting.TextBox
-    Private Property txtConcelho As Telerik.Reporting.TextBox
-    Private Property txtDataNascimento As Telerik.Reporting.TextBox
-    Private Property txtNomePai As Telerik.Reporting.TextBox
-    Private Property txtNomeMae As Telerik.Reporting.TextBox
-    Private Property txtMorada As Telerik.Reporting.TextBox
-    Private Property txtLocalidade As Telerik.Reporting.TextBox
-    Private Property txtEnsino As Telerik.Reporting.TextBox
     Private WithEvents txtIDRelatorio As Telerik.Reporting.TextBox
     Friend WithEvents TextBox111 As Telerik.Reporting.TextBox
     Friend WithEvents txt_Impressao As Telerik.Reporting.TextBox

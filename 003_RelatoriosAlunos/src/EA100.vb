@@ -4,24 +4,6 @@ Namespace Relatorios.Alunos
 Partial Public Class EA100
     Inherits Telerik.Reporting.Report
 
-    Private Property pageHeaderSection1 As Telerik.Reporting.PageHeaderSection
-    Private Property detail As Telerik.Reporting.DetailSection
-    Private Property pageFooterSection1 As Telerik.Reporting.PageFooterSection
-    Private Property ReportHeaderSection1 As Telerik.Reporting.ReportHeaderSection
-    Private Property txtComentario As Telerik.Reporting.TextBox
-    Private Property txtAnoLetivoSeguinte As Telerik.Reporting.TextBox
-    Private Property txtNumProcesso As Telerik.Reporting.TextBox
-    Private Property txtNomeAluno As Telerik.Reporting.TextBox
-    Private Property txtNumBI As Telerik.Reporting.TextBox
-    Private Property txtNaturalidade As Telerik.Reporting.TextBox
-    Private Property txtDataNascimento As Telerik.Reporting.TextBox
-    Private Property txtNomePai As Telerik.Reporting.TextBox
-    Private Property txtNomeMae As Telerik.Reporting.TextBox
-    Private Property txtResidenciaAluno As Telerik.Reporting.TextBox
-    Private Property txtTelefoneAluno As Telerik.Reporting.TextBox
-    Private Property txtEmail As Telerik.Reporting.TextBox
-    Private Property txtTransitou As Telerik.Reporting.HtmlTextBox
-    Private Property groupFooterSection1 As Telerik.Reporting.GroupFooterSection
     Private WithEvents TextBox71 As Telerik.Reporting.TextBox
     Private WithEvents TextBox63 As Telerik.Reporting.TextBox
     Private WithEvents TextBox27 As Telerik.Reporting.TextBox

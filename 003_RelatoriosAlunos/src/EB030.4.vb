@@ -22,55 +22,6 @@ Partial Public Class EB030
     Private WithEvents txtRowDisc50 As Telerik.Reporting.TextBox
     Private WithEvents txtRowDisc51 As Telerik.Reporting.TextBox
 
-    Private Property txtAnoLetivoAnoTurma As Telerik.Reporting.TextBox
-    Private Property txtEscola As Telerik.Reporting.TextBox
-    Private Property txtTituloDocente As Telerik.Reporting.TextBox
-    Private Property txtDT As Telerik.Reporting.TextBox
-    Private Property txtCicloEnsinoDL As Telerik.Reporting.TextBox
-    Private Property txtIDRelatorio As Telerik.Reporting.TextBox
-    Private Property txtDisc2 As Telerik.Reporting.TextBox
-    Private Property txtDisc4 As Telerik.Reporting.TextBox
-    Private Property txtDisc6 As Telerik.Reporting.TextBox
-    Private Property txtDisc7 As Telerik.Reporting.TextBox
-    Private Property txtDisc8 As Telerik.Reporting.TextBox
-    Private Property txtDisc9 As Telerik.Reporting.TextBox
-    Private Property txtDisc10 As Telerik.Reporting.TextBox
-    Private Property txtDisc11 As Telerik.Reporting.TextBox
-    Private Property txtDisc12 As Telerik.Reporting.TextBox
-    Private Property txtDisc13 As Telerik.Reporting.TextBox
-    Private Property txtDisc14 As Telerik.Reporting.TextBox
-    Private Property txtDisc15 As Telerik.Reporting.TextBox
-    Private Property txtDisc16 As Telerik.Reporting.TextBox
-    Private Property txtDisc17 As Telerik.Reporting.TextBox
-    Private Property txtDisc18 As Telerik.Reporting.TextBox
-    Private Property txtDisc19 As Telerik.Reporting.TextBox
-    Private Property txtDisc20 As Telerik.Reporting.TextBox
-    Private Property txtDisc21 As Telerik.Reporting.TextBox
-    Private Property txtDisc22 As Telerik.Reporting.TextBox
-    Private Property txtDisc23 As Telerik.Reporting.TextBox
-    Private Property txtDisc24 As Telerik.Reporting.TextBox
-    Private Property txtDisc25 As Telerik.Reporting.TextBox
-    Private Property txtDisc26 As Telerik.Reporting.TextBox
-    Private Property txtDisc27 As Telerik.Reporting.TextBox
-    Private Property txtDisc28 As Telerik.Reporting.TextBox
-    Private Property txtDisc29 As Telerik.Reporting.TextBox
-    Private Property txtDisc30 As Telerik.Reporting.TextBox
-    Private Property txtDisc3 As Telerik.Reporting.TextBox
-    Private Property txtDisc5 As Telerik.Reporting.TextBox
-    Private Property txtDisc1 As Telerik.Reporting.TextBox
-    Private Property txtDisc35 As Telerik.Reporting.TextBox
-    Private Property txtDisc36 As Telerik.Reporting.TextBox
-    Private Property txtDisc37 As Telerik.Reporting.TextBox
-    Private Property txtDisc38 As Telerik.Reporting.TextBox
-    Private Property txtDisc39 As Telerik.Reporting.TextBox
-    Private Property txtDisc40 As Telerik.Reporting.TextBox
-    Private Property txtDisc41 As Telerik.Reporting.TextBox
-    Private Property txtDisc42 As Telerik.Reporting.TextBox
-    Private Property txtDisc43 As Telerik.Reporting.TextBox
-    Private Property txtDisc44 As Telerik.Reporting.TextBox
-    Private Property txtDisc45 As Telerik.Reporting.TextBox
-    Private Property txtDisc46 As Telerik.Reporting.TextBox
-    Private Property txtDisc47 As Telerik.Reporting.TextBox
 
     ''' <summary>
     ''' This object becomes the report's DataSource. It carries the rows together with the two

@@ -45,7 +45,6 @@ Partial Public Class EB031_EX_PautaFinal
     Public WithEvents txtProcesso1 As Telerik.Reporting.TextBox
     Public WithEvents txtProcesso2 As Telerik.Reporting.TextBox
 
-    Private Property TextBox365 As Telerik.Reporting.TextBox
 
     Public Sub New(idrelatorio As String, anoLetivo As String, ano As String, escola As String, periodo as String, turma As String, legenda As String, tituloSecretario As String, secretario As String, dtNome As String, tituloDocente As String, nomeOrgaoGestao As String, orgaoGestao As String, mostraEstatistica as boolean, semFaltas As Boolean, escondeData As Boolean, escondeDiretor As Boolean, escondeDT As Boolean, escondeSecretario As Boolean, ex as string, valorSeVazio as String, legendaAlineas As String, legendaObservacoes As String)
         InitializeComponent()

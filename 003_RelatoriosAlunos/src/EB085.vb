@@ -14,29 +14,6 @@ Partial Public Class EB085
     ''' These text boxes are Shared, so every EB085 instance uses the same 23 references, and
     ''' assigning one from any report changes it for all the others.
     ''' </summary>
-    Private Shared Property txtDia1 As Telerik.Reporting.TextBox
-    Private Shared Property txtDia2 As Telerik.Reporting.TextBox
-    Private Shared Property txtDia3 As Telerik.Reporting.TextBox
-    Private Shared Property txtDia4 As Telerik.Reporting.TextBox
-    Private Shared Property txtDia5 As Telerik.Reporting.TextBox
-    Private Shared Property txtDia6 As Telerik.Reporting.TextBox
-    Private Shared Property txtDia7 As Telerik.Reporting.TextBox
-    Private Shared Property txtDia8 As Telerik.Reporting.TextBox
-    Private Shared Property txtDia9 As Telerik.Reporting.TextBox
-    Private Shared Property txtDia10 As Telerik.Reporting.TextBox
-    Private Shared Property txtDia11 As Telerik.Reporting.TextBox
-    Private Shared Property txtDia12 As Telerik.Reporting.TextBox
-    Private Shared Property txtDia13 As Telerik.Reporting.TextBox
-    Private Shared Property txtDia14 As Telerik.Reporting.TextBox
-    Private Shared Property txtDia15 As Telerik.Reporting.TextBox
-    Private Shared Property txtDia16 As Telerik.Reporting.TextBox
-    Private Shared Property txtDia17 As Telerik.Reporting.TextBox
-    Private Shared Property txtDia18 As Telerik.Reporting.TextBox
-    Private Shared Property txtDia19 As Telerik.Reporting.TextBox
-    Private Shared Property txtDia20 As Telerik.Reporting.TextBox
-    Private Shared Property txtDia21 As Telerik.Reporting.TextBox
-    Private Shared Property txtDia22 As Telerik.Reporting.TextBox
-    Private Shared Property txtDia23 As Telerik.Reporting.TextBox
 
     ''' <summary>
     ''' Returns a new list ordered day 1 to 23, so index 0 is txtDia1. Any box not yet assigned

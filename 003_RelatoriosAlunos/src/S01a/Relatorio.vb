@@ -37,7 +37,6 @@ Partial Public Class Relatorio
     Private WithEvents Shape2 As Telerik.Reporting.Shape
     Private WithEvents txtNomeEscola As Telerik.Reporting.TextBox
     Friend WithEvents txtDeclaracaoGaia As Telerik.Reporting.TextBox
-    Private Property txtIDRelatorio As Telerik.Reporting.TextBox
 
     ''' <summary>
     ''' Report with its code shown and the European Social Fund logo placed only when

@@ -9,7 +9,6 @@ Namespace Relatorios.Alunos.S22
 Partial Public Class Relatorio
     Inherits Telerik.Reporting.Report
 
-    Private Property txtIDRelatorio As Telerik.Reporting.TextBox
 
     Public Sub New(Optional IDRelatorio As String = "S22")
         'Esta chamada é exigida pelo Report Designer.

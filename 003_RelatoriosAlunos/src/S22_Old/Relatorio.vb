@@ -3,7 +3,6 @@ Namespace Relatorios.Alunos.S22_Old
 Partial Class Relatorio
     Inherits Telerik.Reporting.Report
 
-    Private Property txtIDRelatorio As Telerik.Reporting.TextBox
 
     Public Sub New(Optional ByVal IDRelatorio As String = "S22")
         InitializeComponent()

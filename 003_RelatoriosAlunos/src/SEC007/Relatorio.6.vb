@@ -33,7 +33,6 @@ Partial Public Class Relatorio
   Private WithEvents TextBox54 As Telerik.Reporting.TextBox
   Private WithEvents txtMoradaEscola As Telerik.Reporting.TextBox
 
-  Private Property pbLogoCentral As Telerik.Reporting.PictureBox
 
   ''' <summary>
   ''' The school's name, address, phone, fax and e-mail come from DadosComuns.Escola. Only the

@@ -13,7 +13,6 @@ Partial Public Class Relatorio
     Private WithEvents TextBox164 As Telerik.Reporting.TextBox
     Private WithEvents pbLogoDireita As Telerik.Reporting.PictureBox
     Private WithEvents pbLogoEsquerda As Telerik.Reporting.PictureBox
-    Private Property pbLogoCentral As Telerik.Reporting.PictureBox
 
     Public Sub New(ByVal data As SEC007.Construtor)
         InitializeComponent()

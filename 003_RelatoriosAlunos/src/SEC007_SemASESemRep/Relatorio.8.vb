@@ -20,7 +20,6 @@ Namespace Relatorios.Alunos.SEC007_SemASESemRep
         Private WithEvents TextBox57 As Telerik.Reporting.TextBox
         Private WithEvents TextBox58 As Telerik.Reporting.TextBox
 
-        Private Property pbLogoCentral As Telerik.Reporting.PictureBox
 
         Public Sub New(ByVal data As Relatorios.Alunos.SEC007.Construtor)
 
