@@ -75,15 +75,15 @@ Partial Public Class AN11_2025
 
         ' The control is named by a literal here, unlike the lines below that use .Name, so
         ' renaming it gives no compile error.
-        d.AddTextBox("txtAbcenses", 3, textBoxMaxCharactersPerLine:=1)
+        d.AddTextBox("txtAbcenses", 3, decrementFontSize:=1)
 
         Dim font = 23
 
         ' De acordo com a coordenação os campos abaixo como a quantidade de letras deles será pequena, porque possui poucas aulas, foi concordado de alterar de 10 para 23 letras a mesma
 
-        d.AddTextBox(TextBox92.Name, font, textBoxMaxCharactersPerLine:=2)
-        d.AddTextBox(TextBox122.Name, font, textBoxMaxCharactersPerLine:=2)
-        d.AddTextBox(TextBox68.Name, font, textBoxMaxCharactersPerLine:=2)
+        d.AddTextBox(TextBox92.Name, font, decrementFontSize:=2)
+        d.AddTextBox(TextBox122.Name, font, decrementFontSize:=2)
+        d.AddTextBox(TextBox68.Name, font, decrementFontSize:=2)
 
         ' Por fim define o datasource
         DataSource = Source

@@ -201,6 +201,49 @@ Partial Public Class EBBM00
             ''' Counting from 0, its value is 41, one past MostraTabelaDeDisciplinas.
             ''' </summary>
             MostraValidacoes
+            ' Members the report's code uses by these names.
+            pAEC
+            pVacinas
+            PCP
+            PDataValidade
+            PNomeEE
+            PEmail
+            PEmailAlunoAct
+            PEmailEE
+            pEMR
+            pEnsinoArticulado
+            PFregResidencia
+            PFreq
+            PMorada
+            PMoradaAluno
+            PMoradaEE
+            PNascido
+            PNIF
+            PNifEE
+            PNiSS
+            PNome
+            PMae
+            PPAi
+            PNDoc
+            PDocAluno
+            pOfertaEscola
+            pCursoPret
+            pLeII
+            PParantesco
+            pDisciplinasSec
+            PTelefone
+            PTelefEE
+            PTelefoneAluno
+            pMudarEscola
+            PDataValiDocAlunoAct
+            pNEE
+            Panel15
+            Panel13
+            Panel11
+            Panel14
+            Panel7
+            Panel9
+            pValidacoes
         End Enum
 
         ''' <summary>
@@ -219,6 +262,18 @@ Partial Public Class EBBM00
             SubReportQuestionario
             SubReportAutorizacaoSaida
             SubReportOutrosDados
+            ' Members the report's code uses by these names.
+            identificcao
+            ActividadesProfissionais
+            Pretendidas
+            DisciplinasOpcionais
+            AreaCurricularExtra
+            SituacaoFinal
+            MudancaEscola
+            FrequenciaFacultativa
+            Questionarios
+            OutrosDados
+            AutorizacaoSaidaExtra
         End Enum
 
 

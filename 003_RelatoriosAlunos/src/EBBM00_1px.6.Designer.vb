@@ -17,6 +17,15 @@ Partial Public Class EBBM00_1px
             SubReportQuestionario
             SubReportAutorizacaoSaida
             SubReportOutrosDados
+            ' Members the report's code uses by these names.
+            SubRepID
+            SubRepActDados
+            SubreportCursoPret
+            subreportDisciplinasOpc
+            SubreportDisciplinasSecExtra
+            SubRepSitMatricula
+            SubreportMudancaEscolaExtra
+            SubReportAutorizacaoSaidaExtra
         End Enum
 
         Public Enum CamposRenovacao

@@ -207,6 +207,18 @@ Partial Public Class EBBM00_Tabelas
             SubReportQuestionario
             SubReportAutorizacaoSaida
             SubReportOutrosDados
+            ' Members the report's code uses by these names.
+            EBB00DadosAluno
+            DadosAct
+            CursoPretend
+            DisciplinasOption
+            AtvExtra
+            HistMatricula
+            MudancaEstab
+            DisFacultativas
+            Questionario
+            OutrosDados
+            AutorizacaoSaidaExtracurricular
         End Enum
     End Class
 

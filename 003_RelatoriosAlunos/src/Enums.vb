@@ -20,6 +20,14 @@ Public Class Enums
         Esquerda
         Centro
         Direita
+        ' Other names the reports use for the same three positions.
+        EsquerdaTopo = Esquerda
+        EsquerdoTopo = Esquerda
+        CentroTopo = Centro
+        Centrado = Centro
+        Central = Centro
+        DireitaTopo = Direita
+        DireitoTopo = Direita
     End Enum
 End Class
 

@@ -99,6 +99,15 @@ Partial Public Class Subreport_P004
         P04g
         P04h
         P04i
+        ' Members the report's code uses by these names.
+        retratoTitularNormal
+        retratoTitularVerso
+        retratoTitularVersoContraverso
+        retratoProjNormal
+        paisagemTitularNormal
+        paisagemTitularVerso
+        paisagemTitularVersoContraverso
+        paisagemProjNormal
     End Enum
 
 End Class

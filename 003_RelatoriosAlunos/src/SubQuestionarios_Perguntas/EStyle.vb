@@ -5,5 +5,8 @@ Namespace Relatorios.Alunos.SubQuestionarios_Perguntas
 Public Enum EStyle
 	normalStyle
 	blackStyle
+	' The names the report's layout code reads them by.
+	[Default] = normalStyle
+	VersaoAntiga = blackStyle
 End Enum
 End Namespace
