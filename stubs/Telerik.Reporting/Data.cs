@@ -57,8 +57,8 @@ namespace Telerik.Reporting
         public SortingCollection Sortings { get; } = new SortingCollection();
         public FilterCollection Filters { get; } = new FilterCollection();
         public GroupKeepTogether GroupKeepTogether { get; set; }
-        public GroupHeaderSection GroupHeader { get => header; set { header = value; } }
-        public GroupFooterSection GroupFooter { get => footer; set { footer = value; } }
+        public GroupHeaderSection GroupHeader { get => header; set { header = value; if (value != null) value.Group = this; } }
+        public GroupFooterSection GroupFooter { get => footer; set { footer = value; if (value != null) value.Group = this; } }
         public Group Parent { get; internal set; }
     }
     public class GroupCollection : Collection<Group>

@@ -286,6 +286,7 @@ namespace Telerik.Reporting.Drawing
         public ColorPalette() { }
         public ColorPalette(IEnumerable<Color> colors) { Colors.AddRange(colors); }
         public List<Color> Colors { get; } = new List<Color>();
+        public void AddColors(IEnumerable<Color> colors) => Colors.AddRange(colors);
     }
 }
 

@@ -129,9 +129,13 @@ namespace Telerik.Reporting
     public class Shape : ReportItem
     {
         public ShapeBase ShapeType { get; set; }
+        public double Angle { get; set; }
         public bool Stretch { get; set; }
     }
-    public class Panel : ReportItem { }
+    public class Panel : ReportItem
+    {
+        public bool CanShrink { get; set; }
+    }
     public class SubReport : ReportItem
     {
         public ReportSource ReportSource { get; set; }
@@ -149,8 +153,14 @@ namespace Telerik.Reporting
     public class DetailSection : ReportSection { }
     public class ReportHeaderSection : ReportSection { }
     public class ReportFooterSection : ReportSection { }
-    public class GroupHeaderSection : ReportSection { }
-    public class GroupFooterSection : ReportSection { }
+    public class GroupHeaderSection : ReportSection
+    {
+        public Group Group { get; internal set; }
+    }
+    public class GroupFooterSection : ReportSection
+    {
+        public Group Group { get; internal set; }
+    }
     public abstract class PageSection : ReportSectionBase
     {
         public bool PrintOnFirstPage { get; set; } = true;
@@ -187,6 +197,7 @@ namespace Telerik.Reporting
         public FilterCollection Filters { get; } = new FilterCollection();
         public SortingCollection Sortings { get; } = new SortingCollection();
         public Unit Width { get; set; }
+        public UnitType UnitOfMeasure { get; set; } = UnitType.Inch;
         public CultureInfo Culture { get; set; }
         public event EventHandler NeedDataSource;
         internal void OnNeedDataSource(object sender) => NeedDataSource?.Invoke(sender, EventArgs.Empty);
