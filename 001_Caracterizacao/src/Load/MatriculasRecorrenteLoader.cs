@@ -4,6 +4,7 @@ using System.Data;
 using System.Data.SqlClient;
 using System.Linq;
 using MilaLia.Core;
+using MilaLia.Core.Extensions;
 using MilaLia.Core.Extensions.Collections;
 using MilaLia.Core.Extensions.Data;
 using MilaLia.Core.Shared;

@@ -8,7 +8,7 @@ using MilaLia.Core.Extensions;
 using MilaLia.Core.Extensions.Collections;
 using MilaLia.Core.Extensions.Data;
 using MilaLia.Core.Shared;
-using InovarServices.EnsinoBasico.ExamesService;
+using InovarServices.EnsinoBasico;
 
 namespace Caracterizacao.Load
 {

@@ -76,7 +76,7 @@ namespace Caracterizacao.ObjectPersister
                 extra.ToEdit = prop.PodeSerPreenchidoPeloUtilizador;
 
 
-                if (prop.TipoResposta == TiposResposta.OpcoesUnicas || prop.TipoResposta == TiposResposta.OpcoesMultiplas)
+                if (prop.TipoResposta == TiposResposta.Opcoes || prop.TipoResposta == TiposResposta.OpcoesMultiplas)
                 {
                     extra.OpcoesRespostas = prop.Opcoes;
                 }
@@ -117,7 +117,7 @@ namespace Caracterizacao.ObjectPersister
                 extra.ToEdit = prop.PodeSerPreenchidoPeloUtilizador;
 
 
-                if (prop.TipoResposta == TiposResposta.OpcoesUnicas || prop.TipoResposta == TiposResposta.OpcoesMultiplas)
+                if (prop.TipoResposta == TiposResposta.Opcoes || prop.TipoResposta == TiposResposta.OpcoesMultiplas)
                 {
                     extra.OpcoesRespostas = prop.Opcoes;
                 }

@@ -65,7 +65,7 @@ namespace Caracterizacao.ViewLogic
                 // A value shaped like a JSON array counts each distinct element once per student,
                 // so a student repeating an option adds one; any other value counts whole as a
                 // single option.
-                lFilter.AddRange(EJson(val) && val.FromJson<List<string>>() != null ? val.FromJson<List<string>>().Distinct() : new[] { val }.ToList());
+                lFilter.AddRange(EJson(val) && JsonSerializer.DeserializeFromString<List<string>>(val) != null ? JsonSerializer.DeserializeFromString<List<string>>(val).Distinct() : new[] { val }.ToList());
             }
 
             foreach (var item in intervalos)
@@ -283,7 +283,7 @@ namespace Caracterizacao.ViewLogic
             var vals = Caraterizacoes.Where(x => !x.Valor(propriadade).IsEmpty()).Select(x => x.Valor(propriadade)).ToList();
             foreach (var val in vals)
             {
-                var l = val.FromJson<List<string>>();
+                var l = JsonSerializer.DeserializeFromString<List<string>>(val);
                 // Non-array values contribute nothing here; only JSON-array answers supply extra
                 // options.
                 if (!EJson(val) || l == null) l = new List<string>();

@@ -13,6 +13,12 @@ namespace MilaLia.Core.Extensions.Collections
             return string.Join(",", items);
         }
 
+        /// <summary>The distinct values the selector gives, in order of first appearance.</summary>
+        public static List<TKey> Distinct<T, TKey>(this IEnumerable<T> items, Func<T, TKey> selector)
+        {
+            return items.Select(selector).Distinct().ToList();
+        }
+
         /// <summary>A table with one column per public readable property of T and one row per item.</summary>
         public static DataTable ToDataTable<T>(this IEnumerable<T> items)
         {

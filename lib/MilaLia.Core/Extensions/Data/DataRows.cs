@@ -13,10 +13,10 @@ namespace MilaLia.Core.Extensions.Data
             return Converter.To(row[column], defaultValue);
         }
 
-        /// <summary>The cell's value, or null (Nothing) when the column is missing or the cell null.</summary>
-        public static object Try(this DataRow row, string column)
+        /// <summary>The cell as text, or "" when the column is missing or the cell null.</summary>
+        public static string Try(this DataRow row, string column)
         {
-            return Try<object>(row, column, null);
+            return System.Convert.ToString(Try<object>(row, column, null));
         }
 
         /// <summary>The column's distinct non-null values as integers, in order of first appearance.</summary>
