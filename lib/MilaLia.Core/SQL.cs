@@ -62,7 +62,7 @@ namespace MilaLia.Core
         public static string GetBdName(BdItem bd)
         {
             var cs = GetConnectionString(bd);
-            if (string.IsNullOrEmpty(cs)) return bd.ToString();
+            if (string.IsNullOrEmpty(cs)) throw new InvalidOperationException("No connection string for " + bd);
             var b = new DbConnectionStringBuilder { ConnectionString = cs };
             object name;
             if (b.TryGetValue("Initial Catalog", out name) || b.TryGetValue("Database", out name)) return Convert.ToString(name);

@@ -60,21 +60,33 @@ namespace SqlServerStandIn
         private static readonly Regex ThreePart = new Regex(@"\[?([A-Za-z_][\w]*)\]?\s*\.\s*(?:\[?dbo\]?)?\s*\.(?=\s*\[?[A-Za-z_])", RegexOptions.IgnoreCase);
         private static readonly Regex TwoPart = new Regex(@"(?<![\w\].])\[?dbo\]?\.(?=\s*\[?[A-Za-z_])", RegexOptions.IgnoreCase);
         private static readonly Regex Top = new Regex(@"^(\s*select\s+(?:distinct\s+)?)top\s*\(?\s*(\d+)\s*\)?\s+", RegexOptions.IgnoreCase);
+        private static readonly Regex IfExists = new Regex(@"^\s*if\s+(not\s+)?exists\s*\(\s*select\s+\w+\s+from\s+information_schema\.tables\s+where\s+table_name\s*=\s*'([^']*)'\s*\)\s*(.*)$", RegexOptions.IgnoreCase | RegexOptions.Singleline);
+
+        /// <summary>
+        /// The statement of "if [not] exists (select table_name from information_schema.tables
+        /// where table_name = 'T') statement", with whether it runs when T exists; null for other SQL.
+        /// </summary>
+        public static Tuple<string, string, bool> IfTableExists(string sql)
+        {
+            var m = IfExists.Match(sql);
+            if (!m.Success) return null;
+            return Tuple.Create(m.Groups[2].Value, m.Groups[3].Value, !m.Groups[1].Success);
+        }
 
         /// <summary>
         /// Rewrites the T-SQL forms SQLite lacks: db.dbo.Table and db..Table (the databases named are
-        /// returned so the caller can attach them; the connection's own database becomes main),
-        /// dbo.Table, TOP n of a single select, getdate(), isnull(), len() and N'' literals.
+        /// added to <paramref name="databases"/> so the caller can attach them; the connection's own
+        /// database becomes main), dbo.Table, TOP n of a single select, getdate(), isnull(), len(),
+        /// N'' literals, + next to a string literal (concatenation), the type argument of
+        /// datediff/convert (see Functions.cs) and "(select ...) union (select ...)".
         /// Text inside string literals is left alone.
         /// </summary>
         public static string Rewrite(string sql, string ownCatalog, ISet<string> databases)
         {
             var parts = Regex.Split(sql, @"('(?:[^']|'')*')");
-            var sb = new StringBuilder();
-            for (var i = 0; i < parts.Length; i++)
+            for (var i = 0; i < parts.Length; i += 2)
             {
                 var p = parts[i];
-                if (i % 2 == 1) { sb.Append(p); continue; }
                 p = ThreePart.Replace(p, m =>
                 {
                     var db = m.Groups[1].Value;
@@ -86,10 +98,22 @@ namespace SqlServerStandIn
                 p = Regex.Replace(p, @"\bgetdate\s*\(\s*\)", "datetime('now','localtime')", RegexOptions.IgnoreCase);
                 p = Regex.Replace(p, @"\bisnull\s*\(", "ifnull(", RegexOptions.IgnoreCase);
                 p = Regex.Replace(p, @"\blen\s*\(", "length(", RegexOptions.IgnoreCase);
-                p = Regex.Replace(p, @"\bN$", "");
-                sb.Append(p);
+                p = Regex.Replace(p, @"\b(datediff)\s*\(\s*(\w+)\s*,", "$1('$2',", RegexOptions.IgnoreCase);
+                p = Regex.Replace(p, @"\b(convert)\s*\(\s*(\w+)\s*(?:\(\s*(?:\d+|max)\s*\))?\s*,", "$1('$2',", RegexOptions.IgnoreCase);
+                if (i + 1 < parts.Length)
+                {
+                    p = Regex.Replace(p, @"\bN$", "");
+                    p = Regex.Replace(p, @"\+(\s*)$", "||$1");
+                }
+                if (i > 0) p = Regex.Replace(p, @"^(\s*)\+", "$1||");
+                parts[i] = p;
             }
-            var result = sb.ToString();
+            var result = string.Concat(parts);
+            if (Regex.IsMatch(result, @"^\s*\(\s*select\b", RegexOptions.IgnoreCase))
+            {
+                result = Regex.Replace(result, @"^\s*\(", "select * from (");
+                result = Regex.Replace(result, @"\)\s*union(\s+all)?\s*\(\s*(?=select\b)", ") union$1 select * from (", RegexOptions.IgnoreCase);
+            }
             var top = Top.Match(result);
             if (top.Success && !result.TrimEnd().TrimEnd(';').Contains(";"))
                 result = Top.Replace(result, "$1").TrimEnd().TrimEnd(';') + " LIMIT " + top.Groups[2].Value;

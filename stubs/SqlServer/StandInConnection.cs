@@ -15,6 +15,12 @@ namespace SqlServerStandIn
         private readonly HashSet<string> _attached = new HashSet<string>(StringComparer.OrdinalIgnoreCase);
         internal readonly SqliteConnection Inner;
 
+        static StandInConnection()
+        {
+            SqliteFunction.RegisterFunction(typeof(DateDiffFunction));
+            SqliteFunction.RegisterFunction(typeof(ConvertFunction));
+        }
+
         public StandInConnection(string directory, string catalog, string connectionString)
         {
             _directory = directory;
@@ -49,6 +55,17 @@ namespace SqlServerStandIn
         /// <summary>The statement as SQLite runs it, with the databases it names attached.</summary>
         internal string Prepare(string sql)
         {
+            var conditional = StandIn.IfTableExists(sql);
+            if (conditional != null)
+            {
+                using (var cmd = Inner.CreateCommand())
+                {
+                    cmd.CommandText = "select count(*) from sqlite_master where type = 'table' and name = @name collate nocase";
+                    cmd.Parameters.Add(new SqliteParameter("@name", conditional.Item1));
+                    var exists = Convert.ToInt64(cmd.ExecuteScalar()) > 0;
+                    sql = exists == conditional.Item3 ? conditional.Item2 : "select 0 where 0";
+                }
+            }
             var names = new HashSet<string>(StringComparer.OrdinalIgnoreCase);
             var text = StandIn.Rewrite(sql, _catalog, names);
             foreach (var name in names)

@@ -29,7 +29,7 @@ namespace Caracterizacao.Load
     FK_Ano
 from M_Matricula 
 inner join M_LinhaMatricula 
-on FK_Matricula = PK_LinhaMatricula
+on FK_Matricula = PK_Matricula
 inner join M_OfertaTurno
 on FK_OfertaTurno = PK_OfertaTurno 
 inner join M_OfertaCurricular 
@@ -43,7 +43,7 @@ where FK_Ano =@idAno and FK_Aluno in ({0}) and AlunoRepetente = 1  ";
     FK_Ano
 	from M_Matricula
 inner join M_LinhaMatricula 
-on FK_Matricula = PK_LinhaMatricula
+on FK_Matricula = PK_Matricula
 inner join M_OfertaTurno
 on FK_OfertaTurno = PK_OfertaTurno 
 inner join M_OfertaCurricular 
