@@ -144,7 +144,7 @@ where T.AnoLectivo = @anoLetivo and I.NumeroProcesso in({2})";
                 if (ddDissGlobal.ContainsKey(idAluno))
                     countRetencoesGlobal = ddDissGlobal[idAluno].Where(ano => ano == anoAluno).Count() - 1;
 
-                row["Portugues lingua não materna"] = estrageirasPLeNaoMaterna.Contains(idMatricula) ? "Sim" : "Não";
+                row["Portugues lingua não materna"] = estrageirasPLeNaoMaterna.Contains(idAluno) ? "Sim" : "Não";
                 row["Retenções no ano de escolaridade atual"] = countRetencoesGlobal < 0 ? 0 : countRetencoesGlobal;
                 row["Nº de retenções"] = retencoesGLobais.Try(idAluno, 0);
                 row["Ensino articulado"] = eas.Contains(idMatricula) ? "Sim" : "Não";
