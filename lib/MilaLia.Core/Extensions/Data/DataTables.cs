@@ -62,7 +62,7 @@ namespace MilaLia.Core.Extensions.Data
         /// One T for each row, created with its parameterless constructor, each settable property
         /// filled from the column of the same name (ignoring case) when the value converts.
         /// </summary>
-        public static List<T> ToTypedList<T>(this DataTable table) where T : new()
+        public static List<T> ToTypedList<T>(this DataTable table)
         {
             var list = new List<T>();
             if (table == null) return list;
@@ -71,7 +71,7 @@ namespace MilaLia.Core.Extensions.Data
                 .Where(x => x.Col != null).ToList();
             foreach (DataRow row in table.Rows)
             {
-                var item = new T();
+                var item = (T)Activator.CreateInstance(typeof(T), true);
                 foreach (var x in props)
                 {
                     object value;
