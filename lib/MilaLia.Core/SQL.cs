@@ -181,6 +181,13 @@ namespace MilaLia.Core
         /// </summary>
         private static DataTable Fill(IDataReader reader)
         {
+            var names = new string[reader.FieldCount];
+            var declared = new Type[reader.FieldCount];
+            for (var i = 0; i < reader.FieldCount; i++)
+            {
+                names[i] = reader.GetName(i);
+                declared[i] = reader.GetFieldType(i) ?? typeof(object);
+            }
             var rows = new List<object[]>();
             while (reader.Read())
             {
@@ -189,14 +196,13 @@ namespace MilaLia.Core
                 rows.Add(values);
             }
             var table = new DataTable();
-            for (var i = 0; i < reader.FieldCount; i++)
+            for (var i = 0; i < names.Length; i++)
             {
                 var types = rows.Select(r => r[i]).Where(v => v != null && !(v is DBNull)).Select(v => v.GetType()).Distinct().ToList();
-                var type = types.Count == 1 ? types[0] : reader.GetFieldType(i) ?? typeof(object);
+                var type = types.Count == 1 ? types[0] : declared[i];
                 if (types.Count > 1 && !rows.All(r => Converts(r[i], type))) type = typeof(object);
-                var name = reader.GetName(i);
-                var unique = name;
-                for (var n = 1; table.Columns.Contains(unique); n++) unique = name + n;
+                var unique = names[i];
+                for (var n = 1; table.Columns.Contains(unique); n++) unique = names[i] + n;
                 table.Columns.Add(unique, type);
             }
             foreach (var values in rows)
