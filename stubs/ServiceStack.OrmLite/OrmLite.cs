@@ -9,6 +9,7 @@ using System.Linq;
 using System.Linq.Expressions;
 using System.Reflection;
 using ServiceStack.DataAnnotations;
+using SqlServerStandIn;
 
 namespace ServiceStack.OrmLite
 {
@@ -25,8 +26,10 @@ namespace ServiceStack.OrmLite
 
     public class SqlServerOrmLiteDialectProvider : IOrmLiteDialectProvider
     {
+        /// <summary>The SQL Server stand-in's connection string form opens the stand-in (stubs/SqlServer).</summary>
         public virtual IDbConnection CreateConnection(string connectionString)
         {
+            if (StandIn.Handles(connectionString)) return StandIn.Open(connectionString);
             return new SqlConnection(connectionString);
         }
     }
