@@ -23,7 +23,7 @@ Public Class Loader
         _app = appItem
         Try
             Dim client As New RestClient(siteURL)
-            Dim req As New RestRequest("/temnovidades" & appItem, Method.GET)
+            Dim req As New RestRequest("/temnovidades/" & appItem, Method.GET)
             Dim res = client.Execute(Of Boolean)(req)
             If res.StatusCode = HttpStatusCode.OK Then
                 _temNovidades = res.Data
