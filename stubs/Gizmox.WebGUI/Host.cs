@@ -32,6 +32,12 @@ namespace Gizmox.WebGUI.Hosting
         public static WebHost BeginRequest(string url, string referrer = null)
         {
             var uri = new Uri(url);
+            // The web application lives at "/" in the program's folder, as ASP.NET's host would set it up.
+            if (AppDomain.CurrentDomain.GetData(".appVPath") == null)
+            {
+                AppDomain.CurrentDomain.SetData(".appVPath", "/");
+                AppDomain.CurrentDomain.SetData(".appPath", AppDomain.CurrentDomain.BaseDirectory);
+            }
             var worker = new Request(uri, referrer);
             var context = new HttpContext(worker);
             var state = new HttpSessionStateContainer(Guid.NewGuid().ToString("N"), new SessionStateItemCollection(),
@@ -84,6 +90,7 @@ namespace Gizmox.WebGUI.Hosting
             }
 
             public override string GetUriPath() { return _uri.AbsolutePath; }
+            public override string MapPath(string virtualPath) { return Path.Combine(AppDomain.CurrentDomain.BaseDirectory, (virtualPath ?? "").TrimStart('~', '/')); }
             public override string GetServerName() { return _uri.Host; }
             public override int GetLocalPort() { return _uri.Port; }
             public override string GetRemoteAddress() { return "127.0.0.1"; }

@@ -28,6 +28,7 @@ namespace NewsSite
             Requests = new List<string>();
             Certificate = MakeCertificate();
             _listener = new TcpListener(IPAddress.Loopback, port);
+            _listener.Server.SetSocketOption(SocketOptionLevel.Socket, SocketOptionName.ReuseAddress, true);
             _listener.Start();
             new Thread(Serve) { IsBackground = true }.Start();
         }
