@@ -1,0 +1,323 @@
+// GalmelioDal: SubSonic 2 ActiveRecord classes of the DALIDENT database (table, columns, collection), written the way SubSonic generates them.
+using System;
+using SubSonic;
+
+namespace GalmelioDal.DALIDENT
+{
+    /// <summary>Query entry points on this database's provider.</summary>
+    public static class DB
+    {
+        public static Select Select() { return new Select(Provider); }
+        public static Select Select(params string[] columns) { return new Select(Provider, columns); }
+        public static Select Select(params Aggregate[] aggregates) { return new Select(Provider, aggregates); }
+        public static Delete Delete() { return new Delete(Provider); }
+        internal static DataProvider Provider { get { return GalmelioDal.SubSonicHelper.Provider.SubsonicProviderHelpers.Ident; } }
+    }
+
+    public partial struct Tables
+    {
+        public static readonly string Horario = "H_Horario";
+        public static readonly string Escola = "D_Escola";
+        public static readonly string AnoLectivo = "D_AnoLectivo";
+        public static readonly string IdentAluno = "I_IdentAluno";
+        public static readonly string AnoLectivoGrelha = "D_AnoLectivoGrelha";
+        public static readonly string AnoLectivoTempoLectivo = "D_AnoLectivoTempoLectivo";
+        public static readonly string Professor = "P_Professor";
+        public static readonly string HabilitacoesSecundario = "D_HabilitacoesSecundario";
+        public static readonly string HabilitacoesSecundarioNota = "D_HabilitacoesSecundarioNotas";
+    }
+
+    public partial class Horario : ActiveRecord<Horario>
+    {
+        public static readonly TableSchema.Table Schema = new TableSchema.Table("H_Horario", DB.Provider.Name, "PK_Horario", "Dia", "HoraInicio", "HoraTermo", "NumeroTurno", "GrupoApoio", "FK_Professor", "FK_Turma", "FK_Disciplina", "FK_GrupoOpcaoDisciplinar", "FK_ActividadeNaoLectiva", "FK_TipoDisciplina", "FK_ProfessorActividadeNaoLectiva", "FK_Sala", "CreatedBy", "CreatedOn", "ModifiedBy", "ModifiedOn");
+        public override TableSchema.Table GetSchema() { return Schema; }
+        public Horario() { }
+        public Horario(object keyID) { LoadByKey(keyID); }
+        public Horario(string columnName, object columnValue) { LoadByParam(columnName, columnValue); }
+        public int Pk_Horario { get { return GetColumnValue<int>(Columns.Pk_Horario); } set { SetColumnValue(Columns.Pk_Horario, value); } }
+        public DateTime Dia { get { return GetColumnValue<DateTime>(Columns.Dia); } set { SetColumnValue(Columns.Dia, value); } }
+        public string HoraInicio { get { return GetColumnValue<string>(Columns.HoraInicio); } set { SetColumnValue(Columns.HoraInicio, value); } }
+        public string HoraTermo { get { return GetColumnValue<string>(Columns.HoraTermo); } set { SetColumnValue(Columns.HoraTermo, value); } }
+        public int NumeroTurno { get { return GetColumnValue<int>(Columns.NumeroTurno); } set { SetColumnValue(Columns.NumeroTurno, value); } }
+        public string GrupoApoio { get { return GetColumnValue<string>(Columns.GrupoApoio); } set { SetColumnValue(Columns.GrupoApoio, value); } }
+        public int Fk_Professor { get { return GetColumnValue<int>(Columns.Fk_Professor); } set { SetColumnValue(Columns.Fk_Professor, value); } }
+        public int Fk_Turma { get { return GetColumnValue<int>(Columns.Fk_Turma); } set { SetColumnValue(Columns.Fk_Turma, value); } }
+        public int Fk_Disciplina { get { return GetColumnValue<int>(Columns.Fk_Disciplina); } set { SetColumnValue(Columns.Fk_Disciplina, value); } }
+        public int Fk_GrupoOpcaoDisciplinar { get { return GetColumnValue<int>(Columns.Fk_GrupoOpcaoDisciplinar); } set { SetColumnValue(Columns.Fk_GrupoOpcaoDisciplinar, value); } }
+        public int Fk_ActividadeNaoLectiva { get { return GetColumnValue<int>(Columns.Fk_ActividadeNaoLectiva); } set { SetColumnValue(Columns.Fk_ActividadeNaoLectiva, value); } }
+        public int Fk_TipoDisciplina { get { return GetColumnValue<int>(Columns.Fk_TipoDisciplina); } set { SetColumnValue(Columns.Fk_TipoDisciplina, value); } }
+        public int Fk_ProfessorActividadeNaoLectiva { get { return GetColumnValue<int>(Columns.Fk_ProfessorActividadeNaoLectiva); } set { SetColumnValue(Columns.Fk_ProfessorActividadeNaoLectiva, value); } }
+        public int Fk_Sala { get { return GetColumnValue<int>(Columns.Fk_Sala); } set { SetColumnValue(Columns.Fk_Sala, value); } }
+        public string CreatedBy { get { return GetColumnValue<string>(Columns.CreatedBy); } set { SetColumnValue(Columns.CreatedBy, value); } }
+        public DateTime CreatedOn { get { return GetColumnValue<DateTime>(Columns.CreatedOn); } set { SetColumnValue(Columns.CreatedOn, value); } }
+        public string ModifiedBy { get { return GetColumnValue<string>(Columns.ModifiedBy); } set { SetColumnValue(Columns.ModifiedBy, value); } }
+        public DateTime ModifiedOn { get { return GetColumnValue<DateTime>(Columns.ModifiedOn); } set { SetColumnValue(Columns.ModifiedOn, value); } }
+        public static TableSchema.TableColumn Pk_HorarioColumn { get { return Schema.GetColumn(Columns.Pk_Horario); } }
+        public static TableSchema.TableColumn DiaColumn { get { return Schema.GetColumn(Columns.Dia); } }
+        public static TableSchema.TableColumn HoraInicioColumn { get { return Schema.GetColumn(Columns.HoraInicio); } }
+        public static TableSchema.TableColumn HoraTermoColumn { get { return Schema.GetColumn(Columns.HoraTermo); } }
+        public static TableSchema.TableColumn NumeroTurnoColumn { get { return Schema.GetColumn(Columns.NumeroTurno); } }
+        public static TableSchema.TableColumn GrupoApoioColumn { get { return Schema.GetColumn(Columns.GrupoApoio); } }
+        public static TableSchema.TableColumn Fk_ProfessorColumn { get { return Schema.GetColumn(Columns.Fk_Professor); } }
+        public static TableSchema.TableColumn Fk_TurmaColumn { get { return Schema.GetColumn(Columns.Fk_Turma); } }
+        public static TableSchema.TableColumn Fk_DisciplinaColumn { get { return Schema.GetColumn(Columns.Fk_Disciplina); } }
+        public static TableSchema.TableColumn Fk_GrupoOpcaoDisciplinarColumn { get { return Schema.GetColumn(Columns.Fk_GrupoOpcaoDisciplinar); } }
+        public static TableSchema.TableColumn Fk_ActividadeNaoLectivaColumn { get { return Schema.GetColumn(Columns.Fk_ActividadeNaoLectiva); } }
+        public static TableSchema.TableColumn Fk_TipoDisciplinaColumn { get { return Schema.GetColumn(Columns.Fk_TipoDisciplina); } }
+        public static TableSchema.TableColumn Fk_ProfessorActividadeNaoLectivaColumn { get { return Schema.GetColumn(Columns.Fk_ProfessorActividadeNaoLectiva); } }
+        public static TableSchema.TableColumn Fk_SalaColumn { get { return Schema.GetColumn(Columns.Fk_Sala); } }
+        public static TableSchema.TableColumn CreatedByColumn { get { return Schema.GetColumn(Columns.CreatedBy); } }
+        public static TableSchema.TableColumn CreatedOnColumn { get { return Schema.GetColumn(Columns.CreatedOn); } }
+        public static TableSchema.TableColumn ModifiedByColumn { get { return Schema.GetColumn(Columns.ModifiedBy); } }
+        public static TableSchema.TableColumn ModifiedOnColumn { get { return Schema.GetColumn(Columns.ModifiedOn); } }
+        public struct Columns
+        {
+            public static readonly string Pk_Horario = "PK_Horario";
+            public static readonly string Dia = "Dia";
+            public static readonly string HoraInicio = "HoraInicio";
+            public static readonly string HoraTermo = "HoraTermo";
+            public static readonly string NumeroTurno = "NumeroTurno";
+            public static readonly string GrupoApoio = "GrupoApoio";
+            public static readonly string Fk_Professor = "FK_Professor";
+            public static readonly string Fk_Turma = "FK_Turma";
+            public static readonly string Fk_Disciplina = "FK_Disciplina";
+            public static readonly string Fk_GrupoOpcaoDisciplinar = "FK_GrupoOpcaoDisciplinar";
+            public static readonly string Fk_ActividadeNaoLectiva = "FK_ActividadeNaoLectiva";
+            public static readonly string Fk_TipoDisciplina = "FK_TipoDisciplina";
+            public static readonly string Fk_ProfessorActividadeNaoLectiva = "FK_ProfessorActividadeNaoLectiva";
+            public static readonly string Fk_Sala = "FK_Sala";
+            public static readonly string CreatedBy = "CreatedBy";
+            public static readonly string CreatedOn = "CreatedOn";
+            public static readonly string ModifiedBy = "ModifiedBy";
+            public static readonly string ModifiedOn = "ModifiedOn";
+        }
+    }
+
+    public partial class HorarioCollection : ActiveList<Horario, HorarioCollection> { }
+
+    public partial class Escola : ActiveRecord<Escola>
+    {
+        public static readonly TableSchema.Table Schema = new TableSchema.Table("D_Escola", DB.Provider.Name, "PK_Escola", "Nome", "CodigoEscola", "Nif", "FK_Dre", "UsaSemestres", "AnoInicialSemestres");
+        public override TableSchema.Table GetSchema() { return Schema; }
+        public Escola() { }
+        public Escola(object keyID) { LoadByKey(keyID); }
+        public Escola(string columnName, object columnValue) { LoadByParam(columnName, columnValue); }
+        public int Pk_Escola { get { return GetColumnValue<int>(Columns.Pk_Escola); } set { SetColumnValue(Columns.Pk_Escola, value); } }
+        public string Nome { get { return GetColumnValue<string>(Columns.Nome); } set { SetColumnValue(Columns.Nome, value); } }
+        public string CodigoEscola { get { return GetColumnValue<string>(Columns.CodigoEscola); } set { SetColumnValue(Columns.CodigoEscola, value); } }
+        public string Nif { get { return GetColumnValue<string>(Columns.Nif); } set { SetColumnValue(Columns.Nif, value); } }
+        public int Fk_Dre { get { return GetColumnValue<int>(Columns.Fk_Dre); } set { SetColumnValue(Columns.Fk_Dre, value); } }
+        public bool UsaSemestres { get { return GetColumnValue<bool>(Columns.UsaSemestres); } set { SetColumnValue(Columns.UsaSemestres, value); } }
+        public int AnoInicialSemestres { get { return GetColumnValue<int>(Columns.AnoInicialSemestres); } set { SetColumnValue(Columns.AnoInicialSemestres, value); } }
+        public static TableSchema.TableColumn Pk_EscolaColumn { get { return Schema.GetColumn(Columns.Pk_Escola); } }
+        public static TableSchema.TableColumn NomeColumn { get { return Schema.GetColumn(Columns.Nome); } }
+        public static TableSchema.TableColumn CodigoEscolaColumn { get { return Schema.GetColumn(Columns.CodigoEscola); } }
+        public static TableSchema.TableColumn NifColumn { get { return Schema.GetColumn(Columns.Nif); } }
+        public static TableSchema.TableColumn Fk_DreColumn { get { return Schema.GetColumn(Columns.Fk_Dre); } }
+        public static TableSchema.TableColumn UsaSemestresColumn { get { return Schema.GetColumn(Columns.UsaSemestres); } }
+        public static TableSchema.TableColumn AnoInicialSemestresColumn { get { return Schema.GetColumn(Columns.AnoInicialSemestres); } }
+        public struct Columns
+        {
+            public static readonly string Pk_Escola = "PK_Escola";
+            public static readonly string Nome = "Nome";
+            public static readonly string CodigoEscola = "CodigoEscola";
+            public static readonly string Nif = "Nif";
+            public static readonly string Fk_Dre = "FK_Dre";
+            public static readonly string UsaSemestres = "UsaSemestres";
+            public static readonly string AnoInicialSemestres = "AnoInicialSemestres";
+        }
+    }
+
+    public partial class EscolaCollection : ActiveList<Escola, EscolaCollection> { }
+
+    public partial class AnoLectivo : ActiveRecord<AnoLectivo>
+    {
+        public static readonly TableSchema.Table Schema = new TableSchema.Table("D_AnoLectivo", DB.Provider.Name, "PK_AnoLectivo", "Ano", "Activo", "P1DataInicio", "P1DataFim", "P2DataInicio", "P2DataFim", "P3DataInicio", "P3DataFim");
+        public override TableSchema.Table GetSchema() { return Schema; }
+        public AnoLectivo() { }
+        public AnoLectivo(object keyID) { LoadByKey(keyID); }
+        public AnoLectivo(string columnName, object columnValue) { LoadByParam(columnName, columnValue); }
+        public int Pk_AnoLectivo { get { return GetColumnValue<int>(Columns.Pk_AnoLectivo); } set { SetColumnValue(Columns.Pk_AnoLectivo, value); } }
+        public int Ano { get { return GetColumnValue<int>(Columns.Ano); } set { SetColumnValue(Columns.Ano, value); } }
+        public bool Activo { get { return GetColumnValue<bool>(Columns.Activo); } set { SetColumnValue(Columns.Activo, value); } }
+        public DateTime P1DataInicio { get { return GetColumnValue<DateTime>(Columns.P1DataInicio); } set { SetColumnValue(Columns.P1DataInicio, value); } }
+        public DateTime P1DataFim { get { return GetColumnValue<DateTime>(Columns.P1DataFim); } set { SetColumnValue(Columns.P1DataFim, value); } }
+        public DateTime P2DataInicio { get { return GetColumnValue<DateTime>(Columns.P2DataInicio); } set { SetColumnValue(Columns.P2DataInicio, value); } }
+        public DateTime P2DataFim { get { return GetColumnValue<DateTime>(Columns.P2DataFim); } set { SetColumnValue(Columns.P2DataFim, value); } }
+        public DateTime P3DataInicio { get { return GetColumnValue<DateTime>(Columns.P3DataInicio); } set { SetColumnValue(Columns.P3DataInicio, value); } }
+        public DateTime P3DataFim { get { return GetColumnValue<DateTime>(Columns.P3DataFim); } set { SetColumnValue(Columns.P3DataFim, value); } }
+        public static TableSchema.TableColumn Pk_AnoLectivoColumn { get { return Schema.GetColumn(Columns.Pk_AnoLectivo); } }
+        public static TableSchema.TableColumn AnoColumn { get { return Schema.GetColumn(Columns.Ano); } }
+        public static TableSchema.TableColumn ActivoColumn { get { return Schema.GetColumn(Columns.Activo); } }
+        public static TableSchema.TableColumn P1DataInicioColumn { get { return Schema.GetColumn(Columns.P1DataInicio); } }
+        public static TableSchema.TableColumn P1DataFimColumn { get { return Schema.GetColumn(Columns.P1DataFim); } }
+        public static TableSchema.TableColumn P2DataInicioColumn { get { return Schema.GetColumn(Columns.P2DataInicio); } }
+        public static TableSchema.TableColumn P2DataFimColumn { get { return Schema.GetColumn(Columns.P2DataFim); } }
+        public static TableSchema.TableColumn P3DataInicioColumn { get { return Schema.GetColumn(Columns.P3DataInicio); } }
+        public static TableSchema.TableColumn P3DataFimColumn { get { return Schema.GetColumn(Columns.P3DataFim); } }
+        public struct Columns
+        {
+            public static readonly string Pk_AnoLectivo = "PK_AnoLectivo";
+            public static readonly string Ano = "Ano";
+            public static readonly string Activo = "Activo";
+            public static readonly string P1DataInicio = "P1DataInicio";
+            public static readonly string P1DataFim = "P1DataFim";
+            public static readonly string P2DataInicio = "P2DataInicio";
+            public static readonly string P2DataFim = "P2DataFim";
+            public static readonly string P3DataInicio = "P3DataInicio";
+            public static readonly string P3DataFim = "P3DataFim";
+        }
+    }
+
+    public partial class AnoLectivoCollection : ActiveList<AnoLectivo, AnoLectivoCollection> { }
+
+    public partial class IdentAluno : ActiveRecord<IdentAluno>
+    {
+        public static readonly TableSchema.Table Schema = new TableSchema.Table("I_IdentAluno", DB.Provider.Name, "PK_IdentAluno", "NumeroProcesso", "Nome");
+        public override TableSchema.Table GetSchema() { return Schema; }
+        public IdentAluno() { }
+        public IdentAluno(object keyID) { LoadByKey(keyID); }
+        public IdentAluno(string columnName, object columnValue) { LoadByParam(columnName, columnValue); }
+        public int Pk_IdentAluno { get { return GetColumnValue<int>(Columns.Pk_IdentAluno); } set { SetColumnValue(Columns.Pk_IdentAluno, value); } }
+        public int NumeroProcesso { get { return GetColumnValue<int>(Columns.NumeroProcesso); } set { SetColumnValue(Columns.NumeroProcesso, value); } }
+        public string Nome { get { return GetColumnValue<string>(Columns.Nome); } set { SetColumnValue(Columns.Nome, value); } }
+        public static TableSchema.TableColumn Pk_IdentAlunoColumn { get { return Schema.GetColumn(Columns.Pk_IdentAluno); } }
+        public static TableSchema.TableColumn NumeroProcessoColumn { get { return Schema.GetColumn(Columns.NumeroProcesso); } }
+        public static TableSchema.TableColumn NomeColumn { get { return Schema.GetColumn(Columns.Nome); } }
+        public struct Columns
+        {
+            public static readonly string Pk_IdentAluno = "PK_IdentAluno";
+            public static readonly string NumeroProcesso = "NumeroProcesso";
+            public static readonly string Nome = "Nome";
+        }
+    }
+
+    public partial class IdentAlunoCollection : ActiveList<IdentAluno, IdentAlunoCollection> { }
+
+    public partial class AnoLectivoGrelha : ActiveRecord<AnoLectivoGrelha>
+    {
+        public static readonly TableSchema.Table Schema = new TableSchema.Table("D_AnoLectivoGrelha", DB.Provider.Name, "PK_AnoLectivoGrelha", "HoraInicio", "HoraTermo");
+        public override TableSchema.Table GetSchema() { return Schema; }
+        public AnoLectivoGrelha() { }
+        public AnoLectivoGrelha(object keyID) { LoadByKey(keyID); }
+        public AnoLectivoGrelha(string columnName, object columnValue) { LoadByParam(columnName, columnValue); }
+        public int Pk_AnoLectivoGrelha { get { return GetColumnValue<int>(Columns.Pk_AnoLectivoGrelha); } set { SetColumnValue(Columns.Pk_AnoLectivoGrelha, value); } }
+        public string HoraInicio { get { return GetColumnValue<string>(Columns.HoraInicio); } set { SetColumnValue(Columns.HoraInicio, value); } }
+        public string HoraTermo { get { return GetColumnValue<string>(Columns.HoraTermo); } set { SetColumnValue(Columns.HoraTermo, value); } }
+        public static TableSchema.TableColumn Pk_AnoLectivoGrelhaColumn { get { return Schema.GetColumn(Columns.Pk_AnoLectivoGrelha); } }
+        public static TableSchema.TableColumn HoraInicioColumn { get { return Schema.GetColumn(Columns.HoraInicio); } }
+        public static TableSchema.TableColumn HoraTermoColumn { get { return Schema.GetColumn(Columns.HoraTermo); } }
+        public struct Columns
+        {
+            public static readonly string Pk_AnoLectivoGrelha = "PK_AnoLectivoGrelha";
+            public static readonly string HoraInicio = "HoraInicio";
+            public static readonly string HoraTermo = "HoraTermo";
+        }
+    }
+
+    public partial class AnoLectivoGrelhaCollection : ActiveList<AnoLectivoGrelha, AnoLectivoGrelhaCollection> { }
+
+    public partial class AnoLectivoTempoLectivo : ActiveRecord<AnoLectivoTempoLectivo>
+    {
+        public static readonly TableSchema.Table Schema = new TableSchema.Table("D_AnoLectivoTempoLectivo", DB.Provider.Name, "PK_AnoLectivoTempoLectivo", "HoraInicio", "HoraTermo");
+        public override TableSchema.Table GetSchema() { return Schema; }
+        public AnoLectivoTempoLectivo() { }
+        public AnoLectivoTempoLectivo(object keyID) { LoadByKey(keyID); }
+        public AnoLectivoTempoLectivo(string columnName, object columnValue) { LoadByParam(columnName, columnValue); }
+        public int Pk_AnoLectivoTempoLectivo { get { return GetColumnValue<int>(Columns.Pk_AnoLectivoTempoLectivo); } set { SetColumnValue(Columns.Pk_AnoLectivoTempoLectivo, value); } }
+        public string HoraInicio { get { return GetColumnValue<string>(Columns.HoraInicio); } set { SetColumnValue(Columns.HoraInicio, value); } }
+        public string HoraTermo { get { return GetColumnValue<string>(Columns.HoraTermo); } set { SetColumnValue(Columns.HoraTermo, value); } }
+        public static TableSchema.TableColumn Pk_AnoLectivoTempoLectivoColumn { get { return Schema.GetColumn(Columns.Pk_AnoLectivoTempoLectivo); } }
+        public static TableSchema.TableColumn HoraInicioColumn { get { return Schema.GetColumn(Columns.HoraInicio); } }
+        public static TableSchema.TableColumn HoraTermoColumn { get { return Schema.GetColumn(Columns.HoraTermo); } }
+        public struct Columns
+        {
+            public static readonly string Pk_AnoLectivoTempoLectivo = "PK_AnoLectivoTempoLectivo";
+            public static readonly string HoraInicio = "HoraInicio";
+            public static readonly string HoraTermo = "HoraTermo";
+        }
+    }
+
+    public partial class AnoLectivoTempoLectivoCollection : ActiveList<AnoLectivoTempoLectivo, AnoLectivoTempoLectivoCollection> { }
+
+    public partial class Professor : ActiveRecord<Professor>
+    {
+        public static readonly TableSchema.Table Schema = new TableSchema.Table("P_Professor", DB.Provider.Name, "PK_Professor", "Nome");
+        public override TableSchema.Table GetSchema() { return Schema; }
+        public Professor() { }
+        public Professor(object keyID) { LoadByKey(keyID); }
+        public Professor(string columnName, object columnValue) { LoadByParam(columnName, columnValue); }
+        public int Pk_Professor { get { return GetColumnValue<int>(Columns.Pk_Professor); } set { SetColumnValue(Columns.Pk_Professor, value); } }
+        public string Nome { get { return GetColumnValue<string>(Columns.Nome); } set { SetColumnValue(Columns.Nome, value); } }
+        public static TableSchema.TableColumn Pk_ProfessorColumn { get { return Schema.GetColumn(Columns.Pk_Professor); } }
+        public static TableSchema.TableColumn NomeColumn { get { return Schema.GetColumn(Columns.Nome); } }
+        public struct Columns
+        {
+            public static readonly string Pk_Professor = "PK_Professor";
+            public static readonly string Nome = "Nome";
+        }
+    }
+
+    public partial class ProfessorCollection : ActiveList<Professor, ProfessorCollection> { }
+
+    public partial class HabilitacoesSecundario : ActiveRecord<HabilitacoesSecundario>
+    {
+        public static readonly TableSchema.Table Schema = new TableSchema.Table("D_HabilitacoesSecundario", DB.Provider.Name, "PK_HabilitacoesSecundario", "FK_Aluno", "Activo", "Despacho", "MediaDeAcesso");
+        public override TableSchema.Table GetSchema() { return Schema; }
+        public HabilitacoesSecundario() { }
+        public HabilitacoesSecundario(object keyID) { LoadByKey(keyID); }
+        public HabilitacoesSecundario(string columnName, object columnValue) { LoadByParam(columnName, columnValue); }
+        public int Pk_HabilitacoesSecundario { get { return GetColumnValue<int>(Columns.Pk_HabilitacoesSecundario); } set { SetColumnValue(Columns.Pk_HabilitacoesSecundario, value); } }
+        public int Fk_Aluno { get { return GetColumnValue<int>(Columns.Fk_Aluno); } set { SetColumnValue(Columns.Fk_Aluno, value); } }
+        public bool Activo { get { return GetColumnValue<bool>(Columns.Activo); } set { SetColumnValue(Columns.Activo, value); } }
+        public bool Despacho { get { return GetColumnValue<bool>(Columns.Despacho); } set { SetColumnValue(Columns.Despacho, value); } }
+        public double MediaDeAcesso { get { return GetColumnValue<double>(Columns.MediaDeAcesso); } set { SetColumnValue(Columns.MediaDeAcesso, value); } }
+        public static TableSchema.TableColumn Pk_HabilitacoesSecundarioColumn { get { return Schema.GetColumn(Columns.Pk_HabilitacoesSecundario); } }
+        public static TableSchema.TableColumn Fk_AlunoColumn { get { return Schema.GetColumn(Columns.Fk_Aluno); } }
+        public static TableSchema.TableColumn ActivoColumn { get { return Schema.GetColumn(Columns.Activo); } }
+        public static TableSchema.TableColumn DespachoColumn { get { return Schema.GetColumn(Columns.Despacho); } }
+        public static TableSchema.TableColumn MediaDeAcessoColumn { get { return Schema.GetColumn(Columns.MediaDeAcesso); } }
+        public struct Columns
+        {
+            public static readonly string Pk_HabilitacoesSecundario = "PK_HabilitacoesSecundario";
+            public static readonly string Fk_Aluno = "FK_Aluno";
+            public static readonly string Activo = "Activo";
+            public static readonly string Despacho = "Despacho";
+            public static readonly string MediaDeAcesso = "MediaDeAcesso";
+        }
+    }
+
+    public partial class HabilitacoesSecundarioCollection : ActiveList<HabilitacoesSecundario, HabilitacoesSecundarioCollection> { }
+
+    public partial class HabilitacoesSecundarioNota : ActiveRecord<HabilitacoesSecundarioNota>
+    {
+        public static readonly TableSchema.Table Schema = new TableSchema.Table("D_HabilitacoesSecundarioNotas", DB.Provider.Name, "PK_HabilitacoesSecundarioNotas", "FK_HabilitacoesSecundario", "FK_Disciplina", "FK_GrupoOpcaoDisciplinar", "FK_TipoDisciplina", "NotaFinal");
+        public override TableSchema.Table GetSchema() { return Schema; }
+        public HabilitacoesSecundarioNota() { }
+        public HabilitacoesSecundarioNota(object keyID) { LoadByKey(keyID); }
+        public HabilitacoesSecundarioNota(string columnName, object columnValue) { LoadByParam(columnName, columnValue); }
+        public int Pk_HabilitacoesSecundarioNotas { get { return GetColumnValue<int>(Columns.Pk_HabilitacoesSecundarioNotas); } set { SetColumnValue(Columns.Pk_HabilitacoesSecundarioNotas, value); } }
+        public int Fk_HabilitacoesSecundario { get { return GetColumnValue<int>(Columns.Fk_HabilitacoesSecundario); } set { SetColumnValue(Columns.Fk_HabilitacoesSecundario, value); } }
+        public int Fk_Disciplina { get { return GetColumnValue<int>(Columns.Fk_Disciplina); } set { SetColumnValue(Columns.Fk_Disciplina, value); } }
+        public int Fk_GrupoOpcaoDisciplinar { get { return GetColumnValue<int>(Columns.Fk_GrupoOpcaoDisciplinar); } set { SetColumnValue(Columns.Fk_GrupoOpcaoDisciplinar, value); } }
+        public int Fk_TipoDisciplina { get { return GetColumnValue<int>(Columns.Fk_TipoDisciplina); } set { SetColumnValue(Columns.Fk_TipoDisciplina, value); } }
+        public string NotaFinal { get { return GetColumnValue<string>(Columns.NotaFinal); } set { SetColumnValue(Columns.NotaFinal, value); } }
+        public static TableSchema.TableColumn Pk_HabilitacoesSecundarioNotasColumn { get { return Schema.GetColumn(Columns.Pk_HabilitacoesSecundarioNotas); } }
+        public static TableSchema.TableColumn Fk_HabilitacoesSecundarioColumn { get { return Schema.GetColumn(Columns.Fk_HabilitacoesSecundario); } }
+        public static TableSchema.TableColumn Fk_DisciplinaColumn { get { return Schema.GetColumn(Columns.Fk_Disciplina); } }
+        public static TableSchema.TableColumn Fk_GrupoOpcaoDisciplinarColumn { get { return Schema.GetColumn(Columns.Fk_GrupoOpcaoDisciplinar); } }
+        public static TableSchema.TableColumn Fk_TipoDisciplinaColumn { get { return Schema.GetColumn(Columns.Fk_TipoDisciplina); } }
+        public static TableSchema.TableColumn NotaFinalColumn { get { return Schema.GetColumn(Columns.NotaFinal); } }
+        public struct Columns
+        {
+            public static readonly string Pk_HabilitacoesSecundarioNotas = "PK_HabilitacoesSecundarioNotas";
+            public static readonly string Fk_HabilitacoesSecundario = "FK_HabilitacoesSecundario";
+            public static readonly string Fk_Disciplina = "FK_Disciplina";
+            public static readonly string Fk_GrupoOpcaoDisciplinar = "FK_GrupoOpcaoDisciplinar";
+            public static readonly string Fk_TipoDisciplina = "FK_TipoDisciplina";
+            public static readonly string NotaFinal = "NotaFinal";
+        }
+    }
+
+    public partial class HabilitacoesSecundarioNotaCollection : ActiveList<HabilitacoesSecundarioNota, HabilitacoesSecundarioNotaCollection> { }
+}

@@ -1,0 +1,104 @@
+// Stand-in for SubSonic 2 (outside code, not served): a provider is a named connection string.
+// Connections are opened through DataService.ConnectionFactory (SqlClient by default), so the
+// SQL Server stand-in can supply its own connection for the same connection string.
+using System;
+using System.Collections.Generic;
+using System.Data;
+using System.Data.Common;
+using System.Data.SqlClient;
+
+namespace SubSonic
+{
+    public class DataProvider
+    {
+        public DataProvider(string name) { Name = name; }
+
+        public string Name { get; private set; }
+
+        public string DefaultConnectionString { get; private set; }
+
+        public void SetDefaultConnectionString(string defaultConnectionString)
+        {
+            DefaultConnectionString = defaultConnectionString;
+        }
+
+        public DbConnection CreateConnection()
+        {
+            if (string.IsNullOrEmpty(DefaultConnectionString))
+                throw new InvalidOperationException("No connection string for provider " + Name);
+            var cn = DataService.ConnectionFactory(DefaultConnectionString);
+            cn.Open();
+            return cn;
+        }
+
+        public DataSet ExecuteDataSet(string sql, IList<KeyValuePair<string, object>> parameters)
+        {
+            using (var cn = CreateConnection())
+            using (var cmd = Command(cn, sql, parameters))
+            {
+                var ds = new DataSet();
+                using (var reader = cmd.ExecuteReader())
+                {
+                    var table = new DataTable();
+                    table.Load(reader);
+                    ds.Tables.Add(table);
+                }
+                return ds;
+            }
+        }
+
+        public object ExecuteScalar(string sql, IList<KeyValuePair<string, object>> parameters)
+        {
+            using (var cn = CreateConnection())
+            using (var cmd = Command(cn, sql, parameters))
+                return cmd.ExecuteScalar();
+        }
+
+        public int ExecuteQuery(string sql, IList<KeyValuePair<string, object>> parameters)
+        {
+            using (var cn = CreateConnection())
+            using (var cmd = Command(cn, sql, parameters))
+                return cmd.ExecuteNonQuery();
+        }
+
+        private static DbCommand Command(DbConnection cn, string sql, IList<KeyValuePair<string, object>> parameters)
+        {
+            var cmd = cn.CreateCommand();
+            cmd.CommandText = sql;
+            if (parameters != null)
+                foreach (var p in parameters)
+                {
+                    var dp = cmd.CreateParameter();
+                    dp.ParameterName = p.Key;
+                    dp.Value = p.Value ?? DBNull.Value;
+                    cmd.Parameters.Add(dp);
+                }
+            return cmd;
+        }
+    }
+
+    /// <summary>SubSonic 2 names its SQL Server provider class SqlDataProvider.</summary>
+    public class SqlDataProvider : DataProvider
+    {
+        public SqlDataProvider(string name) : base(name) { }
+    }
+
+    public static class DataService
+    {
+        private static readonly Dictionary<string, DataProvider> providers = new Dictionary<string, DataProvider>(StringComparer.OrdinalIgnoreCase);
+
+        /// <summary>Creates the (closed) connection for a connection string.</summary>
+        public static Func<string, DbConnection> ConnectionFactory = cs => new SqlConnection(cs);
+
+        public static DataProvider GetInstance(string providerName)
+        {
+            lock (providers)
+            {
+                DataProvider p;
+                if (!providers.TryGetValue(providerName, out p))
+                    providers[providerName] = p = new SqlDataProvider(providerName);
+                return p;
+            }
+        }
+    }
+}
