@@ -83,7 +83,7 @@ namespace SubSonic
                 var sql = cols.Count == 0
                     ? "INSERT INTO " + schema.Name + " DEFAULT VALUES"
                     : "INSERT INTO " + schema.Name + " (" + string.Join(", ", cols) + ") VALUES (" + string.Join(", ", parameters.Select(p => p.Key)) + ")";
-                var id = schema.Provider.ExecuteScalar(sql + "; SELECT SCOPE_IDENTITY()", parameters);
+                var id = schema.Provider.ExecuteScalar(sql + "; " + schema.Provider.IdentityQuery(), parameters);
                 if (id != null && id != DBNull.Value) values[pk] = id;
                 IsNew = false;
             }

@@ -1,6 +1,6 @@
 // Stand-in for SubSonic 2 (outside code, not served): a provider is a named connection string.
-// Connections are opened through DataService.ConnectionFactory (SqlClient by default), so the
-// SQL Server stand-in can supply its own connection for the same connection string.
+// Connections go to SQL Server through SqlClient, or to the SQL Server stand-in (stubs/SqlServer)
+// when the connection string names it.
 using System;
 using System.Collections.Generic;
 using System.Data;
@@ -26,7 +26,7 @@ namespace SubSonic
         {
             if (string.IsNullOrEmpty(DefaultConnectionString))
                 throw new InvalidOperationException("No connection string for provider " + Name);
-            var cn = DataService.ConnectionFactory(DefaultConnectionString);
+            var cn = DataService.CreateConnection(DefaultConnectionString);
             cn.Open();
             return cn;
         }
@@ -45,6 +45,12 @@ namespace SubSonic
                 }
                 return ds;
             }
+        }
+
+        /// <summary>The statement that reads the key the last INSERT on this connection generated.</summary>
+        public string IdentityQuery()
+        {
+            return SqlServerStandIn.StandIn.Handles(DefaultConnectionString) ? "SELECT last_insert_rowid()" : "SELECT SCOPE_IDENTITY()";
         }
 
         public object ExecuteScalar(string sql, IList<KeyValuePair<string, object>> parameters)
@@ -88,7 +94,11 @@ namespace SubSonic
         private static readonly Dictionary<string, DataProvider> providers = new Dictionary<string, DataProvider>(StringComparer.OrdinalIgnoreCase);
 
         /// <summary>Creates the (closed) connection for a connection string.</summary>
-        public static Func<string, DbConnection> ConnectionFactory = cs => new SqlConnection(cs);
+        public static DbConnection CreateConnection(string connectionString)
+        {
+            if (SqlServerStandIn.StandIn.Handles(connectionString)) return SqlServerStandIn.StandIn.Open(connectionString);
+            return new SqlConnection(connectionString);
+        }
 
         public static DataProvider GetInstance(string providerName)
         {
