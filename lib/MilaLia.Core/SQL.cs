@@ -18,9 +18,9 @@ namespace MilaLia.Core
     /// SetConnectionString or taken from the config file's connection string of the same name.
     /// SQL Server is reached through System.Data.SqlClient; BdItem.SQLite is a SQLite file; a
     /// connection string of the form "Data Source=standin:&lt;directory&gt;;Initial Catalog=&lt;db&gt;"
-    /// goes to the SQL Server stand-in (stubs/SqlServer). VB code imports it like a module.
+    /// goes to the SQL Server stand-in (stubs/SqlServer). VB code reaches Q, Parameter, EmptyParam
+    /// and CanConnectTo unqualified through SQLModule.
     /// </summary>
-    [StandardModule]
     public static class SQL
     {
         private static readonly Dictionary<BdItem, string> ConnectionStrings = new Dictionary<BdItem, string>();
