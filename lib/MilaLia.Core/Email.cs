@@ -32,6 +32,12 @@ public static class Email
         {
             var smtp = ConfigurationManager.GetSection("system.net/mailSettings/smtp") as SmtpSection;
             if (message.From == null && smtp != null && !string.IsNullOrEmpty(smtp.From)) message.From = new MailAddress(smtp.From);
+            // Mono's SmtpClient reads the host but not the delivery method from the config file.
+            if (smtp != null && smtp.DeliveryMethod == SmtpDeliveryMethod.SpecifiedPickupDirectory)
+            {
+                client.DeliveryMethod = SmtpDeliveryMethod.SpecifiedPickupDirectory;
+                client.PickupDirectoryLocation = smtp.SpecifiedPickupDirectory.PickupDirectoryLocation;
+            }
             foreach (var a in addresses) message.To.Add(a);
             message.Subject = subject;
             message.Body = body;

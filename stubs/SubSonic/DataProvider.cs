@@ -4,6 +4,7 @@
 using System;
 using System.Collections.Generic;
 using System.Data;
+using System.Configuration;
 using System.Data.Common;
 using System.Data.SqlClient;
 
@@ -15,11 +16,22 @@ namespace SubSonic
 
         public string Name { get; private set; }
 
-        public string DefaultConnectionString { get; private set; }
+        private string defaultConnectionString;
+
+        /// <summary>The string set with SetDefaultConnectionString, else the config file's connection string named as the provider.</summary>
+        public string DefaultConnectionString
+        {
+            get
+            {
+                if (!string.IsNullOrEmpty(defaultConnectionString)) return defaultConnectionString;
+                var setting = ConfigurationManager.ConnectionStrings[Name];
+                return setting == null ? null : setting.ConnectionString;
+            }
+        }
 
         public void SetDefaultConnectionString(string defaultConnectionString)
         {
-            DefaultConnectionString = defaultConnectionString;
+            this.defaultConnectionString = defaultConnectionString;
         }
 
         public DbConnection CreateConnection()

@@ -85,24 +85,21 @@ namespace GalmelioDal.DALENSINOBASICO
 
     public partial class Disciplina : ActiveRecord<Disciplina>
     {
-        public static readonly TableSchema.Table Schema = new TableSchema.Table("C_Disciplina", DB.Provider.Name, "PK_Disciplina", "Sigla", "Nome", "NomeExtenso");
+        public static readonly TableSchema.Table Schema = new TableSchema.Table("C_Disciplina", DB.Provider.Name, "PK_Disciplina", "Sigla", "NomeExtenso");
         public override TableSchema.Table GetSchema() { return Schema; }
         public Disciplina() { }
         public Disciplina(object keyID) { LoadByKey(keyID); }
         public Disciplina(string columnName, object columnValue) { LoadByParam(columnName, columnValue); }
         public int Pk_Disciplina { get { return GetColumnValue<int>(Columns.Pk_Disciplina); } set { SetColumnValue(Columns.Pk_Disciplina, value); } }
         public string Sigla { get { return GetColumnValue<string>(Columns.Sigla); } set { SetColumnValue(Columns.Sigla, value); } }
-        public string Nome { get { return GetColumnValue<string>(Columns.Nome); } set { SetColumnValue(Columns.Nome, value); } }
         public string NomeExtenso { get { return GetColumnValue<string>(Columns.NomeExtenso); } set { SetColumnValue(Columns.NomeExtenso, value); } }
         public static TableSchema.TableColumn Pk_DisciplinaColumn { get { return Schema.GetColumn(Columns.Pk_Disciplina); } }
         public static TableSchema.TableColumn SiglaColumn { get { return Schema.GetColumn(Columns.Sigla); } }
-        public static TableSchema.TableColumn NomeColumn { get { return Schema.GetColumn(Columns.Nome); } }
         public static TableSchema.TableColumn NomeExtensoColumn { get { return Schema.GetColumn(Columns.NomeExtenso); } }
         public struct Columns
         {
             public static readonly string Pk_Disciplina = "PK_Disciplina";
             public static readonly string Sigla = "Sigla";
-            public static readonly string Nome = "Nome";
             public static readonly string NomeExtenso = "NomeExtenso";
         }
     }
@@ -355,26 +352,29 @@ namespace GalmelioDal.DALENSINOBASICO
 
     public partial class Curso : ActiveRecord<Curso>
     {
-        public static readonly TableSchema.Table Schema = new TableSchema.Table("C_Curso", DB.Provider.Name, "PK_Curso", "Nome", "NomeExtenso", "AnoLectivoInicio", "AnoLectivoFim");
+        public static readonly TableSchema.Table Schema = new TableSchema.Table("C_Curso", DB.Provider.Name, "PK_Curso", "Nome", "Codigo_Interno", "CursoOficial", "AnoLectivoInicio", "AnoLectivoFim");
         public override TableSchema.Table GetSchema() { return Schema; }
         public Curso() { }
         public Curso(object keyID) { LoadByKey(keyID); }
         public Curso(string columnName, object columnValue) { LoadByParam(columnName, columnValue); }
         public int Pk_Curso { get { return GetColumnValue<int>(Columns.Pk_Curso); } set { SetColumnValue(Columns.Pk_Curso, value); } }
         public string Nome { get { return GetColumnValue<string>(Columns.Nome); } set { SetColumnValue(Columns.Nome, value); } }
-        public string NomeExtenso { get { return GetColumnValue<string>(Columns.NomeExtenso); } set { SetColumnValue(Columns.NomeExtenso, value); } }
+        public int Codigo_Interno { get { return GetColumnValue<int>(Columns.Codigo_Interno); } set { SetColumnValue(Columns.Codigo_Interno, value); } }
+        public bool CursoOficial { get { return GetColumnValue<bool>(Columns.CursoOficial); } set { SetColumnValue(Columns.CursoOficial, value); } }
         public int AnoLectivoInicio { get { return GetColumnValue<int>(Columns.AnoLectivoInicio); } set { SetColumnValue(Columns.AnoLectivoInicio, value); } }
         public int AnoLectivoFim { get { return GetColumnValue<int>(Columns.AnoLectivoFim); } set { SetColumnValue(Columns.AnoLectivoFim, value); } }
         public static TableSchema.TableColumn Pk_CursoColumn { get { return Schema.GetColumn(Columns.Pk_Curso); } }
         public static TableSchema.TableColumn NomeColumn { get { return Schema.GetColumn(Columns.Nome); } }
-        public static TableSchema.TableColumn NomeExtensoColumn { get { return Schema.GetColumn(Columns.NomeExtenso); } }
+        public static TableSchema.TableColumn Codigo_InternoColumn { get { return Schema.GetColumn(Columns.Codigo_Interno); } }
+        public static TableSchema.TableColumn CursoOficialColumn { get { return Schema.GetColumn(Columns.CursoOficial); } }
         public static TableSchema.TableColumn AnoLectivoInicioColumn { get { return Schema.GetColumn(Columns.AnoLectivoInicio); } }
         public static TableSchema.TableColumn AnoLectivoFimColumn { get { return Schema.GetColumn(Columns.AnoLectivoFim); } }
         public struct Columns
         {
             public static readonly string Pk_Curso = "PK_Curso";
             public static readonly string Nome = "Nome";
-            public static readonly string NomeExtenso = "NomeExtenso";
+            public static readonly string Codigo_Interno = "Codigo_Interno";
+            public static readonly string CursoOficial = "CursoOficial";
             public static readonly string AnoLectivoInicio = "AnoLectivoInicio";
             public static readonly string AnoLectivoFim = "AnoLectivoFim";
         }

@@ -5,7 +5,8 @@ namespace GalmelioDal.SubSonicHelper.Provider
 {
     /// <summary>
     /// The SubSonic provider of each database this DAL reads; a task points each one at its
-    /// connection string with SetDefaultConnectionString.
+    /// connection string with SetDefaultConnectionString (else the config file's connection string
+    /// of the same name is used).
     /// </summary>
     public static class SubsonicProviderHelpers
     {
@@ -22,7 +23,7 @@ namespace GalmelioDal.SubSonicHelper.Provider
 
         private static DataProvider Get(string name)
         {
-            return DataService.GetInstance("GalmelioDal." + name);
+            return DataService.GetInstance(name);
         }
     }
 }

@@ -72,24 +72,21 @@ namespace InovarDal.DALENSINOBASICO
 
     public partial class Disciplina : ActiveRecord<Disciplina>
     {
-        public static readonly TableSchema.Table Schema = new TableSchema.Table("C_Disciplina", DB.Provider.Name, "PK_Disciplina", "Sigla", "Nome", "NomeExtenso");
+        public static readonly TableSchema.Table Schema = new TableSchema.Table("C_Disciplina", DB.Provider.Name, "PK_Disciplina", "Sigla", "NomeExtenso");
         public override TableSchema.Table GetSchema() { return Schema; }
         public Disciplina() { }
         public Disciplina(object keyID) { LoadByKey(keyID); }
         public Disciplina(string columnName, object columnValue) { LoadByParam(columnName, columnValue); }
         public int Pk_Disciplina { get { return GetColumnValue<int>(Columns.Pk_Disciplina); } set { SetColumnValue(Columns.Pk_Disciplina, value); } }
         public string Sigla { get { return GetColumnValue<string>(Columns.Sigla); } set { SetColumnValue(Columns.Sigla, value); } }
-        public string Nome { get { return GetColumnValue<string>(Columns.Nome); } set { SetColumnValue(Columns.Nome, value); } }
         public string NomeExtenso { get { return GetColumnValue<string>(Columns.NomeExtenso); } set { SetColumnValue(Columns.NomeExtenso, value); } }
         public static TableSchema.TableColumn Pk_DisciplinaColumn { get { return Schema.GetColumn(Columns.Pk_Disciplina); } }
         public static TableSchema.TableColumn SiglaColumn { get { return Schema.GetColumn(Columns.Sigla); } }
-        public static TableSchema.TableColumn NomeColumn { get { return Schema.GetColumn(Columns.Nome); } }
         public static TableSchema.TableColumn NomeExtensoColumn { get { return Schema.GetColumn(Columns.NomeExtenso); } }
         public struct Columns
         {
             public static readonly string Pk_Disciplina = "PK_Disciplina";
             public static readonly string Sigla = "Sigla";
-            public static readonly string Nome = "Nome";
             public static readonly string NomeExtenso = "NomeExtenso";
         }
     }
