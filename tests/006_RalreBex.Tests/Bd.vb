@@ -26,10 +26,8 @@ Public Class Bd
             SubSonic.DataService.GetInstance(p).SetDefaultConnectionString(Ligacao)
         Next
         UsarConfig()
-        SQL.X(BdItem.Basico, "create table D_Log (PK_Log integer primary key, IP text, Tipo text, Descricao text, Ficheiro blob, NomeFicheiro text, CreatedOn datetime, CreatedBy text)")
-        For Each d In ddl
-            SQL.X(BdItem.Basico, d)
-        Next
+        X("create table D_Log (PK_Log integer primary key, IP text, Tipo text, Descricao text, Ficheiro blob, NomeFicheiro text, CreatedOn datetime, CreatedBy text)")
+        X(ddl)
     End Sub
 
     ''' <summary>The connections a scheduler hands a task: every BdItem to this database.</summary>
@@ -41,16 +39,24 @@ Public Class Bd
         Return SQL.Q(BdItem.Basico, sqlText)
     End Function
 
+    ''' <summary>Runs the test's own SQL on the database file directly (SQLite, not through the stand-in).</summary>
     Public Sub X(ParamArray statements As String())
-        For Each s In statements
-            SQL.X(BdItem.Basico, s)
-        Next
+        Using c As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & SqlServerStandIn.StandIn.FileOf(Directorio, "Escola"))
+            c.Open()
+            For Each s In statements
+                Using cmd = c.CreateCommand()
+                    cmd.CommandText = s
+                    cmd.ExecuteNonQuery()
+                End Using
+            Next
+        End Using
     End Sub
 
-    ''' <summary>The e-mails written to the pickup directory: headers, then the body decoded from base64.</summary>
+    ''' <summary>The e-mails written to the pickup directory: headers, then the body (decoded when in base64).</summary>
     Public Function Emails() As List(Of String)
         Return Directory.GetFiles(Correio, "*.eml").Select(Function(f)
                                                              Dim partes = File.ReadAllText(f).Split({vbCrLf & vbCrLf}, 2, StringSplitOptions.None)
+                                                             If Not partes(0).Contains("base64") Then Return partes(0) & vbCrLf & partes(1)
                                                              Return partes(0) & vbCrLf & Text.Encoding.UTF8.GetString(Convert.FromBase64String(partes(1).Trim()))
                                                          End Function).ToList()
     End Function
