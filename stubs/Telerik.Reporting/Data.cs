@@ -81,7 +81,7 @@ namespace Telerik.Reporting
     {
         public TableGroup() { ChildGroups = new TableGroupCollection(this); }
         public string Name { get; set; } = "";
-        public ReportItemBase ReportItem { get; set; }
+        public ReportItem ReportItem { get; set; }
         public TableGroupCollection ChildGroups { get; }
         public GroupingCollection Groupings { get; } = new GroupingCollection();
         public SortingCollection Sortings { get; } = new SortingCollection();

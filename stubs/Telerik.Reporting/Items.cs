@@ -49,15 +49,6 @@ namespace Telerik.Reporting
         public string DocumentMapText { get; set; }
         public string Bookmark { get; set; }
         public string ToolTip { get; set; }
-        public PointU Location { get; set; }
-        public SizeU Size { get; set; }
-        public Unit Left { get => Location.X; set => Location = new PointU(value, Location.Y); }
-        public Unit Top { get => Location.Y; set => Location = new PointU(Location.X, value); }
-        public Unit Width { get => Size.Width; set => Size = new SizeU(value, Size.Height); }
-        public Unit Height { get => Size.Height; set => Size = new SizeU(Size.Width, value); }
-        public RectangleU Bounds => new RectangleU(Location, Size);
-        public AnchoringStyles Anchoring { get; set; }
-        public DockingStyle Docking { get; set; }
 
         public event EventHandler ItemDataBinding;
         public event EventHandler ItemDataBound;
@@ -95,6 +86,15 @@ namespace Telerik.Reporting
 
     public abstract class ReportItem : ReportItemBase
     {
+        public PointU Location { get; set; }
+        public SizeU Size { get; set; }
+        public Unit Left { get => Location.X; set => Location = new PointU(value, Location.Y); }
+        public Unit Top { get => Location.Y; set => Location = new PointU(Location.X, value); }
+        public Unit Width { get => Size.Width; set => Size = new SizeU(value, Size.Height); }
+        public Unit Height { get => Size.Height; set => Size = new SizeU(Size.Width, value); }
+        public RectangleU Bounds => new RectangleU(Location, Size);
+        public AnchoringStyles Anchoring { get; set; }
+        public DockingStyle Docking { get; set; }
         public bool KeepTogether { get; set; } = true;
     }
 
@@ -143,6 +143,7 @@ namespace Telerik.Reporting
 
     public abstract class ReportSectionBase : ReportItemBase
     {
+        public Unit Height { get; set; }
         public PageBreak PageBreak { get; set; }
         public bool KeepTogether { get; set; }
         public bool CanShrink { get; set; }

@@ -171,7 +171,7 @@ namespace Telerik.Reporting
             if (cells.Any(c => c.Length > 0)) Line(sb, indent, string.Join(" | ", cells));
         }
 
-        private static string Cell(ReportItemBase item, object row)
+        private static string Cell(ReportItem item, object row)
         {
             if (item == null || !item.Visible || !item.Style.Visible) return "";
             ApplyBindings(item, row);

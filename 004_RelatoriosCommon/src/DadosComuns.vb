@@ -1,6 +1,5 @@
 Imports MilaLia.Core.Extensions
 
-Namespace Relatorios.Alunos
 Public Class DadosComuns
     ''' <summary>
     ''' One shared instance serves every report in the process, so changing its properties affects
@@ -16,9 +15,8 @@ Public Class DadosComuns
     End Sub
 End Class
 
-End Namespace
 
-Namespace Relatorios.Alunos.MyCache
+Namespace MyCache
 ''' <summary>
 ''' School details for report headers. Each Imagem property is converted from its matching Logotipo
 ''' byte array on every read, so it always reflects the last bytes set.
@@ -29,6 +27,12 @@ Public Class Escola
     Public Property Telefone As String
     Public Property Fax As String
     Public Property Email As String
+
+    ''' <summary>
+    ''' Set by the school when its logos carry much information: Utils.SetDadosComuns then lets
+    ''' PictureBoxHelper configure the picture boxes.
+    ''' </summary>
+    Public Property AjustarLogotiposComMuitaInformacao As Boolean
 
     Public ReadOnly Property ImagemCentro As Drawing.Image
         Get

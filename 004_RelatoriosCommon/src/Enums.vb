@@ -1,4 +1,3 @@
-Namespace Relatorios.Alunos
 Public Class Enums
     Public Enum Organizacao
         Classica
@@ -24,4 +23,3 @@ Public Class Enums
 End Class
 
 
-End Namespace
