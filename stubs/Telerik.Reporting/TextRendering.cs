@@ -72,11 +72,14 @@ namespace Telerik.Reporting
                 .OrderBy(x => (x.item as ReportItem)?.Top.To(Drawing.UnitType.Point).Value ?? 0)
                 .ThenBy(x => (x.item as ReportItem)?.Left.To(Drawing.UnitType.Point).Value ?? 0)
                 .ThenBy(x => x.i).Select(x => x.item);
+            string line = "";
+            Drawing.Unit? lineTop = null;
             foreach (var item in ordered)
             {
                 if (!item.Visible || !item.Style.Visible) continue;
                 ApplyBindings(item, row);
-                if (!item.Visible) continue;
+                if (!item.Visible || HiddenByRule(item, row)) continue;
+                if (!(item is TextItemBase)) { Line(sb, indent, line); line = ""; lineTop = null; }
                 switch (item)
                 {
                     case Table table:
@@ -91,13 +94,19 @@ namespace Telerik.Reporting
                             Line(sb, indent, string.Join(" | ", graph.Series.Select(s => Text(Evaluate(s.DataPointLabel, r)))));
                         break;
                     case TextItemBase _:
-                        Line(sb, indent, ItemText(item, row));
-                        break;
+                        // Text items side by side (same top) share one line.
+                        var top = ((ReportItem)item).Top;
+                        var text = ItemText(item, row);
+                        if (lineTop.HasValue && lineTop.Value == top) { if (text.Length > 0) line = line.Length > 0 ? line + " | " + text : text; continue; }
+                        Line(sb, indent, line);
+                        line = text; lineTop = top;
+                        continue;
                     default:
                         RenderItems(item.Items, row, sb, indent);
                         break;
                 }
             }
+            Line(sb, indent, line);
         }
 
         /// <summary>The value a text item shows for this row, after its ItemDataBound handlers ran.</summary>
@@ -175,7 +184,26 @@ namespace Telerik.Reporting
         {
             if (item == null || !item.Visible || !item.Style.Visible) return "";
             ApplyBindings(item, row);
-            return item.Visible ? ItemText(item, row) : "";
+            return item.Visible && !HiddenByRule(item, row) ? ItemText(item, row) : "";
+        }
+
+        /// <summary>True when a formatting rule that hides the item holds for this row; only plain
+        /// Fields filters with Equal or NotEqual are evaluated, other rules are not applied.</summary>
+        private static bool HiddenByRule(ReportItemBase item, object row)
+        {
+            foreach (var rule in item.ConditionalFormatting)
+            {
+                if (rule.Filters.Count == 0) continue;
+                bool holds = rule.Filters.All(f =>
+                {
+                    if (!PlainField.IsMatch(f.Expression ?? "") || (f.Operator != FilterOperator.Equal && f.Operator != FilterOperator.NotEqual)) return false;
+                    bool equal = string.Equals(Text(Evaluate(f.Expression, row)), (f.Value ?? "").TrimStart('=').Trim(' ', '\''), StringComparison.OrdinalIgnoreCase);
+                    return equal == (f.Operator == FilterOperator.Equal);
+                });
+                if (holds && !rule.Style.Visible) return true;
+                if (holds && rule.StopIfTrue) return false;
+            }
+            return false;
         }
 
         private static void CollectLeaves(IEnumerable<TableGroup> groups, List<TableGroup> leaves)
