@@ -1,4 +1,3 @@
-Namespace Relatorios.Alunos
 Public Class Enums
     Public Enum Organizacao
         Classica
@@ -32,4 +31,3 @@ Public Class Enums
 End Class
 
 
-End Namespace
