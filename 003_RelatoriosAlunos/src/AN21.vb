@@ -58,7 +58,7 @@ Partial Public Class AN21
         InitializeComponent()
         ' Runs after InitializeComponent so the report items exist when the shared header data is
         ' applied, and before the per-student values below.
-        Relatorios.Utils.SetDadosComuns(Me)
+        Utils.SetDadosComuns(Me)
         Me.txtAnoLetivo.Value = dados.AnoLetivo
         Me.txtBI_Celula.Value = dados.NumBI_Cedula
         Me.txtConcelho.Value = dados.ConcelhoAluno

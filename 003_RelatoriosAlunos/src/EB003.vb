@@ -6,7 +6,7 @@ Partial Public Class EB003
 
     Public Sub New(ByVal dados As Construtor, ByVal conf As Configuracao)
         InitializeComponent()
-        Relatorios.Utils.SetDadosComuns(Me)
+        Utils.SetDadosComuns(Me)
         Me.txtAnoLetivoPeriodo.Value = "{0} - {1}".FormatWith(dados.AnoLetivo, dados.Periodo)
         Me.txtNomeAluno.Value = dados.NomeAluno
         Me.txtMedidasApoio.Value = dados.MedidasApoio
@@ -147,7 +147,7 @@ Partial Public Class EB003
             Set(ByVal value As String)
                 ' The text is stored after conversion to HTML because the summary is shown in an
                 ' HtmlTextBox.
-                _SD1 = Relatorios.Utils.ToHtml(value)
+                _SD1 = Utils.ToHtml(value)
             End Set
         End Property
     End Class

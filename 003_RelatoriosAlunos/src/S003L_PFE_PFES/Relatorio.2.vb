@@ -8,7 +8,7 @@ Partial Public Class Relatorio
         ' Kept after InitializeComponent, because the report items must already exist when this
         ' shared call receives the report through Me and fills in the common school header
         ' details.
-        Relatorios.Utils.SetDadosComuns(Me)
+        Utils.SetDadosComuns(Me)
 
     End Sub
 

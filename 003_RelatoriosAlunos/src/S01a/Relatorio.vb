@@ -60,11 +60,11 @@ Partial Public Class Relatorio
             ' Esquerda, Centro or Direita shows no logo, and a course that is not co-financed
             ' never loads it.
             Select Case DadosComuns.Escola.PosicaoLogotipoFundoSocialEuropeu
-                Case MilaLia.Core.Enums.Posicao.Esquerda
+                Case Enums.Posicao.Esquerda
                     pbLogoEsquerda.Value = DadosComuns.Escola.ImagemFundoSocialEuropeu
-                Case MilaLia.Core.Enums.Posicao.Centro
+                Case Enums.Posicao.Centro
                     pbLogoCentral.Value = DadosComuns.Escola.ImagemFundoSocialEuropeu
-                Case MilaLia.Core.Enums.Posicao.Direita
+                Case Enums.Posicao.Direita
                     pbLogoDireita.Value = DadosComuns.Escola.ImagemFundoSocialEuropeu
             End Select
         End If
