@@ -8,7 +8,6 @@ Imports Gizmox.WebGUI.Common.Resources
 Imports NPOI.HSSF.UserModel
 Imports NPOI.POIFS.FileSystem
 
-Imports Excel = NPOI.SS.UserModel
 
 Public Class JAjudaImportarManuais
   Inherits MilaLia.Core.Web.FormBase

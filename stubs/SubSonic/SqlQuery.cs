@@ -193,7 +193,8 @@ namespace SubSonic
             var sql = Build(parameters);
             for (int i = parameters.Count - 1; i >= 0; i--)
                 sql = sql.Replace(parameters[i].Key, Literal(parameters[i].Value));
-            return sql;
+            // SubSonic ends the statement with a line break, so callers append clauses straight to it.
+            return sql + Environment.NewLine;
         }
 
         private static string Literal(object value)

@@ -61,7 +61,7 @@ Namespace Services
 
                 ' Listar todos os id Candidaturas associadas e quantos manuais    
                 Dim lidsregistoman As List(Of Integer) = (From c In listaregistosman
-                                          Select c.Fk_RegistoManualEntradaSaida).Distinct.ToList
+                                          Select c.ID_ManualEscolarAnoLetivo).Distinct.ToList
 
 
                 ' Entradas e saidas de registo
@@ -308,8 +308,8 @@ Namespace Services
 
 
         ''' <summary>
-        ''' Other manual years matching this one on discipline id, teacher, trimmed discipline name,
-        ''' class year and DGIDC code. The manual itself is excluded. An unknown id gives an empty
+        ''' Other manual years matching this one on trimmed discipline name, class year and DGIDC
+        ''' code (Codigo); Manual holds the discipline as its name. The manual itself is excluded. An unknown id gives an empty
         ''' list.
         ''' </summary>
         Function ProcuraManuaisIguais(ByVal PK_ManualEscolarAnoLetivo As Integer) As List(Of Manual)
@@ -323,11 +323,9 @@ Namespace Services
             End If
 
             ListaFinal = listaManuais.FindAll(Function(c) ((c.ID_ManualEscolarAnoLetivo <> PK_ManualEscolarAnoLetivo) AndAlso
-                                                            c.Disciplina.ID_Disciplina = ManualIgual.Disciplina.ID_Disciplina AndAlso
-                                                            c.ProfessorDisciplina = ManualIgual.ProfessorDisciplina AndAlso
-                                                            c.Disciplina.Designacao.Trim = ManualIgual.Disciplina.Designacao.Trim AndAlso
-                                                            c.AnoLectivoTurma.ID_AnoLectivoTurmanew = ManualIgual.AnoLectivoTurma.ID_AnoLectivoTurmanew AndAlso
-                                                            c.CodigoDtEscolarDGIDC = ManualIgual.CodigoDtEscolarDGIDC))
+                                                            c.Disciplina.Trim = ManualIgual.Disciplina.Trim AndAlso
+                                                            c.Fk_AnoEscolar = ManualIgual.Fk_AnoEscolar AndAlso
+                                                            c.Codigo = ManualIgual.Codigo))
             Return ListaFinal
         End Function
 

@@ -58,7 +58,7 @@ Namespace Services
             ' ProcuraManuaisIguais can return several entries with the same yearly id, so Distinct
             ' keeps each id only once before the student lookup.
             Dim listaManuais As List(Of Manual) = ProcuraManuaisIguais(IdManualEscolarAnoLetivo)
-            Dim lids As List(Of Int32) = (From c As Manual In listaManuais Select IdMEAL = c.IdManualEscolarAnoLetivo).Distinct.ToList
+            Dim lids As List(Of Int32) = (From c As Manual In listaManuais Select IdMEAL = c.ID_ManualEscolarAnoLetivo).Distinct.ToList
             Dim lalunos As Dictionary(Of Int32, String) = GetAlunosComEstesManuais(lids)
             Return lalunos
         End Function
@@ -66,7 +66,7 @@ Namespace Services
         Public Function DevDadosAlunosComEsteManual(IdManualEscolarAnoLetivo As Integer) As Dictionary(Of Int32, DadosAluno)
 
             Dim listaManuais As List(Of Manual) = ProcuraManuaisIguais(IdManualEscolarAnoLetivo)
-            Dim lids As List(Of Int32) = (From c As Manual In listaManuais Select IdMEAL = c.IdManualEscolarAnoLetivo).Distinct.ToList
+            Dim lids As List(Of Int32) = (From c As Manual In listaManuais Select IdMEAL = c.ID_ManualEscolarAnoLetivo).Distinct.ToList
             Dim lalunos As Dictionary(Of Int32, DadosAluno) = GetDadosAlunosComEstesManuais(lids)
             Return lalunos
         End Function

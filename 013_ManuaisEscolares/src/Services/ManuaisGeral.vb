@@ -54,7 +54,7 @@ Namespace Services
 
                     ' A row whose textbook isn't found still gets loaded, with a placeholder
                     ' Manual whose ids are 0, so its ID_ManualEscolarAnoLetivo below becomes 0.
-                    Dim Man As Manual = lstManuais.Find(Function(x) x.Pk_ManualEscolarAnoLetivo = IdManualEscolarAnoLetivo)
+                    Dim Man As Manual = lstManuais.Find(Function(x) x.ID_ManualEscolarAnoLetivo = IdManualEscolarAnoLetivo)
                     If Man Is Nothing Then
                         Man = New Manual(0, "", "", "", "", "", 0, "", 0, 0, 0, 0, True, 0, False, False, 0, 0, True)
                     End If
@@ -123,7 +123,7 @@ Namespace Services
                 For Each dr As DataRow In Dt.Rows
                     ' Every row here already matches IdManualEscolarAnoLetivo through the Where
                     ' clause, so looking up by the parameter gives the same Manual for each row.
-                    Dim Man As Manual = lstManuais.Find(Function(x) x.Pk_ManualEscolarAnoLetivo = IdManualEscolarAnoLetivo)
+                    Dim Man As Manual = lstManuais.Find(Function(x) x.ID_ManualEscolarAnoLetivo = IdManualEscolarAnoLetivo)
                     If Man Is Nothing Then
                         Man = New Manual(0, "", "", "", "", "", 0, "", 0, 0, 0, 0, True, 0, False, False, 0, 0, True)
                     End If
@@ -159,7 +159,7 @@ Namespace Services
             Dim Dic As New Dictionary(Of Date, List(Of InfoManuaisStock))
 
             For Each Man In LstMan
-                Dim Aux = DevMovimentos(Man)
+                Dim Aux = GetManuaisStock(Man)
 
                 For Each kpv In Aux
                     Dim Data = kpv.Key
@@ -195,7 +195,7 @@ Namespace Services
             For index = 0 To LstManIguais.Count - 1
                 ' A student row is matched by its Manual's ID_ManualEscolarAnoLetivo. Rows that
                 ' got the placeholder Manual only match an equivalent whose id is 0.
-                Dim lstAux = lstManAlunos.FindAll(Function(x) x.Manuais.ID_ManualEscolarAnoLetivo = LstManIguais.Item(index).ID_ManualEscolarAnoLetivo)
+                Dim lstAux = lstManAlunos.FindAll(Function(x) x.Manual.ID_ManualEscolarAnoLetivo = LstManIguais.Item(index).ID_ManualEscolarAnoLetivo)
                 lstFin.AddRange(lstAux)
             Next
 
@@ -209,11 +209,11 @@ Namespace Services
             Dim Dic As New Dictionary(Of Integer, List(Of RegEntradaSaidaMan))
 
             For Each Man In LstMan
-                ' Equivalent textbooks share the same ID_Candidatura; the textbook itself is left
+                ' Equivalent textbooks are the same textbook (IDManual); the textbook itself is left
                 ' out. A textbook with no equivalents never gets a key.
-                Dim LstManIguais = LstMan.FindAll(Function(x) x.ID_Candidatura = Man.ID_Candidatura And x.Pk_ManualEscolarAnoLetivo <> Man.Pk_ManualEscolarAnoLetivo)
+                Dim LstManIguais = LstMan.FindAll(Function(x) x.IDManual = Man.IDManual And x.ID_ManualEscolarAnoLetivo <> Man.ID_ManualEscolarAnoLetivo)
                 For index = 0 To LstManIguais.Count - 1
-                    Dim LstCan = LstManRegEntradaSaida.FindAll(Function(x) x.ID_ManualEscolarAnoLetivo = LstManIguais.Item(index).Pk_ManualEscolarAnoLetivo)
+                    Dim LstCan = LstManRegEntradaSaida.FindAll(Function(x) x.ID_ManualEscolarAnoLetivo = LstManIguais.Item(index).ID_ManualEscolarAnoLetivo)
 
                     ' The key is the textbook's ID_ManualEscolarAnoLetivo, and it gathers the
                     ' records of every equivalent textbook. Textbooks sharing that id merge into

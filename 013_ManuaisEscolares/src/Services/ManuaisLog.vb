@@ -9,7 +9,6 @@ Imports Gizmox.WebGUI.Forms
 Imports Gizmox.WebGUI.Common
 Imports GalmelioProfissionalDAL
 Imports System.Math
-Imports Excel = Microsoft.Office.Interop.Excel
 Imports PrintProcess = System.Diagnostics.Process
 Imports ServiceStack.Text
 

@@ -35,7 +35,7 @@ namespace GalmelioDal.DALENSINOBASICO
 
     public partial class Turma : ActiveRecord<Turma>
     {
-        public static readonly TableSchema.Table Schema = new TableSchema.Table("M_Turma", DB.Provider.Name, "PK_Turma", "AnoLectivo", "FK_Ano", "Designacao", "FK_ProfessorDirectorTurma", "Previstas1P", "Previstas2P", "Previstas3P", "CreatedBy", "CreatedOn", "ModifiedBy", "ModifiedOn");
+        public static readonly TableSchema.Table Schema = new TableSchema.Table("M_Turma", DB.Provider.Name, "PK_Turma", "AnoLectivo", "FK_Ano", "Designacao", "FK_Escola", "FK_ProfessorDirectorTurma", "Previstas1P", "Previstas2P", "Previstas3P", "CreatedBy", "CreatedOn", "ModifiedBy", "ModifiedOn");
         public override TableSchema.Table GetSchema() { return Schema; }
         public Turma() { }
         public Turma(object keyID) { LoadByKey(keyID); }
@@ -43,6 +43,7 @@ namespace GalmelioDal.DALENSINOBASICO
         public int Pk_Turma { get { return GetColumnValue<int>(Columns.Pk_Turma); } set { SetColumnValue(Columns.Pk_Turma, value); } }
         public int AnoLectivo { get { return GetColumnValue<int>(Columns.AnoLectivo); } set { SetColumnValue(Columns.AnoLectivo, value); } }
         public int Fk_Ano { get { return GetColumnValue<int>(Columns.Fk_Ano); } set { SetColumnValue(Columns.Fk_Ano, value); } }
+        public int Fk_Escola { get { return GetColumnValue<int>(Columns.Fk_Escola); } set { SetColumnValue(Columns.Fk_Escola, value); } }
         public string Designacao { get { return GetColumnValue<string>(Columns.Designacao); } set { SetColumnValue(Columns.Designacao, value); } }
         public int Fk_ProfessorDirectorTurma { get { return GetColumnValue<int>(Columns.Fk_ProfessorDirectorTurma); } set { SetColumnValue(Columns.Fk_ProfessorDirectorTurma, value); } }
         public int Previstas1P { get { return GetColumnValue<int>(Columns.Previstas1P); } set { SetColumnValue(Columns.Previstas1P, value); } }
@@ -55,6 +56,7 @@ namespace GalmelioDal.DALENSINOBASICO
         public static TableSchema.TableColumn Pk_TurmaColumn { get { return Schema.GetColumn(Columns.Pk_Turma); } }
         public static TableSchema.TableColumn AnoLectivoColumn { get { return Schema.GetColumn(Columns.AnoLectivo); } }
         public static TableSchema.TableColumn Fk_AnoColumn { get { return Schema.GetColumn(Columns.Fk_Ano); } }
+        public static TableSchema.TableColumn Fk_EscolaColumn { get { return Schema.GetColumn(Columns.Fk_Escola); } }
         public static TableSchema.TableColumn DesignacaoColumn { get { return Schema.GetColumn(Columns.Designacao); } }
         public static TableSchema.TableColumn Fk_ProfessorDirectorTurmaColumn { get { return Schema.GetColumn(Columns.Fk_ProfessorDirectorTurma); } }
         public static TableSchema.TableColumn Previstas1PColumn { get { return Schema.GetColumn(Columns.Previstas1P); } }
@@ -69,6 +71,7 @@ namespace GalmelioDal.DALENSINOBASICO
             public static readonly string Pk_Turma = "PK_Turma";
             public static readonly string AnoLectivo = "AnoLectivo";
             public static readonly string Fk_Ano = "FK_Ano";
+            public static readonly string Fk_Escola = "FK_Escola";
             public static readonly string Designacao = "Designacao";
             public static readonly string Fk_ProfessorDirectorTurma = "FK_ProfessorDirectorTurma";
             public static readonly string Previstas1P = "Previstas1P";

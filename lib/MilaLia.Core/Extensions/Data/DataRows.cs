@@ -13,6 +13,12 @@ namespace MilaLia.Core.Extensions.Data
             return Converter.To(row[column], defaultValue);
         }
 
+        /// <summary>The cell converted to T, or T's default.</summary>
+        public static T Try<T>(this DataRow row, string column)
+        {
+            return Try(row, column, default(T));
+        }
+
         /// <summary>The cell as text, or "" when the column is missing or the cell null.</summary>
         public static string Try(this DataRow row, string column)
         {

@@ -9,6 +9,28 @@ namespace MilaLia.Core.Extensions.Data
 {
     public static class DataTables
     {
+        /// <summary>
+        /// Replaces every null cell with its column type's empty value: "" for text, 0 for numbers,
+        /// False, and 1900-01-01 for dates.
+        /// </summary>
+        public static DataTable UnNullify(this DataTable table)
+        {
+            foreach (DataColumn column in table.Columns)
+            {
+                object empty;
+                var type = column.DataType;
+                if (type == typeof(string)) empty = "";
+                else if (type == typeof(bool)) empty = false;
+                else if (type == typeof(DateTime)) empty = new DateTime(1900, 1, 1);
+                else if (type.IsPrimitive || type == typeof(decimal)) empty = Convert.ChangeType(0, type);
+                else continue;
+                column.ReadOnly = false;
+                foreach (DataRow row in table.Rows)
+                    if (row.IsNull(column)) row[column] = empty;
+            }
+            return table;
+        }
+
         /// <summary>The first row's first cell converted to T, or the default when there is none or it is null.</summary>
         public static T FirstCell<T>(this DataTable table, T defaultValue)
         {
