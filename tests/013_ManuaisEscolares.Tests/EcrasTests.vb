@@ -1,0 +1,167 @@
+Imports ManuaisEscolares
+Imports ManuaisEscolares.Services
+Imports NPOI.XSSF.UserModel
+Imports SWF = System.Windows.Forms
+
+Public Class EcrasTests
+
+    Private ReadOnly bd As New Escola
+
+    Private Shared Function Linhas(grid As Gizmox.WebGUI.Forms.DataGridView) As String()
+        Return Enumerable.Range(0, grid.Rows.Count).Select(Function(i) String.Join("|", Enumerable.Range(0, 4).Select(Function(c) CStr(grid.Rows(i).Cells(c).Value)))).ToArray()
+    End Function
+
+    <Fact>
+    Public Sub ListaOsManuaisDoAnoEFiltraAoCarregarEnter()
+        Dim lista As New JListarManuais
+        lista.PopulateForm(Escola.Janela(), Nothing)
+        Assert.Equal({"Matemática 7|Matemática|111|7", "Português 8|Português|222|8"}, Linhas(Achar(Of Gizmox.WebGUI.Forms.DataGridView)(lista, "DGDados")))
+
+        lista.txtProcurar.Text = "portu"
+        Disparar(lista.txtProcurar, "OnKeyDown", New SWF.KeyEventArgs(SWF.Keys.Enter))
+        Assert.Equal({"Português 8|Português|222|8"}, Linhas(Achar(Of Gizmox.WebGUI.Forms.DataGridView)(lista, "DGDados")))
+    End Sub
+
+    <Fact>
+    Public Sub DuploCliqueAbreOEditorQueGravaORegistaEFechaALista()
+        Dim lista As New JListarManuais
+        lista.PopulateForm(Escola.Janela(), Nothing)
+        Dim gravou = False
+        AddHandler lista.GravouDados, Sub() gravou = True
+
+        Dim abriu = QuandoAbrir(Of JEditarManual)(Sub(editor)
+                                                      Assert.Equal("Matemática 7", editor.txtTitulo.Text)
+                                                      Assert.False(editor.txtDisciplina.ReadOnly)
+                                                      editor.txtTitulo.Text = "Matemática 7 (nova edição)"
+                                                      editor.txtPreco.Text = "13,75"
+                                                      editor.btGravar.PerformClick()
+                                                  End Sub,
+                                                  Sub() Disparar(Achar(Of Gizmox.WebGUI.Forms.DataGridView)(lista, "DGDados"), "OnCellContentDoubleClick", New SWF.DataGridViewCellEventArgs(0, 0)))
+
+        Assert.True(abriu)
+        Assert.True(gravou)
+        Assert.Equal("Matemática 7 (nova edição)", bd.Q("select Titulo from D_ManualEscolar where PK_ManualEscolar = 1").Rows(0)(0))
+        Assert.Equal(13.75, CDbl(bd.Q("select Preco from D_ManualEscolarAnoLetivo where PK_ManualEscolarAnoLetivo = 10").Rows(0)(0)))
+        Dim log = bd.Q("select DescricaoLog, FK_TabelaRegisto, CreatedBy from S_Log").Rows(0)
+        Assert.Equal({"Alteração de Manual", "10", "10.0.0.9 » ana"}, log.ItemArray.Select(Function(v) CStr(v)))
+    End Sub
+
+    Private Function Importar(ficheiro As String, regular As Boolean, ByRef erros As String) As JImportarManuais
+        Dim janela As New JImportarManuais
+        janela.PopulateForm(TipoPrograma.SASE, 2024, 2024, "2024/2025", "10.0.0.9", "ana")
+        janela.rdRegular.Checked = regular
+        janela.rdProfissional.Checked = Not regular
+        Dim texto As String = ""
+        QuandoAbrir(Of JErrosProgressBar)(Sub(e) texto = e.txtErros.Text,
+                                          Sub()
+                                              janela.OpenFileDialog1.Tag = If(ficheiro.EndsWith(".csv"), "CSV", "Excel")
+                                              janela.OpenFileDialog1.Accept(ficheiro)
+                                              Esperar(Function() janela.LV_Manuais.Items.Count > 0 OrElse janela.ErrosImportar <> "" AndAlso texto <> "")
+                                              Esperar(Function() janela.LV_Manuais.Items.Count > 0)
+                                          End Sub)
+        erros = texto
+        Return janela
+    End Function
+
+    <Fact>
+    Public Sub ImportaUmCsvMarcaAsLinhasInvalidasEGravaAsEscolhidas()
+        Dim csv = Path.Combine(bd.Directorio, "manuais.csv")
+        File.WriteAllLines(csv, {"Ano / Disciplina;Título;ISBN;Autores;Editora;Preço",
+                                 "7.º Ano - Ciências;Ciências 7;333;Eva;Lia;11.40 €",
+                                 "8.º Ano - Inglês;Inglês 8;444;;Milo;9,90",
+                                 "Sem ano;Livro;555;Rui;Lia;5"}, Text.Encoding.Default)
+        Dim erros As String = Nothing
+        Dim janela = Importar(csv, True, erros)
+
+        Assert.Contains("O Manual 'Livro', tem preço 5 inválido", erros)
+        Assert.Equal({"Ciências 7", "Inglês 8", "Livro"}, janela.lst.Select(Function(m) m.Titulo))
+        Assert.Equal({False, False, True}, janela.lst.Select(Function(m) m.TemCamposInvalidos))
+        Assert.Equal(11.4, janela.lst(0).Preco)
+        Assert.Equal("", janela.lst(1).Autores)
+        Assert.Equal(3, janela.LV_Manuais.Items.Count)
+
+        janela.AtivarVistos(True)
+        Assert.Equal(2, janela.VerificarVistos().Count)
+        janela.chkLstEscolas.SetItemChecked(1, True)
+        janela.ConfirmaImportar()
+
+        Assert.True(janela.Sucesso)
+        Dim gravados = bd.Q("select m.Titulo, m.Autores, a.FK_EscolaAgrupamento, a.AnoLectivo, a.FK_AnoEscolar, a.Preco from D_ManualEscolar m join D_ManualEscolarAnoLetivo a on a.FK_ManualEscolar = m.PK_ManualEscolar where m.Isbn in ('333', '444') order by m.Isbn")
+        Assert.Equal({"Ciências 7||2|2024|7|11.4", "Inglês 8||2|2024|8|9.9"}.Select(Function(s) s.Replace("||", "|Eva|")).First(), String.Join("|", gravados.Rows(0).ItemArray.Select(Function(v) Convert.ToString(v, Globalization.CultureInfo.InvariantCulture))))
+        Assert.Equal("Inglês 8||2|2024|8|9.9", String.Join("|", gravados.Rows(1).ItemArray.Select(Function(v) Convert.ToString(v, Globalization.CultureInfo.InvariantCulture))))
+        Dim log = bd.Q("select DescricaoLog, NomeFicheiro, Ficheiro from S_Log").Rows(0)
+        Assert.Equal("Registo de Importação/Alteração de Manuais", log(0))
+        Assert.Equal("manuais.csv", log(1))
+        Assert.Equal(File.ReadAllBytes(csv), CType(log(2), Byte()))
+    End Sub
+
+    <Fact>
+    Public Sub ImportaUmXlsx()
+        Dim xlsx = Path.Combine(bd.Directorio, "manuais.xlsx")
+        Dim livro As New XSSFWorkbook()
+        Dim folha = livro.CreateSheet("Manuais")
+        Dim linhas = {({"Ano / Disciplina", "Título", "ISBN", "Autores", "Editora", "Preço"}),
+                      ({"7.º Ano - História", "História 7", "666", "Ivo", "Lia", "8,50"}),
+                      ({"8.º Ano - Francês", "Francês 8", "777", "", "Milo", "7"}),
+                      ({"Francês", "Sem ano", "888", "Ivo", "Lia", "7"})}
+        For i = 0 To linhas.Length - 1
+            Dim r = folha.CreateRow(i)
+            For c = 0 To linhas(i).Length - 1
+                r.CreateCell(c).SetCellValue(linhas(i)(c))
+            Next
+        Next
+        Using f = File.Create(xlsx)
+            livro.Write(f)
+        End Using
+
+        Dim erros As String = Nothing
+        Dim janela = Importar(xlsx, True, erros)
+
+        Assert.Equal({"História 7|7|8,5|False", "Francês 8|8|7|False", "Sem ano|Desconhecido|0|True"},
+                     janela.lst.Select(Function(m) m.Titulo & "|" & m.DescAno & "|" & m.Preco & "|" & m.TemCamposInvalidos))
+        Assert.Equal("", janela.lst(1).Autores)
+        Assert.Contains("o ano escolar Desconhecido não é válido", erros)
+    End Sub
+
+    <Fact>
+    Public Sub CopiaOsManuaisDoAnoAnteriorUmaVez()
+        Dim copiar As New JCopiarManuais
+        copiar.PopulateForm(TipoPrograma.ALUNOS, New List(Of Integer) From {7, 8}, Nothing, 2025, 2025, "10.0.0.9", "ana")
+        Assert.Equal("Copiar manuais do ano letivo 2024/2025 para o ano letivo 2025/2026", copiar.lblAnoLetivo.Text)
+        copiar.Show()
+        Dim copiou = False
+        AddHandler copiar.GravouDados, Sub() copiou = True
+
+        QuandoAbrir(Of MyYesOrNoMessageBox)(Sub(sn) sn.BtSim.PerformClick(),
+                                            Sub()
+                                                copiar.rdTodosOsCurriculos.Focus()
+                                                copiar.rdTodosOsCurriculos.Checked = True
+                                            End Sub)
+
+        Assert.True(copiou)
+        Assert.Equal({"1|7|12.5", "2|8|10"}, bd.Q("select FK_ManualEscolar, FK_AnoEscolar, Preco from D_ManualEscolarAnoLetivo where AnoLectivo = 2025 order by FK_ManualEscolar").Rows.Cast(Of DataRow)().
+                     Select(Function(r) String.Join("|", r.ItemArray.Select(Function(v) Convert.ToString(v, Globalization.CultureInfo.InvariantCulture)))))
+        Assert.Equal("COPIA DE MANUAIS DE UM ANO LETIVO PARA OUTRO", bd.Q("select Tipo from L_Log").Rows(0)(0))
+
+        ' A second copy finds both already there and copies nothing.
+        Dim erros = New ManuaisGeral().CopiaManuaisDoAnoLetivo(Nothing, 2024, 2025, "ana")
+        Assert.Contains("O Manual 'Matemática 7' já existe no ano letivo 2025/2026", erros)
+        Assert.Equal(2, bd.Q("select count(*) from D_ManualEscolarAnoLetivo where AnoLectivo = 2025").Rows(0)(0))
+    End Sub
+
+    <Fact>
+    Public Sub AjudaMostraOGuiaDoProgramaEOsErrosImprimemSeEmPdf()
+        Dim ajuda As New JAjudaImportarManuais
+        ajuda.PopulateForm(TipoPrograma.SASE)
+        Assert.StartsWith("http://localhost/app/Manuais/ASE_manuais_escolares.pdf?v=", ajuda.HtmlBox1.Url)
+        ajuda.PopulateForm(TipoPrograma.ALUNOS)
+        Assert.StartsWith("http://localhost/app/Manuais/Importar_Manuais_Escolares_Alunos.pdf?v=", ajuda.HtmlBox1.Url)
+
+        Dim pdf = New StreamReader(ReportingHelper.GeraRelatorioErrosSimples("Linha (1) inválida" & vbNewLine & "Linha 2", "Erros Turma A"), Text.Encoding.GetEncoding(1252)).ReadToEnd()
+        Assert.StartsWith("%PDF-1.4", pdf)
+        Assert.Contains("(Erros Turma A) Tj", pdf)
+        Assert.Contains("(Linha \(1\) inválida) Tj", pdf)
+        Assert.Contains("(Linha 2) Tj", pdf)
+        Assert.EndsWith("%%EOF", pdf)
+    End Sub
+End Class
