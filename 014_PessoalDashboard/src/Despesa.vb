@@ -172,7 +172,7 @@ Public Class Despesa
 
             Dim rX As New Rubrica
             rX.Ordem = CStr(row.Item("Ordem"))
-            rX.Designacao = CStr(row.Item("Rubrica"))
+            rX.Rubrica = CStr(row.Item("Rubrica"))
             rX.Montante = CDbl(row.Item("Montante"))
 
             list.Add(rX)

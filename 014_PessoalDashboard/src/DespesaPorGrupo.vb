@@ -14,12 +14,12 @@ Public Class DespesaPorGrupo
         ' New key each call, so this entry never collides with another panel's chart in the same
         ' session.
         Dim chave As String = Guid.NewGuid.ToString
-        GrafSession(chave) = New GraphCashe
-        GrafSession(chave).DataSource = dtSource
-        GrafSession(chave).Titutlo = titulo
-        GrafSession(chave).Cor = cor
-        GrafSession(chave).GWidth = container.Width
-        GrafSession(chave).GHeight = container.Height
+        SessionH.GrafSession(chave) = New GraphCashe
+        SessionH.GrafSession(chave).DataSource = dtSource
+        SessionH.GrafSession(chave).Titutlo = titulo
+        SessionH.GrafSession(chave).Cor = cor
+        SessionH.GrafSession(chave).GWidth = container.Width
+        SessionH.GrafSession(chave).GHeight = container.Height
         ' Assigned after all fields are stored, since the page reads its entry by ID_Graf when it
         ' loads.
         container.Path = "WebComponent/Graph/Despesa/GraficoCircularPorGrupo.aspx?ID_Graf=" & chave

@@ -14,12 +14,12 @@ Public Class PorAlunoEPorEscola
         ' A fresh key per call gives each chart its own entry, so repeated populates never
         ' overwrite one another.
         Dim chave As String = Guid.NewGuid.ToString
-        GrafSession(chave) = New GraphCashe
-        GrafSession(chave).DataSource = dtSource
-        GrafSession(chave).Titutlo = titulo
-        GrafSession(chave).Cor = cor
-        GrafSession(chave).GWidth = container.Width
-        GrafSession(chave).GHeight = container.Height
+        SessionH.GrafSession(chave) = New GraphCashe
+        SessionH.GrafSession(chave).DataSource = dtSource
+        SessionH.GrafSession(chave).Titutlo = titulo
+        SessionH.GrafSession(chave).Cor = cor
+        SessionH.GrafSession(chave).GWidth = container.Width
+        SessionH.GrafSession(chave).GHeight = container.Height
         ' Set only after the entry is filled, because the chart page looks it up by ID_Graf.
         container.Path = "WebComponent/Graph/Despesa/GraficoBarrasPorAlunoEPorEscola.aspx?ID_Graf=" & chave
         container.Update()

@@ -15,13 +15,13 @@ Public Class PorEscola
 
     Private Sub SimpleBarChart(ByVal container As Gizmox.WebGUI.Forms.Hosts.AspPageBox, ByVal dtSource As List(Of GraphCashe.Info), ByVal titulo As String, ByVal cor As String)
         Dim chave As String = Guid.NewGuid.ToString
-        GrafSession(chave) = New GraphCashe
-        GrafSession(chave).DataSource = dtSource
-        GrafSession(chave).Titutlo = titulo
-        GrafSession(chave).Cor = cor
+        SessionH.GrafSession(chave) = New GraphCashe
+        SessionH.GrafSession(chave).DataSource = dtSource
+        SessionH.GrafSession(chave).Titutlo = titulo
+        SessionH.GrafSession(chave).Cor = cor
         ' Taken from the container at call time, so the chart matches the panel's current size.
-        GrafSession(chave).GWidth = container.Width
-        GrafSession(chave).GHeight = container.Height
+        SessionH.GrafSession(chave).GWidth = container.Width
+        SessionH.GrafSession(chave).GHeight = container.Height
         container.Path = "WebComponent/Graph/Despesa/GraficoCircularPorEscola.aspx?ID_Graf=" & chave
         container.Update()
     End Sub
