@@ -41,9 +41,12 @@ namespace Gizmox.WebGUI.Forms
         public DataGridViewImageColumn() : base(new SWF.DataGridViewImageCell()) { }
     }
 
-    public class DataGridView : Control
+    public class DataGridView : Control, ISupportInitialize
     {
         private readonly Grid _grid = new Grid();
+
+        void ISupportInitialize.BeginInit() { }
+        void ISupportInitialize.EndInit() { }
 
         public DataGridView()
         {
