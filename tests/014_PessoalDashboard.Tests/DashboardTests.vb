@@ -67,12 +67,17 @@ Public Class DashboardTests
     End Sub
 
     <Fact>
-    Public Sub NaoExibirAoEntrarIsSavedOnEveryChange()
+    Public Sub BarSavesNaoExibirAoEntrarOnEveryChangeAndAsksToMinimize()
         Dim caixa = Procurar(Of CheckBox)("ckbNaoMostrarMais")
         caixa.Checked = True
         caixa.Checked = False
+        Dim minimizado = False
+        AddHandler dash.Miminized, Sub() minimizado = True
+        GetType(System.Windows.Forms.Control).GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic) _
+            .Invoke(Procurar(Of Label)("lblMinimizar"), {EventArgs.Empty})
 
         Assert.Equal({True, False}, gestor.Guardadas)
+        Assert.True(minimizado)
     End Sub
 
     ''' <summary>The grid's rows, each as its cells' values joined by |.</summary>
