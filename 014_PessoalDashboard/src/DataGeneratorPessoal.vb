@@ -46,12 +46,12 @@ Namespace Global.MilaLia.Core.DAO.DashBoard_BD
 
         ''' <summary>The schools with salaries paid in the year, by key.</summary>
         Public Function GetListaEscolas() As Dictionary(Of String, String)
-            Return Lista("select distinct e.PK_Escola as Chave, e.Nome as Nome from Vencimento v join Funcionario f on f.PK_Funcionario = v.FK_Funcionario join Escola e on e.PK_Escola = f.FK_Escola where v.Ano = @Ano order by e.Nome")
+            Return Lista("select distinct e.PK_Escola as Chave, e.Nome as Nome from Vencimento v join Funcionario f on f.PK_Funcionario = v.FK_Funcionario join Escola e on e.PK_Escola = f.FK_Escola where v.Ano = @Ano order by Nome")
         End Function
 
         ''' <summary>The non-teaching staff groups with salaries paid in the year, by key.</summary>
         Public Function GetListaGrupos() As Dictionary(Of String, String)
-            Return Lista("select distinct g.PK_Grupo as Chave, g.Designacao as Nome from Vencimento v join Funcionario f on f.PK_Funcionario = v.FK_Funcionario join Grupo g on g.PK_Grupo = f.FK_Grupo where v.Ano = @Ano and g.Docente = 0 order by g.Designacao")
+            Return Lista("select distinct g.PK_Grupo as Chave, g.Designacao as Nome from Vencimento v join Funcionario f on f.PK_Funcionario = v.FK_Funcionario join Grupo g on g.PK_Grupo = f.FK_Grupo where v.Ano = @Ano and g.Docente = 0 order by Nome")
         End Function
 
         ''' <summary>Ordem, Rubrica and Montante of each salary item paid in the period.</summary>
