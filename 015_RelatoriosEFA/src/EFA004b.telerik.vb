@@ -15,19 +15,6 @@ Partial Public Class EFA004b
     Private WithEvents txtCurso As Telerik.Reporting.TextBox
     Private WithEvents txtDataDeXaY As Telerik.Reporting.TextBox
 
-    Private Property txtNomeEscola As Telerik.Reporting.TextBox
-    Private Property txtDisc1 As Telerik.Reporting.TextBox
-    Private Property txtDisc2 As Telerik.Reporting.TextBox
-    Private Property txtDisc3 As Telerik.Reporting.TextBox
-    Private Property txtDisc4 As Telerik.Reporting.TextBox
-    Private Property txtDisc5 As Telerik.Reporting.TextBox
-    Private Property txtDisc6 As Telerik.Reporting.TextBox
-    Private Property txtDisc7 As Telerik.Reporting.TextBox
-    Private Property txtDisc8 As Telerik.Reporting.TextBox
-    Private Property txtDisc9 As Telerik.Reporting.TextBox
-    Private Property txtDisc10 As Telerik.Reporting.TextBox
-    Private Property pbLogoRodape As Telerik.Reporting.PictureBox
-    Private Property txtEscolaLicenciada As Telerik.Reporting.TextBox
 
     Public Sub New(dados As Construtor)
         InitializeComponent()

@@ -58,11 +58,6 @@ Partial Public Class EFA025
     End Class
 
     ' Variaveis
-    Private Property txtTurma As Telerik.Reporting.TextBox
-    Private Property txtDisciplina As Telerik.Reporting.TextBox
-    Private Property txtAnoInicio As Telerik.Reporting.TextBox
-    Private Property txtAnoFim As Telerik.Reporting.TextBox
-    Private Property txtDataDeXaY As Telerik.Reporting.TextBox
 
     ' Construtor
     Public Sub New(dados As Construtor)

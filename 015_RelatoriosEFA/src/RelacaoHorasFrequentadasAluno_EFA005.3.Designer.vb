@@ -398,7 +398,7 @@ Partial Class RelacaoHorasFrequentadasAluno_EFA005
         Me.TextBox77.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.TextBox77.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         Me.TextBox77.Value = "= Fields.Dez"
-        Me.ObjectDataSource1.DataSource = GetType(Relatorios.EFA.EFA004.Formula)
+        Me.ObjectDataSource1.DataSource = GetType(Relatorios.EFA.RelacaoHorasFrequentadasAluno_EFA005.Formula)
         Me.ObjectDataSource1.Name = "ObjectDataSource1"
         Me.DataSource = Me.ObjectDataSource1
         Me.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.pageHeaderSection1, Me.detail, Me.pageFooterSection1, Me.ReportHeaderSection1})
