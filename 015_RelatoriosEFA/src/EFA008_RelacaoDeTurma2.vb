@@ -1,4 +1,4 @@
-Imports Relatorios.DadosRelatorio
+Imports Relatorios.Common
 Imports MilaLia.Core.Extensions.Data
 
 Partial Public Class EFA008_RelacaoDeTurma2

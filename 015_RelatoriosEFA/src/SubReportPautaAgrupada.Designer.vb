@@ -589,4 +589,55 @@ Partial Class SubReportPautaAgrupada
         Me.InitializeComponentPart3()
         Me.InitializeComponentPart4()
     End Sub
+    Friend WithEvents TextBox1 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox3 As Telerik.Reporting.TextBox
+    Friend WithEvents Table2 As Telerik.Reporting.Table
+    Friend WithEvents TextBox77 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox27 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox29 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox31 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox33 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox35 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox37 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox39 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox41 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox43 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox45 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox47 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox49 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox51 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox53 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox55 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox57 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox11 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox14 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox17 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox18 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox5 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox20 As Telerik.Reporting.TextBox
+    Friend WithEvents Table1 As Telerik.Reporting.Table
+    Friend WithEvents TextBox2 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox4 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox6 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox7 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox8 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox9 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox10 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox12 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox13 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox15 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox16 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox19 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox21 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox22 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox23 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox24 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox25 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox26 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox28 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox30 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox32 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox34 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox36 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox38 As Telerik.Reporting.TextBox
 End Class
