@@ -304,8 +304,9 @@ Partial Class RelacaoHorasFrequentadasAluno_EFA005
         Me.Panel29.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.TextBox35})
         Me.Panel18.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.TextBox26})
         Me.Panel15.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.TextBox21, Me.TextBox20, Me.TextBox19, Me.TextBox18, Me.TextBox17, Me.TextBox16, Me.TextBox14, Me.TextBox12, Me.TextBox11, Me.TextBox8, Me.TextBox7, Me.TextBox23, Me.TextBox25})
-        Me.ReportHeaderSection1.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.TextBox5, Me.Panel27, Me.Panel2, Me.Panel3, Me.Panel4, Me.Panel5, Me.Panel6, Me.Panel7, Me.Panel8, Me.Panel9, Me.Panel10, Me.Panel11, Me.Panel12, Me.Panel13, Me.Panel26, Me.txtDia14, Me.txtDia15, Me.txtDia16, Me.txtDia17, Me.txtDia18, Me.txtDia19, Me.txtDia20, Me.txtDia21, Me.txtDia22, Me.txtDia23, Me.TextBox37, Me.Panel14, Me.Panel15, Me.Panel16, Me.Panel17, Me.Panel18, Me.Panel19, Me.Panel20, Me.Panel21, Me.Panel22, Me.Panel23, Me.Panel24, Me.Panel25, Me.Panel28, Me.Panel29, Me.TextBox78, Me.TextBox77})
+        Me.ReportHeaderSection1.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.TextBox5, Me.Panel27, Me.Panel2, Me.Panel3, Me.Panel4, Me.Panel5, Me.Panel6, Me.Panel7, Me.Panel8, Me.Panel9, Me.Panel10, Me.Panel11, Me.Panel12, Me.Panel13, Me.Panel26, Me.txtDia14, Me.txtDia15, Me.txtDia16, Me.txtDia17, Me.txtDia18, Me.txtDia19, Me.txtDia20, Me.txtDia21, Me.txtDia22, Me.txtDia23, Me.TextBox37, Me.Panel14, Me.Panel15, Me.Panel16, Me.Panel17, Me.Panel18, Me.Panel19, Me.Panel20, Me.Panel21, Me.Panel22, Me.Panel23, Me.Panel24, Me.Panel25, Me.Panel28, Me.Panel29, Me.TextBox78})
         Me.ReportHeaderSection1.Height = Telerik.Reporting.Drawing.Unit.Cm(2.0R)
+        ' TextBox77 stays out of the sections: its "= Fields.Dez" names no member of Formula.
         InitializeComponentPart2()
         InitializeComponentPart4()
     End Sub

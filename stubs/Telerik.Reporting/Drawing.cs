@@ -19,7 +19,7 @@ namespace Telerik.Reporting.Drawing
 
     /// <summary>A length with its unit; arithmetic and comparisons convert to the left operand's unit.</summary>
     [Serializable]
-    public struct Unit : IComparable<Unit>
+    public partial struct Unit : IComparable<Unit>
     {
         public static readonly Unit Empty = new Unit();
         public static readonly Unit Zero = new Unit(0, UnitType.Pixel);

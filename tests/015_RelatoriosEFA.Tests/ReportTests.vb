@@ -88,7 +88,8 @@ Public Class ReportTests
 
         Assert.Contains("Marta Dias", text)
         Assert.Contains("Chefe SA", text)
-        Assert.Contains("Escola EFA", text)
+        ' The school's details come from DadosComuns, set after the constructor's own values.
+        Assert.Contains("Escola Comum", text)
     End Sub
 
     <Fact>
