@@ -169,18 +169,21 @@ Public Class ReportTests
     <Fact>
     Public Sub PautaAgrupada_BuildsOneSubReportPerPageOfColumns()
         Dim rpt As New PautaAgrupada(New PautaAgrupada.Construtor With {.NomeEscola = "Escola EFA", .Turma = "T6", .Mediador = "Med. Nuno"})
+        Dim alunos = Enumerable.Range(1, 22).Select(Function(n) New PautaAgrupada.Linhas(n, "Aluno " & n, "Apto", Enumerable.Range(1, 25).Select(Function(i) "N" & i).ToList())).ToList()
         Dim dados As New PautaAgrupada.Dados(
             New List(Of PautaAgrupada.Grupo) From {New PautaAgrupada.Grupo("Área A", Enumerable.Range(1, 15).Select(Function(i) "A" & i).ToList()),
                                                    New PautaAgrupada.Grupo("Área B", Enumerable.Range(1, 10).Select(Function(i) "B" & i).ToList())},
-            New List(Of PautaAgrupada.Linhas) From {New PautaAgrupada.Linhas(1, "Tiago Gomes", "Apto", Enumerable.Range(1, 25).Select(Function(i) "N" & i).ToList())})
+            alunos)
         rpt.SetDataSource(dados, True)
 
         Dim text = Render(rpt)
 
-        ' 25 columns with at most 20 per page: two pages, the second repeats group B for its last 5 columns.
-        Assert.Equal(2, CountOf(text, "Tiago Gomes"))
+        ' 25 columns with at most 20 per page: two pages, the second repeats group B for its last
+        ' 5 columns, and every student, past the 20th too, is on both pages.
         Assert.Equal(2, CountOf(text, "Área B"))
+        Assert.Equal(1, CountOf(text, "Área A"))
         Assert.Contains("B10", text)
+        Assert.Equal(2, CountOf(text, "Aluno 22"))
         Assert.Contains("Med. Nuno", text)
     End Sub
 
@@ -212,6 +215,38 @@ Public Class ReportTests
         Assert.Contains("Beatriz Cruz", text)
         Assert.Contains("Março", text)
         Assert.Contains("31", text)
+    End Sub
+
+    <Fact>
+    Public Sub EFA004b_SecondTableOnlyWithASixthModule()
+        Dim rpt As New EFA004b(New EFA004b.Construtor())
+
+        rpt.SetCabecalhoDaTabela(New EFA004b.NomeDisciplina With {.Disc6 = "  ", .Disc7 = "UFCD 7"})
+        Assert.False(rpt.MySource.MostraSegundaTabela)
+        rpt.SetCabecalhoDaTabela(New EFA004b.NomeDisciplina With {.Disc6 = "UFCD 6"})
+        Assert.True(rpt.MySource.MostraSegundaTabela)
+    End Sub
+
+    <Fact>
+    Public Sub EFA010b_FirstRecordFillsTheSeededEntryAndAseIsAppended()
+        Dim rpt As New EFA010b_Certidao_Matricula(New EFA010b_Certidao_Matricula.Construtor(), False)
+        rpt.AddSource({New EFA010b_Certidao_Matricula.Formula With {.NomeAluno = "Marta Dias", .PrintaASE = True, .Ase = "A"},
+                       New EFA010b_Certidao_Matricula.Formula With {.NomeAluno = "Luís Pinto"}})
+        rpt.SetToReport()
+
+        Dim text = Render(rpt)
+
+        Assert.Equal(2, CountOf(text, "certifica que:"))
+        Assert.Contains("Luís Pinto", text)
+        Assert.Contains("Escalão ASE: A", text)
+    End Sub
+
+    <Fact>
+    Public Sub EFA019_DirectorHiddenUnlessAsked()
+        Dim dados As New List(Of EFA019.Formula) From {New EFA019.Formula With {.NomeAluno = "Pedro Reis", .Diretor = "Dir. Marco"}}
+
+        Assert.DoesNotContain("Dir. Marco", Render(New EFA019(dados, New EFA019.Construtor With {.MostraDiretor = False})))
+        Assert.Contains("Dir. Marco", Render(New EFA019(dados, New EFA019.Construtor With {.MostraDiretor = True})))
     End Sub
 
     Friend Shared Function CountOf(text As String, part As String) As Integer
