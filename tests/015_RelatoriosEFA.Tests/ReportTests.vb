@@ -249,6 +249,28 @@ Public Class ReportTests
         Assert.Contains("Dir. Marco", Render(New EFA019(dados, New EFA019.Construtor With {.MostraDiretor = True})))
     End Sub
 
+    <Fact>
+    Public Sub EFA008_FundedCoursePutsTheFseLogoWhereTheSchoolChose()
+        Using png As New IO.MemoryStream()
+            Using logo As New Bitmap(2, 2)
+                logo.Save(png, Imaging.ImageFormat.Png)
+            End Using
+            DadosComuns.Escola.LogotipoFundoSocialEuropeu = png.ToArray()
+        End Using
+        DadosComuns.Escola.PosicaoLogotipoFundoSocialEuropeu = Enums.Posicao.Direita
+
+        Dim financiado As New EFA008_RelacaoDeTurma2(New EFA008_RelacaoDeTurma2.Construtor With {.CursoEcoFinanciado = True})
+        Dim semFinanciamento As New EFA008_RelacaoDeTurma2(New EFA008_RelacaoDeTurma2.Construtor())
+
+        Assert.IsAssignableFrom(Of Image)(LogoValue(financiado, "pbLogoDireita"))
+        Assert.Null(LogoValue(financiado, "pbLogoEsquerda"))
+        Assert.Null(LogoValue(semFinanciamento, "pbLogoDireita"))
+    End Sub
+
+    Private Shared Function LogoValue(rpt As Telerik.Reporting.Report, name As String) As Object
+        Return DirectCast(rpt.Items.Find(name, True).Single(), Telerik.Reporting.PictureBox).Value
+    End Function
+
     Friend Shared Function CountOf(text As String, part As String) As Integer
         Dim count = 0
         Dim i = text.IndexOf(part, StringComparison.Ordinal)
