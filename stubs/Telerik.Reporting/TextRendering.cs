@@ -1,7 +1,8 @@
 // Stand-in for the commercial Telerik Reporting library: the host's part for examples and tests.
 // TextRendering.Render(report) walks the report's sections and items and prints each visible
 // item's value, one line per item (a table prints one line per row, cells joined by " | ").
-// Plain "= Fields.A.B" paths and "{Fields.A.B}" inside text are resolved against the data
+// Plain "= Fields.A.B" paths (and "= ReportItem.DataObject[.A.B]", the same row) and "{Fields.A.B}"
+// inside text are resolved against the data
 // (the detail section once per row); any other expression is printed as written. Bindings with a
 // plain Fields path are applied, and ItemDataBinding/ItemDataBound are raised for text items.
 // It is not a renderer: no layout, no pages, no PDF.
@@ -26,7 +27,7 @@ namespace Telerik.Reporting
             return sb.ToString();
         }
 
-        private static readonly Regex PlainField = new Regex(@"^\s*=\s*Fields\.([\w.\[\]]+)\s*$");
+        private static readonly Regex PlainField = new Regex(@"^\s*=\s*(?:Fields|ReportItem\.DataObject)(?:\.([\w.\[\]]+))?\s*$");
         private static readonly Regex EmbeddedField = new Regex(@"\{\s*Fields\.([\w.\[\]]+)\s*\}");
 
         private static void RenderReport(Report report, object parentRow, StringBuilder sb, string indent)
@@ -222,7 +223,7 @@ namespace Telerik.Reporting
         {
             if (expression == null) return null;
             var m = PlainField.Match(expression);
-            if (m.Success) return Path(row, m.Groups[1].Value);
+            if (m.Success) return m.Groups[1].Success ? Path(row, m.Groups[1].Value) : row;
             if (expression.TrimStart().StartsWith("=")) return expression;
             return EmbeddedField.Replace(expression, x => Text(Path(row, x.Groups[1].Value)));
         }
