@@ -271,6 +271,19 @@ Public Class ReportTests
         Return DirectCast(rpt.Items.Find(name, True).Single(), Telerik.Reporting.PictureBox).Value
     End Function
 
+    <Fact>
+    Public Sub SetDadosComuns_ShowsTheSchoolContactsItHasAndHidesTheRest()
+        DadosComuns.Escola.Email = "geral@escola.pt"
+        DadosComuns.Escola.Morada = "Rua da Escola, 1"
+        DadosComuns.Escola.Telefone = " "
+
+        Dim text = Render(New EFA010b_Certidao_Matricula(New EFA010b_Certidao_Matricula.Construtor(), False))
+
+        Assert.Contains("Email: geral@escola.pt", text)
+        Assert.Contains("Rua da Escola, 1", text)
+        Assert.DoesNotContain("Telf:", text)
+    End Sub
+
     Friend Shared Function CountOf(text As String, part As String) As Integer
         Dim count = 0
         Dim i = text.IndexOf(part, StringComparison.Ordinal)

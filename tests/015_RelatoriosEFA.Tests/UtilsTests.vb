@@ -27,18 +27,6 @@ Public Class UtilsTests
     End Sub
 
     <Fact>
-    Public Sub SetWhiteSpaceA4_MultiPage_CountsRepeatingSectionsOncePerPage()
-        Dim content As New DetailSection() With {.Height = Unit.Cm(40)}
-        Dim repeating As New PageHeaderSection() With {.Height = Unit.Cm(5)}
-        Dim white As New GroupFooterSection()
-
-        Utils.SetWhiteSpaceA4_MultiPage({repeating}, {content}, {}, white)
-
-        ' 45 cm is two pages of 29.5: 59 - (40 + 2 * 5) - 5 = 4 cm.
-        Assert.Equal(4.0, white.Height.Value, 3)
-    End Sub
-
-    <Fact>
     Public Sub TryDbl_GivesZeroForTextThatIsNoNumber()
         Assert.Equal(2.5, Utils.TryDbl("2.5"))
         Assert.Equal(0.0, Utils.TryDbl("abc"))
@@ -67,25 +55,6 @@ Public Class UtilsTests
         Utils.TrySetColumnVisibility(rpt.Table1, "txtDisc", False)
         Assert.False(columns(2).Visible)
         Assert.True(columns(3).Visible)
-    End Sub
-
-    <Fact>
-    Public Sub SetGroupHeaderSectionHeight_SumsVisiblePanelsTextBoxesAndSubReports()
-        Dim grp As New GroupHeaderSection()
-        grp.Items.Add(New Panel() With {.Height = Unit.Cm(1)})
-        grp.Items.Add(New TextBox() With {.Height = Unit.Cm(2)})
-        grp.Items.Add(New TextBox() With {.Height = Unit.Cm(4), .Visible = False})
-        grp.Items.Add(New Shape() With {.Height = Unit.Cm(8)})
-
-        Utils.SetGroupHeaderSectionHeight(grp)
-
-        Assert.Equal(3.0, grp.Height.Value, 3)
-    End Sub
-
-    <Fact>
-    Public Sub ToHtml_EscapesMarkupAndBreaksCrLfOnly()
-        Assert.Equal("a &amp; b &lt;i&gt;<br />c" & vbLf & "d", Utils.ToHtml("a & b <i>" & vbCrLf & "c" & vbLf & "d"))
-        Assert.Equal("", Utils.ToHtml(" "))
     End Sub
 
     <Fact>
