@@ -35,7 +35,7 @@ class Program
 public class Inicial : Form
 {
     private readonly BarraCabecalho _barra = new BarraCabecalho { Dock = DockStyle.Top };
-    private readonly LinkLabel _aplicacoes = new LinkLabel { Text = "Aplicações", Dock = DockStyle.Top };
+    private readonly LinkLabel _aplicacoes = new LinkLabel { Text = "Aplicações", Dock = DockStyle.Top, Height = 20 };
     private readonly SingleSessionManager _manager;
     private int _idUtilizador;
 
