@@ -137,15 +137,15 @@ namespace galnevex.SingleSession.UI.Tests
         [Fact]
         public void SelectorListsTheOtherConfiguredAppsAndInovarSIGE()
         {
-            var host = WebHost.BeginRequest("http://localhost/pessoal/inicial.wgx");
-            SetApps("REP", "http://localhost/rep/", "PESSOAL", "http://localhost/pessoal/", "SGQ", "http://localhost/sgq/");
+            var host = WebHost.BeginRequest("http://localhost/rep/inicial.wgx");
+            SetApps("REP", "http://localhost/rep/", "SGQ", "http://localhost/sgq/", "SST", "http://localhost/sst/");
             var target = new Panel();
             using (var page = Page(target))
-            using (new SingleSessionManager(target, AppItem.PESSOAL, 7, null, "http://localhost/sige/"))
+            using (new SingleSessionManager(target, AppItem.REP, 7, null, "http://localhost/sige/"))
                 ClickAndUseSelector(target, selector =>
                 {
                     var entries = Entries(selector);
-                    Assert.Equal(new[] { "REP", "SGQ" }, entries.Take(2).Select(uc => uc.FindControl<Label>("lblName").Text));
+                    Assert.Equal(new[] { "SGQ", "SST" }, entries.Take(2).Select(uc => uc.FindControl<Label>("lblName").Text));
                     var sige = entries[2].FindControl<LinkLabel>("lnkLSIGE");
                     Assert.Equal(3, entries.Count);
                     Assert.True(sige.Visible);
