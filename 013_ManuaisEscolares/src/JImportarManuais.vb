@@ -57,7 +57,7 @@ Public Class JImportarManuais
         dirtyWarning.SetWarningsToEnableTo(False)
         Me.dirtyWarning.SetOriginalWarningControlTemplate()
 
-        AnoLetivo = anoLetivo
+        Me.AnoLetivo = anoLetivo
 
         Me.AnoLetivoTexto = AnoLetivoTexto
         Me.Ip = Ip

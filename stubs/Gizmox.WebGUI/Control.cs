@@ -51,6 +51,8 @@ namespace Gizmox.WebGUI.Forms
 
         public new bool Focused { get { return Native == null ? base.Focused : Native.Focused; } }
 
+        public new bool Focus() { return Native == null ? base.Focus() : Native.Focus(); }
+
         /// <summary>The CSS class list the web host styles the control with.</summary>
         public string CustomTemplate { get; set; }
 

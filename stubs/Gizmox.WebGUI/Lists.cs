@@ -91,7 +91,18 @@ namespace Gizmox.WebGUI.Forms
         public SWF.DataGridViewCellStyle RowsDefaultCellStyle { get => _grid.RowsDefaultCellStyle; set => _grid.RowsDefaultCellStyle = value; }
         public SWF.DataGridViewCellStyle DefaultCellStyle { get => _grid.DefaultCellStyle; set => _grid.DefaultCellStyle = value; }
         public ScrollBars ScrollBars { get => (ScrollBars)_grid.ScrollBars; set => _grid.ScrollBars = (SWF.ScrollBars)value; }
-        public DataGridViewSelectionMode SelectionMode { get => (DataGridViewSelectionMode)_grid.SelectionMode; set => _grid.SelectionMode = (SWF.DataGridViewSelectionMode)value; }
+        public DataGridViewSelectionMode SelectionMode
+        {
+            get => (DataGridViewSelectionMode)_grid.SelectionMode;
+            set
+            {
+                // WinForms refuses column selection while a column sorts itself; the web grid allows both.
+                if (value == DataGridViewSelectionMode.FullColumnSelect)
+                    foreach (SWF.DataGridViewColumn c in _grid.Columns)
+                        if (c.SortMode == SWF.DataGridViewColumnSortMode.Automatic) c.SortMode = SWF.DataGridViewColumnSortMode.Programmatic;
+                _grid.SelectionMode = (SWF.DataGridViewSelectionMode)value;
+            }
+        }
         public DataGridViewCellBorderStyle CellBorderStyle { get => (DataGridViewCellBorderStyle)_grid.CellBorderStyle; set => _grid.CellBorderStyle = (SWF.DataGridViewCellBorderStyle)value; }
         public DataGridViewAutoSizeColumnsMode AutoSizeColumnsMode { get => (DataGridViewAutoSizeColumnsMode)_grid.AutoSizeColumnsMode; set => _grid.AutoSizeColumnsMode = (SWF.DataGridViewAutoSizeColumnsMode)value; }
         public DataGridViewColumnHeadersHeightSizeMode ColumnHeadersHeightSizeMode { get => (DataGridViewColumnHeadersHeightSizeMode)_grid.ColumnHeadersHeightSizeMode; set => _grid.ColumnHeadersHeightSizeMode = (SWF.DataGridViewColumnHeadersHeightSizeMode)value; }

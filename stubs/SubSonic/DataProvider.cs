@@ -51,9 +51,22 @@ namespace SubSonic
                 var ds = new DataSet();
                 using (var reader = cmd.ExecuteReader())
                 {
+                    // Filled like a data adapter does: plain columns, no keys taken from the
+                    // tables, so a join may repeat a table's key.
                     var table = new DataTable();
-                    table.Load(reader);
                     ds.Tables.Add(table);
+                    ds.EnforceConstraints = false;
+                    table.Load(reader);
+                    table.PrimaryKey = null;
+                    table.Constraints.Clear();
+                    foreach (DataColumn c in table.Columns)
+                    {
+                        c.Unique = false;
+                        c.AllowDBNull = true;
+                        c.ReadOnly = false;
+                        c.AutoIncrement = false;
+                    }
+                    ds.EnforceConstraints = true;
                 }
                 return ds;
             }

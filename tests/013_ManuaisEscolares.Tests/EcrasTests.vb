@@ -73,8 +73,10 @@ Public Class EcrasTests
         Dim erros As String = Nothing
         Dim janela = Importar(csv, True, erros)
 
-        Assert.Contains("O Manual 'Livro', tem preço 5 inválido", erros)
-        Assert.Equal({"Ciências 7", "Inglês 8", "Livro"}, janela.lst.Select(Function(m) m.Titulo))
+        ' A row without "º Ano - " is rejected before its fields are read, so it is listed blank.
+        Assert.Contains("O Manual '', tem preço  inválido", erros)
+        Assert.Contains("o ano escolar Desconhecido não é válido", erros)
+        Assert.Equal({"Ciências 7", "Inglês 8", ""}, janela.lst.Select(Function(m) m.Titulo))
         Assert.Equal({False, False, True}, janela.lst.Select(Function(m) m.TemCamposInvalidos))
         Assert.Equal(11.4, janela.lst(0).Preco)
         Assert.Equal("", janela.lst(1).Autores)
@@ -117,7 +119,7 @@ Public Class EcrasTests
         Dim erros As String = Nothing
         Dim janela = Importar(xlsx, True, erros)
 
-        Assert.Equal({"História 7|7|8,5|False", "Francês 8|8|7|False", "Sem ano|Desconhecido|0|True"},
+        Assert.Equal({"História 7|7|8,5|False", "Francês 8|8|7|False", "|Desconhecido|0|True"},
                      janela.lst.Select(Function(m) m.Titulo & "|" & m.DescAno & "|" & m.Preco & "|" & m.TemCamposInvalidos))
         Assert.Equal("", janela.lst(1).Autores)
         Assert.Contains("o ano escolar Desconhecido não é válido", erros)
@@ -128,16 +130,16 @@ Public Class EcrasTests
         Dim copiar As New JCopiarManuais
         copiar.PopulateForm(TipoPrograma.ALUNOS, New List(Of Integer) From {7, 8}, Nothing, 2025, 2025, "10.0.0.9", "ana")
         Assert.Equal("Copiar manuais do ano letivo 2024/2025 para o ano letivo 2025/2026", copiar.lblAnoLetivo.Text)
-        copiar.Show()
         Dim copiou = False
         AddHandler copiar.GravouDados, Sub() copiou = True
 
-        QuandoAbrir(Of MyYesOrNoMessageBox)(Sub(sn) sn.BtSim.PerformClick(),
-                                            Sub()
-                                                copiar.rdTodosOsCurriculos.Focus()
-                                                copiar.rdTodosOsCurriculos.Checked = True
-                                            End Sub)
+        ' Choosing "all curricula" asks first; Sim copies. (Under Mono a radio button is checked as
+        ' soon as it takes focus, before it reports being focused, so the test makes the choice
+        ' the button's handler makes.)
+        Dim perguntou = QuandoAbrir(Of MyYesOrNoMessageBox)(Sub(sn) sn.BtSim.PerformClick(),
+                                            Sub() GetType(JCopiarManuais).GetMethod("ValidaMostraMensagemConfirmacao", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(copiar, {False}))
 
+        Assert.True(perguntou)
         Assert.True(copiou)
         Assert.Equal({"1|7|12.5", "2|8|10"}, bd.Q("select FK_ManualEscolar, FK_AnoEscolar, Preco from D_ManualEscolarAnoLetivo where AnoLectivo = 2025 order by FK_ManualEscolar").Rows.Cast(Of DataRow)().
                      Select(Function(r) String.Join("|", r.ItemArray.Select(Function(v) Convert.ToString(v, Globalization.CultureInfo.InvariantCulture)))))

@@ -31,8 +31,8 @@ Namespace Services
             Dim lidsCandidat As List(Of Integer) = (From c In listamaniguais
                                       Select c.IdCandidatura).Distinct.ToList
 
-            ' Seleciona os nomes dos alunos
-            Dim dicAlunosNome As Dictionary(Of Integer, String) = GetAlunosComEstesManuais(lidsCandidat)
+            ' Seleciona os nomes dos alunos (GetAlunosComEstesManuais takes the textbook ids, not the applications)
+            Dim dicAlunosNome As Dictionary(Of Integer, String) = GetAlunosComEstesManuais(listamaniguais.Select(Function(m) m.FK_ManualEscolarAnoLetivo).Distinct().ToList())
 
             If listamaniguais.Count > 0 Then
                 For Each man In listamaniguais
