@@ -89,6 +89,14 @@ namespace Gizmox.WebGUI.Forms
             }
         }
 
+        /// <summary>A size the code sets on a shown form resizes its window, as the page resizes its dialog.</summary>
+        protected override void SetBoundsCore(int x, int y, int width, int height, SWF.BoundsSpecified specified)
+        {
+            base.SetBoundsCore(x, y, width, height, specified);
+            if (_window != null && (specified & SWF.BoundsSpecified.Size) != 0 && _window.ClientSize != new Size(width, height))
+                _window.ClientSize = new Size(width, height);
+        }
+
         protected virtual void OnLoad(EventArgs e)
         {
             if (Load != null)
