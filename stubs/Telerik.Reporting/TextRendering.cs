@@ -23,16 +23,16 @@ namespace Telerik.Reporting
         public static string Render(Report report)
         {
             var sb = new StringBuilder();
-            RenderReport(report, null, sb, "");
+            RenderReport(report, sb, "");
             return sb.ToString();
         }
 
         private static readonly Regex PlainField = new Regex(@"^\s*=\s*(?:Fields|ReportItem\.DataObject)(?:\.([\w.\[\]]+))?\s*$");
         private static readonly Regex EmbeddedField = new Regex(@"\{\s*Fields\.([\w.\[\]]+)\s*\}");
 
-        private static void RenderReport(Report report, object parentRow, StringBuilder sb, string indent)
+        private static void RenderReport(Report report, StringBuilder sb, string indent)
         {
-            report.OnNeedDataSource(report);
+            if (report.DataSource == null) report.OnNeedDataSource(report);
             var rows = Rows(report.DataSource, null);
             var sections = report.Items.OfType<ReportSectionBase>().ToList();
             object first = rows.FirstOrDefault(), last = rows.LastOrDefault();
@@ -88,7 +88,7 @@ namespace Telerik.Reporting
                         break;
                     case SubReport sub:
                         if ((sub.ReportSource as InstanceReportSource)?.ReportDocument is Report inner)
-                            RenderReport(inner, row, sb, indent + "  ");
+                            RenderReport(inner, sb, indent + "  ");
                         break;
                     case Graph graph:
                         foreach (var r in Rows(graph.DataSource, row))
