@@ -301,7 +301,12 @@ namespace Telerik.Reporting
                 var property = target?.GetType().GetProperty(names[names.Length - 1]);
                 if (property == null || !property.CanWrite) continue;
                 if (value != null && !property.PropertyType.IsInstanceOfType(value))
-                    value = property.PropertyType == typeof(string) ? Text(value) : Convert.ChangeType(value, Nullable.GetUnderlyingType(property.PropertyType) ?? property.PropertyType, CultureInfo.InvariantCulture);
+                {
+                    var converter = System.ComponentModel.TypeDescriptor.GetConverter(property.PropertyType);
+                    value = property.PropertyType == typeof(string) ? Text(value)
+                        : value is string && converter.CanConvertFrom(typeof(string)) ? converter.ConvertFromInvariantString((string)value)
+                        : Convert.ChangeType(value, Nullable.GetUnderlyingType(property.PropertyType) ?? property.PropertyType, CultureInfo.InvariantCulture);
+                }
                 property.SetValue(target, value, null);
             }
         }
