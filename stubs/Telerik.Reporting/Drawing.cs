@@ -50,7 +50,7 @@ namespace Telerik.Reporting.Drawing
                 case UnitType.Inch: return 72;
                 case UnitType.Cm: return 72 / 2.54;
                 case UnitType.Mm: return 72 / 25.4;
-                case UnitType.Pixel: return 0.75;
+                case UnitType.Pixel: return 72 / DotsPerInch;
                 default: throw new InvalidOperationException("Unit type " + t + " has no absolute length.");
             }
         }
@@ -58,7 +58,10 @@ namespace Telerik.Reporting.Drawing
         public Unit To(UnitType target) => !set ? this : type == target ? this : new Unit(value * PointsPer(type) / PointsPer(target), target);
         private double In(UnitType target) => To(target).value;
 
+        /// <summary>Dots per inch used to turn pixels into lengths.</summary>
+        public const double DotsPerInch = 96;
         public Unit Add(Unit other) => this + other;
+        public static Unit Add(Unit a, Unit b) => a + b;
         public Unit Subtract(Unit other) => this - other;
         public Unit Multiply(double factor) => this * factor;
         public Unit Divide(double divisor) => this / divisor;

@@ -70,6 +70,18 @@ namespace Telerik.Reporting
             public bool Contains(string name) => this.Any(i => i.Name == name);
             public int IndexOf(string name) => this.ToList().FindIndex(i => i.Name == name);
 
+            /// <summary>Items of this type (or derived from it), searching nested items when recursive.</summary>
+            public ReportItemBase[] Find(Type type, bool recursive)
+            {
+                var found = new List<ReportItemBase>();
+                foreach (var i in this)
+                {
+                    if (type.IsInstanceOfType(i)) found.Add(i);
+                    if (recursive) found.AddRange(i.Items.Find(type, true));
+                }
+                return found.ToArray();
+            }
+
             /// <summary>Items with this name (case-insensitive), searching nested items when recursive.</summary>
             public ReportItemBase[] Find(string name, bool recursive)
             {
