@@ -1519,6 +1519,7 @@ Partial Public Class Relatorio
     Friend WithEvents HtmlTextBox2 As Telerik.Reporting.HtmlTextBox
     Friend WithEvents Panel1 As Telerik.Reporting.Panel
     Friend WithEvents TextBox1 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox2 As Telerik.Reporting.TextBox
     Friend WithEvents TextBox3 As Telerik.Reporting.TextBox
     Friend WithEvents TextBox4 As Telerik.Reporting.TextBox
     Friend WithEvents Panel2 As Telerik.Reporting.Panel

@@ -1,3 +1,0 @@
-Partial Public Class HorasExtraordinarias
-    Inherits Telerik.Reporting.Report
-End Class
