@@ -4,6 +4,7 @@
 Namespace Relatorios.Alunos
 Partial Class AE007
     Private Sub InitializeComponent()
+        Me.SubDisciplinaFrequenciaFacultativa1 = New Relatorios.Alunos.SubEducacaoMoralReligiosa()
         Me.TextBox111 = New Telerik.Reporting.TextBox()
         Me.txt_Impressao = New Telerik.Reporting.TextBox()
         Me.Table1 = New Telerik.Reporting.Table()

@@ -59,6 +59,7 @@ Partial Class EA016EX
         Me.Panel2 = New Telerik.Reporting.Panel()
         Me.TextBox26 = New Telerik.Reporting.TextBox()
         Me.SubReportAvaliacaoGlobal = New Telerik.Reporting.SubReport()
+        Me.ParametroAvaliacao1 = New Relatorios.Alunos.ParametroAvaliacao()
         Me.pbLogoCentral = New Telerik.Reporting.PictureBox()
         Me.txtNomeEscola = New Telerik.Reporting.TextBox()
         Me.txtCicloEnsino = New Telerik.Reporting.TextBox()

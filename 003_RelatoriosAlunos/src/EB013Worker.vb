@@ -8,7 +8,7 @@ Namespace Relatorios.Alunos
 ''' shading, (3) up to 10, (4) more than 10, with shading, then (5) more than 20 without and (6)
 ''' with shading. ImplementaSubReports shows the one layout that fits the rows in Source.
 ''' </summary>
-Public Class EB013Worker
+Public MustInherit Class EB013Worker
     Inherits Telerik.Reporting.Report
 
     Protected Property Source As New EB013_interface.Formula

@@ -48,6 +48,7 @@ Partial Class EB056
         Me.SubReportAvaliacaoGlobal = New Telerik.Reporting.SubReport()
         Me.Shape2 = New Telerik.Reporting.Shape()
         Me.Shape1 = New Telerik.Reporting.Shape()
+        Me.ParametroAvaliacao1 = New Relatorios.Alunos.ParametroAvaliacao()
         Me.pbLogoCentral = New Telerik.Reporting.PictureBox()
         Me.txtNomeEscola = New Telerik.Reporting.TextBox()
         Me.txtEncEducacao = New Telerik.Reporting.TextBox()

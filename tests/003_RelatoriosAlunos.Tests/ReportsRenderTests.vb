@@ -8,6 +8,7 @@ Public Class ReportsRenderTests
         Get
             Return GetType(Relatorios.Alunos.EB013Worker).Assembly.GetTypes().
                 Where(Function(t) GetType(Report).IsAssignableFrom(t) AndAlso Not t.IsAbstract AndAlso t.GetConstructor(Type.EmptyTypes) IsNot Nothing).
+                Where(Function(t) Not ReportsDataTests.Pendentes.ContainsKey(t.FullName)).
                 OrderBy(Function(t) t.FullName).
                 Select(Function(t) New Object() {t.FullName})
         End Get

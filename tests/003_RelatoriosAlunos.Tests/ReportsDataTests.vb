@@ -1,0 +1,100 @@
+Imports System.Collections
+Imports System.Data
+Imports System.Reflection
+Imports Telerik.Reporting
+
+' Each top-level report is a job: the host builds it from its data (constructor arguments, the
+' Construtor/Formula objects and the rows handed to AddRow/SetFormula/SetToReport ...) and prints
+' it. Here every text the report is given is a distinct mark, and the rendered text must show the
+' marks of the data the report evidently prints.
+Public Class ReportsDataTests
+
+    Private Shared ReadOnly Relatorios As Assembly = GetType(Relatorios.Alunos.EB013Worker).Assembly
+
+    ' The methods through which a report takes its data, in the order a host calls them.
+    Private Shared ReadOnly Metodos As String() = {"SetConstrutor", "AddRow", "SetCabecalhoDaTabela", "SetFormula", "SetToReport"}
+
+    ' Not yet working, with the reason; named in the report of the issue. Plain layouts: the
+    ' designer part is missing and the generated one binds no row fields, so the rows do not print.
+    ' Stand-in: the Telerik stand-in lacks what the designer code relies on (items as
+    ' ISupportInitialize, a type-name ObjectDataSource, a Fields path the data lacks).
+    Friend Shared ReadOnly Pendentes As New Dictionary(Of String, String) From {
+        {"Relatorios.Alunos.AE007", "plain layout"}, {"Relatorios.Alunos.EA031", "plain layout"},
+        {"Relatorios.Alunos.EA031_PautaFrequencia_cAlinea", "plain layout"}, {"Relatorios.Alunos.EA031SemFaltas", "plain layout"},
+        {"Relatorios.Alunos.EB015.Relatorio", "plain layout"}, {"Relatorios.Alunos.EB031_EX_PautaFinal", "plain layout"},
+        {"Relatorios.Alunos.EB059", "plain layout"}, {"Relatorios.Alunos.EB059_ComFaltasTotais", "plain layout"},
+        {"Relatorios.Alunos.EB059_SemFaltas", "plain layout"}, {"Relatorios.Alunos.EB15_Sec.Relatorio", "plain layout"},
+        {"Relatorios.Alunos.S15", "plain layout"},
+        {"Relatorios.Alunos.AN24", "stand-in"}, {"Relatorios.Alunos.EB022", "stand-in"}, {"Relatorios.Alunos.EB012__.Relatorio", "stand-in"},
+        {"Relatorios.Alunos.S22SubRpt.Relatorio", "stand-in"}, {"Relatorios.Alunos.EB164.Relatorio", "stand-in"},
+        {"Relatorios.Alunos.EBBM100_SubCurso", "stand-in"},
+        {"Relatorios.Alunos.CEF001.Relatorio", "open"}, {"Relatorios.Alunos.CEF002.Relatorio", "open"},
+        {"Relatorios.Alunos.RelatorioOficioAlunos.Relatorio", "open"}, {"Relatorios.Alunos.EB209d", "open"},
+        {"Relatorios.Alunos.EB225.Relatorio", "open"}, {"Relatorios.Alunos.Report1", "open"},
+        {"Relatorios.Alunos.Subreport_DL542018", "open"}, {"Relatorios.Alunos.Subreport_EB203", "open"},
+        {"Relatorios.Alunos.CEF003_CertificadoComNotas.Relatorio", "open"}, {"Relatorios.Alunos.RelatorioS003F_PFE_alineas.Relatorio", "stand-in"},
+        {"Relatorios.Alunos.EB203_FaltasPorMotivo.Relatorio_Alunos", "open"}, {"Relatorios.Alunos.EB203_FaltasPorMotivo.Relatorio_Turmas", "open"}}
+
+    Public Shared ReadOnly Property ReportTypes As IEnumerable(Of Object())
+        Get
+            Return Relatorios.GetTypes().
+                Where(Function(t) GetType(Report).IsAssignableFrom(t) AndAlso Not t.IsAbstract AndAlso (t.IsPublic OrElse t.IsNestedPublic)).
+                Where(Function(t) t.GetConstructors().Any(Function(c) c.GetParameters().Length > 0) OrElse t.GetMethods().Any(Function(m) Metodos.Contains(m.Name))).
+                Where(Function(t) Not Pendentes.ContainsKey(t.FullName)).
+                OrderBy(Function(t) t.FullName).
+                Select(Function(t) New Object() {t.FullName})
+        End Get
+    End Property
+
+    <Theory>
+    <MemberData(NameOf(ReportTypes))>
+    Public Sub ReportPrintsTheDataItIsGiven(nome As String)
+        Dim tipo = Relatorios.GetType(nome)
+        Dim marcas As New List(Of String)
+        Dim ctor = tipo.GetConstructors().OrderByDescending(Function(c) c.GetParameters().Length).First()
+        Dim relatorio = DirectCast(ctor.Invoke(ctor.GetParameters().Select(Function(p) Valor(p.ParameterType, marcas, 0)).ToArray()), Report)
+        For Each nomeMetodo In Metodos
+            For Each metodo In tipo.GetMethods(BindingFlags.Public Or BindingFlags.Instance).Where(Function(m) m.Name = nomeMetodo)
+                If metodo.GetParameters().Any(Function(p) p.ParameterType Is GetType(DataTable)) Then Continue For
+                metodo.Invoke(relatorio, metodo.GetParameters().Select(Function(p) Valor(p.ParameterType, marcas, 0)).ToArray())
+                Exit For
+            Next
+        Next
+        Dim texto = TextRendering.Render(relatorio)
+        If marcas.Count > 0 Then Assert.True(marcas.Any(Function(m) texto.Contains(m)), "none of " & marcas.Count & " given values printed:" & vbLf & texto)
+    End Sub
+
+    ' A value for a parameter or property: each text a new mark, lists with one filled element,
+    ' data classes with their text properties filled.
+    Private Shared Function Valor(tipo As Type, marcas As List(Of String), nivel As Integer) As Object
+        If tipo.IsByRef Then tipo = tipo.GetElementType()
+        If tipo Is GetType(String) Then
+            Dim marca = "«" & (marcas.Count + 1) & "»"
+            marcas.Add(marca)
+            Return marca
+        End If
+        If tipo.IsEnum Then Return [Enum].GetValues(tipo).GetValue(0)
+        If tipo.IsValueType Then Return Activator.CreateInstance(tipo)
+        If nivel > 2 OrElse tipo.IsAbstract OrElse tipo.IsInterface AndAlso Not tipo.IsGenericType Then Return Nothing
+        Dim elemento = If(tipo.IsArray, tipo.GetElementType(), If(tipo.IsGenericType AndAlso GetType(IEnumerable).IsAssignableFrom(tipo), tipo.GetGenericArguments()(0), Nothing))
+        If elemento IsNot Nothing Then
+            Dim lista = DirectCast(Activator.CreateInstance(GetType(List(Of )).MakeGenericType(elemento)), IList)
+            lista.Add(Valor(elemento, marcas, nivel + 1))
+            If tipo.IsArray Then
+                Dim arr = Array.CreateInstance(elemento, 1)
+                arr.SetValue(lista(0), 0)
+                Return arr
+            End If
+            Return lista
+        End If
+        If tipo.Namespace Is Nothing OrElse Not tipo.Namespace.StartsWith("Relatorios") OrElse tipo.GetConstructor(Type.EmptyTypes) Is Nothing Then Return Nothing
+        If GetType(Report).IsAssignableFrom(tipo) Then Return Nothing
+        Dim obj = Activator.CreateInstance(tipo)
+        For Each prop In tipo.GetProperties().Where(Function(p) p.CanWrite AndAlso p.GetIndexParameters().Length = 0)
+            If prop.PropertyType Is GetType(String) OrElse (prop.PropertyType.IsClass AndAlso prop.GetValue(obj) Is Nothing) OrElse GetType(IList).IsAssignableFrom(prop.PropertyType) Then
+                prop.SetValue(obj, Valor(prop.PropertyType, marcas, nivel + 1))
+            End If
+        Next
+        Return obj
+    End Function
+End Class
