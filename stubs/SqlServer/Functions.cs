@@ -57,7 +57,10 @@ namespace SqlServerStandIn
         }
     }
 
-    /// <summary>convert(type, value[, style]) for the types datetime/date and the text and integer types.</summary>
+    /// <summary>
+    /// convert(type, value[, style]) for the types datetime/date (from text in styles 103, 104,
+    /// 105 or ISO), the integer types and the text types (a date in style 120).
+    /// </summary>
     [SqliteFunction(Name = "convert", Arguments = -1, FuncType = FunctionType.Scalar)]
     public class ConvertFunction : SqliteFunction
     {
@@ -75,7 +78,9 @@ namespace SqlServerStandIn
                 case "int": case "bigint": case "smallint": case "tinyint":
                     return Convert.ToInt64(value, CultureInfo.InvariantCulture);
                 default:
-                    return Convert.ToString(value, CultureInfo.InvariantCulture);
+                    // Style 120 writes a date as yyyy-mm-dd hh:mi:ss.
+                    var date = style == 120 ? Dates.Parse(value, 0) : null;
+                    return date != null ? Dates.Format(date.Value) : Convert.ToString(value, CultureInfo.InvariantCulture);
             }
         }
     }
