@@ -76,7 +76,7 @@ namespace SqlServerStandIn
         /// <summary>
         /// Rewrites the T-SQL forms SQLite lacks: db.dbo.Table and db..Table (the databases named are
         /// added to <paramref name="databases"/> so the caller can attach them; the connection's own
-        /// database becomes main), dbo.Table, TOP n of a single select, getdate(), isnull(), len(),
+        /// database becomes main), dbo.Table, DELETE without FROM, TOP n of a single select, getdate(), isnull(), len(),
         /// N'' literals, + next to a string literal (concatenation), the type argument of
         /// datediff/convert (see Functions.cs) and "(select ...) union (select ...)".
         /// Text inside string literals is left alone.
@@ -98,6 +98,7 @@ namespace SqlServerStandIn
                 p = Regex.Replace(p, @"\bgetdate\s*\(\s*\)", "datetime('now','localtime')", RegexOptions.IgnoreCase);
                 p = Regex.Replace(p, @"\bisnull\s*\(", "ifnull(", RegexOptions.IgnoreCase);
                 p = Regex.Replace(p, @"\blen\s*\(", "length(", RegexOptions.IgnoreCase);
+                p = Regex.Replace(p, @"(^|;)(\s*)delete\s+(?!from\b|top\b)", "$1$2delete from ", RegexOptions.IgnoreCase);
                 p = Regex.Replace(p, @"\b(datediff)\s*\(\s*(\w+)\s*,", "$1('$2',", RegexOptions.IgnoreCase);
                 p = Regex.Replace(p, @"\b(convert)\s*\(\s*(\w+)\s*(?:\(\s*(?:\d+|max)\s*\))?\s*,", "$1('$2',", RegexOptions.IgnoreCase);
                 if (i + 1 < parts.Length)

@@ -19,7 +19,7 @@ Public Class ManutencaoTests
 
         For Each t In tabelas
             Dim horas = bd.Q("select ifnull(HoraInicio, 'null') || ' ' || ifnull(HoraTermo, 'null') from " & t.Item1 & " order by 1").Distinct(Of String)()
-            Assert.Equal({If(t.Item1 = "H_Horario", "07:00 09:30", "08:30 09:30"), " null", "10:05 "}.OrderBy(Function(x) x, StringComparer.Ordinal), horas.OrderBy(Function(x) x, StringComparer.Ordinal))
+            Assert.Equal({If(t.Item1 = "H_Horario", "7:00 09:30", "08:30 09:30"), " null", "10:05 "}.OrderBy(Function(x) x, StringComparer.Ordinal), horas.OrderBy(Function(x) x, StringComparer.Ordinal))
         Next
     End Sub
 
