@@ -352,7 +352,7 @@ namespace GalmelioDal.DALENSINOBASICO
 
     public partial class Curso : ActiveRecord<Curso>
     {
-        public static readonly TableSchema.Table Schema = new TableSchema.Table("C_Curso", DB.Provider.Name, "PK_Curso", "Nome", "Codigo_Interno", "CursoOficial", "AnoLectivoInicio", "AnoLectivoFim");
+        public static readonly TableSchema.Table Schema = new TableSchema.Table("C_Curso", DB.Provider.Name, "PK_Curso", "Nome", "Codigo_Interno", "CursoOficial", "FK_Nivel", "AnoLectivoInicio", "AnoLectivoFim");
         public override TableSchema.Table GetSchema() { return Schema; }
         public Curso() { }
         public Curso(object keyID) { LoadByKey(keyID); }
@@ -361,12 +361,14 @@ namespace GalmelioDal.DALENSINOBASICO
         public string Nome { get { return GetColumnValue<string>(Columns.Nome); } set { SetColumnValue(Columns.Nome, value); } }
         public int Codigo_Interno { get { return GetColumnValue<int>(Columns.Codigo_Interno); } set { SetColumnValue(Columns.Codigo_Interno, value); } }
         public bool CursoOficial { get { return GetColumnValue<bool>(Columns.CursoOficial); } set { SetColumnValue(Columns.CursoOficial, value); } }
+        public int Fk_Nivel { get { return GetColumnValue<int>(Columns.Fk_Nivel); } set { SetColumnValue(Columns.Fk_Nivel, value); } }
         public int AnoLectivoInicio { get { return GetColumnValue<int>(Columns.AnoLectivoInicio); } set { SetColumnValue(Columns.AnoLectivoInicio, value); } }
         public int AnoLectivoFim { get { return GetColumnValue<int>(Columns.AnoLectivoFim); } set { SetColumnValue(Columns.AnoLectivoFim, value); } }
         public static TableSchema.TableColumn Pk_CursoColumn { get { return Schema.GetColumn(Columns.Pk_Curso); } }
         public static TableSchema.TableColumn NomeColumn { get { return Schema.GetColumn(Columns.Nome); } }
         public static TableSchema.TableColumn Codigo_InternoColumn { get { return Schema.GetColumn(Columns.Codigo_Interno); } }
         public static TableSchema.TableColumn CursoOficialColumn { get { return Schema.GetColumn(Columns.CursoOficial); } }
+        public static TableSchema.TableColumn Fk_NivelColumn { get { return Schema.GetColumn(Columns.Fk_Nivel); } }
         public static TableSchema.TableColumn AnoLectivoInicioColumn { get { return Schema.GetColumn(Columns.AnoLectivoInicio); } }
         public static TableSchema.TableColumn AnoLectivoFimColumn { get { return Schema.GetColumn(Columns.AnoLectivoFim); } }
         public struct Columns
@@ -375,6 +377,7 @@ namespace GalmelioDal.DALENSINOBASICO
             public static readonly string Nome = "Nome";
             public static readonly string Codigo_Interno = "Codigo_Interno";
             public static readonly string CursoOficial = "CursoOficial";
+            public static readonly string Fk_Nivel = "FK_Nivel";
             public static readonly string AnoLectivoInicio = "AnoLectivoInicio";
             public static readonly string AnoLectivoFim = "AnoLectivoFim";
         }
