@@ -30,7 +30,7 @@ Public Class NotificacoesTransferenciaAlunos
         ' Setting the endpoint address in code replaces the address from the client's
         ' configuration for this call.
         serv.Endpoint.Address = New System.ServiceModel.EndpointAddress("https://services.example/TransferirAlunos/webservice.asmx")
-        Dim escola As New Escola
+        Dim escola As New Escola(1)
         ' The list is requested with this school's CodigoEscola.
         Dim l As ArrayOfString = serv.GetListOfStudentFileNamesToCallingSchool(escola.CodigoEscola)
         Dim titulo As String = ""

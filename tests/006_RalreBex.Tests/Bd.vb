@@ -63,9 +63,11 @@ Public Class Bd
 
     ''' <summary>
     ''' Points Mono's client configuration at a file with this test's pickup directory and the
-    ''' recipients' addresses (the runner's own config file is the one loaded otherwise).
+    ''' recipients' addresses, and the settings given as key, value pairs (the runner's own config
+    ''' file is the one loaded otherwise).
     ''' </summary>
-    Private Sub UsarConfig()
+    Public Sub UsarConfig(ParamArray definicoes As String())
+        Dim extra = String.Join("", Enumerable.Range(0, definicoes.Length \ 2).Select(Function(i) "<add key=""" & definicoes(2 * i) & """ value=""" & definicoes(2 * i + 1) & """ />"))
         Dim config = Path.Combine(Directorio, "test.config")
         File.WriteAllText(config,
 "<?xml version=""1.0""?>
@@ -76,7 +78,7 @@ Public Class Bd
     <add key=""Email.MisaRix"" value=""misarix@escola.test"" />
     <add key=""Email.RalmeNix"" value=""ralmenix@escola.test"" />
     <add key=""Email.RenneRix"" value=""rennerix@escola.test"" />
-    <add key=""Email.SoniaFigueirinhas"" value=""sonia@escola.test"" />
+    <add key=""Email.SoniaFigueirinhas"" value=""sonia@escola.test"" />" & extra & "
   </appSettings>
   <system.net>
     <mailSettings>
