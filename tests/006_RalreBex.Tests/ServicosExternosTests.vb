@@ -24,7 +24,7 @@ Public Class ServicosExternosTests
         For i = 1 To alunos
             File.WriteAllText(Path.Combine(bd.Directorio, "nuvem", "123456", "aluno" & i & ".xml"), "")
         Next
-        Using servidor As New TransferenciaNaNuvemStandIn.Servidor(PortaLivre(), Path.Combine(bd.Directorio, "nuvem"))
+        Using servidor As New WebServicesStandIn.TransferenciaNaNuvem(PortaLivre(), Path.Combine(bd.Directorio, "nuvem"))
             bd.UsarConfig("TransferenciaNaNuvem.Via", servidor.Url)
             Dim tarefa As New RalreBex.NotificacoesTransferenciaAlunos()
             tarefa.SetupDataConnections(bd.Ligacoes())
