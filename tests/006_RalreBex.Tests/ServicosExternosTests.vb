@@ -42,4 +42,41 @@ Public Class ServicosExternosTests
             Assert.Equal("Notificação Transferências", m("Remetente"))
         End If
     End Sub
+
+    Private Shared ReadOnly Sase As String() = {
+        "create table D_Configuracao (PK integer primary key, Sige3WebServiceURL text, UsaContabilidade int)",
+        "create table S_Log (PK integer primary key, Accao text, IdRegisto int, Tabela text, Descricao text, Ano int, IP text, Utilizador text, CreatedOn datetime)",
+        "create table P_Produto (PK_Produto integer primary key, NomeProduto text, FK_ProdutoOutroPrograma int)",
+        "create table P_ProdutoConfiguracao (PK_ProdutoConfiguracao integer primary key, FK_Produto int, FK_Sector int)",
+        "create table P_ProdutoSaida (PK_ProdutoSaida integer primary key, FK_ProdutoConfiguracao int, DataSaida datetime, Quantidade real, Documento text, ComunicarContabilidade int, CreatedBy text, CreatedOn datetime)"}
+
+    <Fact>
+    Public Sub SincronizacaoSige_SemLigacaoRegistaOErroSemEmail()
+        Dim bd As New Bd(Sase)
+        bd.X("insert into D_Configuracao values (1, 'http://127.0.0.1:" & PortaLivre() & "/SIGE3/webservice.asmx', 0)")
+
+        Call New RalreBex.SincronizacaoSigeExistencias().Run("ana", "ana (127.0.0.1)", New ProgressReporter())
+
+        Assert.Equal("ERRO SINCRONIZAÇÃO SIGE ana|ana (127.0.0.1)", bd.Q("select Accao || '|' || Utilizador from S_Log").FirstCell(""))
+        Assert.StartsWith("Não foi possível Ligar ao WebService.", bd.Q("select Descricao from S_Log").FirstCell(""))
+        Assert.Empty(bd.Emails())
+    End Sub
+
+    <Fact>
+    Public Sub Sige3Service_TrazAsSaidasNovasDoProduto()
+        Dim bd As New Bd(Sase)
+        bd.X("insert into P_Produto values (1, 'Leite', 77)", "insert into P_ProdutoConfiguracao values (5, 1, 20)", "insert into P_ProdutoConfiguracao values (6, 1, 3)",
+             "insert into P_ProdutoSaida (FK_ProdutoConfiguracao, DataSaida, Quantidade, Documento) values (6, '2024-10-01', 4, 'GS 1')")
+        File.WriteAllLines(Path.Combine(bd.Directorio, "saidas.csv"), {"77;2024-10-01;4;GS 1", "77;2024-10-02;2.5;GS 2", "78;2024-10-02;9;GS 3", "77;2024-11-20;1;GS 4"})
+        Using servidor As New WebServicesStandIn.Sige3(PortaLivre(), bd.Directorio)
+            Dim cliente = New GalmelioServices.SIGE3WebServiceConn.Sige3Connection().OpenConnection(servidor.Url)
+            Dim servico As New GalmelioServices.SASE.Sige3Service(servidor.Url)
+
+            Assert.Equal(Tuple.Create(True, "SIGE3 3.7"), servico.CheckExisteLigacaoSige3(cliente))
+            Assert.Equal(1, servico.SincronizeSaidaProdutoSige3_37(1, #9/30/2024#, #10/31/2024#, cliente, "ana", False, True, "ana"))
+        End Using
+
+        Assert.Equal({"2024-10-01 GS 1 0", "2024-10-02 GS 2 1"}, bd.Q("select substr(DataSaida, 1, 10) || ' ' || Documento || ' ' || ifnull(ComunicarContabilidade, 0) from P_ProdutoSaida where FK_ProdutoConfiguracao = 6 order by 1").Distinct(Of String)())
+        Assert.Equal(2.5, bd.Q("select Quantidade from P_ProdutoSaida where Documento = 'GS 2'").FirstCell(0.0))
+    End Sub
 End Class
