@@ -155,6 +155,12 @@ namespace SubSonic
             return (ListType)this;
         }
 
+        /// <summary>Saves every record of the list.</summary>
+        public void BatchSave()
+        {
+            foreach (var item in this) item.Save();
+        }
+
         public void LoadFromTable(DataTable table)
         {
             foreach (DataRow row in table.Rows)

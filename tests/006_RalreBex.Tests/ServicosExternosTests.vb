@@ -45,7 +45,7 @@ Public Class ServicosExternosTests
 
     Private Shared ReadOnly Sase As String() = {
         "create table D_Configuracao (PK integer primary key, Sige3WebServiceURL text, UsaContabilidade int)",
-        "create table S_Log (PK integer primary key, Accao text, IdRegisto int, Tabela text, Descricao text, Ano int, IP text, Utilizador text, CreatedOn datetime)",
+        "create table S_Log (PK_Log integer primary key, DescricaoLog text, FK_TabelaRegisto int, ValorInicial text, Alteracoes text, AnoEconomcio int, AnoLetivo int, NomeFicheiro text, Ficheiro blob, CreatedOn datetime, CreatedBy text)",
         "create table P_Produto (PK_Produto integer primary key, NomeProduto text, FK_ProdutoOutroPrograma int)",
         "create table P_ProdutoConfiguracao (PK_ProdutoConfiguracao integer primary key, FK_Produto int, FK_Sector int)",
         "create table P_ProdutoSaida (PK_ProdutoSaida integer primary key, FK_ProdutoConfiguracao int, DataSaida datetime, Quantidade real, Documento text, ComunicarContabilidade int, CreatedBy text, CreatedOn datetime)"}
@@ -57,8 +57,8 @@ Public Class ServicosExternosTests
 
         Call New RalreBex.SincronizacaoSigeExistencias().Run("ana", "ana (127.0.0.1)", New ProgressReporter())
 
-        Assert.Equal("ERRO SINCRONIZAÇÃO SIGE ana|ana (127.0.0.1)", bd.Q("select Accao || '|' || Utilizador from S_Log").FirstCell(""))
-        Assert.StartsWith("Não foi possível Ligar ao WebService.", bd.Q("select Descricao from S_Log").FirstCell(""))
+        Assert.Equal("ERRO SINCRONIZAÇÃO SIGE ana| » ana (127.0.0.1)", bd.Q("select DescricaoLog || '|' || CreatedBy from S_Log").FirstCell(""))
+        Assert.StartsWith("Não foi possível Ligar ao WebService.", bd.Q("select Alteracoes from S_Log").FirstCell(""))
         Assert.Empty(bd.Emails())
     End Sub
 

@@ -6,13 +6,21 @@ using Providers = GalmelioDal.SubSonicHelper.Provider.SubsonicProviderHelpers;
 
 namespace GalmelioServices.SASE
 {
-    /// <summary>The log of the school social services (SASE) application: table S_Log of the Sase database.</summary>
+    /// <summary>The log of the school social services (SASE) application: table S_Log (DALSASE.Log) of the Sase database.</summary>
     public class LogsService
     {
+        /// <summary>Logs an action on a record (table <paramref name="tabela"/>, key <paramref name="idRegisto"/>); the store keeps IP and user as "&lt;ip&gt; » &lt;user&gt;".</summary>
         public void SaveLog(string accao, int idRegisto, string tabela, string descricao, int ano, string ip, string utilizador)
         {
-            Bd.X(Providers.Sase, "insert into S_Log (Accao, IdRegisto, Tabela, Descricao, Ano, IP, Utilizador, CreatedOn) values (@accao, @id, @tabela, @descricao, @ano, @ip, @utilizador, @agora)",
-                "accao", accao, "id", idRegisto, "tabela", tabela ?? "", "descricao", descricao ?? "", "ano", ano, "ip", ip ?? "", "utilizador", utilizador ?? "", "agora", DateTime.Now);
+            var log = new GalmelioDal.DALSASE.Log
+            {
+                DescricaoLog = accao,
+                Fk_TabelaRegisto = idRegisto,
+                ValorInicial = tabela ?? "",
+                Alteracoes = descricao ?? "",
+                AnoEconomcio = ano
+            };
+            log.Save((ip ?? "") + " » " + (utilizador ?? ""));
         }
     }
 

@@ -18,11 +18,12 @@ namespace InovarDal.DALENSINOBASICO
     {
         public static readonly string Turma = "M_Turma";
         public static readonly string Disciplina = "C_Disciplina";
+        public static readonly string Log = "D_Log";
     }
 
     public partial class Turma : ActiveRecord<Turma>
     {
-        public static readonly TableSchema.Table Schema = new TableSchema.Table("M_Turma", DB.Provider.Name, "PK_Turma", "AnoLectivo", "FK_Ano", "Designacao", "FK_ProfessorDirectorTurma", "Previstas1P", "Previstas2P", "Previstas3P", "CreatedBy", "CreatedOn", "ModifiedBy", "ModifiedOn");
+        public static readonly TableSchema.Table Schema = new TableSchema.Table("M_Turma", DB.Provider.Name, "PK_Turma", "AnoLectivo", "FK_Ano", "FK_Escola", "Designacao", "FK_ProfessorDirectorTurma", "Previstas1P", "Previstas2P", "Previstas3P", "CreatedBy", "CreatedOn", "ModifiedBy", "ModifiedOn");
         public override TableSchema.Table GetSchema() { return Schema; }
         public Turma() { }
         public Turma(object keyID) { LoadByKey(keyID); }
@@ -30,6 +31,7 @@ namespace InovarDal.DALENSINOBASICO
         public int Pk_Turma { get { return GetColumnValue<int>(Columns.Pk_Turma); } set { SetColumnValue(Columns.Pk_Turma, value); } }
         public int AnoLectivo { get { return GetColumnValue<int>(Columns.AnoLectivo); } set { SetColumnValue(Columns.AnoLectivo, value); } }
         public int Fk_Ano { get { return GetColumnValue<int>(Columns.Fk_Ano); } set { SetColumnValue(Columns.Fk_Ano, value); } }
+        public int Fk_Escola { get { return GetColumnValue<int>(Columns.Fk_Escola); } set { SetColumnValue(Columns.Fk_Escola, value); } }
         public string Designacao { get { return GetColumnValue<string>(Columns.Designacao); } set { SetColumnValue(Columns.Designacao, value); } }
         public int Fk_ProfessorDirectorTurma { get { return GetColumnValue<int>(Columns.Fk_ProfessorDirectorTurma); } set { SetColumnValue(Columns.Fk_ProfessorDirectorTurma, value); } }
         public int Previstas1P { get { return GetColumnValue<int>(Columns.Previstas1P); } set { SetColumnValue(Columns.Previstas1P, value); } }
@@ -42,6 +44,7 @@ namespace InovarDal.DALENSINOBASICO
         public static TableSchema.TableColumn Pk_TurmaColumn { get { return Schema.GetColumn(Columns.Pk_Turma); } }
         public static TableSchema.TableColumn AnoLectivoColumn { get { return Schema.GetColumn(Columns.AnoLectivo); } }
         public static TableSchema.TableColumn Fk_AnoColumn { get { return Schema.GetColumn(Columns.Fk_Ano); } }
+        public static TableSchema.TableColumn Fk_EscolaColumn { get { return Schema.GetColumn(Columns.Fk_Escola); } }
         public static TableSchema.TableColumn DesignacaoColumn { get { return Schema.GetColumn(Columns.Designacao); } }
         public static TableSchema.TableColumn Fk_ProfessorDirectorTurmaColumn { get { return Schema.GetColumn(Columns.Fk_ProfessorDirectorTurma); } }
         public static TableSchema.TableColumn Previstas1PColumn { get { return Schema.GetColumn(Columns.Previstas1P); } }
@@ -56,6 +59,7 @@ namespace InovarDal.DALENSINOBASICO
             public static readonly string Pk_Turma = "PK_Turma";
             public static readonly string AnoLectivo = "AnoLectivo";
             public static readonly string Fk_Ano = "FK_Ano";
+            public static readonly string Fk_Escola = "FK_Escola";
             public static readonly string Designacao = "Designacao";
             public static readonly string Fk_ProfessorDirectorTurma = "FK_ProfessorDirectorTurma";
             public static readonly string Previstas1P = "Previstas1P";
@@ -92,4 +96,42 @@ namespace InovarDal.DALENSINOBASICO
     }
 
     public partial class DisciplinaCollection : ActiveList<Disciplina, DisciplinaCollection> { }
+
+    public partial class Log : ActiveRecord<Log>
+    {
+        public static readonly TableSchema.Table Schema = new TableSchema.Table("D_Log", DB.Provider.Name, "PK_Log", "IP", "Tipo", "Descricao", "Ficheiro", "NomeFicheiro", "CreatedOn", "CreatedBy");
+        public override TableSchema.Table GetSchema() { return Schema; }
+        public Log() { }
+        public Log(object keyID) { LoadByKey(keyID); }
+        public Log(string columnName, object columnValue) { LoadByParam(columnName, columnValue); }
+        public int Pk_Log { get { return GetColumnValue<int>(Columns.Pk_Log); } set { SetColumnValue(Columns.Pk_Log, value); } }
+        public string IP { get { return GetColumnValue<string>(Columns.IP); } set { SetColumnValue(Columns.IP, value); } }
+        public string Tipo { get { return GetColumnValue<string>(Columns.Tipo); } set { SetColumnValue(Columns.Tipo, value); } }
+        public string Descricao { get { return GetColumnValue<string>(Columns.Descricao); } set { SetColumnValue(Columns.Descricao, value); } }
+        public byte[] Ficheiro { get { return GetColumnValue<byte[]>(Columns.Ficheiro); } set { SetColumnValue(Columns.Ficheiro, value); } }
+        public string NomeFicheiro { get { return GetColumnValue<string>(Columns.NomeFicheiro); } set { SetColumnValue(Columns.NomeFicheiro, value); } }
+        public DateTime CreatedOn { get { return GetColumnValue<DateTime>(Columns.CreatedOn); } set { SetColumnValue(Columns.CreatedOn, value); } }
+        public string CreatedBy { get { return GetColumnValue<string>(Columns.CreatedBy); } set { SetColumnValue(Columns.CreatedBy, value); } }
+        public static TableSchema.TableColumn Pk_LogColumn { get { return Schema.GetColumn(Columns.Pk_Log); } }
+        public static TableSchema.TableColumn IPColumn { get { return Schema.GetColumn(Columns.IP); } }
+        public static TableSchema.TableColumn TipoColumn { get { return Schema.GetColumn(Columns.Tipo); } }
+        public static TableSchema.TableColumn DescricaoColumn { get { return Schema.GetColumn(Columns.Descricao); } }
+        public static TableSchema.TableColumn FicheiroColumn { get { return Schema.GetColumn(Columns.Ficheiro); } }
+        public static TableSchema.TableColumn NomeFicheiroColumn { get { return Schema.GetColumn(Columns.NomeFicheiro); } }
+        public static TableSchema.TableColumn CreatedOnColumn { get { return Schema.GetColumn(Columns.CreatedOn); } }
+        public static TableSchema.TableColumn CreatedByColumn { get { return Schema.GetColumn(Columns.CreatedBy); } }
+        public struct Columns
+        {
+            public static readonly string Pk_Log = "PK_Log";
+            public static readonly string IP = "IP";
+            public static readonly string Tipo = "Tipo";
+            public static readonly string Descricao = "Descricao";
+            public static readonly string Ficheiro = "Ficheiro";
+            public static readonly string NomeFicheiro = "NomeFicheiro";
+            public static readonly string CreatedOn = "CreatedOn";
+            public static readonly string CreatedBy = "CreatedBy";
+        }
+    }
+
+    public partial class LogCollection : ActiveList<Log, LogCollection> { }
 }
