@@ -109,6 +109,24 @@ Public Class NotificacoesTests
         Assert.Equal(1, bd.Q("select count(*) from D_Log where Tipo = 'd643c382-e2e9-4638-8e94-5b5ecedfafeb'").FirstCell(0))
     End Sub
 
+    <Theory>
+    <InlineData(29, 0)>
+    <InlineData(31, 1)>
+    Public Sub NotificarCriteriosDuplicados_VoltaACorrerPassadosTrintaDias(diasDesdeAUltima As Integer, emails As Integer)
+        Dim bd As New Bd(TabelaCriterios, Escola)
+        bd.X("insert into D_Escola (PK_Escola, Nome) values (1, 'Escola')", "insert into AnosCriteriosAvaliacaoStructure values (1)",
+             "insert into D_Log (Tipo, CreatedOn) values ('d643c382-e2e9-4638-8e94-5b5ecedfafeb', '" & Now.AddDays(-diasDesdeAUltima).ToString("yyyy-MM-dd HH:mm:ss") & "')")
+        For i = 1 To 15
+            bd.X("insert into AnosCriteriosAvaliacaoStructure select PK + (select max(PK) from AnosCriteriosAvaliacaoStructure) from AnosCriteriosAvaliacaoStructure")
+        Next
+        Dim tarefa As New RalreBex.NotificarCriteriosDuplicados()
+        tarefa.SetupDataConnections(bd.Ligacoes())
+
+        tarefa.Run()
+
+        Assert.Equal(emails, bd.Emails().Count)
+    End Sub
+
     <Fact>
     Public Sub NotificarFotosAlunosDanificadas_EnviaOsAlunosComFotoVaziaOuANulos()
         Dim bd As New Bd("create table Imagem (PK_Imagem integer primary key, FK_Aluno int, Imagem blob)", "create table I_IdentAluno (PK_IdentAluno integer primary key, NumeroProcesso int, Nome text)")
