@@ -18,6 +18,12 @@ Public Class Bd
         Directorio = Path.Combine(Path.GetTempPath(), "ralrebex-" & Guid.NewGuid().ToString("N"))
         Correio = Path.Combine(Directorio, "mail")
         Directory.CreateDirectory(Correio)
+        AddHandler AppDomain.CurrentDomain.ProcessExit, Sub()
+                                                            Try
+                                                                Directory.Delete(Directorio, True)
+                                                            Catch ex As IOException
+                                                            End Try
+                                                        End Sub
         Ligacao = "Data Source=standin:" & Directorio & ";Initial Catalog=Escola"
         For Each item As BdItem In [Enum].GetValues(GetType(BdItem))
             SQL.SetConnectionString(item, Ligacao)
