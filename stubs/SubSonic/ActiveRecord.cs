@@ -155,11 +155,10 @@ namespace SubSonic
             return (ListType)this;
         }
 
-        /// <summary>Saves every item of the list.</summary>
+        /// <summary>Saves every record of the list.</summary>
         public void BatchSave()
         {
-            foreach (var item in this)
-                item.Save();
+            foreach (var item in this) item.Save();
         }
 
         public void LoadFromTable(DataTable table)

@@ -143,7 +143,7 @@ Public Class EcrasTests
         Assert.True(copiou)
         Assert.Equal({"1|7|12.5", "2|8|10"}, bd.Q("select FK_ManualEscolar, FK_AnoEscolar, Preco from D_ManualEscolarAnoLetivo where AnoLectivo = 2025 order by FK_ManualEscolar").Rows.Cast(Of DataRow)().
                      Select(Function(r) String.Join("|", r.ItemArray.Select(Function(v) Convert.ToString(v, Globalization.CultureInfo.InvariantCulture)))))
-        Assert.Equal("COPIA DE MANUAIS DE UM ANO LETIVO PARA OUTRO", bd.Q("select Tipo from L_Log").Rows(0)(0))
+        Assert.Equal("COPIA DE MANUAIS DE UM ANO LETIVO PARA OUTRO", bd.Q("select Tipo from D_Log").Rows(0)(0))
 
         ' A second copy finds both already there and copies nothing.
         Dim erros = New ManuaisGeral().CopiaManuaisDoAnoLetivo(Nothing, 2024, 2025, "ana")

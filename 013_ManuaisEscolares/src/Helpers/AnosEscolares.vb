@@ -1,3 +1,5 @@
+Imports InovarDal.DALIDENT
+
 ''' <summary>
 ''' The school grades (NomeAnoEscolar) by id and by name.
 ''' </summary>
