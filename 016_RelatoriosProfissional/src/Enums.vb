@@ -9,6 +9,7 @@ Public Class Enums
         Classica
         Semestral
         Trimestral
+        Anual
     End Enum
 
 End Class

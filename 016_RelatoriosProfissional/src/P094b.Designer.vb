@@ -385,7 +385,7 @@ Partial Class P094b
         '
         'ObjectDataSource1
         '
-        Me.ObjectDataSource1.DataSource = GetType(P094.Source)
+        Me.ObjectDataSource1.DataSource = GetType(P094b.Source)
         Me.ObjectDataSource1.Name = "ObjectDataSource1"
         '
         'Table1

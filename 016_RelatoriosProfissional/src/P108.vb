@@ -11,8 +11,6 @@ Partial Public Class P108
     Private WithEvents TextBox48 As Telerik.Reporting.TextBox
     Private WithEvents SubReportLegendaEnquadramento1 As Telerik.Reporting.SubReport
 
-    Private Property txtNomeCursoAnoInicioFim As Telerik.Reporting.TextBox
-    Private Property txtNomeMod As Telerik.Reporting.TextBox
 
 #Region "Construtores"
 

@@ -232,5 +232,17 @@ Partial Public Class P14
         ''' number rather than being slotted in by name.
         ''' </summary>
         P14_Propostas = 11
+        PeriodoDisciplina = 12
+        PeriodoAnoDisciplina = 13
+        InteiroDisciplina = 14
+        InteiroAnoDisciplina = 15
+        PeriodoDisciplinaEMR = 16
+        PeriodoAnoDisciplinaEMR = 17
+        InteiroDisciplinaEMR = 18
+        InteiroAnoDisciplinaEMR = 19
+        PeriodoDisciplinaIF = 20
+        PeriodoAnoDisciplinaIF = 21
+        PropostaAula = 22
+        PropostasAvaliacao = 23
     End Enum
 End Class

@@ -4,6 +4,7 @@ Partial Public Class P16
     Partial Public Class Formula
 
         Partial Public Class Dados
+            Public Property MostraSegundaTabela As Boolean
             Public Property Nome As String
             Public Property C1 As String
             Public Property C2 As String

@@ -6,17 +6,6 @@ Imports MilaLia.Core.Extensions
 Partial Public Class P29
     Inherits Telerik.Reporting.Report
 
-    Private Property txtDisc1 As Telerik.Reporting.TextBox
-    Private Property txtDisc2 As Telerik.Reporting.TextBox
-    Private Property txtDisc4 As Telerik.Reporting.TextBox
-    Private Property txtDisc3 As Telerik.Reporting.TextBox
-    Private Property txtDisc5 As Telerik.Reporting.TextBox
-    Private Property txtNomeMod As Telerik.Reporting.TextBox
-    Private Property txtDisc11 As Telerik.Reporting.TextBox
-    Private Property txtDisc21 As Telerik.Reporting.TextBox
-    Private Property txtDisc41 As Telerik.Reporting.TextBox
-    Private Property txtDisc31 As Telerik.Reporting.TextBox
-    Private Property txtDisc51 As Telerik.Reporting.TextBox
     Private WithEvents TextBox70 As Telerik.Reporting.TextBox
     Private WithEvents TextBox71 As Telerik.Reporting.TextBox
     Private WithEvents TextBox72 As Telerik.Reporting.TextBox

@@ -50,9 +50,6 @@ Partial Public Class P42
         AddSource(source.ToTypedList(Of Formula))
     End Sub
 
-#Region "Métodos de Acesso / Propriedades"
-    Friend Property MySource As Source
-#End Region
 
     Public Class Source
         Public Property DataSource As List(Of Formula)

@@ -425,7 +425,7 @@ Public Class P58_bc
         'This call is required by the designer.
         InitializeComponent()
 
-        Me.SetDadosComuns
+        Utils.SetDadosComuns(Me)
 
 
         ' Joined with a comma and no space, so Data "A" and Localidade "B" print as "A,B".

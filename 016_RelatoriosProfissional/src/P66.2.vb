@@ -14,44 +14,6 @@ Partial Public Class P66
     Private WithEvents pbLogoDireita As Telerik.Reporting.PictureBox
     Private WithEvents pbLogoEsquerda As Telerik.Reporting.PictureBox
     Private WithEvents txtNomeEscola As Telerik.Reporting.TextBox
-    Private Property txtAula1 As Telerik.Reporting.TextBox
-    Private Property txtAula2 As Telerik.Reporting.TextBox
-    Private Property txtAula3 As Telerik.Reporting.TextBox
-    Private Property txtAula4 As Telerik.Reporting.TextBox
-    Private Property txtAula5 As Telerik.Reporting.TextBox
-    Private Property txtAula7 As Telerik.Reporting.TextBox
-    Private Property txtAula6 As Telerik.Reporting.TextBox
-    Private Property txtAula8 As Telerik.Reporting.TextBox
-    Private Property txtAula9 As Telerik.Reporting.TextBox
-    Private Property txtAula10 As Telerik.Reporting.TextBox
-    Private Property txtAula11 As Telerik.Reporting.TextBox
-    Private Property txtAula12 As Telerik.Reporting.TextBox
-    Private Property txtDia2 As Telerik.Reporting.TextBox
-    Private Property txtDia1 As Telerik.Reporting.TextBox
-    Private Property txtDia3 As Telerik.Reporting.TextBox
-    Private Property txtDia4 As Telerik.Reporting.TextBox
-    Private Property txtDia5 As Telerik.Reporting.TextBox
-    Private Property txtDia6 As Telerik.Reporting.TextBox
-    Private Property txtDia7 As Telerik.Reporting.TextBox
-    Private Property txtDia8 As Telerik.Reporting.TextBox
-    Private Property txtDia9 As Telerik.Reporting.TextBox
-    Private Property txtDia10 As Telerik.Reporting.TextBox
-    Private Property txtDia11 As Telerik.Reporting.TextBox
-    Private Property txtDia12 As Telerik.Reporting.TextBox
-    Private Property txtModulo1 As Telerik.Reporting.TextBox
-    Private Property txtModulo2 As Telerik.Reporting.TextBox
-    Private Property txtModulo3 As Telerik.Reporting.TextBox
-    Private Property txtModulo4 As Telerik.Reporting.TextBox
-    Private Property txtModulo5 As Telerik.Reporting.TextBox
-    Private Property txtModulo6 As Telerik.Reporting.TextBox
-    Private Property txtModulo7 As Telerik.Reporting.TextBox
-    Private Property txtModulo8 As Telerik.Reporting.TextBox
-    Private Property txtModulo9 As Telerik.Reporting.TextBox
-    Private Property txtModulo10 As Telerik.Reporting.TextBox
-    Private Property txtModulo11 As Telerik.Reporting.TextBox
-    Private Property txtModulo12 As Telerik.Reporting.TextBox
-    Private Property txtNomeMod As Telerik.Reporting.TextBox
-    Private Property txtNomeTurma As Telerik.Reporting.TextBox
 
 #Region "Construtor"
 

@@ -257,7 +257,7 @@ Partial Class Relatorio
         '
         'ObjectDataSource1
         '
-        Me.ObjectDataSource1.DataSource = GetType(P03_pauta_recuperacao_modulo.Formula)
+        Me.ObjectDataSource1.DataSource = GetType(P03c_modulo_comTurma.Formula)
         Me.ObjectDataSource1.Name = "ObjectDataSource1"
         '
         'ReportFooterSection1

@@ -23,14 +23,6 @@ Partial Public Class Relatorio
     Private WithEvents txtDisc11_4 As Telerik.Reporting.TextBox
     Private WithEvents txtDisc12_4 As Telerik.Reporting.TextBox
 
-    ''' <summary>
-    ''' Header boxes filled once in the constructor from Construtor. None of them changes after
-    ''' construction.
-    ''' </summary>
-    Private Property txtNomeCursoAnoInicioFim As Telerik.Reporting.TextBox
-    Private Property txtAnoLetivo As Telerik.Reporting.TextBox
-    Private Property txtNomeTurma As Telerik.Reporting.TextBox
-    Private Property txtNomeMod As Telerik.Reporting.TextBox
 
     ''' <summary>
     ''' Builds the roster header from dados. The text boxes must be set only after

@@ -379,11 +379,5 @@ Partial Public Class Relatorio
         ' MySource, the same instance that AddSource and SetCabecalhoDaTabela write to.
         Me.DataSource = MySource
     End Sub
-
-    ''' <summary>
-    ''' AddSource, SetCabecalhoDaTabela and SetToReport all act on this one instance. Its row data
-    ''' and its MostraSegundaTabela flag are both read from here once the report is bound.
-    ''' </summary>
-    Friend WithEvents MySource As Source
 End Class
 End Namespace
