@@ -3,7 +3,11 @@ Partial Class P26
 
     Private Sub InitializeComponent()
         Me.pbLogoEsquerda = New Telerik.Reporting.PictureBox()
+        Me.pbLogoDireita = New Telerik.Reporting.PictureBox()
         Me.pbLogoMinTrabalho = New Telerik.Reporting.PictureBox()
+        Me.pbLogoMinEducacao = New Telerik.Reporting.PictureBox()
+        Me.pbLogoSoMinTrabalho = New Telerik.Reporting.PictureBox()
+        Me.pbLogoSoMinEducacao = New Telerik.Reporting.PictureBox()
         Me.txtNomeEscola = New Telerik.Reporting.TextBox()
         Me.Shape1 = New Telerik.Reporting.Shape()
         Me.txtNomeCursoAnoInicioFim = New Telerik.Reporting.TextBox()
@@ -123,21 +127,49 @@ Partial Class P26
         '
         'pbLogoEsquerda
         '
-        Me.pbLogoEsquerda.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0R), Telerik.Reporting.Drawing.Unit.Cm(0R))
+        Me.pbLogoEsquerda.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0.0R), Telerik.Reporting.Drawing.Unit.Cm(0.0R))
         Me.pbLogoEsquerda.Name = "pbLogoEsquerda"
         Me.pbLogoEsquerda.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(1.8R), Telerik.Reporting.Drawing.Unit.Cm(1.7R))
         Me.pbLogoEsquerda.Sizing = Telerik.Reporting.Drawing.ImageSizeMode.ScaleProportional
         '
+        'pbLogoDireita
+        '
+        Me.pbLogoDireita.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(25.9R), Telerik.Reporting.Drawing.Unit.Cm(0.0R))
+        Me.pbLogoDireita.Name = "pbLogoDireita"
+        Me.pbLogoDireita.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(1.8R), Telerik.Reporting.Drawing.Unit.Cm(1.7R))
+        Me.pbLogoDireita.Sizing = Telerik.Reporting.Drawing.ImageSizeMode.ScaleProportional
+        '
         'pbLogoMinTrabalho
         '
-        Me.pbLogoMinTrabalho.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(12.0R), Telerik.Reporting.Drawing.Unit.Cm(0.4R))
+        Me.pbLogoMinTrabalho.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(11.95R), Telerik.Reporting.Drawing.Unit.Cm(0.6R))
         Me.pbLogoMinTrabalho.Name = "pbLogoMinTrabalho"
         Me.pbLogoMinTrabalho.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(3.8R), Telerik.Reporting.Drawing.Unit.Cm(0.9R))
         Me.pbLogoMinTrabalho.Sizing = Telerik.Reporting.Drawing.ImageSizeMode.ScaleProportional
         '
+        'pbLogoMinEducacao
+        '
+        Me.pbLogoMinEducacao.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(11.95R), Telerik.Reporting.Drawing.Unit.Cm(0.6R))
+        Me.pbLogoMinEducacao.Name = "pbLogoMinEducacao"
+        Me.pbLogoMinEducacao.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(3.8R), Telerik.Reporting.Drawing.Unit.Cm(0.9R))
+        Me.pbLogoMinEducacao.Sizing = Telerik.Reporting.Drawing.ImageSizeMode.ScaleProportional
+        '
+        'pbLogoSoMinTrabalho
+        '
+        Me.pbLogoSoMinTrabalho.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(11.95R), Telerik.Reporting.Drawing.Unit.Cm(0.6R))
+        Me.pbLogoSoMinTrabalho.Name = "pbLogoSoMinTrabalho"
+        Me.pbLogoSoMinTrabalho.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(3.8R), Telerik.Reporting.Drawing.Unit.Cm(0.9R))
+        Me.pbLogoSoMinTrabalho.Sizing = Telerik.Reporting.Drawing.ImageSizeMode.ScaleProportional
+        '
+        'pbLogoSoMinEducacao
+        '
+        Me.pbLogoSoMinEducacao.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(11.95R), Telerik.Reporting.Drawing.Unit.Cm(0.6R))
+        Me.pbLogoSoMinEducacao.Name = "pbLogoSoMinEducacao"
+        Me.pbLogoSoMinEducacao.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(3.8R), Telerik.Reporting.Drawing.Unit.Cm(0.9R))
+        Me.pbLogoSoMinEducacao.Sizing = Telerik.Reporting.Drawing.ImageSizeMode.ScaleProportional
+        '
         'txtNomeEscola
         '
-        Me.txtNomeEscola.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0R), Telerik.Reporting.Drawing.Unit.Cm(1.8R))
+        Me.txtNomeEscola.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0.0R), Telerik.Reporting.Drawing.Unit.Cm(1.8R))
         Me.txtNomeEscola.Name = "txtNomeEscola"
         Me.txtNomeEscola.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(27.7R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.txtNomeEscola.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(8.0R)
@@ -630,7 +662,7 @@ Partial Class P26
         'pageHeaderSection1
         '
         Me.pageHeaderSection1.Height = Telerik.Reporting.Drawing.Unit.Cm(4.9R)
-        Me.pageHeaderSection1.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.pbLogoEsquerda, Me.pbLogoMinTrabalho, Me.txtNomeEscola, Me.Shape1, Me.txtNomeCursoAnoInicioFim, Me.Shape2, Me.TextBox2, Me.txtAnoLetivo, Me.TextBox5, Me.txtNomeTurma, Me.Panel1})
+        Me.pageHeaderSection1.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.pbLogoEsquerda, Me.pbLogoDireita, Me.pbLogoMinTrabalho, Me.pbLogoMinEducacao, Me.pbLogoSoMinTrabalho, Me.pbLogoSoMinEducacao, Me.txtNomeEscola, Me.Shape1, Me.txtNomeCursoAnoInicioFim, Me.Shape2, Me.TextBox2, Me.txtAnoLetivo, Me.TextBox5, Me.txtNomeTurma, Me.Panel1})
         Me.pageHeaderSection1.Name = "pageHeaderSection1"
         '
         'TextBox58
