@@ -18,9 +18,9 @@ namespace MilaLia.Core
     /// SetConnectionString or taken from the config file's connection string of the same name.
     /// SQL Server is reached through System.Data.SqlClient; BdItem.SQLite is a SQLite file; a
     /// connection string of the form "Data Source=standin:&lt;directory&gt;;Initial Catalog=&lt;db&gt;"
-    /// goes to the SQL Server stand-in (stubs/SqlServer). VB code imports it like a module.
+    /// goes to the SQL Server stand-in (stubs/SqlServer). VB code reaches Q, Parameter, EmptyParam
+    /// and CanConnectTo unqualified through SQLModule.
     /// </summary>
-    [StandardModule]
     public static class SQL
     {
         private static readonly Dictionary<BdItem, string> ConnectionStrings = new Dictionary<BdItem, string>();
@@ -62,7 +62,7 @@ namespace MilaLia.Core
         public static string GetBdName(BdItem bd)
         {
             var cs = GetConnectionString(bd);
-            if (string.IsNullOrEmpty(cs)) return bd.ToString();
+            if (string.IsNullOrEmpty(cs)) throw new InvalidOperationException("No connection string for " + bd);
             var b = new DbConnectionStringBuilder { ConnectionString = cs };
             object name;
             if (b.TryGetValue("Initial Catalog", out name) || b.TryGetValue("Database", out name)) return Convert.ToString(name);
@@ -181,6 +181,13 @@ namespace MilaLia.Core
         /// </summary>
         private static DataTable Fill(IDataReader reader)
         {
+            var names = new string[reader.FieldCount];
+            var declared = new Type[reader.FieldCount];
+            for (var i = 0; i < reader.FieldCount; i++)
+            {
+                names[i] = reader.GetName(i);
+                declared[i] = reader.GetFieldType(i) ?? typeof(object);
+            }
             var rows = new List<object[]>();
             while (reader.Read())
             {
@@ -189,14 +196,13 @@ namespace MilaLia.Core
                 rows.Add(values);
             }
             var table = new DataTable();
-            for (var i = 0; i < reader.FieldCount; i++)
+            for (var i = 0; i < names.Length; i++)
             {
                 var types = rows.Select(r => r[i]).Where(v => v != null && !(v is DBNull)).Select(v => v.GetType()).Distinct().ToList();
-                var type = types.Count == 1 ? types[0] : reader.GetFieldType(i) ?? typeof(object);
+                var type = types.Count == 1 ? types[0] : declared[i];
                 if (types.Count > 1 && !rows.All(r => Converts(r[i], type))) type = typeof(object);
-                var name = reader.GetName(i);
-                var unique = name;
-                for (var n = 1; table.Columns.Contains(unique); n++) unique = name + n;
+                var unique = names[i];
+                for (var n = 1; table.Columns.Contains(unique); n++) unique = names[i] + n;
                 table.Columns.Add(unique, type);
             }
             foreach (var values in rows)
