@@ -49,6 +49,15 @@ namespace Telerik.Reporting
         public string DocumentMapText { get; set; }
         public string Bookmark { get; set; }
         public string ToolTip { get; set; }
+        public PointU Location { get; set; }
+        public SizeU Size { get; set; }
+        public Unit Left { get => Location.X; set => Location = new PointU(value, Location.Y); }
+        public Unit Top { get => Location.Y; set => Location = new PointU(Location.X, value); }
+        public Unit Width { get => Size.Width; set => Size = new SizeU(value, Size.Height); }
+        public Unit Height { get => Size.Height; set => Size = new SizeU(Size.Width, value); }
+        public RectangleU Bounds => new RectangleU(Location, Size);
+        public AnchoringStyles Anchoring { get; set; }
+        public DockingStyle Docking { get; set; }
 
         public event EventHandler ItemDataBinding;
         public event EventHandler ItemDataBound;
@@ -86,15 +95,6 @@ namespace Telerik.Reporting
 
     public abstract class ReportItem : ReportItemBase
     {
-        public PointU Location { get; set; }
-        public SizeU Size { get; set; }
-        public Unit Left { get => Location.X; set => Location = new PointU(value, Location.Y); }
-        public Unit Top { get => Location.Y; set => Location = new PointU(Location.X, value); }
-        public Unit Width { get => Size.Width; set => Size = new SizeU(value, Size.Height); }
-        public Unit Height { get => Size.Height; set => Size = new SizeU(Size.Width, value); }
-        public RectangleU Bounds => new RectangleU(Location, Size);
-        public AnchoringStyles Anchoring { get; set; }
-        public DockingStyle Docking { get; set; }
         public bool KeepTogether { get; set; } = true;
     }
 
@@ -129,9 +129,13 @@ namespace Telerik.Reporting
     public class Shape : ReportItem
     {
         public ShapeBase ShapeType { get; set; }
+        public double Angle { get; set; }
         public bool Stretch { get; set; }
     }
-    public class Panel : ReportItem { }
+    public class Panel : ReportItem
+    {
+        public bool CanShrink { get; set; }
+    }
     public class SubReport : ReportItem
     {
         public ReportSource ReportSource { get; set; }
@@ -139,7 +143,6 @@ namespace Telerik.Reporting
 
     public abstract class ReportSectionBase : ReportItemBase
     {
-        public Unit Height { get; set; }
         public PageBreak PageBreak { get; set; }
         public bool KeepTogether { get; set; }
         public bool CanShrink { get; set; }
@@ -149,8 +152,14 @@ namespace Telerik.Reporting
     public class DetailSection : ReportSection { }
     public class ReportHeaderSection : ReportSection { }
     public class ReportFooterSection : ReportSection { }
-    public class GroupHeaderSection : ReportSection { }
-    public class GroupFooterSection : ReportSection { }
+    public class GroupHeaderSection : ReportSection
+    {
+        public Group Group { get; internal set; }
+    }
+    public class GroupFooterSection : ReportSection
+    {
+        public Group Group { get; internal set; }
+    }
     public abstract class PageSection : ReportSectionBase
     {
         public bool PrintOnFirstPage { get; set; } = true;
@@ -187,6 +196,7 @@ namespace Telerik.Reporting
         public FilterCollection Filters { get; } = new FilterCollection();
         public SortingCollection Sortings { get; } = new SortingCollection();
         public Unit Width { get; set; }
+        public UnitType UnitOfMeasure { get; set; } = UnitType.Inch;
         public CultureInfo Culture { get; set; }
         public event EventHandler NeedDataSource;
         internal void OnNeedDataSource(object sender) => NeedDataSource?.Invoke(sender, EventArgs.Empty);
