@@ -185,7 +185,7 @@ namespace Telerik.Reporting
     }
 
     /// <summary>A report: sections in Items, data in DataSource, groups in Groups.</summary>
-    public class Report : ReportItemBase, IReportDocument, ISupportInitialize, IDisposable
+    public partial class Report : ReportItemBase, IReportDocument, ISupportInitialize, IDisposable
     {
         public object DataSource { get; set; }
         public string DocumentName { get; set; } = "";
