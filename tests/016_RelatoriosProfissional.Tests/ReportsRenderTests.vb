@@ -11,7 +11,10 @@ Public Class ReportsRenderTests
     Private Shared ReadOnly Assembly As Assembly = GetType(CabecalhoProfissional).Assembly
 
     Public Shared Iterator Function ReportTypes() As IEnumerable(Of Object())
-        For Each t In Assembly.GetTypes().Where(Function(x) GetType(Telerik.Reporting.Report).IsAssignableFrom(x) AndAlso Not x.IsAbstract).OrderBy(Function(x) x.FullName)
+        ' A report class takes its data through a constructor or an AddSource/AddRows/SetToReport.
+        For Each t In Assembly.GetTypes().Where(Function(x) GetType(Telerik.Reporting.Report).IsAssignableFrom(x) AndAlso Not x.IsAbstract AndAlso
+                                                    (x.GetConstructors().Any(Function(c) c.GetParameters().Length > 0) OrElse
+                                                     x.GetMethods().Any(Function(m) {"AddSource", "AddRows", "SetToReport"}.Contains(m.Name)))).OrderBy(Function(x) x.FullName)
             Yield New Object() {t.FullName}
         Next
     End Function
@@ -21,8 +24,16 @@ Public Class ReportsRenderTests
     Public Sub Report_renders_the_data_it_is_given(typeName As String)
         Dim t = Assembly.GetType(typeName)
         Dim given As New List(Of String)
-        Dim report = Build(t, given)
-        Dim text = Telerik.Reporting.TextRendering.Render(report)
+        Dim text As String
+        Try
+            text = Telerik.Reporting.TextRendering.Render(Build(t, given))
+        Catch ex As Exception When TypeOf ex.GetBaseException() Is FormatException
+            ' Some reports keep figures in text properties and add them up: give them numbers.
+            given.Clear()
+            Numeric = True
+            text = Telerik.Reporting.TextRendering.Render(Build(t, given))
+            Numeric = False
+        End Try
         Assert.True(given.Any(Function(v) text.Contains(v)), typeName & " shows none of " & String.Join(", ", given.Take(20)) & vbLf & text)
     End Sub
 
@@ -41,9 +52,15 @@ Public Class ReportsRenderTests
         Return report
     End Function
 
+    <ThreadStatic> Private Shared Numeric As Boolean
+
     ''' <summary>A value of the type with each writable text property holding its own name.</summary>
     Friend Shared Function Make(type As Type, name As String, given As List(Of String), depth As Integer) As Object
-        If type Is GetType(String) Then given.Add(name & "#") : Return name & "#"
+        If type Is GetType(String) Then
+            Dim value = If(Numeric, (9001 + given.Count).ToString(), name & "#")
+            given.Add(value)
+            Return value
+        End If
         If type Is GetType(Boolean) Then Return False
         If type Is GetType(DateTime) Then Return New DateTime(2024, 3, 5)
         If type.IsValueType Then Return Activator.CreateInstance(type)
