@@ -75,5 +75,5 @@ Partial Public Class P51
     ''' Nothing initializes this here, so it holds Nothing until assigned. Any member call on it
     ''' before then throws a NullReferenceException.
     ''' </summary>
-    Private MySource As List(Of Source)
+    Private MySource As New List(Of Source)
 End Class

@@ -1,4 +1,5 @@
 Imports MilaLia.Core
+Imports MilaLia.Core.Extensions
 Imports Telerik.Reporting
 Imports Telerik.Reporting.Drawing
 
@@ -147,6 +148,26 @@ Friend Class Utils
             Next
         Next
     End Sub
+
+    Public Shared Function ToHtml(txt As String) As String
+        If txt.NullOrWhiteSpace Then Return ""
+
+        Dim replacements As New List(Of Tuple(Of String, String))
+        ' "&" goes first, or the "&" of the entities added after it would be escaped again.
+        replacements.Add(Tuple.Create("&", "&amp;"))
+        replacements.Add(Tuple.Create("<", "&lt;"))
+        replacements.Add(Tuple.Create(">", "&gt;"))
+        replacements.Add(Tuple.Create(vbCrLf, "<br />"))
+        ' Braces are doubled so the report shows them instead of reading embedded expressions.
+        replacements.Add(Tuple.Create("{", "{{"))
+        replacements.Add(Tuple.Create("}", "}}"))
+
+        For Each item In replacements
+            txt = Replace(txt, item.Item1, item.Item2)
+        Next
+
+        Return txt
+    End Function
 
     Private Shared Function ToTxt(item As ReportItemBase) As TextBox
         Return CType(item, TextBox)

@@ -42,7 +42,7 @@ Public Class ReportsRenderTests
         Dim ctor = t.GetConstructors().OrderByDescending(Function(c) c.GetParameters().Length).First()
         Dim report = CType(ctor.Invoke(ctor.GetParameters().Select(Function(p) Make(p.ParameterType, p.Name, given, 0)).ToArray()), Telerik.Reporting.Report)
         For Each name In {"SetCabecalhoDaTabela", "AddRows", "AddSource", "SetToReport"}
-            For Each m In t.GetMethods(BindingFlags.Public Or BindingFlags.Instance).Where(Function(x) x.Name = name AndAlso x.DeclaringType Is t)
+            For Each m In t.GetMethods(BindingFlags.Public Or BindingFlags.Instance).Where(Function(x) x.Name = name)
                 Dim ps = m.GetParameters()
                 If ps.Any(Function(p) p.ParameterType Is GetType(DataTable)) Then Continue For
                 m.Invoke(report, ps.Select(Function(p) Make(p.ParameterType, p.Name, given, 0)).ToArray())

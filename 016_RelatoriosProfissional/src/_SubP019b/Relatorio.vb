@@ -1,0 +1,15 @@
+Namespace _SubP019b
+
+''' <summary>
+''' The subjects and modules of the P019 certificate, grouped by component; the parent report
+''' hands it its rows as DataSource.
+''' </summary>
+Partial Public Class Relatorio
+    Inherits Telerik.Reporting.Report
+
+    Public Sub New()
+        InitializeComponent()
+    End Sub
+
+End Class
+End Namespace
