@@ -230,7 +230,7 @@ Partial Class Relatorio
         '
         'ObjectDataSource1
         '
-        Me.ObjectDataSource1.DataSource = "P019_CERTIFICADO.Exemplo, P019_CERTIFICADO, Version=1.0.0.0, Culture=neutral, PublicKeyToken=null"
+        Me.ObjectDataSource1.DataSource = GetType(Construtor)
         Me.ObjectDataSource1.Name = "ObjectDataSource1"
         '
         'PageFooterSection1
