@@ -320,7 +320,5 @@ Partial Class P71
             End Get
         End Property
 
-
-        Public Property ListaDados() As System.Collections.Generic.List(Of Dados)
     End Class
 End Class

@@ -17,7 +17,7 @@ Partial Public Class P71b
                 ' ForEach is the value returned below. If(x, 0) counts a missing value as zero.
                 ' For example, rows holding 3, Nothing and 5 give 8. A Nothing row in the list
                 ' throws here.
-                ListaDados.ForEach(Sub(a) c += If(a.FJSM_MC_15, 0))
+                ListaDados.ForEach(Sub(a) c += a.MC_15)
                 ' An empty list returns 0. The getter walks the whole list again on every read and
                 ' keeps nothing, so each read shows the list as it is at that moment.
                 Return c
@@ -26,63 +26,63 @@ Partial Public Class P71b
         Public ReadOnly Property MC_16() As Int32
             Get
                 Dim c = 0
-                ListaDados.ForEach(Sub(a) c += If(a.FJSM_MC_16, 0))
+                ListaDados.ForEach(Sub(a) c += a.MC_16)
                 Return c
             End Get
         End Property
         Public ReadOnly Property MC_17() As Int32
             Get
                 Dim c = 0
-                ListaDados.ForEach(Sub(a) c += If(a.FJSM_MC_17, 0))
+                ListaDados.ForEach(Sub(a) c += a.MC_17)
                 Return c
             End Get
         End Property
         Public ReadOnly Property MC_18() As Int32
             Get
                 Dim c = 0
-                ListaDados.ForEach(Sub(a) c += If(a.FJSM_MC_18, 0))
+                ListaDados.ForEach(Sub(a) c += a.MC_18)
                 Return c
             End Get
         End Property
         Public ReadOnly Property MC_19() As Int32
             Get
                 Dim c = 0
-                ListaDados.ForEach(Sub(a) c += If(a.FJSM_MC_19, 0))
+                ListaDados.ForEach(Sub(a) c += a.MC_19)
                 Return c
             End Get
         End Property
         Public ReadOnly Property MC_20() As Int32
             Get
                 Dim c = 0
-                ListaDados.ForEach(Sub(a) c += If(a.FJSM_MC_20, 0))
+                ListaDados.ForEach(Sub(a) c += a.MC_20)
                 Return c
             End Get
         End Property
         Public ReadOnly Property MC_21() As Int32
             Get
                 Dim c = 0
-                ListaDados.ForEach(Sub(a) c += If(a.FJSM_MC_21, 0))
+                ListaDados.ForEach(Sub(a) c += a.MC_21)
                 Return c
             End Get
         End Property
         Public ReadOnly Property MC_22() As Int32
             Get
                 Dim c = 0
-                ListaDados.ForEach(Sub(a) c += If(a.FJSM_MC_22, 0))
+                ListaDados.ForEach(Sub(a) c += a.MC_22)
                 Return c
             End Get
         End Property
         Public ReadOnly Property MC_23() As Int32
             Get
                 Dim c = 0
-                ListaDados.ForEach(Sub(a) c += If(a.FJSM_MC_23, 0))
+                ListaDados.ForEach(Sub(a) c += a.MC_23)
                 Return c
             End Get
         End Property
         Public ReadOnly Property MC_24() As Int32
             Get
                 Dim c = 0
-                ListaDados.ForEach(Sub(a) c += If(a.FJSM_MC_24, 0))
+                ListaDados.ForEach(Sub(a) c += a.MC_24)
                 Return c
             End Get
         End Property
@@ -93,168 +93,168 @@ Partial Public Class P71b
         Public ReadOnly Property MR_1() As Int32
             Get
                 Dim c = 0
-                ListaDados.ForEach(Sub(a) c += If(a.FJSM_MR_1, 0))
+                ListaDados.ForEach(Sub(a) c += a.MR_1)
                 Return c
             End Get
         End Property
         Public ReadOnly Property MR_2() As Int32
             Get
                 Dim c = 0
-                ListaDados.ForEach(Sub(a) c += If(a.FJSM_MR_2, 0))
+                ListaDados.ForEach(Sub(a) c += a.MR_2)
                 Return c
             End Get
         End Property
         Public ReadOnly Property MR_3() As Int32
             Get
                 Dim c = 0
-                ListaDados.ForEach(Sub(a) c += If(a.FJSM_MR_3, 0))
+                ListaDados.ForEach(Sub(a) c += a.MR_3)
                 Return c
             End Get
         End Property
         Public ReadOnly Property MR_4() As Int32
             Get
                 Dim c = 0
-                ListaDados.ForEach(Sub(a) c += If(a.FJSM_MR_4, 0))
+                ListaDados.ForEach(Sub(a) c += a.MR_4)
                 Return c
             End Get
         End Property
         Public ReadOnly Property MR_5() As Int32
             Get
                 Dim c = 0
-                ListaDados.ForEach(Sub(a) c += If(a.FJSM_MR_5, 0))
+                ListaDados.ForEach(Sub(a) c += a.MR_5)
                 Return c
             End Get
         End Property
         Public ReadOnly Property MR_6() As Int32
             Get
                 Dim c = 0
-                ListaDados.ForEach(Sub(a) c += If(a.FJSM_MR_6, 0))
+                ListaDados.ForEach(Sub(a) c += a.MR_6)
                 Return c
             End Get
         End Property
         Public ReadOnly Property MR_7() As Int32
             Get
                 Dim c = 0
-                ListaDados.ForEach(Sub(a) c += If(a.FJSM_MR_7, 0))
+                ListaDados.ForEach(Sub(a) c += a.MR_7)
                 Return c
             End Get
         End Property
         Public ReadOnly Property MR_8() As Int32
             Get
                 Dim c = 0
-                ListaDados.ForEach(Sub(a) c += If(a.FJSM_MR_8, 0))
+                ListaDados.ForEach(Sub(a) c += a.MR_8)
                 Return c
             End Get
         End Property
         Public ReadOnly Property MR_9() As Int32
             Get
                 Dim c = 0
-                ListaDados.ForEach(Sub(a) c += If(a.FJSM_MR_9, 0))
+                ListaDados.ForEach(Sub(a) c += a.MR_9)
                 Return c
             End Get
         End Property
         Public ReadOnly Property MR_10() As Int32
             Get
                 Dim c = 0
-                ListaDados.ForEach(Sub(a) c += If(a.FJSM_MR_10, 0))
+                ListaDados.ForEach(Sub(a) c += a.MR_10)
                 Return c
             End Get
         End Property
         Public ReadOnly Property MR_11() As Int32
             Get
                 Dim c = 0
-                ListaDados.ForEach(Sub(a) c += If(a.FJSM_MR_11, 0))
+                ListaDados.ForEach(Sub(a) c += a.MR_11)
                 Return c
             End Get
         End Property
         Public ReadOnly Property MR_12() As Int32
             Get
                 Dim c = 0
-                ListaDados.ForEach(Sub(a) c += If(a.FJSM_MR_12, 0))
+                ListaDados.ForEach(Sub(a) c += a.MR_12)
                 Return c
             End Get
         End Property
         Public ReadOnly Property MR_13() As Int32
             Get
                 Dim c = 0
-                ListaDados.ForEach(Sub(a) c += If(a.FJSM_MR_13, 0))
+                ListaDados.ForEach(Sub(a) c += a.MR_13)
                 Return c
             End Get
         End Property
         Public ReadOnly Property MR_14() As Int32
             Get
                 Dim c = 0
-                ListaDados.ForEach(Sub(a) c += If(a.FJSM_MR_14, 0))
+                ListaDados.ForEach(Sub(a) c += a.MR_14)
                 Return c
             End Get
         End Property
         Public ReadOnly Property MR_15() As Int32
             Get
                 Dim c = 0
-                ListaDados.ForEach(Sub(a) c += If(a.FJSM_MR_15, 0))
+                ListaDados.ForEach(Sub(a) c += a.MR_15)
                 Return c
             End Get
         End Property
         Public ReadOnly Property MR_16() As Int32
             Get
                 Dim c = 0
-                ListaDados.ForEach(Sub(a) c += If(a.FJSM_MR_16, 0))
+                ListaDados.ForEach(Sub(a) c += a.MR_16)
                 Return c
             End Get
         End Property
         Public ReadOnly Property MR_17() As Int32
             Get
                 Dim c = 0
-                ListaDados.ForEach(Sub(a) c += If(a.FJSM_MR_17, 0))
+                ListaDados.ForEach(Sub(a) c += a.MR_17)
                 Return c
             End Get
         End Property
         Public ReadOnly Property MR_18() As Int32
             Get
                 Dim c = 0
-                ListaDados.ForEach(Sub(a) c += If(a.FJSM_MR_18, 0))
+                ListaDados.ForEach(Sub(a) c += a.MR_18)
                 Return c
             End Get
         End Property
         Public ReadOnly Property MR_19() As Int32
             Get
                 Dim c = 0
-                ListaDados.ForEach(Sub(a) c += If(a.FJSM_MR_19, 0))
+                ListaDados.ForEach(Sub(a) c += a.MR_19)
                 Return c
             End Get
         End Property
         Public ReadOnly Property MR_20() As Int32
             Get
                 Dim c = 0
-                ListaDados.ForEach(Sub(a) c += If(a.FJSM_MR_20, 0))
+                ListaDados.ForEach(Sub(a) c += a.MR_20)
                 Return c
             End Get
         End Property
         Public ReadOnly Property MR_21() As Int32
             Get
                 Dim c = 0
-                ListaDados.ForEach(Sub(a) c += If(a.FJSM_MR_21, 0))
+                ListaDados.ForEach(Sub(a) c += a.MR_21)
                 Return c
             End Get
         End Property
         Public ReadOnly Property MR_22() As Int32
             Get
                 Dim c = 0
-                ListaDados.ForEach(Sub(a) c += If(a.FJSM_MR_22, 0))
+                ListaDados.ForEach(Sub(a) c += a.MR_22)
                 Return c
             End Get
         End Property
         Public ReadOnly Property MR_23() As Int32
             Get
                 Dim c = 0
-                ListaDados.ForEach(Sub(a) c += If(a.FJSM_MR_23, 0))
+                ListaDados.ForEach(Sub(a) c += a.MR_23)
                 Return c
             End Get
         End Property
         Public ReadOnly Property MR_24() As Int32
             Get
                 Dim c = 0
-                ListaDados.ForEach(Sub(a) c += If(a.FJSM_MR_24, 0))
+                ListaDados.ForEach(Sub(a) c += a.MR_24)
                 Return c
             End Get
         End Property
@@ -265,21 +265,21 @@ Partial Public Class P71b
         Public ReadOnly Property T_FJ() As Int32
             Get
                 Dim c = 0
-                ListaDados.ForEach(Sub(a) c += If(a.FJSM_T_FJ, 0))
+                ListaDados.ForEach(Sub(a) c += a.T_FJ)
                 Return c
             End Get
         End Property
         Public ReadOnly Property T_FI() As Int32
             Get
                 Dim c = 0
-                ListaDados.ForEach(Sub(a) c += If(a.FJSM_T_FI, 0))
+                ListaDados.ForEach(Sub(a) c += a.T_FI)
                 Return c
             End Get
         End Property
         Public ReadOnly Property T_FT() As Int32
             Get
                 Dim c = 0
-                ListaDados.ForEach(Sub(a) c += If(a.FJSM_T_FT, 0))
+                ListaDados.ForEach(Sub(a) c += a.T_FT)
                 Return c
             End Get
         End Property
@@ -290,7 +290,7 @@ Partial Public Class P71b
         Public ReadOnly Property T_MC() As Int32
             Get
                 Dim c = 0
-                ListaDados.ForEach(Sub(a) c += If(a.FJSM_T_MC, 0))
+                ListaDados.ForEach(Sub(a) c += a.T_MC)
                 Return c
             End Get
         End Property
@@ -301,16 +301,10 @@ Partial Public Class P71b
         Public ReadOnly Property T_MR() As Int32
             Get
                 Dim c = 0
-                ListaDados.ForEach(Sub(a) c += If(a.FJSM_T_MR, 0))
+                ListaDados.ForEach(Sub(a) c += a.T_MR)
                 Return c
             End Get
         End Property
-        ''' <summary>
-        ''' This list is never assigned inside the class, so it starts as Nothing. It must be set
-        ''' before any total is read, because every getter calls ForEach on it and would throw on
-        ''' Nothing.
-        ''' </summary>
-        Public Property ListaDados As System.Collections.Generic.List(Of Dados)
     End Class
 
 End Class
