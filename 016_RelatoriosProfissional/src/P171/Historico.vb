@@ -8,7 +8,7 @@ Partial Public Class Relatorio
     Inherits Telerik.Reporting.Report
 
 
-    Private Source As List(Of Formula)
+    Private Source As New List(Of Formula)
 
     ''' <summary>
     ''' Each call adds one report entry.
