@@ -1,0 +1,57 @@
+Imports System.Globalization
+Imports System.Threading
+Imports Relatorios.Profissional
+
+''' <summary>
+''' The shared functions that report expressions call, and rules a report applies to its data.
+''' </summary>
+Public Class ReportFunctionsTests
+
+    <Fact>
+    Public Sub Counts_and_figures_print_their_placeholders()
+        Dim culture = Thread.CurrentThread.CurrentCulture
+        Thread.CurrentThread.CurrentCulture = CultureInfo.InvariantCulture
+        Try
+            Assert.Equal("-", P71b.VerificaSeEZero(0))
+            Assert.Equal("7", P71b.VerificaSeEZero(7))
+            ' Rounded up, two decimals, decimal comma.
+            Assert.Equal("3,00", P26.VerificaDados(2.1))
+            Assert.Equal("", P26.TemDados(0))
+            Assert.Equal("3", P29.VerificaDados(2.2))
+            Assert.Equal("--", P16.DblToString(0))
+            Assert.Equal("", P07_Professores_Turma.VerificaValorTurno("-1"))
+            Assert.Equal("T2", P07_Professores_Turma.VerificaValorTurno("T2"))
+        Finally
+            Thread.CurrentThread.CurrentCulture = culture
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub GetWatermark_gives_an_image_for_the_first_middle_and_last_pages()
+        For Each page In {1, 2, 3}
+            Assert.NotNull(P019.GetWatermark(page, 3))
+            Assert.NotNull(P019b.Relatorio.GetWatermark(page, 3))
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub P110_2022_hides_absences_when_asked()
+        Dim rpt As New P110_2022(New P110_2022.Construtor(), False)
+        Assert.Equal("", P110_2022.GetValor("4"))
+        rpt = New P110_2022(New P110_2022.Construtor(), True)
+        Assert.Equal("4", P110_2022.GetValor("4"))
+    End Sub
+
+    <Fact>
+    Public Sub P108_puts_the_enquadramento_line_third_in_the_guardian_table()
+        Dim rpt As New P108(New P108.Construtor() With {.NomeMod = "P108"})
+        Dim form As New P108.Formula() With {.NomeEE = "Maria", .ParentescoEE = "Mãe", .ResidenciaEE = "Rua A", .EnquadramentoEE = "Pai/Mãe", .MostraEnquadramento = True}
+        rpt.SetToReport(form)
+        Dim text = Telerik.Reporting.TextRendering.Render(rpt)
+        Dim parentesco = text.IndexOf("Mãe")
+        Dim enquadramento = text.IndexOf("Enquadramento *")
+        Dim residencia = text.IndexOf("Rua A")
+        Assert.True(parentesco >= 0 AndAlso parentesco < enquadramento AndAlso enquadramento < residencia, text)
+    End Sub
+
+End Class
