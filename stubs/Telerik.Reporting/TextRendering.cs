@@ -23,16 +23,16 @@ namespace Telerik.Reporting
         public static string Render(Report report)
         {
             var sb = new StringBuilder();
-            RenderReport(report, null, sb, "");
+            RenderReport(report, sb, "");
             return sb.ToString();
         }
 
         private static readonly Regex PlainField = new Regex(@"^\s*=\s*(?:Fields|ReportItem\.DataObject)(?:\.([\w.\[\]]+))?\s*$");
         private static readonly Regex EmbeddedField = new Regex(@"\{\s*Fields\.([\w.\[\]]+)\s*\}");
 
-        private static void RenderReport(Report report, object parentRow, StringBuilder sb, string indent)
+        private static void RenderReport(Report report, StringBuilder sb, string indent)
         {
-            report.OnNeedDataSource(report);
+            if (report.DataSource == null) report.OnNeedDataSource(report);
             var rows = Rows(report.DataSource, null);
             var sections = report.Items.OfType<ReportSectionBase>().ToList();
             object first = rows.FirstOrDefault(), last = rows.LastOrDefault();
@@ -73,11 +73,14 @@ namespace Telerik.Reporting
                 .OrderBy(x => (x.item as ReportItem)?.Top.To(Drawing.UnitType.Point).Value ?? 0)
                 .ThenBy(x => (x.item as ReportItem)?.Left.To(Drawing.UnitType.Point).Value ?? 0)
                 .ThenBy(x => x.i).Select(x => x.item);
+            string line = "";
+            Drawing.Unit? lineTop = null;
             foreach (var item in ordered)
             {
                 if (!item.Visible || !item.Style.Visible) continue;
                 ApplyBindings(item, row);
-                if (!item.Visible) continue;
+                if (!item.Visible || HiddenByRule(item, row)) continue;
+                if (!(item is TextItemBase)) { Line(sb, indent, line); line = ""; lineTop = null; }
                 switch (item)
                 {
                     case Table table:
@@ -85,20 +88,26 @@ namespace Telerik.Reporting
                         break;
                     case SubReport sub:
                         if ((sub.ReportSource as InstanceReportSource)?.ReportDocument is Report inner)
-                            RenderReport(inner, row, sb, indent + "  ");
+                            RenderReport(inner, sb, indent + "  ");
                         break;
                     case Graph graph:
                         foreach (var r in Rows(graph.DataSource, row))
                             Line(sb, indent, string.Join(" | ", graph.Series.Select(s => Text(Evaluate(s.DataPointLabel, r)))));
                         break;
                     case TextItemBase _:
-                        Line(sb, indent, ItemText(item, row));
-                        break;
+                        // Text items side by side (same top) share one line.
+                        var top = ((ReportItem)item).Top;
+                        var text = ItemText(item, row);
+                        if (lineTop.HasValue && lineTop.Value == top) { if (text.Length > 0) line = line.Length > 0 ? line + " | " + text : text; continue; }
+                        Line(sb, indent, line);
+                        line = text; lineTop = top;
+                        continue;
                     default:
                         RenderItems(item.Items, row, sb, indent);
                         break;
                 }
             }
+            Line(sb, indent, line);
         }
 
         /// <summary>The value a text item shows for this row, after its ItemDataBound handlers ran.</summary>
@@ -176,7 +185,26 @@ namespace Telerik.Reporting
         {
             if (item == null || !item.Visible || !item.Style.Visible) return "";
             ApplyBindings(item, row);
-            return item.Visible ? ItemText(item, row) : "";
+            return item.Visible && !HiddenByRule(item, row) ? ItemText(item, row) : "";
+        }
+
+        /// <summary>True when a formatting rule that hides the item holds for this row; only plain
+        /// Fields filters with Equal or NotEqual are evaluated, other rules are not applied.</summary>
+        private static bool HiddenByRule(ReportItemBase item, object row)
+        {
+            foreach (var rule in item.ConditionalFormatting)
+            {
+                if (rule.Filters.Count == 0) continue;
+                bool holds = rule.Filters.All(f =>
+                {
+                    if (!PlainField.IsMatch(f.Expression ?? "") || (f.Operator != FilterOperator.Equal && f.Operator != FilterOperator.NotEqual)) return false;
+                    bool equal = string.Equals(Text(Evaluate(f.Expression, row)), (f.Value ?? "").TrimStart('=').Trim(' ', '\''), StringComparison.OrdinalIgnoreCase);
+                    return equal == (f.Operator == FilterOperator.Equal);
+                });
+                if (holds && !rule.Style.Visible) return true;
+                if (holds && rule.StopIfTrue) return false;
+            }
+            return false;
         }
 
         private static void CollectLeaves(IEnumerable<TableGroup> groups, List<TableGroup> leaves)
@@ -273,7 +301,12 @@ namespace Telerik.Reporting
                 var property = target?.GetType().GetProperty(names[names.Length - 1]);
                 if (property == null || !property.CanWrite) continue;
                 if (value != null && !property.PropertyType.IsInstanceOfType(value))
-                    value = property.PropertyType == typeof(string) ? Text(value) : Convert.ChangeType(value, Nullable.GetUnderlyingType(property.PropertyType) ?? property.PropertyType, CultureInfo.InvariantCulture);
+                {
+                    var converter = System.ComponentModel.TypeDescriptor.GetConverter(property.PropertyType);
+                    value = property.PropertyType == typeof(string) ? Text(value)
+                        : value is string && converter.CanConvertFrom(typeof(string)) ? converter.ConvertFromInvariantString((string)value)
+                        : Convert.ChangeType(value, Nullable.GetUnderlyingType(property.PropertyType) ?? property.PropertyType, CultureInfo.InvariantCulture);
+                }
                 property.SetValue(target, value, null);
             }
         }
