@@ -19,9 +19,10 @@ Public Class LoaderTests
                     End Sub)
                 Assert.Equal(1, opened)
             End Using
-            ' tk is {"app":3} as JSON in Base64: PESSOAL is app 3.
-            Assert.Equal("https://localhost:7113/visualizador?tk=eyJhcHAiOjN9", shown)
-            Assert.Equal({"/temnovidades/3"}, site.Requests)
+            ' tk is {"app":N} as JSON in Base64, N being PESSOAL's number.
+            Dim tk = Convert.ToBase64String(Text.Encoding.UTF8.GetBytes("{""app"":" & CInt(AppItem.PESSOAL) & "}"))
+            Assert.Equal("https://localhost:7113/visualizador?tk=" & tk, shown)
+            Assert.Equal({"/temnovidades/" & CInt(AppItem.PESSOAL)}, site.Requests)
             Assert.Empty(SWF.Application.OpenForms)
         End Using
     End Sub
@@ -33,7 +34,7 @@ Public Class LoaderTests
             Using loader As New Loader(AppItem.PESSOAL)
                 Assert.Equal(0, Ui.Drive(Sub() loader.OpenViewer()))
             End Using
-            Assert.Equal({"/temnovidades/3"}, site.Requests)
+            Assert.Equal({"/temnovidades/" & CInt(AppItem.PESSOAL)}, site.Requests)
         End Using
         ' The site is down now: the question fails and nothing opens either.
         Using loader As New Loader(AppItem.REP)
