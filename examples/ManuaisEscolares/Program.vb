@@ -27,12 +27,12 @@ Module Program
         For Each s In {"create table D_Escola (PK_Escola integer primary key, Nome varchar(100))",
                        "create table D_NomeAnoEscolar (PK_NomeAnoEscolar integer primary key, Designacao varchar(20))",
                        "create table D_ManualEscolar (PK_ManualEscolar integer primary key, Titulo varchar(200), Editora varchar(100), Isbn varchar(20), Autores varchar(200), Codigo varchar(20), PrecoReferencia float, Disciplina varchar(100), FK_AnoEscolarRefer int, EstaDisponivel bit, CreatedBy varchar(50), CreatedOn datetime, ModifiedBy varchar(50), ModifiedOn datetime)",
-                       "create table D_ManualEscolarAnoLetivo (PK_ManualEscolarAnoLetivo integer primary key, FK_ManualEscolar int, FK_EscolaAgrupamento int, AnoLectivo int, UnidadesIniciais int, Profissional bit, Recorrente bit, FK_AnoEscolar int, Preco float, Ativo bit)",
+                       "create table D_ManualEscolarAnoLetivo (PK_ManualEscolarAnoLetivo integer primary key, FK_ManualEscolar int, FK_EscolaAgrupamento int, AnoLectivo int, UnidadesIniciais int, Profissional bit, Recorrente bit, FK_AnoEscolar int, Preco float, Ativo bit, CreatedBy varchar(50), CreatedOn datetime, ModifiedBy varchar(50), ModifiedOn datetime)",
                        "create table S_Log (PK_Log integer primary key, DescricaoLog varchar(200), FK_TabelaRegisto int, ValorInicial text, Alteracoes text, AnoEconomcio int, AnoLetivo varchar(10), NomeFicheiro varchar(200), Ficheiro image, CreatedBy varchar(50), CreatedOn datetime)",
                        "insert into D_Escola values (1, 'Escola Básica da Lia'), (2, 'Escola Secundária do Milo')",
                        "insert into D_NomeAnoEscolar values (7, '7'), (8, '8'), (14, '10'), (15, '11'), (16, '12')",
                        "insert into D_ManualEscolar (PK_ManualEscolar, Titulo, Editora, Isbn, Autores, Codigo, PrecoReferencia, Disciplina, FK_AnoEscolarRefer, EstaDisponivel) values (1, 'Matemática 7', 'Lia', '111', 'Ana', 'M7', 12.5, 'Matemática', 7, 1), (2, 'Português 8', 'Milo', '222', 'Rui', 'P8', 10, 'Português', 8, 1)",
-                       "insert into D_ManualEscolarAnoLetivo values (10, 1, 1, 2024, 5, 0, 0, 7, 12.5, 1), (11, 2, 1, 2024, 3, 0, 0, 8, 10, 1)"}
+                       "insert into D_ManualEscolarAnoLetivo (PK_ManualEscolarAnoLetivo, FK_ManualEscolar, FK_EscolaAgrupamento, AnoLectivo, UnidadesIniciais, Profissional, Recorrente, FK_AnoEscolar, Preco, Ativo) values (10, 1, 1, 2024, 5, 0, 0, 7, 12.5, 1), (11, 2, 1, 2024, 3, 0, 0, 8, 10, 1)"}
             SQL.X(BdItem.Ident, s)
         Next
 

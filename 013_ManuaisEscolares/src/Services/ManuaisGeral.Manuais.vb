@@ -1,5 +1,6 @@
 Imports ManuaisEscolares.Models
 Imports InovarDal
+Imports InovarDal.DALIDENT
 Imports MilaLia.Core.Extensions.Data
 
 Namespace Services

@@ -18,6 +18,7 @@ namespace GalmelioDal.DALENSINOBASICO
     {
         public static readonly string Turma = "M_Turma";
         public static readonly string Disciplina = "C_Disciplina";
+        public static readonly string Log = "D_Log";
         public static readonly string MatriculaFaltum = "M_MatriculaFalta";
         public static readonly string ProfessorSumario = "P_ProfessorSumario";
         public static readonly string SumariosNaoIntegrado = "P_SumariosNaoIntegrados";
@@ -35,7 +36,7 @@ namespace GalmelioDal.DALENSINOBASICO
 
     public partial class Turma : ActiveRecord<Turma>
     {
-        public static readonly TableSchema.Table Schema = new TableSchema.Table("M_Turma", DB.Provider.Name, "PK_Turma", "AnoLectivo", "FK_Ano", "Designacao", "FK_Escola", "FK_ProfessorDirectorTurma", "Previstas1P", "Previstas2P", "Previstas3P", "CreatedBy", "CreatedOn", "ModifiedBy", "ModifiedOn");
+        public static readonly TableSchema.Table Schema = new TableSchema.Table("M_Turma", DB.Provider.Name, "PK_Turma", "AnoLectivo", "FK_Ano", "FK_Escola", "Designacao", "FK_ProfessorDirectorTurma", "Previstas1P", "Previstas2P", "Previstas3P", "CreatedBy", "CreatedOn", "ModifiedBy", "ModifiedOn");
         public override TableSchema.Table GetSchema() { return Schema; }
         public Turma() { }
         public Turma(object keyID) { LoadByKey(keyID); }
@@ -108,6 +109,44 @@ namespace GalmelioDal.DALENSINOBASICO
     }
 
     public partial class DisciplinaCollection : ActiveList<Disciplina, DisciplinaCollection> { }
+
+    public partial class Log : ActiveRecord<Log>
+    {
+        public static readonly TableSchema.Table Schema = new TableSchema.Table("D_Log", DB.Provider.Name, "PK_Log", "IP", "Tipo", "Descricao", "Ficheiro", "NomeFicheiro", "CreatedOn", "CreatedBy");
+        public override TableSchema.Table GetSchema() { return Schema; }
+        public Log() { }
+        public Log(object keyID) { LoadByKey(keyID); }
+        public Log(string columnName, object columnValue) { LoadByParam(columnName, columnValue); }
+        public int Pk_Log { get { return GetColumnValue<int>(Columns.Pk_Log); } set { SetColumnValue(Columns.Pk_Log, value); } }
+        public string IP { get { return GetColumnValue<string>(Columns.IP); } set { SetColumnValue(Columns.IP, value); } }
+        public string Tipo { get { return GetColumnValue<string>(Columns.Tipo); } set { SetColumnValue(Columns.Tipo, value); } }
+        public string Descricao { get { return GetColumnValue<string>(Columns.Descricao); } set { SetColumnValue(Columns.Descricao, value); } }
+        public byte[] Ficheiro { get { return GetColumnValue<byte[]>(Columns.Ficheiro); } set { SetColumnValue(Columns.Ficheiro, value); } }
+        public string NomeFicheiro { get { return GetColumnValue<string>(Columns.NomeFicheiro); } set { SetColumnValue(Columns.NomeFicheiro, value); } }
+        public DateTime CreatedOn { get { return GetColumnValue<DateTime>(Columns.CreatedOn); } set { SetColumnValue(Columns.CreatedOn, value); } }
+        public string CreatedBy { get { return GetColumnValue<string>(Columns.CreatedBy); } set { SetColumnValue(Columns.CreatedBy, value); } }
+        public static TableSchema.TableColumn Pk_LogColumn { get { return Schema.GetColumn(Columns.Pk_Log); } }
+        public static TableSchema.TableColumn IPColumn { get { return Schema.GetColumn(Columns.IP); } }
+        public static TableSchema.TableColumn TipoColumn { get { return Schema.GetColumn(Columns.Tipo); } }
+        public static TableSchema.TableColumn DescricaoColumn { get { return Schema.GetColumn(Columns.Descricao); } }
+        public static TableSchema.TableColumn FicheiroColumn { get { return Schema.GetColumn(Columns.Ficheiro); } }
+        public static TableSchema.TableColumn NomeFicheiroColumn { get { return Schema.GetColumn(Columns.NomeFicheiro); } }
+        public static TableSchema.TableColumn CreatedOnColumn { get { return Schema.GetColumn(Columns.CreatedOn); } }
+        public static TableSchema.TableColumn CreatedByColumn { get { return Schema.GetColumn(Columns.CreatedBy); } }
+        public struct Columns
+        {
+            public static readonly string Pk_Log = "PK_Log";
+            public static readonly string IP = "IP";
+            public static readonly string Tipo = "Tipo";
+            public static readonly string Descricao = "Descricao";
+            public static readonly string Ficheiro = "Ficheiro";
+            public static readonly string NomeFicheiro = "NomeFicheiro";
+            public static readonly string CreatedOn = "CreatedOn";
+            public static readonly string CreatedBy = "CreatedBy";
+        }
+    }
+
+    public partial class LogCollection : ActiveList<Log, LogCollection> { }
 
     public partial class MatriculaFaltum : ActiveRecord<MatriculaFaltum>
     {
@@ -355,7 +394,7 @@ namespace GalmelioDal.DALENSINOBASICO
 
     public partial class Curso : ActiveRecord<Curso>
     {
-        public static readonly TableSchema.Table Schema = new TableSchema.Table("C_Curso", DB.Provider.Name, "PK_Curso", "Nome", "Codigo_Interno", "CursoOficial", "AnoLectivoInicio", "AnoLectivoFim");
+        public static readonly TableSchema.Table Schema = new TableSchema.Table("C_Curso", DB.Provider.Name, "PK_Curso", "Nome", "Codigo_Interno", "CursoOficial", "FK_Nivel", "AnoLectivoInicio", "AnoLectivoFim");
         public override TableSchema.Table GetSchema() { return Schema; }
         public Curso() { }
         public Curso(object keyID) { LoadByKey(keyID); }
@@ -364,12 +403,14 @@ namespace GalmelioDal.DALENSINOBASICO
         public string Nome { get { return GetColumnValue<string>(Columns.Nome); } set { SetColumnValue(Columns.Nome, value); } }
         public int Codigo_Interno { get { return GetColumnValue<int>(Columns.Codigo_Interno); } set { SetColumnValue(Columns.Codigo_Interno, value); } }
         public bool CursoOficial { get { return GetColumnValue<bool>(Columns.CursoOficial); } set { SetColumnValue(Columns.CursoOficial, value); } }
+        public int Fk_Nivel { get { return GetColumnValue<int>(Columns.Fk_Nivel); } set { SetColumnValue(Columns.Fk_Nivel, value); } }
         public int AnoLectivoInicio { get { return GetColumnValue<int>(Columns.AnoLectivoInicio); } set { SetColumnValue(Columns.AnoLectivoInicio, value); } }
         public int AnoLectivoFim { get { return GetColumnValue<int>(Columns.AnoLectivoFim); } set { SetColumnValue(Columns.AnoLectivoFim, value); } }
         public static TableSchema.TableColumn Pk_CursoColumn { get { return Schema.GetColumn(Columns.Pk_Curso); } }
         public static TableSchema.TableColumn NomeColumn { get { return Schema.GetColumn(Columns.Nome); } }
         public static TableSchema.TableColumn Codigo_InternoColumn { get { return Schema.GetColumn(Columns.Codigo_Interno); } }
         public static TableSchema.TableColumn CursoOficialColumn { get { return Schema.GetColumn(Columns.CursoOficial); } }
+        public static TableSchema.TableColumn Fk_NivelColumn { get { return Schema.GetColumn(Columns.Fk_Nivel); } }
         public static TableSchema.TableColumn AnoLectivoInicioColumn { get { return Schema.GetColumn(Columns.AnoLectivoInicio); } }
         public static TableSchema.TableColumn AnoLectivoFimColumn { get { return Schema.GetColumn(Columns.AnoLectivoFim); } }
         public struct Columns
@@ -378,6 +419,7 @@ namespace GalmelioDal.DALENSINOBASICO
             public static readonly string Nome = "Nome";
             public static readonly string Codigo_Interno = "Codigo_Interno";
             public static readonly string CursoOficial = "CursoOficial";
+            public static readonly string Fk_Nivel = "FK_Nivel";
             public static readonly string AnoLectivoInicio = "AnoLectivoInicio";
             public static readonly string AnoLectivoFim = "AnoLectivoFim";
         }
