@@ -47,7 +47,7 @@ Partial Public Class AN11_2025
     Public Sub SetCabecalhoDaTabela(item As Formula.Nota)
         ' Pairs the String type with the shared placeholder, so valor must already hold the value
         ' chosen in the constructor.
-        FillPropertiesValues(item, Source.Notas, Tuple.Create(GetType(String), DirectCast(valor, Object)))
+        Utils.FillPropertiesValues(item, Source.Notas, Tuple.Create(GetType(String), DirectCast(valor, Object)))
     End Sub
 
     Public Sub AddRow(item As Formula.Nota)

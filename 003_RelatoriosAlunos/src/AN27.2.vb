@@ -72,7 +72,7 @@ Partial Public Class AN27
     End Function
 
     Public Sub SetCabecalhoDaTabela(ByVal item As Formula.Nota)
-        FillPropertiesValues(item, Source.Notas, Tuple.Create(Of Type, Object)(GetType(String), AN16.valor))
+        Utils.FillPropertiesValues(item, Source.Notas, Tuple.Create(Of Type, Object)(GetType(String), AN16.valor))
     End Sub
 
     Public Sub AddRow(item As Formula.Nota)

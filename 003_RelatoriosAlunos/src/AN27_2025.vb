@@ -27,7 +27,7 @@ Partial Public Class AN27_2025
         ' SetCabecalhoDaTabela read AN16.valor. A value set later would only reach fields that
         ' have not been read yet.
         AN16.valor = valorSeVazio
-        SetDadosComuns()
+        SetDadosComuns(Me)
         txtTitulo.Value = titulo
 
         ' The object initializer runs after Formula.New, so the IDRelatorio, EscondeDiretor and

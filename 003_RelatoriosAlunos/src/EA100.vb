@@ -138,7 +138,7 @@ Partial Public Class EA100
         ' they are, the second the sections passed for the blank-space handling, and
         ' groupToWhitePage is the section used to fill the rest of the A4 page.
         If form.ApenasDadosAlunoEE Then
-            Me.SetWhiteSpaceA4({Me.pageHeaderSection1, Me.ReportHeaderSection1, Me.groupHeaderSection, Me.groupFooterSection2, Me.pageFooterSection1},
+            Utils.SetWhiteSpaceA4(Me, {Me.pageHeaderSection1, Me.ReportHeaderSection1, Me.groupHeaderSection, Me.groupFooterSection2, Me.pageFooterSection1},
                           {Me.groupHeaderSection1, Me.detail, Me.groupFooterSection1, Me.groupFooterSection}, Me.groupToWhitePage)
         End If
 

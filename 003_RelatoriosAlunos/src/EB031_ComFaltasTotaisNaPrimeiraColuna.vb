@@ -117,8 +117,8 @@ Partial Public Class EB031_ComFaltasTotaisNaPrimeiraColuna
     ''' replacement values.
     ''' </summary>
     Public Sub SetCabecalhoDaTabela(ByVal item As Formula.Nota)
-        FillPropertiesValues(item, Source.Notas, {Tuple.Create(Of Type, Object)(GetType(String), valor)})
-        FillPropertiesValues(item, Source.Niveis, Nothing)
+        Utils.FillPropertiesValues(item, Source.Notas, {Tuple.Create(Of Type, Object)(GetType(String), valor)})
+        Utils.FillPropertiesValues(item, Source.Niveis, Nothing)
     End Sub
     ''' <summary>
     ''' Rows are appended in call order with no duplicate check.

@@ -138,7 +138,7 @@ Partial Public Class EB031_PautaEquivalenciaFrequencia
 
     Public Sub SetCabecalhoDaTabela(ByVal item As Formula.Nota)
         'no caso de existir uma linha de cabeçalho vai buscar o seu nome
-        FillPropertiesValues(item, Source.Notas, Tuple.Create(Of Type, Object)(GetType(String), valor))
+        Utils.FillPropertiesValues(item, Source.Notas, Tuple.Create(Of Type, Object)(GetType(String), valor))
 
         ' Shading is set only on rows already in Source.Notas, so rows added after this call keep
         ' their own Sombreado value. Add the rows first.

@@ -1,4 +1,4 @@
-Imports BaseEB219_P117.Formula
+Imports Relatorios.Alunos.BaseEB219_P117.Formula
 Imports MilaLia.Reporting
 Imports MilaLia.Core.Extensions.Data
 

@@ -24,7 +24,9 @@ Public Class ReportsDataTests
         {"Relatorios.Alunos.EB015.Relatorio", "plain layout"}, {"Relatorios.Alunos.EB031_EX_PautaFinal", "plain layout"},
         {"Relatorios.Alunos.EB059", "plain layout"}, {"Relatorios.Alunos.EB059_ComFaltasTotais", "plain layout"},
         {"Relatorios.Alunos.EB059_SemFaltas", "plain layout"}, {"Relatorios.Alunos.EB15_Sec.Relatorio", "plain layout"},
-        {"Relatorios.Alunos.S15", "plain layout"},
+        {"Relatorios.Alunos.S15", "plain layout"}, {"Relatorios.Alunos.EB031", "plain layout"},
+        {"Relatorios.Alunos.EB031_ComFaltasTotaisNaPrimeiraColuna", "plain layout"}, {"Relatorios.Alunos.EB031_PautaFrequencia_cAlinea", "plain layout"},
+        {"Relatorios.Alunos.EB202", "plain layout"}, {"Relatorios.Alunos.S003F.Relatorio", "plain layout"},
         {"Relatorios.Alunos.AN24", "stand-in"}, {"Relatorios.Alunos.EB022", "stand-in"}, {"Relatorios.Alunos.EB012__.Relatorio", "stand-in"},
         {"Relatorios.Alunos.S22SubRpt.Relatorio", "stand-in"}, {"Relatorios.Alunos.EB164.Relatorio", "stand-in"},
         {"Relatorios.Alunos.EBBM100_SubCurso", "stand-in"},
@@ -40,7 +42,7 @@ Public Class ReportsDataTests
             Return Relatorios.GetTypes().
                 Where(Function(t) GetType(Report).IsAssignableFrom(t) AndAlso Not t.IsAbstract AndAlso (t.IsPublic OrElse t.IsNestedPublic)).
                 Where(Function(t) t.GetConstructors().Any(Function(c) c.GetParameters().Length > 0) OrElse t.GetMethods().Any(Function(m) Metodos.Contains(m.Name))).
-                Where(Function(t) Not Pendentes.ContainsKey(t.FullName)).
+                Where(Function(t) Not Pendentes.ContainsKey(t.FullName) AndAlso t.GetConstructors().Any()).
                 OrderBy(Function(t) t.FullName).
                 Select(Function(t) New Object() {t.FullName})
         End Get

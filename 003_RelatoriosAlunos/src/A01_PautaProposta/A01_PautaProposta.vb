@@ -26,7 +26,7 @@ Partial Public Class Relatorio
         }
     End Sub
     Public Sub SetCabecalhoDaTabela(item As Formula.Falta)
-        FillPropertiesValues(item, Me.Source.Faltas, Nothing)
+        Utils.FillPropertiesValues(item, Me.Source.Faltas, Nothing)
     End Sub
     Public Sub AddRow(item As Formula.Falta)
         ' Wraps the single item so every row goes through AddRows.
