@@ -242,7 +242,7 @@ Public Class Subreport_TabelaComColunasPredefinidasUtilizador
 
     End Sub
 
-    Public Sub New(ByVal landscape As Boolean, ByVal dados As Construtor)
+    Public Sub New(ByVal landscape As Boolean, ByVal dados As EB205_PlanoTurma.Construtor)
 
         ' Chamada necessária para o Windows Form Designer.
         InitializeComponent()

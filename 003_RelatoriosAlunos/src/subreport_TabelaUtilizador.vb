@@ -10,7 +10,7 @@ Public Class Subreport_TabelaUtilizador
     Private espacoDisponivel As Double = 19
     Private landscape As Boolean = True
 
-    Public Sub New(ByVal landscape As Boolean, ByVal dados As Construtor)
+    Public Sub New(ByVal landscape As Boolean, ByVal dados As EB205_PlanoTurma.Construtor)
         ' This call is required by the designer.
         InitializeComponent()
 

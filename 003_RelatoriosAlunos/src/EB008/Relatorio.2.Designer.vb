@@ -1,7 +1,7 @@
 Namespace Relatorios.Alunos.EB008
     Partial Public Class Relatorio
         Inherits Telerik.Reporting.Report
-        Implements Relatorios.Alunos.EB008.IRelatoriosEB008
+        Implements Relatorios.Alunos.IRelatoriosEB008
 
         'Required by the Telerik Reporting Designer
         Private Sub InitializeComponent()
