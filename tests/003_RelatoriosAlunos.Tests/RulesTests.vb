@@ -1,0 +1,76 @@
+Imports Relatorios.Alunos
+Imports Telerik.Reporting
+Imports Telerik.Reporting.Drawing
+
+' The rules the student reports rest on.
+Public Class RulesTests
+
+    Private Shared Function Relatorio(ParamArray caixas As TextBox()) As Report
+        Dim rel As New Report()
+        Dim detail As New DetailSection With {.Name = "detail"}
+        detail.Items.AddRange(caixas)
+        rel.Items.Add(detail)
+        Return rel
+    End Function
+
+    <Fact>
+    Public Sub DecreaseFontSizeShrinksOnlyValuesAtOrPastTheStartLength()
+        Dim longo As New TextBox With {.Name = "txtAbcenses1", .Value = "FJ12"}
+        Dim curto As New TextBox With {.Name = "txtAbcenses2", .Value = "F1"}
+        For Each caixa In {longo, curto}
+            caixa.Style.Font.Size = Unit.Point(8)
+        Next
+        Dim rel = Relatorio(longo, curto)
+        Dim decrease As New DecreaseFontSize(rel)
+        decrease.AddTextBox("txtAbcenses", 3, 1.5)
+        Dim tamanhos As New Dictionary(Of String, Double)
+        For Each caixa In {longo, curto}
+            AddHandler caixa.ItemDataBound, Sub(s, e) tamanhos(DirectCast(s, Processing.TextBox).Name) = DirectCast(s, Processing.TextBox).Style.Font.Size.Value
+        Next
+        TextRendering.Render(rel)
+        Assert.Equal(6.5, tamanhos("txtAbcenses1"))
+        Assert.Equal(8.0, tamanhos("txtAbcenses2"))
+    End Sub
+
+    <Fact>
+    Public Sub PautasSemFaltasBlanksTheAbsenceBoxesAndMarksTheTitle()
+        Dim faltas As New TextBox With {.Name = "txtAbcensesFJ1", .Value = "= Fields.FJ1"}
+        Dim nome As New TextBox With {.Name = "txtNome", .Value = "Ana"}
+        Dim titulo As New TextBox With {.Name = "txtTitulo", .Value = "PAUTA "}
+        Dim rel = Relatorio(faltas, nome, titulo)
+
+        PautasSemFaltasHelper.CheckAndSetSemFaltas(True, rel, titulo)
+        Assert.Equal("= Fields.FJ1", faltas.Value)
+        Assert.Equal("PAUTA ", titulo.Value)
+
+        PautasSemFaltasHelper.CheckAndSetSemFaltas(False, rel, titulo)
+        Assert.Equal("", faltas.Value)
+        Assert.Equal("Ana", nome.Value)
+        Assert.Equal("PAUTA (sem registo de faltas)", titulo.Value)
+    End Sub
+
+    <Fact>
+    Public Sub FillPropertiesValuesCopiesTheHeaderButNotTheSkippedValue()
+        Dim cabecalho As New AN12.Formula.Nota With {.Disc1doCabecalho = "MAT", .Disc2doCabecalho = "--"}
+        Dim linhas As New List(Of AN12.Formula.Nota) From {New AN12.Formula.Nota, New AN12.Formula.Nota}
+        Utils.FillPropertiesValues(cabecalho, linhas, Tuple.Create(Of Type, Object)(GetType(String), "--"))
+        Assert.All(linhas, Sub(l) Assert.Equal("MAT", l.Disc1doCabecalho))
+        Assert.All(linhas, Sub(l) Assert.Null(l.Disc2doCabecalho))
+    End Sub
+
+    <Fact>
+    Public Sub ZeroPrintsAsPlaceholder()
+        Assert.Equal("--", Subreport_P071.VerificaSeEZero(0))
+        Assert.Equal("3", Subreport_P071.VerificaSeEZero(3))
+        Assert.Equal("-", Relatorios.Alunos.EB047.Relatorio.GetValue(0))
+        Assert.Equal("2.5", Relatorios.Alunos.EB047.Relatorio.GetValue(2.5).Replace(",", "."))
+    End Sub
+
+    <Fact>
+    Public Sub GetItemCampoGivesBlankPastTheEndOfTheRow()
+        Dim campos As New List(Of String) From {"a", "b"}
+        Assert.Equal("b", Subreport_TabelaUtilizador.GetItemCampo(campos, 1))
+        Assert.Equal("", Subreport_TabelaUtilizador.GetItemCampo(campos, 2))
+        Assert.Equal("", Subreport_TabelaUtilizador.GetItemCampo(Nothing, 0))
+    End Sub
+End Class
