@@ -66,6 +66,20 @@ Public Class RulesTests
         Assert.Equal("2.5", Relatorios.Alunos.EB047.Relatorio.GetValue(2.5).Replace(",", "."))
     End Sub
 
+    <Theory>
+    <InlineData(False, Nothing, Nothing, "SemSombreadoAte10")>
+    <InlineData(True, "14", Nothing, "ComSombreadoMais10")>
+    <InlineData(False, "14", "B", "SemSombreadoMais20")>
+    Public Sub EB059ShowsTheLayoutThatFitsItsSubjects(comSombreado As Boolean, disc11 As String, disc21 As String, esperado As String)
+        Dim rel As New EB059("EB059", "2025/2026", "5A", "Escola", "5", "1P", "", "DT", "Prof", "Diretor", comSombreado, False, False, False, False, "Diretor", False, False)
+        rel.AddRow(New EB013_interface.Formula.Nota With {.Disc1 = "3", .Disc11 = disc11, .Disc21 = disc21})
+        rel.SetToReport()
+        Dim cabecalhos = {"SemSombreadoAte10", "SemSombreadoMais10", "ComSombreadoAte10", "ComSombreadoMais10", "SemSombreadoMais20", "ComSombreadoMais20"}
+        For Each nome In cabecalhos
+            Assert.Equal(nome = esperado, rel.Items.Find(nome, True).Single().Visible)
+        Next
+    End Sub
+
     <Fact>
     Public Sub GetItemCampoGivesBlankPastTheEndOfTheRow()
         Dim campos As New List(Of String) From {"a", "b"}
