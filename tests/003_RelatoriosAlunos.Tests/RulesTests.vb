@@ -81,6 +81,16 @@ Public Class RulesTests
     End Sub
 
     <Fact>
+    Public Sub EB216TimetablePrintsEachLesson()
+        Dim horario As New SubEB216_Horario()
+        horario.SetToReport(New List(Of SubEB216_Horario.DadosHorario) From {
+            New SubEB216_Horario.DadosHorario With {.Horas = "08:30 - 09:20", .Disciplina_2feira = "Matemática", .Disciplina_5feira = "Inglês"}})
+        Dim texto = TextRendering.Render(horario)
+        Assert.Contains("Matemática", texto)
+        Assert.Contains("Inglês", texto)
+    End Sub
+
+    <Fact>
     Public Sub GetItemCampoGivesBlankPastTheEndOfTheRow()
         Dim campos As New List(Of String) From {"a", "b"}
         Assert.Equal("b", Subreport_TabelaUtilizador.GetItemCampo(campos, 1))
