@@ -32,8 +32,8 @@ Public Class ReportsDataTests
         {"Relatorios.Alunos.EBBM100_SubCurso", "stand-in"}, {"Relatorios.Alunos.EB216.RelatorioEB216", "stand-in"},
         {"Relatorios.Alunos.SubEB216_Horario", "its hours must be times: RulesTests"},
         {"Relatorios.Alunos.CEF001.Relatorio", "open"}, {"Relatorios.Alunos.CEF002.Relatorio", "open"},
-        {"Relatorios.Alunos.RelatorioOficioAlunos.Relatorio", "open"}, {"Relatorios.Alunos.EB209d", "open"},
-        {"Relatorios.Alunos.EB225.Relatorio", "open"}, {"Relatorios.Alunos.Report1", "open"},
+        {"Relatorios.Alunos.RelatorioOficioAlunos.Relatorio", "open"}, {"Relatorios.Alunos.EB209d", "open"}, {"Relatorios.Alunos.EB225.Relatorio", "open"},
+{"Relatorios.Alunos.Report1", "open"},
         {"Relatorios.Alunos.Subreport_DL542018", "open"}, {"Relatorios.Alunos.Subreport_EB203", "open"},
         {"Relatorios.Alunos.CEF003_CertificadoComNotas.Relatorio", "open"}, {"Relatorios.Alunos.RelatorioS003F_PFE_alineas.Relatorio", "stand-in"},
         {"Relatorios.Alunos.EB203_FaltasPorMotivo.Relatorio_Alunos", "open"}, {"Relatorios.Alunos.EB203_FaltasPorMotivo.Relatorio_Turmas", "open"}}
@@ -77,6 +77,7 @@ Public Class ReportsDataTests
             Return marca
         End If
         If tipo.IsEnum Then Return [Enum].GetValues(tipo).GetValue(0)
+        If tipo Is GetType(Byte()) Then Return Nothing ' pictures: none given
         If tipo.IsValueType Then Return Activator.CreateInstance(tipo)
         If nivel > 2 OrElse tipo.IsAbstract OrElse tipo.IsInterface AndAlso Not tipo.IsGenericType Then Return Nothing
         Dim elemento = If(tipo.IsArray, tipo.GetElementType(), If(tipo.IsGenericType AndAlso GetType(IEnumerable).IsAssignableFrom(tipo), tipo.GetGenericArguments()(0), Nothing))
