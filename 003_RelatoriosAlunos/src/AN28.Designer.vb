@@ -53,7 +53,7 @@ Partial Class AN28
     Private WithEvents txtMoradaEscola As Telerik.Reporting.TextBox
     Private WithEvents txtTelfEscola As Telerik.Reporting.TextBox
     Private WithEvents txtEmailEscola As Telerik.Reporting.TextBox
-    Friend WithEvents ParametroAvaliacao1 As MilaLia.Reporting.ParametroAvaliacao
+    Friend WithEvents ParametroAvaliacao1 As Relatorios.Alunos.ParametroAvaliacao
     Private WithEvents lblMedidasApoio As Telerik.Reporting.TextBox
     Private WithEvents lblApreciacaoGlobal As Telerik.Reporting.TextBox
     Private WithEvents HtmlTextBox1 As Telerik.Reporting.HtmlTextBox

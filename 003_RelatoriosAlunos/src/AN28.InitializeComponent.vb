@@ -59,6 +59,7 @@ Partial Class AN28
         Me.txtMoradaEscola = New Telerik.Reporting.TextBox()
         Me.txtTelfEscola = New Telerik.Reporting.TextBox()
         Me.txtEmailEscola = New Telerik.Reporting.TextBox()
+        Me.ParametroAvaliacao1 = New Relatorios.Alunos.ParametroAvaliacao()
         Me.lblMedidasApoio = New Telerik.Reporting.TextBox()
         Me.lblApreciacaoGlobal = New Telerik.Reporting.TextBox()
         Me.HtmlTextBox1 = New Telerik.Reporting.HtmlTextBox()

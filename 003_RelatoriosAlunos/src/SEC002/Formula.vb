@@ -20,6 +20,7 @@ Namespace Relatorios.Alunos.SEC002
         Public Property Tecnologico As Boolean = False
         Public Property Artistico As Boolean = False
         Public Property ArtisticoArroio As Boolean = False
+        Public Property ArtisticoTelvilin As Boolean = False
 
         Public Property Titular_Orgao_Admn As String
         Public Property Cargo_Titular_Orgao_Admn As String
