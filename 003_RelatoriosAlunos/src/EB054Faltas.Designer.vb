@@ -501,7 +501,7 @@ Partial Class EB054Faltas
         '
         'ObjectDataSource1
         '
-        Me.ObjectDataSource1.DataSource = GetType(EB054.Formula)
+        Me.ObjectDataSource1.DataSource = GetType(EB054Faltas.Formula)
         Me.ObjectDataSource1.Name = "ObjectDataSource1"
         '
         'RelatorioEB054

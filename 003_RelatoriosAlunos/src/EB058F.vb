@@ -464,7 +464,7 @@ Public Class EB058F
         '
         'ObjectDataSource1
         '
-        Me.ObjectDataSource1.DataSource = GetType(EB058.Formula)
+        Me.ObjectDataSource1.DataSource = GetType(EB058F.Formula)
         Me.ObjectDataSource1.Name = "ObjectDataSource1"
         '
         'RelatorioEB058

@@ -447,7 +447,7 @@ Public Class MCF05
         '
         'ObjectDataSource1
         '
-        Me.ObjectDataSource1.DataSource = GetType(EB009.Formula)
+        Me.ObjectDataSource1.DataSource = GetType(MCF05.Formula)
         Me.ObjectDataSource1.Name = "ObjectDataSource1"
         '
         'ReportHeaderSection1

@@ -143,7 +143,7 @@ Partial Class RelatorioA01C
         '
         'ObjectDataSource1
         '
-        Me.ObjectDataSource1.DataSource = GetType(MilaLia.Reporting.Formula)
+        Me.ObjectDataSource1.DataSource = GetType(Formula)
         Me.ObjectDataSource1.Name = "ObjectDataSource1"
         '
         'ReportHeaderSection1

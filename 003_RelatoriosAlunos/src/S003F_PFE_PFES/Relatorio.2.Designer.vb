@@ -629,7 +629,7 @@ Partial Class Relatorio
         '
         'Relatorio
         '
-        Me.ComponentName = "Relatorio"
+        Me.Name = "Relatorio"
         CType(Me, System.ComponentModel.ISupportInitialize).EndInit()
     End Sub
 
