@@ -20,6 +20,7 @@ Public Class Formula
     ''' names are filled in, so whoever fills the list must keep the two consistent.
     ''' </summary>
     Public Property TemMAisde9Disciplinas() As Boolean
+    Public Property TemMAisde6Disciplinas() As Boolean
     ''' <summary>
     ''' The initializer means a fresh instance starts with an empty list, not Nothing. Assigning
     ''' Nothing later removes that guarantee for every reader.
