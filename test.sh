@@ -12,10 +12,13 @@ fi
 packages=$(dotnet nuget locals global-packages -l | sed 's/^global-packages: //')
 runner="$packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe"
 rm -rf TestResults && mkdir -p TestResults
+# One X server (Xvfb) for the whole run, each test assembly in its own runner process.
+export runner
+xvfb-run -a -s "-screen 0 1280x1024x24" bash -c '
 for dll in tests/*/bin/Debug/net48/*.Tests.dll; do
     name=$(basename "$dll" .dll)
-    timeout 1200 xvfb-run -a mono "$runner" "$dll" -noappdomain -xml "TestResults/$name.xml"
-done
+    timeout 1200 mono "$runner" "$dll" -noappdomain -xml "TestResults/$name.xml"
+done'
 python3 - <<'PY'
 import glob, os, sys, xml.etree.ElementTree as ET
 passed = failed = 0

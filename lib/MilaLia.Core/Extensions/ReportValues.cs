@@ -29,12 +29,6 @@ namespace MilaLia.Core.Extensions
                 }
         }
 
-        /// <summary>Date and time as dd-MM-yyyy HH:mm:ss, like To_ddmmyyyy_ZeroPadded.</summary>
-        public static string To_ddmmyyyyhhmmss(this DateTime date)
-        {
-            return date.ToString("dd-MM-yyyy HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture);
-        }
-
         /// <summary>
         /// The text as it goes into an HtmlTextBox: &amp;, &lt; and &gt; escaped, each CRLF a
         /// line break, braces doubled so they are not read as expressions. Blank text gives "".
