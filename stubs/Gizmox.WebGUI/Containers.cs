@@ -147,7 +147,8 @@ namespace Gizmox.WebGUI.Forms
         protected override void Dispose(bool disposing)
         {
             base.Dispose(disposing);
-            if (!disposing || _window == null)
+            // The window being closed disposes its contents, this form among them.
+            if (!disposing || _window == null || _window.IsDisposed || _window.Disposing)
                 return;
             if (_window.Modal && _window.Visible)
                 _window.Close();

@@ -152,6 +152,29 @@ Public Class EcrasTests
     End Sub
 
     <Fact>
+    Public Sub ExportarAssinalaAAlteracaoEDevolveAOpcaoEscolhida()
+        Dim exportar As New JExportarManual
+        exportar.PopulateForm()
+        exportar.Show()
+        Dim modelo = exportar.btGravar.CustomTemplate
+        exportar.cmbAtivos.SelectedValue = 1
+        Assert.Equal(modelo & " AlertGravar", exportar.btGravar.CustomTemplate)
+
+        exportar.btGravar.PerformClick()
+        Assert.True(exportar.Gravou)
+        Assert.Equal(1, exportar.Opcao)
+    End Sub
+
+    <Fact>
+    Public Sub ErrosMostramOTituloEImprimemUmPdf()
+        Dim janela As New JErrosProgressBar
+        janela.PopulateForm("Linha 1 inválida", "Erros Turma A")
+        Assert.Equal("Erros Turma A", Achar(Of Gizmox.WebGUI.Forms.Label)(janela, "lbltitulo").Text)
+        janela.btImprimir.PerformClick()
+        Assert.Equal("application/pdf", Web.HttpContext.Current.Response.ContentType)
+    End Sub
+
+    <Fact>
     Public Sub AjudaMostraOGuiaDoProgramaEOsErrosImprimemSeEmPdf()
         Dim ajuda As New JAjudaImportarManuais
         ajuda.PopulateForm(TipoPrograma.SASE)
