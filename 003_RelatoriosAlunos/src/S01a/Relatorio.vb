@@ -75,7 +75,7 @@ Partial Public Class Relatorio
     ''' <summary>
     ''' The single Formula record becomes the whole data source, replacing any record bound before.
     ''' </summary>
-    Public Sub SetToReport(ByVal item As Relatorios.Alunos.Objetos.Formula)
+    Public Sub SetToReport(ByVal item As Relatorios.Alunos.S01a.Formula)
         Me.DataSource = item
     End Sub
 End Class
