@@ -160,7 +160,7 @@ Partial Public Class EB234
         For Each d In MySource
 
             ' Rows are linked to a subject only by exact equality of Disc1 with Disciplina1.
-            Dim notasDisciplina = perfilDisc.Where(Function(r) r.Disc1 = d.Data.Disciplina1).ToList()
+            Dim notasDisciplina = perfilDisc.Where(Function(r) r.Disc1 = d.Data.Disc1).ToList()
 
             d.Data.PerfilDominios = BuildPerfil(notasDisciplina)
 
