@@ -31,7 +31,7 @@ namespace Telerik.Reporting
 
     public abstract class ReportObject { }
 
-    public abstract class ReportItemBase : ReportObject
+    public abstract class ReportItemBase : ReportObject, ISupportInitialize
     {
         protected ReportItemBase() { Items = new ItemCollection(this); }
         public string Name { get; set; } = "";
@@ -55,6 +55,8 @@ namespace Telerik.Reporting
         internal void OnItemDataBinding(object sender) => ItemDataBinding?.Invoke(sender, EventArgs.Empty);
         internal void OnItemDataBound(object sender) => ItemDataBound?.Invoke(sender, EventArgs.Empty);
 
+        public void BeginInit() { }
+        public void EndInit() { }
         public override string ToString() => Name;
 
         /// <summary>Items of a container; adding one sets its Parent.</summary>
@@ -214,8 +216,6 @@ namespace Telerik.Reporting
         public event EventHandler NeedDataSource;
         internal void OnNeedDataSource(object sender) => NeedDataSource?.Invoke(sender, EventArgs.Empty);
 
-        public void BeginInit() { }
-        public void EndInit() { }
         public void Dispose() { Dispose(true); }
         protected virtual void Dispose(bool disposing) { }
     }

@@ -3,7 +3,7 @@
 // item's value, one line per item (a table prints one line per row, cells joined by " | ").
 // Plain "= Fields.A.B" paths (and "= ReportItem.DataObject[.A.B]", the same row) and "{Fields.A.B}"
 // inside text are resolved against the data
-// (the detail section once per row); any other expression is printed as written. Bindings with a
+// (the detail section once per row; a field the data lacks prints empty); any other expression is printed as written. Bindings with a
 // plain Fields path are applied, and ItemDataBinding/ItemDataBound are raised for text items.
 // It is not a renderer: no layout, no pages, no PDF.
 using System;
@@ -223,6 +223,8 @@ namespace Telerik.Reporting
         {
             if (source is ObjectDataSource ods)
             {
+                // A type given by its name is the designer's: its assembly is not the program's, no rows.
+                if (ods.DataSource is string) return new List<object>();
                 source = ods.DataSource;
                 if (source != null && !(source is Type) && !string.IsNullOrEmpty(ods.DataMember))
                     source = Member(source, ods.DataMember);
@@ -285,7 +287,7 @@ namespace Telerik.Reporting
             if (field != null) return field.GetValue(target);
             var method = type.GetMethod(name, flags, null, Type.EmptyTypes, null);
             if (method != null) return method.Invoke(target, null);
-            throw new MissingMemberException(type.FullName, name);
+            return null; // a field the data lacks: the host shows an error in the item, here it stays empty
         }
 
         /// <summary>Applies bindings whose expression is a plain Fields path, as processing would.</summary>

@@ -16,8 +16,6 @@ Public Class ReportsDataTests
 
     ' Not yet working, with the reason; named in the report of the issue. Plain layouts: the
     ' designer part is missing and the generated one binds no row fields, so the rows do not print.
-    ' Stand-in: the Telerik stand-in lacks what the designer code relies on (items as
-    ' ISupportInitialize, a type-name ObjectDataSource, a Fields path the data lacks).
     Friend Shared ReadOnly Pendentes As New Dictionary(Of String, String) From {
         {"Relatorios.Alunos.AE007", "plain layout"}, {"Relatorios.Alunos.EA031", "plain layout"},
         {"Relatorios.Alunos.EA031_PautaFrequencia_cAlinea", "plain layout"}, {"Relatorios.Alunos.EA031SemFaltas", "plain layout"},
@@ -27,15 +25,12 @@ Public Class ReportsDataTests
         {"Relatorios.Alunos.S15", "plain layout"}, {"Relatorios.Alunos.EB031", "plain layout"},
         {"Relatorios.Alunos.EB031_ComFaltasTotaisNaPrimeiraColuna", "plain layout"}, {"Relatorios.Alunos.EB031_PautaFrequencia_cAlinea", "plain layout"},
         {"Relatorios.Alunos.EB202", "plain layout"}, {"Relatorios.Alunos.S003F.Relatorio", "plain layout"},
-        {"Relatorios.Alunos.AN24", "stand-in"}, {"Relatorios.Alunos.EB022", "stand-in"}, {"Relatorios.Alunos.EB012__.Relatorio", "stand-in"},
-        {"Relatorios.Alunos.S22SubRpt.Relatorio", "stand-in"}, {"Relatorios.Alunos.EB164.Relatorio", "stand-in"},
-        {"Relatorios.Alunos.EBBM100_SubCurso", "stand-in"}, {"Relatorios.Alunos.EB216.RelatorioEB216", "stand-in"},
-        {"Relatorios.Alunos.SubEB216_Horario", "its hours must be times: RulesTests"},
+        {"Relatorios.Alunos.SubEB216_Horario", "its hours must be times: RulesTests"}, {"Relatorios.Alunos.EB216.RelatorioEB216", "its hours must be times: RulesTests"},
         {"Relatorios.Alunos.CEF001.Relatorio", "open"}, {"Relatorios.Alunos.CEF002.Relatorio", "open"},
         {"Relatorios.Alunos.RelatorioOficioAlunos.Relatorio", "open"}, {"Relatorios.Alunos.EB209d", "open"}, {"Relatorios.Alunos.EB225.Relatorio", "open"},
 {"Relatorios.Alunos.Report1", "open"},
         {"Relatorios.Alunos.Subreport_DL542018", "open"}, {"Relatorios.Alunos.Subreport_EB203", "open"},
-        {"Relatorios.Alunos.CEF003_CertificadoComNotas.Relatorio", "open"}, {"Relatorios.Alunos.RelatorioS003F_PFE_alineas.Relatorio", "stand-in"},
+        {"Relatorios.Alunos.CEF003_CertificadoComNotas.Relatorio", "open"},
         {"Relatorios.Alunos.EB203_FaltasPorMotivo.Relatorio_Alunos", "open"}, {"Relatorios.Alunos.EB203_FaltasPorMotivo.Relatorio_Turmas", "open"}}
 
     Public Shared ReadOnly Property ReportTypes As IEnumerable(Of Object())

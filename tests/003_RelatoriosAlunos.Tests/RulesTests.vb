@@ -82,10 +82,11 @@ Public Class RulesTests
 
     <Fact>
     Public Sub EB216TimetablePrintsEachLesson()
-        Dim horario As New SubEB216_Horario()
-        horario.SetToReport(New List(Of SubEB216_Horario.DadosHorario) From {
-            New SubEB216_Horario.DadosHorario With {.Horas = "08:30 - 09:20", .Disciplina_2feira = "Matemática", .Disciplina_5feira = "Inglês"}})
-        Dim texto = TextRendering.Render(horario)
+        Dim relatorio As New EB216.RelatorioEB216()
+        relatorio.SetToReport(New EB216.Formula With {.NomeAbrvProfessor = "Ana Lopes", .Horario = New List(Of SubEB216_Horario.DadosHorario) From {
+            New SubEB216_Horario.DadosHorario With {.Horas = "08:30 - 09:20", .Disciplina_2feira = "Matemática", .Disciplina_5feira = "Inglês"}}})
+        Dim texto = TextRendering.Render(relatorio)
+        Assert.Contains("Ana Lopes", texto)
         Assert.Contains("Matemática", texto)
         Assert.Contains("Inglês", texto)
     End Sub
