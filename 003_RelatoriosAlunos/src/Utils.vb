@@ -16,13 +16,6 @@ Friend Class Utils
     End Sub
 
     ''' <summary>
-    ''' The form the reports call: no pair, one (type, value) pair not to copy, or an array of them.
-    ''' </summary>
-    Friend Shared Overloads Sub FillPropertiesValues(Of T, TT)(de As T, para As IEnumerable(Of TT), ParamArray dataToSkip As Tuple(Of Type, Object)())
-        Relatorios.Common.Utils.FillPropertiesValues(de, para, DirectCast(dataToSkip, IEnumerable(Of Tuple(Of Type, Object))))
-    End Sub
-
-    ''' <summary>
     ''' Text typed by a user as it goes into an HtmlTextBox.
     ''' </summary>
     Friend Shared Function ToHtmlTextBox(txt As String) As String

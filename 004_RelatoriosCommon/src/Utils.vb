@@ -41,7 +41,7 @@ Friend Class Utils
         Return source.ToString
     End Function
 
-    Public Shared Sub FillPropertiesValues(Of T, TT)(de As T, para As IEnumerable(Of TT), Optional dataToSkip As IEnumerable(Of Tuple(Of Type, Object)) = Nothing)
+    Public Shared Sub FillPropertiesValues(Of T, TT)(de As T, para As IEnumerable(Of TT), ParamArray dataToSkip As Tuple(Of Type, Object)())
         If para.Count = 0 Then Exit Sub
 
         Dim fPropsDe = de.GetType.GetProperties.ToDictionary(Function(x) x.Name, Function(x) x)

@@ -50,15 +50,6 @@ Public Class RulesTests
     End Sub
 
     <Fact>
-    Public Sub FillPropertiesValuesCopiesTheHeaderButNotTheSkippedValue()
-        Dim cabecalho As New AN12.Formula.Nota With {.Disc1doCabecalho = "MAT", .Disc2doCabecalho = "--"}
-        Dim linhas As New List(Of AN12.Formula.Nota) From {New AN12.Formula.Nota, New AN12.Formula.Nota}
-        Utils.FillPropertiesValues(cabecalho, linhas, Tuple.Create(Of Type, Object)(GetType(String), "--"))
-        Assert.All(linhas, Sub(l) Assert.Equal("MAT", l.Disc1doCabecalho))
-        Assert.All(linhas, Sub(l) Assert.Null(l.Disc2doCabecalho))
-    End Sub
-
-    <Fact>
     Public Sub ZeroPrintsAsPlaceholder()
         Assert.Equal("--", Subreport_P071.VerificaSeEZero(0))
         Assert.Equal("3", Subreport_P071.VerificaSeEZero(3))

@@ -23,7 +23,7 @@ Public Class UtilsTests
         ' Nothing is never copied, and the skipped zero leaves the target as it was.
         Assert.Equal({"7A", "7B"}, para.Select(Function(d) d.Turma))
         para(0).Idade = 5
-        Utils.FillPropertiesValues(New Origem With {.Idade = 0}, para, {Tuple.Create(GetType(Integer), CObj(0))})
+        Utils.FillPropertiesValues(New Origem With {.Idade = 0}, para, Tuple.Create(GetType(Integer), CObj(0)))
         Assert.Equal(5, para(0).Idade)
         Utils.FillPropertiesValues(New Origem With {.Idade = 0}, para)
         Assert.Equal(0, para(0).Idade)
