@@ -30,3 +30,20 @@ namespace Telerik.Reporting.Processing
         public string Text => Value?.ToString() ?? "";
     }
 }
+
+namespace Telerik.Reporting.Processing
+{
+    /// <summary>The renderer, which the stand-in has not: every format gets the text rendering (UTF-8), no PDF or DOCX.</summary>
+    public class ReportProcessor
+    {
+        public RenderingResult RenderReport(string format, ReportSource reportSource, System.Collections.Hashtable deviceInfo)
+        {
+            var report = (Telerik.Reporting.Report)((InstanceReportSource)reportSource).ReportDocument;
+            return new RenderingResult { DocumentBytes = System.Text.Encoding.UTF8.GetBytes(TextRendering.Render(report)) };
+        }
+    }
+    public class RenderingResult
+    {
+        public byte[] DocumentBytes { get; internal set; }
+    }
+}

@@ -89,4 +89,16 @@ Public Class RulesTests
         Assert.Equal("", Subreport_TabelaUtilizador.GetItemCampo(campos, 2))
         Assert.Equal("", Subreport_TabelaUtilizador.GetItemCampo(Nothing, 0))
     End Sub
+    <Fact>
+    Public Sub CaraterizacaoTurmasPrintsEachCategoryWithItsOptionsAndTotal()
+        Dim categoria As New RelatorioCaraterizacaoTurmas.CategoriaCaraterizacao With {.Titulo = "Distribuição por Género", .Total = "28", .ExibirTotal = True}
+        categoria.Opcoes.Add(New RelatorioCaraterizacaoTurmas.CategoriaCaraterizacao.OpcaoCaraterizacao With {.Designacao = "Feminino", .Valor = "17"})
+        Dim seccao As New RelatorioCaraterizacaoTurmas.CaraterizacaoTurmas_DataSource With {.Titulo = "Turma 9ºC", .Ordem = 1}
+        seccao.Itens.Add(categoria)
+        Dim layout As New RelatorioCaraterizacaoTurmas.LayoutReport With {.Escola = "Escola de Teste", .Turma = "9ºC", .AnoLetivo = "2023/2024"}
+        Dim texto = Text.Encoding.UTF8.GetString(layout.LayoutRepor(New RelatorioCaraterizacaoTurmas.AdicionarItemCaraterizacao().GerarRelatorio({seccao}.ToList(), False), layout))
+        For Each esperado In {"Turma 9ºC", "Distribuição por Género", "Feminino", "17", "Total", "28", "Escola de Teste"}
+            Assert.Contains(esperado, texto)
+        Next
+    End Sub
 End Class
