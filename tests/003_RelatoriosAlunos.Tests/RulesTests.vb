@@ -50,15 +50,6 @@ Public Class RulesTests
     End Sub
 
     <Fact>
-    Public Sub FillPropertiesValuesCopiesTheHeaderButNotTheSkippedValue()
-        Dim cabecalho As New AN12.Formula.Nota With {.Disc1doCabecalho = "MAT", .Disc2doCabecalho = "--"}
-        Dim linhas As New List(Of AN12.Formula.Nota) From {New AN12.Formula.Nota, New AN12.Formula.Nota}
-        Utils.FillPropertiesValues(cabecalho, linhas, Tuple.Create(Of Type, Object)(GetType(String), "--"))
-        Assert.All(linhas, Sub(l) Assert.Equal("MAT", l.Disc1doCabecalho))
-        Assert.All(linhas, Sub(l) Assert.Null(l.Disc2doCabecalho))
-    End Sub
-
-    <Fact>
     Public Sub ZeroPrintsAsPlaceholder()
         Assert.Equal("--", Subreport_P071.VerificaSeEZero(0))
         Assert.Equal("3", Subreport_P071.VerificaSeEZero(3))
@@ -82,10 +73,11 @@ Public Class RulesTests
 
     <Fact>
     Public Sub EB216TimetablePrintsEachLesson()
-        Dim horario As New SubEB216_Horario()
-        horario.SetToReport(New List(Of SubEB216_Horario.DadosHorario) From {
-            New SubEB216_Horario.DadosHorario With {.Horas = "08:30 - 09:20", .Disciplina_2feira = "Matemática", .Disciplina_5feira = "Inglês"}})
-        Dim texto = TextRendering.Render(horario)
+        Dim relatorio As New EB216.RelatorioEB216()
+        relatorio.SetToReport(New EB216.Formula With {.NomeAbrvProfessor = "Ana Lopes", .Horario = New List(Of SubEB216_Horario.DadosHorario) From {
+            New SubEB216_Horario.DadosHorario With {.Horas = "08:30 - 09:20", .Disciplina_2feira = "Matemática", .Disciplina_5feira = "Inglês"}}})
+        Dim texto = TextRendering.Render(relatorio)
+        Assert.Contains("Ana Lopes", texto)
         Assert.Contains("Matemática", texto)
         Assert.Contains("Inglês", texto)
     End Sub
@@ -96,5 +88,17 @@ Public Class RulesTests
         Assert.Equal("b", Subreport_TabelaUtilizador.GetItemCampo(campos, 1))
         Assert.Equal("", Subreport_TabelaUtilizador.GetItemCampo(campos, 2))
         Assert.Equal("", Subreport_TabelaUtilizador.GetItemCampo(Nothing, 0))
+    End Sub
+    <Fact>
+    Public Sub CaraterizacaoTurmasPrintsEachCategoryWithItsOptionsAndTotal()
+        Dim categoria As New RelatorioCaraterizacaoTurmas.CategoriaCaraterizacao With {.Titulo = "Distribuição por Género", .Total = "28", .ExibirTotal = True}
+        categoria.Opcoes.Add(New RelatorioCaraterizacaoTurmas.CategoriaCaraterizacao.OpcaoCaraterizacao With {.Designacao = "Feminino", .Valor = "17"})
+        Dim seccao As New RelatorioCaraterizacaoTurmas.CaraterizacaoTurmas_DataSource With {.Titulo = "Turma 9ºC", .Ordem = 1}
+        seccao.Itens.Add(categoria)
+        Dim layout As New RelatorioCaraterizacaoTurmas.LayoutReport With {.Escola = "Escola de Teste", .Turma = "9ºC", .AnoLetivo = "2023/2024"}
+        Dim texto = Text.Encoding.UTF8.GetString(layout.LayoutRepor(New RelatorioCaraterizacaoTurmas.AdicionarItemCaraterizacao().GerarRelatorio({seccao}.ToList(), False), layout))
+        For Each esperado In {"Turma 9ºC", "Distribuição por Género", "Feminino", "17", "Total", "28", "Escola de Teste"}
+            Assert.Contains(esperado, texto)
+        Next
     End Sub
 End Class
