@@ -167,6 +167,21 @@ Partial Class AE007
         Me.TextBox43.Name = "TextBox43"
         Me.detail.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.TextBox111, Me.txt_Impressao, Me.Table1, Me.TextBox39, Me.TextBox40, Me.TextBox28, Me.TextBox42, Me.pbLogoCentral, Me.TextBox1, Me.TextBox3, Me.TextBox4, Me.TextBox5, Me.TextBox7, Me.TextBox9, Me.TextBox10, Me.shp_Sim, Me.shp_Nao, Me.TextBox11, Me.TextBox15, Me.TextBox16, Me.TextBox17, Me.TextBox23, Me.TextBox24, Me.txt_AlunoConcNat, Me.txt_AlunoDistNat, Me.txt_AlunoFregNat, Me.txt_AlunoResidencia, Me.txt_AlunoLocalidade, Me.txt_AlunoTelefone, Me.txt_AlunoTelemovel, Me.txt_AlunoEmail, Me.txt_EE_Residencia, Me.txt_EE_Nome, Me.txt_EE_Localidade, Me.txt_EE_Telefone, Me.txt_EE_Telemovel, Me.txt_EE_EMAIL, Me.txtNomeEscola, Me.TextBox74, Me.txtTelfEscola, Me.txtFaxEscola, Me.txtEmailEscola, Me.txtMoradaEscola, Me.TextBox78, Me.TextBox26, Me.TextBox101, Me.TextBox85, Me.TextBox89, Me.TextBox94, Me.TextBox105, Me.TextBox109, Me.TextBox113, Me.tbAluno, Me.tbEE, Me.TextBox8, Me.TextBox41, Me.TextBox51, Me.TextBox67, Me.TextBox75, Me.TextBox103, Me.TextBox36, Me.Panel1, Me.Shape2, Me.Panel2, Me.Shape3, Me.TextBox38, Me.TextBox43})
         Me.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.pageHeaderSection1, Me.detail, Me.pageFooterSection1, Me.groupFooterSection1, Me.groupFooterSection2, Me.groupHeaderSection, Me.groupHeaderSection1, Me.groupHeaderSection2, Me.groupHeaderSection3, Me.groupFooterSection3, Me.groupHeaderSection4, Me.groupFooterSection4})
+        Me.txt_AlunoConcNat.Value = "= Fields.ConcelhoNaturalidade"
+        Me.txt_AlunoDistNat.Value = "= Fields.DistritoNaturalidade"
+        Me.txt_AlunoFregNat.Value = "= Fields.FreguesiaNaturalidade"
+        Me.txt_AlunoResidencia.Value = "= Fields.ResidenciaAluno"
+        Me.txt_AlunoLocalidade.Value = "= Fields.LocalidadeAluno"
+        Me.txt_AlunoTelefone.Value = "= Fields.TelefoneAluno"
+        Me.txt_AlunoTelemovel.Value = "= Fields.TelemovelAluno"
+        Me.txt_AlunoEmail.Value = "= Fields.EmailAluno"
+        Me.txt_EE_Residencia.Value = "= Fields.ResidenciaEE"
+        Me.txt_EE_Nome.Value = "= Fields.NomeEE"
+        Me.txt_EE_Localidade.Value = "= Fields.LocalidadeEE"
+        Me.txt_EE_Telefone.Value = "= Fields.TelefoneEE"
+        Me.txt_EE_Telemovel.Value = "= Fields.TelemovelEE"
+        Me.txt_EE_EMAIL.Value = "= Fields.EmailEE"
+        LayoutSimples.Colunas(Me.tbAluno, {"NumProcesso", "NomeAluno"})
         Me.Name = "AE007"
         CType(Me, System.ComponentModel.ISupportInitialize).EndInit()
     End Sub

@@ -765,6 +765,8 @@ Partial Class EB031
         Me.Group4.GroupFooter = Me.GroupFooterSection4
         Me.Groups.AddRange(New Telerik.Reporting.Group() {Me.Group1, Me.Group2, Me.Group3, Me.Group4})
         Me.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.GroupFooterSection1, Me.GroupHeaderSection1, Me.GroupFooterSection4, Me.GroupHeaderSection4, Me.PageFooterSection1, Me.pageHeaderSection1, Me.detail})
+        Me.Table3.Bindings.Add(New Telerik.Reporting.Binding("DataSource", "= Fields.Notas"))
+        LayoutSimples.Colunas(Me.Table3, {"Num_Matricula", "Nome"}.Concat(Enumerable.Range(1, 16).SelectMany(Function(i) {"FJ" & i, "FI" & i, "CF" & i})), Function(campo) If(campo Like "FJ#*", "= Fields.Disc" & campo.Substring(2) & "doCabecalho", ""))
         Me.Name = "EB031"
         CType(Me, System.ComponentModel.ISupportInitialize).EndInit()
     End Sub

@@ -761,6 +761,8 @@ Partial Class EB031_ComFaltasTotaisNaPrimeiraColuna
         Me.Group2.GroupFooter = Me.GroupFooterSection2
         Me.Groups.AddRange(New Telerik.Reporting.Group() {Me.Group3, Me.Group1, Me.Group2, Me.Group4})
         Me.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.GroupFooterSection3, Me.GroupHeaderSection3, Me.pageHeaderSection1, Me.detail, Me.pageFooterSection1, Me.GroupFooterSection2, Me.GroupHeaderSection2})
+        Me.Table3.Bindings.Add(New Telerik.Reporting.Binding("DataSource", "= Fields.Notas"))
+        LayoutSimples.Colunas(Me.Table3, {"Num_Matricula", "Nome"}.Concat(Enumerable.Range(1, 16).SelectMany(Function(i) {"FI" & i, "FT" & i, "NV" & i})), Function(campo) If(campo Like "FI#*", "= Fields.Disc" & campo.Substring(2) & "doCabecalho", ""))
         Me.Name = "EB031_ComFaltasTotaisNaPrimeiraColuna"
         CType(Me, System.ComponentModel.ISupportInitialize).EndInit()
     End Sub

@@ -19,14 +19,7 @@ Public Class ReportsDataTests
     ' Stand-in: the Telerik stand-in lacks what the designer code relies on (items as
     ' ISupportInitialize, a type-name ObjectDataSource, a Fields path the data lacks).
     Friend Shared ReadOnly Pendentes As New Dictionary(Of String, String) From {
-        {"Relatorios.Alunos.AE007", "plain layout"}, {"Relatorios.Alunos.EA031", "plain layout"},
-        {"Relatorios.Alunos.EA031_PautaFrequencia_cAlinea", "plain layout"}, {"Relatorios.Alunos.EA031SemFaltas", "plain layout"},
-        {"Relatorios.Alunos.EB015.Relatorio", "plain layout"}, {"Relatorios.Alunos.EB031_EX_PautaFinal", "plain layout"},
-        {"Relatorios.Alunos.EB059", "plain layout"}, {"Relatorios.Alunos.EB059_ComFaltasTotais", "plain layout"},
-        {"Relatorios.Alunos.EB059_SemFaltas", "plain layout"}, {"Relatorios.Alunos.EB15_Sec.Relatorio", "plain layout"},
-        {"Relatorios.Alunos.S15", "plain layout"}, {"Relatorios.Alunos.EB031", "plain layout"},
-        {"Relatorios.Alunos.EB031_ComFaltasTotaisNaPrimeiraColuna", "plain layout"}, {"Relatorios.Alunos.EB031_PautaFrequencia_cAlinea", "plain layout"},
-        {"Relatorios.Alunos.EB202", "plain layout"}, {"Relatorios.Alunos.S003F.Relatorio", "plain layout"},
+        {"Relatorios.Alunos.EB15_Sec.Relatorio", "plain layout"}, {"Relatorios.Alunos.S15", "plain layout"}, {"Relatorios.Alunos.S003F.Relatorio", "plain layout"},
         {"Relatorios.Alunos.AN24", "stand-in"}, {"Relatorios.Alunos.EB022", "stand-in"}, {"Relatorios.Alunos.EB012__.Relatorio", "stand-in"},
         {"Relatorios.Alunos.S22SubRpt.Relatorio", "stand-in"}, {"Relatorios.Alunos.EB164.Relatorio", "stand-in"},
         {"Relatorios.Alunos.EBBM100_SubCurso", "stand-in"}, {"Relatorios.Alunos.EB216.RelatorioEB216", "stand-in"},

@@ -323,6 +323,10 @@ Partial Class Relatorio
         Me.Group1.GroupFooter = Me.GroupFooterSection1
         Me.Groups.AddRange(New Telerik.Reporting.Group() {Me.Group1})
         Me.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.pageHeaderSection1, Me.detail, Me.pageFooterSection1, Me.ReportHeaderSection1, Me.GroupFooterSection1, Me.GroupHeaderSection1})
+        Me.Table1.Bindings.Add(New Telerik.Reporting.Binding("DataSource", "= Fields.Avaliacoes"))
+        LayoutSimples.Colunas(Me.Table1, {"AnoEscolaridade", "AnoLectivo", "EstabelecimentoEnsino", "ProfessorFrequencia", "FaltasDadas", "ResultadoFinal", "DiretorEscola"})
+        Me.Table2.Bindings.Add(New Telerik.Reporting.Binding("DataSource", "= Fields.AvaliacoesAnuais"))
+        LayoutSimples.Colunas(Me.Table2, {"Disciplina", "AnoEscolar", "Ano", "Turma", "PrimeiroPeriodo", "SegundoPeriodo", "TerceiroPeriodo", "CE1", "CI1", "FT1", "FI1"})
         Me.Name = "Relatorio"
         CType(Me, System.ComponentModel.ISupportInitialize).EndInit()
     End Sub
