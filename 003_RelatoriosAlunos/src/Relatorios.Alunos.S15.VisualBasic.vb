@@ -8,7 +8,7 @@ Partial Public Class S15
     ''' <summary>
     ''' The list keeps its items in the order they were added, and it is Nothing until assigned.
     ''' </summary>
-    Private Source As List(Of Formula)
+    Private Source As New List(Of Formula)
     ''' <summary>
     ''' With the default comparer, a lookup key must match exactly, including case. Add with a key
     ''' that is already present throws, and reading a missing key through the indexer throws

@@ -19,7 +19,7 @@ Public Class ReportsDataTests
     ' Stand-in: the Telerik stand-in lacks what the designer code relies on (items as
     ' ISupportInitialize, a type-name ObjectDataSource, a Fields path the data lacks).
     Friend Shared ReadOnly Pendentes As New Dictionary(Of String, String) From {
-        {"Relatorios.Alunos.EB15_Sec.Relatorio", "plain layout"}, {"Relatorios.Alunos.S15", "plain layout"}, {"Relatorios.Alunos.S003F.Relatorio", "plain layout"},
+        {"Relatorios.Alunos.EB15_Sec.Relatorio", "plain layout"},
         {"Relatorios.Alunos.AN24", "stand-in"}, {"Relatorios.Alunos.EB022", "stand-in"}, {"Relatorios.Alunos.EB012__.Relatorio", "stand-in"},
         {"Relatorios.Alunos.S22SubRpt.Relatorio", "stand-in"}, {"Relatorios.Alunos.EB164.Relatorio", "stand-in"},
         {"Relatorios.Alunos.EBBM100_SubCurso", "stand-in"}, {"Relatorios.Alunos.EB216.RelatorioEB216", "stand-in"},
