@@ -17,14 +17,7 @@ Public Class ReportsDataTests
     ' Not yet working, with the reason; named in the report of the issue. Plain layouts: the
     ' designer part is missing and the generated one binds no row fields, so the rows do not print.
     Friend Shared ReadOnly Pendentes As New Dictionary(Of String, String) From {
-        {"Relatorios.Alunos.AE007", "plain layout"}, {"Relatorios.Alunos.EA031", "plain layout"},
-        {"Relatorios.Alunos.EA031_PautaFrequencia_cAlinea", "plain layout"}, {"Relatorios.Alunos.EA031SemFaltas", "plain layout"},
-        {"Relatorios.Alunos.EB015.Relatorio", "plain layout"}, {"Relatorios.Alunos.EB031_EX_PautaFinal", "plain layout"},
-        {"Relatorios.Alunos.EB059", "plain layout"}, {"Relatorios.Alunos.EB059_ComFaltasTotais", "plain layout"},
-        {"Relatorios.Alunos.EB059_SemFaltas", "plain layout"}, {"Relatorios.Alunos.EB15_Sec.Relatorio", "plain layout"},
-        {"Relatorios.Alunos.S15", "plain layout"}, {"Relatorios.Alunos.EB031", "plain layout"},
-        {"Relatorios.Alunos.EB031_ComFaltasTotaisNaPrimeiraColuna", "plain layout"}, {"Relatorios.Alunos.EB031_PautaFrequencia_cAlinea", "plain layout"},
-        {"Relatorios.Alunos.EB202", "plain layout"}, {"Relatorios.Alunos.S003F.Relatorio", "plain layout"},
+        {"Relatorios.Alunos.EB15_Sec.Relatorio", "plain layout"},
         {"Relatorios.Alunos.SubEB216_Horario", "its hours must be times: RulesTests"}, {"Relatorios.Alunos.EB216.RelatorioEB216", "its hours must be times: RulesTests"},
         {"Relatorios.Alunos.CEF001.Relatorio", "open"}, {"Relatorios.Alunos.CEF002.Relatorio", "open"},
         {"Relatorios.Alunos.RelatorioOficioAlunos.Relatorio", "open"}, {"Relatorios.Alunos.EB209d", "open"}, {"Relatorios.Alunos.EB225.Relatorio", "open"},
