@@ -14,10 +14,14 @@ runner="$packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe"
 rm -rf TestResults && mkdir -p TestResults
 # One X server (Xvfb) for the whole run, each test assembly in its own runner process.
 export runner
-xvfb-run -a -s "-screen 0 1280x1024x24" bash -c '
+xvfb-run -a -n $((200 + RANDOM % 500)) -s "-screen 0 1280x1024x24" bash -c '
 for dll in tests/*/bin/Debug/net48/*.Tests.dll; do
     name=$(basename "$dll" .dll)
     timeout 1200 mono "$runner" "$dll" -noappdomain -xml "TestResults/$name.xml"
+    # A busy machine can make the first X connection fail; such an assembly runs once more.
+    if grep -q "Could not open display" "TestResults/$name.xml" 2>/dev/null; then
+        timeout 1200 mono "$runner" "$dll" -noappdomain -xml "TestResults/$name.xml"
+    fi
 done'
 python3 - <<'PY'
 import glob, os, sys, xml.etree.ElementTree as ET
