@@ -27,11 +27,9 @@ Public Class ReportsDataTests
         {"Relatorios.Alunos.EB202", "plain layout"}, {"Relatorios.Alunos.S003F.Relatorio", "plain layout"},
         {"Relatorios.Alunos.SubEB216_Horario", "its hours must be times: RulesTests"}, {"Relatorios.Alunos.EB216.RelatorioEB216", "its hours must be times: RulesTests"},
         {"Relatorios.Alunos.CEF001.Relatorio", "open"}, {"Relatorios.Alunos.CEF002.Relatorio", "open"},
-        {"Relatorios.Alunos.RelatorioOficioAlunos.Relatorio", "open"}, {"Relatorios.Alunos.EB209d", "open"}, {"Relatorios.Alunos.EB225.Relatorio", "open"},
-{"Relatorios.Alunos.Report1", "open"},
-        {"Relatorios.Alunos.Subreport_DL542018", "open"}, {"Relatorios.Alunos.Subreport_EB203", "open"},
+        {"Relatorios.Alunos.RelatorioOficioAlunos.Relatorio", "open"}, {"Relatorios.Alunos.EB225.Relatorio", "open"},
         {"Relatorios.Alunos.CEF003_CertificadoComNotas.Relatorio", "open"},
-        {"Relatorios.Alunos.EB203_FaltasPorMotivo.Relatorio_Alunos", "open"}, {"Relatorios.Alunos.EB203_FaltasPorMotivo.Relatorio_Turmas", "open"}}
+        {"Relatorios.Alunos.CopyCEB064.Relatorio", "a copy whose layout binds Fields.TPC, which its Formula lacks"}}
 
     Public Shared ReadOnly Property ReportTypes As IEnumerable(Of Object())
         Get
@@ -74,7 +72,7 @@ Public Class ReportsDataTests
         If tipo.IsEnum Then Return [Enum].GetValues(tipo).GetValue(0)
         If tipo Is GetType(Byte()) Then Return Nothing ' pictures: none given
         If tipo.IsValueType Then Return Activator.CreateInstance(tipo)
-        If nivel > 2 OrElse tipo.IsAbstract OrElse tipo.IsInterface AndAlso Not tipo.IsGenericType Then Return Nothing
+        If nivel > 3 OrElse tipo.IsAbstract AndAlso Not (tipo.IsInterface AndAlso tipo.IsGenericType) Then Return Nothing
         Dim elemento = If(tipo.IsArray, tipo.GetElementType(), If(tipo.IsGenericType AndAlso GetType(IEnumerable).IsAssignableFrom(tipo), tipo.GetGenericArguments()(0), Nothing))
         If elemento IsNot Nothing Then
             Dim lista = DirectCast(Activator.CreateInstance(GetType(List(Of )).MakeGenericType(elemento)), IList)
