@@ -72,6 +72,7 @@ Partial Public Class EB152_ComAverbamento
     ''' exist only after InitializeComponent, so that call must come before any property is set.
     ''' </summary>
     Public Sub New(dados As EB152_ComAverbamento.Construtor, conf As EB152_ComAverbamento.Configuracao)
+        MySource = New List(Of Source)
 
         'Requerido para o designer
         InitializeComponent()

@@ -12,7 +12,7 @@ Public Class ReportsDataTests
     Private Shared ReadOnly Relatorios As Assembly = GetType(Relatorios.Alunos.EB013Worker).Assembly
 
     ' The methods through which a report takes its data, in the order a host calls them.
-    Private Shared ReadOnly Metodos As String() = {"SetConstrutor", "AddRow", "SetCabecalhoDaTabela", "SetFormula", "SetToReport"}
+    Private Shared ReadOnly Metodos As String() = {"SetConstrutor", "AddRow", "AddSource", "SetCabecalhoDaTabela", "SetFormula", "SetToReport"}
 
     ' Not yet working, with the reason; named in the report of the issue. Plain layouts: the
     ' designer part is missing and the generated one binds no row fields, so the rows do not print.
@@ -26,9 +26,8 @@ Public Class ReportsDataTests
         {"Relatorios.Alunos.EB031_ComFaltasTotaisNaPrimeiraColuna", "plain layout"}, {"Relatorios.Alunos.EB031_PautaFrequencia_cAlinea", "plain layout"},
         {"Relatorios.Alunos.EB202", "plain layout"}, {"Relatorios.Alunos.S003F.Relatorio", "plain layout"},
         {"Relatorios.Alunos.SubEB216_Horario", "its hours must be times: RulesTests"}, {"Relatorios.Alunos.EB216.RelatorioEB216", "its hours must be times: RulesTests"},
-        {"Relatorios.Alunos.CEF001.Relatorio", "open"}, {"Relatorios.Alunos.CEF002.Relatorio", "open"},
-        {"Relatorios.Alunos.RelatorioOficioAlunos.Relatorio", "open"}, {"Relatorios.Alunos.EB225.Relatorio", "open"},
-        {"Relatorios.Alunos.CEF003_CertificadoComNotas.Relatorio", "open"},
+        {"Relatorios.Alunos.CEF001.Relatorio", "plain layout"}, {"Relatorios.Alunos.CEF003_CertificadoComNotas.Relatorio", "plain layout"},
+        {"Relatorios.Alunos.RelatorioOficioAlunos.Relatorio", "its data comes through ODS.Imprime.lv: RulesTests"},
         {"Relatorios.Alunos.CopyCEB064.Relatorio", "a copy whose layout binds Fields.TPC, which its Formula lacks"}}
 
     Public Shared ReadOnly Property ReportTypes As IEnumerable(Of Object())

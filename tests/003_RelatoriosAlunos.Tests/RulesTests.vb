@@ -101,4 +101,14 @@ Public Class RulesTests
             Assert.Contains(esperado, texto)
         Next
     End Sub
+    <Fact>
+    Public Sub OficioAlunosPrintsTheLetterWithTheTextHeaderWhenNoImageIsGiven()
+        Dim ods As New RelatorioOficioAlunos.ODS With {.NomeEscola = "Escola de Teste", .Assunto = "Faltas", .NomeAluno = "Rui Sousa", .Entidade = "Junta de Freguesia", .NossaReferencia = "42/2024", .DestinatarioEEouOutro = True}
+        Dim relatorio = New RelatorioOficioAlunos.ODS.Imprime().lv(ods, "Arial")
+        Assert.True(relatorio.pnlCabecalho.Visible)
+        Dim texto = TextRendering.Render(relatorio)
+        For Each esperado In {"Escola de Teste", "Faltas", "Ofício relativo ao aluno Rui Sousa", "Junta de Freguesia", "42/2024"}
+            Assert.Contains(esperado, texto)
+        Next
+    End Sub
 End Class
