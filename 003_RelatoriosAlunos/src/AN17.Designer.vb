@@ -362,7 +362,7 @@ Partial Class AN17
         '
         'PictureBox1
         '
-        Me.PictureBox1.Bindings.Add(New Telerik.Reporting.Binding("Value", "= Fields.Foto_1"))
+        Me.PictureBox1.Bindings.Add(New Telerik.Reporting.Binding("Value", "= Fields.Foto"))
         Me.PictureBox1.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(1.2002002000808716R), Telerik.Reporting.Drawing.Unit.Cm(0.00010012308484874666R))
         Me.PictureBox1.Name = "PictureBox1"
         Me.PictureBox1.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(1.1998996734619141R), Telerik.Reporting.Drawing.Unit.Cm(1.2999993562698364R))
