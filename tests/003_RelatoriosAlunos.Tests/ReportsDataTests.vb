@@ -12,19 +12,16 @@ Public Class ReportsDataTests
     Private Shared ReadOnly Relatorios As Assembly = GetType(Relatorios.Alunos.EB013Worker).Assembly
 
     ' The methods through which a report takes its data, in the order a host calls them.
-    Private Shared ReadOnly Metodos As String() = {"SetConstrutor", "AddRow", "SetCabecalhoDaTabela", "SetFormula", "SetToReport"}
+    Private Shared ReadOnly Metodos As String() = {"SetConstrutor", "AddRow", "AddSource", "SetCabecalhoDaTabela", "SetFormula", "SetToReport"}
 
     ' Not yet working, with the reason; named in the report of the issue. Plain layouts: the
     ' designer part is missing and the generated one binds no row fields, so the rows do not print.
     Friend Shared ReadOnly Pendentes As New Dictionary(Of String, String) From {
         {"Relatorios.Alunos.EB15_Sec.Relatorio", "plain layout"},
         {"Relatorios.Alunos.SubEB216_Horario", "its hours must be times: RulesTests"}, {"Relatorios.Alunos.EB216.RelatorioEB216", "its hours must be times: RulesTests"},
-        {"Relatorios.Alunos.CEF001.Relatorio", "open"}, {"Relatorios.Alunos.CEF002.Relatorio", "open"},
-        {"Relatorios.Alunos.RelatorioOficioAlunos.Relatorio", "open"}, {"Relatorios.Alunos.EB209d", "open"}, {"Relatorios.Alunos.EB225.Relatorio", "open"},
-{"Relatorios.Alunos.Report1", "open"},
-        {"Relatorios.Alunos.Subreport_DL542018", "open"}, {"Relatorios.Alunos.Subreport_EB203", "open"},
-        {"Relatorios.Alunos.CEF003_CertificadoComNotas.Relatorio", "open"},
-        {"Relatorios.Alunos.EB203_FaltasPorMotivo.Relatorio_Alunos", "open"}, {"Relatorios.Alunos.EB203_FaltasPorMotivo.Relatorio_Turmas", "open"}}
+        {"Relatorios.Alunos.CEF001.Relatorio", "plain layout"}, {"Relatorios.Alunos.CEF003_CertificadoComNotas.Relatorio", "plain layout"},
+        {"Relatorios.Alunos.RelatorioOficioAlunos.Relatorio", "its data comes through ODS.Imprime.lv: RulesTests"},
+        {"Relatorios.Alunos.CopyCEB064.Relatorio", "a copy whose layout binds Fields.TPC, which its Formula lacks"}}
 
     Public Shared ReadOnly Property ReportTypes As IEnumerable(Of Object())
         Get
@@ -67,7 +64,7 @@ Public Class ReportsDataTests
         If tipo.IsEnum Then Return [Enum].GetValues(tipo).GetValue(0)
         If tipo Is GetType(Byte()) Then Return Nothing ' pictures: none given
         If tipo.IsValueType Then Return Activator.CreateInstance(tipo)
-        If nivel > 2 OrElse tipo.IsAbstract OrElse tipo.IsInterface AndAlso Not tipo.IsGenericType Then Return Nothing
+        If nivel > 3 OrElse tipo.IsAbstract AndAlso Not (tipo.IsInterface AndAlso tipo.IsGenericType) Then Return Nothing
         Dim elemento = If(tipo.IsArray, tipo.GetElementType(), If(tipo.IsGenericType AndAlso GetType(IEnumerable).IsAssignableFrom(tipo), tipo.GetGenericArguments()(0), Nothing))
         If elemento IsNot Nothing Then
             Dim lista = DirectCast(Activator.CreateInstance(GetType(List(Of )).MakeGenericType(elemento)), IList)
