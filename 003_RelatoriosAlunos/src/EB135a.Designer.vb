@@ -105,7 +105,7 @@ Partial Class EB135a
         '
         'ObjectDataSource1
         '
-        Me.ObjectDataSource1.DataSource = GetType(EB134.Formula)
+        Me.ObjectDataSource1.DataSource = GetType(EB135a.Dados)
         Me.ObjectDataSource1.Name = "ObjectDataSource1"
         '
         'pageHeaderSection1
