@@ -40,18 +40,18 @@ Partial Public Class Relatorio
         Me.TextBox8.Value = item.Titulo
         Me.TextBox3.Value = item.Titulo
 
-        Dim objSubReportDistribAvaliacoesPDisciplina As New Relatorios.Alunos.RelatorioEB135_RFPAD.Sub_DistribuicaoAvaliacoesPorDisciplina()
+        Dim objSubReportDistribAvaliacoesPDisciplina As New Relatorios.Alunos.Sub_DistribuicaoAvaliacoesPorDisciplina()
         objSubReportDistribAvaliacoesPDisciplina.SetToSubReport(item.ListaDistribAvaliacoesPDisciplina, False)
         ' The distribution subreport takes its column headers from item. This is separate from the
         ' txtTurma headers that SetToCabecalho sets on this report.
         objSubReportDistribAvaliacoesPDisciplina.SetToCabecalho(item.CabecalhoDistribAvaliacoesPDisciplina)
         Utils.SetSubReport(Me.Subreport_DistribuicaoAvaliacoesPorDisciplina, objSubReportDistribAvaliacoesPDisciplina)
 
-        Dim objSubReportAnaliseInsucessoDisciplina As New Relatorios.Alunos.RelatorioEB135_RFPAD.Sub_AnaliseInsucessoQualidadeSucessoPorDisciplina()
+        Dim objSubReportAnaliseInsucessoDisciplina As New Relatorios.Alunos.Sub_AnaliseInsucessoQualidadeSucessoPorDisciplina()
         objSubReportAnaliseInsucessoDisciplina.SetToSubReport(item.ListaAnaliseInsucessos)
         Utils.SetSubReport(Me.Subreport_AnaliseInsucessoQualidadeSucessoPorDisciplina, objSubReportAnaliseInsucessoDisciplina)
 
-        Dim objSubreportGraficos As New Relatorios.Alunos.RelatorioEB135_RFPAD.Sub_GraficoAvaliacao()
+        Dim objSubreportGraficos As New Relatorios.Alunos.Sub_GraficoAvaliacao()
         objSubreportGraficos.SetToSubReport(item.GraficoAvaliacaoTurma)
         Utils.SetSubReport(Me.Subreport_GraficoAvaliacao, objSubreportGraficos)
 
