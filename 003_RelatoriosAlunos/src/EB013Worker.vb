@@ -17,7 +17,7 @@ Public MustInherit Class EB013Worker
     Private subReports As SubReport()
     Private cabecalhos As GroupHeaderSection()
     Private escondeAverbamentos As Boolean
-    Private comSombreado As Boolean
+    Protected comSombreado As Boolean
     Private mostraEstatistica As Boolean
 
     Protected Sub Initialize(table1 As Table, table2 As Table, table3 As Table, table4 As Table, table5 As Table, table6 As Table,

@@ -53,7 +53,7 @@ Partial Public Class EB059
 
         FormatoRelatorio(MostraColunaAnoNivel)
 
-        comSombreado = comSombreado
+        Me.comSombreado = comSombreado
 
     End Sub
 
