@@ -1,0 +1,14 @@
+' Subreport 1 of EB154 (no file held it): the disciplinary measures applied ("B - MEDIDAS DISCIPLINARES APLICADAS"). No file names the fields of its
+' rows, so its Formula holds none and its plain layout is a detail section that binds none.
+Namespace Relatorios.Alunos.Sub1
+Public Class Formula
+End Class
+
+Public Class Relatorio
+    Inherits Telerik.Reporting.Report
+
+    Public Sub New()
+        Items.Add(New Telerik.Reporting.DetailSection With {.Name = "detail"})
+    End Sub
+End Class
+End Namespace
