@@ -1,0 +1,142 @@
+Namespace Relatorios.Alunos
+Partial Public Class S003_Sub_FinalAlineas
+    Inherits Telerik.Reporting.Report
+
+    Friend WithEvents TextBox472 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox473 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox474 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox475 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox476 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox477 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox478 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox480 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox279 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox280 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox281 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox282 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox283 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox284 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox285 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox286 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox287 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox288 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox289 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox290 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox291 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox292 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox293 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox294 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox295 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox296 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox297 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox298 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox299 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox300 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox301 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox302 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox303 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox304 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox305 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox306 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox307 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox308 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox309 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox310 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox311 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox312 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox313 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox314 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox315 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox316 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox317 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox318 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox319 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox320 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox321 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox322 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox323 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox324 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox325 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox326 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox327 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox328 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox329 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox330 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox331 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox332 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox333 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox334 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox335 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox336 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox338 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox339 As Telerik.Reporting.TextBox
+    Friend WithEvents grpFooterFinalAlineas As Telerik.Reporting.GroupFooterSection
+    Friend WithEvents Table7 As Telerik.Reporting.Table
+    Friend WithEvents TextBox462 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox464 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox465 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox466 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox467 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox468 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox469 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox470 As Telerik.Reporting.TextBox
+    Friend WithEvents grpHeaderFinalAlineas As Telerik.Reporting.GroupHeaderSection
+    Friend WithEvents TableS015_Sem_PAT As Telerik.Reporting.Table
+    Friend WithEvents TextBox108 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox109 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox110 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox224 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox225 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox226 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox229 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox233 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox235 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox236 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox237 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox238 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox240 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox241 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox243 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox244 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox245 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox246 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox247 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox249 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox251 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox253 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox255 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox256 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox257 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox258 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox259 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox260 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox261 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox262 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox263 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox264 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox265 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox266 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox267 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox268 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox269 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox270 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox271 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox272 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox273 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox274 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox275 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox276 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox277 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox278 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox121 As Telerik.Reporting.TextBox
+    Friend WithEvents ObjectDataSource1 As Telerik.Reporting.ObjectDataSource
+
+    Public Sub New()
+        InitializeComponent()
+    End Sub
+
+    Public Sub SetToReport(item As S003.Formula)
+        Me.DataSource = item
+    End Sub
+End Class
+End Namespace
