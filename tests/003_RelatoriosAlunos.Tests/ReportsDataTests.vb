@@ -17,7 +17,6 @@ Public Class ReportsDataTests
     ' Not yet working, with the reason; named in the report of the issue. Plain layouts: the
     ' designer part is missing and the generated one binds no row fields, so the rows do not print.
     Friend Shared ReadOnly Pendentes As New Dictionary(Of String, String) From {
-        {"Relatorios.Alunos.EB15_Sec.Relatorio", "plain layout"},
         {"Relatorios.Alunos.SubEB216_Horario", "its hours must be times: RulesTests"}, {"Relatorios.Alunos.EB216.RelatorioEB216", "its hours must be times: RulesTests"},
         {"Relatorios.Alunos.CEF001.Relatorio", "plain layout"}, {"Relatorios.Alunos.CEF003_CertificadoComNotas.Relatorio", "plain layout"},
         {"Relatorios.Alunos.RelatorioOficioAlunos.Relatorio", "its data comes through ODS.Imprime.lv: RulesTests"},

@@ -104,6 +104,7 @@ Partial Public Class Relatorio
         item.ForEach(Sub(p)
 
                      End Sub)
+        PreencheDadosGerais(item)
 
         ' Each element of the list drives one pass of the detail section. An empty list is still
         ' assigned, leaving the header and footer with no detail rows between them.

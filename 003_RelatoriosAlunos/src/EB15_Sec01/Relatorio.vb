@@ -1,0 +1,94 @@
+Namespace Relatorios.Alunos.EB15_Sec01
+Partial Public Class Relatorio
+    Inherits Telerik.Reporting.Report
+
+    Friend WithEvents detail As Telerik.Reporting.DetailSection
+    Friend WithEvents ReportHeaderSection1 As Telerik.Reporting.ReportHeaderSection
+    Friend WithEvents ReportFooterSection1 As Telerik.Reporting.ReportFooterSection
+    Friend WithEvents TextBox1 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox2 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox39 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox40 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox41 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox42 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox43 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox44 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox45 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox46 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox47 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox48 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox49 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox50 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox51 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox52 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox53 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox54 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox55 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox56 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox57 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox58 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox59 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox60 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox61 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox62 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox63 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox64 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox65 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox66 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox67 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox3 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox4 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox5 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox9 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox6 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox7 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox8 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox10 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox11 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox12 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox13 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox14 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox15 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox16 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox17 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox18 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox19 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox20 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox21 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox22 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox23 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox24 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox25 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox26 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox27 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox28 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox29 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox30 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox31 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox32 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox33 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox34 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox35 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox36 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox37 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox38 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox68 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox69 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox70 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox71 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox72 As Telerik.Reporting.TextBox
+    Friend WithEvents ObjectDataSource1 As Telerik.Reporting.ObjectDataSource
+
+    Public Sub New()
+        InitializeComponent()
+    End Sub
+
+    ' The first row fills the year headings and results (Preenchimento); every row prints in the
+    ' detail section.
+    Public Sub SetToReport(ByVal item As List(Of Formula))
+        Dim preenchimento As New Preenchimento With {.Rel = Me}
+        item.ForEach(AddressOf preenchimento.Preencher)
+        Me.DataSource = item
+    End Sub
+End Class
+End Namespace
