@@ -18,7 +18,7 @@ Public Class ReportsDataTests
     ' designer part is missing and the generated one binds no row fields, so the rows do not print.
     Friend Shared ReadOnly Pendentes As New Dictionary(Of String, String) From {
         {"Relatorios.Alunos.SubEB216_Horario", "its hours must be times: RulesTests"}, {"Relatorios.Alunos.EB216.RelatorioEB216", "its hours must be times: RulesTests"},
-        {"Relatorios.Alunos.CEF001.Relatorio", "plain layout"}, {"Relatorios.Alunos.CEF003_CertificadoComNotas.Relatorio", "plain layout"},
+        {"Relatorios.Alunos.CEF001.Relatorio", "plain layout"},
         {"Relatorios.Alunos.RelatorioOficioAlunos.Relatorio", "its data comes through ODS.Imprime.lv: RulesTests"},
         {"Relatorios.Alunos.CopyCEB064.Relatorio", "a copy whose layout binds Fields.TPC, which its Formula lacks"}}
 

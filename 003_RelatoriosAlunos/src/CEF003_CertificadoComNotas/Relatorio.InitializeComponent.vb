@@ -1,6 +1,7 @@
 ' Plain layout: no designer part of this report holds InitializeComponent, so each declared
-' control is created here, named, placed in its section and, where its name shows a data field,
-' bound to it.
+' control is created here, named and placed in its section. The 17 panels of three boxes are the
+' Formula's 17 subject slots (six Sc, three C, six T, two P, by panel number), each showing the
+' subject, its hours and its CF; the two pictures show the Formula's two images.
 Namespace Relatorios.Alunos.CEF003_CertificadoComNotas
 Partial Class Relatorio
     Private Sub InitializeComponent()
@@ -246,6 +247,59 @@ Partial Class Relatorio
         Me.TextBox59.Name = "TextBox59"
         Me.TextBox67.Name = "TextBox67"
         Me.TextBox77.Name = "TextBox77"
+        Me.TextBox19.Value = "= Fields.Sc_Disc1"
+        Me.TextBox26.Value = "= Fields.Sc_HorasDisc1"
+        Me.TextBox53.Value = "= Fields.Sc_CFDisc1"
+        Me.TextBox20.Value = "= Fields.Sc_Disc2"
+        Me.TextBox27.Value = "= Fields.Sc_HorasDisc2"
+        Me.TextBox52.Value = "= Fields.Sc_CFDisc2"
+        Me.TextBox21.Value = "= Fields.Sc_Disc3"
+        Me.TextBox28.Value = "= Fields.Sc_HorasDisc3"
+        Me.TextBox51.Value = "= Fields.Sc_CFDisc3"
+        Me.TextBox22.Value = "= Fields.Sc_Disc4"
+        Me.TextBox29.Value = "= Fields.Sc_HorasDisc4"
+        Me.TextBox50.Value = "= Fields.Sc_CFDisc4"
+        Me.TextBox23.Value = "= Fields.Sc_Disc5"
+        Me.TextBox30.Value = "= Fields.Sc_HorasDisc5"
+        Me.TextBox49.Value = "= Fields.Sc_CFDisc5"
+        Me.TextBox24.Value = "= Fields.Sc_Disc6"
+        Me.TextBox31.Value = "= Fields.Sc_HorasDisc6"
+        Me.TextBox48.Value = "= Fields.Sc_CFDisc6"
+        Me.TextBox32.Value = "= Fields.C_Disc1"
+        Me.TextBox35.Value = "= Fields.C_HorasDisc1"
+        Me.TextBox47.Value = "= Fields.C_CFDisc1"
+        Me.TextBox33.Value = "= Fields.C_Disc2"
+        Me.TextBox36.Value = "= Fields.C_HorasDisc2"
+        Me.TextBox46.Value = "= Fields.C_CFDisc2"
+        Me.TextBox34.Value = "= Fields.C_Disc3"
+        Me.TextBox37.Value = "= Fields.C_HorasDisc3"
+        Me.TextBox45.Value = "= Fields.C_CFDisc3"
+        Me.TextBox4.Value = "= Fields.T_Disc1"
+        Me.TextBox10.Value = "= Fields.T_HorasDisc1"
+        Me.TextBox54.Value = "= Fields.T_CFDisc1"
+        Me.TextBox5.Value = "= Fields.T_Disc2"
+        Me.TextBox11.Value = "= Fields.T_HorasDisc2"
+        Me.TextBox55.Value = "= Fields.T_CFDisc2"
+        Me.TextBox6.Value = "= Fields.T_Disc3"
+        Me.TextBox12.Value = "= Fields.T_HorasDisc3"
+        Me.TextBox56.Value = "= Fields.T_CFDisc3"
+        Me.TextBox7.Value = "= Fields.T_Disc4"
+        Me.TextBox13.Value = "= Fields.T_HorasDisc4"
+        Me.TextBox57.Value = "= Fields.T_CFDisc4"
+        Me.TextBox8.Value = "= Fields.T_Disc5"
+        Me.TextBox14.Value = "= Fields.T_HorasDisc5"
+        Me.TextBox58.Value = "= Fields.T_CFDisc5"
+        Me.TextBox9.Value = "= Fields.T_Disc6"
+        Me.TextBox15.Value = "= Fields.T_HorasDisc6"
+        Me.TextBox59.Value = "= Fields.T_CFDisc6"
+        Me.TextBox41.Value = "= Fields.P_Disc1"
+        Me.TextBox42.Value = "= Fields.P_HorasDisc1"
+        Me.TextBox60.Value = "= Fields.P_CFDisc1"
+        Me.TextBox66.Value = "= Fields.P_Disc2"
+        Me.TextBox69.Value = "= Fields.P_HorasDisc2"
+        Me.TextBox68.Value = "= Fields.P_CFDisc2"
+        Me.PictureBox1.Bindings.Add(New Telerik.Reporting.Binding("Value", "=Fields.ImagemEscola"))
+        Me.PictureBox2.Bindings.Add(New Telerik.Reporting.Binding("Value", "=Fields.ImagemRodape"))
         Me.detail.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.TextBox2, Me.TextBox3, Me.TextBox1, Me.TextBox83, Me.TextBox44, Me.TextBox40, Me.TextBox18, Me.TextBox17, Me.TextBox16, Me.TextBox65, Me.TextBox64, Me.TextBox63, Me.TextBox62, Me.TextBox85, Me.TextBox84, Me.TextBox70, Me.TextBox71, Me.TextBox72, Me.TextBox75, Me.TextBox76, Me.TextBox79, Me.PictureBox1, Me.Shape1, Me.Shape2, Me.PictureBox2, Me.PanelModulos, Me.TextBox78, Me.TableModulos, Me.TextBox81, Me.TextBox88, Me.TextBox80, Me.TextBox87, Me.TextBox86, Me.TextBox82, Me.Panel1, Me.Panel2, Me.TextBox73, Me.TextBox25, Me.Panel3, Me.TextBox74, Me.TextBox38, Me.Panel4, Me.TextBox39, Me.Panel5, Me.TextBox61, Me.TextBox43, Me.Panel6, Me.TextBox19, Me.TextBox26, Me.TextBox53, Me.Panel7, Me.TextBox20, Me.TextBox27, Me.TextBox52, Me.Panel8, Me.TextBox21, Me.TextBox28, Me.TextBox51, Me.Panel9, Me.TextBox22, Me.TextBox29, Me.TextBox50, Me.Panel10, Me.TextBox23, Me.TextBox30, Me.TextBox49, Me.Panel11, Me.TextBox24, Me.TextBox31, Me.TextBox48, Me.Panel12, Me.TextBox32, Me.TextBox35, Me.TextBox47, Me.Panel13, Me.TextBox33, Me.TextBox36, Me.TextBox46, Me.Panel14, Me.TextBox34, Me.TextBox37, Me.TextBox45, Me.Panel21, Me.TextBox41, Me.TextBox42, Me.TextBox60, Me.Panel22, Me.TextBox66, Me.TextBox69, Me.TextBox68, Me.Panel15, Me.Panel23, Me.TextBox4, Me.TextBox10, Me.TextBox54, Me.Panel16, Me.TextBox5, Me.TextBox11, Me.TextBox55, Me.Panel17, Me.TextBox6, Me.TextBox12, Me.TextBox56, Me.Panel18, Me.TextBox7, Me.TextBox13, Me.TextBox57, Me.Panel19, Me.TextBox8, Me.TextBox14, Me.TextBox58, Me.Panel20, Me.TextBox9, Me.TextBox15, Me.TextBox59, Me.TextBox67, Me.TextBox77})
         Me.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.pageHeaderSection1, Me.detail, Me.pageFooterSection1})
         Me.Name = "Relatorio"
