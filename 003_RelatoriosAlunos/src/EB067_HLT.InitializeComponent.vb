@@ -180,10 +180,51 @@ Partial Class EB067_HLT
         Me.pbLogoDireita.Name = "pbLogoDireita"
         Me.TextBox164.Name = "TextBox164"
         Me.TextBox53.Name = "TextBox53"
-        Me.detail.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.txtMoradaEscola, Me.txtEmailEscola, Me.txtFaxEscola, Me.txtTelfEscola, Me.txtIDRelatorio, Me.TextBox1, Me.TextBox2, Me.Shape1, Me.txtNomeEscola, Me.TextBox8, Me.TextBox10, Me.TextBox13, Me.TextBox15, Me.TextBox17, Me.TextBox19, Me.Panel1, Me.TextBox3, Me.TextBox4, Me.Table1, Me.TextBox9, Me.TextBox14, Me.TextBox18, Me.TextBox21, Me.TextBox23, Me.TextBox25, Me.TextBox27, Me.TextBox30, Me.TextBox7, Me.TextBox35, Me.TextBox12, Me.TextBox36, Me.TextBox16, Me.TextBox37, Me.TextBox20, Me.TextBox38, Me.TextBox22, Me.TextBox39, Me.TextBox24, Me.TextBox40, Me.TextBox26, Me.HtmlTextBox1, Me.HtmlTextBox2, Me.HtmlTextBox3, Me.HtmlTextBox4, Me.HtmlTextBox5, Me.HtmlTextBox6, Me.Table3, Me.TextBox11, Me.HtmlTextBox7, Me.HtmlTextBox8, Me.HtmlTextBox9, Me.HtmlTextBox10, Me.HtmlTextBox11, Me.TextBox41, Me.TextBox42, Me.TextBox43, Me.TextBox44, Me.TextBox45, Me.TextBox46, Me.TextBox47, Me.TextBox48, Me.TextBox49, Me.TextBox50, Me.TextBox51, Me.TextBox52, Me.Table2, Me.TextBox32, Me.TextBox34, Me.TextBox5, Me.TextBox31, Me.TextBox6, Me.TextBox33, Me.TextBox29, Me.txtTituloDiretorTurma, Me.pbLogoCentral, Me.pbLogoEsquerda, Me.pbLogoDireita, Me.TextBox164, Me.TextBox53})
+        ' The sections as SetToReport shows them: the week with Saturday (Table1) in the detail,
+        ' the week without it (Table3) in groupFooterSection1; the subjects' teachers (Table2) at the end.
+        Coluna(Me.Table1, Me.TextBox7, "Horas", Me.TextBox30, Me.TextBox9, "Horas")
+        Coluna(Me.Table1, Me.TextBox12, "2ª FEIRA", Me.TextBox35, Me.HtmlTextBox1, "Disciplina_2feira")
+        Coluna(Me.Table1, Me.TextBox16, "3ª FEIRA", Me.TextBox36, Me.HtmlTextBox2, "Disciplina_3feira")
+        Coluna(Me.Table1, Me.TextBox20, "4ª FEIRA", Me.TextBox37, Me.HtmlTextBox3, "Disciplina_4feira")
+        Coluna(Me.Table1, Me.TextBox22, "5ª FEIRA", Me.TextBox38, Me.HtmlTextBox4, "Disciplina_5feira")
+        Coluna(Me.Table1, Me.TextBox24, "6ª FEIRA", Me.TextBox39, Me.HtmlTextBox5, "Disciplina_6feira")
+        Coluna(Me.Table1, Me.TextBox26, "Sábado", Me.TextBox40, Me.HtmlTextBox6, "Disciplina_sabado")
+        Coluna(Me.Table3, Me.TextBox41, "Horas", Me.TextBox42, Me.TextBox11, "Horas")
+        Coluna(Me.Table3, Me.TextBox44, "2ª FEIRA", Me.TextBox43, Me.HtmlTextBox7, "Disciplina_2feira")
+        Coluna(Me.Table3, Me.TextBox46, "3ª FEIRA", Me.TextBox45, Me.HtmlTextBox8, "Disciplina_3feira")
+        Coluna(Me.Table3, Me.TextBox48, "4ª FEIRA", Me.TextBox47, Me.HtmlTextBox9, "Disciplina_4feira")
+        Coluna(Me.Table3, Me.TextBox50, "5ª FEIRA", Me.TextBox49, Me.HtmlTextBox10, "Disciplina_5feira")
+        Coluna(Me.Table3, Me.TextBox52, "6ª FEIRA", Me.TextBox51, Me.HtmlTextBox11, "Disciplina_6feira")
+        Coluna(Me.Table2, Me.TextBox31, "Disciplina", Me.TextBox5, Me.TextBox32, "Disciplina")
+        Coluna(Me.Table2, Me.TextBox33, "Professor", Me.TextBox6, Me.TextBox34, "Professor")
+        Me.Table1.Bindings.Add(New Telerik.Reporting.Binding("DataSource", "= Fields.Horario"))
+        Me.Table3.Bindings.Add(New Telerik.Reporting.Binding("DataSource", "= Fields.Horario"))
+        Me.Table2.Bindings.Add(New Telerik.Reporting.Binding("DataSource", "= Fields.ProfessoresDisciplinas"))
+        Me.ReportHeaderSection1.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.pbLogoEsquerda, Me.pbLogoCentral, Me.pbLogoDireita, Me.Shape1, Me.txtNomeEscola, Me.TextBox164, Me.TextBox53, Me.Panel1, Me.TextBox3, Me.TextBox4, Me.TextBox8, Me.TextBox10, Me.TextBox13, Me.TextBox15, Me.TextBox17, Me.TextBox19})
+        Me.groupHeaderSection.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.TextBox1, Me.TextBox2})
+        Me.detail.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.Table1, Me.TextBox14, Me.TextBox18, Me.TextBox21, Me.TextBox23, Me.TextBox25, Me.TextBox27})
+        Me.groupFooterSection1.Items.Add(Me.Table3)
+        Me.ReportFooterSection1.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.Table2, Me.TextBox29, Me.txtTituloDiretorTurma})
+        Me.pageFooterSection1.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.txtMoradaEscola, Me.txtEmailEscola, Me.txtFaxEscola, Me.txtTelfEscola, Me.txtIDRelatorio})
+        Me.Groups.Add(New Telerik.Reporting.Group With {.Name = "group", .GroupHeader = Me.groupHeaderSection, .GroupFooter = Me.groupFooterSection})
+        Me.Groups.Add(New Telerik.Reporting.Group With {.Name = "group1", .GroupHeader = Me.groupHeaderSection1, .GroupFooter = Me.groupFooterSection1})
         Me.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.detail, Me.pageFooterSection1, Me.groupHeaderSection, Me.groupFooterSection, Me.ReportHeaderSection1, Me.groupHeaderSection1, Me.groupFooterSection1, Me.ReportFooterSection1})
         Me.Name = "EB067_HLT"
         CType(Me, System.ComponentModel.ISupportInitialize).EndInit()
+    End Sub
+
+    ' Adds a column to the table's one body row: the cell shows the row field, under its header
+    ' and sub-header.
+    Private Shared Sub Coluna(tabela As Telerik.Reporting.Table, cabecalho As Telerik.Reporting.TextBox, titulo As String, subCabecalho As Telerik.Reporting.TextBox, celula As Telerik.Reporting.TextItemBase, campo As String)
+        If tabela.Body.Rows.Count = 0 Then tabela.Body.Rows.Add(New Telerik.Reporting.TableBodyRow(Telerik.Reporting.Drawing.Unit.Cm(0.7R)))
+        tabela.Body.Columns.Add(New Telerik.Reporting.TableBodyColumn(Telerik.Reporting.Drawing.Unit.Cm(2.7R)))
+        tabela.Body.SetCellContent(0, tabela.Body.Columns.Count - 1, celula)
+        celula.Value = "= Fields." & campo
+        cabecalho.Value = titulo
+        Dim grupo As New Telerik.Reporting.TableGroup With {.Name = campo, .ReportItem = cabecalho}
+        grupo.ChildGroups.Add(New Telerik.Reporting.TableGroup With {.ReportItem = subCabecalho})
+        tabela.ColumnGroups.Add(grupo)
+        tabela.Items.AddRange(New Telerik.Reporting.ReportItemBase() {celula, cabecalho, subCabecalho})
     End Sub
 End Class
 End Namespace

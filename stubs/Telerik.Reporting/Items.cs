@@ -43,7 +43,9 @@ namespace Telerik.Reporting
         }
         public Style Style { get; } = new Style();
         public string StyleName { get; set; } = "";
-        public bool Visible { get; set; } = true;
+        // One value with Style.Visible: layouts hide an item through Style.Visible, code shows it
+        // again through Visible (Subreport_EB067.SetToReport shows the section its layout hid).
+        public bool Visible { get => Style.Visible; set => Style.Visible = value; }
         public ConditionalFormatting ConditionalFormatting { get; } = new ConditionalFormatting();
         public BindingCollection Bindings { get; } = new BindingCollection();
         public string DocumentMapText { get; set; }

@@ -111,4 +111,32 @@ Public Class RulesTests
             Assert.Contains(esperado, texto)
         Next
     End Sub
+    Private Shared Function HorarioEB067() As EB067_HLT_PR.Formula
+        Dim item As New EB067_HLT_PR.Formula
+        item.Horario.Add(New EB067_HLT_PR.Formula.DiaHorario With {.Horas = "08:30 - 09:20", .Disciplina_2feira = "Matemática", .Disciplina_sabado = "Educação Física"})
+        Return item
+    End Function
+
+    <Theory>
+    <InlineData(EB067_HLT.TipoRelatorio.ComSabado, True)>
+    <InlineData(EB067_HLT.TipoRelatorio.SemSabado, False)>
+    Public Sub EB067PrintsSaturdayOnlyInTheWeekWithSaturday(tp As EB067_HLT.TipoRelatorio, comSabado As Boolean)
+        Dim relatorio As New EB067_HLT()
+        relatorio.SetToReport(tp, HorarioEB067())
+        Dim texto = TextRendering.Render(relatorio)
+        Assert.Contains("Matemática", texto)
+        Assert.Equal(comSabado, texto.Contains("Educação Física"))
+    End Sub
+
+    <Theory>
+    <InlineData(EB067_HLT_PR.Formula.TipoRelatorio.semHoraSemSabado, False, True, False)>
+    <InlineData(EB067_HLT_PR.Formula.TipoRelatorio.comHoraComSabado, True, True, True)>
+    <InlineData(EB067_HLT_PR.Formula.TipoRelatorio.semHoraSemSabado, True, False, False)>
+    Public Sub SubreportEB067PrintsTheHoursOnlyWithHoursAndTheTimetableOnlyForATypeOfThatPair(tp As EB067_HLT_PR.Formula.TipoRelatorio, comHoras As Boolean, horario As Boolean, horas As Boolean)
+        Dim relatorio As New Subreport_EB067(New EB205_PlanoTurma.Construtor(), "Horário")
+        relatorio.SetToReport(tp, comHoras, HorarioEB067())
+        Dim texto = TextRendering.Render(relatorio)
+        Assert.Equal(horario, texto.Contains("Matemática"))
+        Assert.Equal(horas, texto.Contains("08:30 - 09:20"))
+    End Sub
 End Class
