@@ -77,6 +77,7 @@ Namespace Relatorios.Alunos.AN06
 
             'This call is required by the Telerik Report Designer.
             InitializeComponent()
+            Utils.SetDadosComuns(Me)
 
             'Add any constructor code after InitializeComponent call.
             pb_ImagemGoverno.Value = My.Resources.governo_ang
