@@ -27,7 +27,7 @@ namespace Telerik.Reporting
             return sb.ToString();
         }
 
-        private static readonly Regex PlainField = new Regex(@"^\s*=\s*(?:Fields|ReportItem\.DataObject)(?:\.([\w.\[\]]+))?\s*$");
+        private static readonly Regex PlainField = new Regex(@"^\s*=\s*(?:Fields|ReportItem\.DataObject)(?:\.([\w.\[\]]+))?\s*$", RegexOptions.IgnoreCase);
         private static readonly Regex EmbeddedField = new Regex(@"\{\s*Fields\.([\w.\[\]]+)\s*\}");
 
         private static void RenderReport(Report report, StringBuilder sb, string indent)

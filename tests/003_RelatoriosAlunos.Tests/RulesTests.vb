@@ -57,6 +57,22 @@ Public Class RulesTests
         Assert.Equal("2.5", Relatorios.Alunos.EB047.Relatorio.GetValue(2.5).Replace(",", "."))
     End Sub
 
+    <Fact>
+    Public Sub AN06PrintsTheSeventhSubjectTableOnlyWhenAStudentHasItsMarks()
+        Dim formula As New Relatorios.Alunos.AN06.Formula()
+        formula.ListaDados.Add(New Relatorios.Alunos.AN06.Formula.Dados With {.Nome = "«aluno»", .Disc7 = "«disc7»"})
+        Dim sem As New Relatorios.Alunos.AN06.Relatorio()
+        sem.SetToReport(formula)
+        Assert.DoesNotContain("«disc7»", TextRendering.Render(sem))
+
+        formula.ListaDados(0).Disc7_CF = "«cf7»"
+        Dim com As New Relatorios.Alunos.AN06.Relatorio()
+        com.SetToReport(formula)
+        Dim texto = TextRendering.Render(com)
+        Assert.Contains("«disc7»", texto)
+        Assert.Contains("«cf7»", texto)
+    End Sub
+
     <Theory>
     <InlineData(False, Nothing, Nothing, "SemSombreadoAte10")>
     <InlineData(True, "14", Nothing, "ComSombreadoMais10")>
