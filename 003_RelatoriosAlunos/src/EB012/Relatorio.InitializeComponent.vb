@@ -4,6 +4,7 @@
 Namespace Relatorios.Alunos.EB012
 Partial Class Relatorio
     Private Sub InitializeComponent()
+        Dim detailTableGroup1 As Telerik.Reporting.TableGroup = New Telerik.Reporting.TableGroup()
         Me.detail = New Telerik.Reporting.DetailSection()
         Me.groupHeaderSection = New Telerik.Reporting.GroupHeaderSection()
         Me.groupFooterSection = New Telerik.Reporting.GroupFooterSection()
@@ -357,7 +358,53 @@ Partial Class Relatorio
         Me.TextBox62.Name = "TextBox62"
         Me.txt_Impressao.Name = "txt_Impressao"
         Me.TextBox111.Name = "TextBox111"
-        Me.detail.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.Shape1, Me.Shape2, Me.pbLogoCentral, Me.txtNomeEscola, Me.Panel1, Me.TextBox2, Me.TextBox4, Me.Table1, Me.TextBox48, Me.TextBox50, Me.TextBox52, Me.TextBox54, Me.TextBox56, Me.TextBox58, Me.TextBox60, Me.TextBox40, Me.TextBox41, Me.TextBox42, Me.TextBox43, Me.TextBox44, Me.TextBox45, Me.TextBox46, Me.TextBox228, Me.TextBox229, Me.TextBox217, Me.Panel11, Me.txtMoradaEscola, Me.txtTelfEscola, Me.txtFaxEscola, Me.txtEmailEscola, Me.txtIdRelatorio, Me.TextBox231, Me.Table3, Me.TextBox30, Me.TextBox177, Me.TextBox31, Me.TextBox86, Me.TextBox118, Me.TextBox122, Me.TextBox126, Me.TextBox129, Me.TextBox132, Me.TextBox135, Me.TextBox110, Me.TextBox134, Me.TextBox139, Me.TextBox143, Me.TextBox147, Me.TextBox151, Me.TextBox155, Me.TextBox144, Me.TextBox149, Me.TextBox154, Me.TextBox164, Me.TextBox168, Me.TextBox172, Me.TextBox176, Me.TextBox165, Me.TextBox175, Me.TextBox170, Me.TextBox178, Me.TextBox179, Me.TextBox180, Me.TextBox114, Me.TextBox119, Me.TextBox121, Me.TextBox123, Me.TextBox124, Me.TextBox127, Me.TextBox128, Me.TextBox113, Me.TextBox130, Me.TextBox131, Me.TextBox133, Me.TextBox136, Me.TextBox137, Me.TextBox138, Me.TextBox141, Me.TextBox142, Me.TextBox146, Me.TextBox148, Me.TextBox150, Me.TextBox152, Me.TextBox153, Me.TextBox162, Me.TextBox163, Me.TextBox167, Me.TextBox169, Me.TextBox171, Me.TextBox173, Me.TextBox174, Me.TextBox6, Me.TextBox220, Me.TextBox5, Me.TextBox3, Me.TextBox1, Me.TextBox223, Me.TextBox221, Me.TextBox222, Me.TextBox29, Me.txtCargoAdministrativo, Me.TextBox27, Me.TextBox28, Me.Table2, Me.Table4, Me.TextBox34, Me.TextBox33, Me.TextBox35, Me.TextBox36, Me.TextBox38, Me.TextBox26, Me.PictureBox1, Me.TextBox25, Me.TextBox24, Me.TextBox22, Me.TextBox23, Me.TextBox20, Me.TextBox21, Me.TextBox19, Me.TextBox18, Me.TextBox17, Me.TextBox16, Me.TextBox15, Me.TextBox14, Me.TextBox13, Me.TextBox12, Me.TextBox11, Me.TextBox10, Me.Panel2, Me.TextBox8, Me.TextBox9, Me.TextBox7, Me.SubReport1, Me.Panel3, Me.TextBox37, Me.TextBox39, Me.Panel4, Me.Panel5, Me.TextBox51, Me.Panel6, Me.TextBox53, Me.Panel7, Me.TextBox55, Me.Panel8, Me.TextBox57, Me.Panel9, Me.TextBox32, Me.Panel10, Me.TextBox59, Me.Panel12, Me.TextBox61, Me.Panel13, Me.TextBox62, Me.txt_Impressao, Me.TextBox111})
+        'Table1: one row per Avaliacao, cells and fields as the EB012__ version of this report lays them out
+        Me.Table1.Bindings.Add(New Telerik.Reporting.Binding("DataSource", "=Fields.Avaliacoes"))
+        Me.Table1.Body.Rows.Add(New Telerik.Reporting.TableBodyRow(Telerik.Reporting.Drawing.Unit.Cm(0.4R)))
+        Me.Table1.Body.Columns.Add(New Telerik.Reporting.TableBodyColumn(Telerik.Reporting.Drawing.Unit.Cm(2.5R)))
+        Me.Table1.ColumnGroups.Add(New Telerik.Reporting.TableGroup() With {.Name = "tableGroup1"})
+        Me.Table1.Body.SetCellContent(0, 0, Me.TextBox48)
+        Me.TextBox48.Value = "=Fields.AnoEscolaridade"
+        Me.Table1.Body.Columns.Add(New Telerik.Reporting.TableBodyColumn(Telerik.Reporting.Drawing.Unit.Cm(2.5R)))
+        Me.Table1.ColumnGroups.Add(New Telerik.Reporting.TableGroup() With {.Name = "tableGroup2"})
+        Me.Table1.Body.SetCellContent(0, 1, Me.TextBox50)
+        Me.TextBox50.Value = "=Fields.AnoLectivo"
+        Me.Table1.Body.Columns.Add(New Telerik.Reporting.TableBodyColumn(Telerik.Reporting.Drawing.Unit.Cm(2.5R)))
+        Me.Table1.ColumnGroups.Add(New Telerik.Reporting.TableGroup() With {.Name = "tableGroup3"})
+        Me.Table1.Body.SetCellContent(0, 2, Me.TextBox52)
+        Me.TextBox52.Value = "=Fields.EstabelecimentoEnsino"
+        Me.Table1.Body.Columns.Add(New Telerik.Reporting.TableBodyColumn(Telerik.Reporting.Drawing.Unit.Cm(2.5R)))
+        Me.Table1.ColumnGroups.Add(New Telerik.Reporting.TableGroup() With {.Name = "tableGroup4"})
+        Me.Table1.Body.SetCellContent(0, 3, Me.TextBox54)
+        Me.TextBox54.Value = "=Fields.ProfessorFrequencia"
+        Me.Table1.Body.Columns.Add(New Telerik.Reporting.TableBodyColumn(Telerik.Reporting.Drawing.Unit.Cm(2.5R)))
+        Me.Table1.ColumnGroups.Add(New Telerik.Reporting.TableGroup() With {.Name = "tableGroup5"})
+        Me.Table1.Body.SetCellContent(0, 4, Me.TextBox56)
+        Me.TextBox56.Value = "=Fields.FaltasDadas"
+        Me.Table1.Body.Columns.Add(New Telerik.Reporting.TableBodyColumn(Telerik.Reporting.Drawing.Unit.Cm(2.5R)))
+        Me.Table1.ColumnGroups.Add(New Telerik.Reporting.TableGroup() With {.Name = "tableGroup6"})
+        Me.Table1.Body.SetCellContent(0, 5, Me.TextBox58)
+        Me.TextBox58.Value = "=Fields.ResultadoFinal"
+        Me.Table1.Body.Columns.Add(New Telerik.Reporting.TableBodyColumn(Telerik.Reporting.Drawing.Unit.Cm(2.5R)))
+        Me.Table1.ColumnGroups.Add(New Telerik.Reporting.TableGroup() With {.Name = "tableGroup7"})
+        Me.Table1.Body.SetCellContent(0, 6, Me.TextBox60)
+        Me.TextBox60.Value = "=Fields.DirectorEscola"
+        detailTableGroup1.Groupings.Add(New Telerik.Reporting.Grouping(Nothing))
+        detailTableGroup1.Name = "detailTableGroup1"
+        Me.Table1.RowGroups.Add(detailTableGroup1)
+        'the student's identification, fields of Formula.Aluno
+        Me.TextBox9.Value = "= Fields.Aluno.NumProcesso"
+        Me.TextBox13.Value = "= Fields.Aluno.NomeAluno"
+        Me.TextBox14.Value = "= Fields.Aluno.Naturalidade"
+        Me.TextBox15.Value = "= Fields.Aluno.NomePai"
+        Me.TextBox25.Value = "= Fields.Aluno.NomeMae"
+        Me.TextBox20.Value = "= Fields.Aluno.DataNascimento"
+        Me.TextBox22.Value = "= Fields.Aluno.Freguesia"
+        Me.TextBox17.Value = "= Fields.Aluno.Concelho"
+        Me.TextBox18.Value = "= Fields.Aluno.TipoDocID"
+        Me.TextBox19.Value = "= Fields.Aluno.NumDocID"
+        Me.PictureBox1.Bindings.Add(New Telerik.Reporting.Binding("Value", "= Fields.Aluno.FotografiaAluno"))
+        Me.detail.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.Shape1, Me.Shape2, Me.pbLogoCentral, Me.txtNomeEscola, Me.Panel1, Me.TextBox2, Me.TextBox4, Me.Table1, Me.TextBox40, Me.TextBox41, Me.TextBox42, Me.TextBox43, Me.TextBox44, Me.TextBox45, Me.TextBox46, Me.TextBox228, Me.TextBox229, Me.TextBox217, Me.Panel11, Me.txtMoradaEscola, Me.txtTelfEscola, Me.txtFaxEscola, Me.txtEmailEscola, Me.txtIdRelatorio, Me.TextBox231, Me.Table3, Me.TextBox30, Me.TextBox177, Me.TextBox31, Me.TextBox86, Me.TextBox118, Me.TextBox122, Me.TextBox126, Me.TextBox129, Me.TextBox132, Me.TextBox135, Me.TextBox110, Me.TextBox134, Me.TextBox139, Me.TextBox143, Me.TextBox147, Me.TextBox151, Me.TextBox155, Me.TextBox144, Me.TextBox149, Me.TextBox154, Me.TextBox164, Me.TextBox168, Me.TextBox172, Me.TextBox176, Me.TextBox165, Me.TextBox175, Me.TextBox170, Me.TextBox178, Me.TextBox179, Me.TextBox180, Me.TextBox114, Me.TextBox119, Me.TextBox121, Me.TextBox123, Me.TextBox124, Me.TextBox127, Me.TextBox128, Me.TextBox113, Me.TextBox130, Me.TextBox131, Me.TextBox133, Me.TextBox136, Me.TextBox137, Me.TextBox138, Me.TextBox141, Me.TextBox142, Me.TextBox146, Me.TextBox148, Me.TextBox150, Me.TextBox152, Me.TextBox153, Me.TextBox162, Me.TextBox163, Me.TextBox167, Me.TextBox169, Me.TextBox171, Me.TextBox173, Me.TextBox174, Me.TextBox6, Me.TextBox220, Me.TextBox5, Me.TextBox3, Me.TextBox1, Me.TextBox223, Me.TextBox221, Me.TextBox222, Me.TextBox29, Me.txtCargoAdministrativo, Me.TextBox27, Me.TextBox28, Me.Table2, Me.Table4, Me.TextBox34, Me.TextBox33, Me.TextBox35, Me.TextBox36, Me.TextBox38, Me.TextBox26, Me.PictureBox1, Me.TextBox25, Me.TextBox24, Me.TextBox22, Me.TextBox23, Me.TextBox20, Me.TextBox21, Me.TextBox19, Me.TextBox18, Me.TextBox17, Me.TextBox16, Me.TextBox15, Me.TextBox14, Me.TextBox13, Me.TextBox12, Me.TextBox11, Me.TextBox10, Me.Panel2, Me.TextBox8, Me.TextBox9, Me.TextBox7, Me.SubReport1, Me.Panel3, Me.TextBox37, Me.TextBox39, Me.Panel4, Me.Panel5, Me.TextBox51, Me.Panel6, Me.TextBox53, Me.Panel7, Me.TextBox55, Me.Panel8, Me.TextBox57, Me.Panel9, Me.TextBox32, Me.Panel10, Me.TextBox59, Me.Panel12, Me.TextBox61, Me.Panel13, Me.TextBox62, Me.txt_Impressao, Me.TextBox111})
         Me.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.detail, Me.groupHeaderSection, Me.groupFooterSection, Me.groupHeaderSection1, Me.groupFooterSection1, Me.groupHeaderSection2, Me.groupFooterSection2, Me.groupHeaderSection7, Me.groupFooterSection7, Me.groupHeaderSection8, Me.groupFooterSection8, Me.pageHeaderSection1, Me.groupHeaderPageExec, Me.groupFooterSection9, Me.pageFooterSection1, Me.groupHeaderSection9, Me.groupFooterSection10, Me.grpIdentAlunoPortrait, Me.groupFooterSection3, Me.grpIdentAlunoLandscape, Me.groupFooterSection4})
         Me.Name = "Relatorio"
         CType(Me, System.ComponentModel.ISupportInitialize).EndInit()
