@@ -83,6 +83,13 @@ Public Class RulesTests
     End Sub
 
     <Fact>
+    Public Sub TotalsCountCellsThatAreNoNumberAsZero()
+        Assert.Equal(12.0, Subreport_TabelaGrafico.TryGetNumber("12"))
+        Assert.Equal(0.0, Subreport_TabelaGrafico.TryGetNumber("--"))
+        Assert.Equal(0.0, Subreport_TabelaGrafico.TryGetNumber(Nothing))
+    End Sub
+
+    <Fact>
     Public Sub GetItemCampoGivesBlankPastTheEndOfTheRow()
         Dim campos As New List(Of String) From {"a", "b"}
         Assert.Equal("b", Subreport_TabelaUtilizador.GetItemCampo(campos, 1))
