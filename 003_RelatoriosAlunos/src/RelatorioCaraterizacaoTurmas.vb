@@ -2,6 +2,7 @@ Imports System.Drawing
 Imports Telerik.Reporting
 Imports Telerik.Reporting.Drawing
 Imports MilaLia.Reporting
+Imports Caracterizacao.ViewLogic
 Namespace Relatorios.Alunos
 Public Class RelatorioCaraterizacaoTurmas
     Inherits Telerik.Reporting.Report
@@ -433,9 +434,9 @@ Public Class RelatorioCaraterizacaoTurmas
         ''' mm lower, and the returned height is 20 mm (portrait) or 22 mm (landscape) taller.
         ''' Otherwise the height comes back unchanged.
         ''' </summary>
-        Private Function coordenadaXY(ByVal orientacaoH As Boolean, ByVal campos As CategoriaCaraterizacao, indicePosicao As Short, ByVal coordenadas As Short(), ByVal alturaPainel As Drawing.Unit) As Drawing.Unit
+        Private Function coordenadaXY(ByVal orientacaoH As Boolean, ByVal campos As DataViewLine, indicePosicao As Short, ByVal coordenadas As Short(), ByVal alturaPainel As Drawing.Unit) As Drawing.Unit
             If orientacaoH = False Then
-                If campos.Opcoes.Count >= 3 Then
+                If campos.Items.Count >= 3 Then
                     If (indicePosicao = 8 Or indicePosicao = 16 Or indicePosicao = 24 Or indicePosicao = 32 Or indicePosicao = 40 Or indicePosicao = 48 Or indicePosicao = 56 Or indicePosicao = 64 Or indicePosicao = 72 Or indicePosicao = 80 Or indicePosicao = 88) Then
                         coordenadas(0) = 40
                         coordenadas(1) = coordenadas(1) + 15
@@ -444,7 +445,7 @@ Public Class RelatorioCaraterizacaoTurmas
                 End If
 
             Else
-                If campos.Opcoes.Count >= 7 Then
+                If campos.Items.Count >= 7 Then
                     If (indicePosicao = 14 Or indicePosicao = 28 Or indicePosicao = 42 Or indicePosicao = 56 Or indicePosicao = 70 Or indicePosicao = 84 Or indicePosicao = 98) Then
                         coordenadas(0) = 40
                         coordenadas(1) = coordenadas(1) + 15
@@ -475,11 +476,11 @@ Public Class RelatorioCaraterizacaoTurmas
         ''' Lays each option out as a 20 mm label, a 1 mm gap and a 6 mm value box, so 27 mm per
         ''' option across the panel.
         ''' </summary>
-        Private Function PosicionamentoComponentes(ByVal CoordenadasParam As Short(), ListaObjetos As CategoriaCaraterizacao, ByVal painel As Telerik.Reporting.Panel, orientacaoH As Boolean) As Telerik.Reporting.Panel
-            For Each celula In ListaObjetos.Opcoes
-                Dim tb1 As TextBox = CreateTextBox(celula.Designacao, New System.Drawing.Point(CoordenadasParam(0), CoordenadasParam(1)), New System.Drawing.Point(20, 10), True)
+        Private Function PosicionamentoComponentes(ByVal CoordenadasParam As Short(), ListaObjetos As DataViewLine, ByVal painel As Telerik.Reporting.Panel, orientacaoH As Boolean) As Telerik.Reporting.Panel
+            For Each celula In ListaObjetos.Items
+                Dim tb1 As TextBox = CreateTextBox(celula.Item1, New System.Drawing.Point(CoordenadasParam(0), CoordenadasParam(1)), New System.Drawing.Point(20, 10), True)
                 CoordenadasParam(0) = CoordenadasParam(0) + 21
-                Dim tb2 As TextBox = CreateTextBox(celula.Valor, New System.Drawing.Point(CoordenadasParam(0), CoordenadasParam(1)), New System.Drawing.Point(6, 10), False)
+                Dim tb2 As TextBox = CreateTextBox(celula.Item2, New System.Drawing.Point(CoordenadasParam(0), CoordenadasParam(1)), New System.Drawing.Point(6, 10), False)
                 CoordenadasParam(0) = CoordenadasParam(0) + 6
                 painel.Items.Add(tb1)
                 painel.Items.Add(tb2)
@@ -536,18 +537,18 @@ Public Class RelatorioCaraterizacaoTurmas
         ''' with equal Ordem keep their input order. An empty list gives the report with only the
         ''' constructor's empty row.
         ''' </summary>
-        Public Function GerarRelatorio(ByVal Objetos As List(Of CaraterizacaoTurmas_DataSource), ByVal orientacaoH As Boolean) As RelatorioCaraterizacaoTurmas
+        Public Function GerarRelatorio(ByVal Objetos As List(Of DataViewLineHolder), ByVal orientacaoH As Boolean) As RelatorioCaraterizacaoTurmas
             Dim posicoes As Short() = {40, 2}
             Dim relatorioCaraterizacao As New RelatorioCaraterizacaoTurmas
             Dim descobreSeContem As Boolean = False
-            Dim l_CategorizacaoCaraterizacao As New List(Of CategoriaCaraterizacao)
+            Dim l_CategorizacaoCaraterizacao As New List(Of DataViewLine)
             Dim painelFinal As New PainelObjeto
 
 
             For Each coluna_T In Objetos.OrderBy(Function(x) x.Ordem)
-                l_CategorizacaoCaraterizacao = coluna_T.Itens
+                l_CategorizacaoCaraterizacao = coluna_T.ListaDeLinhas
                 Dim labelTitulo As New Telerik.Reporting.TextBox()
-                labelTitulo.Value = coluna_T.Titulo
+                labelTitulo.Value = coluna_T.Categoria
                 labelTitulo.Size = New SizeU(Unit.Mm(40), Unit.Mm(10))
                 labelTitulo.Style.VerticalAlign = Drawing.VerticalAlign.Bottom
                 painelFinal.Titulo = labelTitulo
@@ -559,7 +560,7 @@ Public Class RelatorioCaraterizacaoTurmas
                     Dim t As New Telerik.Reporting.Panel
 
                     With t
-                        .Name = celula.Titulo
+                        .Name = celula.Legenda
                         .Height = Unit.Mm(4)
                         .Width = Unit.Mm(190)
                     End With
@@ -583,22 +584,24 @@ Public Class RelatorioCaraterizacaoTurmas
                         coordenadasRestantes(3) = 162
 
                     End If
-                    If celula.ExibirTotal = True Then
+                    Dim total = celula.OtherItems.FirstOrDefault(Function(o) o.Item1 = "Total")
+                    If total IsNot Nothing Then
                         ' Total and average go on the y of the last option row, since painelTitulo
                         ' holds the coordinates after any wraps. In portrait the total value ends
                         ' at 182 + 6 = 188 mm, inside the 190 mm panel. In landscape it ends at
                         ' 261 + 6 = 267 mm, inside 270 mm.
                         Dim caixaLabelTotal = CreateTextBox("Total", New System.Drawing.Point(coordenadasRestantes(0), painelTitulo(1)), New System.Drawing.Point(10, 8), True)
-                        Dim tx = CreateTextBox(celula.Total, New System.Drawing.Point(coordenadasRestantes(1), painelTitulo(1)), New System.Drawing.Point(6, 10), False)
+                        Dim tx = CreateTextBox(total.Item2, New System.Drawing.Point(coordenadasRestantes(1), painelTitulo(1)), New System.Drawing.Point(6, 10), False)
                         t.Items.Add(caixaLabelTotal)
                         t.Items.Add(tx)
 
                     End If
                     ' An average of exactly 0 is treated as "no average" and its boxes are left
                     ' out.
-                    If celula.Media <> 0 Then
+                    Dim media = celula.OtherItems.FirstOrDefault(Function(o) o.Item1 = "Média")
+                    If media IsNot Nothing AndAlso CDbl(media.Item2) <> 0 Then
                         Dim caixaLabelMedia = CreateTextBox("Média", New System.Drawing.Point(coordenadasRestantes(2), painelTitulo(1)), New System.Drawing.Point(10, 8), True)
-                        Dim tx = CreateTextBox(celula.Media, New System.Drawing.Point(coordenadasRestantes(3), painelTitulo(1)), New System.Drawing.Point(10, 10), False)
+                        Dim tx = CreateTextBox(media.Item2, New System.Drawing.Point(coordenadasRestantes(3), painelTitulo(1)), New System.Drawing.Point(10, 10), False)
                         t.Items.Add(caixaLabelMedia)
                         t.Items.Add(tx)
 
@@ -611,7 +614,7 @@ Public Class RelatorioCaraterizacaoTurmas
                     ' The category title covers the first 40 mm of the panel. That is why options
                     ' start at x = 40. Its height is only known once the panel height is final, so
                     ' it is added last.
-                    Dim tb1 = CreateTextBox(celula.Titulo, New System.Drawing.Point(0, 0), New System.Drawing.Point(40, 0), True)
+                    Dim tb1 = CreateTextBox(celula.Legenda, New System.Drawing.Point(0, 0), New System.Drawing.Point(40, 0), True)
                     With tb1
                         .Style.Color = Color.Navy
                         .Style.TextAlign = Drawing.HorizontalAlign.Center

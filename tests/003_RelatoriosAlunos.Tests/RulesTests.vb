@@ -1,3 +1,7 @@
+Imports Caracterizacao.Helpers
+Imports Caracterizacao.ViewLogic
+Imports MilaLia.Core
+Imports MilaLia.Core.Shared
 Imports Relatorios.Alunos
 Imports Telerik.Reporting
 Imports Telerik.Reporting.Drawing
@@ -89,18 +93,49 @@ Public Class RulesTests
         Assert.Equal("", Subreport_TabelaUtilizador.GetItemCampo(campos, 2))
         Assert.Equal("", Subreport_TabelaUtilizador.GetItemCampo(Nothing, 0))
     End Sub
+    ' A 7th-year class of three on the SQL Server stand-in: 001 counts it into report lines, and
+    ' the class characterisation report prints them.
     <Fact>
-    Public Sub CaraterizacaoTurmasPrintsEachCategoryWithItsOptionsAndTotal()
-        Dim categoria As New RelatorioCaraterizacaoTurmas.CategoriaCaraterizacao With {.Titulo = "Distribuição por Género", .Total = "28", .ExibirTotal = True}
-        categoria.Opcoes.Add(New RelatorioCaraterizacaoTurmas.CategoriaCaraterizacao.OpcaoCaraterizacao With {.Designacao = "Feminino", .Valor = "17"})
-        Dim seccao As New RelatorioCaraterizacaoTurmas.CaraterizacaoTurmas_DataSource With {.Titulo = "Turma 9ºC", .Ordem = 1}
-        seccao.Itens.Add(categoria)
-        Dim layout As New RelatorioCaraterizacaoTurmas.LayoutReport With {.Escola = "Escola de Teste", .Turma = "9ºC", .AnoLetivo = "2023/2024"}
-        Dim texto = Text.Encoding.UTF8.GetString(layout.LayoutRepor(New RelatorioCaraterizacaoTurmas.AdicionarItemCaraterizacao().GerarRelatorio({seccao}.ToList(), False), layout))
-        For Each esperado In {"Turma 9ºC", "Distribuição por Género", "Feminino", "17", "Total", "28", "Escola de Teste"}
+    Public Sub CaraterizacaoTurmasPrintsTheLinesOf001()
+        Dim dir = IO.Path.Combine(IO.Path.GetTempPath(), "caracterizacao-003-" & Guid.NewGuid().ToString("N"))
+        Dim cnn = Function(db As String) "Data Source=standin:" & dir & ";Initial Catalog=" & db
+        For Each bd In New Dictionary(Of BdItem, String) From {{BdItem.Regular, "Regular"}, {BdItem.Ies, "Regular"}, {BdItem.Misi, "Misi"}, {BdItem.AlunosRegular, "Alunos"}, {BdItem.Ident, "Ident"}}
+            SQL.SetConnectionString(bd.Key, cnn(bd.Value))
+        Next
+        SQL.SetConnectionString(BdItem.SQLite, "Data Source=" & IO.Path.Combine(dir, "Ident.db"))
+        SQL.X(BdItem.Ident, "create table _NewModelPersistence (Pk_NewModelPersistence varchar(100) primary key, Model text, CreatedOn datetime, ModifiedOn datetime)")
+        For Each comando In {"create table Nacionalidade_MISI (PK_NacionalidadeMISI int, Nacionalidade varchar(50))",
+                "insert into Nacionalidade_MISI values (1, 'Portuguesa'), (2, 'Ucraniana')", "create table SituacaoMatricula (PK_SituacaoMatricula int)",
+                "create table SituacaoEmprego_MISI (PK_SituacaoEmpregoMISI int, SituacaoEmp varchar(50))",
+                "create table FormacaoAcademica_MISI (Pk_FormacaoAcademicaMISI int, FormacaoAcademica varchar(50))", "create table Parentesco_MISI (ID int, Parentesco varchar(50))"}
+            SQL.X(BdItem.Misi, comando)
+        Next
+        For Each comando In {"create table D_NomeAnoEscolar (PK_NomeAnoEscolar int, NomeAbreviadoParaTurma varchar(10), Designacao varchar(50))",
+                "insert into D_NomeAnoEscolar values (7, '7º', '7º ano')",
+                "create table I_IdentAluno (PK_IdentAluno int, NumeroProcesso int, SEXO char(1), NASCIMENTO datetime, ID_Nacionalidade int, ID_Nacionalidade_Mae int, ID_Nacionalidade_Pai int, ID_SituacaoEmp_Pai int, ID_SituacaoEmp_Mae int, Codigo_Nivel_Pai int, Codigo_Nivel_Mae int, DataNascimento_Pai datetime, DataNascimento_Mae datetime)",
+                "insert into I_IdentAluno (PK_IdentAluno, NumeroProcesso, SEXO, NASCIMENTO, ID_Nacionalidade) values (1, 101, 'F', '2010-09-16', 1), (2, 102, 'M', '2010-01-10', 2), (3, 103, 'M', '2011-03-01', 1)",
+                "create table D_EncarregadoEducacao (Pk_EncarregadoEducacao int, Tipo int, DataNascimento datetime, FK_Nacionalidade int, FK_SituacaoEmprego int, FK_FormacaoProfissional int)",
+                "create table D_PercursoEscolarAluno (FK_Aluno int, FK_AnoEscolar int, AnoLectivo int)"}
+            SQL.X(BdItem.AlunosRegular, comando)
+        Next
+        For Each comando In {"create table M_Turma (PK_Turma int, AnoLectivo int, FK_Ano int)", "insert into M_Turma values (10, 2023, 7)",
+                "create table M_Matricula (PK_Matricula int, FK_Turma int, FK_Aluno int, Fk_Nivel int, EscalaoAse varchar(10), AlunoComNEE int, Fk_EncarregadoEducacao int, FK_SituacaoDaMatricula int, TemComputador int, TemInternet int, AlunoComEnsinoArticulado int)",
+                "insert into M_Matricula values (1001, 10, 1, 7, 'A', 1, null, 1, 1, 1, 0), (1002, 10, 2, 7, 'B', 0, null, 1, 0, 0, 1), (1003, 10, 3, 7, null, 0, null, 1, 1, 1, 0)",
+                "create table M_LinhaMatricula (PK_LinhaMatricula int, FK_Matricula int, FK_OfertaTurno int, FK_SituacaoMatricula int)",
+                "create table M_OfertaTurno (PK_OfertaTurno int, FK_OfertaCurricular int)", "create table M_OfertaCurricular (PK_OfertaCurricular int, FK_Turma int, FK_MatrizCurricular int)",
+                "create table C_MatrizCurricular (PK_MatrizCurricular int, FK_Disciplina int, FK_GrupoOpcaoDisciplinar int)", "create table C_Disciplina (PK_Disciplina int, NomeExtenso varchar(100))",
+                "create table M_AdicaoCurriculoAluno (FK_Matricula int)", "create table M_Exame (FK_Matricula int, FK_Disciplina int, NotaFinal varchar(20))"}
+            SQL.X(BdItem.Regular, comando)
+        Next
+        Dim turma As New CaraterizacaoTurma(cnn("Ident"), cnn("Misi"), cnn("Regular"), cnn("Regular"), cnn("Regular"), {101, 102, 103}, 2023, TipoDeEnsino.Regular, "994DE5B7-023B-4505-A3C0-F2693879F9C9")
+
+        Dim layout As New RelatorioCaraterizacaoTurmas.LayoutReport With {.Escola = "Escola de Teste", .Turma = "7ºA", .AnoLetivo = "2023/2024"}
+        Dim texto = Text.Encoding.UTF8.GetString(layout.LayoutRepor(New RelatorioCaraterizacaoTurmas.AdicionarItemCaraterizacao().GerarRelatorio(turma.GetLines(), False), layout))
+        For Each esperado In {"Dados dos Alunos", "Género", "masculino 2", "feminino 1", "Total 3", "ucraniana 1", "Média", "Escola de Teste"}
             Assert.Contains(esperado, texto)
         Next
     End Sub
+
     <Fact>
     Public Sub OficioAlunosPrintsTheLetterWithTheTextHeaderWhenNoImageIsGiven()
         Dim ods As New RelatorioOficioAlunos.ODS With {.NomeEscola = "Escola de Teste", .Assunto = "Faltas", .NomeAluno = "Rui Sousa", .Entidade = "Junta de Freguesia", .NossaReferencia = "42/2024", .DestinatarioEEouOutro = True}
