@@ -133,6 +133,7 @@ Partial Class AN28
         Me.TextBox24.Name = "TextBox24"
         Me.TextBox25.Name = "TextBox25"
         Me.SubReportAvaliacaoGlobal.Name = "SubReportAvaliacaoGlobal"
+        Me.SubReportAvaliacaoGlobal.ReportSource = New Telerik.Reporting.InstanceReportSource With {.ReportDocument = Me.ParametroAvaliacao1}
         Me.txtCicloEnsino.Name = "txtCicloEnsino"
         Me.txtNomeAluno.Name = "txtNomeAluno"
         Me.txtAnoLetivoPeriodo.Name = "txtAnoLetivoPeriodo"

@@ -139,6 +139,7 @@ Partial Class EA016EX
         Me.Panel2.Name = "Panel2"
         Me.TextBox26.Name = "TextBox26"
         Me.SubReportAvaliacaoGlobal.Name = "SubReportAvaliacaoGlobal"
+        Me.SubReportAvaliacaoGlobal.ReportSource = New Telerik.Reporting.InstanceReportSource With {.ReportDocument = Me.ParametroAvaliacao1}
         Me.pbLogoCentral.Name = "pbLogoCentral"
         Me.txtNomeEscola.Name = "txtNomeEscola"
         Me.txtCicloEnsino.Name = "txtCicloEnsino"

@@ -555,6 +555,8 @@ Partial Class EA031SemFaltas
         Me.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.PageFooterSection1, Me.pageHeaderSection1, Me.detail, Me.GroupFooterSection1, Me.GroupHeaderSection1, Me.GroupFooterSection2, Me.GroupHeaderSection2, Me.GroupFooterSection3, Me.GroupHeaderSection3, Me.GroupFooterSection4, Me.GroupHeaderSection4})
         Me.Table3.Bindings.Add(New Telerik.Reporting.Binding("DataSource", "= Fields.Notas"))
         LayoutSimples.Colunas(Me.Table3, {"Num_Matricula", "Nome"}.Concat(Enumerable.Range(1, 16).SelectMany(Function(i) {"FJ" & i, "FI" & i, "CF" & i})), Function(campo) If(campo Like "FJ#*", "= Fields.Disc" & campo.Substring(2) & "doCabecalho", ""))
+        LayoutSimples.Colunas(Me.Table5, "Percentagens", GetType(Formula.Percentagem))
+        LayoutSimples.Colunas(Me.Table9, "Niveis", GetType(Formula.Nivel))
         Me.Name = "EA031SemFaltas"
         CType(Me, System.ComponentModel.ISupportInitialize).EndInit()
     End Sub

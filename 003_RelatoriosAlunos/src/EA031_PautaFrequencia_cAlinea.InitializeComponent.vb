@@ -643,6 +643,8 @@ Partial Class EA031_PautaFrequencia_cAlinea
         Me.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.GroupFooterSection2, Me.GroupHeaderSection2, Me.GroupFooterSection3, Me.GroupHeaderSection3, Me.GroupFooterSection4, Me.GroupHeaderSection4, Me.pageHeaderSection1, Me.detail, Me.pageFooterSection1, Me.GroupFooterSection1, Me.GroupHeaderSection1})
         Me.Table3.Bindings.Add(New Telerik.Reporting.Binding("DataSource", "= Fields.Notas"))
         LayoutSimples.Colunas(Me.Table3, {"Num_Matricula", "Nome"}.Concat(Enumerable.Range(1, 12).SelectMany(Function(i) {"FJ" & i, "FI" & i, "FT" & i, "AL" & i, "NV" & i, "CF" & i})), Function(campo) If(campo Like "FJ#*", "= Fields.Disc" & campo.Substring(2) & "doCabecalho", ""))
+        LayoutSimples.Colunas(Me.Table5, "Percentagens", GetType(Formula.Percentagem))
+        LayoutSimples.Colunas(Me.Table9, "Niveis", GetType(Formula.Nivel))
         Me.Name = "EA031_PautaFrequencia_cAlinea"
         CType(Me, System.ComponentModel.ISupportInitialize).EndInit()
     End Sub

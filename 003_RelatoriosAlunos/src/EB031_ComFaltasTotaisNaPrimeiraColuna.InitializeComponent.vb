@@ -763,6 +763,8 @@ Partial Class EB031_ComFaltasTotaisNaPrimeiraColuna
         Me.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.GroupFooterSection3, Me.GroupHeaderSection3, Me.pageHeaderSection1, Me.detail, Me.pageFooterSection1, Me.GroupFooterSection2, Me.GroupHeaderSection2})
         Me.Table3.Bindings.Add(New Telerik.Reporting.Binding("DataSource", "= Fields.Notas"))
         LayoutSimples.Colunas(Me.Table3, {"Num_Matricula", "Nome"}.Concat(Enumerable.Range(1, 16).SelectMany(Function(i) {"FI" & i, "FT" & i, "NV" & i})), Function(campo) If(campo Like "FI#*", "= Fields.Disc" & campo.Substring(2) & "doCabecalho", ""))
+        LayoutSimples.Colunas(Me.Table5, "Percentagens", GetType(Formula.Percentagem))
+        LayoutSimples.Colunas(Me.Table9, "Niveis", GetType(Formula.Nivel))
         Me.Name = "EB031_ComFaltasTotaisNaPrimeiraColuna"
         CType(Me, System.ComponentModel.ISupportInitialize).EndInit()
     End Sub

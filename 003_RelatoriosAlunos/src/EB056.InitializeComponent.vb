@@ -137,6 +137,7 @@ Partial Class EB056
         Me.GroupFooterSection2.Name = "GroupFooterSection2"
         Me.GroupHeaderSection2.Name = "GroupHeaderSection2"
         Me.SubReportAvaliacaoGlobal.Name = "SubReportAvaliacaoGlobal"
+        Me.SubReportAvaliacaoGlobal.ReportSource = New Telerik.Reporting.InstanceReportSource With {.ReportDocument = Me.ParametroAvaliacao1}
         Me.Shape2.Name = "Shape2"
         Me.Shape1.Name = "Shape1"
         Me.pbLogoCentral.Name = "pbLogoCentral"

@@ -132,6 +132,7 @@ Partial Class EB056_EX
         Me.GroupFooterSection3.Name = "GroupFooterSection3"
         Me.GroupHeaderSection3.Name = "GroupHeaderSection3"
         Me.SubReportAvaliacaoGlobal.Name = "SubReportAvaliacaoGlobal"
+        Me.SubReportAvaliacaoGlobal.ReportSource = New Telerik.Reporting.InstanceReportSource With {.ReportDocument = Me.ParametroAvaliacao1}
         Me.Shape2.Name = "Shape2"
         Me.Shape1.Name = "Shape1"
         Me.pbLogoCentral.Name = "pbLogoCentral"

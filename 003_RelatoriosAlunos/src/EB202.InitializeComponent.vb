@@ -366,6 +366,8 @@ Partial Class EB202
         Me.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.pageHeaderSection1, Me.detail, Me.groupHeaderSection, Me.groupFooterSection, Me.pageFooterSection1})
         Me.Table3.Bindings.Add(New Telerik.Reporting.Binding("DataSource", "= Fields.Notas"))
         LayoutSimples.Colunas(Me.Table3, {"Num_Matricula", "Nome"}.Concat(Enumerable.Range(1, 16).SelectMany(Function(i) {"FJ" & i, "FI" & i, "CF" & i})), Function(campo) If(campo Like "FJ#*", "= Fields.Disc" & campo.Substring(2) & "doCabecalho", ""))
+        LayoutSimples.Colunas(Me.Table5, "Percentagens", GetType(EB031.Formula.Percentagem))
+        LayoutSimples.Colunas(Me.Table9, "Niveis", GetType(EB031.Formula.Nivel))
         Me.Name = "EB202"
         CType(Me, System.ComponentModel.ISupportInitialize).EndInit()
     End Sub

@@ -126,6 +126,8 @@ Partial Class EB209a
         Me.groupHeaderSection.Name = "groupHeaderSection"
         Me.groupFooterSection.Name = "groupFooterSection"
         Me.Table1.Name = "Table1"
+        Me.Table1.Bindings.Add(New Telerik.Reporting.Binding("DataSource", "= ReportItem.DataObject"))
+        LayoutSimples.Colunas(Me.Table1, {"Acomodacao"}.Concat(Enumerable.Range(1, 15).Select(Function(i) "Disciplina" & i)).Concat({"Total"}))
         Me.TextBox2.Name = "TextBox2"
         Me.TextBox4.Name = "TextBox4"
         Me.TextBox6.Name = "TextBox6"

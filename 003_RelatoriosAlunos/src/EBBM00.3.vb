@@ -262,18 +262,18 @@ Partial Public Class EBBM00
             SubReportQuestionario
             SubReportAutorizacaoSaida
             SubReportOutrosDados
-            ' Members the report's code uses by these names.
-            identificcao
-            ActividadesProfissionais
-            Pretendidas
-            DisciplinasOpcionais
-            AreaCurricularExtra
-            SituacaoFinal
-            MudancaEscola
-            FrequenciaFacultativa
-            Questionarios
-            OutrosDados
-            AutorizacaoSaidaExtra
+            ' The same members under the names the report's code uses.
+            identificcao = SubReportIdAluno
+            ActividadesProfissionais = SubReportActualizaDados
+            Pretendidas = SubReportCursoPretendido
+            DisciplinasOpcionais = SubReportDisciplinaOpcionais
+            AreaCurricularExtra = SubReportDisciplinaSecundario
+            SituacaoFinal = SubReportSitMatricula
+            MudancaEscola = SubReportMudancaEscola
+            FrequenciaFacultativa = SubReportFreqFacultativa
+            Questionarios = SubReportQuestionario
+            OutrosDados = SubReportOutrosDados
+            AutorizacaoSaidaExtra = SubReportAutorizacaoSaida
         End Enum
 
 

@@ -17,15 +17,15 @@ Partial Public Class EBBM00_1px
             SubReportQuestionario
             SubReportAutorizacaoSaida
             SubReportOutrosDados
-            ' Members the report's code uses by these names.
-            SubRepID
-            SubRepActDados
-            SubreportCursoPret
-            subreportDisciplinasOpc
-            SubreportDisciplinasSecExtra
-            SubRepSitMatricula
-            SubreportMudancaEscolaExtra
-            SubReportAutorizacaoSaidaExtra
+            ' The same members under the names the report's code uses.
+            SubRepID = SubReportIdAluno
+            SubRepActDados = SubReportActualizaDados
+            SubreportCursoPret = SubReportCursoPretendido
+            subreportDisciplinasOpc = SubReportDisciplinaOpcionais
+            SubreportDisciplinasSecExtra = SubReportDisciplinaSecundario
+            SubRepSitMatricula = SubReportSitMatricula
+            SubreportMudancaEscolaExtra = SubReportMudancaEscola
+            SubReportAutorizacaoSaidaExtra = SubReportAutorizacaoSaida
         End Enum
 
         Public Enum CamposRenovacao

@@ -207,18 +207,18 @@ Partial Public Class EBBM00_Tabelas
             SubReportQuestionario
             SubReportAutorizacaoSaida
             SubReportOutrosDados
-            ' Members the report's code uses by these names.
-            EBB00DadosAluno
-            DadosAct
-            CursoPretend
-            DisciplinasOption
-            AtvExtra
-            HistMatricula
-            MudancaEstab
-            DisFacultativas
-            Questionario
-            OutrosDados
-            AutorizacaoSaidaExtracurricular
+            ' The same members under the names the report's code uses.
+            EBB00DadosAluno = SubReportIdAluno
+            DadosAct = SubReportActualizaDados
+            CursoPretend = SubReportCursoPretendido
+            DisciplinasOption = SubReportDisciplinaOpcionais
+            AtvExtra = SubReportDisciplinaSecundario
+            HistMatricula = SubReportSitMatricula
+            MudancaEstab = SubReportMudancaEscola
+            DisFacultativas = SubReportFreqFacultativa
+            Questionario = SubReportQuestionario
+            OutrosDados = SubReportOutrosDados
+            AutorizacaoSaidaExtracurricular = SubReportAutorizacaoSaida
         End Enum
     End Class
 

@@ -15,5 +15,14 @@ Friend Module LayoutSimples
             tabela.ColumnGroups.Add(New TableGroup With {.Name = campo, .ReportItem = New TextBox With {.Name = "txt" & campo, .Value = If(cabecalho Is Nothing, "", cabecalho(campo))}})
         Next
     End Sub
+
+    ''' <summary>
+    ''' Binds the table to a list field of the row and gives it a column for each text property that
+    ''' the list's item class declares.
+    ''' </summary>
+    Friend Sub Colunas(tabela As Table, lista As String, item As Type)
+        tabela.Bindings.Add(New Binding("DataSource", "= Fields." & lista))
+        Colunas(tabela, item.GetProperties().Where(Function(p) p.DeclaringType Is item AndAlso p.PropertyType Is GetType(String)).Select(Function(p) p.Name))
+    End Sub
 End Module
 End Namespace

@@ -43,7 +43,8 @@ namespace Telerik.Reporting
         }
         public Style Style { get; } = new Style();
         public string StyleName { get; set; } = "";
-        public bool Visible { get; set; } = true;
+        // One setting with Style.Visible, as the reports use them.
+        public bool Visible { get => Style.Visible; set => Style.Visible = value; }
         public ConditionalFormatting ConditionalFormatting { get; } = new ConditionalFormatting();
         public BindingCollection Bindings { get; } = new BindingCollection();
         public string DocumentMapText { get; set; }
