@@ -14,12 +14,12 @@ Public Class ReportsDataTests
     ' The methods through which a report takes its data, in the order a host calls them.
     Private Shared ReadOnly Metodos As String() = {"SetConstrutor", "AddRow", "AddSource", "SetCabecalhoDaTabela", "SetFormula", "SetToReport"}
 
-    ' Its subreports and further tables take theirs through the report's other Add*/Set* methods
-    ' (AddSubNotas1Source, SetToSubReport ...), called before SetToReport; each must print some of
-    ' what it is given. A plural form (AddRows, AddSubRows) takes the path of the singular one.
+    ' Its subreports and further tables take theirs through the report's other Add*/Set*/Preenche*
+    ' methods (AddSubNotas1Source, SetToSubReport ...), called before SetToReport; each must print
+    ' some of what it is given. A plural form (AddRows, AddSubRows) takes the singular one's path.
     Private Shared Function DeDados(m As MethodInfo) As Boolean
         Return Metodos.Contains(m.Name) OrElse Not m.IsSpecialName AndAlso m.DeclaringType.Assembly Is Relatorios AndAlso m.GetParameters().Length > 0 AndAlso
-            (m.Name.StartsWith("Add", StringComparison.OrdinalIgnoreCase) OrElse m.Name.StartsWith("Set", StringComparison.OrdinalIgnoreCase))
+            {"Add", "Set", "Preenche"}.Any(Function(p) m.Name.StartsWith(p, StringComparison.OrdinalIgnoreCase))
     End Function
 
     ' Not yet working, with the reason; named in the report of the issue. Plain layouts: the
