@@ -533,9 +533,10 @@ Public Class RelatorioCaraterizacaoTurmas
         End Function
 
         ''' <summary>
-        ''' Builds one table row per section, in ascending Ordem. OrderBy is stable, so sections
-        ''' with equal Ordem keep their input order. An empty list gives the report with only the
-        ''' constructor's empty row.
+        ''' Builds one table row per section (001's report lines, one holder per category), in
+        ''' ascending Ordem. OrderBy is stable, so sections with equal Ordem keep their input order.
+        ''' A line's "Total" and "Média" other items print beside its options. An empty list gives
+        ''' the report with only the constructor's empty row.
         ''' </summary>
         Public Function GerarRelatorio(ByVal Objetos As List(Of DataViewLineHolder), ByVal orientacaoH As Boolean) As RelatorioCaraterizacaoTurmas
             Dim posicoes As Short() = {40, 2}
@@ -662,7 +663,8 @@ Public Class RelatorioCaraterizacaoTurmas
     End Class
 
     ''' <summary>
-    ''' One report section. Ordem sets the row order and Itens the categories shown in it.
+    ''' One report section. Ordem sets the row order and Itens the categories shown in it. The
+    ''' report takes the same thing as 001's DataViewLineHolder (its Itens as DataViewLine).
     ''' </summary>
     Public Class CaraterizacaoTurmas_DataSource
         Public Property Titulo As String
