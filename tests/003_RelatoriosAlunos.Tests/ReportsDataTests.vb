@@ -30,6 +30,7 @@ Public Class ReportsDataTests
         {"Relatorios.Alunos.CEF001.Relatorio", "plain layout"},
         {"Relatorios.Alunos.RelatorioOficioAlunos.Relatorio", "its data comes through ODS.Imprime.lv: RulesTests"},
         {"Relatorios.Alunos.CopyCEB064.Relatorio", "a copy whose layout binds Fields.TPC, which its Formula lacks"},
+        {"Relatorios.Alunos.CEF003_CertificadoComNotas.Relatorio.AddModulos", "shown when comModulosUFCD: RulesTests"},
         {"Relatorios.Alunos.CHTecnologico.AddRows", "its layout has no place for the rows"},
         {"Relatorios.Alunos.EB165.Relatorio.AddSubNotas2Source", "shown when Mostra_Detalhes_Notas_2"}, {"Relatorios.Alunos.EB165.Relatorio.AddSubNotas3Source", "shown when Mostra_Detalhes_Notas_3"},
         {"Relatorios.Alunos.EB165.Relatorio.AddSubNotas4Source", "shown when Mostra_Detalhes_Notas_4"},
@@ -52,6 +53,7 @@ Public Class ReportsDataTests
     <Theory>
     <MemberData(NameOf(ReportTypes))>
     Public Sub ReportPrintsTheDataItIsGiven(nome As String)
+        Global.Relatorios.Common.DadosComuns.Escola.Nome = "Escola Básica de Teste"
         Dim tipo = Relatorios.GetType(nome)
         Dim marcas As New List(Of String)
         Dim ctor = tipo.GetConstructors().OrderByDescending(Function(c) c.GetParameters().Length).First()

@@ -78,6 +78,17 @@ Public Class RulesTests
     End Sub
 
     <Theory>
+    <InlineData(True)>
+    <InlineData(False)>
+    Public Sub CEF003PrintsTheModulesOnlyWhenBuiltWithThem(comModulosUFCD As Boolean)
+        Dim rel As New Relatorios.Alunos.CEF003_CertificadoComNotas.Relatorio("CEF003", False, comModulosUFCD)
+        rel.AddSource(New Relatorios.Alunos.CEF003_CertificadoComNotas.Formula())
+        rel.AddModulos(New List(Of Relatorios.Alunos.CEF003_CertificadoComNotas.Modulo) From {New Relatorios.Alunos.CEF003_CertificadoComNotas.Modulo With {.Numero = "«n1»", .Modulo = "«ufcd»", .Nota = "«14»"}})
+        rel.SetToReport()
+        Assert.Equal(comModulosUFCD, TextRendering.Render(rel).Contains("«ufcd» | «14»"))
+    End Sub
+
+    <Theory>
     <InlineData(False, Nothing, Nothing, "SemSombreadoAte10")>
     <InlineData(True, "14", Nothing, "ComSombreadoMais10")>
     <InlineData(False, "14", "B", "SemSombreadoMais20")>

@@ -158,6 +158,7 @@ Partial Class Relatorio
         Me.PanelModulos.Name = "PanelModulos"
         Me.TextBox78.Name = "TextBox78"
         Me.TableModulos.Name = "TableModulos"
+        LayoutSimples.Colunas(Me.TableModulos, {"Numero", "Modulo", "Nota"})
         Me.TextBox81.Name = "TextBox81"
         Me.TextBox88.Name = "TextBox88"
         Me.TextBox80.Name = "TextBox80"
