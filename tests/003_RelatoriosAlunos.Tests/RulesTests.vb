@@ -54,6 +54,16 @@ Public Class RulesTests
     End Sub
 
     <Fact>
+    Public Sub EB209jPaletteIsNewOnEveryCallWithItsTwentyColoursInOrder()
+        Dim palette = EB209jHelpers.GetColorPalette()
+        palette.Colors.Clear()
+        Dim outra = EB209jHelpers.GetColorPalette()
+        Assert.Equal(20, outra.Colors.Count)
+        Assert.Equal(System.Drawing.ColorTranslator.FromHtml("#2E86AB"), outra.Colors(0))
+        Assert.Equal(System.Drawing.ColorTranslator.FromHtml("#355691"), outra.Colors(19))
+    End Sub
+
+    <Fact>
     Public Sub ZeroPrintsAsPlaceholder()
         Assert.Equal("--", Subreport_P071.VerificaSeEZero(0))
         Assert.Equal("3", Subreport_P071.VerificaSeEZero(3))
