@@ -64,6 +64,17 @@ Public Class RulesTests
     End Sub
 
     <Fact>
+    Public Sub EB154PrintsItsFirstRow()
+        Dim rel As New Relatorios.Alunos.EB154.Relatorio(New Relatorios.Alunos.EB154.Construtor())
+        rel.AddSource(New Relatorios.Alunos.EB154.Formula With {.Tipificacao = "«primeira»"})
+        rel.AddSource(New Relatorios.Alunos.EB154.Formula With {.Tipificacao = "«segunda»"})
+        rel.SetToReport()
+        Dim texto = TextRendering.Render(rel)
+        Assert.Contains("«primeira»", texto)
+        Assert.Contains("«segunda»", texto)
+    End Sub
+
+    <Fact>
     Public Sub ZeroPrintsAsPlaceholder()
         Assert.Equal("--", Subreport_P071.VerificaSeEZero(0))
         Assert.Equal("3", Subreport_P071.VerificaSeEZero(3))

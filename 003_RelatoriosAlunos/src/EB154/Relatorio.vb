@@ -37,6 +37,10 @@ Partial Public Class Relatorio
 
         End With
 
+        ' The first row AddSource is given is merged into this one.
+        Source.Add(New Formula())
+        PropertieInfos = GetType(Formula).GetProperties().ToDictionary(Function(k) k.Name, Function(v) v)
+
         ' The lists are assigned by reference, so items added later through AddSub1Source and
         ' AddSub2Source still reach the sub-reports.
         Relatorio1.DataSource = SourceSub1Report
