@@ -36,8 +36,7 @@ Public Class ReportsDataTests
         {"Relatorios.Alunos.EB165.Relatorio.AddSubNotas4Source", "shown when Mostra_Detalhes_Notas_4"},
         {"Relatorios.Alunos.EB186.Relatorio.SetToReport_subReport_2e3ciclo", "the first cycle takes SetToReport_subReport_1ciclo"},
         {"Relatorios.Alunos.EB234.AddSourceToAvaliacaoGlobal", "shown when Conf.MostraAvaliacaoGlobal, off by default"},
-        {"Relatorios.Alunos.EB234.AddSourceToPerfilDominios", "its rows join a subject by Disc1, which the generated values never share"},
-        {"Relatorios.Alunos.S003EX_PF_PFE_PFS_PFES.Relatorio.AddSubNivelRow", "plain layout: its six tables (with or without absences, shaded) bind nothing"}}
+        {"Relatorios.Alunos.EB234.AddSourceToPerfilDominios", "its rows join a subject by Disc1, which the generated values never share"}}
 
     Public Shared ReadOnly Property ReportTypes As IEnumerable(Of Object())
         Get

@@ -102,6 +102,19 @@ Public Class RulesTests
         Next
     End Sub
 
+    <Theory>
+    <InlineData(False, False)>
+    <InlineData(True, True)>
+    Public Sub S003EXPrintsAbsencesOnlyWithoutSemFaltasAndEachStudentOnce(semFaltas As Boolean, comSombreado As Boolean)
+        Dim rel As New S003EX_PF_PFE_PFS_PFES.Relatorio(New S003EX_PF_PFE_PFS_PFES.Construtor With {.SemFaltas = semFaltas, .ComSombreado = comSombreado})
+        rel.AddRow(New S003EX_PF_PFE_PFS_PFES.Formula.Dados With {.Nome = "«aluno»", .FJ1 = "«fj1»", .CF1 = "«cf1»"})
+        rel.SetToReport()
+        Dim texto = TextRendering.Render(rel)
+        Assert.Single(Text.RegularExpressions.Regex.Matches(texto, "«aluno»"))
+        Assert.Contains("«cf1»", texto)
+        Assert.Equal(Not semFaltas, texto.Contains("«fj1»"))
+    End Sub
+
     <Fact>
     Public Sub EB216TimetablePrintsEachLesson()
         Dim relatorio As New EB216.RelatorioEB216()
