@@ -411,11 +411,24 @@ Partial Class Relatorio
         Me.Table3.Body.Rows.Add(New Telerik.Reporting.TableBodyRow(Telerik.Reporting.Drawing.Unit.Cm(0.4R)))
         Dim celulas = {Me.TextBox124, Me.TextBox126, Me.TextBox127, Me.TextBox128, Me.TextBox129, Me.TextBox130, Me.TextBox131, Me.TextBox132, Me.TextBox135, Me.TextBox136, Me.TextBox137, Me.TextBox138, Me.TextBox139, Me.TextBox153, Nothing, Me.TextBox141, Me.TextBox142, Me.TextBox143, Me.TextBox144, Nothing, Me.TextBox133, Me.TextBox134, Me.TextBox146, Me.TextBox147, Me.TextBox148, Me.TextBox149, Me.TextBox150, Me.TextBox151, Me.TextBox152}
         Dim campos = {"Disciplina"}.Concat(Enumerable.Range(1, 4).SelectMany(Function(ano) {"PrimeiroPeriodo", "SegundoPeriodo", "TerceiroPeriodo", "CE", "CI", "FT", "FI"}.Select(Function(c) c & ano))).ToArray()
+        'over each year's columns, its school year, year and class, in the boxes and panels the
+        'EB012__ version heads its years with
+        Dim paineis = {Me.Panel3, Me.Panel4, Me.Panel5, Me.Panel6}
+        Dim cabecalhos = {({Me.TextBox34, Me.TextBox35, Me.TextBox36}), ({Nothing, Me.TextBox113, Me.TextBox110}), ({Me.TextBox86, Nothing, Nothing}), ({Me.TextBox119, Me.TextBox122, Me.TextBox118})}
+        Me.Table3.ColumnGroups.Add(New Telerik.Reporting.TableGroup() With {.Name = "Table3Disciplina", .ReportItem = Me.TextBox154})
+        For ano = 1 To 4
+            Me.Table3.ColumnGroups.Add(New Telerik.Reporting.TableGroup() With {.Name = "Table3" & paineis(ano - 1).Name, .ReportItem = paineis(ano - 1)})
+            For c = 0 To 2
+                If cabecalhos(ano - 1)(c) Is Nothing Then Continue For
+                cabecalhos(ano - 1)(c).Value = "=Fields." & {"AnoEscolar", "Ano", "Turma"}(c) & ano
+                paineis(ano - 1).Items.Add(cabecalhos(ano - 1)(c))
+            Next
+        Next
         For i = 0 To campos.Length - 1
             Dim caixa = If(celulas(i), New Telerik.Reporting.TextBox With {.Name = "Table3" & campos(i)})
             caixa.Value = "=Fields." & campos(i)
             Me.Table3.Body.Columns.Add(New Telerik.Reporting.TableBodyColumn(Telerik.Reporting.Drawing.Unit.Cm(0.8R)))
-            Me.Table3.ColumnGroups.Add(New Telerik.Reporting.TableGroup() With {.Name = "Table3" & campos(i), .ReportItem = If(i = 0, Me.TextBox154, Nothing)})
+            If i > 0 Then Me.Table3.ColumnGroups((i + 6) \ 7).ChildGroups.Add(New Telerik.Reporting.TableGroup() With {.Name = "Table3" & campos(i)})
             Me.Table3.Body.SetCellContent(0, i, caixa)
         Next
         Dim detailTableGroup3 As New Telerik.Reporting.TableGroup() With {.Name = "detailTableGroup3"}
@@ -431,7 +444,7 @@ Partial Class Relatorio
         Me.TextBox221.Value = "= Fields.Injustificadas2"
         Me.TextBox222.Value = "= Fields.Injustificadas3"
         Me.TextBox220.Value = "= Fields.Injustificadas4"
-        Me.detail.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.Shape1, Me.Shape2, Me.pbLogoCentral, Me.txtNomeEscola, Me.Panel1, Me.TextBox2, Me.TextBox4, Me.Table1, Me.TextBox40, Me.TextBox41, Me.TextBox42, Me.TextBox43, Me.TextBox44, Me.TextBox45, Me.TextBox46, Me.TextBox228, Me.TextBox229, Me.TextBox217, Me.Panel11, Me.txtMoradaEscola, Me.txtTelfEscola, Me.txtFaxEscola, Me.txtEmailEscola, Me.txtIdRelatorio, Me.TextBox231, Me.Table3, Me.TextBox30, Me.TextBox177, Me.TextBox31, Me.TextBox86, Me.TextBox118, Me.TextBox122, Me.TextBox110, Me.TextBox155, Me.TextBox164, Me.TextBox168, Me.TextBox172, Me.TextBox176, Me.TextBox165, Me.TextBox175, Me.TextBox170, Me.TextBox178, Me.TextBox179, Me.TextBox180, Me.TextBox114, Me.TextBox119, Me.TextBox121, Me.TextBox123, Me.TextBox113, Me.TextBox162, Me.TextBox163, Me.TextBox167, Me.TextBox169, Me.TextBox171, Me.TextBox173, Me.TextBox174, Me.TextBox6, Me.TextBox220, Me.TextBox5, Me.TextBox3, Me.TextBox1, Me.TextBox223, Me.TextBox221, Me.TextBox222, Me.TextBox29, Me.txtCargoAdministrativo, Me.TextBox27, Me.TextBox28, Me.Table2, Me.Table4, Me.TextBox34, Me.TextBox33, Me.TextBox35, Me.TextBox36, Me.TextBox38, Me.TextBox26, Me.PictureBox1, Me.TextBox25, Me.TextBox24, Me.TextBox22, Me.TextBox23, Me.TextBox20, Me.TextBox21, Me.TextBox19, Me.TextBox18, Me.TextBox17, Me.TextBox16, Me.TextBox15, Me.TextBox14, Me.TextBox13, Me.TextBox12, Me.TextBox11, Me.TextBox10, Me.Panel2, Me.TextBox8, Me.TextBox9, Me.TextBox7, Me.SubReport1, Me.Panel3, Me.TextBox37, Me.TextBox39, Me.Panel4, Me.Panel5, Me.TextBox51, Me.Panel6, Me.TextBox53, Me.Panel7, Me.TextBox55, Me.Panel8, Me.TextBox57, Me.Panel9, Me.TextBox32, Me.Panel10, Me.TextBox59, Me.Panel12, Me.TextBox61, Me.Panel13, Me.TextBox62, Me.txt_Impressao, Me.TextBox111})
+        Me.detail.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.Shape1, Me.Shape2, Me.pbLogoCentral, Me.txtNomeEscola, Me.Panel1, Me.TextBox2, Me.TextBox4, Me.Table1, Me.TextBox40, Me.TextBox41, Me.TextBox42, Me.TextBox43, Me.TextBox44, Me.TextBox45, Me.TextBox46, Me.TextBox228, Me.TextBox229, Me.TextBox217, Me.Panel11, Me.txtMoradaEscola, Me.txtTelfEscola, Me.txtFaxEscola, Me.txtEmailEscola, Me.txtIdRelatorio, Me.TextBox231, Me.Table3, Me.TextBox30, Me.TextBox177, Me.TextBox31, Me.TextBox155, Me.TextBox164, Me.TextBox168, Me.TextBox172, Me.TextBox176, Me.TextBox165, Me.TextBox175, Me.TextBox170, Me.TextBox178, Me.TextBox179, Me.TextBox180, Me.TextBox114, Me.TextBox121, Me.TextBox123, Me.TextBox162, Me.TextBox163, Me.TextBox167, Me.TextBox169, Me.TextBox171, Me.TextBox173, Me.TextBox174, Me.TextBox6, Me.TextBox220, Me.TextBox5, Me.TextBox3, Me.TextBox1, Me.TextBox223, Me.TextBox221, Me.TextBox222, Me.TextBox29, Me.txtCargoAdministrativo, Me.TextBox27, Me.TextBox28, Me.Table2, Me.Table4, Me.TextBox33, Me.TextBox38, Me.TextBox26, Me.PictureBox1, Me.TextBox25, Me.TextBox24, Me.TextBox22, Me.TextBox23, Me.TextBox20, Me.TextBox21, Me.TextBox19, Me.TextBox18, Me.TextBox17, Me.TextBox16, Me.TextBox15, Me.TextBox14, Me.TextBox13, Me.TextBox12, Me.TextBox11, Me.TextBox10, Me.Panel2, Me.TextBox8, Me.TextBox9, Me.TextBox7, Me.SubReport1, Me.TextBox37, Me.TextBox39, Me.TextBox51, Me.TextBox53, Me.Panel7, Me.TextBox55, Me.Panel8, Me.TextBox57, Me.Panel9, Me.TextBox32, Me.Panel10, Me.TextBox59, Me.Panel12, Me.TextBox61, Me.Panel13, Me.TextBox62, Me.txt_Impressao, Me.TextBox111})
         Me.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.detail, Me.groupHeaderSection, Me.groupFooterSection, Me.groupHeaderSection1, Me.groupFooterSection1, Me.groupHeaderSection2, Me.groupFooterSection2, Me.groupHeaderSection7, Me.groupFooterSection7, Me.groupHeaderSection8, Me.groupFooterSection8, Me.pageHeaderSection1, Me.groupHeaderPageExec, Me.groupFooterSection9, Me.pageFooterSection1, Me.groupHeaderSection9, Me.groupFooterSection10, Me.grpIdentAlunoPortrait, Me.groupFooterSection3, Me.grpIdentAlunoLandscape, Me.groupFooterSection4})
         Me.Name = "Relatorio"
         CType(Me, System.ComponentModel.ISupportInitialize).EndInit()
