@@ -4,14 +4,17 @@ Namespace Relatorios.Alunos
 ''' <summary>
 ''' For the plain layouts (the InitializeComponent parts written where no designer part holds
 ''' one): gives a table one body row with a cell bound to each row field, each column under a
-''' header cell named "txt" and the field, showing the header expression given for it.
+''' header cell named "txt" and the field, showing the header expression given for it. Where the
+''' layout declares the cells, they are given in the fields' order (Nothing where it declares none).
 ''' </summary>
 Friend Module LayoutSimples
-    Friend Sub Colunas(tabela As Table, campos As IEnumerable(Of String), Optional cabecalho As Func(Of String, String) = Nothing)
+    Friend Sub Colunas(tabela As Table, campos As IEnumerable(Of String), Optional cabecalho As Func(Of String, String) = Nothing, Optional celulas As TextBox() = Nothing)
         If tabela.Body.Rows.Count = 0 Then tabela.Body.Rows.Add(New TableBodyRow(Drawing.Unit.Cm(0.5R)))
         For Each campo In campos
+            Dim celula = If(celulas?(tabela.Body.Columns.Count), New TextBox With {.Name = tabela.Name & campo})
+            celula.Value = "= Fields." & campo
             tabela.Body.Columns.Add(New TableBodyColumn(Drawing.Unit.Cm(1.0R)))
-            tabela.Body.SetCellContent(0, tabela.Body.Columns.Count - 1, New TextBox With {.Name = tabela.Name & campo, .Value = "= Fields." & campo})
+            tabela.Body.SetCellContent(0, tabela.Body.Columns.Count - 1, celula)
             tabela.ColumnGroups.Add(New TableGroup With {.Name = campo, .ReportItem = New TextBox With {.Name = "txt" & campo, .Value = If(cabecalho Is Nothing, "", cabecalho(campo))}})
         Next
     End Sub

@@ -1166,15 +1166,7 @@ Partial Class Relatorio
         For Each tabela In {Tuple.Create(Me.tblEstatisticaSemFaltas, {Me.txtEstatisticaNiveis, Me.txtEstatisticaDisc1, Me.txtEstatisticaDisc2, Me.txtEstatisticaDisc3, Me.txtEstatisticaDisc4, Me.txtEstatisticaDisc5, Me.txtEstatisticaDisc6, Me.txtEstatisticaDisc7, Me.txtEstatisticaDisc8, Me.txtEstatisticaDisc9}),
                             Tuple.Create(Me.tblEstatisticaComFaltas, {Me.TextBox18, Me.TextBox21, Me.TextBox26, Nothing, Me.TextBox19, Me.TextBox25, Me.TextBox27, Me.TextBox28, Nothing, Nothing})}
             tabela.Item1.Bindings.Add(New Telerik.Reporting.Binding("DataSource", "= Fields.ListaEstatistica"))
-            tabela.Item1.Body.Rows.Add(New Telerik.Reporting.TableBodyRow(Telerik.Reporting.Drawing.Unit.Cm(0.4R)))
-            For i = 0 To 9
-                Dim campo = If(i = 0, "Niveis", "NivelDisc" & i)
-                Dim caixa = If(tabela.Item2(i), New Telerik.Reporting.TextBox With {.Name = tabela.Item1.Name & campo})
-                caixa.Value = "= Fields." & campo
-                tabela.Item1.Body.Columns.Add(New Telerik.Reporting.TableBodyColumn(Telerik.Reporting.Drawing.Unit.Cm(1.0R)))
-                tabela.Item1.Body.SetCellContent(0, i, caixa)
-                tabela.Item1.ColumnGroups.Add(New Telerik.Reporting.TableGroup With {.Name = campo, .ReportItem = New Telerik.Reporting.TextBox With {.Name = "txt" & tabela.Item1.Name & campo, .Value = If(i = 0, "", "= Fields.Disc" & i)}})
-            Next
+            LayoutSimples.Colunas(tabela.Item1, {"Niveis"}.Concat(Enumerable.Range(1, 9).Select(Function(i) "NivelDisc" & i)), Function(campo) If(campo = "Niveis", "", "= Fields.Disc" & campo.Substring("NivelDisc".Length)), tabela.Item2)
         Next
         Me.tblEstatisticaSemFaltas.ConditionalFormatting.Add(esconde("SemFaltas", "False"))
         Me.tblEstatisticaComFaltas.ConditionalFormatting.Add(esconde("SemFaltas", "True"))
