@@ -11,7 +11,7 @@ namespace Telerik.Reporting.Processing
             ItemDefinition = definition;
             DataObject = dataObject;
             Style = definition.Style.Clone();
-            Visible = definition.Visible && definition.Style.Visible;
+            Visible = definition.Visible;
         }
         public Telerik.Reporting.ReportItemBase ItemDefinition { get; }
         public string Name => ItemDefinition.Name;

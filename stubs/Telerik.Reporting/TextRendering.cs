@@ -63,7 +63,7 @@ namespace Telerik.Reporting
 
         private static void RenderSection(ReportSectionBase section, object row, StringBuilder sb, string indent)
         {
-            if (section == null || !section.Visible || !section.Style.Visible) return;
+            if (section == null || !section.Visible) return;
             RenderItems(section.Items, row, sb, indent);
         }
 
@@ -77,7 +77,7 @@ namespace Telerik.Reporting
             Drawing.Unit? lineTop = null;
             foreach (var item in ordered)
             {
-                if (!item.Visible || !item.Style.Visible) continue;
+                if (!item.Visible) continue;
                 ApplyBindings(item, row);
                 if (!item.Visible || HiddenByRule(item, row)) continue;
                 if (!(item is TextItemBase)) { Line(sb, indent, line); line = ""; lineTop = null; }
@@ -131,7 +131,7 @@ namespace Telerik.Reporting
                     RenderItems(new[] { item }, row, sb, "");
                     return sb.ToString().Trim().Replace(Environment.NewLine, " / ");
                 default:
-                    return string.Join(" ", item.Items.Where(i => i.Visible && i.Style.Visible)
+                    return string.Join(" ", item.Items.Where(i => i.Visible)
                         .Select(i => { ApplyBindings(i, row); return ItemText(i, row); }).Where(t => t.Length > 0));
             }
         }
@@ -183,7 +183,7 @@ namespace Telerik.Reporting
 
         private static string Cell(ReportItem item, object row)
         {
-            if (item == null || !item.Visible || !item.Style.Visible) return "";
+            if (item == null || !item.Visible) return "";
             ApplyBindings(item, row);
             return item.Visible && !HiddenByRule(item, row) ? ItemText(item, row) : "";
         }
