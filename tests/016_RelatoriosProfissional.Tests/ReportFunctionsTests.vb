@@ -1,4 +1,5 @@
 Imports System.Globalization
+Imports System.Text.RegularExpressions
 Imports System.Threading
 Imports Relatorios.Profissional
 
@@ -52,6 +53,33 @@ Public Class ReportFunctionsTests
         Dim enquadramento = text.IndexOf("Enquadramento *")
         Dim residencia = text.IndexOf("Rua A")
         Assert.True(parentesco >= 0 AndAlso parentesco < enquadramento AndAlso enquadramento < residencia, text)
+    End Sub
+
+    <Fact>
+    Public Sub P73_prints_every_hour_and_lesson_column_and_their_totals()
+        ' Each column calls one of P73's functions on a field of the row (the detail) or on its sum
+        ' over the rows (the totals line); it is worked out here as the renderer would.
+        Dim rows = {New P73.Formula() With {.Aluno = "Ana"}, New P73.Formula() With {.Aluno = "Rui"}}
+        Dim campos = GetType(P73.Formula).GetProperties().Where(Function(p) p.PropertyType Is GetType(Double)).ToList()
+        For i = 0 To campos.Count - 1
+            campos(i).SetValue(rows(0), i + 1.0)
+            campos(i).SetValue(rows(1), i + 101.0)
+        Next
+        Dim rpt As New P73(New P73.Construtor())
+        rpt.AddSource(rows)
+        Dim expressao As New Regex("^=\s*(\w+)\((Sum\()?Fields\.(\w+)\)?\)$")
+        Dim imprime = Function(seccao As Telerik.Reporting.ReportSectionBase, dados As IEnumerable(Of P73.Formula))
+                          Return seccao.Items.OfType(Of Telerik.Reporting.TextBox)().Select(Function(t) expressao.Match(CStr(t.Value))).Where(Function(m) m.Success).
+                              Select(Function(m)
+                                         Dim campo = GetType(P73.Formula).GetProperty(m.Groups(3).Value)
+                                         Assert.True(campo IsNot Nothing, "P73.Formula lacks " & m.Groups(3).Value)
+                                         Return Double.Parse(CStr(GetType(P73).GetMethod(m.Groups(1).Value).Invoke(Nothing, {dados.Sum(Function(r) CDbl(campo.GetValue(r)))})))
+                                     End Function).OrderBy(Function(x) x)
+                      End Function
+        For Each row In CType(rpt.DataSource, IEnumerable(Of P73.Formula))
+            Assert.Equal(campos.Select(Function(p) CDbl(p.GetValue(row))).OrderBy(Function(x) x), imprime(rpt.detail, {row}))
+        Next
+        Assert.Equal(campos.Select(Function(p) rows.Sum(Function(r) CDbl(p.GetValue(r)))).OrderBy(Function(x) x), imprime(rpt.groupFooterSection, rows))
     End Sub
 
 End Class
