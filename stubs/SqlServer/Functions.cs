@@ -9,7 +9,7 @@ namespace SqlServerStandIn
 {
     internal static class Dates
     {
-        private static readonly string[] Iso = { "yyyy-MM-dd HH:mm:ss.FFFFFFFK", "yyyy-MM-dd HH:mm:ss.FFFFFFF", "yyyy-MM-dd HH:mm:ss", "yyyy-MM-dd", "yyyyMMdd", "yyyy-MM-ddTHH:mm:ss.FFFFFFFK" };
+        private static readonly string[] Iso = { "yyyy-MM-dd HH:mm:ss.FFFFFFFK", "yyyy-MM-dd HH:mm:ss.FFFFFFF", "yyyy-MM-dd HH:mm:ss", "yyyy-MM-dd", "yyyyMMdd", "yyyyMMdd HH:mm:ss.FFFFFFF", "yyyyMMdd HH:mm", "yyyy-MM-ddTHH:mm:ss.FFFFFFFK" };
 
         /// <summary>A date from a value stored by the stand-in (ISO text) or written in a T-SQL style.</summary>
         public static DateTime? Parse(object value, int style)
@@ -34,6 +34,23 @@ namespace SqlServerStandIn
         public static string Format(DateTime d)
         {
             return d.ToString("yyyy-MM-dd HH:mm:ss", CultureInfo.InvariantCulture);
+        }
+
+        /// <summary>A date as text whose order is the dates' order.</summary>
+        public static string Sortable(DateTime d)
+        {
+            return d.ToString("yyyy-MM-dd HH:mm:ss.fffffff", CultureInfo.InvariantCulture);
+        }
+    }
+
+    /// <summary>standin_date(x): a stored date in Dates.Sortable's form, so that it compares as a date (see StandIn.DateLiterals).</summary>
+    [SqliteFunction(Name = "standin_date", Arguments = 1, FuncType = FunctionType.Scalar)]
+    public class SortableDateFunction : SqliteFunction
+    {
+        public override object Invoke(object[] args)
+        {
+            var d = Dates.Parse(args[0], 0);
+            return d == null ? null : Dates.Sortable(d.Value);
         }
     }
 

@@ -12,7 +12,7 @@ using System.Text.RegularExpressions;
 
 namespace SqlServerStandIn
 {
-    public static class StandIn
+    public static partial class StandIn
     {
         public const string Prefix = "standin:";
 
@@ -78,10 +78,11 @@ namespace SqlServerStandIn
         /// added to <paramref name="databases"/> so the caller can attach them; the connection's own
         /// database becomes main), dbo.Table, DELETE without FROM, TOP n of a single select, getdate(), isnull(), len(),
         /// N'' literals, + next to a string literal (concatenation), the type argument of
-        /// datediff/convert (see Functions.cs) and "(select ...) union (select ...)".
+        /// datediff/convert (see Functions.cs), "(select ...) union (select ...)", and the forms of
+        /// Clauses.cs, which read the columns a table declares through <paramref name="columnsOf"/>.
         /// Text inside string literals is left alone.
         /// </summary>
-        public static string Rewrite(string sql, string ownCatalog, ISet<string> databases)
+        public static string Rewrite(string sql, string ownCatalog, ISet<string> databases, Func<string, IDictionary<string, string>> columnsOf = null)
         {
             var parts = Regex.Split(sql, @"('(?:[^']|'')*')");
             for (var i = 0; i < parts.Length; i += 2)
@@ -118,7 +119,7 @@ namespace SqlServerStandIn
             var top = Top.Match(result);
             if (top.Success && !result.TrimEnd().TrimEnd(';').Contains(";"))
                 result = Top.Replace(result, "$1").TrimEnd().TrimEnd(';') + " LIMIT " + top.Groups[2].Value;
-            return result;
+            return DeleteOutputInto(Clauses(result, columnsOf), columnsOf);
         }
     }
 }

@@ -42,9 +42,28 @@ namespace SqlServerStandIn
             return _inner;
         }
 
-        public override int ExecuteNonQuery() { return Ready().ExecuteNonQuery(); }
-        public override object ExecuteScalar() { return Ready().ExecuteScalar(); }
-        protected override DbDataReader ExecuteDbDataReader(CommandBehavior behavior) { return Ready().ExecuteReader(behavior); }
+        public override int ExecuteNonQuery() { return Run(c => c.ExecuteNonQuery()); }
+        public override object ExecuteScalar() { return Run(c => c.ExecuteScalar()); }
+        protected override DbDataReader ExecuteDbDataReader(CommandBehavior behavior) { return Run(c => c.ExecuteReader(behavior)); }
+
+        /// <summary>Runs the statement; statements rewritten inside a savepoint are undone together when one fails.</summary>
+        private T Run<T>(Func<SqliteCommand, T> run)
+        {
+            var cmd = Ready();
+            try
+            {
+                return run(cmd);
+            }
+            catch when (cmd.CommandText.StartsWith(StandIn.OutputSavepoint, StringComparison.Ordinal))
+            {
+                using (var undo = _connection.Inner.CreateCommand())
+                {
+                    undo.CommandText = "rollback to standin_output; release standin_output";
+                    undo.ExecuteNonQuery();
+                }
+                throw;
+            }
+        }
 
         protected override void Dispose(bool disposing)
         {

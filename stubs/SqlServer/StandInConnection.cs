@@ -19,6 +19,7 @@ namespace SqlServerStandIn
         {
             SqliteFunction.RegisterFunction(typeof(DateDiffFunction));
             SqliteFunction.RegisterFunction(typeof(ConvertFunction));
+            SqliteFunction.RegisterFunction(typeof(SortableDateFunction));
         }
 
         public StandInConnection(string directory, string catalog, string connectionString)
@@ -67,7 +68,17 @@ namespace SqlServerStandIn
                 }
             }
             var names = new HashSet<string>(StringComparer.OrdinalIgnoreCase);
-            var text = StandIn.Rewrite(sql, _catalog, names);
+            var text = StandIn.Rewrite(sql, _catalog, names, table =>
+            {
+                Attach(names);
+                return ColumnsOf(table);
+            });
+            Attach(names);
+            return text;
+        }
+
+        private void Attach(IEnumerable<string> names)
+        {
             foreach (var name in names)
             {
                 if (_attached.Contains(name)) continue;
@@ -79,7 +90,25 @@ namespace SqlServerStandIn
                 }
                 _attached.Add(name);
             }
-            return text;
+        }
+
+        /// <summary>
+        /// The columns table ([db.]T) declares in their order, with their declared types (an INTEGER
+        /// PRIMARY KEY, SQLite's identity column, as "integer primary key"); null when no table has that name.
+        /// </summary>
+        private IDictionary<string, string> ColumnsOf(string table)
+        {
+            var dot = table.LastIndexOf('.');
+            using (var cmd = Inner.CreateCommand())
+            {
+                cmd.CommandText = "select name, case when pk = 1 and type like 'integer' then 'integer primary key' else type end from pragma_table_info(@table" + (dot < 0 ? ")" : ", @schema)");
+                cmd.Parameters.Add(new SqliteParameter("@table", table.Substring(dot + 1).Trim('[', ']')));
+                if (dot >= 0) cmd.Parameters.Add(new SqliteParameter("@schema", table.Substring(0, dot).Trim('[', ']')));
+                var columns = new Dictionary<string, string>(StringComparer.OrdinalIgnoreCase);
+                using (var r = cmd.ExecuteReader())
+                    while (r.Read()) columns[r.GetString(0)] = r.IsDBNull(1) ? "" : r.GetString(1);
+                return columns.Count == 0 ? null : columns;
+            }
         }
     }
 }

@@ -5,7 +5,7 @@ Public Class HorariosTests
     Public Const Horario = "create table H_Horario (PK_Horario integer primary key, Dia datetime, HoraInicio text, HoraTermo text, NumeroTurno int, GrupoApoio text, FK_Professor int, FK_Turma int, FK_Disciplina int, FK_GrupoOpcaoDisciplinar int, FK_ActividadeNaoLectiva int, FK_TipoDisciplina int, FK_ProfessorActividadeNaoLectiva int, FK_Sala int, CreatedBy text, CreatedOn datetime, ModifiedBy text, ModifiedOn datetime)"
     Public Const Turma = "create table M_Turma (PK_Turma integer primary key, AnoLectivo int, FK_Ano int, Designacao text, FK_ProfessorDirectorTurma int, Previstas1P int, Previstas2P int, Previstas3P int, CreatedBy text, CreatedOn datetime, ModifiedBy text, ModifiedOn datetime)"
 
-    Private Shared Function Celula(pk As Integer, turma As Integer, disciplina As Integer, Optional professor As Integer = 0, Optional dia As String = "20170102", Optional criado As String = "2014-01-01") As String
+    Private Shared Function Celula(pk As Integer, turma As Integer, disciplina As Integer, Optional professor As Integer = 0, Optional dia As String = "2017-01-02 00:00:00", Optional criado As String = "2014-01-01") As String
         Return "insert into H_Horario (PK_Horario, Dia, HoraInicio, HoraTermo, GrupoApoio, FK_Professor, FK_Turma, FK_Disciplina, FK_ActividadeNaoLectiva, CreatedOn) values (" &
             pk & ", '" & dia & "', '8:30', '9:20', '', " & professor & ", " & turma & ", " & disciplina & ", 0, '" & criado & "')"
     End Function
@@ -13,14 +13,14 @@ Public Class HorariosTests
     <Fact>
     Public Sub CelulasNANoHorario_AvisaUmaVezEResolveATurma()
         Dim bd As New Bd(Horario, Turma)
-        bd.X("insert into M_Turma (PK_Turma, FK_Ano, Designacao) values (3, 7, 'A')", Celula(1, 3, 0), Celula(2, 3, 12), Celula(3, 3, 0, dia:="20150102"))
+        bd.X("insert into M_Turma (PK_Turma, FK_Ano, Designacao) values (3, 7, 'A')", Celula(1, 3, 0), Celula(2, 3, 12), Celula(3, 3, 0, dia:="2015-01-02 00:00:00"), Celula(4, 3, 0, dia:="2016-10-03 00:00:00"))
 
         CelulasNANoHorario.Notify()
         CelulasNANoHorario.Notify()
         CelulasNANoHorario.SolveProblem(3)
 
         Assert.Contains("7-A", Assert.Single(bd.Emails()))
-        Assert.Equal("-3 0 TASK_CelulasNANoHorario|3 12 |3 0 ", String.Join("|", bd.Q("select FK_Turma, FK_Disciplina, ifnull(ModifiedBy, '') m from H_Horario order by PK_Horario").Rows.Cast(Of DataRow).Select(Function(r) r(0) & " " & r(1) & " " & r(2))))
+        Assert.Equal("-3 0 TASK_CelulasNANoHorario|3 12 |3 0 |-3 0 TASK_CelulasNANoHorario", String.Join("|", bd.Q("select FK_Turma, FK_Disciplina, ifnull(ModifiedBy, '') m from H_Horario order by PK_Horario").Rows.Cast(Of DataRow).Select(Function(r) r(0) & " " & r(1) & " " & r(2))))
     End Sub
 
     <Fact>

@@ -46,15 +46,27 @@ Public Class NotificacoesTests
         "create table D_HabilitacoesSecundarioNotas (PK_HabilitacoesSecundarioNotas integer primary key, FK_HabilitacoesSecundario int, FK_Disciplina int, FK_GrupoOpcaoDisciplinar int, FK_TipoDisciplina int, NotaFinal text, Nota10Ano text, Nota11Ano text)",
         "create table I_IdentAluno (PK_IdentAluno integer primary key, NumeroProcesso int, Nome text)"}
 
-    ''' <summary>The run stops at the "already sent" marker in D_Log (its queries can't run on the stand-in: see README).</summary>
+    ''' <summary>
+    ''' Process 555 has no 10th-year grade, 556 has one. The unqualified FK_MatrizCurricular of the ON clause of
+    ''' C_MatrizCurricular is M_OfertaCurricular's (the correspondence table is joined later). The second run stops
+    ''' at the "already sent" marker in D_Log.
+    ''' </summary>
     <Fact>
-    Public Sub NotificaMatriculasErradas_JaEnviadoNaoVoltaAConsultar()
-        Dim bd As New Bd()
-        bd.X("insert into D_Log (Tipo) values ('2d2e0496-32ce-4a87-8030-ba38dc6d32e2')")
+    Public Sub NotificaMatriculasErradas_EnviaUmaVezOsAlunosSemNota()
+        Dim bd As New Bd(Matriculas)
+        bd.X("insert into M_Turma (PK_Turma, AnoLectivo, FK_Ano) values (1, 2020, 15)", "insert into M_OfertaCurricular values (1, 1, 3)",
+             "insert into M_OfertaTurno (PK_OfertaTurno, FK_OfertaCurricular) values (1, 1)", "insert into C_MatrizCurricular (PK_MatrizCurricular, FK_Disciplina, FK_GrupoOpcaoDisciplinar) values (3, 5, 0)",
+             "insert into C_CorrespondenciaTipoDisciplinasSecundario values (1, 3, 1)")
+        For Each aluno In {(1, 555, "null"), (2, 556, "'14'")}
+            bd.X("insert into M_Matricula values (" & aluno.Item1 & ", " & aluno.Item1 & ", 1, 10)", "insert into M_LinhaMatricula values (" & aluno.Item1 & ", " & aluno.Item1 & ", 1)",
+                 "insert into D_HabilitacoesSecundario values (" & aluno.Item1 & ", " & aluno.Item1 & ", 1, 1, 0)", "insert into I_IdentAluno values (" & aluno.Item1 & ", " & aluno.Item2 & ", 'Aluno')",
+                 "insert into D_HabilitacoesSecundarioNotas (FK_HabilitacoesSecundario, FK_Disciplina, FK_GrupoOpcaoDisciplinar, FK_TipoDisciplina, Nota10Ano) values (" & aluno.Item1 & ", 5, 0, 1, " & aluno.Item3 & ")")
+        Next
 
         Call New RalreBex.NotificaMatriculasErradasGestaoTurmaSecundario().Run()
+        Call New RalreBex.NotificaMatriculasErradasGestaoTurmaSecundario().Run()
 
-        Assert.Empty(bd.Emails())
+        Assert.Contains("matriculas de 2020/21: 555" & vbCrLf, Assert.Single(bd.Emails()) & vbCrLf)
     End Sub
 
     ''' <summary>Nine grades of 15 (sum 135) and discipline 1006 with 20: the old rule gives 15.5, the new one 15.3.</summary>

@@ -57,6 +57,25 @@ Public Class RecalculoTests
         Assert.Equal(1, bd.Q("select count(*) from D_Log").FirstCell(0))
     End Sub
 
+    ''' <summary>
+    ''' 60 logs of 2020 move, in blocks of 50, to the archive Log with the moving date and an empty last column; then,
+    ''' with D_Log empty, the fallback date (today) ends the loop.
+    ''' </summary>
+    <Fact>
+    Public Sub SendOldLogs_MoveOsLogsAntigosParaOArquivo()
+        Dim bd As New Bd("create table Log (PK_Log integer primary key, IP text, Tipo text, Descricao text, Ficheiro blob, NomeFicheiro text, CreatedOn datetime, CreatedBy text, ArquivadoEm datetime, Observacoes text)")
+        For i = 1 To 60
+            bd.X("insert into D_Log (Tipo, CreatedOn, CreatedBy) values ('antigo" & i & "', '2020-01-01 10:00:00', 'ana')")
+        Next
+        Dim tarefa As New RalreBex.SendOldLogsToArchiveDataBase()
+        tarefa.SetupDataConnections(bd.Ligacoes())
+
+        tarefa.Run()
+
+        Assert.Equal(0, bd.Q("select count(*) from D_Log").FirstCell(-1))
+        Assert.Equal("60 60 ana", String.Join(" ", bd.Q("select count(*), count(distinct Tipo), max(CreatedBy) from Log where CreatedOn = '2020-01-01 10:00:00' and ArquivadoEm is not null and Observacoes = ''").Rows(0).ItemArray))
+    End Sub
+
     Private Shared ReadOnly Aulas As String() = {Ficheiros, AnoLectivo, HorariosTests.Horario, HorariosTests.Turma, NotificacoesTests.Escola,
         "create table P_Professor (PK_Professor integer primary key, Nome text)",
         "create table P_ProfessorSumario (PK_ProfessorSumario integer primary key, FK_Turma int, FK_Disciplina int, FK_OfertaTurno int, FK_MatrizModuloVocacional int, DataSumario datetime, HoraInicio text, HoraTermo text, FK_ProfessorQueFoiSubstituido int default 0, FK_DisciplinaQueFoiSubstituida int default 0, FK_OfertaTurnoDiscSubstituida int default 0)",
@@ -64,18 +83,23 @@ Public Class RecalculoTests
         "create table M_OfertaTurno (PK_OfertaTurno integer primary key, FK_OfertaCurricular int, Numero int, Previstas1P int, Previstas2P int, Previstas3P int)",
         "create table M_OfertaProfessor (PK_OfertaProfessor integer primary key, FK_OfertaTurno int, FK_Professor int)",
         "create table P_ProfessorPresenteSumario (PK_ProfessorPresenteSumario integer primary key, FK_ProfessorSumario int, FK_Professor int)",
-        "create table P_ProfessorFalta (PK_ProfessorFalta integer primary key, FK_Professor int, Aplicacao text, Dia text)",
+        "create table P_ProfessorFalta (PK_ProfessorFalta integer primary key, FK_Professor int, Aplicacao text, Dia datetime)",
         "create table P_PlanificacaoTracking (PK_PlanificacaoTracking integer primary key, AnoLectivo int, FK_Turma int, FK_OfertaTurno int, Previstas int, Dadas int, CreatedOn datetime)",
         "create table C_MatrizCurricular (PK_MatrizCurricular integer primary key, FK_Curso int, FK_Disciplina int)"}
 
-    ''' <summary>Class 1 of 2024 with one offer of 10 + 6 + 4 planned lessons for teacher 7, who wrote 5 summaries in the 1st period and 1 outside it.</summary>
+    ''' <summary>
+    ''' Class 1 of 2024 with one offer of 10 + 6 + 4 planned lessons for teacher 7, who wrote 5 summaries in the 1st
+    ''' period and 1 outside it, and has 3 justified absences between 1 September 2024 and 31 August 2025 at midnight.
+    ''' </summary>
     Private Shared Function Oferta(ParamArray mais As String()) As Bd
         Dim bd As New Bd(Aulas)
         bd.X(Escola, Ano2024, "insert into P_Professor values (7, 'Ana')", "insert into P_Professor values (8, 'Rui')",
              "insert into M_Turma (PK_Turma, AnoLectivo, FK_Ano, Designacao, FK_ProfessorDirectorTurma, Previstas1P, Previstas2P, Previstas3P) values (1, 2024, 7, 'A', 8, 0, 0, 0)",
              "insert into C_MatrizCurricular values (3, 0, 12)", "insert into M_OfertaCurricular values (1, 1, 3)",
              "insert into M_OfertaTurno values (1, 1, 1, 10, 6, 4)", "insert into M_OfertaProfessor values (1, 1, 7)",
-             "insert into P_ProfessorFalta values (1, 7, 'GalmelioAlunos', '20241104')")
+             "insert into P_ProfessorFalta values (1, 7, 'GalmelioAlunos', '2024-09-01 00:00:00')", "insert into P_ProfessorFalta values (2, 7, 'GalmelioAlunos', '2024-11-04 00:00:00')",
+             "insert into P_ProfessorFalta values (3, 7, 'GalmelioAlunos', '2025-08-31 00:00:00')", "insert into P_ProfessorFalta values (4, 7, 'GalmelioAlunos', '2025-08-31 10:00:00')",
+             "insert into P_ProfessorFalta values (5, 7, 'GalmelioAlunos', '2024-08-31 00:00:00')")
         For i = 1 To 6
             bd.X("insert into P_ProfessorSumario (PK_ProfessorSumario, FK_Turma, FK_Disciplina, FK_OfertaTurno, DataSumario, HoraInicio) values (" & i & ", 1, 12, 1, '" & If(i = 6, "2024-12-20", "2024-10-0" & i) & "', '08:30')",
                  "insert into P_ProfessorPresenteSumario values (" & i & ", " & i & ", 7)")
@@ -93,7 +117,7 @@ Public Class RecalculoTests
         tarefa.Run()
 
         Dim escola = Json(bd, "CumprimentoDePrevistas#2024")
-        Assert.Contains("""percentagemRedLine"":5", escola)
+        Assert.Contains("""percentagemRedLine"":15", escola)
         Assert.Contains("""dataSource"":{""%"":25}", escola)
         Assert.Contains("""7"":{", Json(bd, "CumprimentoDePrevistasProfessor#2024"))
         Assert.Contains("""dSource"":{""%"":25}", Json(bd, "CumprimentoDePrevistasProfessor#2024"))

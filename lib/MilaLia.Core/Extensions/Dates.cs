@@ -13,10 +13,13 @@ namespace MilaLia.Core.Extensions
             return date.ToString("dd-MM-yyyy", CultureInfo.InvariantCulture);
         }
 
-        /// <summary>yyyyMMdd, e.g. 20240305; SQL Server reads it as a date in any language.</summary>
+        /// <summary>
+        /// yyyy-MM-dd, e.g. 2024-03-05: the zero-padded form that both VB's CDate and SQL Server (as a
+        /// literal compared with a datetime) read as that date.
+        /// </summary>
         public static string To_yyyymmdd_ZeroPadded(this DateTime date)
         {
-            return date.ToString("yyyyMMdd", CultureInfo.InvariantCulture);
+            return date.ToString("yyyy-MM-dd", CultureInfo.InvariantCulture);
         }
 
         /// <summary>The date in words, in Portuguese: "5 de março de 2024".</summary>
