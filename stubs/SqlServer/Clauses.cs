@@ -68,6 +68,7 @@ namespace SqlServerStandIn
             var parens = new Stack<bool>();
             var cur = new Scope();
             Action finish = () => Qualify(cur, tokens, inserts);
+            Func<string, bool> isWord = w => w.Length > 0 && (char.IsLetter(w[0]) || w[0] == '_' || w[0] == '[');
             for (var i = 0; i < tokens.Count; i++)
             {
                 var t = text(i);
@@ -101,17 +102,16 @@ namespace SqlServerStandIn
                     cur = new Scope();
                     continue;
                 }
-                var word = char.IsLetter(t[0]) || t[0] == '_' || t[0] == '[';
+                var word = isWord(t);
                 if (cur.ExpectAlias)
                 {
                     cur.ExpectAlias = false;
-                    if (t.Equals("as", StringComparison.OrdinalIgnoreCase)) t = text(++i);
+                    if (t.Equals("as", StringComparison.OrdinalIgnoreCase)) word = isWord(t = text(++i));
                     if (word && !NotAlias.Contains(t))
                     {
                         cur.Tables.Last().Alias = t;
                         continue;
                     }
-                    word = char.IsLetter(t[0]) || t[0] == '_' || t[0] == '[';
                 }
                 if (cur.ExpectTable && word)
                 {
