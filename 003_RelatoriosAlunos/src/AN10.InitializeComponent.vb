@@ -407,6 +407,18 @@ Partial Class AN10
         Me.Group4.GroupFooter = Me.GroupFooterSection4
         Me.Groups.AddRange(New Telerik.Reporting.Group() {Me.Group1, Me.Group2, Me.Group3, Me.Group4})
         Me.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.pageHeaderSection1, Me.detail, Me.GroupFooterSection1, Me.GroupHeaderSection1, Me.GroupFooterSection2, Me.GroupHeaderSection2, Me.PageFooterSection1, Me.GroupFooterSection3, Me.GroupHeaderSection3, Me.GroupFooterSection4, Me.GroupHeaderSection4})
+        'Laid out as AN13 lays this family: the school, year and class, and school year and period in
+        'its header boxes; the rows' subjects 1 to 10 in Table3, in the cells it declares (a subject's
+        'CAP, CPE and CF in its txtAbcensesFJ, txtAbcensesFI and following box), 11 to 16 in Table1;
+        'then the report's other fields.
+        Me.TextBox5.Value = "= Fields.Escola"
+        Me.TextBox9.Value = "{Fields.Ano} - {Fields.Turma}"
+        Me.TextBox3.Value = "{Fields.AnoLetivo} - {Fields.Periodo}"
+        LayoutSimples.Pauta({Me.Table3, Me.Table1}, {1, 11}, 16, {"CAP", "CPE", "CF"}, celulas:=New Telerik.Reporting.TextBox()() {
+            New Telerik.Reporting.TextBox() {Me.TextBox90, Me.TextBox92, Me.txtAbcensesFJ1, Me.txtAbcensesFI1, Me.TextBox98, Me.txtAbcensesFJ2, Me.txtAbcensesFI2, Me.TextBox104, Me.txtAbcensesFJ3, Me.txtAbcensesFI3, Me.TextBox110, Me.txtAbcensesFJ4, Me.txtAbcensesFI4, Me.TextBox139, Me.txtAbcensesFJ5, Me.txtAbcensesFI5, Me.TextBox261,
+             Me.txtAbcensesFJ6, Me.txtAbcensesFI6, Me.TextBox264, Me.txtAbcensesFJ7, Me.txtAbcensesFI7, Me.TextBox267, Me.txtAbcensesFJ8, Me.txtAbcensesFI8, Me.TextBox270, Me.txtAbcensesFJ9, Me.txtAbcensesFI9, Me.TextBox273, Me.txtAbcensesFJ10, Me.txtAbcensesFI10, Me.TextBox276, Nothing},
+            New Telerik.Reporting.TextBox() {Me.TextBox16, Me.TextBox122, Me.txtAbcenses140, Me.txtAbcenses142, Me.TextBox144, Me.txtAbcenses14, Me.txtAbcenses19, Me.TextBox21, Me.txtAbcenses23, Me.txtAbcenses25, Me.TextBox27, Me.txtAbcenses29, Me.txtAbcenses31, Me.TextBox36, Me.txtAbcenses40, Me.txtAbcenses42, Me.TextBox44, Me.txtAbcenses46, Me.txtAbcenses48, Me.TextBox50}})
+        LayoutSimples.Campos(Me.detail, {"IDRelatorio", "Legenda", "TituloDocente", "DTNome", "TituloSecretario", "Secretario", "OrgaoGestao", "NomeOrgaoGestao"})
         Me.Name = "AN10"
         CType(Me, System.ComponentModel.ISupportInitialize).EndInit()
     End Sub

@@ -695,6 +695,15 @@ Partial Class AN11_2025
         Me.Group4.GroupFooter = Me.GroupFooterSection4
         Me.Groups.AddRange(New Telerik.Reporting.Group() {Me.Group1, Me.Group2, Me.Group3, Me.Group4})
         Me.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.pageHeaderSection1, Me.detail, Me.GroupFooterSection11, Me.GroupHeaderSection11, Me.GroupFooterSection12, Me.GroupHeaderSection12, Me.GroupFooterSection3, Me.GroupHeaderSection3, Me.GroupFooterSection4, Me.GroupHeaderSection4, Me.PageFooterSection1, Me.groupHeaderSection, Me.groupFooterSection, Me.groupHeaderSection1, Me.groupFooterSection1})
+        'Laid out as AN13 lays this family: the school, year and class, and school year and period in
+        'its header boxes; the rows' subjects shared among the tables as the Formula's
+        'aMaisDe#Disciplinas flags share them (its four tables hold the first three blocks, the last
+        'also the rest); then the report's other fields.
+        Me.TextBox5.Value = "= Fields.Escola"
+        Me.TextBox9.Value = "{Fields.Ano} - {Fields.Turma}"
+        Me.TextBox3.Value = "{Fields.AnoLetivo} - {Fields.Periodo}"
+        LayoutSimples.Pauta({Me.Table1, Me.Table2, Me.Table4, Me.Table5}, {1, 5, 9, 13}, 18, {"MAC", "MT", "FT", "FI", "PT", "MFMFD"}, {"aMaisDe4Disciplinas", "aMaisDe8Disciplinas", "aMaisDe12Disciplinas"})
+        LayoutSimples.Campos(Me.detail, {"IDRelatorio", "Legenda", "TituloDocente", "DTNome", "TituloSecretario", "Secretario", "OrgaoGestao", "NomeOrgaoGestao", "NomeColunaMFMFD"})
         Me.Name = "AN11_2025"
         CType(Me, System.ComponentModel.ISupportInitialize).EndInit()
     End Sub

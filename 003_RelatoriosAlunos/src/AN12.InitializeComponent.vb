@@ -407,6 +407,14 @@ Partial Class AN12
         Me.Group4.GroupFooter = Me.GroupFooterSection4
         Me.Groups.AddRange(New Telerik.Reporting.Group() {Me.Group1, Me.Group2, Me.Group3, Me.Group4})
         Me.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.pageHeaderSection1, Me.detail, Me.GroupFooterSection1, Me.GroupHeaderSection1, Me.GroupFooterSection2, Me.GroupHeaderSection2, Me.GroupFooterSection3, Me.GroupHeaderSection3, Me.GroupFooterSection4, Me.GroupHeaderSection4, Me.PageFooterSection1})
+        'Laid out as AN13 lays this family: the school, year and class, and school year and period in
+        'its header boxes; the rows' subjects shared among the tables as the Formula's
+        'aMaisDe#Disciplinas flags share them; then the report's other fields.
+        Me.TextBox5.Value = "= Fields.Escola"
+        Me.TextBox9.Value = "{Fields.Ano} - {Fields.Turma}"
+        Me.TextBox3.Value = "{Fields.AnoLetivo} - {Fields.Periodo}"
+        LayoutSimples.Pauta({Me.Table3, Me.Table1}, {1, 11}, 20, {"CT", "FT", "FI"}, {"aMaisDe10Disciplinas"})
+        LayoutSimples.Campos(Me.detail, {"IDRelatorio", "Legenda", "TituloDocente", "DTNome", "TituloSecretario", "Secretario", "OrgaoGestao", "NomeOrgaoGestao"})
         Me.Name = "AN12"
         CType(Me, System.ComponentModel.ISupportInitialize).EndInit()
     End Sub

@@ -408,6 +408,23 @@ Partial Class AN27
         Me.Group1.GroupHeader = Me.HeaderEspacamento1
         Me.Groups.AddRange(New Telerik.Reporting.Group() {Me.Group1, Me.Group2, Me.Group3, Me.Group4})
         Me.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.HeaderLegenda, Me.FooterLegenda, Me.pageHeaderSection1, Me.detail, Me.FooterDisc1A8, Me.HeaderDisc1A8, Me.FooterEspacamento, Me.HeaderEspacamento1, Me.FooterDisc9A16, Me.HeaderDisc9A16, Me.PageFooterSection1})
+        'Laid out as AN13 lays this family: the school, year and class, and school year in
+        'its header boxes; the rows' subjects shared among the tables as the Formula's
+        'aMaisDe#Disciplinas flags share them; then the report's other fields.
+        Me.TextBox5.Value = "= Fields.Escola"
+        Me.TextBox9.Value = "{Fields.Ano} - {Fields.Turma}"
+        Me.TextBox3.Value = "= Fields.AnoLetivo"
+        LayoutSimples.Pauta({Me.Table3, Me.Table1}, {1, 9}, 20, {"CAP", "CPE", "CF", "CR", "FT", "FI"}, {"aMaisDe10Disciplinas"})
+        LayoutSimples.Campos(Me.detail, {"IDRelatorio", "Legenda", "TituloDocente", "DTNome", "NomeOrgaoGestao"})
+        'the CPE column of each table's first eight subjects is headed by its txtCol2Grup box (T1 the
+        'first table), which the constructor fills, in place of its loose place in the section
+        Dim cabecalhos = {Me.txtCol2Grup1T1, Me.txtCol2Grup2T1, Me.txtCol2Grup3T1, Me.txtCol2Grup4T1, Me.txtCol2Grup5T1, Me.txtCol2Grup6T1, Me.txtCol2Grup7T1, Me.txtCol2Grup8T1,
+                          Me.txtCol2Grup1T2, Me.txtCol2Grup2T2, Me.txtCol2Grup3T2, Me.txtCol2Grup4T2, Me.txtCol2Grup5T2, Me.txtCol2Grup6T2, Me.txtCol2Grup7T2, Me.txtCol2Grup8T2}
+        Dim tabelas = {Me.Table3, Me.Table1}
+        For i = 0 To cabecalhos.Length - 1
+            tabelas(i \ 8).ColumnGroups.First(Function(g) g.Name = "CPE" & (i + 1)).ReportItem = cabecalhos(i)
+            Me.detail.Items.Remove(cabecalhos(i))
+        Next
         Me.Name = "AN27"
         CType(Me, System.ComponentModel.ISupportInitialize).EndInit()
     End Sub

@@ -689,6 +689,14 @@ Partial Class AN27_2021
         Me.Group3.GroupFooter = Me.groupFooterSection3
         Me.Groups.AddRange(New Telerik.Reporting.Group() {Me.Group1, Me.Group2, Me.Group3, Me.Group4})
         Me.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.HeaderDisc1A8, Me.FooterEspacamento, Me.HeaderEspacamento1, Me.groupHeaderSection, Me.groupFooterSection, Me.groupHeaderSection1, Me.groupFooterSection1, Me.groupHeaderSection2, Me.groupFooterSection2, Me.groupHeaderSection3, Me.groupFooterSection3, Me.pageHeaderSection1, Me.detail, Me.FooterDisc9A16, Me.HeaderDisc9A16, Me.PageFooterSection1, Me.FooterLegenda, Me.HeaderLegenda, Me.FooterDisc1A8})
+        'Laid out as AN13 lays this family: the school, year and class, and school year in
+        'its header boxes; the rows' subjects shared among the tables as the Formula's
+        'aMaisDe#Disciplinas flags share them; then the report's other fields.
+        Me.TextBox5.Value = "= Fields.Escola"
+        Me.TextBox9.Value = "{Fields.Ano} - {Fields.Turma}"
+        Me.TextBox3.Value = "= Fields.AnoLetivo"
+        LayoutSimples.Pauta({Me.Table3, Me.Table1, Me.Table2, Me.Table4}, {1, 6, 11, 16}, 20, {"MFD", "EXA", "EXAR", "MF", "FT", "FI"}, {"aMaisDe5Disciplinas", "aMaisDe10Disciplinas", "aMaisDe15Disciplinas"})
+        LayoutSimples.Campos(Me.detail, {"IDRelatorio", "Legenda", "TituloDocente", "DTNome", "NomeOrgaoGestao"})
         Me.Name = "AN27_2021"
         CType(Me, System.ComponentModel.ISupportInitialize).EndInit()
     End Sub

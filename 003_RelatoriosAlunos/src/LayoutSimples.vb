@@ -27,5 +27,46 @@ Friend Module LayoutSimples
         tabela.Bindings.Add(New Binding("DataSource", "= Fields." & lista))
         Colunas(tabela, item.GetProperties().Where(Function(p) p.DeclaringType Is item AndAlso p.PropertyType Is GetType(String)).Select(Function(p) p.Name))
     End Sub
+    ''' <summary>
+    ''' The AN pautas' tables, laid out as AN13 (the family's designer part) lays its own: each bound
+    ''' to the rows (Fields.Notas), showing the student and a block of subjects, each subject's
+    ''' columns headed by its name (Disc#doCabecalho) over the first; the first table also shows the
+    ''' student's notes (Averbamentos). A block runs from its first subject to the next block's, the
+    ''' last to ultima; a table after the first is hidden while the flag of its block
+    ''' (aMaisDe#Disciplinas) is False. Where the layout declares a table's cells, they are given.
+    ''' </summary>
+    Friend Sub Pauta(tabelas As Table(), inicios As Integer(), ultima As Integer, porDisciplina As String(), Optional marcas As String() = Nothing, Optional celulas As TextBox()() = Nothing)
+        For t = 0 To tabelas.Length - 1
+            Dim inicio = inicios(t), fim = If(t + 1 < tabelas.Length, inicios(t + 1) - 1, ultima)
+            tabelas(t).Bindings.Add(New Binding("DataSource", "= Fields.Notas"))
+            Colunas(tabelas(t), {"Num_Matricula", "Nome"}.Concat(Enumerable.Range(inicio, fim - inicio + 1).SelectMany(Function(i) porDisciplina.Select(Function(c) c & i))).Concat(If(t = 0, {"Averbamentos"}, New String() {})),
+                    Function(campo) If(campo Like porDisciplina(0) & "#*", "= Fields.Disc" & campo.Substring(porDisciplina(0).Length) & "doCabecalho", ""), If(celulas Is Nothing, Nothing, celulas(t)))
+            If t > 0 AndAlso marcas IsNot Nothing Then tabelas(t).ConditionalFormatting.Add(Esconde(marcas(t - 1), "False"))
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' The report's own fields that no declared box shows: a box each, added to the section, the
+    ''' legend (HTML) in an HtmlTextBox; a signature is hidden while the report's flag for it holds
+    ''' (EscondeSecretario, EscondeDT, EscondeDiretor).
+    ''' </summary>
+    Friend Sub Campos(secao As ReportSectionBase, campos As IEnumerable(Of String))
+        For Each campo In campos
+            Dim caixa As TextItemBase = If(campo = "Legenda", New HtmlTextBox(), New TextBox())
+            caixa.Name = "txt" & campo
+            caixa.Value = "= Fields." & campo
+            Dim flag = If(campo.Contains("Secretario"), "EscondeSecretario", If(campo = "DTNome" OrElse campo = "TituloDocente", "EscondeDT", If(campo.Contains("OrgaoGestao"), "EscondeDiretor", Nothing)))
+            If flag IsNot Nothing Then caixa.ConditionalFormatting.Add(Esconde(flag, "True"))
+            secao.Items.Add(caixa)
+        Next
+    End Sub
+
+    ''' <summary>A rule that hides its item while the report's field holds the value.</summary>
+    Private Function Esconde(campo As String, valor As String) As Drawing.FormattingRule
+        Dim regra As New Drawing.FormattingRule()
+        regra.Filters.Add(New Filter("= Fields." & campo, FilterOperator.Equal, valor))
+        regra.Style.Visible = False
+        Return regra
+    End Function
 End Module
 End Namespace

@@ -136,6 +136,24 @@ Public Class RulesTests
         Assert.Equal(Not semFaltas, texto.Contains("«fj1»"))
     End Sub
 
+    ' The AN pautas (AN13's layout): a table after the first prints only when the first row's
+    ' headers reach its subjects, and a signature only while its Esconde* flag is off.
+    <Theory>
+    <InlineData(Nothing, True)>
+    <InlineData("«disc7»", False)>
+    Public Sub AN11PrintsALaterSubjectTableOnlyWithItsSubjectsAndASignatureUnlessHidden(disc7 As String, escondeSecretario As Boolean)
+        Dim rel As New AN11("AN11", "2025", "10", "Escola", "1P", "A", "", "Secretário", "«secretario»", "«dt»", "DT", "«diretor»", "Diretor", False, False, False, escondeSecretario, "-", "", "", "Pauta")
+        rel.AddRow(New AN11.Formula.Nota With {.Nome = "«aluno»", .MAC1 = "«mac1»", .MAC7 = "«mac7»"})
+        rel.SetCabecalhoDaTabela(New AN11.Formula.Nota With {.Disc1doCabecalho = "«disc1»", .Disc7doCabecalho = disc7})
+        rel.SetToReport()
+        Dim texto = TextRendering.Render(rel)
+        Assert.Contains("«disc1»", texto)
+        Assert.Contains("«mac1»", texto)
+        Assert.Equal(disc7 IsNot Nothing, texto.Contains("«mac7»"))
+        Assert.Equal(Not escondeSecretario, texto.Contains("«secretario»"))
+        Assert.Contains("«dt»", texto)
+    End Sub
+
     <Fact>
     Public Sub EB216TimetablePrintsEachLesson()
         Dim relatorio As New EB216.RelatorioEB216()
