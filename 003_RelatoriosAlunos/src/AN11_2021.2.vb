@@ -52,6 +52,7 @@ Partial Public Class AN11_2021
         ' Stored so that SetCabecalhoDaTabela can hand it to FillPropertiesValues as the value for
         ' String properties.
         valor = valorSeVazio
+        AN11.valor = valorSeVazio ' the rows' empty cells read AN11's
         Utils.SetDadosComuns(Me)
 
         Me.txtTitulo.Value = titulo

@@ -27,6 +27,7 @@ Partial Public Class AN11_2025
         ' This must run before any Nota getter or SetCabecalhoDaTabela reads the placeholder;
         ' values already read keep the old placeholder.
         valor = valorSeVazio
+        AN11.valor = valorSeVazio ' the rows' empty cells read AN11's
 
         SetDadosComuns(Me)
 

@@ -36,6 +36,7 @@ Partial Public Class AN15F
         ' Keep this before any call to SetCabecalhoDaTabela, which passes valor on and would
         ' otherwise pass Nothing.
         valor = valorSeVazio
+        AN15.valor = valorSeVazio ' the rows' empty cells read AN15's
         Utils.SetDadosComuns(Me)
 
         txtTitulo.Value = titulo

@@ -154,6 +154,20 @@ Public Class RulesTests
         Assert.Contains("«dt»", texto)
     End Sub
 
+    ' AN11_2025's rows are AN11's (their empty cells read AN11's placeholder): an empty cell prints
+    ' the placeholder this report is given, and the header fills no cell of the rows.
+    <Fact>
+    Public Sub AN11_2025PrintsItsOwnPlaceholderInEmptyCellsAndKeepsTheRowsMarks()
+        Dim outra As New AN11("AN11", "", "", "", "", "", "", "", "", "", "", "", "", False, False, False, False, "«outro»", "", "", "")
+        Dim rel As New AN11_2025("AN11_2025", "2025", "10", "Escola", "1P", "A", "", "", "", "", "", "", "", False, False, False, False, "«vazio»", "", "", "Pauta", "MF")
+        rel.AddRow(New AN11_2025.Formula.Nota With {.Nome = "«aluno»", .MAC1 = "«mac1»"})
+        rel.SetCabecalhoDaTabela(New AN11_2025.Formula.Nota With {.Disc1doCabecalho = "«disc1»"})
+        rel.SetToReport()
+        Dim texto = TextRendering.Render(rel)
+        Assert.Contains("«mac1» | «vazio»", texto)
+        Assert.DoesNotContain("«outro»", texto)
+    End Sub
+
     <Fact>
     Public Sub EB216TimetablePrintsEachLesson()
         Dim relatorio As New EB216.RelatorioEB216()
