@@ -6,6 +6,7 @@ Namespace Relatorios.Alunos
 ''' one): gives a table one body row with a cell bound to each row field, each column under a
 ''' header cell named "txt" and the field, showing the header expression given for it. Where the
 ''' layout declares the cells, they are given in the fields' order (Nothing where it declares none).
+''' Each cell is one of the table's items, as a designer part places it.
 ''' </summary>
 Friend Module LayoutSimples
     Friend Sub Colunas(tabela As Table, campos As IEnumerable(Of String), Optional cabecalho As Func(Of String, String) = Nothing, Optional celulas As TextBox() = Nothing)
@@ -13,6 +14,8 @@ Friend Module LayoutSimples
         For Each campo In campos
             Dim celula = If(celulas?(tabela.Body.Columns.Count), New TextBox With {.Name = tabela.Name & campo})
             celula.Value = "= Fields." & campo
+            celula.Parent?.Items.Remove(celula)
+            tabela.Items.Add(celula)
             tabela.Body.Columns.Add(New TableBodyColumn(Drawing.Unit.Cm(1.0R)))
             tabela.Body.SetCellContent(0, tabela.Body.Columns.Count - 1, celula)
             tabela.ColumnGroups.Add(New TableGroup With {.Name = campo, .ReportItem = New TextBox With {.Name = "txt" & campo, .Value = If(cabecalho Is Nothing, "", cabecalho(campo))}})
