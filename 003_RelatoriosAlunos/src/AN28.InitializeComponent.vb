@@ -123,7 +123,7 @@ Partial Class AN28
         Me.GroupFooterSection2.Name = "GroupFooterSection2"
         Me.ReportFooterSection1.Name = "ReportFooterSection1"
         Me.txtCF.Name = "txtCF"
-        Me.txtCF.Value = "= Fields.CF"
+        Me.txtCF.Value = "= Fields.Data.CF"
         Me.TextBox3.Name = "TextBox3"
         Me.TextBox44.Name = "TextBox44"
         Me.TextBox45.Name = "TextBox45"
@@ -147,9 +147,7 @@ Partial Class AN28
         Me.txtTelfEscola.Name = "txtTelfEscola"
         Me.txtEmailEscola.Name = "txtEmailEscola"
         Me.lblMedidasApoio.Name = "lblMedidasApoio"
-        Me.lblMedidasApoio.Value = "= Fields.MedidasApoio"
         Me.lblApreciacaoGlobal.Name = "lblApreciacaoGlobal"
-        Me.lblApreciacaoGlobal.Value = "= Fields.ApreciacaoGlobal"
         Me.HtmlTextBox1.Name = "HtmlTextBox1"
         Me.Panel1.Name = "Panel1"
         Me.TextBox1.Name = "TextBox1"
@@ -176,9 +174,9 @@ Partial Class AN28
         Me.TextBox33.Name = "TextBox33"
         Me.Panel5.Name = "Panel5"
         Me.txtCPECE.Name = "txtCPECE"
-        Me.txtCPECE.Value = "= Fields.CPECE"
+        Me.txtCPECE.Value = "= Fields.Data.CPECE"
         Me.txtCAP.Name = "txtCAP"
-        Me.txtCAP.Value = "= Fields.CAP"
+        Me.txtCAP.Value = "= Fields.Data.CAP"
         Me.detail.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.TextBox12, Me.TextBox26, Me.TextBox27, Me.txtLegenda, Me.pbLogoCentral, Me.txtNomeEscola, Me.TextBox7, Me.TextBox11, Me.TextBox23, Me.TextBox22, Me.TextBox21, Me.TextBox20, Me.TextBox19, Me.TextBox18, Me.TextBox17, Me.TextBox16, Me.TextBox15, Me.TextBox14, Me.TextBox13, Me.TextBox10, Me.TextBox6, Me.TextBox5, Me.TextBox4, Me.TextBox2, Me.txtCF, Me.TextBox3, Me.TextBox44, Me.TextBox45, Me.TextBox24, Me.TextBox25, Me.SubReportAvaliacaoGlobal, Me.txtCicloEnsino, Me.txtNomeAluno, Me.txtAnoLetivoPeriodo, Me.txtApreciacaoGlobal, Me.txtMedidasApoio, Me.txtTransita, Me.txtTituloDocente, Me.txtIDRelatorio, Me.txtFaxEscola, Me.txtMoradaEscola, Me.txtTelfEscola, Me.txtEmailEscola, Me.lblMedidasApoio, Me.lblApreciacaoGlobal, Me.HtmlTextBox1, Me.Panel1, Me.TextBox1, Me.TextBox47, Me.txtTurma, Me.pbLogoEsquerda, Me.pbLogoDireita, Me.TextBox111, Me.txt_Impressao, Me.HtmlTextBox2, Me.panelLegenda, Me.Panel4, Me.txtTituloCF, Me.txtTituloCPECE, Me.txtTituloCAP, Me.TextBox31, Me.TextBox32, Me.TextBox33, Me.Panel5, Me.txtCPECE, Me.txtCAP})
         Me.Group1.GroupHeader = Me.GroupHeaderSection1
         Me.Group1.GroupFooter = Me.GroupFooterSection1
@@ -189,6 +187,15 @@ Partial Class AN28
         Me.Groups.AddRange(New Telerik.Reporting.Group() {Me.Group1, Me.Group2, Me.Group3})
         Me.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.pageHeaderSection1, Me.detail, Me.GroupFooterSection1, Me.GroupHeaderSection1, Me.GroupFooterSection2, Me.ReportFooterSection1, Me.GroupFooterSection3, Me.GroupHeaderSection3, Me.GroupHeaderSection2, Me.pageFooterSection1, Me.GroupHeaderSection4, Me.GroupFooterSection4, Me.GroupHeaderSection5, Me.GroupFooterSection5})
         Me.Name = "AN28"
+        'each row's subject, domain, parameter and their marks, its attendance counts and its descriptive
+        'summary, reached from the row's Data as the given comment says
+        For Each caixa In {Tuple.Create(Me.TextBox2, "Disc1"), Tuple.Create(Me.TextBox3, "Classif_Disc"), Tuple.Create(Me.TextBox4, "Dominio"), Tuple.Create(Me.TextBox5, "Classif_Dominio"),
+                           Tuple.Create(Me.TextBox6, "MAC"), Tuple.Create(Me.TextBox10, "CPP"), Tuple.Create(Me.TextBox13, "Parametro"), Tuple.Create(Me.TextBox14, "Classificacao"),
+                           Tuple.Create(Me.TextBox16, "APrevistas"), Tuple.Create(Me.TextBox17, "ADadas"), Tuple.Create(Me.TextBox18, "AAssistidas"),
+                           Tuple.Create(Me.TextBox19, "FJustificadas"), Tuple.Create(Me.TextBox20, "FInjustificadas"), Tuple.Create(Me.TextBox21, "Total")}
+            caixa.Item1.Value = "= Fields.Data." & caixa.Item2
+        Next
+        Me.HtmlTextBox1.Value = "= Fields.Data.SD1"
         CType(Me, System.ComponentModel.ISupportInitialize).EndInit()
     End Sub
 End Class

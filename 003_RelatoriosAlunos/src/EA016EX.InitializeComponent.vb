@@ -172,6 +172,15 @@ Partial Class EA016EX
         Me.Groups.AddRange(New Telerik.Reporting.Group() {Me.Group1, Me.Group2})
         Me.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.pageHeaderSection1, Me.detail, Me.pageFooterSection1, Me.GroupFooterSection1, Me.GroupHeaderSection1, Me.GroupFooterSection2, Me.GroupHeaderSection2, Me.ReportFooterSection1, Me.ReportHeaderSection1})
         Me.Name = "EA016EX"
+        'each row's subject, its marks and situation, attendance counts, domain, parameter, degree and
+        'descriptive summary, reached from the row's Data
+        For Each caixa In {Tuple.Create(Me.TextBox5, "Disc1"), Tuple.Create(Me.TextBox6, "Nota3P"), Tuple.Create(Me.TextBox7, "CIF"), Tuple.Create(Me.TextBox8, "Ex"), Tuple.Create(Me.TextBox9, "CFD"),
+                           Tuple.Create(Me.TextBox10, "SIT"), Tuple.Create(Me.TextBox11, "APrevistas"), Tuple.Create(Me.TextBox12, "ADadas"), Tuple.Create(Me.TextBox13, "AAssistidas"),
+                           Tuple.Create(Me.TextBox14, "FJustificadas"), Tuple.Create(Me.TextBox15, "FInjustificadas"), Tuple.Create(Me.TextBox16, "Total"), Tuple.Create(Me.TextBox17, "Dominio"),
+                           Tuple.Create(Me.TextBox18, "ClassificacaoDominio"), Tuple.Create(Me.TextBox48, "Parametro"), Tuple.Create(Me.TextBox47, "Classificacao"), Tuple.Create(Me.TextBox19, "Grau")}
+            caixa.Item1.Value = "= Fields.Data." & caixa.Item2
+        Next
+        Me.HtmlTextBox1.Value = "= Fields.Data.SD1"
         CType(Me, System.ComponentModel.ISupportInitialize).EndInit()
     End Sub
 End Class

@@ -766,10 +766,19 @@ Partial Class EB031
         Me.Groups.AddRange(New Telerik.Reporting.Group() {Me.Group1, Me.Group2, Me.Group3, Me.Group4})
         Me.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.GroupFooterSection1, Me.GroupHeaderSection1, Me.GroupFooterSection4, Me.GroupHeaderSection4, Me.PageFooterSection1, Me.pageHeaderSection1, Me.detail})
         Me.Table3.Bindings.Add(New Telerik.Reporting.Binding("DataSource", "= Fields.Notas"))
-        LayoutSimples.Colunas(Me.Table3, {"Num_Matricula", "Nome"}.Concat(Enumerable.Range(1, 16).SelectMany(Function(i) {"FJ" & i, "FI" & i, "CF" & i})), Function(campo) If(campo Like "FJ#*", "= Fields.Disc" & campo.Substring(2) & "doCabecalho", ""))
+        LayoutSimples.Colunas(Me.Table3, {"Num_Matricula", "Nome"}.Concat(Enumerable.Range(1, 16).SelectMany(Function(i) {"FJ" & i, "FI" & i, "CF" & i})).Concat({"Averbamentos"}), Function(campo) If(campo Like "FJ#*", "= Fields.Disc" & campo.Substring(2) & "doCabecalho", ""))
         LayoutSimples.Colunas(Me.Table5, "Percentagens", GetType(Formula.Percentagem))
         LayoutSimples.Colunas(Me.Table9, "Niveis", GetType(Formula.Nivel))
         Me.Name = "EB031"
+        'the report's header and signatures: its id, school, school year, period, year and class, legend,
+        'and the secretary's, the class director's and the management's titles and names
+        Me.TextBox7.Value = "= Fields.IDRelatorio"
+        Me.TextBox6.Value = "= Fields.Escola"
+        Me.TextBox5.Value = "{Fields.AnoLetivo} {Fields.Periodo} {Fields.Ano} {Fields.Turma}"
+        Me.TextBox4.Value = "= Fields.Legenda"
+        Me.TextBox9.Value = "{Fields.TituloSecretario} {Fields.Secretario}"
+        Me.TextBox3.Value = "{Fields.TituloDocente} {Fields.DTNome}"
+        Me.TextBox233.Value = "{Fields.NomeOrgaoGestao} {Fields.OrgaoGestao}"
         CType(Me, System.ComponentModel.ISupportInitialize).EndInit()
     End Sub
 End Class

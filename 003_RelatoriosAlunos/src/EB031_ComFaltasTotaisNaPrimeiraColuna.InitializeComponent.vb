@@ -762,10 +762,19 @@ Partial Class EB031_ComFaltasTotaisNaPrimeiraColuna
         Me.Groups.AddRange(New Telerik.Reporting.Group() {Me.Group3, Me.Group1, Me.Group2, Me.Group4})
         Me.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.GroupFooterSection3, Me.GroupHeaderSection3, Me.pageHeaderSection1, Me.detail, Me.pageFooterSection1, Me.GroupFooterSection2, Me.GroupHeaderSection2})
         Me.Table3.Bindings.Add(New Telerik.Reporting.Binding("DataSource", "= Fields.Notas"))
-        LayoutSimples.Colunas(Me.Table3, {"Num_Matricula", "Nome"}.Concat(Enumerable.Range(1, 16).SelectMany(Function(i) {"FI" & i, "FT" & i, "NV" & i})), Function(campo) If(campo Like "FI#*", "= Fields.Disc" & campo.Substring(2) & "doCabecalho", ""))
+        LayoutSimples.Colunas(Me.Table3, {"Num_Matricula", "Nome"}.Concat(Enumerable.Range(1, 16).SelectMany(Function(i) {"FI" & i, "FT" & i, "NV" & i})).Concat({"Averbamentos"}), Function(campo) If(campo Like "FI#*", "= Fields.Disc" & campo.Substring(2) & "doCabecalho", ""))
         LayoutSimples.Colunas(Me.Table5, "Percentagens", GetType(Formula.Percentagem))
         LayoutSimples.Colunas(Me.Table9, "Niveis", GetType(Formula.Nivel))
         Me.Name = "EB031_ComFaltasTotaisNaPrimeiraColuna"
+        'the report's header and signatures: its id, school, school year, period, year and class, legend,
+        'and the secretary's, the class director's and the management's titles and names
+        Me.TextBox564.Value = "= Fields.IDRelatorio"
+        Me.TextBox565.Value = "= Fields.Escola"
+        Me.TextBox566.Value = "{Fields.AnoLetivo} {Fields.Periodo} {Fields.Ano} {Fields.Turma}"
+        Me.TextBox567.Value = "= Fields.Legenda"
+        Me.TextBox568.Value = "{Fields.TituloSecretario} {Fields.Secretario}"
+        Me.TextBox570.Value = "{Fields.TituloDocente} {Fields.DTNome}"
+        Me.TextBox562.Value = "{Fields.NomeOrgaoGestao} {Fields.OrgaoGestao}"
         CType(Me, System.ComponentModel.ISupportInitialize).EndInit()
     End Sub
 End Class

@@ -700,10 +700,19 @@ Partial Class EB031_PautaFrequencia_cAlinea
         Me.Groups.AddRange(New Telerik.Reporting.Group() {Me.Group2, Me.Group3, Me.Group4, Me.Group1})
         Me.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.GroupFooterSection3, Me.GroupHeaderSection3, Me.pageHeaderSection1, Me.detail, Me.pageFooterSection1, Me.GroupFooterSection1, Me.GroupHeaderSection1})
         Me.Table3.Bindings.Add(New Telerik.Reporting.Binding("DataSource", "= Fields.Notas"))
-        LayoutSimples.Colunas(Me.Table3, {"Num_Matricula", "Nome"}.Concat(Enumerable.Range(1, 12).SelectMany(Function(i) {"FJ" & i, "FI" & i, "FT" & i, "AL" & i, "NV" & i, "CF" & i})), Function(campo) If(campo Like "FJ#*", "= Fields.Disc" & campo.Substring(2) & "doCabecalho", ""))
+        LayoutSimples.Colunas(Me.Table3, {"Num_Matricula", "Nome"}.Concat(Enumerable.Range(1, 12).SelectMany(Function(i) {"FJ" & i, "FI" & i, "FT" & i, "AL" & i, "NV" & i, "CF" & i})).Concat({"Averbamentos"}), Function(campo) If(campo Like "FJ#*", "= Fields.Disc" & campo.Substring(2) & "doCabecalho", ""))
         LayoutSimples.Colunas(Me.Table5, "Percentagens", GetType(Formula.Percentagem))
         LayoutSimples.Colunas(Me.Table9, "Niveis", GetType(Formula.Nivel))
         Me.Name = "EB031_PautaFrequencia_cAlinea"
+        'the report's header and signatures: its id, school, school year, period, year and class, legend,
+        'and the secretary's, the class director's and the management's titles and names
+        Me.TextBox724.Value = "= Fields.IDRelatorio"
+        Me.TextBox725.Value = "= Fields.Escola"
+        Me.TextBox726.Value = "{Fields.AnoLetivo} {Fields.Periodo} {Fields.Ano} {Fields.Turma}"
+        Me.TextBox727.Value = "= Fields.Legenda"
+        Me.TextBox728.Value = "{Fields.TituloSecretario} {Fields.Secretario}"
+        Me.TextBox729.Value = "{Fields.TituloDocente} {Fields.DTNome}"
+        Me.TextBox432.Value = "{Fields.NomeOrgaoGestao} {Fields.OrgaoGestao}"
         CType(Me, System.ComponentModel.ISupportInitialize).EndInit()
     End Sub
 End Class

@@ -188,6 +188,14 @@ Partial Class EB056_EX
         Me.Groups.AddRange(New Telerik.Reporting.Group() {Me.Group1, Me.Group2, Me.Group3})
         Me.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.pageHeaderSection1, Me.detail, Me.ReportHeaderSection1, Me.GroupFooterSection1, Me.GroupHeaderSection1, Me.GroupFooterSection2, Me.GroupFooterSection3, Me.GroupHeaderSection3, Me.GroupHeaderSection2, Me.pageFooterSection1, Me.GroupHeaderSection4, Me.GroupFooterSection4, Me.GroupHeaderSection5, Me.GroupFooterSection5, Me.ReportFooterSection1})
         Me.Name = "EB056_EX"
+        'each row's subject and its mark, its term and exam marks, domain, parameter, attendance counts and
+        'descriptive summary, reached from the row's Data in the boxes the EB056_ELRALOR designer binds them to
+        For Each caixa In {Tuple.Create(Me.TextBox25, "Disciplina"), Tuple.Create(Me.TextBox26, "Avaliacao_Qualitativa"), Tuple.Create(Me.TextBox44, "NotaPeriodo"), Tuple.Create(Me.TextBox45, "NotaExame"),
+                           Tuple.Create(Me.TextBox46, "Dominio"), Tuple.Create(Me.TextBox48, "Parametro"), Tuple.Create(Me.TextBox47, "Classificacao"), Tuple.Create(Me.TextBox8, "A_Previstas"), Tuple.Create(Me.TextBox16, "A_Dadas"),
+                           Tuple.Create(Me.TextBox17, "A_Assistidas"), Tuple.Create(Me.TextBox20, "F_Justificadas"), Tuple.Create(Me.TextBox19, "F_Injustificadas"), Tuple.Create(Me.TextBox35, "F_Total")}
+            caixa.Item1.Value = "= Fields.Data." & caixa.Item2
+        Next
+        Me.HtmlTextBox1.Value = "= Fields.Data.SinteseDescritiva"
         CType(Me, System.ComponentModel.ISupportInitialize).EndInit()
     End Sub
 End Class

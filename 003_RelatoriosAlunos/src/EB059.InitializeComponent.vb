@@ -564,9 +564,18 @@ Partial Class EB059
         Me.Groups.AddRange(New Telerik.Reporting.Group() {Me.Group1, Me.Group2})
         Me.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.SemSombreadoMais10, Me.groupFooterSection, Me.ComSombreadoMais10, Me.groupFooterSection1, Me.SemSombreadoMais20, Me.groupFooterSection2, Me.ComSombreadoMais20, Me.groupFooterSection3, Me.pageHeaderSection1, Me.lalalalalala, Me.pageFooterSection1, Me.lala, Me.SemSombreadoAte10, Me.la, Me.ComSombreadoAte10})
         For Each tabela In {Tuple.Create(Me.Table1, 10), Tuple.Create(Me.Table2, 20), Tuple.Create(Me.Table3, 10), Tuple.Create(Me.Table4, 20), Tuple.Create(Me.Table5, 30), Tuple.Create(Me.Table6, 30)}
-            LayoutSimples.Colunas(tabela.Item1, {"NumOrdem", "Nome", "Ano", "Nivel"}.Concat(Enumerable.Range(1, tabela.Item2).Select(Function(i) "CF" & i)).Concat({"FJ", "FI", "Averbamentos"}), Function(campo) If(campo Like "CF#*", "= Fields.Disc" & campo.Substring(2), ""))
+            LayoutSimples.Colunas(tabela.Item1, {"NumOrdem", "Nome", "NumProcesso", "Ano", "Nivel"}.Concat(Enumerable.Range(1, tabela.Item2).Select(Function(i) "CF" & i)).Concat({"FJ", "FI", "Averbamentos", "EstadoAluno"}), Function(campo) If(campo Like "CF#*", "= Fields.Disc" & campo.Substring(2), ""))
         Next
         Me.Name = "EB059"
+        'the report's header and signatures: its id, school, school year, period, year and class, legends,
+        'the class director's, the class teacher's and the management's names
+        Me.txtIDRelatorio.Value = "= Fields.IDRelatorio"
+        Me.TextBox197.Value = "= Fields.Escola"
+        Me.TextBox198.Value = "{Fields.AnoLetivo} {Fields.Periodo} {Fields.AnoCabecalho} {Fields.Turma}"
+        Me.TextBox199.Value = "= Fields.Legendas"
+        Me.TextBox200.Value = "= Fields.DT"
+        Me.TextBox117.Value = "= Fields.ProfessorTitular"
+        Me.TextBox217.Value = "{Fields.NomeOrgaoGestao} {Fields.OrgaoGestao}"
         CType(Me, System.ComponentModel.ISupportInitialize).EndInit()
     End Sub
 End Class

@@ -518,9 +518,18 @@ Partial Class EB059_SemFaltas
         Me.Groups.AddRange(New Telerik.Reporting.Group() {Me.Group2, Me.Group1})
         Me.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.footer2, Me.SemSombreadoAte10, Me.SemSombreadoMais10, Me.groupFooterSection, Me.ComSombreadoMais10, Me.groupFooterSection1, Me.SemSombreadoMais20, Me.groupFooterSection2, Me.ComSombreadoMais20, Me.groupFooterSection3, Me.pageHeaderSection1, Me.detail, Me.pageFooterSection1, Me.footer1, Me.ComSombreadoAte10})
         For Each tabela In {Tuple.Create(Me.Table1, 10), Tuple.Create(Me.Table2, 20), Tuple.Create(Me.Table3, 10), Tuple.Create(Me.Table4, 20), Tuple.Create(Me.Table5, 30), Tuple.Create(Me.Table6, 30)}
-            LayoutSimples.Colunas(tabela.Item1, {"NumOrdem", "Nome", "Ano", "Nivel"}.Concat(Enumerable.Range(1, tabela.Item2).Select(Function(i) "CF" & i)).Concat({"Averbamentos"}), Function(campo) If(campo Like "CF#*", "= Fields.Disc" & campo.Substring(2), ""))
+            LayoutSimples.Colunas(tabela.Item1, {"NumOrdem", "Nome", "NumProcesso", "Ano", "Nivel"}.Concat(Enumerable.Range(1, tabela.Item2).Select(Function(i) "CF" & i)).Concat({"Averbamentos", "EstadoAluno"}), Function(campo) If(campo Like "CF#*", "= Fields.Disc" & campo.Substring(2), ""))
         Next
         Me.Name = "EB059_SemFaltas"
+        'the report's header and signatures: its id, school, school year, period, year and class, legends,
+        'the class director's, the class teacher's and the management's names
+        Me.txtIDRelatorio.Value = "= Fields.IDRelatorio"
+        Me.TextBox9.Value = "= Fields.Escola"
+        Me.TextBox3.Value = "{Fields.AnoLetivo} {Fields.Periodo} {Fields.AnoCabecalho} {Fields.Turma}"
+        Me.TextBox4.Value = "= Fields.Legendas"
+        Me.TextBox5.Value = "= Fields.DT"
+        Me.TextBox6.Value = "= Fields.ProfessorTitular"
+        Me.TextBox7.Value = "{Fields.NomeOrgaoGestao} {Fields.OrgaoGestao}"
         CType(Me, System.ComponentModel.ISupportInitialize).EndInit()
     End Sub
 End Class

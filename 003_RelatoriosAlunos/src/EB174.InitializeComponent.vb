@@ -154,6 +154,17 @@ Partial Class EB174
         Me.detail.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.TextBox1, Me.Shape1, Me.Shape2, Me.TextBox110, Me.TextBox78, Me.TextBox3, Me.TextBox4, Me.TextBox5, Me.TextBox6, Me.TextBox7, Me.TextBox8, Me.TextBox9, Me.TextBox10, Me.TextBox11, Me.TextBox12, Me.TextBox13, Me.TextBox14, Me.TextBox15, Me.TextBox16, Me.TextBox17, Me.TextBox18, Me.TextBox20, Me.TextBox21, Me.TextBox22, Me.TextBox23, Me.TextBox24, Me.TextBox25, Me.TextBox26, Me.TextBox27, Me.TextBox28, Me.TextBox29, Me.TextBox31, Me.TextBox32, Me.TextBox35, Me.TextBox42, Me.TextBox49, Me.TextBox56, Me.TextBox63, Me.TextBox67, Me.TextBox71, Me.TextBox76, Me.TextBox77, Me.TextBox79, Me.TextBox80, Me.TextBox81, Me.TextBox82, Me.TextBox84, Me.TextBox87, Me.TextBox94, Me.TextBox97, Me.TextBox104, Me.TextBox105, Me.TextBox107, Me.TextBox111, Me.txtNomeEscola, Me.txtEmailEscola, Me.txtTelfEscola, Me.txtFaxEscola, Me.txtIDRelatorio, Me.txtMoradaEscola, Me.txtEscola, Me.txtDia, Me.pbLogoEsquerda, Me.pbLogoDireita, Me.pbLogoCentral, Me.TextBox66, Me.TextBox164})
         Me.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.pageHeaderSection1, Me.detail, Me.pageFooterSection1, Me.groupHeaderSection, Me.groupFooterSection})
         Me.Name = "EB174"
+        'each row (a teacher's line of up to seven sessions, built by Generate): the teacher, then each
+        'slot's hour, subject, year, class, staff member and room
+        Me.TextBox1.Value = "= Fields.Docente"
+        Dim caixas = {Me.TextBox3, Me.TextBox4, Me.TextBox5, Me.TextBox6, Me.TextBox7, Me.TextBox8, Me.TextBox9, Me.TextBox10, Me.TextBox11, Me.TextBox12, Me.TextBox13, Me.TextBox14, Me.TextBox15, Me.TextBox16,
+                      Me.TextBox17, Me.TextBox18, Me.TextBox20, Me.TextBox21, Me.TextBox22, Me.TextBox23, Me.TextBox24, Me.TextBox25, Me.TextBox26, Me.TextBox27, Me.TextBox28, Me.TextBox29, Me.TextBox31, Me.TextBox32,
+                      Me.TextBox35, Me.TextBox42, Me.TextBox49, Me.TextBox56, Me.TextBox63, Me.TextBox67, Me.TextBox71, Me.TextBox76, Me.TextBox77, Me.TextBox79, Me.TextBox80, Me.TextBox81, Me.TextBox82, Me.TextBox84}
+        For sessao = 1 To MAX_COLUMNS
+            For c = 0 To 5
+                caixas((sessao - 1) * 6 + c).Value = "= Fields." & {"Hora", "Disciplina", "Ano", "Turma", "Funcionario", "PavSala"}(c) & sessao
+            Next
+        Next
         CType(Me, System.ComponentModel.ISupportInitialize).EndInit()
     End Sub
 End Class
