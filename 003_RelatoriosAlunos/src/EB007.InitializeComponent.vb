@@ -200,9 +200,35 @@ Partial Class EB007
         Me.groupHeaderSection9.Name = "groupHeaderSection9"
         Me.groupFooterSection3.Name = "groupFooterSection3"
         Me.HtmlTextBox4.Name = "HtmlTextBox4"
-        Me.detail.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.TextBox3, Me.TextBox4, Me.TextBox5, Me.TextBox7, Me.TextBox11, Me.TextBox15, Me.TextBox16, Me.TextBox17, Me.TextBox18, Me.TextBox23, Me.TextBox24, Me.txt_AlunoConcNat, Me.txt_AlunoDistNat, Me.txt_AlunoFregNat, Me.txt_AlunoResidencia, Me.txt_AlunoLocalidade, Me.txt_AlunoTelefone, Me.txt_AlunoTelemovel, Me.txt_AlunoEmail, Me.txt_EE_Residencia, Me.txt_EE_Nome, Me.txt_EE_Localidade, Me.txt_EE_Telefone, Me.txt_EE_Telemovel, Me.txt_EE_EMAIL, Me.TextBox74, Me.txtTelfEscola, Me.txtFaxEscola, Me.txtEmailEscola, Me.txtMoradaEscola, Me.TextBox78, Me.TextBox26, Me.TextBox101, Me.TextBox85, Me.TextBox89, Me.TextBox109, Me.TextBox113, Me.tbAluno, Me.tbEE, Me.TextBox8, Me.TextBox41, Me.TextBox51, Me.TextBox67, Me.TextBox103, Me.TextBox36, Me.Panel1, Me.Shape2, Me.Panel2, Me.Shape3, Me.TextBox52, Me.TextBox71, Me.TextBox54, Me.TextBox65, Me.TextBox55, Me.TextBox56, Me.TextBox57, Me.TextBox58, Me.TextBox59, Me.TextBox60, Me.pbLogoDireita, Me.pbLogoEsquerda, Me.pbLogoCentral, Me.Shape4, Me.Shape6, Me.txtNomeEscola, Me.TextBox10, Me.TextBox42, Me.txtData, Me.txt_Impressao, Me.chkMudarEscola_Nao, Me.chkMudarEscola_Sim, Me.subReportDisciplinaFacultativa, Me.subAutorizacaoSaidaEscola, Me.subBoletimVacinas, Me.HtmlTextBox4})
+        Me.detail.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.TextBox3, Me.TextBox4, Me.TextBox5, Me.TextBox7, Me.TextBox11, Me.TextBox15, Me.TextBox16, Me.TextBox17, Me.TextBox18, Me.TextBox23, Me.TextBox24, Me.TextBox74, Me.txtTelfEscola, Me.txtFaxEscola, Me.txtEmailEscola, Me.txtMoradaEscola, Me.TextBox78, Me.TextBox26, Me.TextBox101, Me.TextBox85, Me.TextBox89, Me.TextBox109, Me.TextBox113, Me.tbAluno, Me.tbEE, Me.TextBox8, Me.TextBox41, Me.TextBox51, Me.TextBox67, Me.TextBox103, Me.TextBox36, Me.Panel1, Me.Shape2, Me.Panel2, Me.Shape3, Me.TextBox52, Me.TextBox71, Me.TextBox54, Me.TextBox65, Me.TextBox55, Me.TextBox56, Me.TextBox57, Me.TextBox58, Me.TextBox59, Me.TextBox60, Me.pbLogoDireita, Me.pbLogoEsquerda, Me.pbLogoCentral, Me.Shape4, Me.Shape6, Me.txtNomeEscola, Me.TextBox10, Me.TextBox42, Me.txtData, Me.txt_Impressao, Me.chkMudarEscola_Nao, Me.chkMudarEscola_Sim, Me.subReportDisciplinaFacultativa, Me.subAutorizacaoSaidaEscola, Me.subBoletimVacinas, Me.HtmlTextBox4})
         Me.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.pageHeaderSection1, Me.detail, Me.pageFooterSection1, Me.groupFooterSection1, Me.groupFooterSection2, Me.groupHeaderSection, Me.groupHeaderSection1, Me.groupHeaderSection2, Me.groupHeaderSection3, Me.groupHeaderSection4, Me.groupFooterSection4, Me.groupHeaderSection5, Me.groupFooterSection5, Me.groupHeaderSection6, Me.groupFooterSection6, Me.groupHeaderSection7, Me.groupFooterSection7, Me.groupHeaderSection8, Me.groupFooterSection8, Me.GroupOutrosDados, Me.groupHeaderSection9, Me.groupFooterSection3})
         Me.Name = "EB007"
+        'the form's title, student, school years, class and level, comment, school change, sibling,
+        'observations and footer text, each in a box of the detail
+        Dim campos = {"Titulo", "NomeAluno", "NumProcesso", "AnoLectivoCorrente", "AnoLectivoSeguinte", "AnoAnterior", "TurmaAnterior", "AnoFrequenta", "NivelFrequenta", "NRSIGO", "Comentario", "MudarEscola1", "MudarEscola2",
+                      "MudarEscola3", "MudarEscola4", "MudarEscola5", "NomeIrmao", "EscolaIrmao", "AnoEscolaridadeIrmao", "IdadeIrmao", "TituloObservacoes", "Observacoes", "TituloTextoRodape", "TextoRodape", "Id"}
+        Dim caixas = {Me.TextBox3, Me.TextBox4, Me.TextBox5, Me.TextBox7, Me.TextBox11, Me.TextBox15, Me.TextBox16, Me.TextBox17, Me.TextBox18, Me.TextBox23, Me.TextBox24, Me.TextBox26, Me.TextBox36,
+                      Me.TextBox41, Me.TextBox51, Me.TextBox52, Me.TextBox54, Me.TextBox55, Me.TextBox56, Me.TextBox57, Me.TextBox58, Me.TextBox59, Me.TextBox60, Me.TextBox65, Me.TextBox67}
+        For i = 0 To campos.Length - 1
+            caixas(i).Value = "= Fields." & campos(i)
+        Next
+        'tbAluno and tbEE: the student's and the guardian's data in the cells the layout names, then the
+        'updated data under the column group (group6, group19) that SetFormula hides with SuprimeAtualizacaoDados
+        For Each tabela In {Tuple.Create(Me.tbAluno, "group6", {"ResidenciaAluno", "LocalidadeAluno", "TelefoneAluno", "TelemovelAluno", "EmailAluno", "DistritoNaturalidade", "ConcelhoNaturalidade", "FreguesiaNaturalidade"},
+                                         {Me.txt_AlunoResidencia, Me.txt_AlunoLocalidade, Me.txt_AlunoTelefone, Me.txt_AlunoTelemovel, Me.txt_AlunoEmail, Me.txt_AlunoDistNat, Me.txt_AlunoConcNat, Me.txt_AlunoFregNat},
+                                         {"ResidenciaAlunoNovo", "LocalidadeAlunoNovo", "ContactoTelefonicoAlunoNovo", "EmailAlunoNovo", "DistritoNaturalidadeNovo", "ConcelhoNaturalidadeNovo", "FreguesiaNaturalidadeNovo"}),
+                            Tuple.Create(Me.tbEE, "group19", {"NomeEE", "ResidenciaEE", "LocalidadeEE", "TelefoneEE", "TelemovelEE", "EmailEE", "NIFEE"},
+                                         {Me.txt_EE_Nome, Me.txt_EE_Residencia, Me.txt_EE_Localidade, Me.txt_EE_Telefone, Me.txt_EE_Telemovel, Me.txt_EE_EMAIL, Nothing},
+                                         {"NomeEENovo", "ResidenciaEENovo", "LocalidadeEENovo", "ContactoTelefonicoEENovo", "EmailEENovo", "NIFEENovo"})}
+            LayoutSimples.Colunas(tabela.Item1, tabela.Item3, celulas:=tabela.Item4)
+            Dim atualizacao As New Telerik.Reporting.TableGroup With {.Name = tabela.Item2}
+            LayoutSimples.Colunas(tabela.Item1, tabela.Item5)
+            For Each grupo In tabela.Item1.ColumnGroups.Skip(tabela.Item3.Length).ToList()
+                tabela.Item1.ColumnGroups.Remove(grupo)
+                atualizacao.ChildGroups.Add(grupo)
+            Next
+            tabela.Item1.ColumnGroups.Add(atualizacao)
+        Next
         CType(Me, System.ComponentModel.ISupportInitialize).EndInit()
     End Sub
 End Class

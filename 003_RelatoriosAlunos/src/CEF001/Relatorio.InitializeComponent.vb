@@ -75,6 +75,18 @@ Partial Class Relatorio
         Me.Groups.AddRange(New Telerik.Reporting.Group() {Me.Group1})
         Me.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.GroupFooterSection1, Me.GroupHeaderSection1, Me.ReportFooterSection1, detail})
         Me.Name = "Relatorio"
+        'each student's certificate: the school, report, school year, term type and course, the student,
+        'the final mark and observations, the school's contacts, then each component's final mark and its
+        'subjects with their hours and marks (Sc, C, T and P, six, three, six and two slots)
+        Dim campos = {"NomeEscola", "IDRelatorio", "AnoLetivo", "TipoTermo", "Curso", "CicloEnsino", "Nivel", "NomeAluno", "NumProcesso", "NomePai", "NomeMae", "Nascimento", "Freguesia", "Concelho",
+                      "ClassificacaoFinalCurso", "observacoes"}.Select(Function(c) "{Fields." & c & "}").Concat({"{Fields.MoradaEscola} {Fields.TelfEscola} {Fields.FaxEscola} {Fields.EmailEscola}"}).
+                      Concat({Tuple.Create("Sc", 6), Tuple.Create("C", 3), Tuple.Create("T", 6), Tuple.Create("P", 2)}.Select(Function(c) "{Fields.CF_Componente" & c.Item1 & "} " &
+                          String.Join(" ", Enumerable.Range(1, c.Item2).Select(Function(n) String.Format("{{Fields.{0}_Disc{1}}} {{Fields.{0}_HorasDisc{1}}} {{Fields.{0}_CFDisc{1}}}", c.Item1, n))))).ToArray()
+        Dim caixas = {Me.TextBox2, Me.TextBox3, Me.TextBox4, Me.TextBox5, Me.TextBox6, Me.TextBox7, Me.TextBox8, Me.TextBox95, Me.TextBox101, Me.TextBox114, Me.TextBox115, Me.TextBox116, Me.TextBox117, Me.TextBox118,
+                      Me.TextBox104, Me.TextBox105, Me.TextBox106, Me.TextBox107, Me.TextBox108, Me.TextBox109, Me.TextBox110}
+        For i = 0 To campos.Length - 1
+            caixas(i).Value = campos(i)
+        Next
         CType(Me, System.ComponentModel.ISupportInitialize).EndInit()
     End Sub
 End Class

@@ -230,9 +230,33 @@ Partial Class Relatorio
         Me.TextBox44.Name = "TextBox44"
         Me.Panel7.Name = "Panel7"
         Me.TextBox35.Name = "TextBox35"
-        Me.detail.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.TextBox34, Me.Table2, Me.TextBox42, Me.TextBox49, Me.TextBox51, Me.TextBox53, Me.TextBox54, Me.TextBox55, Me.TextBox71, Me.TextBox57, Me.TextBox58, Me.TextBox70, Me.TextBox69, Me.TextBox59, Me.TextBox60, Me.TextBox61, Me.TextBox62, Me.TextBox63, Me.TextBox64, Me.TextBox65, Me.TextBox66, Me.TextBox67, Me.TextBox68, Me.TextBox17, Me.pbLogoEsquerda, Me.pbLogoDireita, Me.pbLogoCentral, Me.Shape1, Me.Shape2, Me.txtNomeEscola, Me.txtDeclaracaoGaia, Me.txtMoradaEscola, Me.txtEmailEscola, Me.txtFaxEscola, Me.txtImpresso, Me.txtTelfEscola, Me.txtIDRelatorio, Me.Panel1, Me.Panel2, Me.TextBox4, Me.TextBox2, Me.TextBox3, Me.TextBox48, Me.Panel4, Me.TextBox40, Me.TextBox38, Me.TextBox39, Me.TextBox37, Me.Panel10, Me.TextBox18, Me.TextBox19, Me.TextBox20, Me.TextBox21, Me.TextBox22, Me.TextBox23, Me.TextBox24, Me.TextBox25, Me.Panel6, Me.TextBox33, Me.TextBox32, Me.Panel5, Me.TextBox31, Me.TextBox30, Me.Panel3, Me.TextBox26, Me.TextBox28, Me.TextBox27, Me.TextBox29, Me.Panel9, Me.TextBox46, Me.TextBox47, Me.Table1, Me.TextBox5, Me.TextBox6, Me.TextBox7, Me.TextBox8, Me.TextBox9, Me.TextBox10, Me.TextBox56, Me.TextBox1, Me.TextBox41, Me.TextBox45, Me.TextBox50, Me.TextBox52, Me.TextBox11, Me.TextBox12, Me.TextBox13, Me.TextBox14, Me.TextBox15, Me.TextBox16, Me.Panel8, Me.TextBox43, Me.TextBox44, Me.Panel7, Me.TextBox35})
+        Me.detail.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.TextBox34, Me.Table2, Me.TextBox42, Me.TextBox49, Me.TextBox51, Me.TextBox53, Me.TextBox54, Me.TextBox55, Me.TextBox71, Me.TextBox57, Me.TextBox58, Me.TextBox70, Me.TextBox69, Me.TextBox59, Me.TextBox60, Me.TextBox61, Me.TextBox17, Me.pbLogoEsquerda, Me.pbLogoDireita, Me.pbLogoCentral, Me.Shape1, Me.Shape2, Me.txtNomeEscola, Me.txtDeclaracaoGaia, Me.txtMoradaEscola, Me.txtEmailEscola, Me.txtFaxEscola, Me.txtImpresso, Me.txtTelfEscola, Me.txtIDRelatorio, Me.Panel1, Me.Panel2, Me.TextBox4, Me.TextBox2, Me.TextBox3, Me.TextBox48, Me.Panel4, Me.TextBox40, Me.TextBox38, Me.TextBox39, Me.TextBox37, Me.Panel10, Me.TextBox18, Me.TextBox19, Me.TextBox20, Me.TextBox21, Me.TextBox22, Me.TextBox23, Me.TextBox24, Me.TextBox25, Me.Panel6, Me.TextBox33, Me.TextBox32, Me.Panel5, Me.TextBox31, Me.TextBox30, Me.Panel3, Me.TextBox26, Me.TextBox28, Me.TextBox27, Me.TextBox29, Me.Panel9, Me.TextBox46, Me.TextBox47, Me.Table1, Me.TextBox5, Me.TextBox6, Me.TextBox7, Me.TextBox8, Me.TextBox9, Me.TextBox10, Me.TextBox56, Me.TextBox1, Me.TextBox41, Me.TextBox45, Me.TextBox50, Me.TextBox52, Me.Panel8, Me.TextBox43, Me.TextBox44, Me.Panel7, Me.TextBox35})
         Me.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.detail, Me.pageFooterSection1, Me.ReportFooterSection1, Me.ReportHeaderSection1, Me.groupHeaderSection, Me.groupFooterSection, Me.groupHeaderSection1, Me.groupFooterSection1, Me.groupHeaderSection2, Me.groupFooterSection2, Me.groupHeaderSection3, Me.groupFooterSection3, Me.groupHeaderSection4, Me.groupFooterSection4, Me.groupHeaderSection5, Me.groupFooterSection5, Me.PageHeaderSection1})
         Me.Name = "Relatorio"
+        'the certificate's school, student, course, final average, aptitude test, legal basis, register and
+        'signatory, each in a box of the detail
+        Dim campos = {"NomeEscola", "ConcelhoEscola", "NomeAluno", "NProcesso", "DocumentoAluno", "DataNascimento", "Naturalidade", "Freguesia", "Concelho", "NomePai", "NomeMae", "NomeCurso", "Ciclo",
+                      "Concluiu_Frequenta", "AnoConclusao", "MediaFinal", "NomePat", "NotaPat", "DescricaoPat", "DecretoLei", "LivroTermosNum", "LivroTermosFolha", "DataDiploma", "CargoServicosAdmin", "ChefeSAe"}
+        Dim caixas = {Me.TextBox2, Me.TextBox3, Me.TextBox4, Me.TextBox17, Me.TextBox18, Me.TextBox19, Me.TextBox20, Me.TextBox21, Me.TextBox22, Me.TextBox23, Me.TextBox24, Me.TextBox25, Me.TextBox26,
+                      Me.TextBox27, Me.TextBox28, Me.TextBox29, Me.TextBox30, Me.TextBox31, Me.TextBox32, Me.TextBox33, Me.TextBox34, Me.TextBox35, Me.TextBox37, Me.TextBox38, Me.TextBox39}
+        For i = 0 To campos.Length - 1
+            caixas(i).Value = "= Fields." & campos(i)
+        Next
+        'the marks, one row per ListaDados item: Table1 without the component column, Table2 with it, as
+        'ComColunaComponente says
+        Dim esconde = Function(valor As String)
+                          Dim regra As New Telerik.Reporting.Drawing.FormattingRule()
+                          regra.Filters.Add(New Telerik.Reporting.Filter("= Fields.ComColunaComponente", Telerik.Reporting.FilterOperator.Equal, valor))
+                          regra.Style.Visible = False
+                          Return regra
+                      End Function
+        Dim notas = {"Disciplina", "Nota10Ano", "Nota11Ano", "Nota12Ano", "NotaExame", "NotaFinal"}
+        Me.Table1.Bindings.Add(New Telerik.Reporting.Binding("DataSource", "= Fields.ListaDados"))
+        LayoutSimples.Colunas(Me.Table1, notas, celulas:={Me.TextBox11, Me.TextBox12, Me.TextBox13, Me.TextBox14, Me.TextBox15, Me.TextBox16})
+        Me.Table1.ConditionalFormatting.Add(esconde("True"))
+        Me.Table2.Bindings.Add(New Telerik.Reporting.Binding("DataSource", "= Fields.ListaDados"))
+        LayoutSimples.Colunas(Me.Table2, {"Componente"}.Concat(notas), celulas:={Me.TextBox62, Me.TextBox63, Me.TextBox64, Me.TextBox65, Me.TextBox66, Me.TextBox67, Me.TextBox68})
+        Me.Table2.ConditionalFormatting.Add(esconde("False"))
         CType(Me, System.ComponentModel.ISupportInitialize).EndInit()
     End Sub
 End Class
