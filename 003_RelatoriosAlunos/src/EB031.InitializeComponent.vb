@@ -765,8 +765,14 @@ Partial Class EB031
         Me.Group4.GroupFooter = Me.GroupFooterSection4
         Me.Groups.AddRange(New Telerik.Reporting.Group() {Me.Group1, Me.Group2, Me.Group3, Me.Group4})
         Me.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.GroupFooterSection1, Me.GroupHeaderSection1, Me.GroupFooterSection4, Me.GroupHeaderSection4, Me.PageFooterSection1, Me.pageHeaderSection1, Me.detail})
+        'Table3's cells are the boxes the layout names for each subject's absences and mark, so that
+        'PautasSemFaltasHelper finds the absences (txtAbcenses...) when the pauta is without them
+        Dim celulas = {"", ""}.Concat(Enumerable.Range(1, 16).SelectMany(Function(i) {"txtAbcensesFJ" & i, "txtAbcensesFI" & i, "txtCF" & i})).Concat({""}).Select(Function(n) DirectCast(Me.detail.Items.Find(n, False).FirstOrDefault(), Telerik.Reporting.TextBox)).ToArray()
+        For Each celula In celulas.Where(Function(c) c IsNot Nothing)
+            Me.detail.Items.Remove(celula)
+        Next
         Me.Table3.Bindings.Add(New Telerik.Reporting.Binding("DataSource", "= Fields.Notas"))
-        LayoutSimples.Colunas(Me.Table3, {"Num_Matricula", "Nome"}.Concat(Enumerable.Range(1, 16).SelectMany(Function(i) {"FJ" & i, "FI" & i, "CF" & i})).Concat({"Averbamentos"}), Function(campo) If(campo Like "FJ#*", "= Fields.Disc" & campo.Substring(2) & "doCabecalho", ""))
+        LayoutSimples.Colunas(Me.Table3, {"Num_Matricula", "Nome"}.Concat(Enumerable.Range(1, 16).SelectMany(Function(i) {"FJ" & i, "FI" & i, "CF" & i})).Concat({"Averbamentos"}), Function(campo) If(campo Like "FJ#*", "= Fields.Disc" & campo.Substring(2) & "doCabecalho", ""), celulas)
         LayoutSimples.Colunas(Me.Table5, "Percentagens", GetType(Formula.Percentagem))
         LayoutSimples.Colunas(Me.Table9, "Niveis", GetType(Formula.Nivel))
         Me.Name = "EB031"

@@ -761,8 +761,14 @@ Partial Class EB031_ComFaltasTotaisNaPrimeiraColuna
         Me.Group2.GroupFooter = Me.GroupFooterSection2
         Me.Groups.AddRange(New Telerik.Reporting.Group() {Me.Group3, Me.Group1, Me.Group2, Me.Group4})
         Me.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.GroupFooterSection3, Me.GroupHeaderSection3, Me.pageHeaderSection1, Me.detail, Me.pageFooterSection1, Me.GroupFooterSection2, Me.GroupHeaderSection2})
+        'Table3's cells are the boxes the layout declares for each subject (two absence boxes and txtNV, in
+        'their order), so that PautasSemFaltasHelper finds the absences when the pauta is without them
+        Dim celulas = {"", ""}.Concat(Enumerable.Range(1, 16).SelectMany(Function(i) {"txtAbcenses" & {80, 90, 94, 96, 100, 102, 106, 108, 112, 113, 115, 119, 126, 139, 143, 261, 263, 264, 266, 267, 269, 270, 272, 273, 275, 276, 278, 280, 282, 283, 285, 286}(2 * i - 2), "txtAbcenses" & {80, 90, 94, 96, 100, 102, 106, 108, 112, 113, 115, 119, 126, 139, 143, 261, 263, 264, 266, 267, 269, 270, 272, 273, 275, 276, 278, 280, 282, 283, 285, 286}(2 * i - 1), "txtNV" & i})).Concat({""}).Select(Function(n) DirectCast(Me.detail.Items.Find(n, False).FirstOrDefault(), Telerik.Reporting.TextBox)).ToArray()
+        For Each celula In celulas.Where(Function(c) c IsNot Nothing)
+            Me.detail.Items.Remove(celula)
+        Next
         Me.Table3.Bindings.Add(New Telerik.Reporting.Binding("DataSource", "= Fields.Notas"))
-        LayoutSimples.Colunas(Me.Table3, {"Num_Matricula", "Nome"}.Concat(Enumerable.Range(1, 16).SelectMany(Function(i) {"FI" & i, "FT" & i, "NV" & i})).Concat({"Averbamentos"}), Function(campo) If(campo Like "FI#*", "= Fields.Disc" & campo.Substring(2) & "doCabecalho", ""))
+        LayoutSimples.Colunas(Me.Table3, {"Num_Matricula", "Nome"}.Concat(Enumerable.Range(1, 16).SelectMany(Function(i) {"FI" & i, "FT" & i, "NV" & i})).Concat({"Averbamentos"}), Function(campo) If(campo Like "FI#*", "= Fields.Disc" & campo.Substring(2) & "doCabecalho", ""), celulas)
         LayoutSimples.Colunas(Me.Table5, "Percentagens", GetType(Formula.Percentagem))
         LayoutSimples.Colunas(Me.Table9, "Niveis", GetType(Formula.Nivel))
         Me.Name = "EB031_ComFaltasTotaisNaPrimeiraColuna"

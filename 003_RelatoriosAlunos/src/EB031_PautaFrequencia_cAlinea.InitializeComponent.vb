@@ -699,8 +699,15 @@ Partial Class EB031_PautaFrequencia_cAlinea
         Me.Group1.GroupFooter = Me.GroupFooterSection1
         Me.Groups.AddRange(New Telerik.Reporting.Group() {Me.Group2, Me.Group3, Me.Group4, Me.Group1})
         Me.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.GroupFooterSection3, Me.GroupHeaderSection3, Me.pageHeaderSection1, Me.detail, Me.pageFooterSection1, Me.GroupFooterSection1, Me.GroupHeaderSection1})
+        'Table3's cells are the boxes the layout declares for each subject (its first absence pair, the first
+        'of the second, txtAlinea, txtNV and txtCF), so that PautasSemFaltasHelper finds the absences
+        'when the pauta is without them
+        Dim celulas = Enumerable.Range(1, 12).Select(Function(i) {"txtAbcenses" & {140, 142, 14, 19, 23, 25, 29, 31, 40, 42, 46, 48, 52, 54, 58, 60, 64, 66, 70, 72, 76, 78, 83, 85}(2 * i - 2), "txtAbcenses" & {140, 142, 14, 19, 23, 25, 29, 31, 40, 42, 46, 48, 52, 54, 58, 60, 64, 66, 70, 72, 76, 78, 83, 85}(2 * i - 1), "txtAbcenses" & {253, 254, 256, 257, 259, 260, 262, 263, 265, 266, 268, 269, 271, 272, 274, 275, 277, 278, 280, 281, 283, 284, 286, 287}(2 * i - 2), "txtAlinea" & i, "txtNV" & i, "txtCF" & i}).SelectMany(Function(c) c).Prepend("").Prepend("").Append("").Select(Function(n) DirectCast(Me.detail.Items.Find(n, False).FirstOrDefault(), Telerik.Reporting.TextBox)).ToArray()
+        For Each celula In celulas.Where(Function(c) c IsNot Nothing)
+            Me.detail.Items.Remove(celula)
+        Next
         Me.Table3.Bindings.Add(New Telerik.Reporting.Binding("DataSource", "= Fields.Notas"))
-        LayoutSimples.Colunas(Me.Table3, {"Num_Matricula", "Nome"}.Concat(Enumerable.Range(1, 12).SelectMany(Function(i) {"FJ" & i, "FI" & i, "FT" & i, "AL" & i, "NV" & i, "CF" & i})).Concat({"Averbamentos"}), Function(campo) If(campo Like "FJ#*", "= Fields.Disc" & campo.Substring(2) & "doCabecalho", ""))
+        LayoutSimples.Colunas(Me.Table3, {"Num_Matricula", "Nome"}.Concat(Enumerable.Range(1, 12).SelectMany(Function(i) {"FJ" & i, "FI" & i, "FT" & i, "AL" & i, "NV" & i, "CF" & i})).Concat({"Averbamentos"}), Function(campo) If(campo Like "FJ#*", "= Fields.Disc" & campo.Substring(2) & "doCabecalho", ""), celulas)
         LayoutSimples.Colunas(Me.Table5, "Percentagens", GetType(Formula.Percentagem))
         LayoutSimples.Colunas(Me.Table9, "Niveis", GetType(Formula.Nivel))
         Me.Name = "EB031_PautaFrequencia_cAlinea"

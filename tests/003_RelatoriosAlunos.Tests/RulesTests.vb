@@ -242,4 +242,43 @@ Public Class RulesTests
         Assert.Equal(horario, texto.Contains("Matemática"))
         Assert.Equal(horas, texto.Contains("08:30 - 09:20"))
     End Sub
+
+    <Theory>
+    <InlineData(True)>
+    <InlineData(False)>
+    Public Sub EB031PrintsTheRowsAbsencesOnlyWhenThePautaHasThem(comFaltas As Boolean)
+        Dim relatorio As New EB031("EB031", "2024/2025", "7", "Escola", "1.º Período", "A", "", "", "", "", "", "", "", False, False, False, False, False, False, "-", "", "", comFaltas)
+        relatorio.AddRow(New EB031.Formula.Nota With {.Nome = "Ana", .FJ1 = "«FJ»", .FI1 = "«FI»", .CF1 = "«CF»"})
+        relatorio.SetToReport()
+        Dim texto = TextRendering.Render(relatorio)
+        Assert.Contains("«CF»", texto)
+        Assert.Equal(comFaltas, texto.Contains("«FJ»"))
+        Assert.Equal(comFaltas, texto.Contains("«FI»"))
+    End Sub
+
+    <Theory>
+    <InlineData(True)>
+    <InlineData(False)>
+    Public Sub S01aPrintsTheComponentColumnOnlyWhenAsked(comComponente As Boolean)
+        Dim relatorio As New Relatorios.Alunos.S01a.Relatorio(False)
+        Dim item As New Relatorios.Alunos.S01a.Formula With {.ComColunaComponente = comComponente}
+        item.ListaDados.Add(New Relatorios.Alunos.S01a.Formula.Dados With {.Disciplina = "Português", .NotaFinal = "«NF»", .Componente = "«Geral»"})
+        relatorio.SetToReport(item)
+        Dim texto = TextRendering.Render(relatorio)
+        Assert.Equal(1, Text.RegularExpressions.Regex.Matches(texto, "«NF»").Count)
+        Assert.Equal(comComponente, texto.Contains("«Geral»"))
+    End Sub
+
+    <Theory>
+    <InlineData("", False)>
+    <InlineData("10", True)>
+    Public Sub S22PrintsTheTenthToTwelfthYearsOnlyWhenTheStudentHasATenth(ano10 As String, mostra As Boolean)
+        Dim relatorio As New Relatorios.Alunos.S22.Relatorio()
+        Dim item As New Relatorios.Alunos.S22.Formula With {.ano4_Ano = "4", .ano10_Ano = ano10}
+        item.Dados_.Add(New Relatorios.Alunos.S22.Formula.Dados With {.Disciplina = "Português", .Ano1_CFD = "«CFD1»", .Ano10_CFD = "«CFD10»"})
+        relatorio.SetToReport(item)
+        Dim texto = TextRendering.Render(relatorio)
+        Assert.Contains("«CFD1»", texto)
+        Assert.Equal(mostra, texto.Contains("«CFD10»"))
+    End Sub
 End Class
