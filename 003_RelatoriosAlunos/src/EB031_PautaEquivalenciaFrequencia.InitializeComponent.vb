@@ -281,6 +281,13 @@ Partial Class EB031_PautaEquivalenciaFrequencia
         Dim celulas = {Me.txtNumero, Me.txtNome, Me.txtDisc1PE, Me.txtDisc1PO, Me.txtDisc1PP, Me.txtDisc1CF, Me.txtDisc2PE, Me.txtDisc2PO, Me.txtDisc2PP, Me.txtDisc2CF, Me.txtDisc3PE, Me.txtDisc3PO, Me.txtDisc3PP, Me.txtDisc3CF, Me.txtDisc4PE, Me.txtDisc4PO, Me.txtDisc4PP, Me.txtDisc4CF, Me.txtDisc5PE, Me.txtDisc5PO, Me.txtDisc5PP, Me.txtDisc5CF, Me.txtDisc6PE, Me.txtDisc6PO, Me.txtDisc6PP, Me.txtDisc6CF, Me.txtDisc7PE, Me.txtDisc7PO, Me.txtDisc7PP, Me.txtDisc7CF, Me.txtDisc8PE, Me.txtDisc8PO, Me.txtDisc8PP, Me.txtDisc8CF, Me.txtDisc9PE, Me.txtDisc9PO, Me.txtDisc9PP, Me.txtDisc9CF, Me.txtDisc10PE, Me.txtDisc10PO, Me.txtDisc10PP, Me.txtDisc10CF, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Me.txtSituacao}
         Me.tabelaDados.Bindings.Add(New Telerik.Reporting.Binding("DataSource", "= Fields.Notas"))
         LayoutSimples.Colunas(Me.tabelaDados, {"NumIdentificacao", "Nome"}.Concat(Enumerable.Range(1, 12).SelectMany(Function(i) {"PE" & i, "PO" & i, "PP" & i, "CF" & i})).Concat({"Situacao"}), Function(campo) If(campo Like "PE#*", "= Fields.Disc" & campo.Substring(2) & "doCabecalho", ""), celulas)
+        'the management's signature does not print when the constructor says to hide it (EscondeDiretor)
+        For Each assinatura In {Tuple.Create(Me.txtNomeOrgaoGestao, "EscondeDiretor"), Tuple.Create(Me.txtOrgaoGestao, "EscondeDiretor")}
+            Dim esconde As New Telerik.Reporting.Drawing.FormattingRule()
+            esconde.Filters.Add(New Telerik.Reporting.Filter("= Fields." & assinatura.Item2, Telerik.Reporting.FilterOperator.Equal, "True"))
+            esconde.Style.Visible = False
+            assinatura.Item1.ConditionalFormatting.Add(esconde)
+        Next
         CType(Me, System.ComponentModel.ISupportInitialize).EndInit()
     End Sub
 End Class

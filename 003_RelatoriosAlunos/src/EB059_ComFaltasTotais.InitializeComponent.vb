@@ -578,6 +578,13 @@ Partial Class EB059_ComFaltasTotais
         Me.TextBox115.Value = "= Fields.DT"
         Me.TextBox119.Value = "= Fields.ProfessorTitular"
         Me.TextBox179.Value = "{Fields.NomeOrgaoGestao} {Fields.OrgaoGestao}"
+        'a signature the constructor says to hide (EscondeDT, EscondeDiretor) does not print
+        For Each assinatura In {Tuple.Create(Me.TextBox115, "EscondeDT"), Tuple.Create(Me.TextBox179, "EscondeDiretor")}
+            Dim esconde As New Telerik.Reporting.Drawing.FormattingRule()
+            esconde.Filters.Add(New Telerik.Reporting.Filter("= Fields." & assinatura.Item2, Telerik.Reporting.FilterOperator.Equal, "True"))
+            esconde.Style.Visible = False
+            assinatura.Item1.ConditionalFormatting.Add(esconde)
+        Next
         CType(Me, System.ComponentModel.ISupportInitialize).EndInit()
     End Sub
 End Class

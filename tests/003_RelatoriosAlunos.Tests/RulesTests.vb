@@ -257,6 +257,20 @@ Public Class RulesTests
     End Sub
 
     <Theory>
+    <InlineData(False, False, False)>
+    <InlineData(True, False, True)>
+    <InlineData(False, True, False)>
+    Public Sub EB031PrintsOnlyTheSignaturesItsConstructorDoesNotHide(escondeDiretor As Boolean, escondeDT As Boolean, escondeSecretario As Boolean)
+        Dim relatorio As New EB031("EB031", "2024/2025", "7", "Escola", "1.º Período", "A", "", "Chefe", "«Secretário»", "«DT»", "DT", "Diretor", "«Diretor»", False, False, False, escondeDiretor, escondeDT, escondeSecretario, "-", "", "", True)
+        relatorio.SetToReport()
+        Dim texto = TextRendering.Render(relatorio)
+        Assert.Contains("2024/2025", texto)
+        Assert.Equal(Not escondeDiretor, texto.Contains("«Diretor»"))
+        Assert.Equal(Not escondeDT, texto.Contains("«DT»"))
+        Assert.Equal(Not escondeSecretario, texto.Contains("«Secretário»"))
+    End Sub
+
+    <Theory>
     <InlineData(True)>
     <InlineData(False)>
     Public Sub S01aPrintsTheComponentColumnOnlyWhenAsked(comComponente As Boolean)
