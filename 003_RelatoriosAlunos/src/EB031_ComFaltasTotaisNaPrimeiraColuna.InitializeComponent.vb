@@ -761,11 +761,33 @@ Partial Class EB031_ComFaltasTotaisNaPrimeiraColuna
         Me.Group2.GroupFooter = Me.GroupFooterSection2
         Me.Groups.AddRange(New Telerik.Reporting.Group() {Me.Group3, Me.Group1, Me.Group2, Me.Group4})
         Me.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.GroupFooterSection3, Me.GroupHeaderSection3, Me.pageHeaderSection1, Me.detail, Me.pageFooterSection1, Me.GroupFooterSection2, Me.GroupHeaderSection2})
+        'Table3's cells are the boxes the layout declares for each subject (two absence boxes and txtNV, in
+        'their order), so that PautasSemFaltasHelper finds the absences when the pauta is without them
+        Dim celulas = {"", ""}.Concat(Enumerable.Range(1, 16).SelectMany(Function(i) {"txtAbcenses" & {80, 90, 94, 96, 100, 102, 106, 108, 112, 113, 115, 119, 126, 139, 143, 261, 263, 264, 266, 267, 269, 270, 272, 273, 275, 276, 278, 280, 282, 283, 285, 286}(2 * i - 2), "txtAbcenses" & {80, 90, 94, 96, 100, 102, 106, 108, 112, 113, 115, 119, 126, 139, 143, 261, 263, 264, 266, 267, 269, 270, 272, 273, 275, 276, 278, 280, 282, 283, 285, 286}(2 * i - 1), "txtNV" & i})).Concat({""}).Select(Function(n) DirectCast(Me.detail.Items.Find(n, False).FirstOrDefault(), Telerik.Reporting.TextBox)).ToArray()
+        For Each celula In celulas.Where(Function(c) c IsNot Nothing)
+            Me.detail.Items.Remove(celula)
+        Next
         Me.Table3.Bindings.Add(New Telerik.Reporting.Binding("DataSource", "= Fields.Notas"))
-        LayoutSimples.Colunas(Me.Table3, {"Num_Matricula", "Nome"}.Concat(Enumerable.Range(1, 16).SelectMany(Function(i) {"FI" & i, "FT" & i, "NV" & i})), Function(campo) If(campo Like "FI#*", "= Fields.Disc" & campo.Substring(2) & "doCabecalho", ""))
+        LayoutSimples.Colunas(Me.Table3, {"Num_Matricula", "Nome"}.Concat(Enumerable.Range(1, 16).SelectMany(Function(i) {"FI" & i, "FT" & i, "NV" & i})).Concat({"Averbamentos"}), Function(campo) If(campo Like "FI#*", "= Fields.Disc" & campo.Substring(2) & "doCabecalho", ""), celulas)
         LayoutSimples.Colunas(Me.Table5, "Percentagens", GetType(Formula.Percentagem))
         LayoutSimples.Colunas(Me.Table9, "Niveis", GetType(Formula.Nivel))
         Me.Name = "EB031_ComFaltasTotaisNaPrimeiraColuna"
+        'the report's header and signatures: its id, school, school year, period, year and class, legend,
+        'and the secretary's, the class director's and the management's titles and names
+        Me.TextBox564.Value = "= Fields.IDRelatorio"
+        Me.TextBox565.Value = "= Fields.Escola"
+        Me.TextBox566.Value = "{Fields.AnoLetivo} {Fields.Periodo} {Fields.Ano} {Fields.Turma}"
+        Me.TextBox567.Value = "= Fields.Legenda"
+        Me.TextBox568.Value = "{Fields.TituloSecretario} {Fields.Secretario}"
+        Me.TextBox570.Value = "{Fields.TituloDocente} {Fields.DTNome}"
+        Me.TextBox562.Value = "{Fields.NomeOrgaoGestao} {Fields.OrgaoGestao}"
+        'a signature the constructor says to hide (EscondeSecretario, EscondeDT, EscondeDiretor) does not print
+        For Each assinatura In {Tuple.Create(Me.TextBox568, "EscondeSecretario"), Tuple.Create(Me.TextBox570, "EscondeDT"), Tuple.Create(Me.TextBox562, "EscondeDiretor")}
+            Dim esconde As New Telerik.Reporting.Drawing.FormattingRule()
+            esconde.Filters.Add(New Telerik.Reporting.Filter("= Fields." & assinatura.Item2, Telerik.Reporting.FilterOperator.Equal, "True"))
+            esconde.Style.Visible = False
+            assinatura.Item1.ConditionalFormatting.Add(esconde)
+        Next
         CType(Me, System.ComponentModel.ISupportInitialize).EndInit()
     End Sub
 End Class

@@ -365,10 +365,26 @@ Partial Class EB202
         Me.detail.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.TextBox727, Me.TextBox728, Me.TextBox729, Me.TextBox730, Me.TextBox731, Me.TextBox732, Me.TextBox733, Me.TextBox512, Me.TextBox513, Me.TextBox514, Me.TextBox515, Me.TextBox516, Me.TextBox517, Me.TextBox518, Me.TextBox519, Me.TextBox520, Me.TextBox521, Me.TextBox522, Me.TextBox523, Me.TextBox524, Me.TextBox525, Me.TextBox526, Me.TextBox527, Me.TextBox528, Me.TextBox529, Me.TextBox530, Me.TextBox531, Me.TextBox532, Me.TextBox533, Me.TextBox534, Me.TextBox535, Me.TextBox536, Me.TextBox537, Me.TextBox538, Me.TextBox539, Me.TextBox540, Me.TextBox541, Me.TextBox542, Me.TextBox543, Me.TextBox544, Me.TextBox545, Me.TextBox546, Me.TextBox547, Me.TextBox548, Me.TextBox549, Me.TextBox550, Me.TextBox551, Me.TextBox552, Me.TextBox553, Me.TextBox554, Me.TextBox555, Me.TextBox556, Me.TextBox557, Me.TextBox558, Me.TextBox559, Me.TextBox560, Me.TextBox561, Me.TextBox562, Me.TextBox563, Me.TextBox564, Me.TextBox565, Me.TextBox566, Me.TextBox567, Me.TextBox568, Me.TextBox569, Me.Table9, Me.TextBox700, Me.TextBox701, Me.TextBox702, Me.TextBox703, Me.TextBox704, Me.TextBox705, Me.TextBox706, Me.TextBox707, Me.TextBox708, Me.TextBox709, Me.TextBox710, Me.TextBox711, Me.TextBox712, Me.TextBox713, Me.TextBox714, Me.TextBox715, Me.TextBox716, Me.TextBox717, Me.TextBox718, Me.TextBox719, Me.TextBox720, Me.TextBox721, Me.TextBox722, Me.TextBox723, Me.TextBox724, Me.TextBox725, Me.TextBox726, Me.txtTituloReport, Me.pbLogoEsquerda, Me.pbLogoDireita, Me.txtNomeEscola, Me.pbLogoCentral, Me.TextBox2, Me.TextBox7, Me.TextBox6, Me.TextBox5, Me.TextBox4, Me.TextBox9, Me.TextBox3, Me.Table3, Me.TextBox13, Me.TextBox90, Me.TextBox92, Me.TextBox8, Me.TextBox11, Me.TextBox12, Me.TextBox15, Me.TextBox18, Me.TextBox315, Me.TextBox316, Me.TextBox1, Me.TextBox320, Me.TextBox10, Me.TextBox324, Me.TextBox14, Me.TextBox328, Me.TextBox16, Me.TextBox332, Me.TextBox17, Me.TextBox336, Me.TextBox340, Me.TextBox344, Me.TextBox348, Me.TextBox352, Me.TextBox356, Me.TextBox360, Me.TextBox365, Me.TextBox369, Me.TextBox373, Me.TextBox377, Me.TextBox381, Me.TextBox382, Me.TextBox20, Me.TextBox22, Me.TextBox24, Me.TextBox26, Me.TextBox28, Me.TextBox30, Me.TextBox32, Me.TextBox34, Me.TextBox36, Me.txtCF15, Me.TextBox39, Me.TextBox19, Me.TextBox21, Me.TextBox23, Me.TextBox25, Me.TextBox27, Me.TextBox29, Me.TextBox31, Me.TextBox33, Me.TextBox35, Me.TextBox37, Me.TextBox38, Me.TextBox233, Me.TextBox235, Me.Table5, Me.TextBox502, Me.TextBox503, Me.TextBox504, Me.TextBox505, Me.TextBox506, Me.TextBox507, Me.TextBox508, Me.TextBox509, Me.TextBox510, Me.TextBox511})
         Me.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.pageHeaderSection1, Me.detail, Me.groupHeaderSection, Me.groupFooterSection, Me.pageFooterSection1})
         Me.Table3.Bindings.Add(New Telerik.Reporting.Binding("DataSource", "= Fields.Notas"))
-        LayoutSimples.Colunas(Me.Table3, {"Num_Matricula", "Nome"}.Concat(Enumerable.Range(1, 16).SelectMany(Function(i) {"FJ" & i, "FI" & i, "CF" & i})), Function(campo) If(campo Like "FJ#*", "= Fields.Disc" & campo.Substring(2) & "doCabecalho", ""))
+        LayoutSimples.Colunas(Me.Table3, {"Num_Matricula", "Nome"}.Concat(Enumerable.Range(1, 16).SelectMany(Function(i) {"FJ" & i, "FI" & i, "CF" & i})).Concat({"Averbamentos"}), Function(campo) If(campo Like "FJ#*", "= Fields.Disc" & campo.Substring(2) & "doCabecalho", ""))
         LayoutSimples.Colunas(Me.Table5, "Percentagens", GetType(EB031.Formula.Percentagem))
         LayoutSimples.Colunas(Me.Table9, "Niveis", GetType(EB031.Formula.Nivel))
         Me.Name = "EB202"
+        'the report's header and signatures: its id, school, school year, period, year and class, legend,
+        'and the secretary's, the class director's and the management's titles and names
+        Me.TextBox727.Value = "= Fields.IDRelatorio"
+        Me.TextBox728.Value = "= Fields.Escola"
+        Me.TextBox729.Value = "{Fields.AnoLetivo} {Fields.Periodo} {Fields.Ano} {Fields.Turma}"
+        Me.TextBox730.Value = "= Fields.Legenda"
+        Me.TextBox731.Value = "{Fields.TituloSecretario} {Fields.Secretario}"
+        Me.TextBox732.Value = "{Fields.TituloDocente} {Fields.DTNome}"
+        Me.TextBox733.Value = "{Fields.NomeOrgaoGestao} {Fields.OrgaoGestao}"
+        'a signature the constructor says to hide (EscondeSecretario, EscondeDT, EscondeDiretor) does not print
+        For Each assinatura In {Tuple.Create(Me.TextBox731, "EscondeSecretario"), Tuple.Create(Me.TextBox732, "EscondeDT"), Tuple.Create(Me.TextBox733, "EscondeDiretor")}
+            Dim esconde As New Telerik.Reporting.Drawing.FormattingRule()
+            esconde.Filters.Add(New Telerik.Reporting.Filter("= Fields." & assinatura.Item2, Telerik.Reporting.FilterOperator.Equal, "True"))
+            esconde.Style.Visible = False
+            assinatura.Item1.ConditionalFormatting.Add(esconde)
+        Next
         CType(Me, System.ComponentModel.ISupportInitialize).EndInit()
     End Sub
 End Class
