@@ -2,6 +2,7 @@
 // the page's content; the stand-in opens it inside a System.Windows.Forms window, as the web host
 // opens it inside the browser.
 using System;
+using System.Collections.Generic;
 using System.Drawing;
 using SWF = System.Windows.Forms;
 
@@ -46,6 +47,11 @@ namespace Gizmox.WebGUI.Forms
     {
         private SWF.Form _window;
         private FormBorderStyle _formBorderStyle = FormBorderStyle.Sizable;
+        /// <summary>The forms shown modally, the innermost on top.</summary>
+        private static readonly Stack<Form> _modals = new Stack<Form>();
+        /// <summary>Whether the form's window was closed; what its handlers asked for after that.</summary>
+        private bool _closed;
+        private readonly List<Action> _afterClose = new List<Action>();
 
         public event EventHandler Load;
         public event FormClosedEventHandler FormClosed;
@@ -81,6 +87,7 @@ namespace Gizmox.WebGUI.Forms
                 _window.Load += (s, e) => OnLoad(EventArgs.Empty);
                 _window.FormClosed += (s, e) =>
                 {
+                    _closed = true;
                     if (DialogResult == DialogResult.None)
                         DialogResult = (DialogResult)_window.DialogResult;
                     OnFormClosed(new FormClosedEventArgs(e.CloseReason));
@@ -114,14 +121,48 @@ namespace Gizmox.WebGUI.Forms
             Window.Show();
         }
 
-        /// <summary>Opens the form modally and returns once it is closed.</summary>
+        /// <summary>
+        /// Opens the form modally and returns once it is closed. Opened from a handler that runs after
+        /// the innermost modal form was closed, it opens once that form has gone, as the web host runs
+        /// such handlers, and returns None at once.
+        /// </summary>
         public DialogResult ShowDialog()
         {
+            if (_modals.Count > 0 && _modals.Peek()._closed)
+            {
+                _modals.Peek()._afterClose.Add(() => ShowDialog());
+                return DialogResult.None;
+            }
             DialogResult = DialogResult.None;
-            Window.ShowDialog();
+            _closed = false;
+            _modals.Push(this);
+            try
+            {
+                Window.ShowDialog();
+            }
+            finally
+            {
+                _modals.Pop();
+            }
             if (IsDisposed)
                 _window.Dispose();
+            var after = _afterClose.ToArray();
+            _afterClose.Clear();
+            foreach (var action in after)
+                action();
             return DialogResult;
+        }
+
+        /// <summary>
+        /// A form under the innermost modal one is closed or disposed once that modal form has gone, as
+        /// the web host does when a modal's handler closes its parent.
+        /// </summary>
+        private bool Deferred(Action action)
+        {
+            if (!_modals.Contains(this) || _modals.Peek() == this)
+                return false;
+            _modals.Peek()._afterClose.Add(action);
+            return true;
         }
 
         /// <summary>A popup stays until it is closed, so the stand-in shows it modally.</summary>
@@ -140,18 +181,28 @@ namespace Gizmox.WebGUI.Forms
 
         public void Close()
         {
+            if (Deferred(Close))
+                return;
+            _closed = true;
             if (_window != null)
                 _window.Close();
         }
 
         protected override void Dispose(bool disposing)
         {
+            if (disposing && Deferred(Dispose))
+                return;
             base.Dispose(disposing);
             // The window being closed disposes its contents, this form among them.
             if (!disposing || _window == null || _window.IsDisposed || _window.Disposing)
                 return;
-            if (_window.Modal && _window.Visible)
-                _window.Close();
+            _closed = true;
+            // A modal window is disposed by ShowDialog once its loop has ended.
+            if (_modals.Contains(this))
+            {
+                if (_window.Visible)
+                    _window.Close();
+            }
             else
                 _window.Dispose();
         }

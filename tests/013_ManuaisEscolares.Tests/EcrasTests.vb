@@ -29,17 +29,20 @@ Public Class EcrasTests
         Dim gravou = False
         AddHandler lista.GravouDados, Sub() gravou = True
 
-        Dim abriu = QuandoAbrir(Of JEditarManual)(Sub(editor)
-                                                      Assert.Equal("Matemática 7", editor.txtTitulo.Text)
-                                                      Assert.False(editor.txtDisciplina.ReadOnly)
-                                                      editor.txtTitulo.Text = "Matemática 7 (nova edição)"
-                                                      editor.txtPreco.Text = "13,75"
-                                                      editor.btGravar.PerformClick()
-                                                  End Sub,
-                                                  Sub() Disparar(Achar(Of Gizmox.WebGUI.Forms.DataGridView)(lista, "DGDados"), "OnCellContentDoubleClick", New SWF.DataGridViewCellEventArgs(0, 0)))
+        Dim abriu = False
+        ' The list is shown modally, as the menu opens it; saving closes the editor, then the list.
+        Modal(lista, Sub(l) abriu = QuandoAbrir(Of JEditarManual)(Sub(editor)
+                                                                      Assert.Equal("Matemática 7", editor.txtTitulo.Text)
+                                                                      Assert.False(editor.txtDisciplina.ReadOnly)
+                                                                      editor.txtTitulo.Text = "Matemática 7 (nova edição)"
+                                                                      editor.txtPreco.Text = "13,75"
+                                                                      editor.btGravar.PerformClick()
+                                                                  End Sub,
+                                                                  Sub() Disparar(Achar(Of Gizmox.WebGUI.Forms.DataGridView)(l, "DGDados"), "OnCellContentDoubleClick", New SWF.DataGridViewCellEventArgs(0, 0))))
 
         Assert.True(abriu)
         Assert.True(gravou)
+        Assert.True(lista.IsDisposed)
         Assert.Equal("Matemática 7 (nova edição)", bd.Q("select Titulo from D_ManualEscolar where PK_ManualEscolar = 1").Rows(0)(0))
         Assert.Equal(13.75, CDbl(bd.Q("select Preco from D_ManualEscolarAnoLetivo where PK_ManualEscolarAnoLetivo = 10").Rows(0)(0)))
         Dim log = bd.Q("select DescricaoLog, FK_TabelaRegisto, CreatedBy from S_Log").Rows(0)
@@ -82,12 +85,21 @@ Public Class EcrasTests
         Assert.Equal("", janela.lst(1).Autores)
         Assert.Equal(3, janela.LV_Manuais.Items.Count)
 
-        janela.AtivarVistos(True)
-        Assert.Equal(2, janela.VerificarVistos().Count)
-        janela.chkLstEscolas.SetItemChecked(1, True)
-        janela.ConfirmaImportar()
+        ' Shown modally, as the menu opens it: Gravar asks first; without a school it warns and
+        ' stays, with one it saves and closes.
+        Dim aviso As String = Nothing
+        Modal(janela, Sub(j)
+                          j.AtivarVistos(True)
+                          Assert.Equal(2, j.VerificarVistos().Count)
+                          Confirmar(Of MyOwnMessageBox)(AddressOf j.btGravar.PerformClick, Sub(w) aviso = w.LblMessageText.Text)
+                          Assert.False(j.Guardado)
+                          j.chkLstEscolas.SetItemChecked(1, True)
+                          Confirmar(Of MyOwnMessageBox)(AddressOf j.btGravar.PerformClick, Sub(w) aviso &= " / " & w.LblMessageText.Text)
+                      End Sub)
 
+        Assert.Equal("Indique no minimo uma escola para os manuais selecionados", aviso)
         Assert.True(janela.Sucesso)
+        Assert.True(janela.IsDisposed)
         Dim gravados = bd.Q("select m.Titulo, m.Autores, a.FK_EscolaAgrupamento, a.AnoLectivo, a.FK_AnoEscolar, a.Preco from D_ManualEscolar m join D_ManualEscolarAnoLetivo a on a.FK_ManualEscolar = m.PK_ManualEscolar where m.Isbn in ('333', '444') order by m.Isbn")
         Assert.Equal({"Ciências 7||2|2024|7|11.4", "Inglês 8||2|2024|8|9.9"}.Select(Function(s) s.Replace("||", "|Eva|")).First(), String.Join("|", gravados.Rows(0).ItemArray.Select(Function(v) Convert.ToString(v, Globalization.CultureInfo.InvariantCulture))))
         Assert.Equal("Inglês 8||2|2024|8|9.9", String.Join("|", gravados.Rows(1).ItemArray.Select(Function(v) Convert.ToString(v, Globalization.CultureInfo.InvariantCulture))))
@@ -98,7 +110,7 @@ Public Class EcrasTests
     End Sub
 
     <Fact>
-    Public Sub ImportaUmXlsx()
+    Public Sub ImportaUmXlsxEMostraOsErrosAoGravar()
         Dim xlsx = Path.Combine(bd.Directorio, "manuais.xlsx")
         Dim livro As New XSSFWorkbook()
         Dim folha = livro.CreateSheet("Manuais")
@@ -123,6 +135,18 @@ Public Class EcrasTests
                      janela.lst.Select(Function(m) m.Titulo & "|" & m.DescAno & "|" & m.Preco & "|" & m.TemCamposInvalidos))
         Assert.Equal("", janela.lst(1).Autores)
         Assert.Contains("o ano escolar Desconhecido não é válido", erros)
+
+        ' A save that fails shows its errors once the question has gone; the screen stays open.
+        bd.X("drop table D_ManualEscolarAnoLetivo")
+        Modal(janela, Sub(j)
+                          j.AtivarVistos(True)
+                          j.chkLstEscolas.SetItemChecked(0, True)
+                          Confirmar(Of JErrosProgressBar)(AddressOf j.btGravar.PerformClick, Sub(e) erros = e.txtErros.Text)
+                      End Sub)
+        Assert.Contains("O Manual 'História 7' não foi gravado", erros)
+        Assert.True(janela.Guardado)
+        Assert.False(janela.Sucesso)
+        Assert.False(janela.IsDisposed)
     End Sub
 
     <Fact>
@@ -136,18 +160,24 @@ Public Class EcrasTests
         ' Choosing "all curricula" asks first; Sim copies. (Under Mono a radio button is checked as
         ' soon as it takes focus, before it reports being focused, so the test makes the choice
         ' the button's handler makes.)
-        Dim perguntou = QuandoAbrir(Of MyYesOrNoMessageBox)(Sub(sn) sn.BtSim.PerformClick(),
-                                            Sub() GetType(JCopiarManuais).GetMethod("ValidaMostraMensagemConfirmacao", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(copiar, {False}))
+        Dim todos As Action(Of JCopiarManuais) = Sub(c) GetType(JCopiarManuais).GetMethod("ValidaMostraMensagemConfirmacao", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {False})
+        Dim perguntou = False
+        Modal(copiar, Sub(c) perguntou = QuandoAbrir(Of MyYesOrNoMessageBox)(Sub(sn) sn.BtSim.PerformClick(), Sub() todos(c)))
 
         Assert.True(perguntou)
         Assert.True(copiou)
+        Assert.True(copiar.IsDisposed)
         Assert.Equal({"1|7|12.5", "2|8|10"}, bd.Q("select FK_ManualEscolar, FK_AnoEscolar, Preco from D_ManualEscolarAnoLetivo where AnoLectivo = 2025 order by FK_ManualEscolar").Rows.Cast(Of DataRow)().
                      Select(Function(r) String.Join("|", r.ItemArray.Select(Function(v) Convert.ToString(v, Globalization.CultureInfo.InvariantCulture)))))
         Assert.Equal("COPIA DE MANUAIS DE UM ANO LETIVO PARA OUTRO", bd.Q("select Tipo from D_Log").Rows(0)(0))
 
-        ' A second copy finds both already there and copies nothing.
-        Dim erros = New ManuaisGeral().CopiaManuaisDoAnoLetivo(Nothing, 2024, 2025, "ana")
+        ' A second copy finds both already there, copies nothing and shows why; the screen stays open.
+        Dim outra As New JCopiarManuais
+        outra.PopulateForm(TipoPrograma.ALUNOS, New List(Of Integer) From {7, 8}, Nothing, 2025, 2025, "10.0.0.9", "ana")
+        Dim erros As String = Nothing
+        Modal(outra, Sub(c) Confirmar(Of JErrosProgressBar)(Sub() todos(c), Sub(e) erros = e.txtErros.Text))
         Assert.Contains("O Manual 'Matemática 7' já existe no ano letivo 2025/2026", erros)
+        Assert.False(outra.IsDisposed)
         Assert.Equal(2, bd.Q("select count(*) from D_ManualEscolarAnoLetivo where AnoLectivo = 2025").Rows(0)(0))
     End Sub
 

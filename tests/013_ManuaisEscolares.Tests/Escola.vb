@@ -96,6 +96,16 @@ Public Module Pessoa
         Return feito
     End Function
 
+    ''' <summary>Shows the screen modally, as the web app's menu opens it, and runs acao on it.</summary>
+    Public Sub Modal(Of T As Gizmox.WebGUI.Forms.Form)(janela As T, acao As Action(Of T))
+        QuandoAbrir(Of T)(acao, Sub() janela.ShowDialog())
+    End Sub
+
+    ''' <summary>Runs pergunta, answers Sim to the question it asks, then runs acao on the window of type T opened after it.</summary>
+    Public Function Confirmar(Of T As Gizmox.WebGUI.Forms.Form)(pergunta As Action, acao As Action(Of T)) As Boolean
+        Return QuandoAbrir(Of T)(acao, Sub() QuandoAbrir(Of ManuaisEscolares.MyYesOrNoMessageBox)(Sub(sn) sn.BtSim.PerformClick(), pergunta))
+    End Function
+
     ''' <summary>The window's control of that name, at any depth.</summary>
     Public Function Achar(Of T As Gizmox.WebGUI.Forms.Control)(raiz As Gizmox.WebGUI.Forms.Control, nome As String) As T
         For Each c As Gizmox.WebGUI.Forms.Control In raiz.Controls
