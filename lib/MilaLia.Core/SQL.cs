@@ -176,8 +176,9 @@ namespace MilaLia.Core
 
         /// <summary>
         /// Reads the rows into a table. A column whose values all have one type gets that type (a
-        /// SQLite column may mix them); one that mixes types keeps the reader's type where every
-        /// value converts to it, else holds objects.
+        /// SQLite column may mix them); one that mixes whole and fractional numbers gets the
+        /// fractional type, as SQL Server gives such a column one decimal type; one that mixes other
+        /// types keeps the reader's type where every value converts to it, else holds objects.
         /// </summary>
         private static DataTable Fill(IDataReader reader)
         {
@@ -200,6 +201,9 @@ namespace MilaLia.Core
             {
                 var types = rows.Select(r => r[i]).Where(v => v != null && !(v is DBNull)).Select(v => v.GetType()).Distinct().ToList();
                 var type = types.Count == 1 ? types[0] : declared[i];
+                var fractional = new[] { typeof(decimal), typeof(double), typeof(float) }.FirstOrDefault(types.Contains);
+                if (types.Count > 1 && fractional != null && types.All(t => t == typeof(decimal) || t.IsPrimitive && t != typeof(bool) && t != typeof(char)))
+                    type = fractional;
                 if (types.Count > 1 && !rows.All(r => Converts(r[i], type))) type = typeof(object);
                 var unique = names[i];
                 for (var n = 1; table.Columns.Contains(unique); n++) unique = names[i] + n;

@@ -19,20 +19,20 @@ Public Class DashboardTests
 
     <Fact>
     Public Sub FillsTablesAndChartsForTheYearAndMonth()
-        Assert.Equal({"1|Vencimento base|4650", "2|Subsídio de refeição|200"}, Linhas("dgRubrica"))
+        Assert.Equal({"1|Vencimento base|4650", "2|Subsídio de refeição|200.05"}, Linhas("dgRubrica"))
         Assert.Equal({"Pessoal docente|1|1|0|0|0|2|1", "Pessoal não docente|0|0|0|1|1|2|0"}, Linhas("dgPessoalDocenteNaoDocente"))
         Assert.False(Procurar(Of DataGridView)("dgPessoalDocenteNaoDocente").Columns("qzp").Visible)
 
         Dim grupos = Grafico("graficoCircularPorGrupo", "GraficoCircularPorGrupo.aspx")
         Assert.Equal("Despesas por grupo (€)", grupos.Titutlo)
-        Assert.Equal({"Assistentes operacionais=900", "Assistentes técnicos=950", "Docentes=3000"}, Series(grupos))
+        Assert.Equal({"Assistentes operacionais=900.05", "Assistentes técnicos=950", "Docentes=3000"}, Series(grupos))
         Assert.Equal(Procurar(Of AspPageBox)("graficoCircularPorGrupo").Width, grupos.GWidth)
         Assert.Equal(Series(grupos), Series(Grafico("graficoBarrasPorGrupo", "GraficoBarrasPorGrupo.aspx")))
-        Dim escolas = {"Escola Básica da Lia=2500", "Escola Secundária do Milo=2350"}
+        Dim escolas = {"Escola Básica da Lia=2500.05", "Escola Secundária do Milo=2350"}
         Assert.Equal(escolas, Series(Grafico("graficoCircularPorEscola", "GraficoCircularPorEscola.aspx")))
         Assert.Equal(escolas, Series(Grafico("graficoBarrasPorAlunoEPorEscola", "GraficoBarrasPorAlunoEPorEscola.aspx")))
-        Assert.Equal({"2023=2000", Pessoal.Ano & "=2500"}, Series(Grafico("graficoBarrasAnalogoEscolaSecundaria", "GraficoBarrasAnalogoEscolaSecundaria.aspx")))
-        Assert.Equal({"2023=700", Pessoal.Ano & "=900"}, Series(Grafico("graficoBarrasAnalogoPorGrupoPessoalNaoDocente", "GraficoBarrasAnalogoPorGrupoPessoalNaoDocente.aspx")))
+        Assert.Equal({"2023=2000", Pessoal.Ano & "=2500.05"}, Series(Grafico("graficoBarrasAnalogoEscolaSecundaria", "GraficoBarrasAnalogoEscolaSecundaria.aspx")))
+        Assert.Equal({"2023=700", Pessoal.Ano & "=900.05"}, Series(Grafico("graficoBarrasAnalogoPorGrupoPessoalNaoDocente", "GraficoBarrasAnalogoPorGrupoPessoalNaoDocente.aspx")))
     End Sub
 
     <Fact>

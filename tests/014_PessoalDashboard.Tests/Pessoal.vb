@@ -22,7 +22,7 @@ Public Class Pessoal
                        "insert into Grupo values (1, 'Docentes', 1), (2, 'Assistentes operacionais', 0), (3, 'Assistentes técnicos', 0)",
                        "insert into Funcionario values (1, 1, 1, 'Quadro', 1), (2, 1, 2, 'QZP', 1), (3, 1, 2, 'Contratado', 1), (4, 2, 1, 'Aposentacao', 1), (5, 3, 2, 'Mobilidade', 1), (6, 2, 1, 'Quadro', 0)",
                        "insert into Rubrica values (1, 1, 'Vencimento base'), (2, 2, 'Subsídio de refeição')",
-                       "insert into Vencimento values (1, " & Ano & ", 3, 1, 1500), (1, " & Ano & ", 3, 2, 100), (2, " & Ano & ", 3, 1, 1400), (4, " & Ano & ", 3, 1, 800), (4, " & Ano & ", 3, 2, 100), (5, " & Ano & ", 3, 1, 950)",
+                       "insert into Vencimento values (1, " & Ano & ", 3, 1, 1500), (1, " & Ano & ", 3, 2, 100), (2, " & Ano & ", 3, 1, 1400), (4, " & Ano & ", 3, 1, 800), (4, " & Ano & ", 3, 2, 100.05), (5, " & Ano & ", 3, 1, 950)",
                        "insert into Vencimento values (1, 2023, 3, 1, 1300), (4, 2023, 3, 1, 700)"}
             SQL.X(BdItem.Pessoal, s)
         Next
