@@ -5,8 +5,10 @@ Imports Telerik.Reporting
 
 ' Each top-level report is a job: the host builds it from its data (constructor arguments, the
 ' Construtor/Formula objects and the rows handed to AddRow/SetFormula/SetToReport ...) and prints
-' it. Here every text the report is given is a distinct mark, and the rendered text must show the
-' marks of the data the report evidently prints.
+' it. Here every text the report is given is a distinct mark and every list holds two rows; the
+' rendered text must show, per report: some of the constructor's texts (its header), some of the
+' texts of each data object and of each row given (a configuration object is no data), and the
+' student's name and course wherever they are given.
 Public Class ReportsDataTests
 
     Private Shared ReadOnly Relatorios As Assembly = GetType(Relatorios.Alunos.EB013Worker).Assembly
@@ -25,9 +27,10 @@ Public Class ReportsDataTests
     ' Not yet working, with the reason; named in the report of the issue. Plain layouts: the
     ' designer part is missing and the generated one binds no row fields, so the rows do not print.
     ' A method named after its report's type is one whose data prints on a branch not taken here.
+    ' Temporary: the entries "items 1-3 of issue 17, other branch" are fixed on another branch.
     Friend Shared ReadOnly Pendentes As New Dictionary(Of String, String) From {
         {"Relatorios.Alunos.SubEB216_Horario", "its hours must be times: RulesTests"}, {"Relatorios.Alunos.EB216.RelatorioEB216", "its hours must be times: RulesTests"},
-        {"Relatorios.Alunos.CEF001.Relatorio", "plain layout"},
+        {"Relatorios.Alunos.CEF001.Relatorio", "plain layout; items 1-3 of issue 17, other branch"},
         {"Relatorios.Alunos.RelatorioOficioAlunos.Relatorio", "its data comes through ODS.Imprime.lv: RulesTests"},
         {"Relatorios.Alunos.CopyCEB064.Relatorio", "a copy whose layout binds Fields.TPC, which its Formula lacks"},
         {"Relatorios.Alunos.CEF003_CertificadoComNotas.Relatorio.AddModulos", "shown when comModulosUFCD: RulesTests"},
@@ -36,7 +39,59 @@ Public Class ReportsDataTests
         {"Relatorios.Alunos.EB165.Relatorio.AddSubNotas4Source", "shown when Mostra_Detalhes_Notas_4"},
         {"Relatorios.Alunos.EB186.Relatorio.SetToReport_subReport_2e3ciclo", "the first cycle takes SetToReport_subReport_1ciclo"},
         {"Relatorios.Alunos.EB234.AddSourceToAvaliacaoGlobal", "shown when Conf.MostraAvaliacaoGlobal, off by default"},
-        {"Relatorios.Alunos.EB234.AddSourceToPerfilDominios", "its rows join a subject by Disc1, which the generated values never share"}}
+        {"Relatorios.Alunos.EB234.AddSourceToPerfilDominios", "its rows join a subject by Disc1, which the generated values never share"},
+        {"Relatorios.Alunos.AN10", "items 1-3 of issue 17, other branch"}, {"Relatorios.Alunos.AN11", "items 1-3 of issue 17, other branch"}, {"Relatorios.Alunos.AN11_2021", "items 1-3 of issue 17, other branch"}, {"Relatorios.Alunos.AN11_2025", "items 1-3 of issue 17, other branch"},
+        {"Relatorios.Alunos.AN12", "items 1-3 of issue 17, other branch"}, {"Relatorios.Alunos.AN15", "items 1-3 of issue 17, other branch"}, {"Relatorios.Alunos.AN15F", "items 1-3 of issue 17, other branch"}, {"Relatorios.Alunos.AN16", "items 1-3 of issue 17, other branch"},
+        {"Relatorios.Alunos.AN27", "items 1-3 of issue 17, other branch"}, {"Relatorios.Alunos.AN27CR", "items 1-3 of issue 17, other branch"}, {"Relatorios.Alunos.AN27_2021", "items 1-3 of issue 17, other branch"}, {"Relatorios.Alunos.AN27_2025", "items 1-3 of issue 17, other branch"},
+        {"Relatorios.Alunos.EB007", "items 1-3 of issue 17, other branch"}, {"Relatorios.Alunos.S01a.Relatorio", "items 1-3 of issue 17, other branch"}, {"Relatorios.Alunos.S22.Relatorio", "items 1-3 of issue 17, other branch"}, {"Relatorios.Alunos.EB031", "items 1-3 of issue 17, other branch"},
+        {"Relatorios.Alunos.EB031_ComFaltasTotaisNaPrimeiraColuna", "items 1-3 of issue 17, other branch"}, {"Relatorios.Alunos.EB031_EX_PautaFinal", "items 1-3 of issue 17, other branch"}, {"Relatorios.Alunos.EB031_PautaEquivalenciaFrequencia", "items 1-3 of issue 17, other branch"}, {"Relatorios.Alunos.EB031_PautaFrequencia_cAlinea", "items 1-3 of issue 17, other branch"},
+        {"Relatorios.Alunos.EB059", "items 1-3 of issue 17, other branch"}, {"Relatorios.Alunos.EB059_ComFaltasTotais", "items 1-3 of issue 17, other branch"}, {"Relatorios.Alunos.EB059_SemFaltas", "items 1-3 of issue 17, other branch"}, {"Relatorios.Alunos.EA031", "items 1-3 of issue 17, other branch"},
+        {"Relatorios.Alunos.EA031SemFaltas", "items 1-3 of issue 17, other branch"}, {"Relatorios.Alunos.EA031_PautaFrequencia_cAlinea", "items 1-3 of issue 17, other branch"}, {"Relatorios.Alunos.EB202", "items 1-3 of issue 17, other branch"}, {"Relatorios.Alunos.AN28", "items 1-3 of issue 17, other branch"},
+        {"Relatorios.Alunos.EB056", "items 1-3 of issue 17, other branch"}, {"Relatorios.Alunos.EB056_EX", "items 1-3 of issue 17, other branch"}, {"Relatorios.Alunos.EA016EX", "items 1-3 of issue 17, other branch"}, {"Relatorios.Alunos.EB174", "items 1-3 of issue 17, other branch"},
+        {"Relatorios.Alunos.CEF002.Relatorio", "issue 17 item 4"},
+        {"Relatorios.Alunos.EB094.Relatorio", "issue 17 item 4"},
+        {"Relatorios.Alunos.AN24", "issue 17 item 4"},
+        {"Relatorios.Alunos.EB022", "issue 17 item 4"},
+        {"Relatorios.Alunos.AN18.Relatorio", "issue 17 item 4"},
+        {"Relatorios.Alunos.SEC004.Relatorio", "issue 17 item 4"},
+        {"Relatorios.Alunos.RelatorioSEC001_SEC001_CC.Relatorio", "issue 17 item 4"},
+        {"Relatorios.Alunos.EBBM00", "issue 17 item 5"},
+        {"Relatorios.Alunos.AE007", "plain layout: its subject rows (Disciplinas) are not bound"},
+        {"Relatorios.Alunos.AE017", "plain layout: binds neither the student (NomeAluno) nor the subjects, which AE017AR's designer binds"},
+        {"Relatorios.Alunos.AN19", "plain layout: the student's name (NomeAluno) is not bound"},
+        {"Relatorios.Alunos.AN26A.Relatorio", "plain layout: the student's name and marks (Avaliacoes) are not bound"},
+        {"Relatorios.Alunos.CEF003_CertificadoComNotas.Relatorio", "plain layout: the constructor's texts, the student's name and course are not bound"},
+        {"Relatorios.Alunos.EB015.Relatorio", "plain layout: the student's data (SetToReport's item) is not bound"},
+        {"Relatorios.Alunos.EB086", "plain layout (Controls): only the first row prints"},
+        {"Relatorios.Alunos.EB092.Relatorio", "plain layout (Controls): the constructor's data is not bound"},
+        {"Relatorios.Alunos.EB164.Relatorio", "plain layout: the rows' Nome is not bound"},
+        {"Relatorios.Alunos.EB186.Relatorio", "plain layout: SetToReport's item is not bound"},
+        {"Relatorios.Alunos.EB186_footer1.Relatorio", "plain layout: SetToReport's item is not bound"},
+        {"Relatorios.Alunos.RelatorioEB135_RFPAD.Relatorio", "plain layout: ListaDistribAvaliacoesPAluno is not bound"},
+        {"Relatorios.Alunos.S003F.Relatorio", "plain layout: SetToReport's item and its Niveis are not bound"},
+        {"Relatorios.Alunos.S15", "plain layout: the student's name (NomeAluno) is not bound"},
+        {"Relatorios.Alunos.Subreport_P004", "plain layout: the rows are not bound"},
+        {"Relatorios.Alunos.AN22.Relatorio", "found by issue 17 item 8, not yet looked at"},
+        {"Relatorios.Alunos.BaseEB219_P117", "found by issue 17 item 8, not yet looked at"},
+        {"Relatorios.Alunos.CEF008eCEF007.Relatorio", "found by issue 17 item 8, not yet looked at"},
+        {"Relatorios.Alunos.EB048", "found by issue 17 item 8, not yet looked at"},
+        {"Relatorios.Alunos.EB188_AgendaTurma.Relatorio", "found by issue 17 item 8, not yet looked at"},
+        {"Relatorios.Alunos.EB200", "found by issue 17 item 8, not yet looked at"},
+        {"Relatorios.Alunos.EB203_FaltasPorMotivo.Relatorio_Alunos", "found by issue 17 item 8, not yet looked at"},
+        {"Relatorios.Alunos.EB203_FaltasPorMotivo.Relatorio_Turmas", "found by issue 17 item 8, not yet looked at"},
+        {"Relatorios.Alunos.EB209c", "found by issue 17 item 8, not yet looked at"},
+        {"Relatorios.Alunos.EB224.RelatorioEB224", "found by issue 17 item 8, not yet looked at"},
+        {"Relatorios.Alunos.PriveDex_Registo.Relatorio", "found by issue 17 item 8, not yet looked at"},
+        {"Relatorios.Alunos.RelatorioA01C_SubTrimestral", "found by issue 17 item 8, not yet looked at"},
+        {"Relatorios.Alunos.Report1", "found by issue 17 item 8, not yet looked at"},
+        {"Relatorios.Alunos.S003_PF.Relatorio", "found by issue 17 item 8, not yet looked at"},
+        {"Relatorios.Alunos.S003_Sub_FinalAlineas", "found by issue 17 item 8, not yet looked at"},
+        {"Relatorios.Alunos.SEC002.Relatorio", "found by issue 17 item 8, not yet looked at"},
+        {"Relatorios.Alunos.SEC015.Relatorio", "found by issue 17 item 8, not yet looked at"},
+        {"Relatorios.Alunos.SEC015_PautaFrequencia_Tecnologico_A4_Alineas.Relatorio", "found by issue 17 item 8, not yet looked at"},
+        {"Relatorios.Alunos.Subreport_EB047", "found by issue 17 item 8, not yet looked at"},
+        {"Relatorios.Alunos.Subreport_EB203", "found by issue 17 item 8, not yet looked at"},
+        {"Relatorios.Alunos.Subreport_TabelaCaracterizacaoDaTurma", "found by issue 17 item 8, not yet looked at"}}
 
     Public Shared ReadOnly Property ReportTypes As IEnumerable(Of Object())
         Get
@@ -55,15 +110,18 @@ Public Class ReportsDataTests
         Global.Relatorios.Common.DadosComuns.Escola.Nome = "Escola Básica de Teste"
         Dim tipo = Relatorios.GetType(nome)
         Dim marcas As New List(Of String)
+        objetos = New List(Of Tuple(Of String, Object))
         Dim ctor = tipo.GetConstructors().OrderByDescending(Function(c) c.GetParameters().Length).First()
-        Dim relatorio = DirectCast(ctor.Invoke(ctor.GetParameters().Select(Function(p) Valor(p.ParameterType, marcas, 0)).ToArray()), Report)
+        Dim argumentos = ctor.GetParameters().Select(Function(p) Valor(p.ParameterType, marcas, 0, "New(" & p.Name & ")")).ToArray()
+        Dim cabecalho = argumentos.OfType(Of String)().ToList()
+        Dim relatorio = DirectCast(ctor.Invoke(argumentos), Report)
         Dim outros As New Dictionary(Of String, List(Of String))
         For Each grupo In tipo.GetMethods(BindingFlags.Public Or BindingFlags.Instance).Where(AddressOf DeDados).GroupBy(Function(m) m.Name).
                 OrderBy(Function(g) If(Metodos.Contains(g.Key), Array.IndexOf(Metodos, g.Key), Array.IndexOf(Metodos, "SetToReport") - 0.5))
             Dim metodo = grupo.FirstOrDefault(Function(m) Not m.GetParameters().Any(Function(p) p.ParameterType Is GetType(DataTable)))
             If metodo Is Nothing OrElse tipo.GetMethods().Any(Function(m) m.Name & "s" = grupo.Key) Then Continue For
             Dim antes = marcas.Count
-            metodo.Invoke(relatorio, metodo.GetParameters().Select(Function(p) Valor(p.ParameterType, marcas, 0)).ToArray())
+            metodo.Invoke(relatorio, metodo.GetParameters().Select(Function(p) Valor(p.ParameterType, marcas, 0, metodo.Name & "(" & p.Name & ")")).ToArray())
             If Not Metodos.Contains(metodo.Name) AndAlso Not Pendentes.ContainsKey(nome & "." & metodo.Name) AndAlso marcas.Count > antes Then outros(metodo.Name) = marcas.GetRange(antes, marcas.Count - antes)
         Next
         Dim texto = TextRendering.Render(relatorio)
@@ -71,11 +129,30 @@ Public Class ReportsDataTests
         For Each outro In outros
             Assert.True(outro.Value.Any(Function(m) texto.Contains(m)), outro.Key & " printed none of its " & outro.Value.Count & " values:" & vbLf & texto)
         Next
+        If cabecalho.Any() Then Assert.True(cabecalho.Any(Function(m) texto.Contains(m)), "none of the constructor's texts printed:" & vbLf & texto)
+        ' A header row (SetCabecalhoDaTabela) is copied into the rows given before it, so each
+        ' object is checked with the values it holds when the report prints.
+        For Each objeto In objetos.Where(Function(o) Not Pendentes.ContainsKey(nome & "." & o.Item1.Split("("c)(0)))
+            Dim textos = objeto.Item2.GetType().GetProperties().Where(Function(p) p.PropertyType Is GetType(String) AndAlso p.GetIndexParameters().Length = 0).
+                ToDictionary(Function(p) p.Name, Function(p) CStr(p.GetValue(objeto.Item2)))
+            Dim marcados = textos.Values.Where(Function(v) v IsNot Nothing AndAlso v.StartsWith("«")).ToList()
+            If marcados.Any() Then Assert.True(marcados.Any(Function(m) texto.Contains(m)), objeto.Item1 & " printed none of its " & marcados.Count & " values:" & vbLf & texto)
+            For Each campo In textos.Where(Function(c) Identificam.Contains(c.Key) AndAlso c.Value IsNot Nothing)
+                Assert.True(texto.Contains(campo.Value), objeto.Item1 & "." & campo.Key & " did not print:" & vbLf & texto)
+            Next
+        Next
     End Sub
 
-    ' A value for a parameter or property: each text a new mark, lists with one filled element,
+    ' Who and what a report is about: the student's name and course.
+    Private Shared ReadOnly Identificam As New HashSet(Of String)(StringComparer.OrdinalIgnoreCase) From {"Nome", "NomeAluno", "Curso"}
+
+    ' The data objects of the current case (where each was given, the object); the rows of lists
+    ' nested in a row are that row's detail and are not checked on their own.
+    <ThreadStatic> Private Shared objetos As List(Of Tuple(Of String, Object))
+
+    ' A value for a parameter or property: each text a new mark, lists with two filled elements,
     ' data classes with their text properties filled.
-    Private Shared Function Valor(tipo As Type, marcas As List(Of String), nivel As Integer) As Object
+    Private Shared Function Valor(tipo As Type, marcas As List(Of String), nivel As Integer, Optional onde As String = Nothing) As Object
         If tipo.IsByRef Then tipo = tipo.GetElementType()
         If tipo Is GetType(String) Then
             Dim marca = "«" & (marcas.Count + 1) & "»"
@@ -89,10 +166,12 @@ Public Class ReportsDataTests
         Dim elemento = If(tipo.IsArray, tipo.GetElementType(), If(tipo.IsGenericType AndAlso GetType(IEnumerable).IsAssignableFrom(tipo), tipo.GetGenericArguments()(0), Nothing))
         If elemento IsNot Nothing Then
             Dim lista = DirectCast(Activator.CreateInstance(GetType(List(Of )).MakeGenericType(elemento)), IList)
-            lista.Add(Valor(elemento, marcas, nivel + 1))
+            For i = 0 To 1
+                lista.Add(Valor(elemento, marcas, nivel + 1, If(onde Is Nothing OrElse onde.Contains("["), Nothing, onde & "[" & i & "]")))
+            Next
             If tipo.IsArray Then
-                Dim arr = Array.CreateInstance(elemento, 1)
-                arr.SetValue(lista(0), 0)
+                Dim arr = Array.CreateInstance(elemento, 2)
+                lista.CopyTo(arr, 0)
                 Return arr
             End If
             Return lista
@@ -100,9 +179,10 @@ Public Class ReportsDataTests
         If tipo.Namespace Is Nothing OrElse Not tipo.Namespace.StartsWith("Relatorios") OrElse tipo.GetConstructor(Type.EmptyTypes) Is Nothing Then Return Nothing
         If GetType(Report).IsAssignableFrom(tipo) Then Return Nothing
         Dim obj = Activator.CreateInstance(tipo)
+        If onde IsNot Nothing AndAlso Not tipo.Name.StartsWith("Conf") Then objetos.Add(Tuple.Create(onde, obj))
         For Each prop In tipo.GetProperties().Where(Function(p) p.CanWrite AndAlso p.GetIndexParameters().Length = 0)
             If prop.PropertyType Is GetType(String) OrElse (prop.PropertyType.IsClass AndAlso prop.GetValue(obj) Is Nothing) OrElse GetType(IList).IsAssignableFrom(prop.PropertyType) Then
-                prop.SetValue(obj, Valor(prop.PropertyType, marcas, nivel + 1))
+                prop.SetValue(obj, Valor(prop.PropertyType, marcas, nivel + 1, If(onde Is Nothing OrElse prop.PropertyType Is GetType(String), Nothing, onde & "." & prop.Name)))
             End If
         Next
         Return obj
