@@ -61,13 +61,20 @@ namespace Telerik.Reporting
         public void EndInit() { }
         public override string ToString() => Name;
 
-        /// <summary>Items of a container; adding one sets its Parent.</summary>
+        /// <summary>Items of a container; adding one sets its Parent. An item has one parent, as a
+        /// Windows Forms control has: adding it again keeps it once, adding it elsewhere moves it.</summary>
         public class ItemCollection : Collection<ReportItemBase>
         {
             private readonly ReportItemBase owner;
             public ItemCollection(ReportItemBase owner) { this.owner = owner; }
             public void AddRange(IEnumerable<ReportItemBase> items) { foreach (var i in items) Add(i); }
-            protected override void InsertItem(int index, ReportItemBase item) { base.InsertItem(index, item); if (item != null) item.Parent = owner; }
+            protected override void InsertItem(int index, ReportItemBase item)
+            {
+                if (item != null && Contains(item)) return;
+                item?.Parent?.Items.Remove(item);
+                base.InsertItem(index, item);
+                if (item != null) item.Parent = owner;
+            }
             protected override void SetItem(int index, ReportItemBase item) { base.SetItem(index, item); if (item != null) item.Parent = owner; }
             protected override void RemoveItem(int index) { this[index].Parent = null; base.RemoveItem(index); }
             public ReportItemBase this[string name] => this.FirstOrDefault(i => i.Name == name);

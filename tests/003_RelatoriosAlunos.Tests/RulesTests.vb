@@ -202,6 +202,8 @@ Public Class RulesTests
         For Each esperado In {"Dados dos Alunos", "Género", "masculino 2", "feminino 1", "Total 3", "ucraniana 1", "Média", "Escola de Teste"}
             Assert.Contains(esperado, texto)
         Next
+        ' Each section adds the detail to the report again: it is still one item and prints once.
+        Assert.Equal(texto.IndexOf("masculino 2"), texto.LastIndexOf("masculino 2"))
     End Sub
 
     <Fact>
