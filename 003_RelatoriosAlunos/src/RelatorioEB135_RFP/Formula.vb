@@ -1,4 +1,5 @@
-Namespace Relatorios.Alunos.RelatorioEB135_RFP
+Namespace Relatorios.Alunos
+Partial Public Class RelatorioEB135_RFP
 
 
     ''' <summary>
@@ -8,10 +9,6 @@ Namespace Relatorios.Alunos.RelatorioEB135_RFP
     ''' </summary>
     Public Class Formula
 
-        Public Property AnoLetivo As String = "--"
-        Public Property NomeTurma As String = "--"
-        Public Property Periodo As String = "--"
-        Public Property AnoEscolar As String = "--"
         Public Property NumAlunos As String = "--"
         Public Property AlunosGenero As String = "--"
 
@@ -19,7 +16,6 @@ Namespace Relatorios.Alunos.RelatorioEB135_RFP
         ''' The five totals below read only the integer Classif1 to Classif5 of each item. The
         ''' string Classificacao1 to Classificacao5 are never summed.
         ''' </summary>
-        Public Property ListaDistribAvaliacoesPDisciplina As List(Of DistribuicaoAvaliacaoPDisciplina) = New List(Of DistribuicaoAvaliacaoPDisciplina)
         ''' <summary>
         ''' Recomputed on every read by walking the whole list, with no caching, so the total always
         ''' matches the list's current items. An empty list gives 0. Each integer Classif1 is
@@ -30,7 +26,7 @@ Namespace Relatorios.Alunos.RelatorioEB135_RFP
         Public ReadOnly Property DistribAvaliacoesPDisciplina_TotalClassif1 As Double
             Get
                 Dim retorno As Double
-                ListaDistribAvaliacoesPDisciplina.ForEach(Sub(s) retorno += s.Classif1)
+                ListaDistribAvaliacoesPDisciplina.Avaliacoes.ForEach(Sub(s) retorno += s.Classif1)
                 Return retorno
             End Get
         End Property
@@ -41,28 +37,28 @@ Namespace Relatorios.Alunos.RelatorioEB135_RFP
         Public ReadOnly Property DistribAvaliacoesPDisciplina_TotalClassif2 As Double
             Get
                 Dim retorno As Double
-                ListaDistribAvaliacoesPDisciplina.ForEach(Sub(s) retorno += s.Classif2)
+                ListaDistribAvaliacoesPDisciplina.Avaliacoes.ForEach(Sub(s) retorno += s.Classif2)
                 Return retorno
             End Get
         End Property
         Public ReadOnly Property DistribAvaliacoesPDisciplina_TotalClassif3 As Double
             Get
                 Dim retorno As Double
-                ListaDistribAvaliacoesPDisciplina.ForEach(Sub(s) retorno += s.Classif3)
+                ListaDistribAvaliacoesPDisciplina.Avaliacoes.ForEach(Sub(s) retorno += s.Classif3)
                 Return retorno
             End Get
         End Property
         Public ReadOnly Property DistribAvaliacoesPDisciplina_TotalClassif4 As Double
             Get
                 Dim retorno As Double
-                ListaDistribAvaliacoesPDisciplina.ForEach(Sub(s) retorno += s.Classif4)
+                ListaDistribAvaliacoesPDisciplina.Avaliacoes.ForEach(Sub(s) retorno += s.Classif4)
                 Return retorno
             End Get
         End Property
         Public ReadOnly Property DistribAvaliacoesPDisciplina_TotalClassif5 As Double
             Get
                 Dim retorno As Double
-                ListaDistribAvaliacoesPDisciplina.ForEach(Sub(s) retorno += s.Classif5)
+                ListaDistribAvaliacoesPDisciplina.Avaliacoes.ForEach(Sub(s) retorno += s.Classif5)
                 Return retorno
             End Get
         End Property
@@ -77,14 +73,12 @@ Namespace Relatorios.Alunos.RelatorioEB135_RFP
         Public Property DistribAvaliacoesPDisciplina_TotalPencent5 As String = "--"
 
 
-        Public Property ListaAnaliseInsucessos As List(Of AnaliseInsucesso) = New List(Of AnaliseInsucesso)
 
 
         ''' <summary>
         ''' Starts as Nothing, unlike the string fields. This class never disposes the image, so
         ''' whoever assigns it decides when to release it.
         ''' </summary>
-        Public Property GraficoAvaliacaoTurma As System.Drawing.Image
 
         ''' <summary>
         ''' The MT, MA and D groups each have seventeen numbered slots plus a Media slot. The
@@ -210,14 +204,9 @@ Namespace Relatorios.Alunos.RelatorioEB135_RFP
         ''' Both lists hold the same item type, and each starts as its own empty list. Adding to one
         ''' does not change the other.
         ''' </summary>
-        Public Property ListaDistribAvaliacoesPAluno As List(Of DistribuicaoAvaliacaoPALuno) = New List(Of DistribuicaoAvaliacaoPALuno)
-        Public Property ListaDistribAvaliacoesPAluno2 As List(Of DistribuicaoAvaliacaoPALuno) = New List(Of DistribuicaoAvaliacaoPALuno)
 
 
-        Public Property ListaAnalisesEstatisticaTurma5a As List(Of AnaliseEstatisticaTurma) = New List(Of AnaliseEstatisticaTurma)
-        Public Property ListaAnalisesEstatisticaTurma5b As List(Of AnaliseEstatisticaTurma5b) = New List(Of AnaliseEstatisticaTurma5b)
 
-        Public Property ListaDistribAvaliacaoAlunosMaiorNivel As List(Of DistribuicaoAvaliacaoAlunosMaiorNivel) = New List(Of DistribuicaoAvaliacaoAlunosMaiorNivel)
         ''' <summary>
         ''' Class-level totals kept as strings beside the list. This class does not compute them
         ''' from the list items.
@@ -228,7 +217,6 @@ Namespace Relatorios.Alunos.RelatorioEB135_RFP
         Public Property DistribAvaliacaoAlunosMaiorNivel_MediaAno As String = "--"
         Public Property DistribAvaliacaoAlunosMaiorNivel_Desvio As String = "--"
 
-        Public Property ListaDistribAvaliacaoAlunosMenorNivel As List(Of DistribuicaoAvaliacaoAlunosMenorNivel) = New List(Of DistribuicaoAvaliacaoAlunosMenorNivel)
         ''' <summary>
         ''' Stored separately from the list items, with nothing here keeping them consistent.
         ''' </summary>
@@ -239,7 +227,6 @@ Namespace Relatorios.Alunos.RelatorioEB135_RFP
         Public Property DistribAvaliacaoAlunosMenorNivel_Desvio As String = "--"
 
 
-        Public Property ListaDistribAvaliacaoAlunosNivelEncarregado As List(Of DistribuicaoAvaliacaoAlunosNivelEncarregado) = New List(Of DistribuicaoAvaliacaoAlunosNivelEncarregado)
         ''' <summary>
         ''' Strings, while the matching per-row TotalTurma and TotalAno are Integer. Nothing here
         ''' sums the rows into these.
@@ -256,20 +243,16 @@ Namespace Relatorios.Alunos.RelatorioEB135_RFP
         Public Property DistribAvaliacaoAlunosEmfuncaoDoGenero_TotalAno As String = "--"
         Public Property DistribAvaliacaoAlunosEmfuncaoDoGenero_MediaAno As String = "--"
         Public Property DistribAvaliacaoAlunosEmfuncaoDoGenero_Desvio As String = "--"
-        Public Property ListaDistribAvaliacaoAlunosEmfuncaoDoGenero As List(Of DistribAvaliacaoAlunosEmfuncaoDoGeneroLista) = New List(Of DistribAvaliacaoAlunosEmfuncaoDoGeneroLista)
 
 
-        Public Property ListaDistribAvaliacaoAlunosEmfuncaoDoEscalao As List(Of DistribAvaliacaoAlunosEmfuncaoDoEscalaoLista) = New List(Of DistribAvaliacaoAlunosEmfuncaoDoEscalaoLista)
         ''' <summary>
         ''' Strings filled separately from the Integer per-row totals of the list above.
         ''' </summary>
         Public Property DistribAvaliacaoAlunosEmfuncaoDoEscalao_TotalTurma As String = "--"
         Public Property DistribAvaliacaoAlunosEmfuncaoDoEscalao_TotalAno As String = "--"
 
-        Public Property ListaListaF As List(Of Lista) = New List(Of Lista)
 
 
-        Public Property DiretorTurma As String = "--"
 
         ''' <summary>
         ''' Each row carries display strings (Classificacao1 to 5) and integer counts (Classif1 to
@@ -360,8 +343,6 @@ Namespace Relatorios.Alunos.RelatorioEB135_RFP
         ''' Item type of ListaAnalisesEstatisticaTurma5a, despite having no 5a suffix.
         ''' </summary>
         Public Class AnaliseEstatisticaTurma
-            Public Property Descritor As String = "--"
-            Public Property Turma As String = "--"
             Public Property Ano As String = "--"
         End Class
 
@@ -446,4 +427,5 @@ Namespace Relatorios.Alunos.RelatorioEB135_RFP
 
     End Class
 
+End Class
 End Namespace
