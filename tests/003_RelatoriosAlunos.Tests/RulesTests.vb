@@ -206,6 +206,21 @@ Public Class RulesTests
         Assert.Equal(texto.IndexOf("masculino 2"), texto.LastIndexOf("masculino 2"))
     End Sub
 
+    ' onNextPage:=True breaks the page before the group footer that holds the questionnaire.
+    <Fact>
+    Public Sub EBBM00QuestionnaireOnNextPageStartsItsGroupFooterOnANewPage()
+        Dim dados As New List(Of SubQuestionarios_Perguntas.Formula) From {New SubQuestionarios_Perguntas.Formula With {.SeccaoPergunta = "Transporte", .Pergunta = "Vem de transporte escolar?"}}
+        Dim a As New EBBM00(), b As New EBBM00_1px(), c As New EBBM00_Tabelas()
+        a.SetSubReportQuestionario(dados, EBBM00.Formula.ReportEnum.Questionarios, True)
+        b.SetSubReportQuestionario(dados, EBBM00_1px.Formula.ReportEnum.SubReportQuestionario, True)
+        c.SetSubReportQuestionario(dados, EBBM00_Tabelas.Formula.ReportEnum.Questionario, True)
+        For Each relatorio As Report In {a, b, c}
+            Dim questionario = relatorio.Items.Find("SubReportQuestionario", True).Single()
+            Assert.Equal(PageBreak.Before, DirectCast(questionario.Parent, GroupFooterSection).PageBreak)
+            Assert.Contains("Vem de transporte escolar?", TextRendering.Render(relatorio))
+        Next
+    End Sub
+
     <Fact>
     Public Sub OficioAlunosPrintsTheLetterWithTheTextHeaderWhenNoImageIsGiven()
         Dim ods As New RelatorioOficioAlunos.ODS With {.NomeEscola = "Escola de Teste", .Assunto = "Faltas", .NomeAluno = "Rui Sousa", .Entidade = "Junta de Freguesia", .NossaReferencia = "42/2024", .DestinatarioEEouOutro = True}
