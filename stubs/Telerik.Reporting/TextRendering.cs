@@ -1,7 +1,7 @@
 // Stand-in for the commercial Telerik Reporting library: the host's part for examples and tests.
 // TextRendering.Render(report) walks the report's sections and items and prints each visible
 // item's value, one line per item (a table prints one line per row, cells joined by " | ").
-// Plain "= Fields.A.B" paths (and "= ReportItem.DataObject[.A.B]", the same row) and "{Fields.A.B}"
+// Plain "= Fields.A.B" paths (and "= ReportItem.DataObject[.A.B]", the same row) and "{Fields.A.B}" or "{=Fields.A.B}"
 // inside text are resolved against the data
 // (the detail section once per row; a field the data lacks prints empty); any other expression is printed as written. Bindings with a
 // plain Fields path are applied, and ItemDataBinding/ItemDataBound are raised for text items.
@@ -28,7 +28,7 @@ namespace Telerik.Reporting
         }
 
         private static readonly Regex PlainField = new Regex(@"^\s*=\s*(?:Fields|ReportItem\.DataObject)(?:\.([\w.\[\]]+))?\s*$", RegexOptions.IgnoreCase);
-        private static readonly Regex EmbeddedField = new Regex(@"\{\s*Fields\.([\w.\[\]]+)\s*\}");
+        private static readonly Regex EmbeddedField = new Regex(@"\{\s*=?\s*Fields\.([\w.\[\]]+)\s*\}");
 
         private static void RenderReport(Report report, StringBuilder sb, string indent)
         {

@@ -26,7 +26,8 @@ Public Class ReportsDataTests
 
     ' Not yet working, with the reason; named in the report of the issue. Plain layouts: the
     ' designer part is missing and the generated one binds no row fields, so the rows do not print.
-    ' A method named after its report's type is one whose data prints on a branch not taken here.
+    ' A key of a report and one of its methods (New for the constructor) leaves out only the data
+    ' given through that method, which the reason says the report does not show.
     ' Temporary: the entries "items 1-3 of issue 17, other branch" are fixed on another branch.
     Friend Shared ReadOnly Pendentes As New Dictionary(Of String, String) From {
         {"Relatorios.Alunos.SubEB216_Horario", "its hours must be times: RulesTests"}, {"Relatorios.Alunos.EB216.RelatorioEB216", "its hours must be times: RulesTests"},
@@ -48,7 +49,7 @@ Public Class ReportsDataTests
         {"Relatorios.Alunos.EB059", "items 1-3 of issue 17, other branch"}, {"Relatorios.Alunos.EB059_ComFaltasTotais", "items 1-3 of issue 17, other branch"}, {"Relatorios.Alunos.EB059_SemFaltas", "items 1-3 of issue 17, other branch"}, {"Relatorios.Alunos.EA031", "items 1-3 of issue 17, other branch"},
         {"Relatorios.Alunos.EA031SemFaltas", "items 1-3 of issue 17, other branch"}, {"Relatorios.Alunos.EA031_PautaFrequencia_cAlinea", "items 1-3 of issue 17, other branch"}, {"Relatorios.Alunos.EB202", "items 1-3 of issue 17, other branch"}, {"Relatorios.Alunos.AN28", "items 1-3 of issue 17, other branch"},
         {"Relatorios.Alunos.EB056", "items 1-3 of issue 17, other branch"}, {"Relatorios.Alunos.EB056_EX", "items 1-3 of issue 17, other branch"}, {"Relatorios.Alunos.EA016EX", "items 1-3 of issue 17, other branch"}, {"Relatorios.Alunos.EB174", "items 1-3 of issue 17, other branch"},
-        {"Relatorios.Alunos.EBBM00", "issue 17 item 5"},
+        {"Relatorios.Alunos.EBBM00", "plain layout: 6 of its 107 enrolment fields print; its TextBox1 ... boxes show no evident field"},
         {"Relatorios.Alunos.CEF002.Relatorio.New", "the constructor's NomeEscola is not read: the school's name comes from DadosComuns"},
         {"Relatorios.Alunos.EB094.Relatorio.New", "the first AddSource's values replace the constructor's in the one record"},
         {"Relatorios.Alunos.AE007", "plain layout: its subject rows (Disciplinas) are not bound"},
@@ -58,7 +59,6 @@ Public Class ReportsDataTests
         {"Relatorios.Alunos.CEF003_CertificadoComNotas.Relatorio", "plain layout: the constructor's texts, the student's name and course are not bound"},
         {"Relatorios.Alunos.EB015.Relatorio", "plain layout: the student's data (SetToReport's item) is not bound"},
         {"Relatorios.Alunos.EB086", "plain layout (Controls): only the first row prints"},
-        {"Relatorios.Alunos.EB092.Relatorio", "plain layout (Controls): the constructor's data is not bound"},
         {"Relatorios.Alunos.EB164.Relatorio", "plain layout: the rows' Nome is not bound"},
         {"Relatorios.Alunos.EB186.Relatorio", "plain layout: SetToReport's item is not bound"},
         {"Relatorios.Alunos.EB186_footer1.Relatorio", "plain layout: SetToReport's item is not bound"},
@@ -66,27 +66,28 @@ Public Class ReportsDataTests
         {"Relatorios.Alunos.S003F.Relatorio", "plain layout: SetToReport's item and its Niveis are not bound"},
         {"Relatorios.Alunos.S15", "plain layout: the student's name (NomeAluno) is not bound"},
         {"Relatorios.Alunos.Subreport_P004", "plain layout: the rows are not bound"},
-        {"Relatorios.Alunos.AN22.Relatorio", "found by issue 17 item 8, not yet looked at"},
-        {"Relatorios.Alunos.BaseEB219_P117", "found by issue 17 item 8, not yet looked at"},
-        {"Relatorios.Alunos.CEF008eCEF007.Relatorio", "found by issue 17 item 8, not yet looked at"},
-        {"Relatorios.Alunos.EB048", "found by issue 17 item 8, not yet looked at"},
-        {"Relatorios.Alunos.EB188_AgendaTurma.Relatorio", "found by issue 17 item 8, not yet looked at"},
-        {"Relatorios.Alunos.EB200", "found by issue 17 item 8, not yet looked at"},
-        {"Relatorios.Alunos.EB203_FaltasPorMotivo.Relatorio_Alunos", "found by issue 17 item 8, not yet looked at"},
-        {"Relatorios.Alunos.EB203_FaltasPorMotivo.Relatorio_Turmas", "found by issue 17 item 8, not yet looked at"},
-        {"Relatorios.Alunos.EB209c", "found by issue 17 item 8, not yet looked at"},
-        {"Relatorios.Alunos.EB224.RelatorioEB224", "found by issue 17 item 8, not yet looked at"},
-        {"Relatorios.Alunos.PriveDex_Registo.Relatorio", "found by issue 17 item 8, not yet looked at"},
-        {"Relatorios.Alunos.RelatorioA01C_SubTrimestral", "found by issue 17 item 8, not yet looked at"},
-        {"Relatorios.Alunos.Report1", "found by issue 17 item 8, not yet looked at"},
-        {"Relatorios.Alunos.S003_PF.Relatorio", "found by issue 17 item 8, not yet looked at"},
-        {"Relatorios.Alunos.S003_Sub_FinalAlineas", "found by issue 17 item 8, not yet looked at"},
-        {"Relatorios.Alunos.SEC002.Relatorio", "found by issue 17 item 8, not yet looked at"},
-        {"Relatorios.Alunos.SEC015.Relatorio", "found by issue 17 item 8, not yet looked at"},
-        {"Relatorios.Alunos.SEC015_PautaFrequencia_Tecnologico_A4_Alineas.Relatorio", "found by issue 17 item 8, not yet looked at"},
-        {"Relatorios.Alunos.Subreport_EB047", "found by issue 17 item 8, not yet looked at"},
-        {"Relatorios.Alunos.Subreport_EB203", "found by issue 17 item 8, not yet looked at"},
-        {"Relatorios.Alunos.Subreport_TabelaCaracterizacaoDaTurma", "found by issue 17 item 8, not yet looked at"}}
+        {"Relatorios.Alunos.AN22.Relatorio.SetToReport", "its item carries the photo; the document type prints from the constructor's TipoDocIdent"},
+        {"Relatorios.Alunos.BaseEB219_P117.New", "its absence subreports show when mostraSubRptFaltas and mostraSubRptFaltasInjustificadas, False here"},
+        {"Relatorios.Alunos.CEF008eCEF007.Relatorio.New", "the first AddSource's values replace the constructor's in the one record"},
+        {"Relatorios.Alunos.EB092.Relatorio.New", "the first AddSource's values replace the constructor's in the one record"},
+        {"Relatorios.Alunos.EB048.New", "its column headers are GetCabecalho(...) expressions, which the text rendering prints as written"},
+        {"Relatorios.Alunos.EB188_AgendaTurma.Relatorio.SetToReport", "the second row of a day does not print in the text rendering (Table1 inside the Data group); not traced further"},
+        {"Relatorios.Alunos.EB200.New", "the second row does not print in the text rendering (Table2 bound to = ReportItem.DataObject, grouped by Turma and student); not traced further"},
+        {"Relatorios.Alunos.EB203_FaltasPorMotivo.Relatorio_Alunos.SetCabecalhoDaTabela", "a column heads the box of its Ordem (1 to 31); the generated columns have Ordem 0"},
+        {"Relatorios.Alunos.EB203_FaltasPorMotivo.Relatorio_Turmas.SetCabecalhoDaTabela", "a column heads the box of its Ordem (1 to 31); the generated columns have Ordem 0"},
+        {"Relatorios.Alunos.Subreport_EB203.SetCabecalhoDaTabela", "a column heads the box of its Ordem (1 to 31); the generated columns have Ordem 0"},
+        {"Relatorios.Alunos.EB209c.setToReport", "its rows print through ReportItem.parent.parent.DataObject paths, which the text rendering prints as written"},
+        {"Relatorios.Alunos.EB224.RelatorioEB224.SetToReport", "a row's single Dia is not shown: its table lists the row's Dias"},
+        {"Relatorios.Alunos.PriveDex_Registo.Relatorio.SetToReport", "its groups have no grouping, so it prints one record, the first"},
+        {"Relatorios.Alunos.RelatorioA01C_SubTrimestral.SetToReport", "a table-only layout: the item's own texts are A01C's header"},
+        {"Relatorios.Alunos.S003_Sub_FinalAlineas.SetToReport", "a table-only layout: the item's own texts are the header of the report around it"},
+        {"Relatorios.Alunos.Report1.SetToReport", "SetToReport does not read its dados"},
+        {"Relatorios.Alunos.S003_PF.Relatorio.SetToReport", "the statistics (Niveis) show when MostraEstatistica, False here"},
+        {"Relatorios.Alunos.SEC002.Relatorio.SetToReport", "its body is written for the course type flagged (Cientifico, Artistico ...), none set here"},
+        {"Relatorios.Alunos.SEC015.Relatorio.SetToReport", "the item's Nome is no student's name: the layout's Nome cells are the rows'"},
+        {"Relatorios.Alunos.SEC015_PautaFrequencia_Tecnologico_A4_Alineas.Relatorio.SetToReport", "the item's Nome is no student's name: the layout's Nome cells are the rows'"},
+        {"Relatorios.Alunos.Subreport_EB047.New", "its constructor does not read PD"},
+        {"Relatorios.Alunos.Subreport_TabelaCaracterizacaoDaTurma.setToReport", "DadosDoGrafico is drawn as a chart (Graph1), which the text rendering does not print"}}
 
     Public Shared ReadOnly Property ReportTypes As IEnumerable(Of Object())
         Get
