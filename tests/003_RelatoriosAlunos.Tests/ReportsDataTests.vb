@@ -49,7 +49,6 @@ Public Class ReportsDataTests
         {"Relatorios.Alunos.EB059", "items 1-3 of issue 17, other branch"}, {"Relatorios.Alunos.EB059_ComFaltasTotais", "items 1-3 of issue 17, other branch"}, {"Relatorios.Alunos.EB059_SemFaltas", "items 1-3 of issue 17, other branch"}, {"Relatorios.Alunos.EA031", "items 1-3 of issue 17, other branch"},
         {"Relatorios.Alunos.EA031SemFaltas", "items 1-3 of issue 17, other branch"}, {"Relatorios.Alunos.EA031_PautaFrequencia_cAlinea", "items 1-3 of issue 17, other branch"}, {"Relatorios.Alunos.EB202", "items 1-3 of issue 17, other branch"}, {"Relatorios.Alunos.AN28", "items 1-3 of issue 17, other branch"},
         {"Relatorios.Alunos.EB056", "items 1-3 of issue 17, other branch"}, {"Relatorios.Alunos.EB056_EX", "items 1-3 of issue 17, other branch"}, {"Relatorios.Alunos.EA016EX", "items 1-3 of issue 17, other branch"}, {"Relatorios.Alunos.EB174", "items 1-3 of issue 17, other branch"},
-        {"Relatorios.Alunos.EBBM00", "plain layout: 6 of its 107 enrolment fields print; its TextBox1 ... boxes show no evident field"},
         {"Relatorios.Alunos.CEF002.Relatorio.New", "the constructor's NomeEscola is not read: the school's name comes from DadosComuns"},
         {"Relatorios.Alunos.EB094.Relatorio.New", "the first AddSource's values replace the constructor's in the one record"},
         {"Relatorios.Alunos.AE007", "plain layout: its subject rows (Disciplinas) are not bound"},
