@@ -192,6 +192,17 @@ Partial Class AE017
         Me.TextBox40.Name = "TextBox40"
         Me.detail.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.pbLogoCentral, Me.TextBox1, Me.TextBox35, Me.TextBox52, Me.TextBox53, Me.TextBox54, Me.TextBox61, Me.TextBox62, Me.TextBox7, Me.TextBox12, Me.TextBox13, Me.TextBox10, Me.TextBox16, Me.TextBox17, Me.txt_MoradaAlunoAtualizacao, Me.txt_TelefoneAlunoAtualizacao, Me.TextBox26, Me.TextBox28, Me.TextBox9, Me.TextBox14, Me.TextBox15, Me.TextBox18, Me.TextBox23, Me.TextBox29, Me.TextBox31, Me.TextBox34, Me.TextBox33, Me.TextBox19, Me.TextBox30, Me.TextBox60, Me.TextBox63, Me.TextBox65, Me.TextBox68, Me.TextBox69, Me.TextBox70, Me.TextBox71, Me.TextBox72, Me.TextBox73, Me.TextBox74, Me.TextBox75, Me.txtNomeEscola, Me.TextBox91, Me.TextBox94, Me.TextBox96, Me.TextBox97, Me.TextBox98, Me.TextBox99, Me.TextBox100, Me.TextBox123, Me.TextBox131, Me.txtMoradaEscola, Me.txtIDRelatorio, Me.txtEmailEscola, Me.txtFaxEscola, Me.txtTelfEscola, Me.Panel4, Me.Shape6, Me.Panel5, Me.Shape7, Me.txtFrequentou, Me.SubReportAutorizacaoSaidaDaEscola, Me.CheckBox1, Me.CheckBox2, Me.CheckBox3, Me.CheckBox4, Me.txt_Impressao, Me.TextBox22, Me.Table1, Me.TextBox32, Me.TextBox36, Me.TextBox37, Me.TextBox38, Me.TextBox24, Me.TextBox40})
         Me.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.pageHeaderSection1, Me.detail, Me.pageFooterSection1, Me.groupHeaderSection, Me.groupFooterSection, Me.groupHeaderSection1, Me.groupFooterSection1, Me.groupHeaderSection3, Me.groupHeaderSection4, Me.groupFooterSection4, Me.groupHeaderSection5, Me.groupFooterSection5, Me.groupToWhitePage, Me.groupFooterSection3, Me.groupFooterSection2, Me.groupHeaderSection8, Me.groupHeaderSection2})
+        ' The fields AE017AR's designer binds to the controls of the same names.
+        Me.TextBox91.Value = "= Fields.NomeAluno"
+        Me.TextBox94.Value = "= Fields.NumBI"
+        Me.TextBox96.Value = "= Fields.DataValidade"
+        Me.TextBox97.Value = "= Fields.DataNascimento"
+        Me.TextBox98.Value = "= Fields.NISS"
+        Me.TextBox99.Value = "= Fields.NIF"
+        Me.TextBox100.Value = "= Fields.Naturalidade"
+        Me.TextBox36.Value = "= Fields.Instrumento"
+        Me.Table1.Bindings.Add(New Telerik.Reporting.Binding("DataSource", "= Fields.Disciplinas"))
+        LayoutSimples.Colunas(Me.Table1, {"Disciplina", "Grau"}, celulas:={Me.TextBox30, Me.TextBox33})
         Me.Name = "AE017"
         CType(Me, System.ComponentModel.ISupportInitialize).EndInit()
     End Sub

@@ -52,8 +52,6 @@ Public Class ReportsDataTests
         {"Relatorios.Alunos.CEF002.Relatorio.New", "the constructor's NomeEscola is not read: the school's name comes from DadosComuns"},
         {"Relatorios.Alunos.EB094.Relatorio.New", "the first AddSource's values replace the constructor's in the one record"},
         {"Relatorios.Alunos.AE007", "plain layout: its subject rows (Disciplinas) are not bound"},
-        {"Relatorios.Alunos.AE017", "plain layout: binds neither the student (NomeAluno) nor the subjects, which AE017AR's designer binds"},
-        {"Relatorios.Alunos.AN19", "plain layout: the student's name (NomeAluno) is not bound"},
         {"Relatorios.Alunos.AN26A.Relatorio", "plain layout: the student's name and marks (Avaliacoes) are not bound"},
         {"Relatorios.Alunos.CEF003_CertificadoComNotas.Relatorio", "plain layout: the constructor's texts, the student's name and course are not bound"},
         {"Relatorios.Alunos.EB015.Relatorio", "plain layout: the student's data (SetToReport's item) is not bound"},
