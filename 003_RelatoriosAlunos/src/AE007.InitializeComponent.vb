@@ -182,6 +182,9 @@ Partial Class AE007
         Me.txt_EE_Telemovel.Value = "= Fields.TelemovelEE"
         Me.txt_EE_EMAIL.Value = "= Fields.EmailEE"
         LayoutSimples.Colunas(Me.tbAluno, {"NumProcesso", "NomeAluno"})
+        ' The subjects as EA007AR's designer binds them to the same controls.
+        Me.Table1.Bindings.Add(New Telerik.Reporting.Binding("DataSource", "= Fields.Disciplinas"))
+        LayoutSimples.Colunas(Me.Table1, {"Disciplina", "Grau"}, celulas:={Me.TextBox10, Me.TextBox11})
         Me.Name = "AE007"
         CType(Me, System.ComponentModel.ISupportInitialize).EndInit()
     End Sub
