@@ -51,7 +51,6 @@ Public Class ReportsDataTests
         {"Relatorios.Alunos.EB056", "items 1-3 of issue 17, other branch"}, {"Relatorios.Alunos.EB056_EX", "items 1-3 of issue 17, other branch"}, {"Relatorios.Alunos.EA016EX", "items 1-3 of issue 17, other branch"}, {"Relatorios.Alunos.EB174", "items 1-3 of issue 17, other branch"},
         {"Relatorios.Alunos.CEF002.Relatorio.New", "the constructor's NomeEscola is not read: the school's name comes from DadosComuns"},
         {"Relatorios.Alunos.EB094.Relatorio.New", "the first AddSource's values replace the constructor's in the one record"},
-        {"Relatorios.Alunos.AN26A.Relatorio", "plain layout: the student's name and marks (Avaliacoes) are not bound"},
         {"Relatorios.Alunos.CEF003_CertificadoComNotas.Relatorio", "plain layout: the constructor's texts, the student's name and course are not bound"},
         {"Relatorios.Alunos.EB015.Relatorio", "plain layout: the student's data (SetToReport's item) is not bound"},
         {"Relatorios.Alunos.EB086", "plain layout (Controls): only the first row prints"},

@@ -218,6 +218,25 @@ Partial Class Relatorio
         Me.Group1.GroupFooter = Me.GroupFooterSection1
         Me.Groups.AddRange(New Telerik.Reporting.Group() {Me.Group1})
         Me.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.pageHeaderSection1, Me.detail, Me.pageFooterSection1, Me.ReportHeaderSection1, Me.GroupFooterSection1, Me.GroupHeaderSection1, Me.groupHeaderSection, Me.groupFooterSection})
+        ' The fields AN26's designer binds to the controls of the same names.
+        Me.TextBox214.Value = "= Fields.Legenda"
+        Me.TextBox13.Value = "= Fields.NomeAluno"
+        Me.TextBox9.Value = "= Fields.NumProcesso"
+        Me.TextBox14.Value = "= Fields.Naturalidade"
+        Me.TextBox22.Value = "= Fields.Provincia"
+        Me.TextBox17.Value = "= Fields.Municipio"
+        Me.TextBox6.Value = "= Fields.DataNascimento"
+        Me.TextBox18.Value = "= Fields.TipoDocID"
+        Me.TextBox19.Value = "= Fields.NumDocID"
+        Me.TextBox15.Value = "= Fields.NomePai"
+        Me.TextBox25.Value = "= Fields.NomeMae"
+        Me.TextBox26.Value = "= Fields.Morada"
+        Me.TextBox30.Value = "= Fields.ProvinciaMorada"
+        Me.TextBox40.Value = "= Fields.Telefones"
+        Me.txtIDRelatorio.Value = "= Fields.IDRelatorio"
+        Me.PictureBox1.Bindings.Add(New Telerik.Reporting.Binding("Value", "= Fields.FotografiaAluno"))
+        LayoutSimples.Colunas(Me.Table1, {"Disciplina", "CAP1", "CPE1", "CF1", "EREC1", "CAP2", "CPE2", "CF2", "EREC2", "CAP3", "CPE3", "CF3", "EREC3"},
+            celulas:={Me.TextBox56, Me.TextBox138, Me.TextBox135, Me.TextBox132, Nothing, Me.TextBox124, Me.TextBox145, Me.TextBox127, Me.TextBox34, Me.TextBox147, Me.TextBox151, Me.TextBox155, Me.TextBox164})
         Me.Name = "Relatorio"
         CType(Me, System.ComponentModel.ISupportInitialize).EndInit()
     End Sub
