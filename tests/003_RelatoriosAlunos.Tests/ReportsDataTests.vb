@@ -13,8 +13,9 @@ Public Class ReportsDataTests
 
     Private Shared ReadOnly Relatorios As Assembly = GetType(Relatorios.Alunos.EB013Worker).Assembly
 
-    ' The methods through which a report takes its data, in the order a host calls them.
-    Private Shared ReadOnly Metodos As String() = {"SetConstrutor", "AddRow", "AddSource", "SetCabecalhoDaTabela", "SetFormula", "SetToReport"}
+    ' The methods through which a report takes its data, in the order a host calls them (Generate
+    ' builds EB174's rows from what AddSource gave).
+    Private Shared ReadOnly Metodos As String() = {"SetConstrutor", "AddRow", "AddSource", "SetCabecalhoDaTabela", "SetFormula", "SetToReport", "Generate"}
 
     ' Its subreports and further tables take theirs through the report's other Add*/Set*/Preenche*
     ' methods (AddSubNotas1Source, SetToSubReport ...), called before SetToReport; each must print
@@ -27,12 +28,11 @@ Public Class ReportsDataTests
     ' Not yet working, with the reason; named in the report of the issue. Plain layouts: the
     ' designer part is missing and the generated one binds no row fields, so the rows do not print.
     ' A key of a report and one of its methods (New for the constructor) leaves out only the data
-    ' given through that method, which the reason says the report does not show.
-    ' Temporary: the entries "items 1-3 of issue 17, other branch" are fixed on another branch.
+    ' given through that method, which the reason says the report does not show; a key of a
+    ' report and a data object's place (SetFormula(form).moral) leaves out only that object.
     Friend Shared ReadOnly Pendentes As New Dictionary(Of String, String) From {
         {"Relatorios.Alunos.SubEB216_Horario", "its hours must be times: RulesTests"}, {"Relatorios.Alunos.EB216.RelatorioEB216", "its hours must be times: RulesTests"},
-        {"Relatorios.Alunos.CEF001.Relatorio", "plain layout; items 1-3 of issue 17, other branch"},
-        {"Relatorios.Alunos.RelatorioOficioAlunos.Relatorio", "its data comes through ODS.Imprime.lv: RulesTests"},
+                {"Relatorios.Alunos.RelatorioOficioAlunos.Relatorio", "its data comes through ODS.Imprime.lv: RulesTests"},
         {"Relatorios.Alunos.CopyCEB064.Relatorio", "a copy whose layout binds Fields.TPC, which its Formula lacks"},
         {"Relatorios.Alunos.CEF003_CertificadoComNotas.Relatorio.AddModulos", "shown when comModulosUFCD: RulesTests"},
         {"Relatorios.Alunos.CHTecnologico.AddRows", "its layout has no place for the rows"},
@@ -41,14 +41,6 @@ Public Class ReportsDataTests
         {"Relatorios.Alunos.EB186.Relatorio.SetToReport_subReport_2e3ciclo", "the first cycle takes SetToReport_subReport_1ciclo"},
         {"Relatorios.Alunos.EB234.AddSourceToAvaliacaoGlobal", "shown when Conf.MostraAvaliacaoGlobal, off by default"},
         {"Relatorios.Alunos.EB234.AddSourceToPerfilDominios", "its rows join a subject by Disc1, which the generated values never share"},
-        {"Relatorios.Alunos.AN10", "items 1-3 of issue 17, other branch"}, {"Relatorios.Alunos.AN11", "items 1-3 of issue 17, other branch"}, {"Relatorios.Alunos.AN11_2021", "items 1-3 of issue 17, other branch"}, {"Relatorios.Alunos.AN11_2025", "items 1-3 of issue 17, other branch"},
-        {"Relatorios.Alunos.AN12", "items 1-3 of issue 17, other branch"}, {"Relatorios.Alunos.AN15", "items 1-3 of issue 17, other branch"}, {"Relatorios.Alunos.AN15F", "items 1-3 of issue 17, other branch"}, {"Relatorios.Alunos.AN16", "items 1-3 of issue 17, other branch"},
-        {"Relatorios.Alunos.AN27", "items 1-3 of issue 17, other branch"}, {"Relatorios.Alunos.AN27CR", "items 1-3 of issue 17, other branch"}, {"Relatorios.Alunos.AN27_2021", "items 1-3 of issue 17, other branch"}, {"Relatorios.Alunos.AN27_2025", "items 1-3 of issue 17, other branch"},
-        {"Relatorios.Alunos.EB007", "items 1-3 of issue 17, other branch"}, {"Relatorios.Alunos.S01a.Relatorio", "items 1-3 of issue 17, other branch"}, {"Relatorios.Alunos.S22.Relatorio", "items 1-3 of issue 17, other branch"}, {"Relatorios.Alunos.EB031", "items 1-3 of issue 17, other branch"},
-        {"Relatorios.Alunos.EB031_ComFaltasTotaisNaPrimeiraColuna", "items 1-3 of issue 17, other branch"}, {"Relatorios.Alunos.EB031_EX_PautaFinal", "items 1-3 of issue 17, other branch"}, {"Relatorios.Alunos.EB031_PautaEquivalenciaFrequencia", "items 1-3 of issue 17, other branch"}, {"Relatorios.Alunos.EB031_PautaFrequencia_cAlinea", "items 1-3 of issue 17, other branch"},
-        {"Relatorios.Alunos.EB059", "items 1-3 of issue 17, other branch"}, {"Relatorios.Alunos.EB059_ComFaltasTotais", "items 1-3 of issue 17, other branch"}, {"Relatorios.Alunos.EB059_SemFaltas", "items 1-3 of issue 17, other branch"}, {"Relatorios.Alunos.EA031", "items 1-3 of issue 17, other branch"},
-        {"Relatorios.Alunos.EA031SemFaltas", "items 1-3 of issue 17, other branch"}, {"Relatorios.Alunos.EA031_PautaFrequencia_cAlinea", "items 1-3 of issue 17, other branch"}, {"Relatorios.Alunos.EB202", "items 1-3 of issue 17, other branch"}, {"Relatorios.Alunos.AN28", "items 1-3 of issue 17, other branch"},
-        {"Relatorios.Alunos.EB056", "items 1-3 of issue 17, other branch"}, {"Relatorios.Alunos.EB056_EX", "items 1-3 of issue 17, other branch"}, {"Relatorios.Alunos.EA016EX", "items 1-3 of issue 17, other branch"}, {"Relatorios.Alunos.EB174", "items 1-3 of issue 17, other branch"},
         {"Relatorios.Alunos.CEF002.Relatorio.New", "the constructor's NomeEscola is not read: the school's name comes from DadosComuns"},
         {"Relatorios.Alunos.EB094.Relatorio.New", "the first AddSource's values replace the constructor's in the one record"},
         {"Relatorios.Alunos.CEF003_CertificadoComNotas.Relatorio", "plain layout: the constructor's texts, the student's name and course are not bound"},
@@ -63,6 +55,8 @@ Public Class ReportsDataTests
         {"Relatorios.Alunos.Subreport_P004", "plain layout: the rows are not bound"},
         {"Relatorios.Alunos.AN22.Relatorio.SetToReport", "its item carries the photo; the document type prints from the constructor's TipoDocIdent"},
         {"Relatorios.Alunos.BaseEB219_P117.New", "its absence subreports show when mostraSubRptFaltas and mostraSubRptFaltasInjustificadas, False here"},
+        {"Relatorios.Alunos.CEF001.Relatorio.New", "the first AddSource's values replace the constructor's in the one record"},
+        {"Relatorios.Alunos.EB007.SetFormula(form).moral", "its subreport shows when SuprimeMoral is False; the form's default is True"},
         {"Relatorios.Alunos.CEF008eCEF007.Relatorio.New", "the first AddSource's values replace the constructor's in the one record"},
         {"Relatorios.Alunos.EB092.Relatorio.New", "the first AddSource's values replace the constructor's in the one record"},
         {"Relatorios.Alunos.EB048.New", "its column headers are GetCabecalho(...) expressions, which the text rendering prints as written"},
@@ -123,7 +117,7 @@ Public Class ReportsDataTests
         If cabecalho.Any() Then Assert.True(cabecalho.Any(Function(m) texto.Contains(m)), "none of the constructor's texts printed:" & vbLf & texto)
         ' A header row (SetCabecalhoDaTabela) is copied into the rows given before it, so each
         ' object is checked with the values it holds when the report prints.
-        For Each objeto In objetos.Where(Function(o) Not Pendentes.ContainsKey(nome & "." & o.Item1.Split("("c)(0)))
+        For Each objeto In objetos.Where(Function(o) Not Pendentes.ContainsKey(nome & "." & o.Item1.Split("("c)(0)) AndAlso Not Pendentes.ContainsKey(nome & "." & o.Item1))
             Dim textos = objeto.Item2.GetType().GetProperties().Where(Function(p) p.PropertyType Is GetType(String) AndAlso p.GetIndexParameters().Length = 0).
                 ToDictionary(Function(p) p.Name, Function(p) CStr(p.GetValue(objeto.Item2)))
             Dim marcados = textos.Values.Where(Function(v) v IsNot Nothing AndAlso v.StartsWith("«")).ToList()
