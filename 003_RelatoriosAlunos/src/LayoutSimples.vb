@@ -49,11 +49,11 @@ Friend Module LayoutSimples
     End Sub
 
     ''' <summary>
-    ''' The report's own fields that no declared box shows: a box each, added to the section, the
-    ''' legend (HTML) in an HtmlTextBox; a signature is hidden while the report's flag for it holds
-    ''' (EscondeSecretario, EscondeDT, EscondeDiretor).
+    ''' The report's own fields that no declared box shows: a box each, added to the section or
+    ''' panel, the legend (HTML) in an HtmlTextBox; a signature is hidden while the report's flag for
+    ''' it holds (EscondeSecretario, EscondeDT, EscondeDiretor).
     ''' </summary>
-    Friend Sub Campos(secao As ReportSectionBase, campos As IEnumerable(Of String))
+    Friend Sub Campos(secao As ReportItemBase, campos As IEnumerable(Of String))
         For Each campo In campos
             Dim caixa As TextItemBase = If(campo = "Legenda", New HtmlTextBox(), New TextBox())
             caixa.Name = "txt" & campo

@@ -253,6 +253,22 @@ Public Class RulesTests
         Next
     End Sub
 
+    ' Every text of the enrolment form prints (the phone contacts SetFormula joins), but for the
+    ' fields no control of the layout evidently shows (README).
+    <Fact>
+    Public Sub EBBM00PrintsEveryTextFieldOfTheEnrolmentForm()
+        Dim semLugar = {"NumProcesso", "NRSigo", "Observacoes", "TituloObservacoes", "IrmaoAFrequentar", "EscolaIrmao", "NomeIrmao", "AnoEscolaridadeIrmao", "IdadeIrmao", "AnoLectivoSeguinte", "AnoSeguinte", "Comentario"}
+        Dim form As New EBBM00.Formula With {.mostraLE = True}
+        Dim campos = GetType(EBBM00.Formula).GetProperties().Where(Function(p) p.PropertyType Is GetType(String) AndAlso Not semLugar.Contains(p.Name) AndAlso Not p.Name.StartsWith("ContactoTelefonico")).ToList()
+        For Each campo In campos
+            campo.SetValue(form, "[" & campo.Name & "]")
+        Next
+        Dim relatorio As New EBBM00()
+        relatorio.SetFormula(form, False)
+        Dim texto = TextRendering.Render(relatorio)
+        Assert.Empty(campos.Where(Function(c) Not texto.Contains("[" & c.Name & "]")).Select(Function(c) c.Name))
+    End Sub
+
     <Fact>
     Public Sub OficioAlunosPrintsTheLetterWithTheTextHeaderWhenNoImageIsGiven()
         Dim ods As New RelatorioOficioAlunos.ODS With {.NomeEscola = "Escola de Teste", .Assunto = "Faltas", .NomeAluno = "Rui Sousa", .Entidade = "Junta de Freguesia", .NossaReferencia = "42/2024", .DestinatarioEEouOutro = True}
