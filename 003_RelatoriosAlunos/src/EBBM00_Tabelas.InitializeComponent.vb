@@ -798,6 +798,28 @@ Partial Class EBBM00_Tabelas
         Me.groupToWhitePage.Items.Add(Me.SubReportQuestionario)
         Me.Groups.Add(New Telerik.Reporting.Group() With {.Name = "grupoQuestionario", .GroupFooter = Me.groupToWhitePage})
         Me.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.grpEnsinoArticulado, Me.groupFooterSection8, Me.groupHeaderSection11, Me.groupFooterSection10, Me.grpCursoPretendido, Me.groupFooterSection11, Me.grpDisciplinasSec, Me.groupFooterSection12, Me.groupHeaderSection4, Me.groupFooterSection21, Me.groupHeaderSection5, Me.groupFooterSection22, Me.grpSituacaoUltMatricula, Me.GroupOutrosDados, Me.ReportHeaderSection1, Me.PageHeaderSection1, Me.groupFooterSection9, Me.groupHeaderSection10, Me.groupFooterSection19, Me.groupHeaderSection20, Me.groupFooterSection16, Me.grpMudancaEscolaExtra, Me.groupFooterSection20, Me.groupHeaderSection21, Me.groupFooterSection18, Me.groupHeaderSection19, Me.groupFooterSection17, Me.groupHeaderSection18, Me.groupFooterSection15, Me.groupHeaderSection16, Me.groupFooterSection14, Me.groupHeaderSection15, Me.groupFooterSection13, Me.groupHeaderSection14, Me.detail, Me.pageFooterSection1, Me.groupHeaderSection, Me.groupFooterSection, Me.groupHeaderSection1, Me.groupFooterSection1, Me.grpAEC, Me.grpSaidaEscola, Me.groupFooterSection4, Me.grpAutorizacaoSaidaExtra, Me.groupFooterSection5, Me.groupToWhitePage, Me.groupFooterSection3, Me.groupFooterSection2, Me.grpTransferencia, Me.groupHeaderSection2})
+        ' Each enrolment field in the panel named after it, as in EBBM00; a field whose panel this layout
+        ' lacks goes in the detail, which holds the items of every section here (grpCursoPretendido, grpTransferencia, grpDisciplinasSec, grpAEC, grpSaidaEscola, grpEnsinoArticulado, GroupOutrosDados); the footer texts in the footer.
+        For Each painel In New Dictionary(Of Telerik.Reporting.ReportItemBase, String) From {
+                {Me.PNome, "NomeAluno"}, {Me.PNascido, "DataNascimento Naturalidade"}, {Me.PNDoc, "NumBI"}, {Me.PDataValidade, "DataValidade"},
+                {Me.PNiSS, "NISS"}, {Me.PNIF, "NIF"}, {Me.PPAi, "NomePai"}, {Me.PMae, "NomeMae"},
+                {Me.PMorada, "ResidenciaAluno"}, {Me.PCP, "CodigoPostal"}, {Me.PTelefone, "ContactoTelefonicoAluno"}, {Me.PEmail, "Email"},
+                {Me.PNomeEE, "NomeEE"}, {Me.PParantesco, "Parentesco"}, {Me.PMoradaEE, "MoradaEE"}, {Me.PEmailEE, "EmailEE"},
+                {Me.PNifEE, "NifEE"}, {Me.PTelefEE, "ContactoTelefonicoEE"}, {Me.PTelefoneAluno, "TelefoneAlunoAct"}, {Me.PDocAluno, "NumBIAct"},
+                {Me.PDataValiDocAlunoAct, "DataValidadeAct"}, {Me.PEmailAlunoAct, "EmailAlunoAct"}, {Me.pOfertaEscola, "OfertaEscola1 OfertaEscola2 OfertaEscola3"},
+                {Me.pLeII, "TemFrances TemEspanhol TemAlemao"}, {Me.pAEC, "TemAtivEnriqEscolar NaoTemAtivEnriqEscolar"}, {Me.pageFooterSection1, "TituloTextoRodape TextoRodape"},
+                {Me.detail, "Curso10Ano1 Curso10Ano2 Curso10Ano3 Curso10Ano4 LinguaEstrangeira10Ano NomeEscola1 NomeEscola2 NomeEscola3 NomeEscola4 NomeEscola5 Disciplina1 Disciplina2 Disciplina3 ObservacoesDisSec " &
+                    "TemRelCatolica TemRelOutraConfissao NomeOutraConfissao NaoTemOutraConfissao HoraAlmoco HoraAlmocoSegunda HoraAlmocoTerca HoraAlmocoQuarta HoraAlmocoQuinta HoraAlmocoSexta HoraAlmocoSabado " &
+                    "Livre UltimoTempo Furos Intervalos Acompanhado TemEnsinoArticulado AreaArticulado TemBoletimVacAtual NaoTemBoletimVacAtual"}}
+            LayoutSimples.Campos(painel.Key, painel.Value.Split(" "c))
+        Next
+        Me.txt_MoradaAlunoAtualizacao.Value = "= Fields.ResidenciaAlunoAct"
+        Me.txt_TelefoneAlunoAtualizacao.Value = "= Fields.ContactoTelefonicoAtualizacaoDadosAluno"
+        Me.tbl.Bindings.Add(New Telerik.Reporting.Binding("DataSource", "= Fields.DisciplinasDesejadasSecundario"))
+        Me.pNEE.Items.Add(New Telerik.Reporting.CheckBox With {.Name = "chkNEE", .Value = "= Fields.NEE"})
+        Me.PB_Fotografia.Value = "= Fields.Foto"
+        Me.txtIDRelatorio.Value = "= Fields.Id"
+        LayoutSimples.Colunas(Me.tbl, {"Disciplina", "Ano10", "Ano11", "Ano12", "Exame", "Final"}, celulas:={Me.txtPriCol, Me.txtSegCol, Me.txtTerCol, Me.txtQuaCol, Me.txtQuiCol, Nothing})
         Me.Name = "EBBM00_Tabelas"
         CType(Me, System.ComponentModel.ISupportInitialize).EndInit()
     End Sub
