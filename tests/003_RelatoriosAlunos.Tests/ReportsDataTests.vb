@@ -43,12 +43,8 @@ Public Class ReportsDataTests
         {"Relatorios.Alunos.EB234.AddSourceToPerfilDominios", "its rows join a subject by Disc1, which the generated values never share"},
         {"Relatorios.Alunos.CEF002.Relatorio.New", "the constructor's NomeEscola is not read: the school's name comes from DadosComuns"},
         {"Relatorios.Alunos.EB094.Relatorio.New", "the first AddSource's values replace the constructor's in the one record"},
-        {"Relatorios.Alunos.CEF003_CertificadoComNotas.Relatorio", "plain layout: the constructor's texts, the student's name and course are not bound"},
-        {"Relatorios.Alunos.EB015.Relatorio", "plain layout: the student's data (SetToReport's item) is not bound"},
-        {"Relatorios.Alunos.EB086", "plain layout (Controls): only the first row prints"},
-        {"Relatorios.Alunos.EB164.Relatorio", "plain layout: the rows' Nome is not bound"},
-        {"Relatorios.Alunos.EB186.Relatorio", "plain layout: SetToReport's item is not bound"},
-        {"Relatorios.Alunos.EB186_footer1.Relatorio", "plain layout: SetToReport's item is not bound"},
+        {"Relatorios.Alunos.CEF003_CertificadoComNotas.Relatorio.New", "the first AddSource's values replace the constructor's in the one record"},
+        {"Relatorios.Alunos.EB086.AddSource(items)[1]", "the second row does not print in the text rendering: Table1, in the group header, is bound to = ReportItem.DataObject (the group's rows), which the stand-in gives as the first row"},
         {"Relatorios.Alunos.RelatorioEB135_RFPAD.Relatorio", "plain layout: ListaDistribAvaliacoesPAluno is not bound"},
         {"Relatorios.Alunos.S003F.Relatorio", "plain layout: SetToReport's item and its Niveis are not bound"},
         {"Relatorios.Alunos.S15", "plain layout: the student's name (NomeAluno) is not bound"},
@@ -114,7 +110,7 @@ Public Class ReportsDataTests
         For Each outro In outros
             Assert.True(outro.Value.Any(Function(m) texto.Contains(m)), outro.Key & " printed none of its " & outro.Value.Count & " values:" & vbLf & texto)
         Next
-        If cabecalho.Any() Then Assert.True(cabecalho.Any(Function(m) texto.Contains(m)), "none of the constructor's texts printed:" & vbLf & texto)
+        If cabecalho.Any() AndAlso Not Pendentes.ContainsKey(nome & ".New") Then Assert.True(cabecalho.Any(Function(m) texto.Contains(m)), "none of the constructor's texts printed:" & vbLf & texto)
         ' A header row (SetCabecalhoDaTabela) is copied into the rows given before it, so each
         ' object is checked with the values it holds when the report prints.
         For Each objeto In objetos.Where(Function(o) Not Pendentes.ContainsKey(nome & "." & o.Item1.Split("("c)(0)) AndAlso Not Pendentes.ContainsKey(nome & "." & o.Item1))

@@ -1,7 +1,9 @@
 ' Plain layout: no designer part of this report holds InitializeComponent, so each declared
 ' control is created here, named and placed in its section. The 17 panels of three boxes are the
 ' Formula's 17 subject slots (six Sc, three C, six T, two P, by panel number), each showing the
-' subject, its hours and its CF; the two pictures show the Formula's two images.
+' subject, its hours and its CF; the two pictures show the Formula's two images. The Formula's
+' other texts (the school, the report, the student, the course, the components' CF and the final
+' mark) get a box each, which no declared name shows.
 Namespace Relatorios.Alunos.CEF003_CertificadoComNotas
 Partial Class Relatorio
     Private Sub InitializeComponent()
@@ -302,6 +304,7 @@ Partial Class Relatorio
         Me.PictureBox1.Bindings.Add(New Telerik.Reporting.Binding("Value", "=Fields.ImagemEscola"))
         Me.PictureBox2.Bindings.Add(New Telerik.Reporting.Binding("Value", "=Fields.ImagemRodape"))
         Me.detail.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.TextBox2, Me.TextBox3, Me.TextBox1, Me.TextBox83, Me.TextBox44, Me.TextBox40, Me.TextBox18, Me.TextBox17, Me.TextBox16, Me.TextBox65, Me.TextBox64, Me.TextBox63, Me.TextBox62, Me.TextBox85, Me.TextBox84, Me.TextBox70, Me.TextBox71, Me.TextBox72, Me.TextBox75, Me.TextBox76, Me.TextBox79, Me.PictureBox1, Me.Shape1, Me.Shape2, Me.PictureBox2, Me.PanelModulos, Me.TextBox78, Me.TableModulos, Me.TextBox81, Me.TextBox88, Me.TextBox80, Me.TextBox87, Me.TextBox86, Me.TextBox82, Me.Panel1, Me.Panel2, Me.TextBox73, Me.TextBox25, Me.Panel3, Me.TextBox74, Me.TextBox38, Me.Panel4, Me.TextBox39, Me.Panel5, Me.TextBox61, Me.TextBox43, Me.Panel6, Me.TextBox19, Me.TextBox26, Me.TextBox53, Me.Panel7, Me.TextBox20, Me.TextBox27, Me.TextBox52, Me.Panel8, Me.TextBox21, Me.TextBox28, Me.TextBox51, Me.Panel9, Me.TextBox22, Me.TextBox29, Me.TextBox50, Me.Panel10, Me.TextBox23, Me.TextBox30, Me.TextBox49, Me.Panel11, Me.TextBox24, Me.TextBox31, Me.TextBox48, Me.Panel12, Me.TextBox32, Me.TextBox35, Me.TextBox47, Me.Panel13, Me.TextBox33, Me.TextBox36, Me.TextBox46, Me.Panel14, Me.TextBox34, Me.TextBox37, Me.TextBox45, Me.Panel21, Me.TextBox41, Me.TextBox42, Me.TextBox60, Me.Panel22, Me.TextBox66, Me.TextBox69, Me.TextBox68, Me.Panel15, Me.Panel23, Me.TextBox4, Me.TextBox10, Me.TextBox54, Me.Panel16, Me.TextBox5, Me.TextBox11, Me.TextBox55, Me.Panel17, Me.TextBox6, Me.TextBox12, Me.TextBox56, Me.Panel18, Me.TextBox7, Me.TextBox13, Me.TextBox57, Me.Panel19, Me.TextBox8, Me.TextBox14, Me.TextBox58, Me.Panel20, Me.TextBox9, Me.TextBox15, Me.TextBox59, Me.TextBox67, Me.TextBox77})
+        LayoutSimples.Campos(Me.detail, GetType(Formula).GetProperties().Where(Function(p) p.PropertyType Is GetType(String) AndAlso Not p.Name.Contains("Disc")).Select(Function(p) p.Name))
         Me.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.pageHeaderSection1, Me.detail, Me.pageFooterSection1})
         Me.Name = "Relatorio"
         CType(Me, System.ComponentModel.ISupportInitialize).EndInit()

@@ -1,6 +1,6 @@
 ' Plain layout: no designer part of this report holds InitializeComponent, so each declared
 ' control is created here, named, placed in its section and, where its name shows a data field,
-' bound to it.
+' bound to it. The student's texts (SetToReport's item) get a box each, which no declared name shows.
 Namespace Relatorios.Alunos.EB015
 Partial Class Relatorio
     Private Sub InitializeComponent()
@@ -327,6 +327,7 @@ Partial Class Relatorio
         LayoutSimples.Colunas(Me.Table1, {"AnoEscolaridade", "AnoLectivo", "EstabelecimentoEnsino", "ProfessorFrequencia", "FaltasDadas", "ResultadoFinal", "DiretorEscola"})
         Me.Table2.Bindings.Add(New Telerik.Reporting.Binding("DataSource", "= Fields.AvaliacoesAnuais"))
         LayoutSimples.Colunas(Me.Table2, {"Disciplina", "AnoEscolar", "Ano", "Turma", "PrimeiroPeriodo", "SegundoPeriodo", "TerceiroPeriodo", "CE1", "CI1", "FT1", "FI1"})
+        LayoutSimples.Campos(Me.detail, GetType(Formula).GetProperties().Where(Function(p) p.PropertyType Is GetType(String)).Select(Function(p) p.Name))
         Me.Name = "Relatorio"
         CType(Me, System.ComponentModel.ISupportInitialize).EndInit()
     End Sub

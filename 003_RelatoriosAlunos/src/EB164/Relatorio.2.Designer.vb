@@ -285,7 +285,7 @@ Partial Public Class Relatorio
         Me.TextBox80.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(8.0R)
         Me.TextBox80.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.TextBox80.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
-        Me.TextBox80.Value = "= Fields.Disc_3_3P"
+        Me.TextBox80.Value = "= Fields.Disc_2_3P"
         '
         'TextBox81
         '

@@ -1,6 +1,6 @@
 ' Plain layout: no designer part of this report holds InitializeComponent, so each declared
 ' control is created here, named, placed in its section and, where its name shows a data field,
-' bound to it.
+' bound to it. The student's texts (SetToReport's item) get a box each, which no declared name shows.
 Namespace Relatorios.Alunos.EB186
 Partial Class Relatorio
     Private Sub InitializeComponent()
@@ -44,6 +44,7 @@ Partial Class Relatorio
         Me.txtCicloEnsino.Name = "txtCicloEnsino"
         Dim detail As New Telerik.Reporting.DetailSection() With {.Name = "detail"}
         detail.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.TextBox87, Me.TextBox88, Me.TextBox89, Me.TextBox90, Me.TextBox91, Me.TextBox92, Me.TextBox93, Me.SubReport1, Me.SubReport2, Me.txtIDRelatorio, Me.TextBox13, Me.TextBox3, Me.TextBox4, Me.TextBox5, Me.TextBox6, Me.txtCicloEnsino})
+        LayoutSimples.Campos(detail, GetType(Formula).GetProperties().Where(Function(p) p.PropertyType Is GetType(String)).Select(Function(p) p.Name))
         Me.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.ReportHeaderSection1, Me.PageFooterSection1, detail})
         Me.Name = "Relatorio"
         CType(Me, System.ComponentModel.ISupportInitialize).EndInit()

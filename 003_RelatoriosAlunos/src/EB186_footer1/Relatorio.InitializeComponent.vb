@@ -1,6 +1,6 @@
 ' Plain layout: no designer part of this report holds InitializeComponent, so each declared
 ' control is created here, named, placed in its section and, where its name shows a data field,
-' bound to it.
+' bound to it. The certificate's own texts get a box each, which no declared name shows.
 Namespace Relatorios.Alunos.EB186_footer1
 Partial Class Relatorio
     Private Sub InitializeComponent()
@@ -282,6 +282,7 @@ Partial Class Relatorio
         LayoutSimples.Colunas(Me.Table1, {"Disciplina"}.Concat(Enumerable.Range(1, 4).SelectMany(Function(i) {"1p", "2p", "3p", "cp", "cf", "faltas_ft", "faltas_fi", "situacaoFinal"}.Select(Function(c) "AnoLetivo" & i & "_" & c))), Function(campo) If(campo.EndsWith("_1p"), "= Fields." & campo.Replace("_1p", "_AnoLetivo"), ""))
         Me.Table3.Bindings.Add(New Telerik.Reporting.Binding("DataSource", "= Fields.TransferenciasEntreEstabelecimento"))
         LayoutSimples.Colunas(Me.Table3, {"j", "data", "anoletivo", "localidade"})
+        LayoutSimples.Campos(Me.detail, {"Observacoes", "Certificado_Data", "k", "h", "Livro", "Folhas", "Termo"})
         Me.Name = "Relatorio"
         CType(Me, System.ComponentModel.ISupportInitialize).EndInit()
     End Sub
