@@ -3,7 +3,8 @@
 // item's value, one line per item (a table prints one line per row, cells joined by " | ").
 // Plain "= Fields.A.B" paths (and "= ReportItem.DataObject[.A.B]", the same row) and "{Fields.A.B}" or "{=Fields.A.B}"
 // inside text are resolved against the data
-// (the detail section once per row; a field the data lacks prints empty); any other expression is printed as written. Bindings with a
+// (the detail section once per row; a field the data lacks prints empty; a table or graph in a group's header or footer
+// bound to "= ReportItem.DataObject" takes the rows of that group instance); any other expression is printed as written. Bindings with a
 // plain Fields path are applied, and ItemDataBinding/ItemDataBound are raised for text items.
 // It is not a renderer: no layout, no pages, no PDF.
 using System;
@@ -40,25 +41,46 @@ namespace Telerik.Reporting
             foreach (var s in sections.OfType<ReportHeaderSection>()) RenderSection(s, first, sb, indent);
 
             var groups = report.Groups.ToList();
-            object[] keys = null;
-            object previous = null;
-            foreach (var row in rows)
+            var outer = scope;
+            scope = null;
+            var allKeys = rows.Select(row => groups.Select(g => (object)string.Join("\u0001", g.Groupings.Select(x => Text(Evaluate(x.Expression, row))))).ToArray()).ToList();
+            // The rows of the instance of group `level` that holds row r: the run of rows around r
+            // that share its keys down to that level.
+            Func<int, int, List<object>> instance = (r, level) =>
             {
-                var rowKeys = groups.Select(g => (object)string.Join("\u0001", g.Groupings.Select(x => Text(Evaluate(x.Expression, row))))).ToArray();
+                Func<int, bool> same = k => Enumerable.Range(0, level + 1).All(i => Equals(allKeys[k][i], allKeys[r][i]));
+                int from = r, to = r;
+                while (from > 0 && same(from - 1)) from--;
+                while (to + 1 < rows.Count && same(to + 1)) to++;
+                return rows.GetRange(from, to - from + 1);
+            };
+            for (int r = 0; r < rows.Count; r++)
+            {
                 int changed = 0;
-                while (keys != null && changed < groups.Count && Equals(keys[changed], rowKeys[changed])) changed++;
-                if (keys != null)
-                    for (int i = groups.Count - 1; i >= changed; i--) RenderSection(groups[i].GroupFooter, previous, sb, indent);
-                for (int i = changed; i < groups.Count; i++) RenderSection(groups[i].GroupHeader, row, sb, indent);
-                foreach (var s in sections.OfType<DetailSection>()) RenderSection(s, row, sb, indent);
-                keys = rowKeys;
-                previous = row;
+                while (r > 0 && changed < groups.Count && Equals(allKeys[r - 1][changed], allKeys[r][changed])) changed++;
+                if (r > 0)
+                    for (int i = groups.Count - 1; i >= changed; i--) RenderGroupSection(groups[i].GroupFooter, rows[r - 1], instance(r - 1, i), sb, indent);
+                for (int i = changed; i < groups.Count; i++) RenderGroupSection(groups[i].GroupHeader, rows[r], instance(r, i), sb, indent);
+                foreach (var s in sections.OfType<DetailSection>()) RenderSection(s, rows[r], sb, indent);
             }
-            if (keys == null) foreach (var g in groups) RenderSection(g.GroupHeader, null, sb, indent);
-            for (int i = groups.Count - 1; i >= 0; i--) RenderSection(groups[i].GroupFooter, last, sb, indent);
+            if (rows.Count == 0) foreach (var g in groups) RenderSection(g.GroupHeader, null, sb, indent);
+            for (int i = groups.Count - 1; i >= 0; i--) RenderGroupSection(groups[i].GroupFooter, last, rows.Count > 0 ? instance(rows.Count - 1, i) : rows, sb, indent);
+            scope = outer;
 
             foreach (var s in sections.OfType<ReportFooterSection>()) RenderSection(s, last, sb, indent);
             foreach (var s in sections.OfType<PageFooterSection>()) RenderSection(s, first, sb, indent);
+        }
+
+        /// <summary>The group section being rendered: its row (the instance's first or last) and
+        /// the instance's rows, which "= ReportItem.DataObject" gives a data item placed in it.</summary>
+        [ThreadStatic] private static Tuple<object, List<object>> scope;
+
+        private static void RenderGroupSection(ReportSectionBase section, object row, List<object> rows, StringBuilder sb, string indent)
+        {
+            var outer = scope;
+            scope = Tuple.Create(row, rows);
+            RenderSection(section, row, sb, indent);
+            scope = outer;
         }
 
         private static void RenderSection(ReportSectionBase section, object row, StringBuilder sb, string indent)
@@ -139,6 +161,8 @@ namespace Telerik.Reporting
         private static void RenderTable(Table table, object row, StringBuilder sb, string indent)
         {
             var rows = table.DataSource == null ? new List<object> { row } : Rows(table.DataSource, row);
+            var outer = scope;
+            scope = null; // its cells' rows are its own
             var first = rows.FirstOrDefault();
             var headerLevels = new List<List<TableGroup>>();
             for (var level = table.ColumnGroups.ToList(); level.Count > 0; level = level.SelectMany(g => g.ChildGroups).ToList())
@@ -154,6 +178,7 @@ namespace Telerik.Reporting
             CollectLeaves(table.RowGroups, leaves);
             if (leaves.Count == 0 && table.Body.Rows.Count > 0) foreach (var r in rows) BodyRow(table, 0, r, new string[0], sb, indent);
             RenderRowGroups(table, table.RowGroups, rows, leaves, new List<string>(), sb, indent);
+            scope = outer;
         }
 
         private static void RenderRowGroups(Table table, IEnumerable<TableGroup> groups, List<object> rows, List<TableGroup> leaves, List<string> headers, StringBuilder sb, string indent)
@@ -221,6 +246,7 @@ namespace Telerik.Reporting
         /// <summary>Rows of a data source: each element of a list or table, or the object itself.</summary>
         private static List<object> Rows(object source, object parentRow)
         {
+            if (scope != null && parentRow != null && ReferenceEquals(source, scope.Item1) && ReferenceEquals(parentRow, scope.Item1)) return scope.Item2;
             if (source is ObjectDataSource ods)
             {
                 // A type given by its name is the designer's: its assembly is not the program's, no rows.

@@ -60,8 +60,6 @@ Public Class ReportsDataTests
         {"Relatorios.Alunos.CEF008eCEF007.Relatorio.New", "the first AddSource's values replace the constructor's in the one record"},
         {"Relatorios.Alunos.EB092.Relatorio.New", "the first AddSource's values replace the constructor's in the one record"},
         {"Relatorios.Alunos.EB048.New", "its column headers are GetCabecalho(...) expressions, which the text rendering prints as written"},
-        {"Relatorios.Alunos.EB188_AgendaTurma.Relatorio.SetToReport", "the second row of a day does not print in the text rendering (Table1 inside the Data group); not traced further"},
-        {"Relatorios.Alunos.EB200.New", "the second row does not print in the text rendering (Table2 bound to = ReportItem.DataObject, grouped by Turma and student); not traced further"},
         {"Relatorios.Alunos.EB203_FaltasPorMotivo.Relatorio_Alunos.SetCabecalhoDaTabela", "a column heads the box of its Ordem (1 to 31); the generated columns have Ordem 0"},
         {"Relatorios.Alunos.EB203_FaltasPorMotivo.Relatorio_Turmas.SetCabecalhoDaTabela", "a column heads the box of its Ordem (1 to 31); the generated columns have Ordem 0"},
         {"Relatorios.Alunos.Subreport_EB203.SetCabecalhoDaTabela", "a column heads the box of its Ordem (1 to 31); the generated columns have Ordem 0"},
