@@ -65,7 +65,7 @@ Friend Module LayoutSimples
     End Sub
 
     ''' <summary>A rule that hides its item while the report's field holds the value.</summary>
-    Private Function Esconde(campo As String, valor As String) As Drawing.FormattingRule
+    Friend Function Esconde(campo As String, valor As String) As Drawing.FormattingRule
         Dim regra As New Drawing.FormattingRule()
         regra.Filters.Add(New Filter("= Fields." & campo, FilterOperator.Equal, valor))
         regra.Style.Visible = False

@@ -237,6 +237,18 @@ Partial Class S15
         Me.Group3.GroupFooter = Me.GroupFooterSection3
         Me.Groups.AddRange(New Telerik.Reporting.Group() {Me.Group1, Me.Group2, Me.Group3})
         Me.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.pageHeaderSection1, Me.detail, Me.pageFooterSection1, Me.ReportHeaderSection1, Me.GroupFooterSection1, Me.GroupHeaderSection1, Me.GroupFooterSection2, Me.GroupHeaderSection2, Me.GroupFooterSection3, Me.GroupHeaderSection3, Me.ReportFooterSection1, Me.groupHeaderSection})
+        ' No declared control's name shows a field but the panels' (the panels New hides when their
+        ' field is blank): the student's fields (the first row's, which New seeds) in the report
+        ' header, each of those panels' in its panel, Transita hidden unless MostraTransita; each
+        ' subject row in the detail.
+        For Each painel In New Dictionary(Of Telerik.Reporting.Panel, String) From {
+                {Me.PanelEncEducacao, "EncEducacao"}, {Me.PanelMorada, "Morada"}, {Me.PanelLocalidade, "Localidade"}, {Me.PanelCodigoPostal, "CodPostal"}}
+            painel.Key.Items.Add(New Telerik.Reporting.TextBox With {.Name = "txt" & painel.Value, .Value = "= Fields." & painel.Value})
+            Me.ReportHeaderSection1.Items.Add(painel.Key)
+        Next
+        LayoutSimples.Campos(Me.ReportHeaderSection1, {"NomeAluno", "NumProcesso", "Ano", "Turma", "Nivel", "MedidasApoio", "ApreciacaoGlobal", "Transita"})
+        Me.ReportHeaderSection1.Items("txtTransita").ConditionalFormatting.Add(LayoutSimples.Esconde("MostraTransita", "False"))
+        LayoutSimples.Campos(Me.detail, {"Disciplina", "Nota3P", "CIF", "EX", "CFD", "SIT", "A_Previstas", "A_Dadas", "A_Assistidas", "F_Justificadas", "F_Injustificadas", "F_Total"})
         Me.Name = "S15"
         CType(Me, System.ComponentModel.ISupportInitialize).EndInit()
     End Sub

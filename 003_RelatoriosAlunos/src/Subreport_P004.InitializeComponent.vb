@@ -1919,6 +1919,10 @@ Partial Class Subreport_P004
         Me.Group4.GroupFooter = Me.groupFooterSection4
         Me.Groups.AddRange(New Telerik.Reporting.Group() {Me.Group1, Me.Group4})
         Me.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.groupHeaderSection, Me.groupFooterSection, Me.groupHeaderSection3, Me.groupFooterSection3, Me.groupHeaderSection1, Me.groupFooterSection1, Me.PageFooterSection1, Me.ReportHeaderSection1, Me.PageHeaderSection1, Me.detail, Me.GroupFooterSection9, Me.GroupHeaderSection9, Me.GroupHeaderSection6, Me.GroupFooterSection6, Me.groupHeaderSection4, Me.groupFooterSection4, Me.groupHeaderSection2, Me.groupFooterSection2, Me.groupHeaderSection5, Me.groupFooterSection5})
+        ' The students' rows (the Source's DataSource, which AddSource fills) in Table1, the table the
+        ' detail section holds, each field of a row in a column.
+        Me.Table1.Bindings.Add(New Telerik.Reporting.Binding("DataSource", "= Fields.DataSource"))
+        LayoutSimples.Colunas(Me.Table1, {"NumOrdem", "ASE", "NEE", "Repetente", "Nome", "Idade", "NumProcesso"}.Concat(Enumerable.Range(1, 28).Select(Function(i) "Disc" & i)))
         Me.Name = "Subreport_P004"
         CType(Me, System.ComponentModel.ISupportInitialize).EndInit()
     End Sub

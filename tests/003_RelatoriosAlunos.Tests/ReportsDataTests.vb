@@ -29,7 +29,8 @@ Public Class ReportsDataTests
     ' designer part is missing and the generated one binds no row fields, so the rows do not print.
     ' A key of a report and one of its methods (New for the constructor) leaves out only the data
     ' given through that method, which the reason says the report does not show; a key of a
-    ' report and a data object's place (SetFormula(form).moral) leaves out only that object.
+    ' report and a data object's place (SetFormula(form).moral) leaves out only that object, or a
+    ' list's rows (SetToReport(item).Niveis).
     Friend Shared ReadOnly Pendentes As New Dictionary(Of String, String) From {
         {"Relatorios.Alunos.SubEB216_Horario", "its hours must be times: RulesTests"}, {"Relatorios.Alunos.EB216.RelatorioEB216", "its hours must be times: RulesTests"},
                 {"Relatorios.Alunos.RelatorioOficioAlunos.Relatorio", "its data comes through ODS.Imprime.lv: RulesTests"},
@@ -49,10 +50,8 @@ Public Class ReportsDataTests
         {"Relatorios.Alunos.EB164.Relatorio", "plain layout: the rows' Nome is not bound"},
         {"Relatorios.Alunos.EB186.Relatorio", "plain layout: SetToReport's item is not bound"},
         {"Relatorios.Alunos.EB186_footer1.Relatorio", "plain layout: SetToReport's item is not bound"},
-        {"Relatorios.Alunos.RelatorioEB135_RFPAD.Relatorio", "plain layout: ListaDistribAvaliacoesPAluno is not bound"},
-        {"Relatorios.Alunos.S003F.Relatorio", "plain layout: SetToReport's item and its Niveis are not bound"},
-        {"Relatorios.Alunos.S15", "plain layout: the student's name (NomeAluno) is not bound"},
-        {"Relatorios.Alunos.Subreport_P004", "plain layout: the rows are not bound"},
+        {"Relatorios.Alunos.S003F.Relatorio.SetToReport(item).Niveis", "the statistics show when MostraEstatistica, False here"},
+        {"Relatorios.Alunos.S15.New", "the first AddSource's values replace the constructor's in the one record"},
         {"Relatorios.Alunos.AN22.Relatorio.SetToReport", "its item carries the photo; the document type prints from the constructor's TipoDocIdent"},
         {"Relatorios.Alunos.BaseEB219_P117.New", "its absence subreports show when mostraSubRptFaltas and mostraSubRptFaltasInjustificadas, False here"},
         {"Relatorios.Alunos.CEF001.Relatorio.New", "the first AddSource's values replace the constructor's in the one record"},
@@ -115,7 +114,7 @@ Public Class ReportsDataTests
         If cabecalho.Any() Then Assert.True(cabecalho.Any(Function(m) texto.Contains(m)), "none of the constructor's texts printed:" & vbLf & texto)
         ' A header row (SetCabecalhoDaTabela) is copied into the rows given before it, so each
         ' object is checked with the values it holds when the report prints.
-        For Each objeto In objetos.Where(Function(o) Not Pendentes.ContainsKey(nome & "." & o.Item1.Split("("c)(0)) AndAlso Not Pendentes.ContainsKey(nome & "." & o.Item1))
+        For Each objeto In objetos.Where(Function(o) Not Pendentes.ContainsKey(nome & "." & o.Item1.Split("("c)(0)) AndAlso Not Pendentes.ContainsKey(nome & "." & o.Item1.Split("["c)(0)))
             Dim textos = objeto.Item2.GetType().GetProperties().Where(Function(p) p.PropertyType Is GetType(String) AndAlso p.GetIndexParameters().Length = 0).
                 ToDictionary(Function(p) p.Name, Function(p) CStr(p.GetValue(objeto.Item2)))
             Dim marcados = textos.Values.Where(Function(v) v IsNot Nothing AndAlso v.StartsWith("«")).ToList()

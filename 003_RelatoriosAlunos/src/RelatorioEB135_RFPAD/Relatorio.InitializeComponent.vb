@@ -220,6 +220,14 @@ Partial Class Relatorio
         Me.TextBox82.Name = "TextBox82"
         Me.detail.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.TextBox84, Me.TextBox86, Me.TextBox88, Me.TextBox90, Me.TextBox92, Me.TextBox94, Me.TextBox96, Me.TextBox98, Me.TextBox100, Me.TextBox102, Me.TextBox104, Me.TextBox116, Me.TextBox79, Me.txtTurma1, Me.txtTurma2, Me.txtTurma3, Me.txtTurma4, Me.txtTurma5, Me.txtTurma6, Me.txtTurma7, Me.txtTurma8, Me.txtTurma9, Me.txtTurma10, Me.txtTurma11, Me.txtTurma12, Me.TextBox115, Me.TextBox4, Me.pbLogoCentral, Me.txtNomeEscola, Me.TextBox3, Me.TextBox78, Me.Table11, Me.Panel17, Me.TextBox293, Me.TextBox297, Me.TextBox298, Me.Panel1, Me.TextBox9, Me.TextBox10, Me.TextBox11, Me.TextBox8, Me.TextBox77, Me.TextBox18, Me.TextBox61, Me.TextBox76, Me.TextBox301, Me.TextBox302, Me.TextBox300, Me.TextBox306, Me.TextBox307, Me.Table4, Me.TextBox59, Me.TextBox105, Me.TextBox106, Me.TextBox107, Me.TextBox108, Me.TextBox109, Me.TextBox110, Me.TextBox111, Me.TextBox112, Me.TextBox113, Me.TextBox114, Me.TextBox117, Me.TextBox118, Me.TextBox119, Me.TextBox120, Me.txtTurma13, Me.txtTurma14, Me.txtTurma15, Me.txtTurma16, Me.txtTurma17, Me.txtTurma18, Me.txtTurma19, Me.txtTurma20, Me.txtTurma21, Me.txtTurma22, Me.txtTurma23, Me.txtTurma24, Me.TextBox133, Me.txtTelfEscola, Me.txtFaxEscola, Me.txtEmailEscola, Me.txtMoradaEscola, Me.txtIDRelatorio, Me.txtImpresso, Me.TextBox1, Me.Subreport_DistribuicaoAvaliacoesPorDisciplina, Me.Subreport_AnaliseInsucessoQualidadeSucessoPorDisciplina, Me.Subreport_GraficoAvaliacao, Me.Table3, Me.TextBox80, Me.TextBox82})
         Me.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.pageHeaderSection1, Me.detail, Me.pageFooterSection1, Me.groupHeaderSection, Me.groupFooterSection, Me.groupHeaderSection1, Me.groupFooterSection1, Me.groupHeaderSection2, Me.groupFooterSection2, Me.groupHeaderSection3, Me.groupFooterSection3, Me.groupHeaderSection4, Me.groupFooterSection4, Me.ReportHeaderSection1})
+        ' The header fields and the students' rows as RelatorioEB135_RFP's designer binds the same controls.
+        Me.TextBox9.Value = "= Fields.Periodo"
+        Me.TextBox10.Value = "= Fields.NomeTurma"
+        Me.TextBox11.Value = "= Fields.AnoEscolar"
+        Me.TextBox297.Value = "= Fields.DiretorTurma"
+        Me.Table3.Bindings.Add(New Telerik.Reporting.Binding("DataSource", "= Fields.ListaDistribAvaliacoesPAluno"))
+        LayoutSimples.Colunas(Me.Table3, {"Aluno"}.Concat(Enumerable.Range(1, 24).Select(Function(i) "NotaDisc" & i)).Concat({"Media", "Negativas", "Faltas"}),
+                              celulas:={Me.TextBox80, Me.TextBox82, Me.TextBox84, Me.TextBox86, Me.TextBox88, Me.TextBox90, Me.TextBox92, Me.TextBox94, Me.TextBox96, Me.TextBox98, Me.TextBox100, Me.TextBox102, Me.TextBox104}.Concat(New Telerik.Reporting.TextBox(14) {}).ToArray())
         Me.Name = "Relatorio"
         CType(Me, System.ComponentModel.ISupportInitialize).EndInit()
     End Sub

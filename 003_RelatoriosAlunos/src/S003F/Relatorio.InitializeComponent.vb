@@ -1094,6 +1094,31 @@ Partial Class Relatorio
         Me.Table7.Bindings.Add(New Telerik.Reporting.Binding("DataSource", "= Fields.ListaDados"))
         LayoutSimples.Colunas(Me.Table7, {"NMatricula", "Nome"}.Concat(Enumerable.Range(1, 21).SelectMany(Function(i) {"FJ" & i, "FI" & i, "CF" & i})), Function(campo) If(campo Like "FJ#*", "= Fields.Disc" & campo.Substring(2), ""))
         Me.Name = "Relatorio"
+        ' The header, the signatures (a panel each, hidden by its Esconder* flag) and the statistics
+        ' (Niveis, shown when MostraEstatistica) as S003_PF's and S003_Sub_FinalSemAlineas' designers
+        ' bind the same controls.
+        Me.TextBox3.Value = "= Fields.NomeCurso"
+        Me.TextBox5.Value = "= Fields.Escola"
+        Me.txtAnoLetivo.Value = "{Fields.AnoLetivo} - {Fields.Periodo} / {Fields.Ano} - Turma {Fields.Turma} "
+        Me.TextBox129.Value = "Alunos - {Fields.NumeroAlunos}"
+        Me.TextBox132.Value = "= Fields.IDRelatorio"
+        Me.TextBox18.Value = "= Fields.Legenda"
+        Me.TextBox134.Value = "{Fields.OrgaoGestao}"
+        Me.TextBox25.Value = "{Fields.AssinaturaOrgaoGestao}"
+        Me.TextBox135.Value = "{Fields.Secretario}"
+        Me.TextBox21.Value = "{Fields.AssinaturaSecretario}"
+        Me.TextBox136.Value = "{Fields.DTNome}"
+        Me.TextBox19.Value = "{Fields.AssinaturaDT}"
+        Me.Panel2.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.TextBox134, Me.TextBox25})
+        Me.Panel3.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.TextBox135, Me.TextBox21})
+        Me.Panel4.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.TextBox136, Me.TextBox19})
+        Me.Panel2.ConditionalFormatting.Add(LayoutSimples.Esconde("EsconderOrgaoGestao", "True"))
+        Me.Panel3.ConditionalFormatting.Add(LayoutSimples.Esconde("EsconderSecretario", "True"))
+        Me.Panel4.ConditionalFormatting.Add(LayoutSimples.Esconde("EsconderDT", "True"))
+        Me.Table5.Bindings.Add(New Telerik.Reporting.Binding("DataSource", "= Fields.Niveis"))
+        LayoutSimples.Colunas(Me.Table5, {"Niveis"}.Concat(Enumerable.Range(1, 8).Select(Function(i) "Disc" & i)),
+                              celulas:={Me.TextBox590, Me.TextBox686, Me.TextBox689, Me.TextBox690, Me.TextBox691, Me.TextBox692, Me.TextBox693, Me.TextBox695, Me.TextBox694})
+        Me.Table5.ConditionalFormatting.Add(LayoutSimples.Esconde("MostraEstatistica", "False"))
         CType(Me, System.ComponentModel.ISupportInitialize).EndInit()
     End Sub
 End Class
