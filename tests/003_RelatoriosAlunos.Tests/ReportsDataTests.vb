@@ -29,7 +29,8 @@ Public Class ReportsDataTests
     ' designer part is missing and the generated one binds no row fields, so the rows do not print.
     ' A key of a report and one of its methods (New for the constructor) leaves out only the data
     ' given through that method, which the reason says the report does not show; a key of a
-    ' report and a data object's place (SetFormula(form).moral) leaves out only that object.
+    ' report and a data object's place (SetFormula(form).moral) leaves out only that object, or a
+    ' list's rows (SetToReport(item).Niveis).
     Friend Shared ReadOnly Pendentes As New Dictionary(Of String, String) From {
         {"Relatorios.Alunos.SubEB216_Horario", "its hours must be times: RulesTests"}, {"Relatorios.Alunos.EB216.RelatorioEB216", "its hours must be times: RulesTests"},
                 {"Relatorios.Alunos.RelatorioOficioAlunos.Relatorio", "its data comes through ODS.Imprime.lv: RulesTests"},
@@ -44,11 +45,8 @@ Public Class ReportsDataTests
         {"Relatorios.Alunos.CEF002.Relatorio.New", "the constructor's NomeEscola is not read: the school's name comes from DadosComuns"},
         {"Relatorios.Alunos.EB094.Relatorio.New", "the first AddSource's values replace the constructor's in the one record"},
         {"Relatorios.Alunos.CEF003_CertificadoComNotas.Relatorio.New", "the first AddSource's values replace the constructor's in the one record"},
-        {"Relatorios.Alunos.EB086.AddSource(items)[1]", "the second row does not print in the text rendering: Table1, in the group header, is bound to = ReportItem.DataObject (the group's rows), which the stand-in gives as the first row"},
-        {"Relatorios.Alunos.RelatorioEB135_RFPAD.Relatorio", "plain layout: ListaDistribAvaliacoesPAluno is not bound"},
-        {"Relatorios.Alunos.S003F.Relatorio", "plain layout: SetToReport's item and its Niveis are not bound"},
-        {"Relatorios.Alunos.S15", "plain layout: the student's name (NomeAluno) is not bound"},
-        {"Relatorios.Alunos.Subreport_P004", "plain layout: the rows are not bound"},
+        {"Relatorios.Alunos.S003F.Relatorio.SetToReport(item).Niveis", "the statistics show when MostraEstatistica, False here"},
+        {"Relatorios.Alunos.S15.New", "the first AddSource's values replace the constructor's in the one record"},
         {"Relatorios.Alunos.AN22.Relatorio.SetToReport", "its item carries the photo; the document type prints from the constructor's TipoDocIdent"},
         {"Relatorios.Alunos.BaseEB219_P117.New", "its absence subreports show when mostraSubRptFaltas and mostraSubRptFaltasInjustificadas, False here"},
         {"Relatorios.Alunos.CEF001.Relatorio.New", "the first AddSource's values replace the constructor's in the one record"},
@@ -56,8 +54,6 @@ Public Class ReportsDataTests
         {"Relatorios.Alunos.CEF008eCEF007.Relatorio.New", "the first AddSource's values replace the constructor's in the one record"},
         {"Relatorios.Alunos.EB092.Relatorio.New", "the first AddSource's values replace the constructor's in the one record"},
         {"Relatorios.Alunos.EB048.New", "its column headers are GetCabecalho(...) expressions, which the text rendering prints as written"},
-        {"Relatorios.Alunos.EB188_AgendaTurma.Relatorio.SetToReport", "the second row of a day does not print in the text rendering (Table1 inside the Data group); not traced further"},
-        {"Relatorios.Alunos.EB200.New", "the second row does not print in the text rendering (Table2 bound to = ReportItem.DataObject, grouped by Turma and student); not traced further"},
         {"Relatorios.Alunos.EB203_FaltasPorMotivo.Relatorio_Alunos.SetCabecalhoDaTabela", "a column heads the box of its Ordem (1 to 31); the generated columns have Ordem 0"},
         {"Relatorios.Alunos.EB203_FaltasPorMotivo.Relatorio_Turmas.SetCabecalhoDaTabela", "a column heads the box of its Ordem (1 to 31); the generated columns have Ordem 0"},
         {"Relatorios.Alunos.Subreport_EB203.SetCabecalhoDaTabela", "a column heads the box of its Ordem (1 to 31); the generated columns have Ordem 0"},
@@ -113,7 +109,7 @@ Public Class ReportsDataTests
         If cabecalho.Any() AndAlso Not Pendentes.ContainsKey(nome & ".New") Then Assert.True(cabecalho.Any(Function(m) texto.Contains(m)), "none of the constructor's texts printed:" & vbLf & texto)
         ' A header row (SetCabecalhoDaTabela) is copied into the rows given before it, so each
         ' object is checked with the values it holds when the report prints.
-        For Each objeto In objetos.Where(Function(o) Not Pendentes.ContainsKey(nome & "." & o.Item1.Split("("c)(0)) AndAlso Not Pendentes.ContainsKey(nome & "." & o.Item1))
+        For Each objeto In objetos.Where(Function(o) Not Pendentes.ContainsKey(nome & "." & o.Item1.Split("("c)(0)) AndAlso Not Pendentes.ContainsKey(nome & "." & o.Item1.Split("["c)(0)))
             Dim textos = objeto.Item2.GetType().GetProperties().Where(Function(p) p.PropertyType Is GetType(String) AndAlso p.GetIndexParameters().Length = 0).
                 ToDictionary(Function(p) p.Name, Function(p) CStr(p.GetValue(objeto.Item2)))
             Dim marcados = textos.Values.Where(Function(v) v IsNot Nothing AndAlso v.StartsWith("«")).ToList()
