@@ -63,7 +63,7 @@ Public Class ReportsDataTests
         {"Relatorios.Alunos.RelatorioA01C_SubTrimestral.SetToReport", "a table-only layout: the item's own texts are A01C's header"},
         {"Relatorios.Alunos.S003_Sub_FinalAlineas.SetToReport", "a table-only layout: the item's own texts are the header of the report around it"},
         {"Relatorios.Alunos.Report1.SetToReport", "SetToReport does not read its dados"},
-        {"Relatorios.Alunos.S003_PF.Relatorio.SetToReport", "the statistics (Niveis) show when MostraEstatistica, False here"},
+        {"Relatorios.Alunos.S003_PF.Relatorio.SetToReport(item).Niveis", "the statistics (Niveis) show when MostraEstatistica, False here"},
         {"Relatorios.Alunos.SEC002.Relatorio.SetToReport", "its body is written for the course type flagged (Cientifico, Artistico ...), none set here"},
         {"Relatorios.Alunos.SEC015.Relatorio.SetToReport", "the item's Nome is no student's name: the layout's Nome cells are the rows'"},
         {"Relatorios.Alunos.SEC015_PautaFrequencia_Tecnologico_A4_Alineas.Relatorio.SetToReport", "the item's Nome is no student's name: the layout's Nome cells are the rows'"},
