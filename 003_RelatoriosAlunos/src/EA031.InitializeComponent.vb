@@ -507,10 +507,7 @@ Partial Class EA031
         Me.TextBox233.Value = "{Fields.NomeOrgaoGestao} {Fields.OrgaoGestao}"
         'a signature the constructor says to hide (EscondeSecretario, EscondeDT, EscondeDiretor) does not print
         For Each assinatura In {Tuple.Create(Me.TextBox9, "EscondeSecretario"), Tuple.Create(Me.TextBox3, "EscondeDT"), Tuple.Create(Me.TextBox233, "EscondeDiretor")}
-            Dim esconde As New Telerik.Reporting.Drawing.FormattingRule()
-            esconde.Filters.Add(New Telerik.Reporting.Filter("= Fields." & assinatura.Item2, Telerik.Reporting.FilterOperator.Equal, "True"))
-            esconde.Style.Visible = False
-            assinatura.Item1.ConditionalFormatting.Add(esconde)
+            assinatura.Item1.ConditionalFormatting.Add(LayoutSimples.Esconde(assinatura.Item2, "True"))
         Next
         CType(Me, System.ComponentModel.ISupportInitialize).EndInit()
     End Sub

@@ -283,10 +283,7 @@ Partial Class EB031_PautaEquivalenciaFrequencia
         LayoutSimples.Colunas(Me.tabelaDados, {"NumIdentificacao", "Nome"}.Concat(Enumerable.Range(1, 12).SelectMany(Function(i) {"PE" & i, "PO" & i, "PP" & i, "CF" & i})).Concat({"Situacao"}), Function(campo) If(campo Like "PE#*", "= Fields.Disc" & campo.Substring(2) & "doCabecalho", ""), celulas)
         'the management's signature does not print when the constructor says to hide it (EscondeDiretor)
         For Each assinatura In {Tuple.Create(Me.txtNomeOrgaoGestao, "EscondeDiretor"), Tuple.Create(Me.txtOrgaoGestao, "EscondeDiretor")}
-            Dim esconde As New Telerik.Reporting.Drawing.FormattingRule()
-            esconde.Filters.Add(New Telerik.Reporting.Filter("= Fields." & assinatura.Item2, Telerik.Reporting.FilterOperator.Equal, "True"))
-            esconde.Style.Visible = False
-            assinatura.Item1.ConditionalFormatting.Add(esconde)
+            assinatura.Item1.ConditionalFormatting.Add(LayoutSimples.Esconde(assinatura.Item2, "True"))
         Next
         CType(Me, System.ComponentModel.ISupportInitialize).EndInit()
     End Sub

@@ -578,10 +578,7 @@ Partial Class EB059
         Me.TextBox217.Value = "{Fields.NomeOrgaoGestao} {Fields.OrgaoGestao}"
         'a signature the constructor says to hide (EscondeDT, EscondeDiretor) does not print
         For Each assinatura In {Tuple.Create(Me.TextBox200, "EscondeDT"), Tuple.Create(Me.TextBox217, "EscondeDiretor")}
-            Dim esconde As New Telerik.Reporting.Drawing.FormattingRule()
-            esconde.Filters.Add(New Telerik.Reporting.Filter("= Fields." & assinatura.Item2, Telerik.Reporting.FilterOperator.Equal, "True"))
-            esconde.Style.Visible = False
-            assinatura.Item1.ConditionalFormatting.Add(esconde)
+            assinatura.Item1.ConditionalFormatting.Add(LayoutSimples.Esconde(assinatura.Item2, "True"))
         Next
         CType(Me, System.ComponentModel.ISupportInitialize).EndInit()
     End Sub
