@@ -307,6 +307,8 @@ namespace Telerik.Reporting
             }
             const BindingFlags flags = BindingFlags.Public | BindingFlags.Instance | BindingFlags.IgnoreCase;
             var type = target.GetType();
+            // A row that is a plain value (a list of strings, numbers or dates): Fields.Item is the value.
+            if (string.Equals(name, "Item", StringComparison.OrdinalIgnoreCase) && (target is string || type.IsPrimitive || target is decimal || target is DateTime)) return target;
             var property = type.GetProperties(flags).FirstOrDefault(p => string.Equals(p.Name, name, StringComparison.OrdinalIgnoreCase) && p.GetIndexParameters().Length == 0);
             if (property != null) return property.GetValue(target, null);
             var field = type.GetField(name, flags);

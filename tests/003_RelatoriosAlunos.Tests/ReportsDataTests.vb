@@ -70,6 +70,12 @@ Public Class ReportsDataTests
         {"Relatorios.Alunos.Subreport_EB047.New", "its constructor does not read PD"},
         {"Relatorios.Alunos.Subreport_TabelaCaracterizacaoDaTurma.setToReport", "DadosDoGrafico is drawn as a chart (Graph1), which the text rendering does not print"}}
 
+    ' Reports that print every text they are given, each once (a value printed twice is a page or a
+    ' header repeated per row); the fields named are left out: the report does not show them, or
+    ' shows them more than once by its design (EB209e's heading and date over each signature block).
+    Friend Shared ReadOnly Inteiros As New Dictionary(Of String, String()) From {
+        {"Relatorios.Alunos.ListaNominalCandidatosAdmitidosAOferta", {}}, {"Relatorios.Alunos.EB209e", {"CabecalhoAssinaturas", "DataCriacaoRegisto"}}}
+
     Public Shared ReadOnly Property ReportTypes As IEnumerable(Of Object())
         Get
             Return Relatorios.GetTypes().
@@ -88,6 +94,7 @@ Public Class ReportsDataTests
         Dim tipo = Relatorios.GetType(nome)
         Dim marcas As New List(Of String)
         objetos = New List(Of Tuple(Of String, Object))
+        campos = New Dictionary(Of String, String)
         Dim ctor = tipo.GetConstructors().OrderByDescending(Function(c) c.GetParameters().Length).First()
         Dim argumentos = ctor.GetParameters().Select(Function(p) Valor(p.ParameterType, marcas, 0, "New(" & p.Name & ")")).ToArray()
         Dim cabecalho = argumentos.OfType(Of String)().ToList()
@@ -102,6 +109,14 @@ Public Class ReportsDataTests
             If Not Metodos.Contains(metodo.Name) AndAlso Not Pendentes.ContainsKey(nome & "." & metodo.Name) AndAlso marcas.Count > antes Then outros(metodo.Name) = marcas.GetRange(antes, marcas.Count - antes)
         Next
         Dim texto = TextRendering.Render(relatorio)
+        If Inteiros.ContainsKey(nome) Then
+            For Each m In marcas
+                Dim campo = If(campos.ContainsKey(m), campos(m), "?")
+                Dim vezes = (texto.Length - texto.Replace(m, "").Length) \ m.Length
+                If Inteiros(nome).Contains(Text.RegularExpressions.Regex.Match(campo, "(\w+)\W*(\d+\W*)?$").Groups(1).Value) Then Continue For
+                Assert.True(vezes = 1, campo & " (" & m & ") printed " & vezes & " times:" & vbLf & texto)
+            Next
+        End If
         If marcas.Count > 0 Then Assert.True(marcas.Any(Function(m) texto.Contains(m)), "none of " & marcas.Count & " given values printed:" & vbLf & texto)
         For Each outro In outros
             Assert.True(outro.Value.Any(Function(m) texto.Contains(m)), outro.Key & " printed none of its " & outro.Value.Count & " values:" & vbLf & texto)
@@ -126,6 +141,8 @@ Public Class ReportsDataTests
     ' The data objects of the current case (where each was given, the object); the rows of lists
     ' nested in a row are that row's detail and are not checked on their own.
     <ThreadStatic> Private Shared objetos As List(Of Tuple(Of String, Object))
+    ' Where each text mark was given (New(p), Metodo(p), or the property's name).
+    <ThreadStatic> Private Shared campos As Dictionary(Of String, String)
 
     ' A value for a parameter or property: each text a new mark, lists with two filled elements,
     ' data classes with their text properties filled.
@@ -134,6 +151,7 @@ Public Class ReportsDataTests
         If tipo Is GetType(String) Then
             Dim marca = "«" & (marcas.Count + 1) & "»"
             marcas.Add(marca)
+            If onde IsNot Nothing Then campos(marca) = onde
             Return marca
         End If
         If tipo.IsEnum Then Return [Enum].GetValues(tipo).GetValue(0)
@@ -159,7 +177,7 @@ Public Class ReportsDataTests
         If onde IsNot Nothing AndAlso Not tipo.Name.StartsWith("Conf") Then objetos.Add(Tuple.Create(onde, obj))
         For Each prop In tipo.GetProperties().Where(Function(p) p.CanWrite AndAlso p.GetIndexParameters().Length = 0)
             If prop.PropertyType Is GetType(String) OrElse (prop.PropertyType.IsClass AndAlso prop.GetValue(obj) Is Nothing) OrElse GetType(IList).IsAssignableFrom(prop.PropertyType) Then
-                prop.SetValue(obj, Valor(prop.PropertyType, marcas, nivel + 1, If(onde Is Nothing OrElse prop.PropertyType Is GetType(String), Nothing, onde & "." & prop.Name)))
+                prop.SetValue(obj, Valor(prop.PropertyType, marcas, nivel + 1, If(prop.PropertyType Is GetType(String), prop.Name, If(onde Is Nothing, Nothing, onde & "." & prop.Name))))
             End If
         Next
         Return obj

@@ -179,6 +179,16 @@ Public Class RulesTests
         Assert.Contains("Inglês", texto)
     End Sub
 
+    ' Each subject of a measure is a plain string, which its cell reads as Fields.Item.
+    <Fact>
+    Public Sub EB209ePrintsEachSubjectOfAMeasure()
+        Dim dados As New EB209e.Dados
+        dados.Medidas.Add(New EB209e.Medida("Universais", "Acomodações curriculares", New List(Of String) From {"Matemática", "Inglês"}))
+        Dim texto = TextRendering.Render(New EB209e(dados))
+        Assert.Contains("Matemática", texto)
+        Assert.Contains("Inglês", texto)
+    End Sub
+
     <Fact>
     Public Sub TotalsCountCellsThatAreNoNumberAsZero()
         Assert.Equal(12.0, Subreport_TabelaGrafico.TryGetNumber("12"))
