@@ -4,6 +4,7 @@
 using System;
 using System.ComponentModel;
 using System.Drawing;
+using System.Linq;
 using SWF = System.Windows.Forms;
 
 namespace Gizmox.WebGUI.Forms
@@ -99,12 +100,36 @@ namespace Gizmox.WebGUI.Forms
         public ContentAlignment CheckAlign { get => _check.CheckAlign; set => _check.CheckAlign = value; }
     }
 
+    /// <summary>
+    /// The radio buttons of one container are one group, as in the host: checking one unchecks the
+    /// others, each raising CheckedChanged, and the button the user clicks has the focus when its
+    /// own CheckedChanged is raised.
+    /// </summary>
     public class RadioButton : Control
     {
-        private readonly SWF.RadioButton _radio = new SWF.RadioButton();
-        public RadioButton() { Host(_radio); _radio.CheckedChanged += (s, e) => { if (CheckedChanged != null) CheckedChanged(this, e); }; }
+        private readonly SWF.RadioButton _radio = new NativeRadio();
+
+        public RadioButton()
+        {
+            Host(_radio);
+            _radio.CheckedChanged += (s, e) =>
+            {
+                if (_radio.Checked && Parent != null)
+                    foreach (var other in Parent.Controls.OfType<RadioButton>().Where(r => r != this).ToList())
+                        other.Checked = false;
+                if (CheckedChanged != null) CheckedChanged(this, e);
+            };
+        }
+
         public event EventHandler CheckedChanged;
         public bool Checked { get => _radio.Checked; set => _radio.Checked = value; }
+
+        /// <summary>As in the browser, a mouse-down focuses the button and only its click checks it; entering it checks nothing.</summary>
+        private sealed class NativeRadio : SWF.RadioButton
+        {
+            protected override void OnEnter(EventArgs e) { AutoCheck = false; base.OnEnter(e); AutoCheck = true; }
+            protected override void OnMouseDown(SWF.MouseEventArgs e) { Focus(); base.OnMouseDown(e); }
+        }
     }
 
     public class ComboBox : Control

@@ -157,12 +157,9 @@ Public Class EcrasTests
         Dim copiou = False
         AddHandler copiar.GravouDados, Sub() copiou = True
 
-        ' Choosing "all curricula" asks first; Sim copies. (Under Mono a radio button is checked as
-        ' soon as it takes focus, before it reports being focused, so the test makes the choice
-        ' the button's handler makes.)
-        Dim todos As Action(Of JCopiarManuais) = Sub(c) GetType(JCopiarManuais).GetMethod("ValidaMostraMensagemConfirmacao", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {False})
+        ' A click on "all curricula" asks first; Sim copies.
         Dim perguntou = False
-        Modal(copiar, Sub(c) perguntou = QuandoAbrir(Of MyYesOrNoMessageBox)(Sub(sn) sn.BtSim.PerformClick(), Sub() todos(c)))
+        Modal(copiar, Sub(c) perguntou = QuandoAbrir(Of MyYesOrNoMessageBox)(Sub(sn) sn.BtSim.PerformClick(), Sub() Clicar(c.rdTodosOsCurriculos)))
 
         Assert.True(perguntou)
         Assert.True(copiou)
@@ -171,14 +168,47 @@ Public Class EcrasTests
                      Select(Function(r) String.Join("|", r.ItemArray.Select(Function(v) Convert.ToString(v, Globalization.CultureInfo.InvariantCulture)))))
         Assert.Equal("COPIA DE MANUAIS DE UM ANO LETIVO PARA OUTRO", bd.Q("select Tipo from D_Log").Rows(0)(0))
 
-        ' A second copy finds both already there, copies nothing and shows why; the screen stays open.
+        ' A second copy, of the 8th year's curriculum only, finds its manual already there, copies
+        ' nothing and shows why; the screen stays open.
         Dim outra As New JCopiarManuais
-        outra.PopulateForm(TipoPrograma.ALUNOS, New List(Of Integer) From {7, 8}, Nothing, 2025, 2025, "10.0.0.9", "ana")
+        outra.PopulateForm(TipoPrograma.ALUNOS, New List(Of Integer) From {8}, Nothing, 2025, 2025, "10.0.0.9", "ana")
         Dim erros As String = Nothing
-        Modal(outra, Sub(c) Confirmar(Of JErrosProgressBar)(Sub() todos(c), Sub(e) erros = e.txtErros.Text))
-        Assert.Contains("O Manual 'Matemática 7' já existe no ano letivo 2025/2026", erros)
+        Modal(outra, Sub(c) Confirmar(Of JErrosProgressBar)(Sub() Clicar(c.rdApenasDoCurriculo), Sub(e) erros = e.txtErros.Text))
+        Assert.Contains("O Manual 'Português 8' já existe no ano letivo 2025/2026", erros)
+        Assert.DoesNotContain("Matemática 7", erros)
         Assert.False(outra.IsDisposed)
         Assert.Equal(2, bd.Q("select count(*) from D_ManualEscolarAnoLetivo where AnoLectivo = 2025").Rows(0)(0))
+    End Sub
+
+    <Fact>
+    Public Sub CopiaDoCurriculoSemManuaisAvisaEOBotaoDesmarcadoNaoRecomeca()
+        Dim copiar As New JCopiarManuais
+        copiar.PopulateForm(TipoPrograma.ALUNOS, New List(Of Integer) From {9}, Nothing, 2025, 2025, "10.0.0.9", "ana")
+        Dim aviso As String = Nothing
+        Dim perguntou = False
+
+        ' Clicking "all curricula" next unchecks "this curriculum only", which must not warn again;
+        ' the question is answered Não, so nothing is copied.
+        Modal(copiar, Sub(c)
+                          QuandoAbrir(Of MyOwnMessageBox)(Sub(w) aviso = w.LblMessageText.Text, Sub() Clicar(c.rdApenasDoCurriculo))
+                          QuandoAbrir(Of MyOwnMessageBox)(Sub(w) aviso &= " / " & w.LblMessageText.Text,
+                                                          Sub() perguntou = QuandoAbrir(Of MyYesOrNoMessageBox)(Sub(sn) sn.BtNao.PerformClick(), Sub() Clicar(c.rdTodosOsCurriculos)))
+                      End Sub)
+
+        Assert.Equal("Não foram encontrados manuais no ano letivo 2024/2025 para o currículo selecionado", aviso)
+        Assert.True(perguntou)
+        Assert.False(copiar.rdApenasDoCurriculo.Checked)
+        Assert.Equal(0L, bd.Q("select count(*) from D_ManualEscolarAnoLetivo where AnoLectivo = 2025").Rows(0)(0))
+    End Sub
+
+    <Fact>
+    Public Sub CliqueEmProfissionalDesmarcaORegular()
+        Dim janela As New JImportarManuais
+        janela.PopulateForm(TipoPrograma.SASE, 2024, 2024, "2024/2025", "10.0.0.9", "ana")
+        Assert.True(janela.rdRegular.Checked)
+        Modal(janela, Sub(j) Clicar(j.rdProfissional))
+        Assert.True(janela.rdProfissional.Checked)
+        Assert.False(janela.rdRegular.Checked)
     End Sub
 
     <Fact>

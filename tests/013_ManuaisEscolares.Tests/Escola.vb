@@ -63,12 +63,18 @@ Public Class Escola
     End Function
 End Class
 
-''' <summary>What a person does on a window: key presses and double-clicks reach the WinForms control inside.</summary>
+''' <summary>What a person does on a window: key presses, clicks and double-clicks reach the WinForms control inside.</summary>
 Public Module Pessoa
 
     Public Sub Disparar(controlo As Gizmox.WebGUI.Forms.Control, metodo As String, args As EventArgs)
         Dim nativo = CType(GetType(Gizmox.WebGUI.Forms.Control).GetProperty("Native", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(controlo), SWF.Control)
         nativo.GetType().GetMethod(metodo, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {args.GetType()}, Nothing).Invoke(nativo, {args})
+    End Sub
+
+    ''' <summary>A mouse click as it reaches the WinForms control inside: the button goes down, then clicks.</summary>
+    Public Sub Clicar(controlo As Gizmox.WebGUI.Forms.Control)
+        Disparar(controlo, "OnMouseDown", New SWF.MouseEventArgs(SWF.MouseButtons.Left, 1, 5, 5, 0))
+        Disparar(controlo, "OnClick", EventArgs.Empty)
     End Sub
 
     ''' <summary>
