@@ -74,7 +74,7 @@ Public Class ReportsDataTests
     ' header repeated per row); the fields named are left out: the report does not show them, or
     ' shows them more than once by its design (EB209e's heading and date over each signature block).
     Friend Shared ReadOnly Inteiros As New Dictionary(Of String, String()) From {
-        {"Relatorios.Alunos.ListaNominalCandidatosAdmitidosAOferta", {}}, {"Relatorios.Alunos.EB209e", {"CabecalhoAssinaturas", "DataCriacaoRegisto"}}}
+        {"Relatorios.Alunos.ListaNominalCandidatosAdmitidosAOferta", {}}, {"Relatorios.Alunos.S003EX_PF_PFE_PFS_PFES.Relatorio", {}}, {"Relatorios.Alunos.EB015.Relatorio", {}}, {"Relatorios.Alunos.EB209e", {"CabecalhoAssinaturas", "DataCriacaoRegisto"}}}
 
     Public Shared ReadOnly Property ReportTypes As IEnumerable(Of Object())
         Get
@@ -95,6 +95,7 @@ Public Class ReportsDataTests
         Dim marcas As New List(Of String)
         objetos = New List(Of Tuple(Of String, Object))
         campos = New Dictionary(Of String, String)
+        donos = New Dictionary(Of String, Tuple(Of Object, PropertyInfo))
         Dim ctor = tipo.GetConstructors().OrderByDescending(Function(c) c.GetParameters().Length).First()
         Dim argumentos = ctor.GetParameters().Select(Function(p) Valor(p.ParameterType, marcas, 0, "New(" & p.Name & ")")).ToArray()
         Dim cabecalho = argumentos.OfType(Of String)().ToList()
@@ -113,6 +114,8 @@ Public Class ReportsDataTests
             For Each m In marcas
                 Dim campo = If(campos.ContainsKey(m), campos(m), "?")
                 Dim vezes = (texto.Length - texto.Replace(m, "").Length) \ m.Length
+                ' a value the report's own code replaced in its object (a header row copied into the rows) is no longer given
+                If donos.ContainsKey(m) AndAlso Not Equals(donos(m).Item2.GetValue(donos(m).Item1), m) Then Continue For
                 If Inteiros(nome).Contains(Text.RegularExpressions.Regex.Match(campo, "(\w+)\W*(\d+\W*)?$").Groups(1).Value) Then Continue For
                 Assert.True(vezes = 1, campo & " (" & m & ") printed " & vezes & " times:" & vbLf & texto)
             Next
@@ -143,6 +146,8 @@ Public Class ReportsDataTests
     <ThreadStatic> Private Shared objetos As List(Of Tuple(Of String, Object))
     ' Where each text mark was given (New(p), Metodo(p), or the property's name).
     <ThreadStatic> Private Shared campos As Dictionary(Of String, String)
+    ' The object and property each text mark was given in.
+    <ThreadStatic> Private Shared donos As Dictionary(Of String, Tuple(Of Object, PropertyInfo))
 
     ' A value for a parameter or property: each text a new mark, lists with two filled elements,
     ' data classes with their text properties filled.
@@ -178,6 +183,7 @@ Public Class ReportsDataTests
         For Each prop In tipo.GetProperties().Where(Function(p) p.CanWrite AndAlso p.GetIndexParameters().Length = 0)
             If prop.PropertyType Is GetType(String) OrElse (prop.PropertyType.IsClass AndAlso prop.GetValue(obj) Is Nothing) OrElse GetType(IList).IsAssignableFrom(prop.PropertyType) Then
                 prop.SetValue(obj, Valor(prop.PropertyType, marcas, nivel + 1, If(prop.PropertyType Is GetType(String), prop.Name, If(onde Is Nothing, Nothing, onde & "." & prop.Name))))
+                If prop.PropertyType Is GetType(String) Then donos(CStr(prop.GetValue(obj))) = Tuple.Create(obj, prop)
             End If
         Next
         Return obj

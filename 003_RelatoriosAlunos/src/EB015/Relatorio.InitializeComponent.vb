@@ -325,8 +325,8 @@ Partial Class Relatorio
         Me.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.pageHeaderSection1, Me.detail, Me.pageFooterSection1, Me.ReportHeaderSection1, Me.GroupFooterSection1, Me.GroupHeaderSection1})
         Me.Table1.Bindings.Add(New Telerik.Reporting.Binding("DataSource", "= Fields.Avaliacoes"))
         LayoutSimples.Colunas(Me.Table1, {"AnoEscolaridade", "AnoLectivo", "EstabelecimentoEnsino", "ProfessorFrequencia", "FaltasDadas", "ResultadoFinal", "DiretorEscola"})
-        Me.Table2.Bindings.Add(New Telerik.Reporting.Binding("DataSource", "= Fields.AvaliacoesAnuais"))
-        LayoutSimples.Colunas(Me.Table2, {"Disciplina", "AnoEscolar", "Ano", "Turma", "PrimeiroPeriodo", "SegundoPeriodo", "TerceiroPeriodo", "CE1", "CI1", "FT1", "FI1"})
+        'Table2: each subject (AvaliacoesAnuais) with the 8 year groups of its row (AnoEscolar ... FI1 to AnoEscolar8 ... FI8)
+        LayoutSimples.Colunas(Me.Table2, "AvaliacoesAnuais", GetType(Formula.AvaliacaoAnual))
         LayoutSimples.Campos(Me.detail, GetType(Formula).GetProperties().Where(Function(p) p.PropertyType Is GetType(String)).Select(Function(p) p.Name))
         Me.Name = "Relatorio"
         CType(Me, System.ComponentModel.ISupportInitialize).EndInit()
