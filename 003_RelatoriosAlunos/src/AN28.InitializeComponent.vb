@@ -177,22 +177,43 @@ Partial Class AN28
         Me.txtCPECE.Value = "= Fields.Data.CPECE"
         Me.txtCAP.Name = "txtCAP"
         Me.txtCAP.Value = "= Fields.Data.CAP"
-        Me.detail.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.TextBox12, Me.TextBox26, Me.TextBox27, Me.txtLegenda, Me.pbLogoCentral, Me.txtNomeEscola, Me.TextBox7, Me.TextBox11, Me.TextBox23, Me.TextBox22, Me.TextBox21, Me.TextBox20, Me.TextBox19, Me.TextBox18, Me.TextBox17, Me.TextBox16, Me.TextBox15, Me.TextBox14, Me.TextBox13, Me.TextBox10, Me.TextBox6, Me.TextBox5, Me.TextBox4, Me.TextBox2, Me.txtCF, Me.TextBox3, Me.TextBox44, Me.TextBox45, Me.TextBox24, Me.TextBox25, Me.SubReportAvaliacaoGlobal, Me.txtCicloEnsino, Me.txtNomeAluno, Me.txtAnoLetivoPeriodo, Me.txtApreciacaoGlobal, Me.txtMedidasApoio, Me.txtTransita, Me.txtTituloDocente, Me.txtIDRelatorio, Me.txtFaxEscola, Me.txtMoradaEscola, Me.txtTelfEscola, Me.txtEmailEscola, Me.lblMedidasApoio, Me.lblApreciacaoGlobal, Me.HtmlTextBox1, Me.Panel1, Me.TextBox1, Me.TextBox47, Me.txtTurma, Me.pbLogoEsquerda, Me.pbLogoDireita, Me.TextBox111, Me.txt_Impressao, Me.HtmlTextBox2, Me.panelLegenda, Me.Panel4, Me.txtTituloCF, Me.txtTituloCPECE, Me.txtTituloCAP, Me.TextBox31, Me.TextBox32, Me.TextBox33, Me.Panel5, Me.txtCPECE, Me.txtCAP})
+        'sections and row bindings as EB003's designer places and binds the same controls: header data
+        'once, each subject with its marks and summary, each domain and each parameter row once, the
+        'footers once; the third-term columns' titles (Panel4) once with the student, their marks (Panel5)
+        'in each subject's row
+        Me.pageHeaderSection1.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.pbLogoCentral, Me.txtNomeEscola, Me.pbLogoEsquerda, Me.pbLogoDireita})
+        Me.panelLegenda.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.HtmlTextBox2})
+        Me.GroupFooterSection5.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.SubReportAvaliacaoGlobal, Me.panelLegenda})
+        Me.GroupFooterSection4.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.lblMedidasApoio, Me.txtApreciacaoGlobal, Me.txtMedidasApoio, Me.lblApreciacaoGlobal})
+        Me.Panel4.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.txtTituloCF, Me.txtTituloCPECE, Me.txtTituloCAP, Me.TextBox31, Me.TextBox32, Me.TextBox33})
+        Me.GroupHeaderSection1.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.TextBox7, Me.txtCicloEnsino, Me.txtNomeAluno, Me.TextBox11, Me.txtAnoLetivoPeriodo, Me.txtTurma, Me.Panel4})
+        Me.Panel5.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.txtCAP, Me.txtCPECE, Me.txtCF})
+        Me.GroupHeaderSection2.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.TextBox2, Me.TextBox12, Me.TextBox26, Me.TextBox27, Me.TextBox6, Me.TextBox5, Me.TextBox4, Me.TextBox10, Me.TextBox20, Me.TextBox19, Me.TextBox13, Me.TextBox14, Me.TextBox18, Me.TextBox21, Me.TextBox17, Me.TextBox16, Me.TextBox22, Me.TextBox15, Me.TextBox23, Me.Panel5})
+        Me.GroupFooterSection2.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.HtmlTextBox1})
+        Me.GroupHeaderSection3.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.TextBox24, Me.TextBox25})
+        Me.Panel1.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.TextBox1, Me.TextBox47})
+        Me.detail.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.Panel1})
+        Me.ReportFooterSection1.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.txtTransita})
+        Me.pageFooterSection1.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.txtMoradaEscola, Me.txtIDRelatorio, Me.txtEmailEscola, Me.txtFaxEscola, Me.txtTelfEscola, Me.txtTituloDocente, Me.TextBox3, Me.TextBox44, Me.TextBox45, Me.TextBox111, Me.txt_Impressao, Me.txtLegenda})
+        Dim groupLegenda As New Telerik.Reporting.Group With {.GroupHeader = Me.GroupHeaderSection5, .GroupFooter = Me.GroupFooterSection5}
+        Dim groupObservacoes As New Telerik.Reporting.Group With {.GroupHeader = Me.GroupHeaderSection4, .GroupFooter = Me.GroupFooterSection4}
         Me.Group1.GroupHeader = Me.GroupHeaderSection1
         Me.Group1.GroupFooter = Me.GroupFooterSection1
         Me.Group2.GroupHeader = Me.GroupHeaderSection2
         Me.Group2.GroupFooter = Me.GroupFooterSection2
+        Me.Group2.Groupings.Add(New Telerik.Reporting.Grouping("= Fields.Data.Disc1"))
         Me.Group3.GroupHeader = Me.GroupHeaderSection3
         Me.Group3.GroupFooter = Me.GroupFooterSection3
-        Me.Groups.AddRange(New Telerik.Reporting.Group() {Me.Group1, Me.Group2, Me.Group3})
+        Me.Group3.Groupings.Add(New Telerik.Reporting.Grouping("= Fields.Data.Dominio"))
+        Me.Groups.AddRange(New Telerik.Reporting.Group() {groupLegenda, groupObservacoes, Me.Group1, Me.Group2, Me.Group3})
         Me.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.pageHeaderSection1, Me.detail, Me.GroupFooterSection1, Me.GroupHeaderSection1, Me.GroupFooterSection2, Me.ReportFooterSection1, Me.GroupFooterSection3, Me.GroupHeaderSection3, Me.GroupHeaderSection2, Me.pageFooterSection1, Me.GroupHeaderSection4, Me.GroupFooterSection4, Me.GroupHeaderSection5, Me.GroupFooterSection5})
         Me.Name = "AN28"
-        'each row's subject, domain, parameter and their marks, its attendance counts and its descriptive
-        'summary, reached from the row's Data as the given comment says
-        For Each caixa In {Tuple.Create(Me.TextBox2, "Disc1"), Tuple.Create(Me.TextBox3, "Classif_Disc"), Tuple.Create(Me.TextBox4, "Dominio"), Tuple.Create(Me.TextBox5, "Classif_Dominio"),
-                           Tuple.Create(Me.TextBox6, "MAC"), Tuple.Create(Me.TextBox10, "CPP"), Tuple.Create(Me.TextBox13, "Parametro"), Tuple.Create(Me.TextBox14, "Classificacao"),
-                           Tuple.Create(Me.TextBox16, "APrevistas"), Tuple.Create(Me.TextBox17, "ADadas"), Tuple.Create(Me.TextBox18, "AAssistidas"),
-                           Tuple.Create(Me.TextBox19, "FJustificadas"), Tuple.Create(Me.TextBox20, "FInjustificadas"), Tuple.Create(Me.TextBox21, "Total")}
+        'each row's subject and its marks (MAC, CPP and the term's mark in the boxes declared with their
+        'legend), attendance counts, domain, parameter and descriptive summary, reached from the row's Data
+        For Each caixa In {Tuple.Create(Me.TextBox2, "Disc1"), Tuple.Create(Me.TextBox12, "MAC"), Tuple.Create(Me.TextBox26, "CPP"), Tuple.Create(Me.TextBox27, "Classif_Disc"),
+                           Tuple.Create(Me.TextBox20, "APrevistas"), Tuple.Create(Me.TextBox19, "ADadas"), Tuple.Create(Me.TextBox18, "AAssistidas"), Tuple.Create(Me.TextBox21, "FJustificadas"),
+                           Tuple.Create(Me.TextBox22, "FInjustificadas"), Tuple.Create(Me.TextBox23, "Total"), Tuple.Create(Me.TextBox24, "Dominio"), Tuple.Create(Me.TextBox25, "Classif_Dominio"),
+                           Tuple.Create(Me.TextBox1, "Parametro"), Tuple.Create(Me.TextBox47, "Classificacao")}
             caixa.Item1.Value = "= Fields.Data." & caixa.Item2
         Next
         Me.HtmlTextBox1.Value = "= Fields.Data.SD1"

@@ -164,20 +164,37 @@ Partial Class EA016EX
         Me.pbLogoEsquerda.Name = "pbLogoEsquerda"
         Me.TextBox1.Name = "TextBox1"
         Me.TextBox24.Name = "TextBox24"
-        Me.detail.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.TextBox4, Me.TextBox2, Me.TextBox41, Me.TextBox40, Me.TextBox22, Me.TextBox23, Me.TextBox21, Me.TextBox36, Me.TextBox37, Me.TextBox38, Me.TextBox39, Me.TextBox20, Me.TextBox19, Me.TextBox18, Me.TextBox17, Me.TextBox16, Me.TextBox15, Me.TextBox14, Me.TextBox13, Me.TextBox12, Me.TextBox11, Me.TextBox10, Me.TextBox9, Me.TextBox8, Me.TextBox7, Me.TextBox6, Me.TextBox5, Me.TextBox33, Me.TextBox42, Me.TextBox116, Me.Panel9, Me.TextBox121, Me.TextBox122, Me.Panel10, Me.TextBox123, Me.TextBox124, Me.TextBox113, Me.TextBox110, Me.TextBox3, Me.TextBox30, Me.Panel2, Me.TextBox26, Me.SubReportAvaliacaoGlobal, Me.pbLogoCentral, Me.txtNomeEscola, Me.txtCicloEnsino, Me.txtAnoLetivo, Me.txtPeriodo, Me.txtAno, Me.txtNomeAluno, Me.txtMedidasApoio, Me.txtApreciacaoGlobal, Me.txtTransita, Me.txtMoradaEscola, Me.txtIDRelatorio, Me.txtTelfEscola, Me.txtFaxEscola, Me.txtEmailEscola, Me.HtmlTextBox1, Me.txtAlineas, Me.Panel1, Me.TextBox48, Me.TextBox47, Me.pbLogoDireita, Me.pbLogoEsquerda, Me.TextBox1, Me.TextBox24})
+        'sections and row bindings as S016EX's designer places and binds the same controls: header data
+        'once, each subject with its marks and summary, each domain and each parameter row once, the
+        'result, subreport, appraisal and support measures once (the report footer), signatures and
+        'legend in the page footer; the subject's Grau in TextBox20, the box its row declares beside them
+        Me.pageHeaderSection1.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.txtNomeEscola, Me.pbLogoCentral, Me.pbLogoDireita, Me.pbLogoEsquerda, Me.TextBox1, Me.TextBox24})
+        Me.Panel2.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.txtAnoLetivo, Me.txtPeriodo, Me.TextBox26, Me.txtAno})
+        Me.ReportHeaderSection1.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.TextBox3, Me.TextBox30, Me.txtNomeAluno, Me.txtCicloEnsino, Me.Panel2})
+        Me.GroupHeaderSection1.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.TextBox2, Me.TextBox41, Me.TextBox40, Me.TextBox22, Me.TextBox23, Me.TextBox21, Me.TextBox36, Me.TextBox37, Me.TextBox38, Me.TextBox39, Me.TextBox20, Me.TextBox19, Me.TextBox18, Me.TextBox17, Me.TextBox16, Me.TextBox15, Me.TextBox14, Me.TextBox13, Me.TextBox12, Me.TextBox11, Me.TextBox10, Me.TextBox9, Me.TextBox8, Me.TextBox7, Me.TextBox6, Me.TextBox5})
+        Me.GroupFooterSection1.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.HtmlTextBox1})
+        Me.GroupHeaderSection2.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.TextBox42, Me.TextBox33})
+        Me.Panel1.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.TextBox48, Me.TextBox47})
+        Me.detail.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.Panel1})
+        Me.ReportFooterSection1.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.txtTransita, Me.SubReportAvaliacaoGlobal, Me.TextBox113, Me.txtApreciacaoGlobal, Me.TextBox110, Me.txtMedidasApoio})
+        Me.Panel9.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.TextBox121, Me.TextBox122})
+        Me.Panel10.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.TextBox123, Me.TextBox124})
+        Me.pageFooterSection1.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.txtAlineas, Me.Panel9, Me.Panel10, Me.txtMoradaEscola, Me.txtIDRelatorio, Me.txtTelfEscola, Me.txtFaxEscola, Me.txtEmailEscola, Me.TextBox4, Me.TextBox116})
         Me.Group1.GroupHeader = Me.GroupHeaderSection1
         Me.Group1.GroupFooter = Me.GroupFooterSection1
+        Me.Group1.Groupings.Add(New Telerik.Reporting.Grouping("= Fields.Data.Disc1"))
         Me.Group2.GroupHeader = Me.GroupHeaderSection2
         Me.Group2.GroupFooter = Me.GroupFooterSection2
+        Me.Group2.Groupings.Add(New Telerik.Reporting.Grouping("= Fields.Data.Dominio"))
         Me.Groups.AddRange(New Telerik.Reporting.Group() {Me.Group1, Me.Group2})
         Me.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.pageHeaderSection1, Me.detail, Me.pageFooterSection1, Me.GroupFooterSection1, Me.GroupHeaderSection1, Me.GroupFooterSection2, Me.GroupHeaderSection2, Me.ReportFooterSection1, Me.ReportHeaderSection1})
         Me.Name = "EA016EX"
-        'each row's subject, its marks and situation, attendance counts, domain, parameter, degree and
-        'descriptive summary, reached from the row's Data
-        For Each caixa In {Tuple.Create(Me.TextBox5, "Disc1"), Tuple.Create(Me.TextBox6, "Nota3P"), Tuple.Create(Me.TextBox7, "CIF"), Tuple.Create(Me.TextBox8, "Ex"), Tuple.Create(Me.TextBox9, "CFD"),
-                           Tuple.Create(Me.TextBox10, "SIT"), Tuple.Create(Me.TextBox11, "APrevistas"), Tuple.Create(Me.TextBox12, "ADadas"), Tuple.Create(Me.TextBox13, "AAssistidas"),
-                           Tuple.Create(Me.TextBox14, "FJustificadas"), Tuple.Create(Me.TextBox15, "FInjustificadas"), Tuple.Create(Me.TextBox16, "Total"), Tuple.Create(Me.TextBox17, "Dominio"),
-                           Tuple.Create(Me.TextBox18, "ClassificacaoDominio"), Tuple.Create(Me.TextBox48, "Parametro"), Tuple.Create(Me.TextBox47, "Classificacao"), Tuple.Create(Me.TextBox19, "Grau")}
+        'each row's subject, its marks and situation, attendance counts, degree, domain and parameter,
+        'reached from the row's Data
+        For Each caixa In {Tuple.Create(Me.TextBox2, "Disc1"), Tuple.Create(Me.TextBox41, "SIT"), Tuple.Create(Me.TextBox40, "Ex"), Tuple.Create(Me.TextBox22, "CFD"), Tuple.Create(Me.TextBox23, "CIF"),
+                           Tuple.Create(Me.TextBox21, "Nota3P"), Tuple.Create(Me.TextBox8, "APrevistas"), Tuple.Create(Me.TextBox9, "ADadas"), Tuple.Create(Me.TextBox11, "AAssistidas"),
+                           Tuple.Create(Me.TextBox17, "FJustificadas"), Tuple.Create(Me.TextBox16, "FInjustificadas"), Tuple.Create(Me.TextBox14, "Total"), Tuple.Create(Me.TextBox20, "Grau"),
+                           Tuple.Create(Me.TextBox42, "Dominio"), Tuple.Create(Me.TextBox33, "ClassificacaoDominio"), Tuple.Create(Me.TextBox48, "Parametro"), Tuple.Create(Me.TextBox47, "Classificacao")}
             caixa.Item1.Value = "= Fields.Data." & caixa.Item2
         Next
         Me.HtmlTextBox1.Value = "= Fields.Data.SD1"

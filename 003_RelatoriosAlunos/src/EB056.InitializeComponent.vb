@@ -186,14 +186,35 @@ Partial Class EB056
         Me.txtAvaliacaoPAF.Name = "txtAvaliacaoPAF"
         Me.HtmlTextBox1.Name = "HtmlTextBox1"
         Me.Panel5.Name = "Panel5"
-        Me.detail.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.TextBox27, Me.TextBox7, Me.TextBox15, Me.lblNumeroAluno, Me.TextBox10, Me.TextBox28, Me.TextBox26, Me.TextBox21, Me.TextBox20, Me.TextBox19, Me.TextBox38, Me.TextBox35, Me.TextBox34, Me.TextBox18, Me.TextBox17, Me.TextBox33, Me.TextBox16, Me.TextBox8, Me.TextBox30, Me.TextBox25, Me.TextBox23, Me.TextBox22, Me.TextBox60, Me.TextBox59, Me.TextBox58, Me.TextBox46, Me.TextBox37, Me.SubReportAvaliacaoGlobal, Me.Shape2, Me.Shape1, Me.pbLogoCentral, Me.txtNomeEscola, Me.txtEncEducacao, Me.txtMorada, Me.txtLocalidade, Me.txtCodigoPostal, Me.txtCicloEnsino, Me.txtAnoLetivoPeriodo, Me.txtNomeAluno, Me.txtNProcesso, Me.txtNivel, Me.txtTransita, Me.txtMedidasApoio, Me.txtIDRelatorio, Me.txtTelfEscola, Me.txtMoradaEscola, Me.txtFaxEscola, Me.txtEmailEscola, Me.txtTituloDocente, Me.htmlSinteseDescritiva, Me.Panel1, Me.TextBox48, Me.TextBox47, Me.htmlTurma, Me.Shape3, Me.TextBox52, Me.TextBox62, Me.pbLogoEsquerda, Me.pbLogoDireita, Me.TextBox66, Me.TextBox164, Me.htmlApreciacaoGlobal, Me.txtAvaliacaoECT, Me.TextBox2, Me.TextBox3, Me.TextBox4, Me.TextBox5, Me.txtAvaliacaoPAF, Me.HtmlTextBox1, Me.Panel5})
+        'sections as the EB056_ELRALOR designer places the same controls, and EA056's designer of this
+        'report the "Faltas"/"Aulas" titles (groupHeaderSection) and the group order: header data once,
+        'each subject, domain and parameter row once, the footers once
+        Me.pageHeaderSection1.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.pbLogoCentral, Me.txtNomeEscola, Me.Shape2, Me.Shape1, Me.pbLogoEsquerda, Me.pbLogoDireita})
+        Me.ReportHeaderSection1.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.txtCodigoPostal, Me.txtLocalidade, Me.txtMorada, Me.txtEncEducacao, Me.TextBox27})
+        Me.GroupHeaderSection1.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.TextBox7, Me.txtCicloEnsino, Me.txtNivel, Me.TextBox15, Me.txtNProcesso, Me.lblNumeroAluno, Me.txtAnoLetivoPeriodo, Me.TextBox10, Me.txtNomeAluno, Me.htmlTurma})
+        Me.GroupFooterSection5.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.txtAvaliacaoECT, Me.TextBox2, Me.TextBox3, Me.TextBox4, Me.TextBox5, Me.txtAvaliacaoPAF})
+        Me.GroupFooterSection4.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.TextBox52, Me.TextBox62, Me.txtMedidasApoio, Me.htmlApreciacaoGlobal})
+        Me.groupHeaderSection.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.TextBox23, Me.TextBox22})
+        Me.GroupHeaderSection3.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.TextBox25, Me.TextBox28, Me.TextBox26, Me.TextBox30, Me.TextBox8, Me.TextBox33, Me.TextBox16, Me.TextBox18, Me.TextBox17, Me.TextBox21, Me.TextBox20, Me.TextBox38, Me.TextBox19, Me.TextBox34, Me.TextBox35})
+        Me.GroupFooterSection3.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.htmlSinteseDescritiva})
+        Me.GroupHeaderSection2.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.TextBox46, Me.TextBox37})
+        Me.Panel1.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.TextBox48, Me.TextBox47})
+        Me.detail.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.Panel1})
+        Me.Panel5.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.HtmlTextBox1})
+        Me.pageFooterSection1.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.txtMoradaEscola, Me.txtIDRelatorio, Me.txtEmailEscola, Me.txtFaxEscola, Me.txtTelfEscola, Me.txtTituloDocente, Me.TextBox58, Me.Shape3, Me.TextBox60, Me.TextBox59, Me.TextBox66, Me.TextBox164, Me.Panel5})
+        Me.ReportFooterSection1.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.txtTransita, Me.SubReportAvaliacaoGlobal})
         Me.Group1.GroupHeader = Me.GroupHeaderSection1
         Me.Group1.GroupFooter = Me.GroupFooterSection1
+        Dim group5 As New Telerik.Reporting.Group With {.GroupHeader = Me.GroupHeaderSection5, .GroupFooter = Me.GroupFooterSection5}
+        Dim group4 As New Telerik.Reporting.Group With {.GroupFooter = Me.GroupFooterSection4}
+        Dim groupTitulos As New Telerik.Reporting.Group With {.GroupHeader = Me.groupHeaderSection, .GroupFooter = Me.groupFooterSection}
         Me.Group3.GroupHeader = Me.GroupHeaderSection3
         Me.Group3.GroupFooter = Me.GroupFooterSection3
+        Me.Group3.Groupings.Add(New Telerik.Reporting.Grouping("= Fields.Data.Disciplina"))
         Me.Group2.GroupHeader = Me.GroupHeaderSection2
         Me.Group2.GroupFooter = Me.GroupFooterSection2
-        Me.Groups.AddRange(New Telerik.Reporting.Group() {Me.Group1, Me.Group3, Me.Group2})
+        Me.Group2.Groupings.Add(New Telerik.Reporting.Grouping("= Fields.Data.Dominio"))
+        Me.Groups.AddRange(New Telerik.Reporting.Group() {Me.Group1, group5, group4, groupTitulos, Me.Group3, Me.Group2})
         Me.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.pageHeaderSection1, Me.detail, Me.pageFooterSection1, Me.ReportHeaderSection1, Me.GroupFooterSection1, Me.GroupHeaderSection1, Me.ReportFooterSection1, Me.GroupFooterSection3, Me.GroupFooterSection2, Me.GroupHeaderSection2, Me.GroupHeaderSection3, Me.GroupFooterSection4, Me.GroupHeaderSection5, Me.groupHeaderSection, Me.groupFooterSection, Me.GroupFooterSection5})
         Me.Name = "EB056"
         'each row's subject and its mark, domain, parameter, attendance counts and descriptive summary,

@@ -178,14 +178,31 @@ Partial Class EB056_EX
         Me.HtmlTextBox2.Name = "HtmlTextBox2"
         Me.Panel5.Name = "Panel5"
         Me.TextBox27.Name = "TextBox27"
-        Me.detail.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.txtEncEducacao, Me.txtMorada, Me.txtLocalidade, Me.txtCodigoPostal, Me.TextBox7, Me.TextBox10, Me.TextBox15, Me.TextBox22, Me.TextBox23, Me.TextBox25, Me.TextBox30, Me.TextBox8, Me.TextBox16, Me.TextBox33, Me.TextBox17, Me.TextBox18, Me.TextBox34, Me.TextBox35, Me.TextBox38, Me.TextBox19, Me.TextBox20, Me.TextBox21, Me.TextBox26, Me.TextBox28, Me.TextBox29, Me.TextBox42, Me.TextBox44, Me.TextBox45, Me.SubReportAvaliacaoGlobal, Me.Shape2, Me.Shape1, Me.pbLogoCentral, Me.txtNomeEscola, Me.txtCicloEnsino, Me.txtAnoLetivoPeriodo, Me.txtNomeAluno, Me.txtNProcesso, Me.txtNivel, Me.txtMedidasApoio, Me.txtTransita, Me.HtmlTextBox1, Me.Panel1, Me.TextBox48, Me.TextBox47, Me.htmlTurma, Me.TextBox52, Me.TextBox62, Me.TextBox46, Me.pbLogoEsquerda, Me.pbLogoDireita, Me.txtTituloDocente, Me.TextBox58, Me.TextBox60, Me.TextBox59, Me.Shape3, Me.txtTelfEscola, Me.txtFaxEscola, Me.txtEmailEscola, Me.txtIDRelatorio, Me.txtMoradaEscola, Me.lblNumeroAluno, Me.TextBox66, Me.TextBox164, Me.txtApreciacaoGlobal, Me.HtmlTextBox2, Me.Panel5, Me.TextBox27})
+        'sections as the EB056_ELRALOR designer places the same controls: header data once, each
+        'subject with its marks and summary, each domain and each parameter row once, the footers once
+        Me.pageHeaderSection1.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.pbLogoCentral, Me.txtNomeEscola, Me.Shape2, Me.Shape1, Me.pbLogoEsquerda, Me.pbLogoDireita})
+        Me.ReportHeaderSection1.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.txtCodigoPostal, Me.txtLocalidade, Me.txtMorada, Me.txtEncEducacao, Me.TextBox27})
+        Me.GroupHeaderSection1.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.TextBox7, Me.txtCicloEnsino, Me.txtNivel, Me.TextBox15, Me.txtNProcesso, Me.lblNumeroAluno, Me.txtAnoLetivoPeriodo, Me.TextBox10, Me.txtNomeAluno, Me.TextBox23, Me.TextBox22, Me.htmlTurma})
+        Me.GroupFooterSection4.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.TextBox52, Me.TextBox62, Me.txtMedidasApoio, Me.txtApreciacaoGlobal})
+        Me.GroupHeaderSection2.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.TextBox25, Me.TextBox28, Me.TextBox26, Me.TextBox29, Me.TextBox44, Me.TextBox42, Me.TextBox45, Me.TextBox30, Me.TextBox8, Me.TextBox33, Me.TextBox16, Me.TextBox18, Me.TextBox17, Me.TextBox21, Me.TextBox20, Me.TextBox38, Me.TextBox19, Me.TextBox34, Me.TextBox35})
+        Me.GroupFooterSection2.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.HtmlTextBox1})
+        Me.GroupHeaderSection3.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.TextBox46})
+        Me.Panel1.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.TextBox48, Me.TextBox47})
+        Me.detail.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.Panel1})
+        Me.Panel5.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.HtmlTextBox2})
+        Me.pageFooterSection1.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.txtMoradaEscola, Me.txtIDRelatorio, Me.txtEmailEscola, Me.txtFaxEscola, Me.txtTelfEscola, Me.txtTituloDocente, Me.TextBox58, Me.Shape3, Me.TextBox60, Me.TextBox59, Me.TextBox66, Me.TextBox164, Me.Panel5})
+        Me.ReportFooterSection1.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.txtTransita, Me.SubReportAvaliacaoGlobal})
+        Dim group5 As New Telerik.Reporting.Group With {.GroupHeader = Me.GroupHeaderSection5, .GroupFooter = Me.GroupFooterSection5}
+        Dim group4 As New Telerik.Reporting.Group With {.GroupHeader = Me.GroupHeaderSection4, .GroupFooter = Me.GroupFooterSection4}
         Me.Group1.GroupHeader = Me.GroupHeaderSection1
         Me.Group1.GroupFooter = Me.GroupFooterSection1
         Me.Group2.GroupHeader = Me.GroupHeaderSection2
         Me.Group2.GroupFooter = Me.GroupFooterSection2
+        Me.Group2.Groupings.Add(New Telerik.Reporting.Grouping("= Fields.Data.Disciplina"))
         Me.Group3.GroupHeader = Me.GroupHeaderSection3
         Me.Group3.GroupFooter = Me.GroupFooterSection3
-        Me.Groups.AddRange(New Telerik.Reporting.Group() {Me.Group1, Me.Group2, Me.Group3})
+        Me.Group3.Groupings.Add(New Telerik.Reporting.Grouping("= Fields.Data.Dominio"))
+        Me.Groups.AddRange(New Telerik.Reporting.Group() {group5, group4, Me.Group1, Me.Group2, Me.Group3})
         Me.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.pageHeaderSection1, Me.detail, Me.ReportHeaderSection1, Me.GroupFooterSection1, Me.GroupHeaderSection1, Me.GroupFooterSection2, Me.GroupFooterSection3, Me.GroupHeaderSection3, Me.GroupHeaderSection2, Me.pageFooterSection1, Me.GroupHeaderSection4, Me.GroupFooterSection4, Me.GroupHeaderSection5, Me.GroupFooterSection5, Me.ReportFooterSection1})
         Me.Name = "EB056_EX"
         'each row's subject and its mark, its term and exam marks, domain, parameter, attendance counts and

@@ -73,8 +73,14 @@ Public Class ReportsDataTests
     ' Reports that print every text they are given, each once (a value printed twice is a page or a
     ' header repeated per row); the fields named are left out: the report does not show them, or
     ' shows them more than once by its design (EB209e's heading and date over each signature block).
+    ' ValorSePDAFaltasZero stands in for a zero count in the designers' IIf expressions, which the
+    ' plain layouts print as plain counts; AN28's CAP, CPECE and CF columns and their CPECE title
+    ' show only in the third term (RulesTests); EB056 prints the ECT and PAF that AddSource is given,
+    ' not the rows' copies; EA016EX's constructor does not read TituloDocente.
     Friend Shared ReadOnly Inteiros As New Dictionary(Of String, String()) From {
-        {"Relatorios.Alunos.ListaNominalCandidatosAdmitidosAOferta", {}}, {"Relatorios.Alunos.EB209e", {"CabecalhoAssinaturas", "DataCriacaoRegisto"}}}
+        {"Relatorios.Alunos.ListaNominalCandidatosAdmitidosAOferta", {}}, {"Relatorios.Alunos.EB209e", {"CabecalhoAssinaturas", "DataCriacaoRegisto"}},
+        {"Relatorios.Alunos.AN28", {"ValorSePDAFaltasZero", "CAP", "CPECE", "CF", "NomeColunaCPECE"}}, {"Relatorios.Alunos.EB056", {"ValorSePDAFaltasZero", "AvaliacaoECT", "AvaliacaoPAF"}},
+        {"Relatorios.Alunos.EB056_EX", {"ValorSePDAFaltasZero"}}, {"Relatorios.Alunos.EA016EX", {"ValorSePDAFaltasZero", "TituloDocente"}}}
 
     Public Shared ReadOnly Property ReportTypes As IEnumerable(Of Object())
         Get

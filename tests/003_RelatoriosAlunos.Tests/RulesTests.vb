@@ -37,6 +37,18 @@ Public Class RulesTests
     End Sub
 
     <Fact>
+    Public Sub AN28ShowsTheThirdTermColumnsOnlyInTheThirdTerm()
+        For Each terceiro In {True, False}
+            Dim rel As New AN28(New AN28.Construtor With {.NomeColunaCPECE = "titulo-PECE"}, New AN28.Configuracao(), terceiro)
+            rel.AddSource({New AN28.Formula With {.Disc1 = "Português", .CAP = "cap-4", .CPECE = "pece-3", .CF = "cf-17"}})
+            Dim texto = TextRendering.Render(rel)
+            For Each valor In {"titulo-PECE", "cap-4", "pece-3", "cf-17"}
+                Assert.True(terceiro = texto.Contains(valor), valor & If(terceiro, " missing", " shown") & ":" & vbLf & texto)
+            Next
+        Next
+    End Sub
+
+    <Fact>
     Public Sub PautasSemFaltasBlanksTheAbsenceBoxesAndMarksTheTitle()
         Dim faltas As New TextBox With {.Name = "txtAbcensesFJ1", .Value = "= Fields.FJ1"}
         Dim nome As New TextBox With {.Name = "txtNome", .Value = "Ana"}
