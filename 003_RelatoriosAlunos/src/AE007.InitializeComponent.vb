@@ -185,6 +185,12 @@ Partial Class AE007
         ' The subjects as EA007AR's designer binds them to the same controls.
         Me.Table1.Bindings.Add(New Telerik.Reporting.Binding("DataSource", "= Fields.Disciplinas"))
         LayoutSimples.Colunas(Me.Table1, {"Disciplina", "Grau"}, celulas:={Me.TextBox10, Me.TextBox11})
+        Me.TextBox9.Value = "= Fields.Instrumento"
+        ' The second guardian's column and the guardian's NIF of EA007AR's tbEE; the rest in a box
+        ' each (EA007AR's designer shows them in controls this report does not declare).
+        LayoutSimples.Colunas(Me.tbEE, {"NomeEERM", "ResidenciaEERM", "LocalidadeEERM", "TelefoneEERM", "NIFEE"})
+        LayoutSimples.Campos(Me.detail, {"Id", "Comentario", "AnoLectivoCorrente", "AnoLectivoSeguinte", "AnoAnterior", "TurmaAnterior",
+                                         "MudarEscola1", "MudarEscola2", "MudarEscola3", "MudarEscola4", "MudarEscola5", "TituloObservacoes", "TextoRodape"})
         Me.Name = "AE007"
         CType(Me, System.ComponentModel.ISupportInitialize).EndInit()
     End Sub

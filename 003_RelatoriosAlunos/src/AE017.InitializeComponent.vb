@@ -203,6 +203,11 @@ Partial Class AE017
         Me.TextBox36.Value = "= Fields.Instrumento"
         Me.Table1.Bindings.Add(New Telerik.Reporting.Binding("DataSource", "= Fields.Disciplinas"))
         LayoutSimples.Colunas(Me.Table1, {"Disciplina", "Grau"}, celulas:={Me.TextBox30, Me.TextBox33})
+        Me.txtIDRelatorio.Value = "= Fields.Id"
+        ' The parents, address, phones, e-mail, guardian, process number, years, comment and
+        ' observations, which AE017AR's designer binds to controls this report does not declare.
+        LayoutSimples.Campos(Me.detail, {"NomePai", "NomeMae", "ResidenciaAluno", "CodigoPostal4", "CodigoPostal3", "LocalidadeAluno", "TelefoneAluno", "Email", "NomeEE", "Parentesco",
+                                         "MoradaEE", "TelefoneEE", "NumProcesso", "AnoSeguinte", "AnoLectivoSeguinte", "Comentario", "TituloObservacoes", "Observacoes"})
         Me.Name = "AE017"
         CType(Me, System.ComponentModel.ISupportInitialize).EndInit()
     End Sub

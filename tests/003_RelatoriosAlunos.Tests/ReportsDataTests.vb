@@ -73,8 +73,13 @@ Public Class ReportsDataTests
     ' Reports that print every text they are given, each once (a value printed twice is a page or a
     ' header repeated per row); the fields named are left out: the report does not show them, or
     ' shows them more than once by its design (EB209e's heading and date over each signature block).
+    ' AE017: LEII only decides whether the sixth-year section shows; neither AE017 nor AE017AR's
+    ' designer binds NomeEscola1-5 or OfertaEscola. AE017 and AN19: SetFormula clears AnoSeguinte
+    ' while MostraAnoTurma is False (the default); AN19's replaces NomeEscola with the school's name.
     Friend Shared ReadOnly Inteiros As New Dictionary(Of String, String()) From {
-        {"Relatorios.Alunos.ListaNominalCandidatosAdmitidosAOferta", {}}, {"Relatorios.Alunos.EB209e", {"CabecalhoAssinaturas", "DataCriacaoRegisto"}}}
+        {"Relatorios.Alunos.ListaNominalCandidatosAdmitidosAOferta", {}}, {"Relatorios.Alunos.EB209e", {"CabecalhoAssinaturas", "DataCriacaoRegisto"}},
+        {"Relatorios.Alunos.AE017", {"LEII", "NomeEscola1", "NomeEscola2", "NomeEscola3", "NomeEscola4", "NomeEscola5", "OfertaEscola", "AnoSeguinte"}},
+        {"Relatorios.Alunos.AE007", {}}, {"Relatorios.Alunos.AN19", {"AnoSeguinte", "NomeEscola"}}}
 
     Public Shared ReadOnly Property ReportTypes As IEnumerable(Of Object())
         Get

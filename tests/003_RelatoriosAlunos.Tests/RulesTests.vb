@@ -263,6 +263,20 @@ Public Class RulesTests
         Next
     End Sub
 
+    ' SetFormula clears the next year (AnoSeguinte) unless MostraAnoTurma, so it prints only then.
+    <Theory>
+    <InlineData(True)>
+    <InlineData(False)>
+    Public Sub AE017AndAN19PrintTheNextYearOnlyWhenMostraAnoTurma(mostra As Boolean)
+        Global.Relatorios.Common.DadosComuns.Escola.Nome = "Escola Básica de Teste"
+        Dim ae017 As New AE017(), an19 As New AN19()
+        ae017.SetFormula(New AE017.Formula With {.AnoSeguinte = "[8.º ano]", .MostraAnoTurma = mostra}, False)
+        an19.SetFormula(New AN19.Formula With {.AnoSeguinte = "[8.º ano]", .MostraAnoTurma = mostra}, False)
+        For Each relatorio As Report In {ae017, an19}
+            Assert.Equal(mostra, TextRendering.Render(relatorio).Contains("[8.º ano]"))
+        Next
+    End Sub
+
     ' Every text of the enrolment form prints (the phone contacts SetFormula joins), but for the
     ' fields no control of the layout evidently shows (README).
     <Fact>
