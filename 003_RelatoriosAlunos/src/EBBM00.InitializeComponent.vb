@@ -656,9 +656,10 @@ Partial Class EBBM00
                 {Me.PNomeEE, "NomeEE"}, {Me.PParantesco, "Parentesco"}, {Me.PMoradaEE, "MoradaEE"}, {Me.PEmailEE, "EmailEE"},
                 {Me.PNifEE, "NifEE"}, {Me.PTelefEE, "ContactoTelefonicoEE"}, {Me.PTelefoneAluno, "TelefoneAlunoAct"}, {Me.PDocAluno, "NumBIAct"},
                 {Me.PDataValiDocAlunoAct, "DataValidadeAct"}, {Me.PEmailAlunoAct, "EmailAlunoAct"}, {Me.pOfertaEscola, "OfertaEscola1 OfertaEscola2 OfertaEscola3"}, {Me.pCursoPret, "Curso10Ano1 Curso10Ano2 Curso10Ano3 Curso10Ano4 LinguaEstrangeira10Ano"},
-                {Me.pMudarEscola, "NomeEscola1 NomeEscola2 NomeEscola3 NomeEscola4 NomeEscola5"}, {Me.pDisciplinasSec, "Disciplina1 Disciplina2 Disciplina3"}, {Me.pEnsinoArticulado, "TemEnsinoArticulado AreaArticulado"}, {Me.pEMR, "TemRelCatolica TemRelOutraConfissao NomeOutraConfissao NaoTemOutraConfissao"},
+                {Me.pMudarEscola, "NomeEscola1 NomeEscola2 NomeEscola3 NomeEscola4 NomeEscola5 IrmaoAFrequentar NomeIrmao EscolaIrmao AnoEscolaridadeIrmao IdadeIrmao"}, {Me.pDisciplinasSec, "Disciplina1 Disciplina2 Disciplina3"}, {Me.pEnsinoArticulado, "TemEnsinoArticulado AreaArticulado"}, {Me.pEMR, "TemRelCatolica TemRelOutraConfissao NomeOutraConfissao NaoTemOutraConfissao"},
                 {Me.pSaidaHoraAlmoco, "HoraAlmoco HoraAlmocoSegunda HoraAlmocoTerca HoraAlmocoQuarta HoraAlmocoQuinta HoraAlmocoSexta HoraAlmocoSabado"}, {Me.pSaida, "Livre UltimoTempo Furos Intervalos Acompanhado"},
-                {Me.pLeII, "TemFrances TemEspanhol TemAlemao"}, {Me.pAEC, "TemAtivEnriqEscolar NaoTemAtivEnriqEscolar"}, {Me.pVacinas, "TemBoletimVacAtual NaoTemBoletimVacAtual"}, {Me.pAssinaturaDT, "TituloDT"}, {Me.pageFooterSection1, "TituloTextoRodape TextoRodape"}}
+                {Me.pLeII, "TemFrances TemEspanhol TemAlemao"}, {Me.pAEC, "TemAtivEnriqEscolar NaoTemAtivEnriqEscolar"}, {Me.pVacinas, "TemBoletimVacAtual NaoTemBoletimVacAtual"}, {Me.pAssinaturaDT, "TituloDT"}, {Me.pageFooterSection1, "TituloTextoRodape TextoRodape"},
+                {Me.detail, "NumProcesso NRSigo AnoLectivoSeguinte AnoSeguinte Comentario TituloObservacoes Observacoes"}}
             LayoutSimples.Campos(painel.Key, painel.Value.Split(" "c))
         Next
         Me.txt_MoradaAlunoAtualizacao.Value = "= Fields.ResidenciaAlunoAct"

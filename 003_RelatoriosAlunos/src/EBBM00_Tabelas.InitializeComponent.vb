@@ -803,16 +803,21 @@ Partial Class EBBM00_Tabelas
         For Each painel In New Dictionary(Of Telerik.Reporting.ReportItemBase, String) From {
                 {Me.PNome, "NomeAluno"}, {Me.PNascido, "DataNascimento Naturalidade"}, {Me.PNDoc, "NumBI"}, {Me.PDataValidade, "DataValidade"},
                 {Me.PNiSS, "NISS"}, {Me.PNIF, "NIF"}, {Me.PPAi, "NomePai"}, {Me.PMae, "NomeMae"},
-                {Me.PMorada, "ResidenciaAluno"}, {Me.PCP, "CodigoPostal"}, {Me.PTelefone, "ContactoTelefonicoAluno"}, {Me.PEmail, "Email"},
+                {Me.PMorada, "ResidenciaAluno"}, {Me.PCP, "CodigoPostal"}, {Me.PTelefone, "ContactoTelefonicoAluno TelefoneAluno TelemovelAluno"}, {Me.PEmail, "Email"},
                 {Me.PNomeEE, "NomeEE"}, {Me.PParantesco, "Parentesco"}, {Me.PMoradaEE, "MoradaEE"}, {Me.PEmailEE, "EmailEE"},
-                {Me.PNifEE, "NifEE"}, {Me.PTelefEE, "ContactoTelefonicoEE"}, {Me.PTelefoneAluno, "TelefoneAlunoAct"}, {Me.PDocAluno, "NumBIAct"},
+                {Me.PNifEE, "NifEE"}, {Me.PTelefEE, "ContactoTelefonicoEE TelefoneEE TelemovelEE"}, {Me.PTelefoneAluno, "TelefoneAlunoAct"}, {Me.PDocAluno, "NumBIAct"},
                 {Me.PDataValiDocAlunoAct, "DataValidadeAct"}, {Me.PEmailAlunoAct, "EmailAlunoAct"}, {Me.pOfertaEscola, "OfertaEscola1 OfertaEscola2 OfertaEscola3"},
                 {Me.pLeII, "TemFrances TemEspanhol TemAlemao"}, {Me.pAEC, "TemAtivEnriqEscolar NaoTemAtivEnriqEscolar"}, {Me.pageFooterSection1, "TituloTextoRodape TextoRodape"},
                 {Me.detail, "Curso10Ano1 Curso10Ano2 Curso10Ano3 Curso10Ano4 LinguaEstrangeira10Ano NomeEscola1 NomeEscola2 NomeEscola3 NomeEscola4 NomeEscola5 Disciplina1 Disciplina2 Disciplina3 ObservacoesDisSec " &
                     "TemRelCatolica TemRelOutraConfissao NomeOutraConfissao NaoTemOutraConfissao HoraAlmoco HoraAlmocoSegunda HoraAlmocoTerca HoraAlmocoQuarta HoraAlmocoQuinta HoraAlmocoSexta HoraAlmocoSabado " &
-                    "Livre UltimoTempo Furos Intervalos Acompanhado TemEnsinoArticulado AreaArticulado TemBoletimVacAtual NaoTemBoletimVacAtual"}}
+                    "Livre UltimoTempo Furos Intervalos Acompanhado TemEnsinoArticulado AreaArticulado TemBoletimVacAtual NaoTemBoletimVacAtual " &
+                    "IrmaoAFrequentar NomeIrmao EscolaIrmao AnoEscolaridadeIrmao IdadeIrmao NumProcesso NRSigo AnoLectivoSeguinte AnoSeguinte Comentario TituloObservacoes Observacoes " &
+                    "TituloDT LEI LEII TelefoneAtualizacaoDadosAluno TelemovelAtualizacaoDadosAluno"}}
             LayoutSimples.Campos(painel.Key, painel.Value.Split(" "c))
         Next
+        ' What EBBM00's SetFormula writes into txtFrequentou; the first foreign language shows when mostraLE.
+        Me.txtFrequentou.Value = "Frequentou em {Fields.AnoLectivo} o <strong>{Fields.AnoAnterior}</strong> Ano, Turma <strong>{Fields.TurmaAnterior}</strong>"
+        Me.detail.Items.Find("txtLEI", False)(0).ConditionalFormatting.Add(LayoutSimples.Esconde("mostraLE", "False"))
         Me.txt_MoradaAlunoAtualizacao.Value = "= Fields.ResidenciaAlunoAct"
         Me.txt_TelefoneAlunoAtualizacao.Value = "= Fields.ContactoTelefonicoAtualizacaoDadosAluno"
         Me.tbl.Bindings.Add(New Telerik.Reporting.Binding("DataSource", "= Fields.DisciplinasDesejadasSecundario"))

@@ -73,8 +73,11 @@ Public Class ReportsDataTests
     ' Reports that print every text they are given, each once (a value printed twice is a page or a
     ' header repeated per row); the fields named are left out: the report does not show them, or
     ' shows them more than once by its design (EB209e's heading and date over each signature block).
+    ' EBBM00's SetFormula puts the joined phones in the phone contacts, clears AnoSeguinte unless
+    ' MostraAnoTurma and shows LEI when mostraLE (both False here); its questionnaire's questions
+    ' (TipoResposta 0) have no answer area, so their options and answers do not print.
     Friend Shared ReadOnly Inteiros As New Dictionary(Of String, String()) From {
-        {"Relatorios.Alunos.ListaNominalCandidatosAdmitidosAOferta", {}}, {"Relatorios.Alunos.EB209e", {"CabecalhoAssinaturas", "DataCriacaoRegisto"}}}
+        {"Relatorios.Alunos.ListaNominalCandidatosAdmitidosAOferta", {}}, {"Relatorios.Alunos.EBBM00", {"ContactoTelefonicoAluno", "ContactoTelefonicoEE", "ContactoTelefonicoAtualizacaoDadosAluno", "LEI", "AnoSeguinte", "Opcao", "ValorTexto", "ValorTextoLivre"}}, {"Relatorios.Alunos.EB209e", {"CabecalhoAssinaturas", "DataCriacaoRegisto"}}}
 
     Public Shared ReadOnly Property ReportTypes As IEnumerable(Of Object())
         Get

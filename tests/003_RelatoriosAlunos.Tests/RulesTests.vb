@@ -263,20 +263,30 @@ Public Class RulesTests
         Next
     End Sub
 
-    ' Every text of the enrolment form prints (the phone contacts SetFormula joins), but for the
-    ' fields no control of the layout evidently shows (README).
-    <Fact>
-    Public Sub EBBM00PrintsEveryTextFieldOfTheEnrolmentForm()
-        Dim semLugar = {"NumProcesso", "NRSigo", "Observacoes", "TituloObservacoes", "IrmaoAFrequentar", "EscolaIrmao", "NomeIrmao", "AnoEscolaridadeIrmao", "IdadeIrmao", "AnoLectivoSeguinte", "AnoSeguinte", "Comentario"}
-        Dim form As New EBBM00.Formula With {.mostraLE = True}
-        Dim campos = GetType(EBBM00.Formula).GetProperties().Where(Function(p) p.PropertyType Is GetType(String) AndAlso Not semLugar.Contains(p.Name) AndAlso Not p.Name.StartsWith("ContactoTelefonico")).ToList()
+    ' Every text of the enrolment form prints, once: EBBM00 through SetFormula (which joins the phone
+    ' contacts), its siblings, which have no SetFormula, from the form their host sets as DataSource.
+    <Theory>
+    <InlineData(GetType(EBBM00))>
+    <InlineData(GetType(EBBM00_1px))>
+    <InlineData(GetType(EBBM00_Tabelas))>
+    Public Sub EBBM00PrintsEveryTextFieldOfTheEnrolmentForm(tipo As Type)
+        Dim relatorio = DirectCast(Activator.CreateInstance(tipo), Report)
+        Dim form = Activator.CreateInstance(tipo.GetNestedType("Formula"))
+        Dim juntaContactos = tipo Is GetType(EBBM00)
+        Dim campos = form.GetType().GetProperties().Where(Function(p) p.PropertyType Is GetType(String) AndAlso Not (juntaContactos AndAlso p.Name.StartsWith("ContactoTelefonico"))).ToList()
         For Each campo In campos
             campo.SetValue(form, "[" & campo.Name & "]")
         Next
-        Dim relatorio As New EBBM00()
-        relatorio.SetFormula(form, False)
-        Dim texto = TextRendering.Render(relatorio)
-        Assert.Empty(campos.Where(Function(c) Not texto.Contains("[" & c.Name & "]")).Select(Function(c) c.Name))
+        form.GetType().GetProperty("MostraAnoTurma").SetValue(form, True)
+        Dim imprime = Function(mostraLE As Boolean)
+                          form.GetType().GetProperty("mostraLE").SetValue(form, mostraLE)
+                          If juntaContactos Then DirectCast(relatorio, EBBM00).SetFormula(DirectCast(form, EBBM00.Formula), False) Else relatorio.DataSource = form
+                          Return TextRendering.Render(relatorio)
+                      End Function
+        Dim texto = imprime(True)
+        Assert.Empty(campos.Where(Function(c) texto.Split({"[" & c.Name & "]"}, StringSplitOptions.None).Length <> 2).Select(Function(c) c.Name))
+        ' The first foreign language shows only when mostraLE.
+        Assert.DoesNotContain("[LEI]", imprime(False))
     End Sub
 
     <Fact>
