@@ -80,13 +80,17 @@ Public Class ReportsDataTests
     ' AE017: LEII only decides whether the sixth-year section shows; neither AE017 nor AE017AR's
     ' designer binds NomeEscola1-5 or OfertaEscola. AE017 and AN19: SetFormula clears AnoSeguinte
     ' while MostraAnoTurma is False (the default); AN19's replaces NomeEscola with the school's name.
+    ' EBBM00's SetFormula puts the joined phones in the phone contacts, clears AnoSeguinte unless
+    ' MostraAnoTurma and shows LEI when mostraLE (both False here); its questionnaire's questions
+    ' (TipoResposta 0) have no answer area, so their options and answers do not print.
     Friend Shared ReadOnly Inteiros As New Dictionary(Of String, String()) From {
         {"Relatorios.Alunos.ListaNominalCandidatosAdmitidosAOferta", {}}, {"Relatorios.Alunos.EB209e", {"CabecalhoAssinaturas", "DataCriacaoRegisto"}},
         {"Relatorios.Alunos.S003EX_PF_PFE_PFS_PFES.Relatorio", {}}, {"Relatorios.Alunos.EB015.Relatorio", {}},
         {"Relatorios.Alunos.AN28", {"ValorSePDAFaltasZero", "CAP", "CPECE", "CF", "NomeColunaCPECE"}}, {"Relatorios.Alunos.EB056", {"ValorSePDAFaltasZero", "AvaliacaoECT", "AvaliacaoPAF"}},
         {"Relatorios.Alunos.EB056_EX", {"ValorSePDAFaltasZero"}}, {"Relatorios.Alunos.EA016EX", {"ValorSePDAFaltasZero", "TituloDocente"}},
         {"Relatorios.Alunos.AE017", {"LEII", "NomeEscola1", "NomeEscola2", "NomeEscola3", "NomeEscola4", "NomeEscola5", "OfertaEscola", "AnoSeguinte"}},
-        {"Relatorios.Alunos.AE007", {}}, {"Relatorios.Alunos.AN19", {"AnoSeguinte", "NomeEscola"}}}
+        {"Relatorios.Alunos.AE007", {}}, {"Relatorios.Alunos.AN19", {"AnoSeguinte", "NomeEscola"}},
+        {"Relatorios.Alunos.EBBM00", {"ContactoTelefonicoAluno", "ContactoTelefonicoEE", "ContactoTelefonicoAtualizacaoDadosAluno", "LEI", "AnoSeguinte", "Opcao", "ValorTexto", "ValorTextoLivre"}}}
 
     Public Shared ReadOnly Property ReportTypes As IEnumerable(Of Object())
         Get
