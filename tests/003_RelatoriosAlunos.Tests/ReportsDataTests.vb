@@ -77,8 +77,7 @@ Public Class ReportsDataTests
     ' plain layouts print as plain counts; AN28's CAP, CPECE and CF columns and their CPECE title
     ' show only in the third term (RulesTests); EB056 prints the ECT and PAF that AddSource is given,
     ' not the rows' copies; EA016EX's constructor does not read TituloDocente.
-    ' AE017: LEII only decides whether the sixth-year section shows; neither AE017 nor AE017AR's
-    ' designer binds NomeEscola1-5 or OfertaEscola. AE017 and AN19: SetFormula clears AnoSeguinte
+    ' AE017: LEII only decides whether the sixth-year section shows. AE017 and AN19: SetFormula clears AnoSeguinte
     ' while MostraAnoTurma is False (the default); AN19's replaces NomeEscola with the school's name.
     ' EBBM00's SetFormula puts the joined phones in the phone contacts, clears AnoSeguinte unless
     ' MostraAnoTurma and shows LEI when mostraLE (both False here); its questionnaire's questions
@@ -88,7 +87,7 @@ Public Class ReportsDataTests
         {"Relatorios.Alunos.S003EX_PF_PFE_PFS_PFES.Relatorio", {}}, {"Relatorios.Alunos.EB015.Relatorio", {}},
         {"Relatorios.Alunos.AN28", {"ValorSePDAFaltasZero", "CAP", "CPECE", "CF", "NomeColunaCPECE"}}, {"Relatorios.Alunos.EB056", {"ValorSePDAFaltasZero", "AvaliacaoECT", "AvaliacaoPAF"}},
         {"Relatorios.Alunos.EB056_EX", {"ValorSePDAFaltasZero"}}, {"Relatorios.Alunos.EA016EX", {"ValorSePDAFaltasZero", "TituloDocente"}},
-        {"Relatorios.Alunos.AE017", {"LEII", "NomeEscola1", "NomeEscola2", "NomeEscola3", "NomeEscola4", "NomeEscola5", "OfertaEscola", "AnoSeguinte"}},
+        {"Relatorios.Alunos.AE017", {"LEII", "AnoSeguinte"}},
         {"Relatorios.Alunos.AE007", {}}, {"Relatorios.Alunos.AN19", {"AnoSeguinte", "NomeEscola"}},
         {"Relatorios.Alunos.EBBM00", {"ContactoTelefonicoAluno", "ContactoTelefonicoEE", "ContactoTelefonicoAtualizacaoDadosAluno", "LEI", "AnoSeguinte", "Opcao", "ValorTexto", "ValorTextoLivre"}}}
 

@@ -275,18 +275,20 @@ Public Class RulesTests
         Next
     End Sub
 
-    ' SetFormula clears the next year (AnoSeguinte) unless MostraAnoTurma, so it prints only then.
+    ' SetFormula clears the next year (AnoSeguinte) unless MostraAnoTurma, so it prints only then;
+    ' AE017's schools of a change of school print only when MudarDeEscola.
     <Theory>
     <InlineData(True)>
     <InlineData(False)>
-    Public Sub AE017AndAN19PrintTheNextYearOnlyWhenMostraAnoTurma(mostra As Boolean)
+    Public Sub AE017AndAN19PrintTheNextYearOnlyWhenMostraAnoTurmaAndAE017TheSchoolsOnlyWhenMudarDeEscola(mostra As Boolean)
         Global.Relatorios.Common.DadosComuns.Escola.Nome = "Escola Básica de Teste"
         Dim ae017 As New AE017(), an19 As New AN19()
-        ae017.SetFormula(New AE017.Formula With {.AnoSeguinte = "[8.º ano]", .MostraAnoTurma = mostra}, False)
+        ae017.SetFormula(New AE017.Formula With {.AnoSeguinte = "[8.º ano]", .MostraAnoTurma = mostra, .NomeEscola1 = "[escola]", .MudarDeEscola = mostra}, False)
         an19.SetFormula(New AN19.Formula With {.AnoSeguinte = "[8.º ano]", .MostraAnoTurma = mostra}, False)
         For Each relatorio As Report In {ae017, an19}
             Assert.Equal(mostra, TextRendering.Render(relatorio).Contains("[8.º ano]"))
         Next
+        Assert.Equal(mostra, TextRendering.Render(ae017).Contains("[escola]"))
     End Sub
 
     ' Every text of the enrolment form prints, once: EBBM00 through SetFormula (which joins the phone
