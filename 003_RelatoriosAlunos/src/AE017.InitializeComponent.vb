@@ -210,11 +210,7 @@ Partial Class AE017
                                          "MoradaEE", "TelefoneEE", "NumProcesso", "AnoSeguinte", "AnoLectivoSeguinte", "Comentario", "TituloObservacoes", "Observacoes"})
         ' The schools and the offer of a change of school, for AE017AR's school-change section
         ' (groupHeaderSection3), which its designer hides while MudarDeEscola is False: a box each, hidden so.
-        Dim escolas = {"NomeEscola1", "NomeEscola2", "NomeEscola3", "NomeEscola4", "NomeEscola5", "OfertaEscola"}
-        LayoutSimples.Campos(Me.detail, escolas)
-        For Each campo In escolas
-            DirectCast(Me.detail.Items.Find("txt" & campo, False)(0), Telerik.Reporting.ReportItem).ConditionalFormatting.Add(LayoutSimples.Esconde("MudarDeEscola", "False"))
-        Next
+        LayoutSimples.Campos(Me.detail, {"NomeEscola1", "NomeEscola2", "NomeEscola3", "NomeEscola4", "NomeEscola5", "OfertaEscola"}, mostraSe:="MudarDeEscola")
         Me.Name = "AE017"
         CType(Me, System.ComponentModel.ISupportInitialize).EndInit()
     End Sub

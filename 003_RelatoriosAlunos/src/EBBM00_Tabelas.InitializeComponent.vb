@@ -812,12 +812,12 @@ Partial Class EBBM00_Tabelas
                     "TemRelCatolica TemRelOutraConfissao NomeOutraConfissao NaoTemOutraConfissao HoraAlmoco HoraAlmocoSegunda HoraAlmocoTerca HoraAlmocoQuarta HoraAlmocoQuinta HoraAlmocoSexta HoraAlmocoSabado " &
                     "Livre UltimoTempo Furos Intervalos Acompanhado TemEnsinoArticulado AreaArticulado TemBoletimVacAtual NaoTemBoletimVacAtual " &
                     "IrmaoAFrequentar NomeIrmao EscolaIrmao AnoEscolaridadeIrmao IdadeIrmao NumProcesso NRSigo AnoLectivoSeguinte AnoSeguinte Comentario TituloObservacoes Observacoes " &
-                    "TituloDT LEI LEII TelefoneAtualizacaoDadosAluno TelemovelAtualizacaoDadosAluno"}}
+                    "TituloDT LEII TelefoneAtualizacaoDadosAluno TelemovelAtualizacaoDadosAluno"}}
             LayoutSimples.Campos(painel.Key, painel.Value.Split(" "c))
         Next
         ' What EBBM00's SetFormula writes into txtFrequentou; the first foreign language shows when mostraLE.
         Me.txtFrequentou.Value = "Frequentou em {Fields.AnoLectivo} o <strong>{Fields.AnoAnterior}</strong> Ano, Turma <strong>{Fields.TurmaAnterior}</strong>"
-        Me.detail.Items.Find("txtLEI", False)(0).ConditionalFormatting.Add(LayoutSimples.Esconde("mostraLE", "False"))
+        LayoutSimples.Campos(Me.detail, {"LEI"}, mostraSe:="mostraLE")
         Me.txt_MoradaAlunoAtualizacao.Value = "= Fields.ResidenciaAlunoAct"
         Me.txt_TelefoneAlunoAtualizacao.Value = "= Fields.ContactoTelefonicoAtualizacaoDadosAluno"
         Me.tbl.Bindings.Add(New Telerik.Reporting.Binding("DataSource", "= Fields.DisciplinasDesejadasSecundario"))

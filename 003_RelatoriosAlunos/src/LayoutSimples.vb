@@ -51,15 +51,17 @@ Friend Module LayoutSimples
     ''' <summary>
     ''' The report's own fields that no declared box shows: a box each, added to the section or
     ''' panel, the legend (HTML) in an HtmlTextBox; a signature is hidden while the report's flag for
-    ''' it holds (EscondeSecretario, EscondeDT, EscondeDiretor).
+    ''' it holds (EscondeSecretario, EscondeDT, EscondeDiretor); where mostraSe names a flag, each box
+    ''' is hidden while it is False.
     ''' </summary>
-    Friend Sub Campos(secao As ReportItemBase, campos As IEnumerable(Of String))
+    Friend Sub Campos(secao As ReportItemBase, campos As IEnumerable(Of String), Optional mostraSe As String = Nothing)
         For Each campo In campos
             Dim caixa As TextItemBase = If(campo = "Legenda", New HtmlTextBox(), New TextBox())
             caixa.Name = "txt" & campo
             caixa.Value = "= Fields." & campo
             Dim flag = If(campo.Contains("Secretario"), "EscondeSecretario", If(campo = "DTNome" OrElse campo = "TituloDocente", "EscondeDT", If(campo.Contains("OrgaoGestao"), "EscondeDiretor", Nothing)))
             If flag IsNot Nothing Then caixa.ConditionalFormatting.Add(Esconde(flag, "True"))
+            If mostraSe IsNot Nothing Then caixa.ConditionalFormatting.Add(Esconde(mostraSe, "False"))
             secao.Items.Add(caixa)
         Next
     End Sub
