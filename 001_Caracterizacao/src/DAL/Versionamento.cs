@@ -122,12 +122,11 @@ namespace Caracterizacao.DAL
         if ( houvePergunta != null )
         {
           houvePergunta.PodeSerPreenchidoPeloUtilizador = true;
-
+          algumPreenchido = true;
         }
 
 
-        // Saving depends only on the order steps, so a change to the "Medicação" flag alone is not
-        // persisted.
+        // Saving happens only when one of the steps above changed the list.
         if ( algumPreenchido)
           this.Save(listaDePerguntas, KEY_PERFIX + DELIMITER + idTurma);
       }
