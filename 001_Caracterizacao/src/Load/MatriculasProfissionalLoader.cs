@@ -52,7 +52,7 @@ namespace Caracterizacao.Load
 	FormAcadPai.FormacaoAcademica [Form. Académica do Pai],
 	SitEmpMae.SituacaoEmp [Sit. Emprego da Mãe],
 	FormAcadMae.FormacaoAcademica [Form. Académica da Mãe],
-    SitEmpMae.SituacaoEmp [Sit. Emprego do Encarregado de Educação],
+    SitEmpEE.SituacaoEmp [Sit. Emprego do Encarregado de Educação],
     FormAcadEE.FormacaoAcademica [Form. Académica do Encarregado de Educação] ,
     case when   m.TemComputador = 1 then 'Sim' else 'Não' end  'PC' ,
     case when m.TemInternet = 1 then 'Sim' else 'Não' end  'Internet'
@@ -150,7 +150,7 @@ where T.AnoLectivo = @anoLetivo and LM.FK_SituacaoMatricula <> 6 and I.NumeroPro
         /// </summary>
         public static List<string> GetConfigBasePropieties()
         {
-            var dt = SQL.Q(BdItem.ProfissionalGestao, FETCH_ALUNOS.FormatWith(SQL.GetBdName(BdItem.Profissional), SQL.GetBdName(BdItem.GestaoEvolutivo), 1), SQL.Parameter("anoLetivo", 0));
+            var dt = SQL.Q(BdItem.Profissional, FETCH_ALUNOS.FormatWith(SQL.GetBdName(BdItem.GestaoEvolutivo), 1, SQL.GetBdName(BdItem.ProfissionalGestao)), SQL.Parameter("anoLetivo", 0));
             foreach (var column in dt.ColumnNames().Where(n => n.StartsWith("LOAD_HELPER_")))
             {
                 dt.Columns.Remove(column);
