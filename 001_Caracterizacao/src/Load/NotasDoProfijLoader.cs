@@ -85,6 +85,13 @@ namespace Caracterizacao.Load
 
             // Enrolment ids are collected first so both queries below filter on the same set.
             var pMatriculas = SQL.Q(BdItem.Eb, qM, SQL.Parameter("anoLetivo", anoLetivo)).Distinct("pk_matricula");
+            // Without enrolments every requested student gets an empty list, since an empty IN () would be invalid SQL.
+            if (pMatriculas.Count() == 0)
+            {
+                foreach (var idAluno in idsAlunos)
+                    r[idAluno] = new List<string>();
+                return r;
+            }
             var q = @"SELECT distinct  nomeextenso , fk_aluno
             FROM M_LinhaMatriculaNotas
             JOIN M_LinhaMatricula ON  PK_LinhaMatricula	= FK_LinhaMatricula	
