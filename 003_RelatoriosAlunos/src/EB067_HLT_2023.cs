@@ -269,7 +269,7 @@ namespace Relatorios.Alunos
 
         private List<CelulaHorario> GetCelulasIntersects(CelulaHorario source, List<CelulaHorario> lista, List<CelulaHorario> listaToReturn, List<CelulaHorario> tratados)
         {
-            var restantes = lista.Where(x => !ContainsCelula(source, x)).ToList();
+            var restantes = lista.Where(x => ContainsCelula(source, x) || ContainsCelula(x, source)).ToList();
 
             // With nothing left to visit, only the source cell is returned.
             if (!restantes.Any())
