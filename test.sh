@@ -4,6 +4,8 @@
 set -uo pipefail
 cd "$(dirname "$0")"
 export MONO_IOMAP=all
+# The password of the single-session tokens (010, 011) is a setting of the machine.
+export SINGLE_SESSION_TOKEN_KEY="${SINGLE_SESSION_TOKEN_KEY:-YOUR_TOKEN_SECRET_KEY_PLACEHOLDER}"
 if ! dotnet build Suite.sln -nologo -v:q -p:WarningLevel=0 -clp:ErrorsOnly; then
     echo "build failed"
     echo "0 passed, 1 failed"

@@ -5,7 +5,7 @@ namespace galnevex.SingleSession
 {
     public class TokenManager
     {
-        const string KEY = @"YOUR_TOKEN_SECRET_KEY_PLACEHOLDER";
+        static readonly string KEY = Environment.GetEnvironmentVariable("SINGLE_SESSION_TOKEN_KEY");
 
         public static string CreateToken(int idUser, string source)
         {
