@@ -236,7 +236,7 @@ namespace galnevex.SingleSession.UI
             if (inicialUrl.Contains("route"))
                 retorno = inicialUrl.Split(new string[] { "route" }, StringSplitOptions.None)[0];
             else if (inicialUrl.Contains("inicial.wgx"))
-                retorno = inicialUrl.Split(new string[] { "inicial.wgx" }, StringSplitOptions.None)[0];
+                retorno = inicialUrl.Split(new string[] { "post.inicial.wgx", "inicial.wgx" }, StringSplitOptions.None)[0];
             else if (inicialUrl.Contains("api"))
                 retorno = inicialUrl.Split(new string[] { "api" }, StringSplitOptions.None)[0];
             return retorno;
