@@ -67,7 +67,7 @@ namespace MilaLia.Recaptcha.BD
 
         private static bool IsFresherThan(string key, DateTime validity)
         {
-            return SQL.Q(BdItem.InovarOnLine, String.Format(tooOldQuery, DataStoreName, PkField, key.EscapeToSql(), validity.To_yyyymmdd_ZeroPadded()), SQL.EmptyParam).FirstCell(0) > 0;
+            return SQL.Q(BdItem.XMais, String.Format(tooOldQuery, DataStoreName, PkField, key.EscapeToSql(), validity.To_yyyymmdd_ZeroPadded()), SQL.EmptyParam).FirstCell(0) > 0;
         }
 
         /// <summary>
@@ -122,7 +122,7 @@ namespace MilaLia.Recaptcha.BD
 
             CreateDataStore();
 
-            if (!Exists(key) && !IsFresherThan(key, fresherThan)) return default(T);
+            if (!Exists(key) || !IsFresherThan(key, fresherThan)) return default(T);
             return Load<T>(key);
         }
 
