@@ -31,6 +31,7 @@ namespace MilaLia.Recaptcha.Validation
         {
             // find current num of attempts and add +1
             if (!string.IsNullOrWhiteSpace(sessionId)) {
+                lock (LoginFailureRegistry2)
                 if (LoginFailureRegistry2.ContainsKey(sessionId)){
                     var attemptCount = LoginFailureRegistry2[sessionId];
                     LoginFailureRegistry2[sessionId] =  Tuple.Create<int,DateTime>(attemptCount.Item1 + 1, DateTime.Now);
@@ -45,6 +46,7 @@ namespace MilaLia.Recaptcha.Validation
         public static void RegisterLoginSuccess(string sessionId)
         {
             if (!string.IsNullOrWhiteSpace(sessionId) ){
+                lock (LoginFailureRegistry2)
                 LoginFailureRegistry2.Remove(sessionId);
 	        }
 		}
@@ -56,8 +58,12 @@ namespace MilaLia.Recaptcha.Validation
         /// </summary>
         public static bool IsBlocked(string sessionId)
 		{
-            if(! LoginFailureRegistry2.ContainsKey(sessionId)) return false;
-            var registro = LoginFailureRegistry2[sessionId];
+            Tuple<int, DateTime> registro;
+            lock (LoginFailureRegistry2)
+            {
+                if(! LoginFailureRegistry2.ContainsKey(sessionId)) return false;
+                registro = LoginFailureRegistry2[sessionId];
+            }
             return registro.Item1 >= C.MaxLoginAttempts && (DateTime.Now - registro.Item2).TotalMinutes < C.MinutesToWait;
         }
 	
@@ -74,7 +80,7 @@ namespace MilaLia.Recaptcha.Validation
             };
 
             var sourceConfig = Service.GetConfiguration();
-            if(sourceConfig.Enabled) sourceConfig.MaxLoginAttempts ++;
+            if(sourceConfig.Enabled) result.MaxLoginAttempts = sourceConfig.MaxLoginAttempts;
             
             return result;
 
