@@ -31,14 +31,14 @@ namespace MilaLia.Recaptcha.Validation
         {
             if (! SimpleValidationManager.C.Enabled) return;
             if (!string.IsNullOrWhiteSpace(sessionId))
-                LoginFailureRegistry[sessionId] = LoginFailureRegistry.Try(sessionId, 0) + 1;
+                lock (LoginFailureRegistry) LoginFailureRegistry[sessionId] = LoginFailureRegistry.Try(sessionId, 0) + 1;
         }
 
         public static void RegisterLoginSuccess(string sessionId)
         {
             if (! SimpleValidationManager.C.Enabled) return;
             if (!string.IsNullOrWhiteSpace(sessionId) )
-                LoginFailureRegistry.Remove(sessionId);
+                lock (LoginFailureRegistry) LoginFailureRegistry.Remove(sessionId);
 		}
 
         /// <summary>
@@ -48,7 +48,7 @@ namespace MilaLia.Recaptcha.Validation
         public static bool IsSuspect(string sessionId)
 		{
             if (! SimpleValidationManager.C.Enabled) return false;
-            return LoginFailureRegistry.Try(sessionId, 0) >= C.MaxLoginAttempts;
+            lock (LoginFailureRegistry) return LoginFailureRegistry.Try(sessionId, 0) >= C.MaxLoginAttempts;
 		}
 
 	}
