@@ -59,6 +59,9 @@ namespace Caracterizacao.Tests
                     new Pergunta { Categoria = "B", Propriadade = "Medicação", Ordem = 1 }
                 };
                 SQL.X(BdItem.Ident, "insert into _NewModelPersistence values ('Caraterizacao#77', @m, getdate(), getdate())", SQL.Parameter("m", JsonSerializer.SerializeToString(antigas)));
+                // A class whose questions are already ordered, with "Medicação" not yet for the user to fill in.
+                var ordenadas = new List<Pergunta> { new Pergunta { Categoria = "B", Propriadade = "Medicação", Ordem = 1, OrdemDaCategoria = 1 } };
+                SQL.X(BdItem.Ident, "insert into _NewModelPersistence values ('Caraterizacao#78', @m, getdate(), getdate())", SQL.Parameter("m", JsonSerializer.SerializeToString(ordenadas)));
 
                 typeof(ConfigService).Assembly.GetType("Caracterizacao.DAL.UpdateBase")
                     .GetMethod("RunMigrations", System.Reflection.BindingFlags.NonPublic | System.Reflection.BindingFlags.Static)
@@ -69,6 +72,7 @@ namespace Caracterizacao.Tests
                 Assert.Equal("Questionário modelo", q.Nome);
                 Assert.Equal(new[] { 1, 1, 2 }, q.Perguntas.Select(p => p.OrdemDaCategoria));
                 Assert.Equal(new[] { 5, 4, 1 }, q.Perguntas.Select(p => p.Ordem));
+                Assert.True(Assert.Single(Assert.Single(Persister.DeSerializeModel<List<Questionario>>("Caraterizacao#78")).Perguntas).PodeSerPreenchidoPeloUtilizador);
                 Assert.Equal(2, new VersionedHistoryRegistry("Gestor de questionarios").GetLastVersion().Version);
             }
             finally
