@@ -243,10 +243,12 @@ namespace galnevex.SingleSession.UI.Tests
             Assert.Equal("http://localhost/rep/post.inicial.wgx?vwginstance=1&I9SSTK=" + token, context.RedirectedTo);
         }
 
-        [Fact]
-        public void LogoutEndsTheSessionAndRedirectsWithTheToken()
+        [Theory]
+        [InlineData("inicial.wgx")]
+        [InlineData("post.inicial.wgx")]
+        public void LogoutEndsTheSessionAndRedirectsWithTheToken(string page)
         {
-            var context = WebHost.BeginRequest("http://localhost/rep/inicial.wgx?I9SSTK=abc");
+            var context = WebHost.BeginRequest("http://localhost/rep/" + page + "?I9SSTK=abc");
             context.Session.IsLoggedOn = true;
             HttpContext.Current.Session["utilizador"] = 31;
             SingleSessionManager.LogoutCurrentSessionAndRedirectAgain(context, context.Session);
