@@ -55,7 +55,8 @@ namespace MilaLia.Recaptcha.Tests
         [Fact]
         public void FailedAttemptsBlockAfterTheCountWithinTheWait()
         {
-            for (int i = 0; i <= FailedAttemptsManager.C.MaxLoginAttempts; i++)
+            // The stored configuration allows 2 attempts; the first failure counts 0.
+            for (int i = 0; i <= 2; i++)
             {
                 Assert.False(FailedAttemptsManager.IsBlocked("sessao-d"));
                 FailedAttemptsManager.RegisterLoginFailure("sessao-d");
