@@ -25,7 +25,7 @@ Public Class ReportsDataTests
             {"Add", "Set", "Preenche"}.Any(Function(p) m.Name.StartsWith(p, StringComparison.OrdinalIgnoreCase))
     End Function
 
-    ' Not yet working, with the reason; named in the report of the issue. Plain layouts: the
+    ' Not yet working, with the reason. Plain layouts: the
     ' designer part is missing and the generated one binds no row fields, so the rows do not print.
     ' A key of a report and one of its methods (New for the constructor) leaves out only the data
     ' given through that method, which the reason says the report does not show; a key of a
