@@ -68,11 +68,7 @@ namespace galnevex.SingleSession
             var unix = new DateTime(1970, 1, 1, 0, 0, 0, DateTimeKind.Utc);
             var now = Math.Round((DateTime.UtcNow - unix).TotalSeconds);
 
-            var expTimeSeconds = expirationSeconds;
-            var exp = (long)(now);
-            var iat = (long)(now + expTimeSeconds);
-
-            return new JsonWebTokenTimes { Iat = exp, Exp = iat };
+            return new JsonWebTokenTimes { Iat = (long)now, Exp = (long)(now + expirationSeconds) };
         }
 
         private static JsonWebTokenTimes GetExpTime()
