@@ -84,8 +84,7 @@ namespace Caracterizacao.ObjectPersister
 
             // Drops stored answers whose property is not among this questionnaire's questions, or
             // that have no category, so answers to removed questions are hidden.
-            var i = extras.Where(x => x.Categoria != null && nomesProps.Contains(x.Propriadade)).ToList();
-            return i;
+            return extras.Where(x => x.Categoria != null && nomesProps.Contains(x.Propriadade)).ToList();
         }
 
         /// <summary>
@@ -127,8 +126,7 @@ namespace Caracterizacao.ObjectPersister
                 }
             }
 
-            var ex = extras;
-            return ex;
+            return extras;
         }
 
         public static Dictionary<string, List<LinhaDadosExtra>> GetExtrasAgrupados(string numeroProcesso, int anoLetivo, string idQuestionario)
