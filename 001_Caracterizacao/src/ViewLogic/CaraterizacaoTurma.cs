@@ -123,9 +123,8 @@ namespace Caracterizacao.ViewLogic
         public IEnumerable<double> ListaValor(string propriadade)
         {
             if (Caraterizacoes == null || !Caraterizacoes.Any()) return new List<double>();
-            var lTests=Caraterizacoes.Where(x => !x.Valor(propriadade).IsEmpty() && x.Valor(propriadade).IsNumeric())
+            return Caraterizacoes.Where(x => !x.Valor(propriadade).IsEmpty() && x.Valor(propriadade).IsNumeric())
                 .Select(x => double.Parse(x.Valor(propriadade)));
-            return lTests;
         }
 
         public IEnumerable<String> ListaPropriadades()
