@@ -164,11 +164,8 @@ where T.AnoLectivo = @anoLetivo and I.NumeroProcesso in({2})";
         /// </summary>
         public static List<string> GetConfigBasePropieties()
         {
-            int zero = 0;
-            int x = 1;
-
-            var dt = SQL.Q(BdItem.MilaLia, FETCH_ALUNOS.FormatWith(SQL.GetBdName(BdItem.Local), SQL.GetBdName(BdItem.OPT), x),
-                SQL.Parameter("anoLetivo", zero));
+            var dt = SQL.Q(BdItem.MilaLia, FETCH_ALUNOS.FormatWith(SQL.GetBdName(BdItem.Local), SQL.GetBdName(BdItem.OPT), 1),
+                SQL.Parameter("anoLetivo", 0));
 
             foreach (var item in dt.ColumnNames().Where(n => n.StartsWith("LOAD_HELPER_"))) {
             
