@@ -88,10 +88,9 @@ namespace Caracterizacao.DAL
       foreach (var idTurma in idsTurmas)
       {
         // A class with no stored questionnaire starts from the default configuration.
-        var q = Persister.DeSerializeModel<List<Pergunta>>(KEY_PERFIX + DELIMITER + idTurma) ??
+        var listaDePerguntas = Persister.DeSerializeModel<List<Pergunta>>(KEY_PERFIX + DELIMITER + idTurma) ??
                DefaultConfig.DefaultConfigIncial();
 
-        var listaDePerguntas = q;
         var algumPreenchido = false;
 
         // Preenche nova propriedade "OrdemdaCategoria"
