@@ -134,11 +134,10 @@ where T.AnoLectivo = @anoLetivo and LM.FK_SituacaoMatricula <> 6 and I.NumeroPro
             foreach (DataRow reader in dt.Rows)
             {
                 var idAluno = reader.Try("LOAD_HELPER_IDAluno", 0);
-                var testModel = hashRetencoesAno.Try(idAluno, new List<int>());
                 reader["Nº de retenções"] = hashRetencoes.Try(idAluno, new List<string>()).Count;
                 // Stored as a JSON array string, e.g. ["7","9"] for two retentions.
                 reader["Ano de escolaridade das retenções"] = JsonSerializer.SerializeToString(hashRetencoes.Try(idAluno, new List<string>()));
-                reader["Retenções no ano de escolaridade atual"] = testModel.Count();
+                reader["Retenções no ano de escolaridade atual"] = hashRetencoesAno.Try(idAluno, new List<int>()).Count();
             }
 
             return dt;
