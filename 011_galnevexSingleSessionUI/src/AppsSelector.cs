@@ -78,10 +78,10 @@ namespace galnevex.SingleSession.UI
             if (string.IsNullOrWhiteSpace(appURL))
                 return;
 
-            var L1sts = new Service().GetSessionToken(this._idUtilizador, this.GetCallerIP());
+            var token = new Service().GetSessionToken(this._idUtilizador, this.GetCallerIP());
 
             var parameters = new Dictionary<string, string>();
-            parameters.Add("I9SSTK", L1sts);
+            parameters.Add("I9SSTK", token);
 
             // Other apps get the WebGUI entry page and vwginstance=1; InovarSIGE10 gets its login
             // page instead.
