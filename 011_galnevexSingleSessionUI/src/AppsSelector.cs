@@ -81,7 +81,7 @@ namespace galnevex.SingleSession.UI
             var token = new Service().GetSessionToken(this._idUtilizador, this.GetCallerIP());
 
             var parameters = new Dictionary<string, string>();
-            parameters.Add("I9SSTK", token);
+            parameters.Add(SingleSessionManager.QueryParamName, token);
 
             // Other apps get the WebGUI entry page and vwginstance=1; InovarSIGE10 gets its login
             // page instead.
