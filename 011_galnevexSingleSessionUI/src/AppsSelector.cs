@@ -47,7 +47,7 @@ namespace galnevex.SingleSession.UI
                 this.flowLayoutPanel1.Controls.Add(ucApp);
             }
 
-            var height = apps.Count;
+            var entryCount = apps.Count;
 
             if (!string.IsNullOrWhiteSpace(urlInovarSIGE))
             {
@@ -58,12 +58,12 @@ namespace galnevex.SingleSession.UI
                 var ucApp = new ucApp(image, "InovarSIGE", null, GetAppSigeUrl(urlInovarSIGE));
                 this.flowLayoutPanel1.Controls.Add(ucApp);
 
-                height++;
+                entryCount++;
             }
 
             // One row per entry plus 10. For example, 4 entries each 40 high give 4*40+10 = 170.
             if(this.flowLayoutPanel1.Controls.Count > 0)
-                this.Height = height * this.flowLayoutPanel1.Controls[0].Height + 10;
+                this.Height = entryCount * this.flowLayoutPanel1.Controls[0].Height + 10;
         }
 
         /// <summary>
