@@ -107,7 +107,7 @@ where T.AnoLectivo = @anoLetivo and I.NumeroProcesso in({2}) and M.FK_SituacaoDa
             var alunosMatriculas = table.Distinct("LOAD_HELPER_IDMatricula");
             var alunos = table.Distinct("LOAD_HELPER_IDAluno");
 
-            var novamenteNas = DisciplinasMatriculaLoader.FetchAlunoPortuguesLinguaNaoMaterna(alunosMatriculas);
+            var portuguesLinguaNaoMaterna = DisciplinasMatriculaLoader.FetchAlunoPortuguesLinguaNaoMaterna(alunosMatriculas);
             var ensinoArticulado = DisciplinasMatriculaLoader.FetchEnsinoArticulado(alunosMatriculas);
             var grupos = DisciplinasMatriculaLoader.HashGruposOpcaoDisciplinar(alunosMatriculas);
 
@@ -153,7 +153,7 @@ where T.AnoLectivo = @anoLetivo and I.NumeroProcesso in({2}) and M.FK_SituacaoDa
                 if (retencoes.ContainsKey(idAluno))
                     retencoesO = retencoes[idAluno].Where(ano => ano == anoAluno).Count() - 1;
 
-                dr["Portugues lingua não materna"] = (novamenteNas.Contains(idAluno)) ? "Sim" : "Não";
+                dr["Portugues lingua não materna"] = (portuguesLinguaNaoMaterna.Contains(idAluno)) ? "Sim" : "Não";
                 dr["Retenções no ano de escolaridade atual"] = (retencoesO < 0) ? 0 : retencoesO;
                 dr["Nº de retenções"] = retencoesTotal.Try(idAluno, 0);
                 dr["Ensino articulado"] = (ensinoArticulado.Contains(idMatricula)) ? "Sim" : "Não";
