@@ -101,10 +101,10 @@ where T.AnoLectivo = @anoLetivo and I.NumeroProcesso in({2})";
 
             var estrageirasPLeNaoMaterna = DisciplinasMatriculaLoader.FetchAlunoPortuguesLinguaNaoMaterna(matriculas);
             var eas = DisciplinasMatriculaLoader.FetchEnsinoArticulado(matriculas);
-            var cifsDisciplina = DisciplinasMatriculaLoader.HashGruposOpcaoDisciplinar(matriculas);
+            var gruposOpcaoDisciplinar = DisciplinasMatriculaLoader.HashGruposOpcaoDisciplinar(matriculas);
 
             // The previous year's negative grades are read with anoLetivo - 1.
-            var ddDissGlobal = RetencoesRegularLoader.HashHistoricoAno(alunos, anoLetivo); 
+            var historicoAno = RetencoesRegularLoader.HashHistoricoAno(alunos, anoLetivo); 
             var retencoesGLobais = RetencoesRegularLoader.HashHistoricoGlobal(alunos);
             var negativasAnoAnterior = NotasDoProfijLoader.DaDisciplinasComNegativasBasico(alunos, anoLetivo - 1);
             var dicAnosRetencoesGlobal = RetencoesRegularLoader.HashAnosHistoricoGlobal(alunos); 
@@ -124,7 +124,7 @@ where T.AnoLectivo = @anoLetivo and I.NumeroProcesso in({2})";
 
                 // When a subject code appears in more than one LE group, or several subjects match
                 // one group, the last matching tuple wins.
-                foreach (var tuplo in cifsDisciplina.Try(idMatricula, new List<Tuple<string, int>>()))
+                foreach (var tuplo in gruposOpcaoDisciplinar.Try(idMatricula, new List<Tuple<string, int>>()))
                 {
                     if (Vars.LEI.Contains(tuplo.Item2))
                         row["LE(I)"] = tuplo.Item1;
@@ -141,8 +141,8 @@ where T.AnoLectivo = @anoLetivo and I.NumeroProcesso in({2})";
                 // Counts how many history entries share the current level and subtracts one, which
                 // treats one entry as the current year. Two entries at level 7 give 1 retention.
                 // No entry gives -1, which is written as 0.
-                if (ddDissGlobal.ContainsKey(idAluno))
-                    countRetencoesGlobal = ddDissGlobal[idAluno].Where(ano => ano == anoAluno).Count() - 1;
+                if (historicoAno.ContainsKey(idAluno))
+                    countRetencoesGlobal = historicoAno[idAluno].Where(ano => ano == anoAluno).Count() - 1;
 
                 row["Portugues lingua não materna"] = estrageirasPLeNaoMaterna.Contains(idAluno) ? "Sim" : "Não";
                 row["Retenções no ano de escolaridade atual"] = countRetencoesGlobal < 0 ? 0 : countRetencoesGlobal;
