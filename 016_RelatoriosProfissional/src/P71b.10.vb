@@ -5,16 +5,16 @@ Partial Public Class P71b
 
 	Partial Public Class Formula
 
-		Partial Friend Class rv
-			Public bjx As Int32
+		Partial Friend Class SomaMR_16
+			Public Total As Int32
 
 			''' <summary>
 			''' Copying carries the running total over, so the new helper continues from it. Passing
 			''' Nothing starts the total at zero instead of failing.
 			''' </summary>
-			Sub New(other As rv)
+			Sub New(other As SomaMR_16)
 				If Not (other Is Nothing) Then
-					bjx = other.bjx
+					Total = other.Total
 				End If
 			End Sub
 
@@ -22,254 +22,254 @@ Partial Public Class P71b
 			''' Adds this row's MR_16 to the total. Call it once per row, because a row passed twice
 			''' is counted twice.
 			''' </summary>
-			Public Sub bjy(s As Dados)
+			Public Sub Adiciona(s As Dados)
 				' The total is an Int32. Under VB's default overflow checking, going past
 				' Int32.MaxValue throws OverflowException instead of wrapping.
-				Me.bjx += s.MR_16
+				Me.Total += s.MR_16
 			End Sub
 
 
 		End Class
 
 		''' <summary>
-		''' This follows the same pattern as rv, for MR_17. The helpers below differ only in field
+		''' This follows the same pattern as SomaMR_16, for MR_17. The helpers below differ only in
 		''' name and source column.
 		''' </summary>
-		Friend Class rw
-			Public bjz As Int32
+		Friend Class SomaMR_17
+			Public Total As Int32
 			''' <summary>
 			''' Starts a fresh total at zero.
 			''' </summary>
 			Sub New()
 			End Sub
 
-			Sub New(other As rw)
+			Sub New(other As SomaMR_17)
 				If Not (other Is Nothing) Then
-					bjz = other.bjz
+					Total = other.Total
 				End If
 			End Sub
 
-			Public Sub bka(s As Dados)
-				Me.bjz += s.MR_17
+			Public Sub Adiciona(s As Dados)
+				Me.Total += s.MR_17
 			End Sub
 
 
 		End Class
 
-		Friend Class rx
-			Public bkb As Int32
+		Friend Class SomaMR_18
+			Public Total As Int32
 			Sub New()
 			End Sub
 
-			Sub New(other As rx)
+			Sub New(other As SomaMR_18)
 				If Not (other Is Nothing) Then
-					bkb = other.bkb
+					Total = other.Total
 				End If
 			End Sub
 
-			Public Sub bkc(s As Dados)
-				Me.bkb += s.MR_18
+			Public Sub Adiciona(s As Dados)
+				Me.Total += s.MR_18
 			End Sub
 
 
 		End Class
 
-		Friend Class ry
-			Public bkd As Int32
+		Friend Class SomaMR_19
+			Public Total As Int32
 			Sub New()
 			End Sub
 
-			Sub New(other As ry)
+			Sub New(other As SomaMR_19)
 				If Not (other Is Nothing) Then
-					bkd = other.bkd
+					Total = other.Total
 				End If
 			End Sub
 
-			Public Sub bke(s As Dados)
-				Me.bkd += s.MR_19
+			Public Sub Adiciona(s As Dados)
+				Me.Total += s.MR_19
 			End Sub
 
 
 		End Class
 
-		Friend Class rz
-			Public bkf As Int32
+		Friend Class SomaMR_20
+			Public Total As Int32
 			Sub New()
 			End Sub
 
-			Sub New(other As rz)
+			Sub New(other As SomaMR_20)
 				If Not (other Is Nothing) Then
-					bkf = other.bkf
+					Total = other.Total
 				End If
 			End Sub
 
-			Public Sub bkg(s As Dados)
-				Me.bkf += s.MR_20
+			Public Sub Adiciona(s As Dados)
+				Me.Total += s.MR_20
 			End Sub
 
 
 		End Class
 
-		Friend Class sa
-			Public bkh As Int32
+		Friend Class SomaMR_21
+			Public Total As Int32
 			Sub New()
 			End Sub
 
-			Sub New(other As sa)
+			Sub New(other As SomaMR_21)
 				If Not (other Is Nothing) Then
-					bkh = other.bkh
+					Total = other.Total
 				End If
 			End Sub
 
-			Public Sub bki(s As Dados)
-				Me.bkh += s.MR_21
+			Public Sub Adiciona(s As Dados)
+				Me.Total += s.MR_21
 			End Sub
 
 
 		End Class
 
-		Friend Class sb
-			Public bkj As Int32
+		Friend Class SomaMR_22
+			Public Total As Int32
 			Sub New()
 			End Sub
 
-			Sub New(other As sb)
+			Sub New(other As SomaMR_22)
 				If Not (other Is Nothing) Then
-					bkj = other.bkj
+					Total = other.Total
 				End If
 			End Sub
 
-			Public Sub bkk(s As Dados)
-				Me.bkj += s.MR_22
+			Public Sub Adiciona(s As Dados)
+				Me.Total += s.MR_22
 			End Sub
 
 
 		End Class
 
-		Friend Class sc
-			Public bkl As Int32
+		Friend Class SomaMR_23
+			Public Total As Int32
 			Sub New()
 			End Sub
 
-			Sub New(other As sc)
+			Sub New(other As SomaMR_23)
 				If Not (other Is Nothing) Then
-					bkl = other.bkl
+					Total = other.Total
 				End If
 			End Sub
 
-			Public Sub bkm(s As Dados)
-				Me.bkl += s.MR_23
+			Public Sub Adiciona(s As Dados)
+				Me.Total += s.MR_23
 			End Sub
 
 
 		End Class
 
-		Friend Class sd
-			Public bkn As Int32
+		Friend Class SomaMR_24
+			Public Total As Int32
 			Sub New()
 			End Sub
 
-			Sub New(other As sd)
+			Sub New(other As SomaMR_24)
 				If Not (other Is Nothing) Then
-					bkn = other.bkn
+					Total = other.Total
 				End If
 			End Sub
 
-			Public Sub bko(s As Dados)
-				Me.bkn += s.MR_24
+			Public Sub Adiciona(s As Dados)
+				Me.Total += s.MR_24
 			End Sub
 
 
 		End Class
 
-		Friend Class se
-			Public bkp As Int32
+		Friend Class SomaT_FJ
+			Public Total As Int32
 			Sub New()
 			End Sub
 
-			Sub New(other As se)
+			Sub New(other As SomaT_FJ)
 				If Not (other Is Nothing) Then
-					bkp = other.bkp
+					Total = other.Total
 				End If
 			End Sub
 
 			''' <summary>
 			''' From here on, the helpers total the T_ columns rather than the MR_ columns.
 			''' </summary>
-			Public Sub bkq(s As Dados)
-				Me.bkp += s.T_FJ
+			Public Sub Adiciona(s As Dados)
+				Me.Total += s.T_FJ
 			End Sub
 
 
 		End Class
 
-		Friend Class sf
-			Public bkr As Int32
+		Friend Class SomaT_FI
+			Public Total As Int32
 			Sub New()
 			End Sub
 
-			Sub New(other As sf)
+			Sub New(other As SomaT_FI)
 				If Not (other Is Nothing) Then
-					bkr = other.bkr
+					Total = other.Total
 				End If
 			End Sub
 
-			Public Sub bks(s As Dados)
-				Me.bkr += s.T_FI
+			Public Sub Adiciona(s As Dados)
+				Me.Total += s.T_FI
 			End Sub
 
 
 		End Class
 
-		Friend Class sg
-			Public bkt As Int32
+		Friend Class SomaT_FT
+			Public Total As Int32
 			Sub New()
 			End Sub
 
-			Sub New(other As sg)
+			Sub New(other As SomaT_FT)
 				If Not (other Is Nothing) Then
-					bkt = other.bkt
+					Total = other.Total
 				End If
 			End Sub
 
-			Public Sub bku(s As Dados)
-				Me.bkt += s.T_FT
+			Public Sub Adiciona(s As Dados)
+				Me.Total += s.T_FT
 			End Sub
 
 
 		End Class
 
-		Friend Class sh
-			Public bkv As Int32
+		Friend Class SomaT_MC
+			Public Total As Int32
 			Sub New()
 			End Sub
 
-			Sub New(other As sh)
+			Sub New(other As SomaT_MC)
 				If Not (other Is Nothing) Then
-					bkv = other.bkv
+					Total = other.Total
 				End If
 			End Sub
 
-			Public Sub bkw(s As Dados)
-				Me.bkv += s.T_MC
+			Public Sub Adiciona(s As Dados)
+				Me.Total += s.T_MC
 			End Sub
 
 
 		End Class
 
-		Friend Class si
-			Public bkx As Int32
+		Friend Class SomaT_MR
+			Public Total As Int32
 			Sub New()
 			End Sub
 
-			Sub New(other As si)
+			Sub New(other As SomaT_MR)
 				If Not (other Is Nothing) Then
-					bkx = other.bkx
+					Total = other.Total
 				End If
 			End Sub
 
-			Public Sub bky(s As Dados)
-				Me.bkx += s.T_MR
+			Public Sub Adiciona(s As Dados)
+				Me.Total += s.T_MR
 			End Sub
 
 
