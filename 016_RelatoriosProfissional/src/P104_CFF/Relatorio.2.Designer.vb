@@ -2,14 +2,10 @@ Namespace P104_CFF
 Partial Public Class Relatorio
     Inherits Telerik.Reporting.Report
     Private Sub InitializeComponentPart2()
-        Dim blf As Telerik.Reporting.Drawing.PointU
-        Dim blg As Telerik.Reporting.Drawing.SizeU
         With Me.TextBox58
-            blf = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(13.84652328491211R), Telerik.Reporting.Drawing.Unit.Cm(1.1035264730453491R))
-            .Location = blf
+            .Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(13.84652328491211R), Telerik.Reporting.Drawing.Unit.Cm(1.1035264730453491R))
             .Name = "TextBox58"
-            blg = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Mm(6.9980058670043945R), Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R))
-            .Size = blg
+            .Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Mm(6.9980058670043945R), Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R))
             .Style.BorderColor.Default = System.Drawing.Color.Silver
             .Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.Solid
             .Style.BorderStyle.Top = Telerik.Reporting.Drawing.BorderType.Solid
@@ -25,11 +21,9 @@ Partial Public Class Relatorio
         Me.TextBox60.Anchoring = CType(((Telerik.Reporting.AnchoringStyles.Top Or Telerik.Reporting.AnchoringStyles.Left) _
                     Or Telerik.Reporting.AnchoringStyles.Right), Telerik.Reporting.AnchoringStyles)
         With Me.TextBox60
-            blf = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(13.84652328491211R), Telerik.Reporting.Drawing.Unit.Cm(0.70332592725753784R))
-            .Location = blf
+            .Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(13.84652328491211R), Telerik.Reporting.Drawing.Unit.Cm(0.70332592725753784R))
             .Name = "TextBox60"
-            blg = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Mm(6.998021125793457R), Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R))
-            .Size = blg
+            .Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Mm(6.998021125793457R), Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R))
             .Style.BorderColor.Default = System.Drawing.Color.Silver
             .Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.Solid
             .Style.BorderStyle.Top = Telerik.Reporting.Drawing.BorderType.Solid
@@ -44,11 +38,9 @@ Partial Public Class Relatorio
         Me.TextBox62.Anchoring = CType(((Telerik.Reporting.AnchoringStyles.Top Or Telerik.Reporting.AnchoringStyles.Left) _
                     Or Telerik.Reporting.AnchoringStyles.Right), Telerik.Reporting.AnchoringStyles)
         With Me.TextBox62
-            blf = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(13.146722793579102R), Telerik.Reporting.Drawing.Unit.Cm(0.70332592725753784R))
-            .Location = blf
+            .Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(13.146722793579102R), Telerik.Reporting.Drawing.Unit.Cm(0.70332592725753784R))
             .Name = "TextBox62"
-            blg = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Mm(6.9960527420043945R), Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R))
-            .Size = blg
+            .Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Mm(6.9960527420043945R), Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R))
             .Style.BorderColor.Default = System.Drawing.Color.Silver
             .Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.Solid
             .Style.BorderStyle.Top = Telerik.Reporting.Drawing.BorderType.Solid
@@ -62,11 +54,9 @@ Partial Public Class Relatorio
         Me.TextBox64.Anchoring = CType(((Telerik.Reporting.AnchoringStyles.Top Or Telerik.Reporting.AnchoringStyles.Left) _
                     Or Telerik.Reporting.AnchoringStyles.Right), Telerik.Reporting.AnchoringStyles)
         With Me.TextBox64
-            blf = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(13.146722793579102R), Telerik.Reporting.Drawing.Unit.Cm(1.1035275459289551R))
-            .Location = blf
+            .Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(13.146722793579102R), Telerik.Reporting.Drawing.Unit.Cm(1.1035275459289551R))
             .Name = "TextBox64"
-            blg = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Mm(6.996037483215332R), Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R))
-            .Size = blg
+            .Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Mm(6.996037483215332R), Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R))
             .Style.BorderColor.Default = System.Drawing.Color.Silver
             .Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.Solid
             .Style.BorderStyle.Top = Telerik.Reporting.Drawing.BorderType.Solid
@@ -81,11 +71,9 @@ Partial Public Class Relatorio
         Me.txtMes4.Anchoring = CType(((Telerik.Reporting.AnchoringStyles.Top Or Telerik.Reporting.AnchoringStyles.Left) _
                     Or Telerik.Reporting.AnchoringStyles.Right), Telerik.Reporting.AnchoringStyles)
         With Me.txtMes4
-            blf = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(13.146320343017578R), Telerik.Reporting.Drawing.Unit.Cm(1.5137135982513428R))
-            .Location = blf
+            .Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(13.146320343017578R), Telerik.Reporting.Drawing.Unit.Cm(1.5137135982513428R))
             .Name = "txtMes4"
-            blg = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Mm(13.99797534942627R), Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R))
-            .Size = blg
+            .Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Mm(13.99797534942627R), Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R))
             .Style.BorderColor.Default = System.Drawing.Color.Silver
             .Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.Solid
             .Style.BorderStyle.Top = Telerik.Reporting.Drawing.BorderType.Solid
@@ -99,11 +87,9 @@ Partial Public Class Relatorio
         Me.TextBox68.Anchoring = CType(((Telerik.Reporting.AnchoringStyles.Top Or Telerik.Reporting.AnchoringStyles.Left) _
                     Or Telerik.Reporting.AnchoringStyles.Right), Telerik.Reporting.AnchoringStyles)
         With Me.TextBox68
-            blf = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(13.846323013305664R), Telerik.Reporting.Drawing.Unit.Cm(1.9139140844345093R))
-            .Location = blf
+            .Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(13.846323013305664R), Telerik.Reporting.Drawing.Unit.Cm(1.9139140844345093R))
             .Name = "TextBox68"
-            blg = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Mm(6.9999895095825195R), Telerik.Reporting.Drawing.Unit.Cm(0.4000007212162018R))
-            .Size = blg
+            .Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Mm(6.9999895095825195R), Telerik.Reporting.Drawing.Unit.Cm(0.4000007212162018R))
             .Style.BorderColor.Default = System.Drawing.Color.Silver
             .Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
             .Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.Solid
@@ -120,11 +106,9 @@ Partial Public Class Relatorio
         Me.TextBox70.Anchoring = CType(((Telerik.Reporting.AnchoringStyles.Top Or Telerik.Reporting.AnchoringStyles.Left) _
                     Or Telerik.Reporting.AnchoringStyles.Right), Telerik.Reporting.AnchoringStyles)
         With Me.TextBox70
-            blf = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(13.146320343017578R), Telerik.Reporting.Drawing.Unit.Cm(1.9139140844345093R))
-            .Location = blf
+            .Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(13.146320343017578R), Telerik.Reporting.Drawing.Unit.Cm(1.9139140844345093R))
             .Name = "TextBox70"
-            blg = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Mm(6.997990608215332R), Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R))
-            .Size = blg
+            .Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Mm(6.997990608215332R), Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R))
             .Style.BorderColor.Default = System.Drawing.Color.Silver
             .Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
             .Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.Solid
@@ -140,11 +124,9 @@ Partial Public Class Relatorio
         Me.TextBox72.Anchoring = CType(((Telerik.Reporting.AnchoringStyles.Top Or Telerik.Reporting.AnchoringStyles.Left) _
                     Or Telerik.Reporting.AnchoringStyles.Right), Telerik.Reporting.AnchoringStyles)
         With Me.TextBox72
-            blf = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(15.246321678161621R), Telerik.Reporting.Drawing.Unit.Cm(1.1035275459289551R))
-            .Location = blf
+            .Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(15.246321678161621R), Telerik.Reporting.Drawing.Unit.Cm(1.1035275459289551R))
             .Name = "TextBox72"
-            blg = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Mm(6.9669389724731445R), Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R))
-            .Size = blg
+            .Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Mm(6.9669389724731445R), Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R))
             .Style.BorderColor.Default = System.Drawing.Color.Silver
             .Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.Solid
             .Style.BorderStyle.Top = Telerik.Reporting.Drawing.BorderType.Solid
@@ -160,11 +142,9 @@ Partial Public Class Relatorio
         Me.TextBox74.Anchoring = CType(((Telerik.Reporting.AnchoringStyles.Top Or Telerik.Reporting.AnchoringStyles.Left) _
                     Or Telerik.Reporting.AnchoringStyles.Right), Telerik.Reporting.AnchoringStyles)
         With Me.TextBox74
-            blf = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(15.246321678161621R), Telerik.Reporting.Drawing.Unit.Cm(0.70332592725753784R))
-            .Location = blf
+            .Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(15.246321678161621R), Telerik.Reporting.Drawing.Unit.Cm(0.70332592725753784R))
             .Name = "TextBox74"
-            blg = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Mm(6.966954231262207R), Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R))
-            .Size = blg
+            .Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Mm(6.966954231262207R), Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R))
             .Style.BorderColor.Default = System.Drawing.Color.Silver
             .Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.Solid
             .Style.BorderStyle.Top = Telerik.Reporting.Drawing.BorderType.Solid
@@ -179,11 +159,9 @@ Partial Public Class Relatorio
         Me.TextBox76.Anchoring = CType(((Telerik.Reporting.AnchoringStyles.Top Or Telerik.Reporting.AnchoringStyles.Left) _
                     Or Telerik.Reporting.AnchoringStyles.Right), Telerik.Reporting.AnchoringStyles)
         With Me.TextBox76
-            blf = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(14.5463228225708R), Telerik.Reporting.Drawing.Unit.Cm(0.70332592725753784R))
-            .Location = blf
+            .Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(14.5463228225708R), Telerik.Reporting.Drawing.Unit.Cm(0.70332592725753784R))
             .Name = "TextBox76"
-            blg = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Mm(6.9709367752075195R), Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R))
-            .Size = blg
+            .Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Mm(6.9709367752075195R), Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R))
             .Style.BorderColor.Default = System.Drawing.Color.Silver
             .Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.Solid
             .Style.BorderStyle.Top = Telerik.Reporting.Drawing.BorderType.Solid
@@ -197,11 +175,9 @@ Partial Public Class Relatorio
         Me.TextBox78.Anchoring = CType(((Telerik.Reporting.AnchoringStyles.Top Or Telerik.Reporting.AnchoringStyles.Left) _
                     Or Telerik.Reporting.AnchoringStyles.Right), Telerik.Reporting.AnchoringStyles)
         With Me.TextBox78
-            blf = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(14.5463228225708R), Telerik.Reporting.Drawing.Unit.Cm(1.1035275459289551R))
-            .Location = blf
+            .Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(14.5463228225708R), Telerik.Reporting.Drawing.Unit.Cm(1.1035275459289551R))
             .Name = "TextBox78"
-            blg = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Mm(6.970921516418457R), Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R))
-            .Size = blg
+            .Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Mm(6.970921516418457R), Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R))
             .Style.BorderColor.Default = System.Drawing.Color.Silver
             .Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.Solid
             .Style.BorderStyle.Top = Telerik.Reporting.Drawing.BorderType.Solid
@@ -216,11 +192,9 @@ Partial Public Class Relatorio
         Me.txtMes5.Anchoring = CType(((Telerik.Reporting.AnchoringStyles.Top Or Telerik.Reporting.AnchoringStyles.Left) _
                     Or Telerik.Reporting.AnchoringStyles.Right), Telerik.Reporting.AnchoringStyles)
         With Me.txtMes5
-            blf = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(14.5463228225708R), Telerik.Reporting.Drawing.Unit.Cm(1.5136909484863281R))
-            .Location = blf
+            .Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(14.5463228225708R), Telerik.Reporting.Drawing.Unit.Cm(1.5136909484863281R))
             .Name = "txtMes5"
-            blg = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Mm(13.966938972473145R), Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R))
-            .Size = blg
+            .Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Mm(13.966938972473145R), Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R))
             .Style.BorderColor.Default = System.Drawing.Color.Silver
             .Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.Solid
             .Style.BorderStyle.Top = Telerik.Reporting.Drawing.BorderType.Solid
@@ -234,11 +208,9 @@ Partial Public Class Relatorio
         Me.TextBox82.Anchoring = CType(((Telerik.Reporting.AnchoringStyles.Top Or Telerik.Reporting.AnchoringStyles.Left) _
                     Or Telerik.Reporting.AnchoringStyles.Right), Telerik.Reporting.AnchoringStyles)
         With Me.TextBox82
-            blf = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(15.246321678161621R), Telerik.Reporting.Drawing.Unit.Cm(1.9138904809951782R))
-            .Location = blf
+            .Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(15.246321678161621R), Telerik.Reporting.Drawing.Unit.Cm(1.9138904809951782R))
             .Name = "TextBox82"
-            blg = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Mm(6.998021125793457R), Telerik.Reporting.Drawing.Unit.Cm(0.4000007212162018R))
-            .Size = blg
+            .Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Mm(6.998021125793457R), Telerik.Reporting.Drawing.Unit.Cm(0.4000007212162018R))
             .Style.BorderColor.Default = System.Drawing.Color.Silver
             .Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
             .Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.Solid
@@ -255,11 +227,9 @@ Partial Public Class Relatorio
         Me.TextBox84.Anchoring = CType(((Telerik.Reporting.AnchoringStyles.Top Or Telerik.Reporting.AnchoringStyles.Left) _
                     Or Telerik.Reporting.AnchoringStyles.Right), Telerik.Reporting.AnchoringStyles)
         With Me.TextBox84
-            blf = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(14.5463228225708R), Telerik.Reporting.Drawing.Unit.Cm(1.9138904809951782R))
-            .Location = blf
+            .Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(14.5463228225708R), Telerik.Reporting.Drawing.Unit.Cm(1.9138904809951782R))
             .Name = "TextBox84"
-            blg = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Mm(6.972935676574707R), Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R))
-            .Size = blg
+            .Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Mm(6.972935676574707R), Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R))
             .Style.BorderColor.Default = System.Drawing.Color.Silver
             .Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
             .Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.Solid
@@ -275,11 +245,9 @@ Partial Public Class Relatorio
         Me.TextBox86.Anchoring = CType(((Telerik.Reporting.AnchoringStyles.Top Or Telerik.Reporting.AnchoringStyles.Left) _
                     Or Telerik.Reporting.AnchoringStyles.Right), Telerik.Reporting.AnchoringStyles)
         With Me.TextBox86
-            blf = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(16.646324157714844R), Telerik.Reporting.Drawing.Unit.Cm(1.1035307645797729R))
-            .Location = blf
+            .Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(16.646324157714844R), Telerik.Reporting.Drawing.Unit.Cm(1.1035307645797729R))
             .Name = "TextBox86"
-            blg = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Mm(6.9959917068481445R), Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R))
-            .Size = blg
+            .Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Mm(6.9959917068481445R), Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R))
             .Style.BorderColor.Default = System.Drawing.Color.Silver
             .Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.Solid
             .Style.BorderStyle.Top = Telerik.Reporting.Drawing.BorderType.Solid
@@ -295,11 +263,9 @@ Partial Public Class Relatorio
         Me.TextBox88.Anchoring = CType(((Telerik.Reporting.AnchoringStyles.Top Or Telerik.Reporting.AnchoringStyles.Left) _
                     Or Telerik.Reporting.AnchoringStyles.Right), Telerik.Reporting.AnchoringStyles)
         With Me.TextBox88
-            blf = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(16.64652442932129R), Telerik.Reporting.Drawing.Unit.Cm(0.70332700014114382R))
-            .Location = blf
+            .Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(16.64652442932129R), Telerik.Reporting.Drawing.Unit.Cm(0.70332700014114382R))
             .Name = "TextBox88"
-            blg = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Mm(6.996006965637207R), Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R))
-            .Size = blg
+            .Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Mm(6.996006965637207R), Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R))
             .Style.BorderColor.Default = System.Drawing.Color.Silver
             .Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.Solid
             .Style.BorderStyle.Top = Telerik.Reporting.Drawing.BorderType.Solid
@@ -314,11 +280,9 @@ Partial Public Class Relatorio
         Me.TextBox89.Anchoring = CType(((Telerik.Reporting.AnchoringStyles.Top Or Telerik.Reporting.AnchoringStyles.Left) _
                     Or Telerik.Reporting.AnchoringStyles.Right), Telerik.Reporting.AnchoringStyles)
         With Me.TextBox89
-            blf = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(15.943416595458984R), Telerik.Reporting.Drawing.Unit.Cm(0.70332700014114382R))
-            .Location = blf
+            .Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(15.943416595458984R), Telerik.Reporting.Drawing.Unit.Cm(0.70332700014114382R))
             .Name = "TextBox89"
-            blg = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Mm(7.029057502746582R), Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R))
-            .Size = blg
+            .Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Mm(7.029057502746582R), Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R))
             .Style.BorderColor.Default = System.Drawing.Color.Silver
             .Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.Solid
             .Style.BorderStyle.Top = Telerik.Reporting.Drawing.BorderType.Solid
@@ -332,11 +296,9 @@ Partial Public Class Relatorio
         Me.TextBox90.Anchoring = CType(((Telerik.Reporting.AnchoringStyles.Top Or Telerik.Reporting.AnchoringStyles.Left) _
                     Or Telerik.Reporting.AnchoringStyles.Right), Telerik.Reporting.AnchoringStyles)
         With Me.TextBox90
-            blf = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(15.943216323852539R), Telerik.Reporting.Drawing.Unit.Cm(1.1035307645797729R))
-            .Location = blf
+            .Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(15.943216323852539R), Telerik.Reporting.Drawing.Unit.Cm(1.1035307645797729R))
             .Name = "TextBox90"
-            blg = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Mm(7.0290422439575195R), Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R))
-            .Size = blg
+            .Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Mm(7.0290422439575195R), Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R))
             .Style.BorderColor.Default = System.Drawing.Color.Silver
             .Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.Solid
             .Style.BorderStyle.Top = Telerik.Reporting.Drawing.BorderType.Solid
@@ -351,11 +313,9 @@ Partial Public Class Relatorio
         Me.txtMes6.Anchoring = CType(((Telerik.Reporting.AnchoringStyles.Top Or Telerik.Reporting.AnchoringStyles.Left) _
                     Or Telerik.Reporting.AnchoringStyles.Right), Telerik.Reporting.AnchoringStyles)
         With Me.txtMes6
-            blf = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(15.943216323852539R), Telerik.Reporting.Drawing.Unit.Cm(1.5136920213699341R))
-            .Location = blf
+            .Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(15.943216323852539R), Telerik.Reporting.Drawing.Unit.Cm(1.5136920213699341R))
             .Name = "txtMes6"
-            blg = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Mm(14.02904224395752R), Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R))
-            .Size = blg
+            .Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Mm(14.02904224395752R), Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R))
             .Style.BorderColor.Default = System.Drawing.Color.Silver
             .Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.Solid
             .Style.BorderStyle.Top = Telerik.Reporting.Drawing.BorderType.Solid
@@ -369,11 +329,9 @@ Partial Public Class Relatorio
         Me.TextBox92.Anchoring = CType(((Telerik.Reporting.AnchoringStyles.Top Or Telerik.Reporting.AnchoringStyles.Left) _
                     Or Telerik.Reporting.AnchoringStyles.Right), Telerik.Reporting.AnchoringStyles)
         With Me.TextBox92
-            blf = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(16.646324157714844R), Telerik.Reporting.Drawing.Unit.Cm(1.9138926267623901R))
-            .Location = blf
+            .Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(16.646324157714844R), Telerik.Reporting.Drawing.Unit.Cm(1.9138926267623901R))
             .Name = "TextBox92"
-            blg = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Mm(6.995976448059082R), Telerik.Reporting.Drawing.Unit.Cm(0.4000007212162018R))
-            .Size = blg
+            .Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Mm(6.995976448059082R), Telerik.Reporting.Drawing.Unit.Cm(0.4000007212162018R))
             .Style.BorderColor.Default = System.Drawing.Color.Silver
             .Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
             .Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.Solid
@@ -390,11 +348,9 @@ Partial Public Class Relatorio
         Me.TextBox93.Anchoring = CType(((Telerik.Reporting.AnchoringStyles.Top Or Telerik.Reporting.AnchoringStyles.Left) _
                     Or Telerik.Reporting.AnchoringStyles.Right), Telerik.Reporting.AnchoringStyles)
         With Me.TextBox93
-            blf = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(15.94632339477539R), Telerik.Reporting.Drawing.Unit.Cm(1.9138926267623901R))
-            .Location = blf
+            .Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(15.94632339477539R), Telerik.Reporting.Drawing.Unit.Cm(1.9138926267623901R))
             .Name = "TextBox93"
-            blg = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Mm(6.9979753494262695R), Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R))
-            .Size = blg
+            .Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Mm(6.9979753494262695R), Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R))
             .Style.BorderColor.Default = System.Drawing.Color.Silver
             .Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
             .Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.Solid
@@ -410,11 +366,9 @@ Partial Public Class Relatorio
         Me.TextBox94.Anchoring = CType(((Telerik.Reporting.AnchoringStyles.Top Or Telerik.Reporting.AnchoringStyles.Left) _
                     Or Telerik.Reporting.AnchoringStyles.Right), Telerik.Reporting.AnchoringStyles)
         With Me.TextBox94
-            blf = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(18.046127319335938R), Telerik.Reporting.Drawing.Unit.Cm(1.1068552732467651R))
-            .Location = blf
+            .Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(18.046127319335938R), Telerik.Reporting.Drawing.Unit.Cm(1.1068552732467651R))
             .Name = "TextBox94"
-            blg = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Mm(6.995945930480957R), Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R))
-            .Size = blg
+            .Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Mm(6.995945930480957R), Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R))
             .Style.BorderColor.Default = System.Drawing.Color.Silver
             .Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.Solid
             .Style.BorderStyle.Top = Telerik.Reporting.Drawing.BorderType.Solid
@@ -430,11 +384,9 @@ Partial Public Class Relatorio
         Me.TextBox95.Anchoring = CType(((Telerik.Reporting.AnchoringStyles.Top Or Telerik.Reporting.AnchoringStyles.Left) _
                     Or Telerik.Reporting.AnchoringStyles.Right), Telerik.Reporting.AnchoringStyles)
         With Me.TextBox95
-            blf = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(18.046127319335938R), Telerik.Reporting.Drawing.Unit.Cm(0.70665580034255981R))
-            .Location = blf
+            .Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(18.046127319335938R), Telerik.Reporting.Drawing.Unit.Cm(0.70665580034255981R))
             .Name = "TextBox95"
-            blg = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Mm(6.9959611892700195R), Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R))
-            .Size = blg
+            .Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Mm(6.9959611892700195R), Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R))
             .Style.BorderColor.Default = System.Drawing.Color.Silver
             .Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.Solid
             .Style.BorderStyle.Top = Telerik.Reporting.Drawing.BorderType.Solid
@@ -449,11 +401,9 @@ Partial Public Class Relatorio
         Me.TextBox96.Anchoring = CType(((Telerik.Reporting.AnchoringStyles.Top Or Telerik.Reporting.AnchoringStyles.Left) _
                     Or Telerik.Reporting.AnchoringStyles.Right), Telerik.Reporting.AnchoringStyles)
         With Me.TextBox96
-            blf = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(17.346120834350586R), Telerik.Reporting.Drawing.Unit.Cm(0.70665150880813599R))
-            .Location = blf
+            .Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(17.346120834350586R), Telerik.Reporting.Drawing.Unit.Cm(0.70665150880813599R))
             .Name = "TextBox96"
-            blg = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Mm(6.998051643371582R), Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R))
-            .Size = blg
+            .Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Mm(6.998051643371582R), Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R))
             .Style.BorderColor.Default = System.Drawing.Color.Silver
             .Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.Solid
             .Style.BorderStyle.Top = Telerik.Reporting.Drawing.BorderType.Solid
@@ -467,11 +417,9 @@ Partial Public Class Relatorio
         Me.TextBox97.Anchoring = CType(((Telerik.Reporting.AnchoringStyles.Top Or Telerik.Reporting.AnchoringStyles.Left) _
                     Or Telerik.Reporting.AnchoringStyles.Right), Telerik.Reporting.AnchoringStyles)
         With Me.TextBox97
-            blf = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(17.346323013305664R), Telerik.Reporting.Drawing.Unit.Cm(1.1068552732467651R))
-            .Location = blf
+            .Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(17.346323013305664R), Telerik.Reporting.Drawing.Unit.Cm(1.1068552732467651R))
             .Name = "TextBox97"
-            blg = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Mm(6.998021125793457R), Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R))
-            .Size = blg
+            .Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Mm(6.998021125793457R), Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R))
             .Style.BorderColor.Default = System.Drawing.Color.Silver
             .Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.Solid
             .Style.BorderStyle.Top = Telerik.Reporting.Drawing.BorderType.Solid
@@ -486,11 +434,9 @@ Partial Public Class Relatorio
         Me.txtMes7.Anchoring = CType(((Telerik.Reporting.AnchoringStyles.Top Or Telerik.Reporting.AnchoringStyles.Left) _
                     Or Telerik.Reporting.AnchoringStyles.Right), Telerik.Reporting.AnchoringStyles)
         With Me.txtMes7
-            blf = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(17.346323013305664R), Telerik.Reporting.Drawing.Unit.Cm(1.51369309425354R))
-            .Location = blf
+            .Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(17.346323013305664R), Telerik.Reporting.Drawing.Unit.Cm(1.51369309425354R))
             .Name = "txtMes7"
-            blg = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Mm(13.998005867004395R), Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R))
-            .Size = blg
+            .Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Mm(13.998005867004395R), Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R))
             .Style.BorderColor.Default = System.Drawing.Color.Silver
             .Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.Solid
             .Style.BorderStyle.Top = Telerik.Reporting.Drawing.BorderType.Solid
@@ -504,11 +450,9 @@ Partial Public Class Relatorio
         Me.TextBox99.Anchoring = CType(((Telerik.Reporting.AnchoringStyles.Top Or Telerik.Reporting.AnchoringStyles.Left) _
                     Or Telerik.Reporting.AnchoringStyles.Right), Telerik.Reporting.AnchoringStyles)
         With Me.TextBox99
-            blf = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(18.046327590942383R), Telerik.Reporting.Drawing.Unit.Cm(1.9138926267623901R))
-            .Location = blf
+            .Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(18.046327590942383R), Telerik.Reporting.Drawing.Unit.Cm(1.9138926267623901R))
             .Name = "TextBox99"
-            blg = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Mm(6.997960090637207R), Telerik.Reporting.Drawing.Unit.Cm(0.4000007212162018R))
-            .Size = blg
+            .Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Mm(6.997960090637207R), Telerik.Reporting.Drawing.Unit.Cm(0.4000007212162018R))
             .Style.BorderColor.Default = System.Drawing.Color.Silver
             .Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
             .Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.Solid
@@ -525,11 +469,9 @@ Partial Public Class Relatorio
         Me.TextBox100.Anchoring = CType(((Telerik.Reporting.AnchoringStyles.Top Or Telerik.Reporting.AnchoringStyles.Left) _
                     Or Telerik.Reporting.AnchoringStyles.Right), Telerik.Reporting.AnchoringStyles)
         With Me.TextBox100
-            blf = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(17.346120834350586R), Telerik.Reporting.Drawing.Unit.Cm(1.9138926267623901R))
-            .Location = blf
+            .Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(17.346120834350586R), Telerik.Reporting.Drawing.Unit.Cm(1.9138926267623901R))
             .Name = "TextBox100"
-            blg = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Mm(7.0000505447387695R), Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R))
-            .Size = blg
+            .Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Mm(7.0000505447387695R), Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R))
             .Style.BorderColor.Default = System.Drawing.Color.Silver
             .Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
             .Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.Solid
@@ -545,11 +487,9 @@ Partial Public Class Relatorio
         Me.TextBox101.Anchoring = CType(((Telerik.Reporting.AnchoringStyles.Top Or Telerik.Reporting.AnchoringStyles.Left) _
                     Or Telerik.Reporting.AnchoringStyles.Right), Telerik.Reporting.AnchoringStyles)
         With Me.TextBox101
-            blf = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(19.446319580078125R), Telerik.Reporting.Drawing.Unit.Cm(1.1068563461303711R))
-            .Location = blf
+            .Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(19.446319580078125R), Telerik.Reporting.Drawing.Unit.Cm(1.1068563461303711R))
             .Name = "TextBox101"
-            blg = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Mm(6.970921516418457R), Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R))
-            .Size = blg
+            .Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Mm(6.970921516418457R), Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R))
             .Style.BorderColor.Default = System.Drawing.Color.Silver
             .Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.Solid
             .Style.BorderStyle.Top = Telerik.Reporting.Drawing.BorderType.Solid
@@ -565,11 +505,9 @@ Partial Public Class Relatorio
         Me.TextBox102.Anchoring = CType(((Telerik.Reporting.AnchoringStyles.Top Or Telerik.Reporting.AnchoringStyles.Left) _
                     Or Telerik.Reporting.AnchoringStyles.Right), Telerik.Reporting.AnchoringStyles)
         With Me.TextBox102
-            blf = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(19.446319580078125R), Telerik.Reporting.Drawing.Unit.Cm(0.70665580034255981R))
-            .Location = blf
+            .Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(19.446319580078125R), Telerik.Reporting.Drawing.Unit.Cm(0.70665580034255981R))
             .Name = "TextBox102"
-            blg = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Mm(6.9709367752075195R), Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R))
-            .Size = blg
+            .Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Mm(6.9709367752075195R), Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R))
             .Style.BorderColor.Default = System.Drawing.Color.Silver
             .Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.Solid
             .Style.BorderStyle.Top = Telerik.Reporting.Drawing.BorderType.Solid
