@@ -13,7 +13,7 @@ Public Partial Class P120
         'Inicia o componente
         InitializeComponent()
 
-        Utils.SetDadosComuns(CType(Me, Telerik.Reporting.Report))
+        Utils.SetDadosComuns(Me)
         txtAnoLetivo.Value = dados.AnoLetivo
         txtNomeCursoAnoInicioFim.Value = dados.NomeCurso + " - " + dados.AnoInicioFim
         ' These totals come from the caller, not from the rows. They are in the group footer, so

@@ -92,8 +92,8 @@ Partial Public Class P17
 
         ' The table and the report are both bound to the same sequence, so it may be enumerated
         ' more than once; pass a materialized list if enumeration is costly or can run only once.
-        CType(Me.Table1, Telerik.Reporting.DataItem).DataSource = items
-        CType(Me, Telerik.Reporting.Report).DataSource = items
+        Me.Table1.DataSource = items
+        Me.DataSource = items
 
     End Sub
 

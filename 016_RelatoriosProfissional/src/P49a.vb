@@ -28,16 +28,16 @@ Partial Public Class P49a
         Me.txtNomeTurma.Value = String.Format("Turma: <span style='color: #000080'>{0}</span>", dados.NomeTurma)
 
         If dados.EscondeDataImpressao Then
-            CType(Me.TextBox80, Telerik.Reporting.TextBox).Visible = False
-            CType(Me.TextBox79, Telerik.Reporting.TextBox).Visible = False
-            CType(Me.TextBox78, Telerik.Reporting.TextBox).Visible = False
+            Me.TextBox80.Visible = False
+            Me.TextBox79.Visible = False
+            Me.TextBox78.Visible = False
         End If
 
         ' Hides the whole third signature column: title, signature line and date blank.
         If dados.EscondeDiretor Then
-            CType(Me.txtCargoDireccao, Telerik.Reporting.TextBox).Visible = False
-            CType(Me.TextBox22, Telerik.Reporting.TextBox).Visible = False
-            CType(Me.TextBox21, Telerik.Reporting.TextBox).Visible = False
+            Me.txtCargoDireccao.Visible = False
+            Me.TextBox22.Visible = False
+            Me.TextBox21.Visible = False
         End If
 
     End Sub

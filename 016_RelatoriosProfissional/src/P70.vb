@@ -73,7 +73,7 @@ Public Class P70
     Public Sub AddSource(source As DataTable)
         ' Turns the table into Formula rows and reuses the typed overload, so both paths feed the
         ' report the same kind of source.
-        AddSource(DirectCast(MilaLia.Core.Extensions.Data.DataTables.ToTypedList(Of Formula)(source), IEnumerable(Of Formula)))
+        AddSource(MilaLia.Core.Extensions.Data.DataTables.ToTypedList(Of Formula)(source))
     End Sub
 
     Public Sub AddSourceToOrdemTrabalhos(source As DataTable)
