@@ -4,9 +4,9 @@ Partial Public Class P71b
 
     Partial Public Class Formula
         ''' <summary>
-        ''' Every property in this class follows the same pattern: one FJSM_ field summed over all
-        ''' rows of ListaDados, with a missing value counted as zero. To add a new total, copy this
-        ''' getter and change only the field name.
+        ''' Every property in this class follows the same pattern: the Dados field of the same name
+        ''' summed over all rows of ListaDados. To add a new total, copy this getter and change only
+        ''' the field name.
         ''' </summary>
         Public ReadOnly Property MC_15() As Int32
             Get
@@ -14,9 +14,8 @@ Partial Public Class P71b
                 ' the property type.
                 Dim c = 0
                 ' The lambda changes the local c through the closure, so the sum made inside
-                ' ForEach is the value returned below. If(x, 0) counts a missing value as zero.
-                ' For example, rows holding 3, Nothing and 5 give 8. A Nothing row in the list
-                ' throws here.
+                ' ForEach is the value returned below. For example, rows holding 3, 0 and 5 give 8.
+                ' A Nothing row in the list throws here.
                 ListaDados.ForEach(Sub(a) c += a.MC_15)
                 ' An empty list returns 0. The getter walks the whole list again on every read and
                 ' keeps nothing, so each read shows the list as it is at that moment.
@@ -87,7 +86,7 @@ Partial Public Class P71b
             End Get
         End Property
         ''' <summary>
-        ''' The MR_ series follows the MC_ pattern exactly. Only the FJSM_MR_ field that is summed
+        ''' The MR_ series follows the MC_ pattern exactly. Only the MR_ field that is summed
         ''' changes.
         ''' </summary>
         Public ReadOnly Property MR_1() As Int32
@@ -284,7 +283,7 @@ Partial Public Class P71b
             End Get
         End Property
         ''' <summary>
-        ''' This total comes from the row's own FJSM_T_MC field. It is not the sum of the MC_
+        ''' This total comes from the row's own T_MC field. It is not the sum of the MC_
         ''' properties above, so changing those does not change this figure.
         ''' </summary>
         Public ReadOnly Property T_MC() As Int32
@@ -295,7 +294,7 @@ Partial Public Class P71b
             End Get
         End Property
         ''' <summary>
-        ''' This total comes from the row's own FJSM_T_MR field. It is not built from the MR_
+        ''' This total comes from the row's own T_MR field. It is not built from the MR_
         ''' properties above.
         ''' </summary>
         Public ReadOnly Property T_MR() As Int32
