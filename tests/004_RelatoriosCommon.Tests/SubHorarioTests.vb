@@ -7,7 +7,7 @@ Public Class SubHorarioTests
     ''' <summary>Lesson cells of a day column: text, left and top (cm), height (cm).</summary>
     Private Shared Function Celulas(pnl As Panel) As List(Of Tuple(Of String, Double, Double, Double))
         Return pnl.Items.OfType(Of Panel)().
-            Select(Function(p) Tuple.Create(CStr(p.Items.OfType(Of HtmlTextBox)().Single(Function(t) t.Docking = DockingStyle.Fill).Value),
+            Select(Function(p) Tuple.Create(p.Items.OfType(Of HtmlTextBox)().Single(Function(t) t.Docking = DockingStyle.Fill).Value,
                                             Math.Round(p.Left.To(UnitType.Cm).Value, 3), Math.Round(p.Top.To(UnitType.Cm).Value, 3), Math.Round(p.Height.To(UnitType.Cm).Value, 3))).
             Distinct().ToList()
     End Function

@@ -69,7 +69,7 @@ Public Class ReportFunctionsTests
         rpt.AddSource(rows)
         Dim expressao As New Regex("^=\s*(\w+)\((Sum\()?Fields\.(\w+)\)?\)$")
         Dim imprime = Function(seccao As Telerik.Reporting.ReportSectionBase, dados As IEnumerable(Of P73.Formula))
-                          Return seccao.Items.OfType(Of Telerik.Reporting.TextBox)().Select(Function(t) expressao.Match(CStr(t.Value))).Where(Function(m) m.Success).
+                          Return seccao.Items.OfType(Of Telerik.Reporting.TextBox)().Select(Function(t) expressao.Match(t.Value)).Where(Function(m) m.Success).
                               Select(Function(m)
                                          Dim campo = GetType(P73.Formula).GetProperty(m.Groups(3).Value)
                                          Assert.True(campo IsNot Nothing, "P73.Formula lacks " & m.Groups(3).Value)

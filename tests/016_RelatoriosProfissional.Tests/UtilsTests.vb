@@ -99,7 +99,7 @@ Public Class UtilsTests
         Dim b As New ReportFooterSection() With {.Height = Cm(10.0)}
         Dim hidden As New PageHeaderSection() With {.Height = Cm(3.0)}
         Dim white As New GroupFooterSection() With {.Visible = False}
-        Utils.SetWhiteSpaceA4(rpt, {CType(a, ReportSectionBase), b}, {CType(hidden, ReportSectionBase)}, white)
+        Utils.SetWhiteSpaceA4(rpt, {CType(a, ReportSectionBase), b}, {hidden}, white)
         Assert.True(a.Visible)
         Assert.False(hidden.Visible)
         Assert.True(white.Visible)
