@@ -123,14 +123,14 @@ Partial Public Class P26
 
     Public Shared Function VerificaDados(source As Double) As String
 
-        Dim str1 As Double
+        Dim arredondado As Double
         ' Rounds up before formatting. For example, 2.1 becomes 3 and -2.5 becomes -2, so the two
         ' decimal places are always zero.
-        str1 = Math.Ceiling(source)
-        Dim i As String
-        i = Utils.DoubleToStringPreencheVazio2CasasDecimais(str1, True)
+        arredondado = Math.Ceiling(source)
+        Dim texto As String
+        texto = Utils.DoubleToStringPreencheVazio2CasasDecimais(arredondado, True)
         ' Any "." in the formatted text becomes ",", so "3.00" would print as "3,00".
-        Return i.Replace(".", ",")
+        Return texto.Replace(".", ",")
     End Function
 
     Public Shared Function TemDados(source As Double) As String
