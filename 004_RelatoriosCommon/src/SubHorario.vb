@@ -281,7 +281,7 @@ Partial Public Class SubHorario
         txt.CanGrow = False
         txt.CanShrink = False
 
-        contentPnl.Items.AddRange({pnlHeader, txt}.ToArray())
+        contentPnl.Items.AddRange({pnlHeader, txt})
         pnl.Items.Add(contentPnl)
     End Sub
 
