@@ -9,9 +9,9 @@ Friend Class Utils
 
         ' The report document is wrapped in an instance source so the sub-report renders that same
         ' object.
-        Dim rptDataProgresso2 As New InstanceReportSource()
-        rptDataProgresso2.ReportDocument = rpt
-        subreport.ReportSource = rptDataProgresso2
+        Dim instanceReport As New InstanceReportSource()
+        instanceReport.ReportDocument = rpt
+        subreport.ReportSource = instanceReport
 
     End Sub
 
@@ -302,7 +302,7 @@ Friend Class Utils
         End If
 
         Dim relatedDataGroup As Telerik.Reporting.TableGroup
-        Dim intCellWidth As Telerik.Reporting.Drawing.Unit
+        Dim columnWidthToResize As Telerik.Reporting.Drawing.Unit
 
 
         For Each GroupName In GroupsName
@@ -324,10 +324,10 @@ Friend Class Utils
                     Return
                 End If
 
-                intCellWidth += relatedDataGroup.ChildGroups(0).ReportItem.Width
+                columnWidthToResize += relatedDataGroup.ChildGroups(0).ReportItem.Width
             Else
 
-                intCellWidth += relatedDataGroup.ReportItem.Width
+                columnWidthToResize += relatedDataGroup.ReportItem.Width
             End If
 
             'Hide via filter
@@ -337,7 +337,7 @@ Friend Class Utils
 
         ' Widths of all hidden groups are summed first, so the target column grows once by the
         ' total.
-        table.Body.Columns(columnIndexToGrow).Width += intCellWidth
+        table.Body.Columns(columnIndexToGrow).Width += columnWidthToResize
 
     End Sub
 
