@@ -72,8 +72,7 @@ Partial Public Class P51
     ''' </summary>
     Private ReadOnly ReportConfigs As Configuracao
     ''' <summary>
-    ''' Nothing initializes this here, so it holds Nothing until assigned. Any member call on it
-    ''' before then throws a NullReferenceException.
+    ''' Starts empty; each AddSource appends one Source per item to it.
     ''' </summary>
     Private MySource As New List(Of Source)
 End Class

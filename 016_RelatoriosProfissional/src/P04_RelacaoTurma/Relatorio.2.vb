@@ -26,8 +26,8 @@ Partial Public Class Relatorio
 
     ''' <summary>
     ''' Builds the roster header from dados. The text boxes must be set only after
-    ''' InitializeComponent: they are auto-properties with no initializer and stay Nothing until
-    ''' then, so setting them earlier would throw.
+    ''' InitializeComponent: it creates them, and they stay Nothing until then, so setting them
+    ''' earlier would throw.
     ''' </summary>
     Public Sub New(dados As Construtor)
 
