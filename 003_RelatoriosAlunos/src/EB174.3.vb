@@ -82,10 +82,10 @@ Public Sub Generate()
 
         ' VB evaluates the upper bound once, before any Pop, so 15 sessions give Ceiling(15/7) = 3
         ' rows holding 7, 7 and 1 sessions.
-        For i1 = 1 To Math.Ceiling(d.Value.Count / 7)
+        For i1 = 1 To Math.Ceiling(d.Value.Count / MAX_COLUMNS)
             Dim f1 As New Formula()
 
-            For i2 = 1 To 7
+            For i2 = 1 To MAX_COLUMNS
                 ' When the stack runs out mid-row, the remaining slots stay Nothing and the
                 ' partial row is still added.
                 If d.Value.Count = 0 Then
