@@ -42,8 +42,7 @@ Partial Public Class Relatorio
             ' and headerTextBox2.
             head.Name = "headerTextBox" & i.ToString()
             head.Size = New Telerik.Reporting.Drawing.SizeU(Unit.Inch(2), Unit.Inch(0.5))
-            Dim carai As String = "texto"
-            head.Value = carai
+            head.Value = "texto"
             gro.ReportItem = head
 
 
