@@ -38,7 +38,7 @@ Partial Public Class EA12AR
                                  .Disciplina = disc.Disciplina}).ToList()}
 
         ' Both overloads widen to the base Formula and share the same layout and binding steps.
-        SetFormula(CType(form, Formula), subform, toDocx)
+        SetFormula(form, subform, toDocx)
     End Sub
 
     Sub SetFormula(form As FormulaComNotas, toDocx As Boolean)
@@ -53,7 +53,7 @@ Partial Public Class EA12AR
                                  .Exame = disc.Exame,
                                  .Final = disc.Final}).ToList()}
 
-        SetFormula(CType(form, Formula), subform, toDocx)
+        SetFormula(form, subform, toDocx)
     End Sub
 
     Private Sub SetFormula(form As Formula, subform As EA107.Formula, toDocx As Boolean)
