@@ -40,7 +40,7 @@ Partial Public Class AN24
     Sub New()
         ' Chamada necessária para o Report Designer
         InitializeComponent()
-        Utils.SetDadosComuns(DirectCast(Me, Telerik.Reporting.Report))
+        Utils.SetDadosComuns(Me)
     End Sub
 
 #End Region

@@ -34,7 +34,7 @@ Public Class EB132
         Me.txtCargo.Value = dados.Cargo
         Me.txtData2.Value = dados.DataXaY
         Me.txtCargo2.Value = dados.Cargo
-        Utils.SetDadosComuns(CType(Me, Telerik.Reporting.Report))
+        Utils.SetDadosComuns(Me)
     End Sub
     ''' <summary>
     ''' Replaces the design-time ObjectDataSource, which holds only the Formula type.

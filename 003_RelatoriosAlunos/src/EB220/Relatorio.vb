@@ -5,7 +5,7 @@ Partial Public Class Relatorio
     Public Sub New()
         InitializeComponent()
 
-        Utils.SetDadosComuns(CType(Me, Telerik.Reporting.Report))
+        Utils.SetDadosComuns(Me)
     End Sub
 
     Public Sub AddSource(ByVal data As Formula)

@@ -7,7 +7,7 @@ Partial Public Class Relatorio
         InitializeComponent()
         txtIDRelatorio.Value = construtor.IDRelatorio
         txtAnoNomeTurma.Value = construtor.AnoLetivo & " - " & construtor.Ano & construtor.NomeTurma
-        Utils.SetDadosComuns(CType(Me, Telerik.Reporting.Report))
+        Utils.SetDadosComuns(Me)
     End Sub
     Public Sub SetToReport(ByVal item As List(Of Formula))
 
