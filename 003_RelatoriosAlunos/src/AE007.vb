@@ -15,8 +15,8 @@ Partial Public Class AE007
 
         ' The tables get form directly as their data source, so their cells read the same Formula
         ' instance as the report-level fields.
-        CType(Me.tbAluno, DataItem).DataSource = form
-        CType(Me.tbEE, DataItem).DataSource = form
+        Me.tbAluno.DataSource = form
+        Me.tbEE.DataSource = form
         Me.DataSource = form
 
         ' The religious-education subreport always gets a fresh default Formula, so nothing set on

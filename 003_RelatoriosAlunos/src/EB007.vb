@@ -73,8 +73,8 @@ Partial Public Class EB007
 
         ' Each table is a data item with its own data source, so it is bound to the same form
         ' object as the report.
-        DirectCast(tbAluno, Telerik.Reporting.DataItem).DataSource = form
-        DirectCast(tbEE, Telerik.Reporting.DataItem).DataSource = form
+        tbAluno.DataSource = form
+        tbEE.DataSource = form
 
         Me.DataSource = form
 
@@ -103,7 +103,7 @@ Partial Public Class EB007
             If gAluno IsNot Nothing Then
                 ' The body column at index 2 takes the width of the hidden group. The width is
                 ' added, not set, so each call widens it again.
-                Dim c = DirectCast(tbAluno.Body.Columns(2), Telerik.Reporting.TableBodyColumn)
+                Dim c = tbAluno.Body.Columns(2)
                 c.Width += New Telerik.Reporting.Drawing.Unit(8.9, Telerik.Reporting.Drawing.UnitType.Cm)
 
                 gAluno.Filters.Add(New Telerik.Reporting.Filter("= False", Telerik.Reporting.FilterOperator.Equal, "True"))
@@ -113,7 +113,7 @@ Partial Public Class EB007
             ' column 3.
             Dim gEE = tbEE.ColumnGroups.FirstOrDefault(Function(x) x.Name = "group19")
             If gEE IsNot Nothing Then
-                Dim c = DirectCast(tbEE.Body.Columns(3), Telerik.Reporting.TableBodyColumn)
+                Dim c = tbEE.Body.Columns(3)
                 c.Width += New Telerik.Reporting.Drawing.Unit(8.88, Telerik.Reporting.Drawing.UnitType.Cm)
 
                 gEE.Filters.Add(New Telerik.Reporting.Filter("= False", Telerik.Reporting.FilterOperator.Equal, "True"))
