@@ -26,7 +26,7 @@ Partial Public Class EB114
     End Sub
 
     Public Sub AddSource(ByVal source As DataTable)
-        AddSource(CType(DataTables.ToTypedList(Of Formula)(source), IEnumerable(Of Formula)))
+        AddSource(DataTables.ToTypedList(Of Formula)(source))
     End Sub
 
     Public Sub SetToReport()
