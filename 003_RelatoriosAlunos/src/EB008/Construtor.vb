@@ -49,7 +49,6 @@ Public Class Construtor
     Public Property NumCGA As String
     Public Property NumSS As String
 
-    ' CASO 8019447005 / TAREFA 8019884003 / R003-2016070049
     Public Property IDRelatorio As String
 
     '***************Dados Pais/Mãe/EE ************************
