@@ -77,12 +77,10 @@ Public Class ODS
             If IsNothing(ods.ImagemCabecalho) Then
                 ' With no header image, the text header panel is shown instead, so exactly one
                 ' header form is visible.
-                Dim p As Telerik.Reporting.Panel = report1.pnlCabecalho
-                p.Visible = True
+                report1.pnlCabecalho.Visible = True
                 report1.pbHeader.Visible = False
             Else
-                Dim p As Telerik.Reporting.Panel = report1.pnlCabecalho
-                p.Visible = False
+                report1.pnlCabecalho.Visible = False
                 report1.pbHeader.Visible = True
             End If
 
@@ -90,15 +88,11 @@ Public Class ODS
             ' The footer follows the same rule: no footer image means the text footer panel is
             ' shown.
             If IsNothing(ods.ImagemRodape) Then
-                Dim p As Telerik.Reporting.PictureBox = report1.pbRodape
-                p.Visible = False
-                Dim Panel As Telerik.Reporting.Panel = report1.pnlRodapeTexto
-                Panel.Visible = True
+                report1.pbRodape.Visible = False
+                report1.pnlRodapeTexto.Visible = True
             Else
-                Dim p As Telerik.Reporting.PictureBox = report1.pbRodape
-                p.Visible = True
-                Dim Panel As Telerik.Reporting.Panel = report1.pnlRodapeTexto
-                Panel.Visible = False
+                report1.pbRodape.Visible = True
+                report1.pnlRodapeTexto.Visible = False
             End If
 
             report1.DataSource = ods
