@@ -647,8 +647,8 @@ Public Class RelatorioCaraterizacaoTurmas
             For Each tablix In panelprincipal.Items.Where(Function(x) TypeOf x Is Telerik.Reporting.Panel)
                 For Each dentroPainel In tablix.Items.Where(Function(x) TypeOf x Is Telerik.Reporting.Panel)
                     Dim Lista = dentroPainel.Items.Where(Function(x) TypeOf x Is Telerik.Reporting.TextBox).Select(Function(t) CType(t, Telerik.Reporting.TextBox))
-                    Dim teste2 = Lista.Where(Function(x) x.Style.Font.Size = Unit.Point(6)).Count
-                    If teste2 > 0 Then
+                    Dim reduzidas = Lista.Where(Function(x) x.Style.Font.Size = Unit.Point(6)).Count
+                    If reduzidas > 0 Then
                         Lista.Where(Function(x) x.Style.Font.Size <> Unit.Point(6)).ToList.ForEach(Sub(x As Telerik.Reporting.TextBox) x.Style.Font.Size = Unit.Point(6))
 
                     End If
