@@ -158,8 +158,7 @@ Partial Public Class EB079a
 
     Public Sub AddSource(source As DataTable, toDocx As Boolean)
         ' The DataTable is turned into Formula rows so both overloads share one binding path.
-        Dim typedList = source.ToTypedList(Of Formula)
-        AddSource(typedList, toDocx)
+        AddSource(source.ToTypedList(Of Formula), toDocx)
     End Sub
 
 End Class

@@ -96,8 +96,7 @@ Partial Public Class EBBM00
 
             Dim desejadas = New List(Of Formula.Disciplina)()
             For i = 0 To 6
-                Dim d = New Formula.Disciplina()
-                desejadas.Add(d)
+                desejadas.Add(New Formula.Disciplina())
 
             Next
             form.DisciplinasDesejadasSecundario = desejadas
