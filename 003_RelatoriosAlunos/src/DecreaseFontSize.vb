@@ -25,7 +25,7 @@ Class DecreaseFontSize
     ''' <summary>
     ''' Values longer than 7 characters get 5pt, others 7pt.
     ''' </summary>
-    Public Sub hb(nameField As TextBox)
+    Public Sub SetFontSizeByLength(nameField As TextBox)
         If nameField.Value.ToString().Length > 7 Then
             nameField.Style.Font.Size = New Unit(5, UnitType.Point)
         Else
