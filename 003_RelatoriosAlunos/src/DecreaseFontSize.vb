@@ -65,9 +65,7 @@ Class DecreaseFontSize
     ''' always reached, but subtracting 0 points leaves the size unchanged.
     ''' </summary>
     Private Function TryGetConf(name As String) As Tuple(Of Integer, Double)
-        Dim item1 As Integer = 0
-        Dim item2 As Double = 0.0
-        Dim conf As Tuple(Of Integer, Double) = Tuple.Create(Of Integer, Double)(item1, item2)
+        Dim conf As Tuple(Of Integer, Double) = Tuple.Create(Of Integer, Double)(0, 0.0)
         For Each key As String In cache.Keys.Where(Function(x) name.Contains(x))
             If cache.TryGetValue(key, conf) Then
                 Exit For
