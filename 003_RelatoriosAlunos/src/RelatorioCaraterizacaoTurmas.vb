@@ -136,9 +136,9 @@ Public Class RelatorioCaraterizacaoTurmas
             Dim caixaAuxiliar3 As New Telerik.Reporting.TextBox
             Dim caixaAuxiliar4 As New Telerik.Reporting.TextBox
             Dim caixaAuxiliar5 As New Telerik.Reporting.TextBox
-            Dim caixaMediacao As New Telerik.Reporting.TextBox
-            Dim caixadata As New Telerik.Reporting.TextBox
-            Dim Caixasemestre As New Telerik.Reporting.TextBox
+            Dim caixaTituloRelatorio As New Telerik.Reporting.TextBox
+            Dim caixaRotuloEscola As New Telerik.Reporting.TextBox
+            Dim caixaEscola As New Telerik.Reporting.TextBox
             Dim dicionarioArray(3) As String
             relatorio.PageSettings.Landscape = layoutREPORT.orientacaoFolha
             relatorio.PageSettings.Margins.Bottom = Unit.Mm(0)
@@ -166,18 +166,18 @@ Public Class RelatorioCaraterizacaoTurmas
 
                 ' The school name starts 16 mm in, just right of the 15 mm wide "Escola :" label.
                 Const distanciaInicioLetras As Short = 16
-                aplicaCaixaTexto(caixaMediacao, 8, 275, 0, 28, Drawing.BorderType.None, Color.White, dicionarioArray)
-                With caixaMediacao
+                aplicaCaixaTexto(caixaTituloRelatorio, 8, 275, 0, 28, Drawing.BorderType.None, Color.White, dicionarioArray)
+                With caixaTituloRelatorio
                     .Style.BackgroundColor = Color.Navy
                     .Style.Color = Color.White
                     .Value = "Caracterização da Turma"
                     .Style.TextAlign = Drawing.HorizontalAlign.Center
                     .Style.VerticalAlign = Drawing.VerticalAlign.Middle
                 End With
-                aplicaCaixaTexto(caixadata, 1, 15, 0, 37, Drawing.BorderType.None, Color.White, dicionarioArray)
-                caixadata.Value = "Escola :"
-                aplicaCaixaTexto(Caixasemestre, 1, 175, distanciaInicioLetras, 37, Drawing.BorderType.None, Color.White, dicionarioArray)
-                Caixasemestre.Value = layoutREPORT.Escola
+                aplicaCaixaTexto(caixaRotuloEscola, 1, 15, 0, 37, Drawing.BorderType.None, Color.White, dicionarioArray)
+                caixaRotuloEscola.Value = "Escola :"
+                aplicaCaixaTexto(caixaEscola, 1, 175, distanciaInicioLetras, 37, Drawing.BorderType.None, Color.White, dicionarioArray)
+                caixaEscola.Value = layoutREPORT.Escola
 
                 aplicaCaixaTexto(caixaAno, 1, 175, 0, 43, Drawing.BorderType.None, Color.White, dicionarioArray)
                 caixaAno.Value = "Ano : " + layoutREPORT.Ano + "    /    Turma : " + layoutREPORT.Turma + "    /    Ano Letivo : " + layoutREPORT.AnoLetivo
@@ -196,8 +196,8 @@ Public Class RelatorioCaraterizacaoTurmas
                 caixacentro.Value = layoutREPORT.Agrupamento
                 aplicaCaixaTexto(caixacentro, 1, 190, 0, 20, Drawing.BorderType.None, Color.Gray, dicionarioArray)
 
-                aplicaCaixaTexto(caixaMediacao, 8, 190, 0, 28, Drawing.BorderType.None, Color.White, dicionarioArray)
-                With caixaMediacao
+                aplicaCaixaTexto(caixaTituloRelatorio, 8, 190, 0, 28, Drawing.BorderType.None, Color.White, dicionarioArray)
+                With caixaTituloRelatorio
                     .Style.BackgroundColor = Color.Navy
                     .Style.Color = Color.White
                     .Value = "Caracterização da Turma"
@@ -205,10 +205,10 @@ Public Class RelatorioCaraterizacaoTurmas
                     .Style.VerticalAlign = Drawing.VerticalAlign.Middle
                 End With
                 Const distanciaInicioLetras As Short = 16
-                aplicaCaixaTexto(caixadata, 1, 15, 0, 37, Drawing.BorderType.None, Color.White, dicionarioArray)
-                caixadata.Value = "Escola :"
-                aplicaCaixaTexto(Caixasemestre, 1, 260, distanciaInicioLetras, 37, Drawing.BorderType.None, Color.White, dicionarioArray)
-                Caixasemestre.Value = layoutREPORT.Escola
+                aplicaCaixaTexto(caixaRotuloEscola, 1, 15, 0, 37, Drawing.BorderType.None, Color.White, dicionarioArray)
+                caixaRotuloEscola.Value = "Escola :"
+                aplicaCaixaTexto(caixaEscola, 1, 260, distanciaInicioLetras, 37, Drawing.BorderType.None, Color.White, dicionarioArray)
+                caixaEscola.Value = layoutREPORT.Escola
                 aplicaCaixaTexto(caixaAno, 1, 260, 0, 43, Drawing.BorderType.None, Color.White, dicionarioArray)
                 caixaAno.Value = "Ano : " + layoutREPORT.Ano + "    /    Turma : " + layoutREPORT.Turma + "    /    Ano Letivo : " + layoutREPORT.AnoLetivo
 
@@ -228,13 +228,13 @@ Public Class RelatorioCaraterizacaoTurmas
                 .Items.Add(caixaAuxiliar3)
                 .Items.Add(caixaAuxiliar4)
                 .Items.Add(caixaAuxiliar5)
-                .Items.Add(caixaMediacao)
-                .Items.Add(caixadata)
-                .Items.Add(Caixasemestre)
+                .Items.Add(caixaTituloRelatorio)
+                .Items.Add(caixaRotuloEscola)
+                .Items.Add(caixaEscola)
                 .Height = Unit.Mm(60)
             End With
-            Dim t As ReportItemBase() = {caixadata, Caixasemestre,
-                                         caixaMediacao, caixaFundo, caixaFundoSub, caixacentro, caixaAno,
+            Dim t As ReportItemBase() = {caixaRotuloEscola, caixaEscola,
+                                         caixaTituloRelatorio, caixaFundo, caixaFundoSub, caixacentro, caixaAno,
                                          caixaAuxiliar1, caixaAuxiliar2, caixaAuxiliar3, caixaAuxiliar4, caixaAuxiliar5}
             With relatorio.pageHeaderSection1.Items
                 .AddRange(t)
