@@ -131,13 +131,13 @@ where T.AnoLectivo = @anoLetivo and LM.FK_SituacaoMatricula <> 6 and I.NumeroPro
             }
 
 
-            foreach (DataRow reader in dt.Rows)
+            foreach (DataRow row in dt.Rows)
             {
-                var idAluno = reader.Try("LOAD_HELPER_IDAluno", 0);
-                reader["Nº de retenções"] = hashRetencoes.Try(idAluno, new List<string>()).Count;
+                var idAluno = row.Try("LOAD_HELPER_IDAluno", 0);
+                row["Nº de retenções"] = hashRetencoes.Try(idAluno, new List<string>()).Count;
                 // Stored as a JSON array string, e.g. ["7","9"] for two retentions.
-                reader["Ano de escolaridade das retenções"] = JsonSerializer.SerializeToString(hashRetencoes.Try(idAluno, new List<string>()));
-                reader["Retenções no ano de escolaridade atual"] = hashRetencoesAno.Try(idAluno, new List<int>()).Count();
+                row["Ano de escolaridade das retenções"] = JsonSerializer.SerializeToString(hashRetencoes.Try(idAluno, new List<string>()));
+                row["Retenções no ano de escolaridade atual"] = hashRetencoesAno.Try(idAluno, new List<int>()).Count();
             }
 
             return dt;
