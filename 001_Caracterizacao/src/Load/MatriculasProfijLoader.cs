@@ -87,8 +87,7 @@ where T.AnoLectivo = @anoLetivo and I.NumeroProcesso in({2})";
             // single 0 is put in its place and the query runs but matches no student.
             if (processos.Count() == 0)
             {
-                var x = new int[1].ToList();
-                processos = from i in x select i;
+                processos = new[] { 0 };
             }
 
             var dt = SQL.Q(BdItem.MilaLia, FETCH_ALUNOS.FormatWith(SQL.GetBdName(BdItem.Local), SQL.GetBdName(BdItem.OPT), processos.ToCsv()),

@@ -92,8 +92,7 @@ where T.AnoLectivo = @anoLetivo and I.NumeroProcesso in({2}) and LM.FK_SituacaoM
             // valid and returns whatever rows match process number 0.
             if (processos.Count() == 0)
             {
-                var l = new List<int>{0};
-                processos = l.Select(x => x);
+                processos = new[] { 0 };
             };
 
 			// The process numbers go into the text as a CSV, not as parameters, so they must be

@@ -84,8 +84,7 @@ where T.AnoLectivo = @anoLetivo and I.NumeroProcesso in({2}) and M.FK_SituacaoDa
             // An empty list would leave "in()" in the SQL, which is invalid, so a single 0 takes
             // its place and the query returns no rows.
             if (processos.Count() == 0) {
-                var x = (new int[] { 0 }).ToList();
-                processos = x.Select(y => y);
+                processos = new[] { 0 };
 			}
             // {0} and {1} are database names and {2} is the comma list of process numbers. All
             // three are formatted into the text; only the school year and class are parameters.
