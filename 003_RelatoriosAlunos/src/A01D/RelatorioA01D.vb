@@ -66,7 +66,7 @@ Partial Public Class RelatorioA01D
         formattingRule9.Filters.Add(New Telerik.Reporting.Filter("= RowNumber()%2", Telerik.Reporting.FilterOperator.Equal, "0"))
         formattingRule9.Style.BackgroundColor = System.Drawing.Color.Transparent
         formattingRule9.Style.Color = System.Drawing.Color.Navy
-        formattingRule10.Filters.Add(New Telerik.Reporting.Filter("Disciplina15_1Periodo_NotaDiferente", Telerik.Reporting.FilterOperator.Equal, "TRUE"))
+        formattingRule10.Filters.Add(New Telerik.Reporting.Filter("= Fields.Disciplina15_1Periodo_NotaDiferente", Telerik.Reporting.FilterOperator.Equal, "TRUE"))
         formattingRule10.Style.BackgroundColor = System.Drawing.Color.Salmon
         formattingRule11.Filters.Add(New Telerik.Reporting.Filter("= RowNumber()", Telerik.Reporting.FilterOperator.Equal, "1"))
         formattingRule11.Style.BorderColor.Top = System.Drawing.Color.Silver
