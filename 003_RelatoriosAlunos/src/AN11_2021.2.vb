@@ -88,25 +88,25 @@ Partial Public Class AN11_2021
 
         Public ReadOnly Property aMaisDe4Disciplinas As Boolean
             Get
-                ' Reads Notas(0), so it throws if no row has been added yet. The 0/1 result
+                ' Reads Notas(0), and gives False if no row has been added yet. The 0/1 result
                 ' converts to Boolean: True when the fifth header subject name is not blank. The
                 ' three properties below follow the same rule for the 9th, 13th and 17th subjects.
-                Return If(String.IsNullOrWhiteSpace(Notas(0).Disc5doCabecalho), 0, 1)
+                Return If(Notas.Count = 0 OrElse String.IsNullOrWhiteSpace(Notas(0).Disc5doCabecalho), 0, 1)
             End Get
         End Property
         Public ReadOnly Property aMaisDe8Disciplinas As Boolean
             Get
-                Return If(String.IsNullOrWhiteSpace(Notas(0).Disc9doCabecalho), 0, 1)
+                Return If(Notas.Count = 0 OrElse String.IsNullOrWhiteSpace(Notas(0).Disc9doCabecalho), 0, 1)
             End Get
         End Property
         Public ReadOnly Property aMaisDe12Disciplinas As Boolean
             Get
-                Return If(String.IsNullOrWhiteSpace(Notas(0).Disc13doCabecalho), 0, 1)
+                Return If(Notas.Count = 0 OrElse String.IsNullOrWhiteSpace(Notas(0).Disc13doCabecalho), 0, 1)
             End Get
         End Property
         Public ReadOnly Property aMaisDe16Disciplinas As Boolean
             Get
-                Return If(String.IsNullOrWhiteSpace(Notas(0).Disc17doCabecalho), 0, 1)
+                Return If(Notas.Count = 0 OrElse String.IsNullOrWhiteSpace(Notas(0).Disc17doCabecalho), 0, 1)
             End Get
         End Property
 
