@@ -1276,7 +1276,7 @@ Partial Public Class AN13
         Me.TextBox3.Style.Padding.Left = Telerik.Reporting.Drawing.Unit.Point(5.0R)
         Me.TextBox3.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Left
         Me.TextBox3.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
-        Me.TextBox3.Value = "{Fields.AnoLetivo} - {Periodo}"
+        Me.TextBox3.Value = "{Fields.AnoLetivo} - {Fields.Periodo}"
         '
         'TextBox6
         '
