@@ -71,6 +71,7 @@ Namespace Relatorios.Alunos.AN22
       Me.txtDataNascimento.Value = dados.DataNascimento
       Me.txtEmailAluno.Value = dados.EmailAluno
       Me.txtEmpregoPai.Value = dados.SituacaoEmpregoPai
+      Me.txtSituacaoEmpregoMae.Value = dados.SituacaoEmpregoMae
       Me.txtSituacaoEmpregoEE.Value = dados.SituacaoEmpregoEE
       Me.txtEscola.Value = dados.Escola
       Me.txtFormacaoAcademicaEE.Value = dados.FormacaoAcademicaEE
