@@ -5,6 +5,8 @@ Namespace Relatorios.Alunos
 Partial Public Class AN27_2021
     Inherits Telerik.Reporting.Report
 
+    Private Declare Function DeleteObject Lib "gdi32" (hObject As IntPtr) As Boolean
+
 
         Public Sub New(idrelatorio As String,
                  anoLetivo As String,
@@ -55,7 +57,14 @@ Partial Public Class AN27_2021
             If(legendaAlineas = "", "", "<b>Alineas:</b> " & Utils.ToHtml(legendaAlineas) & ". ") &
                 If(legendaObservacoes = "", "", "<b>Obs:</b> " & Utils.ToHtml(legendaObservacoes))
 
-        LogoAngola.Value = Drawing.Image.FromHbitmap(My.Resources.governo_ang.GetHbitmap())
+        Using logoBmp = My.Resources.governo_ang
+            Dim hLogo = logoBmp.GetHbitmap()
+            Try
+                LogoAngola.Value = Drawing.Image.FromHbitmap(hLogo)
+            Finally
+                If Environment.OSVersion.Platform = PlatformID.Win32NT Then DeleteObject(hLogo)
+            End Try
+        End Using
         PanelCorpoJuri.Visible = mostraAssinaturaJuri
     End Sub
 
