@@ -278,10 +278,14 @@ Public Class Relatorio
     Public Sub AddSource(ByVal item As Formula)
 
         If PrimeiroItemCompleto Then
+            Dim primeiro As Formula = SourceList.First()
+            If item.NomeEscola Is Nothing Then item.NomeEscola = primeiro.NomeEscola
+            If item.ImagemMEC Is Nothing Then item.ImagemMEC = primeiro.ImagemMEC
+            If item.ImagemRodape Is Nothing Then item.ImagemRodape = primeiro.ImagemRodape
             SourceList.Add(item)
         Else
             ' The first added record is never appended. Its non-Nothing values are merged into the
-            ' seeded record, so later records get no common school data.
+            ' seeded record. Later records take any missing school name or images from it.
             CompletaDadosPrimeroItem(item)
             PrimeiroItemCompleto = True
         End If
