@@ -52,7 +52,7 @@ Partial Public Class Relatorio
 
             ' Every added cell shows the same TPC field.
             detailCell.Value = "= Fields.TPC"
-            Me.Table1.Body.SetCellContent(0, i, detailCell)
+            Me.Table1.Body.SetCellContent(0, Me.Table1.Body.Columns.Count - 1, detailCell)
 
         Next
         Me.DataSource = source
