@@ -249,11 +249,11 @@ Public Class Relatorio
       Table1.ColumnGroups.Clear()
       Table1.Body.Columns.Clear()
       Table1.Body.Rows.Clear()
+      Table1.RowGroups.Clear()
 
       Dim indice As Integer = 0
 
       For Each formula In source
-         indice += 1
          Dim grupo = New Telerik.Reporting.TableGroup
          ' Column groups and body columns are added in pairs, in source order; an empty source
          ' leaves no columns.
@@ -266,6 +266,8 @@ Public Class Relatorio
          caixaNome.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Inch(1.1), Telerik.Reporting.Drawing.Unit.Inch(0.1))
          caixaNome.Value = formula.nome
          grupo.ReportItem = caixaNome
+         Table1.Items.Add(caixaNome)
+         Dim linha As Integer = 0
 
          ' A record with an empty lCoisas gets a header cell but no body cells.
          For Each coisa In formula.lCoisas
@@ -274,22 +276,32 @@ Public Class Relatorio
             caixa1.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
             caixa1.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Inch(1.1), Telerik.Reporting.Drawing.Unit.Inch(0.1))
             caixa1.Value = coisa.coisa1
-            Table1.Body.SetCellContent(0, indice, caixa1)
+            GarantirLinha(linha + 1)
+            Table1.Body.SetCellContent(linha, indice, caixa1)
 
             Dim caixa2 = New Telerik.Reporting.TextBox
             caixa2.Style.BorderColor.Default = System.Drawing.Color.Black
             caixa2.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
             caixa2.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Inch(1.1), Telerik.Reporting.Drawing.Unit.Inch(0.1))
             caixa2.Value = coisa.coisa2
-            Table1.Body.SetCellContent(0, indice, caixa2)
+            Table1.Body.SetCellContent(linha + 1, indice, caixa2)
 
-            Table1.Items.AddRange(New Telerik.Reporting.ReportItemBase() {caixa1, caixaNome})
+            Table1.Items.AddRange(New Telerik.Reporting.ReportItemBase() {caixa1, caixa2})
+            linha += 2
          Next
+         indice += 1
       Next
 
       ' The report enumerates source again after the loop, so source must yield the same records
       ' twice.
       DataSource = source
+   End Sub
+
+   Private Sub GarantirLinha(ByVal linha As Integer)
+      While Table1.Body.Rows.Count <= linha
+         Table1.Body.Rows.Add(New Telerik.Reporting.TableBodyRow(Telerik.Reporting.Drawing.Unit.Inch(0.1)))
+         Table1.RowGroups.Add(New Telerik.Reporting.TableGroup)
+      End While
    End Sub
 
 End Class
