@@ -37,7 +37,7 @@ Class DecreaseFontSize
             ' Recurse first so items nested in containers are reached.
             If item.Items.Count > 0 Then StartWatch(item.Items, nameContains)
 
-            If item.Name.Contains(nameContains) = False Then
+            If item.Name.Contains(nameContains) = False OrElse cache.Keys.Any(Function(k) k <> nameContains AndAlso item.Name.Contains(k)) Then
                 Continue For
             End If
             ' Every item whose name contains the fragment must be a TextBox, or this cast throws.
