@@ -123,8 +123,8 @@ Partial Public Class EB007
         ' If this is not to be filled, both boxes stay unchecked so the choice can be marked by
         ' hand.
         If form.PreencherMudancaEscola Then
-            chkMudarEscola_Nao.Value = form.MudarDeEscola
-            chkMudarEscola_Sim.Value = Not form.MudarDeEscola
+            chkMudarEscola_Nao.Value = Not form.MudarDeEscola
+            chkMudarEscola_Sim.Value = form.MudarDeEscola
         Else
             chkMudarEscola_Nao.Value = False
             chkMudarEscola_Sim.Value = False
