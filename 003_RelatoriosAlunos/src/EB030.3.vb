@@ -10,6 +10,7 @@ Partial Class EB030
         Dim formattingRule13, formattingRule14, formattingRule15 As Telerik.Reporting.Drawing.FormattingRule
         Dim formattingRule16, formattingRule17, formattingRule18 As Telerik.Reporting.Drawing.FormattingRule
         Dim formattingRule19, formattingRule20, formattingRule21 As Telerik.Reporting.Drawing.FormattingRule
+        Dim formattingRule22 As Telerik.Reporting.Drawing.FormattingRule
         Dim size1, size2, size3, size4, size5, size6 As Telerik.Reporting.Drawing.SizeU
         Dim size7, size8, size9, size10, size11, size12 As Telerik.Reporting.Drawing.SizeU
         Dim size13, size14, size15, size16, size17, size18 As Telerik.Reporting.Drawing.SizeU
@@ -227,6 +228,14 @@ Partial Class EB030
         Me.TextBox17.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(7)
         Me.TextBox17.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         Me.TextBox17.Value = "= Fields.Repetente"
+        formattingRule22 = New Telerik.Reporting.Drawing.FormattingRule()
+        formattingRule22.Filters.Add(New Telerik.Reporting.Filter("= RowNumber()%2", Telerik.Reporting.FilterOperator.Equal, "0"))
+        formattingRule22.StopIfTrue = True
+        formattingRule22.Style.Color = System.Drawing.Color.Navy
+        formattingRule22.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(7)
+        formattingRule22.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
+        formattingRule22.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
+        Me.txtRowDisc14.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule22})
         Me.txtRowDisc14.Name = "txtRowDisc14"
         size12 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.49957892298698425), Telerik.Reporting.Drawing.Unit.Cm(0.5))
         Me.txtRowDisc14.Size = size12
@@ -438,6 +447,7 @@ Partial Class EB030
         Me.tblTotais1a17.Body.Columns.Add(New Telerik.Reporting.TableBodyColumn(Telerik.Reporting.Drawing.Unit.Mm(17.21499252319336)))
         Me.tblTotais1a17.Body.Columns.Add(New Telerik.Reporting.TableBodyColumn(Telerik.Reporting.Drawing.Unit.Mm(58.644981384277344)))
         Me.tblTotais1a17.Body.Columns.Add(New Telerik.Reporting.TableBodyColumn(Telerik.Reporting.Drawing.Unit.Mm(7.190001964569092)))
+        Me.tblTotais1a17.Body.Columns.Add(New Telerik.Reporting.TableBodyColumn(Telerik.Reporting.Drawing.Unit.Mm(4.999999046325684)))
         Me.tblTotais1a17.Body.Columns.Add(New Telerik.Reporting.TableBodyColumn(Telerik.Reporting.Drawing.Unit.Mm(4.999999046325684)))
         Me.tblTotais1a17.Body.Columns.Add(New Telerik.Reporting.TableBodyColumn(Telerik.Reporting.Drawing.Unit.Mm(4.999999046325684)))
         Me.tblTotais1a17.Body.Columns.Add(New Telerik.Reporting.TableBodyColumn(Telerik.Reporting.Drawing.Unit.Mm(4.999999046325684)))
