@@ -26,7 +26,7 @@ Partial Public Class EB056_EX
         If Not String.IsNullOrWhiteSpace(dados.ApreciacaoGlobal) Then
             ' Only CRLF pairs become line breaks, and the text is wrapped in a styled span. Null
             ' or whitespace-only input leaves the box value empty.
-            strApreciacao = "<span style='font-size: 10pt; text-align: justify'>{0}</span>".FormatWith(dados.ApreciacaoGlobal.Replace(vbCrLf, "<br/>"))
+            strApreciacao = "<span style='font-size: 10pt; text-align: justify'>{0}</span>".FormatWith(ToHtml(dados.ApreciacaoGlobal).Replace(vbCrLf, "<br/>"))
         End If
         Me.txtApreciacaoGlobal.Value = strApreciacao
         Me.txtIDRelatorio.Value = dados.IDRelatorio
