@@ -696,7 +696,7 @@ Partial Class EB060
         '
         'GroupFooterSection3
         '
-        formattingRule7.Filters.Add(New Telerik.Reporting.Filter("= Fields.Data.SinteseDescritiva", Telerik.Reporting.FilterOperator.NotLike, ""))
+        formattingRule7.Filters.Add(New Telerik.Reporting.Filter("= Fields.Data.SinteseDescritiva", Telerik.Reporting.FilterOperator.Equal, ""))
         formattingRule7.Style.Visible = False
         Me.GroupFooterSection3.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule7})
         Me.GroupFooterSection3.Height = Telerik.Reporting.Drawing.Unit.Cm(0.5001001358032227R)
