@@ -35,7 +35,7 @@ Partial Public Class EB061
         If dados.ApreciacaoGlobal Is Nothing Then dados.ApreciacaoGlobal = ""
         ' Only CRLF pairs become <br/>, because HTML would otherwise collapse the line breaks. A
         ' lone LF is left as is.
-        Dim Apreciacao As String = "<span style='font-size: 9pt; text-align: justify'>{0}</span>".FormatWith(dados.ApreciacaoGlobal.Replace(vbCrLf, "<br/>"))
+        Dim Apreciacao As String = "<span style='font-size: 9pt; text-align: justify'>{0}</span>".FormatWith(ToHtml(dados.ApreciacaoGlobal).Replace(vbCrLf, "<br/>"))
         txtApreciacaoGlobal.Value = Apreciacao
 
         txtTituloDocente.Value = "{0}: _________________________".FormatWith(dados.TituloDocente)
