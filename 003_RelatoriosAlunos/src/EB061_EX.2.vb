@@ -46,7 +46,7 @@ Partial Public Class EB061_EX
 
         ' Only CRLF pairs become line breaks in the HTML box; a lone LF stays as it is. For
         ' example "A" & vbCrLf & "B" renders as "A<br/>B".
-        txtApreciacaoGlobal.Value = "<span style='font-size: 9pt; text-align: justify'>{0}</span>".FormatWith(dados.ApreciacaoGlobal.Replace(vbCrLf, "<br/>"))
+        txtApreciacaoGlobal.Value = "<span style='font-size: 9pt; text-align: justify'>{0}</span>".FormatWith(ToHtml(dados.ApreciacaoGlobal).Replace(vbCrLf, "<br/>"))
         txtTituloDocente.Value = "{0}: _________________________".FormatWith(dados.TituloDocente)
         txtAlineas.Value = dados.Alineas
         txtIDRelatorio.Value = dados.IDRelatorio
