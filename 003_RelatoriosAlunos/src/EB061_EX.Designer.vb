@@ -661,7 +661,7 @@ Partial Class EB061_EX
         '
         'GroupFooterSection2
         '
-        formattingRule4.Filters.Add(New Telerik.Reporting.Filter("=Fields.Data.SD1", Telerik.Reporting.FilterOperator.NotEqual, ""))
+        formattingRule4.Filters.Add(New Telerik.Reporting.Filter("=Fields.Data.SD1", Telerik.Reporting.FilterOperator.Equal, ""))
         formattingRule4.Style.Visible = False
         Me.GroupFooterSection2.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {
             formattingRule4})
@@ -802,7 +802,7 @@ Partial Class EB061_EX
         '
         'GroupHeaderSection3
         '
-        formattingRule5.Filters.Add(New Telerik.Reporting.Filter("=Fields.Data.Dominio", Telerik.Reporting.FilterOperator.NotEqual, ""))
+        formattingRule5.Filters.Add(New Telerik.Reporting.Filter("=Fields.Data.Dominio", Telerik.Reporting.FilterOperator.Equal, ""))
         formattingRule5.Style.Visible = False
         Me.GroupHeaderSection3.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {
             formattingRule5})
@@ -902,7 +902,7 @@ Partial Class EB061_EX
         formattingRule11.Filters.Add(New Telerik.Reporting.Filter("= IIf(Fields.Conf.Intercalar = False And Fields.Data.Classificacao = '-', True, " &
     "False)", Telerik.Reporting.FilterOperator.Equal, "True"))
         formattingRule11.Style.Visible = False
-        formattingRule12.Filters.Add(New Telerik.Reporting.Filter("= Fields.Data.Classificacao", Telerik.Reporting.FilterOperator.NotEqual, "-"))
+        formattingRule12.Filters.Add(New Telerik.Reporting.Filter("= Fields.Data.Classificacao", Telerik.Reporting.FilterOperator.Equal, "-"))
         formattingRule12.Style.Visible = False
         Me.detail.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {
             formattingRule9,
