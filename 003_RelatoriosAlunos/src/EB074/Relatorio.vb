@@ -440,8 +440,8 @@ Public Class Relatorio
     Public Sub SetFormula(Pc As Construtor)
         txtCampo1.Value = Pc.ChefeSA & ", " & Pc.CargoServicosAdmin & " da(o) " & Pc.Escola & ", certifica que:"
         ' txtCampo2 is an HtmlTextBox, so the <b> tags show the completion status in bold.
-        txtCampo2.Value = "O(a) aluno(a) " & Pc.NomeAluno & ", portador(a) do documento de identificação " & Pc.TipoDocID & " com o número " & Pc.NumDocID & ", filho(a) de " &
-            Pc.NomePai & " e de " & Pc.NomeMae & ", nascido(a) em " & Pc.DataNascimento & ", " & Pc.Morada & ", <b>" & Pc.Concluiu_Frequenta &
+        txtCampo2.Value = "O(a) aluno(a) " & Utils.ToHtml(Pc.NomeAluno) & ", portador(a) do documento de identificação " & Pc.TipoDocID & " com o número " & Pc.NumDocID & ", filho(a) de " &
+            Utils.ToHtml(Pc.NomePai) & " e de " & Utils.ToHtml(Pc.NomeMae) & ", nascido(a) em " & Pc.DataNascimento & ", " & Utils.ToHtml(Pc.Morada) & ", <b>" & Pc.Concluiu_Frequenta &
             "</b> " & Pc.ComAproveitamento & " nesta Escola " & Pc.Ciclo & " " & Pc.Mencao
 
         ' This box sits just right of the right-aligned county text, so the leading ", " joins
