@@ -589,7 +589,7 @@ Partial Public Class EB079
         Me.TextBox163.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.TextBox163.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         Me.TextBox163.StyleName = ""
-        Me.TextBox163.Value = "F"
+        Me.TextBox163.Value = "N"
         InitializeComponentPart2()
         InitializeComponentPart3()
         InitializeComponentPart4()
