@@ -1422,7 +1422,7 @@ Partial Class EB100
         '
         'groupHeaderSection1
         '
-        formattingRule4.Filters.Add(New Telerik.Reporting.Filter("= IIF(Not Fields.MostrarDadosAnoSeguinte Or SuprimeMoral, False, True)", Telerik.Reporting.FilterOperator.Equal, "False"))
+        formattingRule4.Filters.Add(New Telerik.Reporting.Filter("= IIF(Not Fields.MostrarDadosAnoSeguinte Or Fields.SuprimeMoral, False, True)", Telerik.Reporting.FilterOperator.Equal, "False"))
         formattingRule4.Style.Visible = False
         Me.groupHeaderSection1.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule4})
         Me.groupHeaderSection1.Height = Telerik.Reporting.Drawing.Unit.Cm(1.4999998807907104R)
