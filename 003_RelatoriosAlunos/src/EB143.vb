@@ -35,7 +35,7 @@ Partial Public Class EB143
                 texto.Visible = True
 
                 'Coluna Final
-                If i = total - 1 Then
+                If i = total - 1 OrElse itensDudosos.Find(Function(x) x.Name = "txtTitulo" & (numero + 1)) Is Nothing Then
                     ' The last shown title gets a silver right edge instead of the white
                     ' separator, closing the header band.
                     texto.Style.BorderColor.Right = System.Drawing.Color.Silver
