@@ -168,7 +168,7 @@ Partial Public Class EB209_RTP_PEI_PIT
         groupHeaderSection.Name = "groupHeaderSection" & Guid.NewGuid().ToString()
         groupHeaderSection.Height = New Telerik.Reporting.Drawing.Unit(groupHeaderHeight, unidade)
         groupHeaderSection.Items.Add(ssub)
-        Me.Items.Add(Me.groupHeaderSection)
+        Me.Items.Add(groupHeaderSection)
 
         Dim group As New Telerik.Reporting.Group
         group.GroupHeader = groupHeaderSection
