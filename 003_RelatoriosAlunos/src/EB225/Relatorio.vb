@@ -57,7 +57,7 @@ Partial Public Class Relatorio
                 Exit Sub
             End If
 
-            Dim dpiY = System.Drawing.Graphics.FromImage(img).DpiY
+            Dim dpiY = img.VerticalResolution
             ' Pixels to cm, e.g. 300 px at 96 dpi = 7.94 cm.
             Dim cmHeight = (img.Height / dpiY) * 2.54F
 
