@@ -696,7 +696,7 @@ Partial Public Class EB234b
         '
         'GroupFooterSection3
         '
-        formattingRule5.Filters.Add(New Telerik.Reporting.Filter("= Fields.Data.SinteseDescritiva", Telerik.Reporting.FilterOperator.BottomPercent, ""))
+        formattingRule5.Filters.Add(New Telerik.Reporting.Filter("= Fields.Data.SinteseDescritiva", Telerik.Reporting.FilterOperator.Equal, ""))
         formattingRule5.Style.Visible = False
         Me.GroupFooterSection3.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule5})
         Me.GroupFooterSection3.Height = Telerik.Reporting.Drawing.Unit.Cm(0.50010013580322266R)
