@@ -210,6 +210,9 @@ Partial Public Class EBBM00
         pSaida.Visible = TemComponentesVisiveis(pSaida.Items)
 
         grpSaidaEscola.Visible = pSaidaHoraAlmoco.Visible Or pSaida.Visible Or SubReportAutorizacaoSaidaExtra.Visible
+        If grpSaidaEscola.Visible Then
+            Utils.SetGroupHeaderSectionHeight(grpSaidaEscola)
+        End If
 
         GroupOutrosDados.Visible = pVacinas.Visible Or pEnsinoArticulado.Visible Or SubReportOutrosDados.Visible Or pValidacoes.Visible
         If GroupOutrosDados.Visible Then
