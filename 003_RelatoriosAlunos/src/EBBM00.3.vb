@@ -191,7 +191,7 @@ Partial Public Class EBBM00
             <System.ComponentModel.Description("O-Boletim de vacinas")> MostraBoletimVacinasAtualizado
             <System.ComponentModel.Description("O-Ensino articulado")> MostraEnsinoArticulado
 
-            <System.ComponentModel.Description("E-Ensino articulado")> MostraAEC
+            <System.ComponentModel.Description("E-Atividades de enriquecimento curricular")> MostraAEC
             <System.ComponentModel.Description("E-Oferta de escola")> MostraOfertaEscola
             <System.ComponentModel.Description("E-Opções LE II")> MostraOpcaoLEII
             <System.ComponentModel.Description("E-Opções de curso")> MostraOpcaoCursoEDisciplinas
