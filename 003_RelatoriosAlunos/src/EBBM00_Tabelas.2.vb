@@ -179,7 +179,7 @@ Partial Public Class EBBM00_Tabelas
             <Description("S-Acompanhado")> MostraAutorizacaoSaidaEscolaAcompanhado
             <Description("O-Boletim de vacinas")> MostraBoletimVacinasAtualizado
             <Description("O-Ensino articulado")> MostraEnsinoArticulado
-            <Description("E-Ensino articulado")> MostraAEC
+            <Description("E-Atividades de enriquecimento curricular")> MostraAEC
             <Description("E-Oferta de escola")> MostraOfertaEscola
             <Description("E-Opções LE II")> MostraOpcaoLEII
             <Description("E-Opções de curso")> MostraOpcaoCursoEDisciplinas
