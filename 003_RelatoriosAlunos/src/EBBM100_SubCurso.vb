@@ -345,6 +345,7 @@ Public Class EBBM100_SubCurso
         Public Property Disciplina1 As String
         Public Property Disciplina2 As String
         Public Property Disciplina3 As String
+        Public Property MostrarDadosAnoSeguinte As String
     End Class
 #Region "Formula Population"
     ''' <summary>
