@@ -261,7 +261,7 @@ Partial Class RelaInstMatricula
         'TextBox21
         '
         Me.TextBox21.CanGrow = False
-        formattingRule1.Filters.Add(New Telerik.Reporting.Filter("RowNumber()%2", Telerik.Reporting.FilterOperator.Equal, "0"))
+        formattingRule1.Filters.Add(New Telerik.Reporting.Filter("= RowNumber()%2", Telerik.Reporting.FilterOperator.Equal, "0"))
         formattingRule1.StopIfTrue = True
         formattingRule1.Style.Color = System.Drawing.Color.Navy
         formattingRule1.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(8.0R)
