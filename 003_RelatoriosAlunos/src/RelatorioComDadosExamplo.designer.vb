@@ -13,6 +13,8 @@ Public Class RelatorioComDadosExamplo
 
 
         Dim dados As New RelatorioCaraterizacaoTurmas.CaraterizacaoTurmas_DataSource
+        layoutRelatorio = New RelatorioCaraterizacaoTurmas.LayoutReport
+        GrupoObjetos = New List(Of RelatorioCaraterizacaoTurmas.CaraterizacaoTurmas_DataSource)
         Exemplo_preencheObjeto1()
 
         ' Isto tem de ser repetido para cada escola caso existam varias dentro do mesmo objeto
