@@ -499,7 +499,7 @@ Partial Class RelatorioEB135_RFP
         '
         'TextBox185
         '
-        formattingRule1.Filters.Add(New Telerik.Reporting.Filter("= RowNumber(""Table4"")", Telerik.Reporting.FilterOperator.Equal, "1"))
+        formattingRule1.Filters.Add(New Telerik.Reporting.Filter("= RowNumber(""TableQuadro5a"")", Telerik.Reporting.FilterOperator.Equal, "1"))
         formattingRule1.Style.BorderColor.Top = System.Drawing.Color.Silver
         formattingRule1.Style.BorderStyle.Top = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox185.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule1})
