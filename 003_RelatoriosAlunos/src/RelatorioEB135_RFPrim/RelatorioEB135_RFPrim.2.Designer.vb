@@ -61,7 +61,7 @@ Partial Public Class Relatorio
         Me.TextBox179.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(8.0R)
         Me.TextBox179.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.TextBox179.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
-        Me.TextBox179.Value = "=DistribAvaliacoesPAluno_MTMedia"
+        Me.TextBox179.Value = "= Fields.DistribAvaliacoesPAluno_MTMedia"
         '
         'groupFooterSection5
         '
