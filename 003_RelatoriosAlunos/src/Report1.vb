@@ -458,9 +458,9 @@ Public Class Report1
                 d.Style.BorderColor.Default = System.Drawing.Color.Black
                 d.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
                 d.Size = New Telerik.Reporting.Drawing.SizeU(Unit.Inch(1.1), Unit.Inch(0.1))
-                ' Every generated cell reads texto from the Table4 rows, which are the dados list
-                ' of the current item. All columns therefore show the same value in a row.
-                d.Value = "= Fields.texto"
+                ' Every generated cell reads the campo field of its column from the Table4 rows,
+                ' which are the dados list of the current item.
+                d.Value = "= Fields." & coluna.campo
                 ' c counts across all headings, and the body has a single row. For example,
                 ' headings A with 2 columns and B with 1 put cells at columns 0, 1 and 2. This
                 ' must follow the Body.Columns.Add call so that column c exists.
