@@ -40,7 +40,7 @@ Partial Public Class Relatorio
     ''' stays a compile-time Const. Nothing computed at run time can be concatenated into it here.
     ''' </summary>
     Private Const legendaComCIF As String = "FJ - Faltas Justificadas; FI - Faltas Injustificadas; CF - Classificação Final; CIF - Classificação Interna Final; " & _
-            "CIF - Classificação Interna Final; AV - Averbamento Disciplina; {0} AM - Anulou Matricula; TR - Transferido; MT - Mudou de Turma; EF - Excluido por Faltas; " & _
+            "AV - Averbamento Disciplina; {0} AM - Anulou Matricula; TR - Transferido; MT - Mudou de Turma; EF - Excluido por Faltas; " & _
             "RF - Retido por Faltas; AS - Assistente; SP - Situação Pendente; P - Progride; NP - Não Progride; A - Aprovado; NA - Não Aprovado; AE - Admitido Exame;"
 
     ''' <summary>
