@@ -514,7 +514,7 @@ Partial Public Class Relatorio
         Me.TextBox35.Style.Padding.Right = Telerik.Reporting.Drawing.Unit.Point(0.0R)
         Me.TextBox35.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.TextBox35.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
-        Me.TextBox35.Value = "AV"
+        Me.TextBox35.Value = "AL"
         '
         'TextBox10
         '
