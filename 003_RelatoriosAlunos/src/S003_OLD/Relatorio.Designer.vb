@@ -8,7 +8,7 @@ Partial Class Relatorio
     Friend WithEvents pbLogoEsquerda As Telerik.Reporting.PictureBox
     Friend WithEvents pbLogoDireita As Telerik.Reporting.PictureBox
     Friend WithEvents ObjectDataSource1 As Telerik.Reporting.ObjectDataSource
-    Private Const legendaComCIF As String = "FJ - Faltas Justificadas; FI - Faltas Injustificadas; CF - Classificação Final; CIF - Classificação Interna Final; CIF - Classificação Interna Final; AV - Averbamento Disciplina; {0} AM - Anulou Matricula; TR - Transferido; MT - Mudou de Turma; EF - Excluido por Faltas; RF - Retido por Faltas; AS - Assistente; SP - Situação Pendente; P - Progride; NP - Não Progride; A - Aprovado; NA - Não Aprovado; AE - Admitido Exame;"
+    Private Const legendaComCIF As String = "FJ - Faltas Justificadas; FI - Faltas Injustificadas; CF - Classificação Final; CIF - Classificação Interna Final; AV - Averbamento Disciplina; {0} AM - Anulou Matricula; TR - Transferido; MT - Mudou de Turma; EF - Excluido por Faltas; RF - Retido por Faltas; AS - Assistente; SP - Situação Pendente; P - Progride; NP - Não Progride; A - Aprovado; NA - Não Aprovado; AE - Admitido Exame;"
     Private Const legendaSemCIF As String = "FJ - Faltas Justificadas; FI - Faltas Injustificadas; CF - Classificação Final; {0} AM - Anulou Matricula; TR - Transferido; MT - Mudou de Turma; EF - Excluido por Faltas; RF - Retido por Faltas; AS - Assistente;"
     Friend WithEvents ReportHeaderSection1 As Telerik.Reporting.ReportHeaderSection
     Friend WithEvents TextBox1 As Telerik.Reporting.TextBox
