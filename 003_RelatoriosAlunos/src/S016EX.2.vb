@@ -89,6 +89,10 @@ Partial Public Class S016EX
 
         'Recruta a sub
         Me.ParametroAvaliacao1.AddSource(source)
+
+        If source.Rows.Count = 0 Then
+            Me.groupFooterSection2.Visible = False
+        End If
     End Sub
 
 
