@@ -174,7 +174,7 @@ Partial Public Class Relatorio
         Me.TextBox190.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.TextBox190.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         Me.TextBox190.StyleName = ""
-        Me.TextBox190.Value = "=Fields.Ano6_1f"
+        Me.TextBox190.Value = "=Fields.Ano3_1f"
         Me.TextBox191.Name = "TextBox191"
         Me.TextBox191.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.9800000190734863R), Telerik.Reporting.Drawing.Unit.Cm(0.46000000834465027R))
         Me.TextBox191.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
@@ -185,7 +185,7 @@ Partial Public Class Relatorio
         Me.TextBox191.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.TextBox191.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         Me.TextBox191.StyleName = ""
-        Me.TextBox191.Value = "=Fields.Ano6_2f"
+        Me.TextBox191.Value = "=Fields.Ano3_2f"
         Me.TextBox27.Name = "TextBox27"
         Me.TextBox27.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.6227561235427856R), Telerik.Reporting.Drawing.Unit.Cm(0.46000000834465027R))
         Me.TextBox27.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
@@ -196,7 +196,7 @@ Partial Public Class Relatorio
         Me.TextBox27.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.TextBox27.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         Me.TextBox27.StyleName = ""
-        Me.TextBox27.Value = "=Fields.Ano6_cfd"
+        Me.TextBox27.Value = "=Fields.Ano3_cfd"
         Me.Panel2.Docking = Telerik.Reporting.DockingStyle.Top
         Me.Panel2.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.TextBox39, Me.Panel5, Me.TextBox3, Me.Panel1, Me.Panel3})
         Me.Panel2.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0R), Telerik.Reporting.Drawing.Unit.Cm(0R))
