@@ -526,7 +526,7 @@ Partial Public Class Relatorio
         Me.TextBox190.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.TextBox190.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         Me.TextBox190.StyleName = ""
-        Me.TextBox190.Value = "=Fields.Ano6_1f"
+        Me.TextBox190.Value = "=Fields.Ano3_1f"
         '
         'TextBox191
         '
@@ -541,7 +541,7 @@ Partial Public Class Relatorio
         Me.TextBox191.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.TextBox191.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         Me.TextBox191.StyleName = ""
-        Me.TextBox191.Value = "=Fields.Ano6_2f"
+        Me.TextBox191.Value = "=Fields.Ano3_2f"
         '
         'TextBox27
         '
@@ -556,7 +556,7 @@ Partial Public Class Relatorio
         Me.TextBox27.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.TextBox27.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         Me.TextBox27.StyleName = ""
-        Me.TextBox27.Value = "=Fields.Ano6_cfd"
+        Me.TextBox27.Value = "=Fields.Ano3_cfd"
         '
         'Panel2
         '
