@@ -24,7 +24,7 @@ Partial Public Class Relatorio
 
         ' Each call reassigns all three sections' visibility, so it reflects only the last item
         ' passed.
-        groupHeaderSection2.Visible = item.aMaisDe6Disciplinas
+        groupHeaderSection2.Visible = item.Tem6Disciplinas
         ' Shown only when aMaisDe3Disciplinas and aMenosDe6Disciplinas are both true; And
         ' evaluates both flags.
         groupHeaderSection4.Visible = item.aMaisDe3Disciplinas And (item.aMenosDe6Disciplinas)
