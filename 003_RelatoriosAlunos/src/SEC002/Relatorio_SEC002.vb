@@ -25,7 +25,7 @@ Partial Public Class Relatorio
             ' The course flags are checked in this order and only the first one set writes the
             ' text. If none is set, the central text keeps its earlier value.
             If .Cientifico Then
-                htmlTextoCentral.Value = .Titular_Orgao_Admn & "," _
+                htmlTextoCentral.Value = .Titular_Orgao_Admn & ", " _
                                         & .Cargo_Titular_Orgao_Admn & ", faz saber que <b>" _
                                         & .Aluno & "</b>, titular do " _
                                         & .Doc_Aluno & ", concluiu, no ano escolar de " _
@@ -74,7 +74,7 @@ Partial Public Class Relatorio
         End With
         ' VB's & turns a Nothing field into empty text, so a missing part leaves a gap instead of
         ' failing.
-        txtLocalidadeDiaMesAno.Value = item.Localidade & ", em" & item.Dia & " de " & item.Mes & " de " & item.Ano
+        txtLocalidadeDiaMesAno.Value = item.Localidade & ", em " & item.Dia & " de " & item.Mes & " de " & item.Ano
 
 
 
