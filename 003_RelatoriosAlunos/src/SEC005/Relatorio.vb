@@ -25,7 +25,7 @@ Public Class Relatorio
         If construtor.Estrangeiro Then
             natural = "natural de " & construtor.Naturalidade
         Else
-            natural = ("na freguesia de " & construtor.Freguesia & ", concelho de " & construtor.Concelho & ", distrito de " & construtor.Distrito)
+            natural = ("natural da freguesia de " & construtor.Freguesia & ", concelho de " & construtor.Concelho & ", distrito de " & construtor.Distrito)
         End If
 
         txtTexto.Value = "O(A) aluno(a) {0}, com o processo nº {1}, filho(a) de {2} e de {3}, {4}, obteve as seguintes classificações no curso {5}.".FormatWith(construtor.NomeAluno, construtor.NumProcessAluno, construtor.NomePai, construtor.NomeMae, natural, construtor.Curso)
