@@ -35,13 +35,13 @@ Namespace Relatorios.Alunos.SEC015
     End Property
 
     ''' <summary>
-    ''' Only Disc20 is examined: a Nota whose Disc19 is filled but whose Disc20 is not still gives
-    ''' False here. Like Maisde9Disciplinas, one matching Nota is enough, and an empty list gives
+    ''' Only Disc19 is examined: a Nota whose Disc19 is filled gives True here, whatever Disc20
+    ''' holds. Like Maisde9Disciplinas, one matching Nota is enough, and an empty list gives
     ''' False.
     ''' </summary>
     Public Readonly Property Maisde18Disciplinas As Boolean
       Get
-        Return Notas.Exists(Function(x) Not x.Disc20.NullOrEmpty)
+        Return Notas.Exists(Function(x) Not x.Disc19.NullOrEmpty)
       End Get
     End Property
 
@@ -109,7 +109,7 @@ Namespace Relatorios.Alunos.SEC015
       Public Property TipoFormacao27 As String
 
       ''' <summary>
-      ''' Disc10 and Disc20 also drive the column flags on the outer class, so leaving them unfilled
+      ''' Disc10 and Disc19 also drive the column flags on the outer class, so leaving them unfilled
       ''' changes the layout of the whole report and not just this row.
       ''' </summary>
       Public Property Disc1 As String
