@@ -419,7 +419,7 @@ Public Class SubAutorizacaoSaidaDaEscola
         '
         'Panel5
         '
-        formattingRule15.Filters.Add(New Telerik.Reporting.Filter("Fields.Suprime_Intervalos", Telerik.Reporting.FilterOperator.Equal, "True"))
+        formattingRule15.Filters.Add(New Telerik.Reporting.Filter("= Fields.Suprime_Intervalos", Telerik.Reporting.FilterOperator.Equal, "True"))
         formattingRule15.Style.Visible = False
         Me.Panel5.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule15})
         Me.Panel5.Docking = Telerik.Reporting.DockingStyle.Left
@@ -430,7 +430,7 @@ Public Class SubAutorizacaoSaidaDaEscola
         '
         'Panel6
         '
-        formattingRule17.Filters.Add(New Telerik.Reporting.Filter("Fields.Suprime_Acompanhado", Telerik.Reporting.FilterOperator.Equal, "True"))
+        formattingRule17.Filters.Add(New Telerik.Reporting.Filter("= Fields.Suprime_Acompanhado", Telerik.Reporting.FilterOperator.Equal, "True"))
         formattingRule17.Style.Visible = False
         Me.Panel6.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule17})
         Me.Panel6.Docking = Telerik.Reporting.DockingStyle.Left
