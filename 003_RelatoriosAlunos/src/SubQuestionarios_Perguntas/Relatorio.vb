@@ -31,6 +31,7 @@ Partial Public Class Relatorio
 
 
         _vemDaRenovacaoDeMatriculas = vemDaRenovacaoDeMatriculas
+        _mostraSeparador = mostraSeparador
 
         ' Only these two styles set _reportStyle. Every Get* builder reads it, so it must be set
         ' before BuildLayout runs.
@@ -376,6 +377,7 @@ Partial Public Class Relatorio
         Dim itemCurrentWidth = 0.0
         Dim currentX = 0.0
         Dim currentY = 0.0
+        Dim rowY = 0.0
 
 
         For Each opcao In item.OpcoesResposta
@@ -391,8 +393,9 @@ Partial Public Class Relatorio
             'Verifica se ultrapassou a página para por na proxima linha
             If itemCurrentWidth > painel.Width.Value Then
                 currentX = 0.0
+                rowY = currentY
             Else
-                currentY = 0.0
+                currentY = rowY
             End If
 
             'Adicionar opcão com posição
