@@ -10,6 +10,7 @@ Partial Public Class Subreport_P004
             Get
                 Dim total As Integer = 0
                 Me.DataSource.ForEach(Sub(s) total += s.Idade)
+                If Me.DataSource.Count = 0 Then Return 0
                 Return Math.Round(total / Me.DataSource.Count, 1)
             End Get
         End Property
