@@ -686,6 +686,7 @@ Partial Class Subreport_P071
         Me.Table1.ColumnGroups.Add(group80)
         Me.Table1.ColumnGroups.Add(group93)
         Me.Table1.ColumnGroups.Add(group116)
+        Me.Table1.ColumnGroups.Add(group106)
         Me.Table1.ColumnGroups.Add(group132)
         Me.Table1.ColumnGroups.Add(group145)
         Me.Table1.ColumnGroups.Add(group158)
