@@ -122,7 +122,7 @@ Partial Public Class Subreport_P071
         Me.TextBox263.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(8.0R)
         Me.TextBox263.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.TextBox263.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
-        Me.TextBox263.Value = "=VerificaSeEZero(Fields.FJ_7)"
+        Me.TextBox263.Value = "=VerificaSeEZero(Fields.FJ_8)"
         Me.TextBox264.Docking = Telerik.Reporting.DockingStyle.Left
         Me.TextBox264.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(21.100000381469727R), Telerik.Reporting.Drawing.Unit.Cm(0R))
         Me.TextBox264.Name = "TextBox264"
@@ -162,7 +162,7 @@ Partial Public Class Subreport_P071
         Me.TextBox266.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(8.0R)
         Me.TextBox266.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.TextBox266.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
-        Me.TextBox266.Value = "=VerificaSeEZero(Fields.FJ_7)"
+        Me.TextBox266.Value = "=VerificaSeEZero(Fields.FJ_9)"
         Me.TextBox267.Docking = Telerik.Reporting.DockingStyle.Left
         Me.TextBox267.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(23.0R), Telerik.Reporting.Drawing.Unit.Cm(0R))
         Me.TextBox267.Name = "TextBox267"
@@ -202,7 +202,7 @@ Partial Public Class Subreport_P071
         Me.TextBox269.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(8.0R)
         Me.TextBox269.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.TextBox269.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
-        Me.TextBox269.Value = "=VerificaSeEZero(Fields.FJ_7)"
+        Me.TextBox269.Value = "=VerificaSeEZero(Fields.FJ_10)"
         Me.TextBox270.Docking = Telerik.Reporting.DockingStyle.Left
         Me.TextBox270.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(24.899999618530273R), Telerik.Reporting.Drawing.Unit.Cm(0R))
         Me.TextBox270.Name = "TextBox270"
@@ -242,7 +242,7 @@ Partial Public Class Subreport_P071
         Me.TextBox272.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(8.0R)
         Me.TextBox272.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.TextBox272.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
-        Me.TextBox272.Value = "=VerificaSeEZero(Fields.FJ_7)"
+        Me.TextBox272.Value = "=VerificaSeEZero(Fields.FJ_11)"
         Me.TextBox273.Docking = Telerik.Reporting.DockingStyle.Left
         Me.TextBox273.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(26.80000114440918R), Telerik.Reporting.Drawing.Unit.Cm(0R))
         Me.TextBox273.Name = "TextBox273"
@@ -282,7 +282,7 @@ Partial Public Class Subreport_P071
         Me.TextBox275.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(8.0R)
         Me.TextBox275.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.TextBox275.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
-        Me.TextBox275.Value = "=VerificaSeEZero(Fields.FJ_7)"
+        Me.TextBox275.Value = "=VerificaSeEZero(Fields.FJ_12)"
         Me.TextBox276.Docking = Telerik.Reporting.DockingStyle.Left
         Me.TextBox276.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(28.700000762939453R), Telerik.Reporting.Drawing.Unit.Cm(0R))
         Me.TextBox276.Name = "TextBox276"
@@ -322,7 +322,7 @@ Partial Public Class Subreport_P071
         Me.TextBox278.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(8.0R)
         Me.TextBox278.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.TextBox278.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
-        Me.TextBox278.Value = "=VerificaSeEZero(Fields.FJ_7)"
+        Me.TextBox278.Value = "=VerificaSeEZero(Fields.FJ_13)"
         Me.TextBox279.Docking = Telerik.Reporting.DockingStyle.Left
         Me.TextBox279.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(30.600000381469727R), Telerik.Reporting.Drawing.Unit.Cm(0R))
         Me.TextBox279.Name = "TextBox279"
@@ -362,7 +362,7 @@ Partial Public Class Subreport_P071
         Me.TextBox281.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(8.0R)
         Me.TextBox281.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.TextBox281.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
-        Me.TextBox281.Value = "=VerificaSeEZero(Fields.FJ_7)"
+        Me.TextBox281.Value = "=VerificaSeEZero(Fields.FJ_14)"
         Me.TextBox282.Docking = Telerik.Reporting.DockingStyle.Left
         Me.TextBox282.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(32.5R), Telerik.Reporting.Drawing.Unit.Cm(0R))
         Me.TextBox282.Name = "TextBox282"
