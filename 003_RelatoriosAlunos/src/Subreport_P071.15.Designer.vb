@@ -16,7 +16,7 @@ Partial Class Subreport_P071
         Me.TextBox291.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(8.0R)
         Me.TextBox291.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.TextBox291.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
-        Me.TextBox291.Value = "=VerificaSeEZero(Fields.FJ_7)"
+        Me.TextBox291.Value = "=VerificaSeEZero(Fields.FJ_15)"
         Me.TextBox292.Docking = Telerik.Reporting.DockingStyle.Left
         pointable1 = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(34.400001525878906R), Telerik.Reporting.Drawing.Unit.Cm(0R))
         Me.TextBox292.Location = pointable1
