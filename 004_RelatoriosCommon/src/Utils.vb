@@ -70,9 +70,9 @@ Friend Class Utils
                     If ignore IsNot Nothing AndAlso Equals(value, ignore.Item2) Then Continue For
                 End If
 
-                ' The PropertyInfo belongs to the type of de, so each item must be of that type or
-                ' derive from it, or SetValue throws.
-                itemInfo.Value.SetValue(item, value, Nothing)
+                ' The value is written through the item's own property of the same name.
+                Dim targetInfo = item.GetType.GetProperty(itemInfo.Key)
+                If targetInfo IsNot Nothing AndAlso targetInfo.CanWrite Then targetInfo.SetValue(item, value, Nothing)
             Next
         Next
     End Sub
@@ -96,9 +96,9 @@ Friend Class Utils
                 Continue For
             End If
 
-            ' The source's PropertyInfo is used for the write, so para must be of the type of de
-            ' or derive from it; the target lookup only checks CanWrite.
-            item.Value.SetValue(para, item.Value.GetValue(de, Nothing), Nothing)
+            ' The value is read through the source's PropertyInfo and written through the
+            ' target's own PropertyInfo of the same name.
+            info.SetValue(para, item.Value.GetValue(de, Nothing), Nothing)
 
         Next
     End Sub
@@ -492,7 +492,7 @@ Friend Class Utils
             End If
 
             If columnGroup.ReportItem Is Nothing Then
-                If columnGroup.ChildGroups(0).ReportItem Is Nothing Then Exit Sub
+                If columnGroup.ChildGroups(0).ReportItem Is Nothing Then Continue For
                 columnWidthToResize += columnGroup.ChildGroups(0).ReportItem.Width
             Else
                 columnWidthToResize += columnGroup.ReportItem.Width
