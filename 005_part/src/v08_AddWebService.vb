@@ -37,9 +37,16 @@ Public Class v08_AddWebService
 
         Dim _newSystemWebServerToAdd = New XElement(_newSystemWebServer)
         Dim _configurationNode = _webconfig.Descendants(XName.Get("configuration", "")).First
-        ' The section is appended as the last child of configuration. It is not merged into any
-        ' existing system.webServer element.
-        _configurationNode.Add(_newSystemWebServerToAdd)
+        ' The section is appended as the last child of configuration, unless a system.webServer
+        ' element already exists there, in which case the settings are merged into it.
+        Dim _existingSystemWebServer = _configurationNode.Element(XName.Get("system.webServer", ""))
+        If _existingSystemWebServer Is Nothing Then
+            _configurationNode.Add(_newSystemWebServerToAdd)
+        ElseIf _existingSystemWebServer.Element(XName.Get("security", "")) Is Nothing Then
+            _existingSystemWebServer.Add(_newSystemWebServerSecurity)
+        Else
+            _existingSystemWebServer.Element(XName.Get("security", "")).Add(_newRequestFiltering)
+        End If
         _webconfig.Save(path)
 
         ' The version is written only after the save, so a failed save lets the step run again.
