@@ -15,7 +15,8 @@ Public Class v14_CreateMaxLength
         Dim _RuntimeWsConf = New XElement(XName.Get("httpRuntime", ""))
         ' executionTimeout is in seconds: 600 is 10 minutes.
         _RuntimeWsConf.Add(New XAttribute(XName.Get("executionTimeout", ""), "600"))
-        _RuntimeWsConf.Add(New XAttribute(XName.Get("maxRequestLength", ""), "100000000"))
+        ' maxRequestLength is in kilobytes: 100000000 bytes expressed in KB.
+        _RuntimeWsConf.Add(New XAttribute(XName.Get("maxRequestLength", ""), (100000000 \ 1024).ToString()))
 
         Dim _RuntimeWsConfToAdd = New XElement(_RuntimeWsConf)
 
