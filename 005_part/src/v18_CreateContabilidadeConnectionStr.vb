@@ -9,7 +9,7 @@ Public Class v18_CreateContabilidadeConnectionStr
         Dim _webconfig = XDocument.Load(path)
         Dim _cnnStrs = _webconfig.Descendants(XName.Get("connectionStrings", "")).Descendants
         ' The name is matched ignoring case.
-        Dim _localCnnStr = _cnnStrs.FirstOrDefault(Function(x) x.@name.ToUpper = "INOVARPESSOALCNNSTR")
+        Dim _localCnnStr = _cnnStrs.FirstOrDefault(Function(x) If(x.@name, "").ToUpper = "INOVARPESSOALCNNSTR")
 
         Dim _newCnnStrNode = New XElement(XName.Get("add", ""))
         _newCnnStrNode.Add(New XAttribute(XName.Get("name", ""), "ContabilidadeCnnStr"))
@@ -28,8 +28,8 @@ Public Class v18_CreateContabilidadeConnectionStr
             Dim keys = From key In _array Select Trim(key)
 
 
-            ' StartsWith is case-sensitive, so only a key written exactly as Database= is found.
-            Dim _dbKey = keys.FirstOrDefault(Function(x) x.StartsWith("Database="))
+            ' The Database= or Initial Catalog= key is found ignoring case.
+            Dim _dbKey = keys.FirstOrDefault(Function(x) x.StartsWith("Database=", StringComparison.OrdinalIgnoreCase) OrElse x.StartsWith("Initial Catalog=", StringComparison.OrdinalIgnoreCase))
             Dim _dbKey_Trimmed = Trim(Replace(UCase(_dbKey), "INOVARPESSOAL", "GalmelioContabilidade"))
             ' For example, Database=GalmelioPessoal becomes DATABASE=GalmelioContabilidade and then
             ' Database=GalmelioContabilidade, with the other keys kept.
