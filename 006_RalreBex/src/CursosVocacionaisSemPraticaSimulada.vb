@@ -164,14 +164,13 @@ Public Class CursosVocacionaisSemPraticaSimulada
         Dim matriz = ListarMatrizPraticaSimulada(pkCurso)
 
         ' The years are changed only on this in-memory object, which is not saved here. If the
-        ' start year is after 2014 and the end year is before it, the end becomes 2014 and the
-        ' loop runs zero times. For example, start 2016 and end 2015 give end 2014, so no year
-        ' runs.
+        ' end year is before the start year, the end becomes 2014, or the start year when that
+        ' is later, so at least one year runs.
         If (curso.AnoLectivoInicio = 0) Then
             curso.AnoLectivoInicio = 2013
             curso.AnoLectivoFim = 2014
         End If
-        If (curso.AnoLectivoFim < curso.AnoLectivoInicio) Then curso.AnoLectivoFim = 2014
+        If (curso.AnoLectivoFim < curso.AnoLectivoInicio) Then curso.AnoLectivoFim = Math.Max(2014, curso.AnoLectivoInicio)
 
         For anoLectivo = curso.AnoLectivoInicio To curso.AnoLectivoFim
             currSrv.ActualizaDisciplinasTurmas({matriz.Pk_MatrizCurricular}, anoLectivo, user, ip)
