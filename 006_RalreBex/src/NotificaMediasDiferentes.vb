@@ -292,9 +292,9 @@ Public Class NotificaMediasDiferentes
          Dim MediaDoSeis = Math.Round(linguasEstrangeiras / Numberhabilitacoes, MidpointRounding.AwayFromZero)
          Dim DoubleMediaDoSeis = MediaDoSeis * 2
          Dim MediaDoMeiaEMeia = Math.Round((DoubleMediaDoSeis + MediaDo12) / 3, 1, MidpointRounding.AwayFromZero)
-         ' The threshold is the whole-number MediaDoSeis, not the one-decimal average returned
-         ' below.
-         If MediaDoMeiaEMeia > MediaDoSeis Then
+         ' The threshold is the one-decimal average returned below, not the whole-number
+         ' MediaDoSeis.
+         If MediaDoMeiaEMeia > Math.Round(linguasEstrangeiras / Numberhabilitacoes, 1, MidpointRounding.AwayFromZero) Then
             Return MediaDoMeiaEMeia
          End If
       End If
