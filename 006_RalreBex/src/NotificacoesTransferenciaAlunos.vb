@@ -32,7 +32,14 @@ Public Class NotificacoesTransferenciaAlunos
         serv.Endpoint.Address = New System.ServiceModel.EndpointAddress("https://services.example/TransferirAlunos/webservice.asmx")
         Dim escola As New Escola(1)
         ' The list is requested with this school's CodigoEscola.
-        Dim l As ArrayOfString = serv.GetListOfStudentFileNamesToCallingSchool(escola.CodigoEscola)
+        Dim l As ArrayOfString
+        Try
+            l = serv.GetListOfStudentFileNamesToCallingSchool(escola.CodigoEscola)
+            serv.Close()
+        Catch
+            serv.Abort()
+            Throw
+        End Try
         Dim titulo As String = ""
         Dim msg As String = ""
 
