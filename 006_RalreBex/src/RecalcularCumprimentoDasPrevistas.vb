@@ -140,13 +140,13 @@ Public Sub Run() Implements ITaskGalmelio.Run
 
 
                 If p1Turma.Count > 0 Then
-                    wherecondicoes.Add("(fk_ofertaturno in (" & String.Join(",", p1Turma) & ") and datasumario between '" & p1Dinicio.ToSqlDate & "' and '" & p1Dfim.ToSqlDate & "') ")
+                    wherecondicoes.Add("(fk_turma in (" & String.Join(",", p1Turma) & ") and datasumario between '" & p1Dinicio.ToSqlDate & "' and '" & p1Dfim.ToSqlDate & "') ")
                 End If
                 If p2Turma.Count > 0 Then
-                    wherecondicoes.Add("(fk_ofertaturno in (" & String.Join(",", p2Turma) & ") and datasumario between '" & p2Dinicio.ToSqlDate & "' and '" & p2Dfim.ToSqlDate & "') ")
+                    wherecondicoes.Add("(fk_turma in (" & String.Join(",", p2Turma) & ") and datasumario between '" & p2Dinicio.ToSqlDate & "' and '" & p2Dfim.ToSqlDate & "') ")
                 End If
                 If p3Turma.Count > 0 Then
-                    wherecondicoes.Add("(fk_ofertaturno in (" & String.Join(",", p3Turma) & ") and datasumario between '" & p3Dinicio.ToSqlDate & "' and '" & p3Dfim.ToSqlDate & "') ")
+                    wherecondicoes.Add("(fk_turma in (" & String.Join(",", p3Turma) & ") and datasumario between '" & p3Dinicio.ToSqlDate & "' and '" & p3Dfim.ToSqlDate & "') ")
                 End If
 
             End If
@@ -189,6 +189,7 @@ Public Sub Run() Implements ITaskGalmelio.Run
 
             Dim cumprimentoDePrevistasMesainclusive As New Dictionary(Of String, Double)
             cumprimentoDePrevistasMesainclusive("%") = Math.Round(((realizadas * 100) / prev), 2, MidpointRounding.AwayFromZero)
+            If Double.IsInfinity(cumprimentoDePrevistasMesainclusive("%")) OrElse Double.IsNaN(cumprimentoDePrevistasMesainclusive("%")) Then cumprimentoDePrevistasMesainclusive("%") = 0
 
             Dim model As New Dashboard.CumprimentoDePrevistas()
             model.data = Now
@@ -361,13 +362,13 @@ Public Sub Run() Implements ITaskGalmelio.Run
                     End If
 
                     If p1Turma.Count > 0 Then
-                        wherecondicoes.Add("(fk_ofertaturno in (" & String.Join(",", p1Turma) & ") and datasumario between '" & p1Dinicio.ToSqlDate & "' and '" & p1Dfim.ToSqlDate & "') ")
+                        wherecondicoes.Add("(fk_turma in (" & String.Join(",", p1Turma) & ") and datasumario between '" & p1Dinicio.ToSqlDate & "' and '" & p1Dfim.ToSqlDate & "') ")
                     End If
                     If p2Turma.Count > 0 Then
-                        wherecondicoes.Add("(fk_ofertaturno in (" & String.Join(",", p2Turma) & ") and datasumario between '" & p2Dinicio.ToSqlDate & "' and '" & p2Dfim.ToSqlDate & "') ")
+                        wherecondicoes.Add("(fk_turma in (" & String.Join(",", p2Turma) & ") and datasumario between '" & p2Dinicio.ToSqlDate & "' and '" & p2Dfim.ToSqlDate & "') ")
                     End If
                     If p3Turma.Count > 0 Then
-                        wherecondicoes.Add("(fk_ofertaturno in (" & String.Join(",", p3Turma) & ") and datasumario between '" & p3Dinicio.ToSqlDate & "' and '" & p3Dfim.ToSqlDate & "') ")
+                        wherecondicoes.Add("(fk_turma in (" & String.Join(",", p3Turma) & ") and datasumario between '" & p3Dinicio.ToSqlDate & "' and '" & p3Dfim.ToSqlDate & "') ")
                     End If
 
                     ' In period mode, a teacher with no period holding planned lessons is skipped.
@@ -399,6 +400,7 @@ Public Sub Run() Implements ITaskGalmelio.Run
                 'PERCENTAGEM PARA O BARRAS
                 Dim cumprimentoDePrevistas As New Dictionary(Of String, Double)
                 cumprimentoDePrevistas("%") = Math.Round(((realizadas * 100) / prev), 2, MidpointRounding.AwayFromZero)
+                If Double.IsInfinity(cumprimentoDePrevistas("%")) OrElse Double.IsNaN(cumprimentoDePrevistas("%")) Then cumprimentoDePrevistas("%") = 0
 
                 'PERCENTAGEM PARA A LINHA
                 Dim percentagemRedLine As Double = Math.Round(((justificados * 100) / prev), 0, MidpointRounding.AwayFromZero)
