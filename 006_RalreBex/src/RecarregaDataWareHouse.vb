@@ -110,8 +110,8 @@ Public Class RecarregaDataWareHouse
         DataWareHouseMemoryCache.ClearAllWareHouses()
     End Sub
     ''' <summary>
-    ''' Every BdItem read below must be a key in connections; the log entry lists every key with its
-    ''' value before any of them is set.
+    ''' Every BdItem read below must be a key in connections; the log entry lists every key before
+    ''' any of them is set.
     ''' </summary>
     Public Sub SetupDataConnections(connections As Dictionary(Of BdItem, String)) Implements ITaskInovar.SetupDataConnections
 
@@ -119,7 +119,7 @@ Public Class RecarregaDataWareHouse
         Dim bui As New StringBuilder()
 
         For Each cone In connections
-            bui.AppendLine(cone.Key.GetDescription & "-" & cone.Value)
+            bui.AppendLine(cone.Key.GetDescription)
         Next
         ser.SetLog("Recalculo ", bui.ToString, Nothing, "")
         SubsonicProviderHelpers.Basico.SetDefaultConnectionString(connections(BdItem.Basico))
