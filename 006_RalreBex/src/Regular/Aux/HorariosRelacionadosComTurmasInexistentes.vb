@@ -27,7 +27,9 @@ Public Class HorariosRelacionadosComTurmasInexistentes
         Dim horariosOrfaos = New Dictionary(Of Integer, String)
 
         For Each x In ListarHorarioOrfaos().Where(Function(y) y.Key > 0)
-            horariosOrfaos(x.Value) = "Horário " & horariosOrfaos.Count
+            If horariosOrfaos.ContainsKey(x.Value) = False Then
+                horariosOrfaos(x.Value) = "Horário " & horariosOrfaos.Count
+            End If
         Next
 
         Return horariosOrfaos
