@@ -36,7 +36,7 @@ Public Class SendOldLogsToArchiveDataBase
         While True
             ' Style 120 gives 'yyyy-mm-dd hh:mi:ss', which CDate parses. With D_Log empty, the
             ' fallback is today's date, which is later than the cutoff, so the loop ends.
-            dataLogaMover = SQL.Q([Shared].BdItem.Basico, "select top 1 convert(varchar, CreatedOn, 120) from D_Log", SQL.EmptyParam).FirstCell(Of String)(Now.To_yyyymmdd_ZeroPadded)
+            dataLogaMover = SQL.Q([Shared].BdItem.Basico, "select top 1 convert(varchar, CreatedOn, 120) from D_Log where CreatedOn is not null order by CreatedOn", SQL.EmptyParam).FirstCell(Of String)(Now.To_yyyymmdd_ZeroPadded)
             ' With 15 days, a run at 20 March 10:00 has a cutoff of 5 March 10:00: a row from 5
             ' March 09:00 is moved, while one from 5 March 11:00 ends the loop.
             If CDate(dataLogaMover) > Now.AddDays(-NUMBER_DAYS_LOGS_TO_STAY) Then Exit While
@@ -56,7 +56,8 @@ Public Class SendOldLogsToArchiveDataBase
         & "deleted.CreatedBy, " _
         & "getdate(), " _
         & "'' " _
-        & "INTO {0}.dbo.Log".FormatWith(SQL.GetBdName([Shared].BdItem.FilesDB)), 600, New List(Of SqlParameter))
+        & "INTO {0}.dbo.Log".FormatWith(SQL.GetBdName([Shared].BdItem.FilesDB)) _
+        & " WHERE CreatedOn <= @limite", 600, New List(Of SqlParameter) From {New SqlParameter("@limite", Now.AddDays(-NUMBER_DAYS_LOGS_TO_STAY))})
         End While
     End Sub
 
