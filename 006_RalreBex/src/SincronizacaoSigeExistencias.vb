@@ -67,8 +67,9 @@ Public Class SincronizacaoSigeExistencias
 		Try
 			If Not CanConnectTo(BdItem.Sage) Then
 				usaContablidade = False
+			Else
+				usaContablidade = (New GalmelioServices.SASE.ComunicacaoContabilidadeService()).CheckUsaContabilidade()
 			End If
-			usaContablidade = (New GalmelioServices.SASE.ComunicacaoContabilidadeService()).CheckUsaContabilidade()
 		Catch ex As Exception
 			usaContablidade = False
 		End Try
