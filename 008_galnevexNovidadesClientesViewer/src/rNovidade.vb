@@ -20,6 +20,7 @@ Class rNovidade
         Dim bytes = n.GetImageByteArray
         ' Null or empty image bytes hide the picture, and the docked link and text take its width.
         If bytes IsNot Nothing AndAlso bytes.Length > 0 Then
+            PictureBox1.Visible = True
             PictureBox1.BackgroundImage = New MilaLia.Core.Web.ImageResourceHandle(bytes, "")
         Else
             PictureBox1.Visible = False
