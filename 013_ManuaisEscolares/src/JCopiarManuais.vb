@@ -156,16 +156,18 @@ Public Class JCopiarManuais
 
         ' CheckedChanged fires on both buttons when the selection moves, so only the focused
         ' button, the one the user clicked, starts the copy.
-        If Not rdApenasDoCurriculo.Focused() Then Exit Sub
+        If Not rdApenasDoCurriculo.Focused() OrElse Not rdApenasDoCurriculo.Checked Then Exit Sub
 
+        rdApenasDoCurriculo.Checked = False
         ValidaMostraMensagemConfirmacao(True)
 
     End Sub
 
     Private Sub rdTodosOsCurriculos_CheckedChanged(sender As Object, e As System.EventArgs) Handles rdTodosOsCurriculos.CheckedChanged
 
-        If Not rdTodosOsCurriculos.Focused() Then Exit Sub
+        If Not rdTodosOsCurriculos.Focused() OrElse Not rdTodosOsCurriculos.Checked Then Exit Sub
 
+        rdTodosOsCurriculos.Checked = False
         ValidaMostraMensagemConfirmacao(False)
 
     End Sub
