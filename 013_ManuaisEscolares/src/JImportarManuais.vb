@@ -346,17 +346,21 @@ Public Class JImportarManuais
         If sheet Is Nothing Then Return New DataTable
 
 
-        ' The column count is fixed by row 0's cells, and row 0 itself is also added as a data
-        ' row.
+        ' The column count starts from row 0's cells and grows for wider rows. Blank rows are
+        ' skipped, and row 0 itself is also added as a data row.
         For i As Integer = 0 To sheet.LastRowNum
 
             Dim row As NPOI.SS.UserModel.IRow = sheet.GetRow(i)
+            If row Is Nothing Then Continue For
             If i = 0 Then
                 For h = 0 To row.Cells.Count - 1
                     dt.Columns.Add("Col " & (h + 1), GetType(String))
                 Next
                 dt.AcceptChanges()
             End If
+            While dt.Columns.Count < row.Cells.Count
+                dt.Columns.Add("Col " & (dt.Columns.Count + 1), GetType(String))
+            End While
             dt.Rows.Add(row.Cells.ToArray)
         Next
         dt.AcceptChanges()
@@ -545,7 +549,7 @@ Public Class JImportarManuais
                     End If
                 End If
             Catch ex As FileIO.MalformedLineException
-                System.Diagnostics.Debugger.Break()
+                ErrosImportar &= "A linha " & ex.LineNumber & " não é válida: " & ex.Message & vbNewLine
             End Try
             totalLidas += 1
         End While
@@ -612,7 +616,10 @@ Public Class JImportarManuais
         Catch ex As Exception
             ' A read failure returns Nothing, and ImportarDeExcel then returns leaving lst
             ' unchanged.
+            excelReader.Close()
             dataTable = Nothing
+        Finally
+            stream.Close()
         End Try
 
         Return dataTable
@@ -639,7 +646,7 @@ Public Class JImportarManuais
         Dim DicAnosEscolares As Dictionary(Of String, Integer) = S.DaDicionarioAnosEscolaresIds
 
         ' Reused for every row. Each row overwrites slots 0 to Count-1, with DBNull read as "".
-        Dim buffer(d.Columns.Count) As String
+        Dim buffer(d.Columns.Count - 1) As String
 
         totalLidas = 0
         totalProcessadas = 0
@@ -720,7 +727,7 @@ Public Class JImportarManuais
                     End If
                 End If
             Catch ex As Exception
-                System.Diagnostics.Debugger.Break()
+                ErrosImportar &= "Erro ao ler a linha " & (totalLidas + 1) & ": " & ex.Message & vbNewLine
             End Try
             totalLidas += 1
         Next
