@@ -27,12 +27,12 @@ Namespace Services
             ' Registos de recolhas e entradas manuais 
             Dim listamaniguais As List(Of ManuaisAlunos) = DevListaManuaisAlunoIguais(Manual.ID_ManualEscolarAnoLetivo)
 
-            'ID CANDIDATURA
+            'ID MANUAL ESCOLAR ANO LETIVO
             Dim lidsCandidat As List(Of Integer) = (From c In listamaniguais
-                                      Select c.IdCandidatura).Distinct.ToList
+                                      Select c.Manual.ID_ManualEscolarAnoLetivo).Distinct.ToList
 
-            ' Seleciona os nomes dos alunos (GetAlunosComEstesManuais takes the textbook ids, not the applications)
-            Dim dicAlunosNome As Dictionary(Of Integer, String) = GetAlunosComEstesManuais(listamaniguais.Select(Function(m) m.FK_ManualEscolarAnoLetivo).Distinct().ToList())
+            ' Seleciona os nomes dos alunos
+            Dim dicAlunosNome As Dictionary(Of Integer, String) = GetAlunosComEstesManuais(lidsCandidat)
 
             If listamaniguais.Count > 0 Then
                 For Each man In listamaniguais
