@@ -190,12 +190,16 @@ Partial Public Class ManuaisGeral
 
     Public Sub SaveManuaisAlunos(lmanuais As List(Of ManuaisAlunos), Utilizador As String)
         Dim nreg As Integer = 0
+        For Each r In lmanuais
+            If r.NRegisto > nreg Then nreg = r.NRegisto
+        Next
+        If lmanuais.Count > 0 Then nreg = Math.Max(nreg, DevMaxNRegistoManualAluno(lmanuais(0).IdCandidatura))
         For Each registo In lmanuais
             Dim nmanualaluno As New ManualEscolarAluno(registo.IdManualAluno)
             Dim numReg = registo.NRegisto
             ' Only records arriving with NRegisto 0 are numbered. They get consecutive numbers
-            ' from 1 in list order, without looking at numbers already stored for the application.
-            ' For NRegisto values 5, 0, 0 the saved values are 5, 1, 2.
+            ' in list order, after the highest number stored for the application or present in the list.
+            ' For NRegisto values 5, 0, 0 with nothing stored the saved values are 5, 6, 7.
             If numReg = 0 Then
                 numReg = nreg + 1
                 nreg = numReg
@@ -212,6 +216,7 @@ Partial Public Class ManuaisGeral
             nmanualaluno.Valor = registo.Valor
             nmanualaluno.Subsidio = registo.Subsidio
             nmanualaluno.Devolucao = registo.Devolucao
+            nmanualaluno.Bolsa = registo.Bolsa
             nmanualaluno.Save(Utilizador)
             ' The generated key is written back so a later save of the same object builds the
             ' entity from this row's key.
