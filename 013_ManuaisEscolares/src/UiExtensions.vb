@@ -213,7 +213,13 @@ Public Module UiExtensions
         ' Convert.ToInt32 throws OverflowException for streams longer than Int32.MaxValue bytes.
         Dim lenght As Integer = Convert.ToInt32(stream.Length)
         Dim bytes(lenght - 1) As Byte
-        stream.Read(bytes, 0, lenght)
+        stream.Position = 0
+        Dim offset As Integer = 0
+        While offset < lenght
+            Dim count As Integer = stream.Read(bytes, offset, lenght - offset)
+            If count = 0 Then Exit While
+            offset += count
+        End While
         Return bytes
     End Function
 
