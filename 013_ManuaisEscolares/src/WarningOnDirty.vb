@@ -166,9 +166,9 @@ Public Class WarningOnDirty
             Exit Sub
         End If
 
-        ' Appends the warning style to the current template, so the button's other styles are
+        ' Appends the warning style to the original template, so the button's other styles are
         ' kept. Example: "Btn" becomes "Btn AlertGravar".
-        gCtrl.CustomTemplate = String.Join(" ", gCtrl.CustomTemplate, gWStyle)
+        gCtrl.CustomTemplate = String.Join(" ", gWOriginalStyle, gWStyle)
         Styler.ForceApply(gCtrl)
 
         If _dirtyChangedExternalAction IsNot Nothing Then
