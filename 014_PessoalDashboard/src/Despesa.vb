@@ -295,17 +295,28 @@ Public Class Despesa
         FillDash()
     End Sub
 
+    Private Sub LimpaPainel(ByVal painel As Gizmox.WebGUI.Forms.Control)
+        Dim antigos As New List(Of Gizmox.WebGUI.Forms.Control)
+        For Each ctrl As Gizmox.WebGUI.Forms.Control In painel.Controls
+            antigos.Add(ctrl)
+        Next
+        painel.Controls.Clear()
+        For Each ctrl As Gizmox.WebGUI.Forms.Control In antigos
+            ctrl.Dispose()
+        Next
+    End Sub
+
     Private Sub FillDash()
         If Me.cbAno.SelectedItem Is Nothing OrElse cbMes.SelectedItem Is Nothing Then Exit Sub
 
         ' The analog panels are not cleared here because they also hold their pickers.
-        Me.PanelTabelaPessoalDocenteNaoDocente.Controls.Clear()
-        Me.PanelTabelaRubrica.Controls.Clear()
+        LimpaPainel(Me.PanelTabelaPessoalDocenteNaoDocente)
+        LimpaPainel(Me.PanelTabelaRubrica)
 
-        Me.PanelPorGrupoCircular.Controls.Clear()
-        Me.PanelPorGrupoBarras.Controls.Clear()
-        Me.PanelPorEscolaCircular.Controls.Clear()
-        Me.PanelPorAlunoEPorEscolaCircular.Controls.Clear()
+        LimpaPainel(Me.PanelPorGrupoCircular)
+        LimpaPainel(Me.PanelPorGrupoBarras)
+        LimpaPainel(Me.PanelPorEscolaCircular)
+        LimpaPainel(Me.PanelPorAlunoEPorEscolaCircular)
 
         Dim Ano As Integer = CInt(Me.cbAno.SelectedValue)
         Dim Mes As Integer = CInt(Me.cbMes.SelectedValue)
