@@ -39,8 +39,8 @@ Partial Public Class GraficoBarrasAnalogoEscolaSecundaria
 
         ' The first series' keys become the column labels. Columns line up only if every series
         ' has the same keys in the same order.
-        ListRows.Add("[" & "'" & g.Titutlo & "'" & "," & _
-                     String.Join(",", g.DataSource.First.DicValues.Keys.Select(Function(x) "'" & x & "'")) & "]")
+        ListRows.Add("[" & "'" & HttpUtility.JavaScriptStringEncode(g.Titutlo) & "'" & "," & _
+                     String.Join(",", g.DataSource.First.DicValues.Keys.Select(Function(x) "'" & HttpUtility.JavaScriptStringEncode(x) & "'")) & "]")
 
         For Each Linha In g.DataSource.OrderBy(Function(x) x.SerieName)
             Dim ListRowF As New List(Of String)
@@ -49,7 +49,7 @@ Partial Public Class GraficoBarrasAnalogoEscolaSecundaria
                 ' becomes '.'.
                 ListRowF.Add(Math.Round(kv.Value, 2, MidpointRounding.AwayFromZero).ToString.Replace(",", "."))
             Next
-            ListRows.Add("[" & "'" & Linha.SerieName & "'" & "," & _
+            ListRows.Add("[" & "'" & HttpUtility.JavaScriptStringEncode(Linha.SerieName) & "'" & "," & _
                      String.Join(",", ListRowF) & "]")
         Next
 
