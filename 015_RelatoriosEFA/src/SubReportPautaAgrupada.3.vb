@@ -105,8 +105,10 @@ Partial Public Class SubReportPautaAgrupada
                 txt.Style.BorderStyle.Left = BorderType.Solid
                 txt.Style.BorderColor.Left = Color.White
             End If
-            txt.Style.BorderStyle.Right = BorderType.Solid
-            txt.Style.BorderColor.Right = Color.White
+            If source.GrupoColunas.Count() > 1 Then
+                txt.Style.BorderStyle.Right = BorderType.Solid
+                txt.Style.BorderColor.Right = Color.White
+            End If
             txt.Style.BorderStyle.Bottom = BorderType.Solid
             txt.Style.BorderColor.Bottom = Color.White
             txt.Style.BorderStyle.Top = BorderType.Solid
