@@ -89,10 +89,10 @@ Partial Public Class Relatorio
 
     ''' <summary>
     ''' Returns 1 minus the fractional part, taking the integer part from the text before the first
-    ''' comma: 12,25 gives 0,75.
+    ''' decimal separator of the current culture: 12,25 gives 0,75.
     ''' </summary>
     Function SlipDecimal(ByVal Number As Double) As Double
-        Dim commaIndex As Integer = Number.ToString.IndexOf(",")
+        Dim commaIndex As Integer = Number.ToString.IndexOf(Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberDecimalSeparator)
         If commaIndex < 0 Then commaIndex = Number.ToString.Length
         Dim newNum As Integer = CInt(Number.ToString.Substring(0, commaIndex))
         Return (1 - (Number - newNum))
