@@ -1,3 +1,4 @@
+Imports System.Globalization
 Imports MilaLia.Core.Extensions
 
 Partial Public Class P020
@@ -21,9 +22,8 @@ Partial Public Class P020
         ' punctuation.
         Me.txtConcelhoEscolaDataCertidao.Value = dados.ConcelhoEscola & dados.DataCertidao
 
-        ' Keeps the first 10 characters of the culture-formatted date, e.g. "25/03/2004 00:00:00"
-        ' gives "25/03/2004"; shorter text makes Substring throw.
-        Me.txtParaDevidosEfeitos.Value = "&nbsp;&nbsp;&nbsp;Para os devidos efeitos e a pedido do interessado, certifica-se que <strong>{0}</strong>, filho(a) de {1} e de {2}, nascido em {3}, portador do {4} Nº {5} {6} :".FormatWith(dados.NomeAluno, dados.NomePai, dados.NomeMae, dados.DataNascimento.ToString.Substring(0, 10), dados.TipoID, dados.NumBI, dados.NumerosIdentificativos)
+        ' Writes the birth date as day/month/year with zero padding, e.g. "25/03/2004".
+        Me.txtParaDevidosEfeitos.Value = "&nbsp;&nbsp;&nbsp;Para os devidos efeitos e a pedido do interessado, certifica-se que <strong>{0}</strong>, filho(a) de {1} e de {2}, nascido em {3}, portador do {4} Nº {5} {6} :".FormatWith(dados.NomeAluno, dados.NomePai, dados.NomeMae, dados.DataNascimento.ToString("dd/MM/yyyy", CultureInfo.InvariantCulture), dados.TipoID, dados.NumBI, dados.NumerosIdentificativos)
 
         Me.txtEstadoMatricula.Value = dados.EstadoMatricula
         Me.txtEstadoMatriculaAnterior.Value = dados.EstadoMatriculaAnterior
