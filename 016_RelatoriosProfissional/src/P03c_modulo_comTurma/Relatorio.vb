@@ -12,7 +12,6 @@ Partial Public Class Relatorio
         txtModulo.Value = dados.NomeModulo
         txtNomeDisciplina.Value = dados.NomeDisciplina
         txtNomeMod.Value = dados.NomeMod
-        txtDataProfessor.Value = dados.DataProfessor
     End Sub
 
     Private MySource As New Formula
