@@ -42,6 +42,7 @@ Partial Public Class P083
         MyBase.New()
         Me.InitializeComponent()
         Utils.SetDadosComuns(Me)
+        ReportConfigs = conf
         Me.txtTitulo.Value = "Calendário de Provas (Diário) (Época de Recuperação) -  {0}".FormatWith(dados.NumEpocaRecuperacao)
         Me.txtAnoLectivo.Value = dados.AnoLetivo
         Me.txtAnoLetivo.Value = dados.AnoLetivo
