@@ -103,7 +103,7 @@ Partial Public Class Relatorio
         Me.TextBox126.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.TextBox126.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         Me.TextBox126.StyleName = ""
-        Me.TextBox126.Value = "9.99"
+        Me.TextBox126.Value = "=Fields.PercentagemFaltas_Disc1"
         '
         'TextBox129
         '
