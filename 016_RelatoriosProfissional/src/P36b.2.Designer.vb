@@ -1110,7 +1110,7 @@ Partial Class P36b
         Me.TextBox98.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(8.0R)
         Me.TextBox98.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.TextBox98.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
-        Me.TextBox98.Value = "= VerificaDados(Fields.MRAno1)"
+        Me.TextBox98.Value = "= VerificaDados(Fields.MRAno2)"
         '
         'TextBox118
         '
@@ -1129,7 +1129,7 @@ Partial Class P36b
         Me.TextBox118.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(8.0R)
         Me.TextBox118.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.TextBox118.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
-        Me.TextBox118.Value = "= VerificaDados(Fields.MCAno1)"
+        Me.TextBox118.Value = "= VerificaDados(Fields.MCAno2)"
         '
         'TextBox93
         '
