@@ -65,7 +65,7 @@ Partial Public Class P43
             Get
                 ' Per-row rate to one decimal. For example, a Total of 12 over a volume of 240
                 ' gives "5.0".
-                Return (Total / Vol_FormacaoBruto * 100).ToString("0.0")
+                Return If(Vol_FormacaoBruto = 0, 0, Total / Vol_FormacaoBruto * 100).ToString("0.0")
             End Get
         End Property
 
