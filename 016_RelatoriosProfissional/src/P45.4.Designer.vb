@@ -347,7 +347,7 @@ Partial Class P45
         Me.ReportHeaderSection1.Name = "ReportHeaderSection1"
         Me.DataSource = Me.ObjectDataSource1
         Me.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.pageHeaderSection1, Me.detail, Me.pageFooterSection1, Me.ReportFooterSection1, Me.ReportHeaderSection1})
-        Me.Name = "P25"
+        Me.Name = "P45"
         Me.PageSettings.Landscape = True
         Me.PageSettings.Margins = New Telerik.Reporting.Drawing.MarginsU(Telerik.Reporting.Drawing.Unit.Mm(10.0!), Telerik.Reporting.Drawing.Unit.Mm(10.0!), Telerik.Reporting.Drawing.Unit.Mm(0.0!), Telerik.Reporting.Drawing.Unit.Mm(0.0!))
         Me.PageSettings.PaperKind = System.Drawing.Printing.PaperKind.A4
