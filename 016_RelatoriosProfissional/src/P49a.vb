@@ -25,7 +25,7 @@ Partial Public Class P49a
         Me.txtCargoDireccao.Value = dados.CargoDireccao
 
         ' This is an HtmlTextBox, so the class name is placed inside markup and shown in navy.
-        Me.txtNomeTurma.Value = String.Format("Turma: <span style='color: #000080'>{0}</span>", dados.NomeTurma)
+        Me.txtNomeTurma.Value = String.Format("Turma: <span style='color: #000080'>{0}</span>", Utils.ToHtml(dados.NomeTurma))
 
         If dados.EscondeDataImpressao Then
             Me.TextBox80.Visible = False
