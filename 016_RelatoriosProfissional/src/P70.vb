@@ -606,7 +606,7 @@ Public Class P70
         '
         'Panel3
         '
-        FormattingRule2.Filters.Add(New Telerik.Reporting.Filter("IIF(PageNumber <>  PageCount, True, False)", Telerik.Reporting.FilterOperator.Equal, "True"))
+        FormattingRule2.Filters.Add(New Telerik.Reporting.Filter("= IIF(PageNumber <>  PageCount, True, False)", Telerik.Reporting.FilterOperator.Equal, "True"))
         FormattingRule2.Style.Visible = False
         Me.Panel3.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {FormattingRule2})
         Me.Panel3.Docking = Telerik.Reporting.DockingStyle.Bottom
