@@ -23,7 +23,7 @@ Partial Public Class EB056_ELRALOR
         txtMedidasApoio.Value = dados.MedidasApoio
         ' Null is turned into an empty string before Replace. Line breaks become <br/> so the HTML
         ' box keeps them.
-        txtApreciacaoGlobal.Value = "<span style='font-size: 10pt; text-align: justify'>{0}</span>".FormatWith(If(dados.ApreciacaoGlobal, "").Replace(vbNewLine, "<br/>"))
+        txtApreciacaoGlobal.Value = "<span style='font-size: 10pt; text-align: justify'>{0}</span>".FormatWith(ToHtml(If(dados.ApreciacaoGlobal, "")).Replace(vbNewLine, "<br/>"))
         txtIDRelatorio.Value = dados.IDRelatorio
         txtEncEducacao.Value = dados.EncEducacao
         txtMorada.Value = dados.MoradaEE
