@@ -69,7 +69,7 @@ Partial Public Class RelatorioA01C
         formattingRule23.Filters.Add(New Telerik.Reporting.Filter("= RowNumber()%2", Telerik.Reporting.FilterOperator.Equal, "0"))
         formattingRule23.Style.BackgroundColor = System.Drawing.Color.Transparent
         formattingRule23.Style.Color = System.Drawing.Color.Navy
-        formattingRule24.Filters.Add(New Telerik.Reporting.Filter("Disciplina12_1Periodo_NotaDiferente", Telerik.Reporting.FilterOperator.Equal, "TRUE"))
+        formattingRule24.Filters.Add(New Telerik.Reporting.Filter("= Fields.Disciplina12_1Periodo_NotaDiferente", Telerik.Reporting.FilterOperator.Equal, "TRUE"))
         formattingRule24.Style.BackgroundColor = System.Drawing.Color.Salmon
         formattingRule25.Filters.Add(New Telerik.Reporting.Filter("= RowNumber()", Telerik.Reporting.FilterOperator.Equal, "1"))
         formattingRule25.Style.BorderColor.Top = System.Drawing.Color.Silver
@@ -120,7 +120,7 @@ Partial Public Class RelatorioA01C
         formattingRule28.Filters.Add(New Telerik.Reporting.Filter("= RowNumber()%2", Telerik.Reporting.FilterOperator.Equal, "0"))
         formattingRule28.Style.BackgroundColor = System.Drawing.Color.Transparent
         formattingRule28.Style.Color = System.Drawing.Color.Navy
-        formattingRule29.Filters.Add(New Telerik.Reporting.Filter("Disciplina12_2Periodo_NotaDiferente", Telerik.Reporting.FilterOperator.Equal, "TRUE"))
+        formattingRule29.Filters.Add(New Telerik.Reporting.Filter("= Fields.Disciplina12_2Periodo_NotaDiferente", Telerik.Reporting.FilterOperator.Equal, "TRUE"))
         formattingRule29.Style.BackgroundColor = System.Drawing.Color.Salmon
         formattingRule30.Filters.Add(New Telerik.Reporting.Filter("= RowNumber()", Telerik.Reporting.FilterOperator.Equal, "1"))
         formattingRule30.Style.BorderColor.Top = System.Drawing.Color.Silver
@@ -171,7 +171,7 @@ Partial Public Class RelatorioA01C
         formattingRule33.Filters.Add(New Telerik.Reporting.Filter("= RowNumber()%2", Telerik.Reporting.FilterOperator.Equal, "0"))
         formattingRule33.Style.BackgroundColor = System.Drawing.Color.Transparent
         formattingRule33.Style.Color = System.Drawing.Color.Navy
-        formattingRule34.Filters.Add(New Telerik.Reporting.Filter("Disciplina12_3Periodo_NotaDiferente", Telerik.Reporting.FilterOperator.Equal, "TRUE"))
+        formattingRule34.Filters.Add(New Telerik.Reporting.Filter("= Fields.Disciplina12_3Periodo_NotaDiferente", Telerik.Reporting.FilterOperator.Equal, "TRUE"))
         formattingRule34.Style.BackgroundColor = System.Drawing.Color.Salmon
         formattingRule35.Filters.Add(New Telerik.Reporting.Filter("= RowNumber()", Telerik.Reporting.FilterOperator.Equal, "1"))
         formattingRule35.Style.BorderColor.Top = System.Drawing.Color.Silver
@@ -222,7 +222,7 @@ Partial Public Class RelatorioA01C
         formattingRule38.Filters.Add(New Telerik.Reporting.Filter("= RowNumber()%2", Telerik.Reporting.FilterOperator.Equal, "0"))
         formattingRule38.Style.BackgroundColor = System.Drawing.Color.Transparent
         formattingRule38.Style.Color = System.Drawing.Color.Navy
-        formattingRule39.Filters.Add(New Telerik.Reporting.Filter("Disciplina13_1Periodo_NotaDiferente", Telerik.Reporting.FilterOperator.Equal, "TRUE"))
+        formattingRule39.Filters.Add(New Telerik.Reporting.Filter("= Fields.Disciplina13_1Periodo_NotaDiferente", Telerik.Reporting.FilterOperator.Equal, "TRUE"))
         formattingRule39.Style.BackgroundColor = System.Drawing.Color.Salmon
         formattingRule40.Filters.Add(New Telerik.Reporting.Filter("= RowNumber()", Telerik.Reporting.FilterOperator.Equal, "1"))
         formattingRule40.Style.BorderColor.Top = System.Drawing.Color.Silver
@@ -273,7 +273,7 @@ Partial Public Class RelatorioA01C
         formattingRule43.Filters.Add(New Telerik.Reporting.Filter("= RowNumber()%2", Telerik.Reporting.FilterOperator.Equal, "0"))
         formattingRule43.Style.BackgroundColor = System.Drawing.Color.Transparent
         formattingRule43.Style.Color = System.Drawing.Color.Navy
-        formattingRule44.Filters.Add(New Telerik.Reporting.Filter("Disciplina13_2Periodo_NotaDiferente", Telerik.Reporting.FilterOperator.Equal, "TRUE"))
+        formattingRule44.Filters.Add(New Telerik.Reporting.Filter("= Fields.Disciplina13_2Periodo_NotaDiferente", Telerik.Reporting.FilterOperator.Equal, "TRUE"))
         formattingRule44.Style.BackgroundColor = System.Drawing.Color.Salmon
         formattingRule45.Filters.Add(New Telerik.Reporting.Filter("= RowNumber()", Telerik.Reporting.FilterOperator.Equal, "1"))
         formattingRule45.Style.BorderColor.Top = System.Drawing.Color.Silver
@@ -324,7 +324,7 @@ Partial Public Class RelatorioA01C
         formattingRule48.Filters.Add(New Telerik.Reporting.Filter("= RowNumber()%2", Telerik.Reporting.FilterOperator.Equal, "0"))
         formattingRule48.Style.BackgroundColor = System.Drawing.Color.Transparent
         formattingRule48.Style.Color = System.Drawing.Color.Navy
-        formattingRule49.Filters.Add(New Telerik.Reporting.Filter("Disciplina13_3Periodo_NotaDiferente", Telerik.Reporting.FilterOperator.Equal, "TRUE"))
+        formattingRule49.Filters.Add(New Telerik.Reporting.Filter("= Fields.Disciplina13_3Periodo_NotaDiferente", Telerik.Reporting.FilterOperator.Equal, "TRUE"))
         formattingRule49.Style.BackgroundColor = System.Drawing.Color.Salmon
         formattingRule50.Filters.Add(New Telerik.Reporting.Filter("= RowNumber()", Telerik.Reporting.FilterOperator.Equal, "1"))
         formattingRule50.Style.BorderColor.Top = System.Drawing.Color.Silver
@@ -375,7 +375,7 @@ Partial Public Class RelatorioA01C
         formattingRule53.Filters.Add(New Telerik.Reporting.Filter("= RowNumber()%2", Telerik.Reporting.FilterOperator.Equal, "0"))
         formattingRule53.Style.BackgroundColor = System.Drawing.Color.Transparent
         formattingRule53.Style.Color = System.Drawing.Color.Navy
-        formattingRule54.Filters.Add(New Telerik.Reporting.Filter("Disciplina14_1Periodo_NotaDiferente", Telerik.Reporting.FilterOperator.Equal, "TRUE"))
+        formattingRule54.Filters.Add(New Telerik.Reporting.Filter("= Fields.Disciplina14_1Periodo_NotaDiferente", Telerik.Reporting.FilterOperator.Equal, "TRUE"))
         formattingRule54.Style.BackgroundColor = System.Drawing.Color.Salmon
         formattingRule55.Filters.Add(New Telerik.Reporting.Filter("= RowNumber()", Telerik.Reporting.FilterOperator.Equal, "1"))
         formattingRule55.Style.BorderColor.Top = System.Drawing.Color.Silver
@@ -426,7 +426,7 @@ Partial Public Class RelatorioA01C
         formattingRule58.Filters.Add(New Telerik.Reporting.Filter("= RowNumber()%2", Telerik.Reporting.FilterOperator.Equal, "0"))
         formattingRule58.Style.BackgroundColor = System.Drawing.Color.Transparent
         formattingRule58.Style.Color = System.Drawing.Color.Navy
-        formattingRule59.Filters.Add(New Telerik.Reporting.Filter("Disciplina14_2Periodo_NotaDiferente", Telerik.Reporting.FilterOperator.Equal, "TRUE"))
+        formattingRule59.Filters.Add(New Telerik.Reporting.Filter("= Fields.Disciplina14_2Periodo_NotaDiferente", Telerik.Reporting.FilterOperator.Equal, "TRUE"))
         formattingRule59.Style.BackgroundColor = System.Drawing.Color.Salmon
         formattingRule60.Filters.Add(New Telerik.Reporting.Filter("= RowNumber()", Telerik.Reporting.FilterOperator.Equal, "1"))
         formattingRule60.Style.BorderColor.Top = System.Drawing.Color.Silver
@@ -477,7 +477,7 @@ Partial Public Class RelatorioA01C
         formattingRule63.Filters.Add(New Telerik.Reporting.Filter("= RowNumber()%2", Telerik.Reporting.FilterOperator.Equal, "0"))
         formattingRule63.Style.BackgroundColor = System.Drawing.Color.Transparent
         formattingRule63.Style.Color = System.Drawing.Color.Navy
-        formattingRule64.Filters.Add(New Telerik.Reporting.Filter("Disciplina14_3Periodo_NotaDiferente", Telerik.Reporting.FilterOperator.Equal, "TRUE"))
+        formattingRule64.Filters.Add(New Telerik.Reporting.Filter("= Fields.Disciplina14_3Periodo_NotaDiferente", Telerik.Reporting.FilterOperator.Equal, "TRUE"))
         formattingRule64.Style.BackgroundColor = System.Drawing.Color.Salmon
         formattingRule65.Filters.Add(New Telerik.Reporting.Filter("= RowNumber()", Telerik.Reporting.FilterOperator.Equal, "1"))
         formattingRule65.Style.BorderColor.Top = System.Drawing.Color.Silver

@@ -42,7 +42,7 @@ Partial Class RelatorioA01C
         FormattingRule27.Filters.Add(New Telerik.Reporting.Filter("= RowNumber()%2", Telerik.Reporting.FilterOperator.Equal, "0"))
         FormattingRule27.Style.BackgroundColor = System.Drawing.Color.Transparent
         FormattingRule27.Style.Color = System.Drawing.Color.Navy
-        FormattingRule28.Filters.Add(New Telerik.Reporting.Filter("Disciplina15_1Periodo_NotaDiferente", Telerik.Reporting.FilterOperator.Equal, "TRUE"))
+        FormattingRule28.Filters.Add(New Telerik.Reporting.Filter("= Fields.Disciplina15_1Periodo_NotaDiferente", Telerik.Reporting.FilterOperator.Equal, "TRUE"))
         FormattingRule28.Style.BackgroundColor = System.Drawing.Color.Salmon
         FormattingRule29.Filters.Add(New Telerik.Reporting.Filter("= RowNumber()", Telerik.Reporting.FilterOperator.Equal, "1"))
         FormattingRule29.Style.BorderColor.Top = System.Drawing.Color.Silver
@@ -87,7 +87,7 @@ Partial Class RelatorioA01C
         FormattingRule32.Filters.Add(New Telerik.Reporting.Filter("= RowNumber()%2", Telerik.Reporting.FilterOperator.Equal, "0"))
         FormattingRule32.Style.BackgroundColor = System.Drawing.Color.Transparent
         FormattingRule32.Style.Color = System.Drawing.Color.Navy
-        FormattingRule33.Filters.Add(New Telerik.Reporting.Filter("Disciplina15_2Periodo_NotaDiferente", Telerik.Reporting.FilterOperator.Equal, "TRUE"))
+        FormattingRule33.Filters.Add(New Telerik.Reporting.Filter("= Fields.Disciplina15_2Periodo_NotaDiferente", Telerik.Reporting.FilterOperator.Equal, "TRUE"))
         FormattingRule33.Style.BackgroundColor = System.Drawing.Color.Salmon
         FormattingRule34.Filters.Add(New Telerik.Reporting.Filter("= RowNumber()", Telerik.Reporting.FilterOperator.Equal, "1"))
         FormattingRule34.Style.BorderColor.Top = System.Drawing.Color.Silver
@@ -132,7 +132,7 @@ Partial Class RelatorioA01C
         FormattingRule37.Filters.Add(New Telerik.Reporting.Filter("= RowNumber()%2", Telerik.Reporting.FilterOperator.Equal, "0"))
         FormattingRule37.Style.BackgroundColor = System.Drawing.Color.Transparent
         FormattingRule37.Style.Color = System.Drawing.Color.Navy
-        FormattingRule38.Filters.Add(New Telerik.Reporting.Filter("Disciplina15_3Periodo_NotaDiferente", Telerik.Reporting.FilterOperator.Equal, "TRUE"))
+        FormattingRule38.Filters.Add(New Telerik.Reporting.Filter("= Fields.Disciplina15_3Periodo_NotaDiferente", Telerik.Reporting.FilterOperator.Equal, "TRUE"))
         FormattingRule38.Style.BackgroundColor = System.Drawing.Color.Salmon
         FormattingRule39.Filters.Add(New Telerik.Reporting.Filter("= RowNumber()", Telerik.Reporting.FilterOperator.Equal, "1"))
         FormattingRule39.Style.BorderColor.Top = System.Drawing.Color.Silver
@@ -177,7 +177,7 @@ Partial Class RelatorioA01C
         FormattingRule42.Filters.Add(New Telerik.Reporting.Filter("= RowNumber()%2", Telerik.Reporting.FilterOperator.Equal, "0"))
         FormattingRule42.Style.BackgroundColor = System.Drawing.Color.Transparent
         FormattingRule42.Style.Color = System.Drawing.Color.Navy
-        FormattingRule43.Filters.Add(New Telerik.Reporting.Filter("Disciplina16_1Periodo_NotaDiferente", Telerik.Reporting.FilterOperator.Equal, "TRUE"))
+        FormattingRule43.Filters.Add(New Telerik.Reporting.Filter("= Fields.Disciplina16_1Periodo_NotaDiferente", Telerik.Reporting.FilterOperator.Equal, "TRUE"))
         FormattingRule43.Style.BackgroundColor = System.Drawing.Color.Salmon
         FormattingRule44.Filters.Add(New Telerik.Reporting.Filter("= RowNumber()", Telerik.Reporting.FilterOperator.Equal, "1"))
         FormattingRule44.Style.BorderColor.Top = System.Drawing.Color.Silver
@@ -222,7 +222,7 @@ Partial Class RelatorioA01C
         FormattingRule47.Filters.Add(New Telerik.Reporting.Filter("= RowNumber()%2", Telerik.Reporting.FilterOperator.Equal, "0"))
         FormattingRule47.Style.BackgroundColor = System.Drawing.Color.Transparent
         FormattingRule47.Style.Color = System.Drawing.Color.Navy
-        FormattingRule48.Filters.Add(New Telerik.Reporting.Filter("Disciplina16_2Periodo_NotaDiferente", Telerik.Reporting.FilterOperator.Equal, "TRUE"))
+        FormattingRule48.Filters.Add(New Telerik.Reporting.Filter("= Fields.Disciplina16_2Periodo_NotaDiferente", Telerik.Reporting.FilterOperator.Equal, "TRUE"))
         FormattingRule48.Style.BackgroundColor = System.Drawing.Color.Salmon
         FormattingRule49.Filters.Add(New Telerik.Reporting.Filter("= RowNumber()", Telerik.Reporting.FilterOperator.Equal, "1"))
         FormattingRule49.Style.BorderColor.Top = System.Drawing.Color.Silver
@@ -267,7 +267,7 @@ Partial Class RelatorioA01C
         FormattingRule52.Filters.Add(New Telerik.Reporting.Filter("= RowNumber()%2", Telerik.Reporting.FilterOperator.Equal, "0"))
         FormattingRule52.Style.BackgroundColor = System.Drawing.Color.Transparent
         FormattingRule52.Style.Color = System.Drawing.Color.Navy
-        FormattingRule53.Filters.Add(New Telerik.Reporting.Filter("Disciplina16_3Periodo_NotaDiferente", Telerik.Reporting.FilterOperator.Equal, "TRUE"))
+        FormattingRule53.Filters.Add(New Telerik.Reporting.Filter("= Fields.Disciplina16_3Periodo_NotaDiferente", Telerik.Reporting.FilterOperator.Equal, "TRUE"))
         FormattingRule53.Style.BackgroundColor = System.Drawing.Color.Salmon
         FormattingRule54.Filters.Add(New Telerik.Reporting.Filter("= RowNumber()", Telerik.Reporting.FilterOperator.Equal, "1"))
         FormattingRule54.Style.BorderColor.Top = System.Drawing.Color.Silver

@@ -52,7 +52,7 @@ Partial Class RelatorioA01C
         Me.TextBox259.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         Me.TextBox259.StyleName = ""
         Me.TextBox259.Value = "=Fields.NumeroProcesso"
-        FormattingRule32.Filters.Add(New Telerik.Reporting.Filter("Disciplina8_3Periodo_NotaDiferente", Telerik.Reporting.FilterOperator.Equal, "true"))
+        FormattingRule32.Filters.Add(New Telerik.Reporting.Filter("= Fields.Disciplina8_3Periodo_NotaDiferente", Telerik.Reporting.FilterOperator.Equal, "true"))
         FormattingRule32.Style.BackgroundColor = System.Drawing.Color.Salmon
         Me.TextBox261.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {FormattingRule30, FormattingRule32, FormattingRule31})
         Me.TextBox261.Culture = New System.Globalization.CultureInfo("")
@@ -87,7 +87,7 @@ Partial Class RelatorioA01C
         Me.TextBox262.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         Me.TextBox262.StyleName = ""
         Me.TextBox262.Value = "=Fields.Disciplina8_3Periodo_Criterio"
-        FormattingRule33.Filters.Add(New Telerik.Reporting.Filter("Disciplina8_2Periodo_NotaDiferente", Telerik.Reporting.FilterOperator.Equal, "true"))
+        FormattingRule33.Filters.Add(New Telerik.Reporting.Filter("= Fields.Disciplina8_2Periodo_NotaDiferente", Telerik.Reporting.FilterOperator.Equal, "true"))
         FormattingRule33.Style.BackgroundColor = System.Drawing.Color.Salmon
         Me.TextBox263.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {FormattingRule30, FormattingRule33, FormattingRule31})
         Me.TextBox263.Culture = New System.Globalization.CultureInfo("")
@@ -122,7 +122,7 @@ Partial Class RelatorioA01C
         Me.TextBox265.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         Me.TextBox265.StyleName = ""
         Me.TextBox265.Value = "=Fields.Disciplina8_2Periodo_Criterio"
-        FormattingRule34.Filters.Add(New Telerik.Reporting.Filter("Disciplina8_1Periodo_NotaDiferente", Telerik.Reporting.FilterOperator.Equal, "true"))
+        FormattingRule34.Filters.Add(New Telerik.Reporting.Filter("= Fields.Disciplina8_1Periodo_NotaDiferente", Telerik.Reporting.FilterOperator.Equal, "true"))
         FormattingRule34.Style.BackgroundColor = System.Drawing.Color.Salmon
         Me.TextBox266.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {FormattingRule30, FormattingRule34, FormattingRule31})
         Me.TextBox266.Culture = New System.Globalization.CultureInfo("")
@@ -157,7 +157,7 @@ Partial Class RelatorioA01C
         Me.TextBox267.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         Me.TextBox267.StyleName = ""
         Me.TextBox267.Value = "=Fields.Disciplina8_1Periodo_Criterio"
-        FormattingRule5.Filters.Add(New Telerik.Reporting.Filter("Disciplina7_3Periodo_NotaDiferente", Telerik.Reporting.FilterOperator.Equal, "true"))
+        FormattingRule5.Filters.Add(New Telerik.Reporting.Filter("= Fields.Disciplina7_3Periodo_NotaDiferente", Telerik.Reporting.FilterOperator.Equal, "true"))
         FormattingRule5.Style.BackgroundColor = System.Drawing.Color.Salmon
         Me.TextBox269.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {FormattingRule30, FormattingRule5, FormattingRule31})
         Me.TextBox269.Culture = New System.Globalization.CultureInfo("")
@@ -192,7 +192,7 @@ Partial Class RelatorioA01C
         Me.TextBox270.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         Me.TextBox270.StyleName = ""
         Me.TextBox270.Value = "=Fields.Disciplina7_3Periodo_Criterio"
-        FormattingRule6.Filters.Add(New Telerik.Reporting.Filter("Disciplina7_2Periodo_NotaDiferente", Telerik.Reporting.FilterOperator.Equal, "true"))
+        FormattingRule6.Filters.Add(New Telerik.Reporting.Filter("= Fields.Disciplina7_2Periodo_NotaDiferente", Telerik.Reporting.FilterOperator.Equal, "true"))
         FormattingRule6.Style.BackgroundColor = System.Drawing.Color.Salmon
         Me.TextBox271.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {FormattingRule30, FormattingRule6, FormattingRule31})
         Me.TextBox271.Culture = New System.Globalization.CultureInfo("")
@@ -227,7 +227,7 @@ Partial Class RelatorioA01C
         Me.TextBox273.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         Me.TextBox273.StyleName = ""
         Me.TextBox273.Value = "=Fields.Disciplina7_2Periodo_Criterio"
-        FormattingRule7.Filters.Add(New Telerik.Reporting.Filter("Disciplina7_1Periodo_NotaDiferente", Telerik.Reporting.FilterOperator.Equal, "true"))
+        FormattingRule7.Filters.Add(New Telerik.Reporting.Filter("= Fields.Disciplina7_1Periodo_NotaDiferente", Telerik.Reporting.FilterOperator.Equal, "true"))
         FormattingRule7.Style.BackgroundColor = System.Drawing.Color.Salmon
         Me.TextBox274.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {FormattingRule30, FormattingRule7, FormattingRule31})
         Me.TextBox274.Culture = New System.Globalization.CultureInfo("")
@@ -262,7 +262,7 @@ Partial Class RelatorioA01C
         Me.TextBox275.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         Me.TextBox275.StyleName = ""
         Me.TextBox275.Value = "=Fields.Disciplina7_1Periodo_Criterio"
-        FormattingRule8.Filters.Add(New Telerik.Reporting.Filter("Disciplina6_3Periodo_NotaDiferente", Telerik.Reporting.FilterOperator.Equal, "true"))
+        FormattingRule8.Filters.Add(New Telerik.Reporting.Filter("= Fields.Disciplina6_3Periodo_NotaDiferente", Telerik.Reporting.FilterOperator.Equal, "true"))
         FormattingRule8.Style.BackgroundColor = System.Drawing.Color.Salmon
         Me.TextBox277.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {FormattingRule30, FormattingRule8, FormattingRule31})
         Me.TextBox277.Culture = New System.Globalization.CultureInfo("")
@@ -297,7 +297,7 @@ Partial Class RelatorioA01C
         Me.TextBox278.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         Me.TextBox278.StyleName = ""
         Me.TextBox278.Value = "=Fields.Disciplina6_3Periodo_Criterio"
-        FormattingRule9.Filters.Add(New Telerik.Reporting.Filter("Disciplina6_2Periodo_NotaDiferente", Telerik.Reporting.FilterOperator.Equal, "true"))
+        FormattingRule9.Filters.Add(New Telerik.Reporting.Filter("= Fields.Disciplina6_2Periodo_NotaDiferente", Telerik.Reporting.FilterOperator.Equal, "true"))
         FormattingRule9.Style.BackgroundColor = System.Drawing.Color.Salmon
         Me.TextBox279.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {FormattingRule30, FormattingRule9, FormattingRule31})
         Me.TextBox279.Culture = New System.Globalization.CultureInfo("")
@@ -332,7 +332,7 @@ Partial Class RelatorioA01C
         Me.TextBox276.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         Me.TextBox276.StyleName = ""
         Me.TextBox276.Value = "=Fields.Disciplina6_2Periodo_Criterio"
-        FormattingRule10.Filters.Add(New Telerik.Reporting.Filter("Disciplina6_1Periodo_NotaDiferente", Telerik.Reporting.FilterOperator.Equal, "true"))
+        FormattingRule10.Filters.Add(New Telerik.Reporting.Filter("= Fields.Disciplina6_1Periodo_NotaDiferente", Telerik.Reporting.FilterOperator.Equal, "true"))
         FormattingRule10.Style.BackgroundColor = System.Drawing.Color.Salmon
         Me.TextBox272.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {FormattingRule30, FormattingRule10, FormattingRule31})
         Me.TextBox272.Culture = New System.Globalization.CultureInfo("")
@@ -367,7 +367,7 @@ Partial Class RelatorioA01C
         Me.TextBox268.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         Me.TextBox268.StyleName = ""
         Me.TextBox268.Value = "=Fields.Disciplina6_1Periodo_Criterio"
-        FormattingRule11.Filters.Add(New Telerik.Reporting.Filter("Disciplina5_3Periodo_NotaDiferente", Telerik.Reporting.FilterOperator.Equal, "true"))
+        FormattingRule11.Filters.Add(New Telerik.Reporting.Filter("= Fields.Disciplina5_3Periodo_NotaDiferente", Telerik.Reporting.FilterOperator.Equal, "true"))
         FormattingRule11.Style.BackgroundColor = System.Drawing.Color.Salmon
         Me.TextBox264.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {FormattingRule30, FormattingRule11, FormattingRule31})
         Me.TextBox264.Culture = New System.Globalization.CultureInfo("")
@@ -402,7 +402,7 @@ Partial Class RelatorioA01C
         Me.TextBox260.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         Me.TextBox260.StyleName = ""
         Me.TextBox260.Value = "=Fields.Disciplina5_3Periodo_Criterio"
-        FormattingRule12.Filters.Add(New Telerik.Reporting.Filter("Disciplina5_2Periodo_NotaDiferente", Telerik.Reporting.FilterOperator.Equal, "true"))
+        FormattingRule12.Filters.Add(New Telerik.Reporting.Filter("= Fields.Disciplina5_2Periodo_NotaDiferente", Telerik.Reporting.FilterOperator.Equal, "true"))
         FormattingRule12.Style.BackgroundColor = System.Drawing.Color.Salmon
         Me.TextBox256.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {FormattingRule30, FormattingRule12, FormattingRule31})
         Me.TextBox256.Culture = New System.Globalization.CultureInfo("")
@@ -437,7 +437,7 @@ Partial Class RelatorioA01C
         Me.TextBox252.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         Me.TextBox252.StyleName = ""
         Me.TextBox252.Value = "=Fields.Disciplina5_2Periodo_Criterio"
-        FormattingRule13.Filters.Add(New Telerik.Reporting.Filter("Disciplina5_1Periodo_NotaDiferente", Telerik.Reporting.FilterOperator.Equal, "true"))
+        FormattingRule13.Filters.Add(New Telerik.Reporting.Filter("= Fields.Disciplina5_1Periodo_NotaDiferente", Telerik.Reporting.FilterOperator.Equal, "true"))
         FormattingRule13.Style.BackgroundColor = System.Drawing.Color.Salmon
         Me.TextBox248.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {FormattingRule30, FormattingRule13, FormattingRule31})
         Me.TextBox248.Culture = New System.Globalization.CultureInfo("")
@@ -472,7 +472,7 @@ Partial Class RelatorioA01C
         Me.TextBox244.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         Me.TextBox244.StyleName = ""
         Me.TextBox244.Value = "=Fields.Disciplina5_1Periodo_Criterio"
-        FormattingRule14.Filters.Add(New Telerik.Reporting.Filter("Disciplina4_3Periodo_NotaDiferente", Telerik.Reporting.FilterOperator.Equal, "true"))
+        FormattingRule14.Filters.Add(New Telerik.Reporting.Filter("= Fields.Disciplina4_3Periodo_NotaDiferente", Telerik.Reporting.FilterOperator.Equal, "true"))
         FormattingRule14.Style.BackgroundColor = System.Drawing.Color.Salmon
         Me.TextBox240.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {FormattingRule30, FormattingRule14, FormattingRule31})
         Me.TextBox240.Culture = New System.Globalization.CultureInfo("")
@@ -507,7 +507,7 @@ Partial Class RelatorioA01C
         Me.TextBox236.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         Me.TextBox236.StyleName = ""
         Me.TextBox236.Value = "=Fields.Disciplina4_3Periodo_Criterio"
-        FormattingRule15.Filters.Add(New Telerik.Reporting.Filter("Disciplina4_2Periodo_NotaDiferente", Telerik.Reporting.FilterOperator.Equal, "true"))
+        FormattingRule15.Filters.Add(New Telerik.Reporting.Filter("= Fields.Disciplina4_2Periodo_NotaDiferente", Telerik.Reporting.FilterOperator.Equal, "true"))
         FormattingRule15.Style.BackgroundColor = System.Drawing.Color.Salmon
         Me.TextBox232.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {FormattingRule30, FormattingRule15, FormattingRule31})
         Me.TextBox232.Culture = New System.Globalization.CultureInfo("")
@@ -542,7 +542,7 @@ Partial Class RelatorioA01C
         Me.TextBox228.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         Me.TextBox228.StyleName = ""
         Me.TextBox228.Value = "=Fields.Disciplina4_2Periodo_Criterio"
-        FormattingRule16.Filters.Add(New Telerik.Reporting.Filter("Disciplina4_1Periodo_NotaDiferente", Telerik.Reporting.FilterOperator.Equal, "true"))
+        FormattingRule16.Filters.Add(New Telerik.Reporting.Filter("= Fields.Disciplina4_1Periodo_NotaDiferente", Telerik.Reporting.FilterOperator.Equal, "true"))
         FormattingRule16.Style.BackgroundColor = System.Drawing.Color.Salmon
         Me.TextBox224.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {FormattingRule30, FormattingRule16, FormattingRule31})
         Me.TextBox224.Culture = New System.Globalization.CultureInfo("")
@@ -577,7 +577,7 @@ Partial Class RelatorioA01C
         Me.TextBox220.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         Me.TextBox220.StyleName = ""
         Me.TextBox220.Value = "=Fields.Disciplina4_1Periodo_Criterio"
-        FormattingRule17.Filters.Add(New Telerik.Reporting.Filter("Disciplina3_3Periodo_NotaDiferente", Telerik.Reporting.FilterOperator.Equal, "true"))
+        FormattingRule17.Filters.Add(New Telerik.Reporting.Filter("= Fields.Disciplina3_3Periodo_NotaDiferente", Telerik.Reporting.FilterOperator.Equal, "true"))
         FormattingRule17.Style.BackgroundColor = System.Drawing.Color.Salmon
         Me.TextBox216.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {FormattingRule30, FormattingRule17, FormattingRule31})
         Me.TextBox216.Culture = New System.Globalization.CultureInfo("")
@@ -657,7 +657,7 @@ Partial Class RelatorioA01C
         Me.TextBox148.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.TextBox148.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         Me.TextBox148.Value = "=Fields.Disciplina1_1Periodo_Criterio"
-        FormattingRule18.Filters.Add(New Telerik.Reporting.Filter("Disciplina1_1Periodo_NotaDiferente", Telerik.Reporting.FilterOperator.Equal, "true"))
+        FormattingRule18.Filters.Add(New Telerik.Reporting.Filter("= Fields.Disciplina1_1Periodo_NotaDiferente", Telerik.Reporting.FilterOperator.Equal, "true"))
         FormattingRule18.Style.BackgroundColor = System.Drawing.Color.Salmon
         Me.TextBox150.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {FormattingRule30, FormattingRule18, FormattingRule31})
         Me.TextBox150.Culture = New System.Globalization.CultureInfo("")
@@ -692,7 +692,7 @@ Partial Class RelatorioA01C
         Me.TextBox155.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         Me.TextBox155.StyleName = ""
         Me.TextBox155.Value = "=Fields.Disciplina1_2Periodo_Criterio"
-        FormattingRule19.Filters.Add(New Telerik.Reporting.Filter("Disciplina1_2Periodo_NotaDiferente", Telerik.Reporting.FilterOperator.Equal, "true"))
+        FormattingRule19.Filters.Add(New Telerik.Reporting.Filter("= Fields.Disciplina1_2Periodo_NotaDiferente", Telerik.Reporting.FilterOperator.Equal, "true"))
         FormattingRule19.Style.BackgroundColor = System.Drawing.Color.Salmon
         Me.TextBox160.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {FormattingRule30, FormattingRule19, FormattingRule31})
         Me.TextBox160.Culture = New System.Globalization.CultureInfo("")
@@ -727,7 +727,7 @@ Partial Class RelatorioA01C
         Me.TextBox164.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         Me.TextBox164.StyleName = ""
         Me.TextBox164.Value = "=Fields.Disciplina1_3Periodo_Criterio"
-        FormattingRule20.Filters.Add(New Telerik.Reporting.Filter("Disciplina1_3Periodo_NotaDiferente", Telerik.Reporting.FilterOperator.Equal, "true"))
+        FormattingRule20.Filters.Add(New Telerik.Reporting.Filter("= Fields.Disciplina1_3Periodo_NotaDiferente", Telerik.Reporting.FilterOperator.Equal, "true"))
         FormattingRule20.Style.BackgroundColor = System.Drawing.Color.Salmon
         Me.TextBox168.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {FormattingRule30, FormattingRule20, FormattingRule31})
         Me.TextBox168.Culture = New System.Globalization.CultureInfo("")
@@ -762,7 +762,7 @@ Partial Class RelatorioA01C
         Me.TextBox172.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         Me.TextBox172.StyleName = ""
         Me.TextBox172.Value = "=Fields.Disciplina2_1Periodo_Criterio"
-        FormattingRule21.Filters.Add(New Telerik.Reporting.Filter("Disciplina2_1Periodo_NotaDiferente", Telerik.Reporting.FilterOperator.Equal, "true"))
+        FormattingRule21.Filters.Add(New Telerik.Reporting.Filter("= Fields.Disciplina2_1Periodo_NotaDiferente", Telerik.Reporting.FilterOperator.Equal, "true"))
         FormattingRule21.Style.BackgroundColor = System.Drawing.Color.Salmon
         Me.TextBox176.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {FormattingRule30, FormattingRule21, FormattingRule31})
         Me.TextBox176.Culture = New System.Globalization.CultureInfo("")
@@ -797,7 +797,7 @@ Partial Class RelatorioA01C
         Me.TextBox180.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         Me.TextBox180.StyleName = ""
         Me.TextBox180.Value = "=Fields.Disciplina2_2Periodo_Criterio"
-        FormattingRule22.Filters.Add(New Telerik.Reporting.Filter("Disciplina2_2Periodo_NotaDiferente", Telerik.Reporting.FilterOperator.Equal, "true"))
+        FormattingRule22.Filters.Add(New Telerik.Reporting.Filter("= Fields.Disciplina2_2Periodo_NotaDiferente", Telerik.Reporting.FilterOperator.Equal, "true"))
         FormattingRule22.Style.BackgroundColor = System.Drawing.Color.Salmon
         Me.TextBox184.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {FormattingRule30, FormattingRule22, FormattingRule31})
         Me.TextBox184.Culture = New System.Globalization.CultureInfo("")
@@ -832,7 +832,7 @@ Partial Class RelatorioA01C
         Me.TextBox188.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         Me.TextBox188.StyleName = ""
         Me.TextBox188.Value = "=Fields.Disciplina2_3Periodo_Criterio"
-        FormattingRule23.Filters.Add(New Telerik.Reporting.Filter("Disciplina2_3Periodo_NotaDiferente", Telerik.Reporting.FilterOperator.Equal, "true"))
+        FormattingRule23.Filters.Add(New Telerik.Reporting.Filter("= Fields.Disciplina2_3Periodo_NotaDiferente", Telerik.Reporting.FilterOperator.Equal, "true"))
         FormattingRule23.Style.BackgroundColor = System.Drawing.Color.Salmon
         Me.TextBox161.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {FormattingRule30, FormattingRule23, FormattingRule31})
         Me.TextBox161.Culture = New System.Globalization.CultureInfo("")
@@ -867,7 +867,7 @@ Partial Class RelatorioA01C
         Me.TextBox170.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         Me.TextBox170.StyleName = ""
         Me.TextBox170.Value = "=Fields.Disciplina3_1Periodo_Criterio"
-        FormattingRule24.Filters.Add(New Telerik.Reporting.Filter("Disciplina3_1Periodo_NotaDiferente", Telerik.Reporting.FilterOperator.Equal, "true"))
+        FormattingRule24.Filters.Add(New Telerik.Reporting.Filter("= Fields.Disciplina3_1Periodo_NotaDiferente", Telerik.Reporting.FilterOperator.Equal, "true"))
         FormattingRule24.Style.BackgroundColor = System.Drawing.Color.Salmon
         Me.TextBox192.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {FormattingRule30, FormattingRule24, FormattingRule31})
         Me.TextBox192.Culture = New System.Globalization.CultureInfo("")
@@ -902,7 +902,7 @@ Partial Class RelatorioA01C
         Me.TextBox196.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         Me.TextBox196.StyleName = ""
         Me.TextBox196.Value = "=Fields.Disciplina3_2Periodo_Criterio"
-        FormattingRule25.Filters.Add(New Telerik.Reporting.Filter("Disciplina3_2Periodo_NotaDiferente", Telerik.Reporting.FilterOperator.Equal, "true"))
+        FormattingRule25.Filters.Add(New Telerik.Reporting.Filter("= Fields.Disciplina3_2Periodo_NotaDiferente", Telerik.Reporting.FilterOperator.Equal, "true"))
         FormattingRule25.Style.BackgroundColor = System.Drawing.Color.Salmon
         Me.TextBox200.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {FormattingRule30, FormattingRule25, FormattingRule31})
     End Sub

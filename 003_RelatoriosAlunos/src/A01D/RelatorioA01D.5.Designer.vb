@@ -185,7 +185,7 @@ Partial Public Class RelatorioA01D
         formattingRule4.Filters.Add(New Telerik.Reporting.Filter("= RowNumber()", Telerik.Reporting.FilterOperator.Equal, "1"))
         formattingRule4.Style.BorderColor.Top = System.Drawing.Color.Silver
         formattingRule4.Style.BorderStyle.Top = Telerik.Reporting.Drawing.BorderType.Solid
-        formattingRule5.Filters.Add(New Telerik.Reporting.Filter("Disciplina16_1Periodo_NotaDiferente", Telerik.Reporting.FilterOperator.Equal, "TRUE"))
+        formattingRule5.Filters.Add(New Telerik.Reporting.Filter("= Fields.Disciplina16_1Periodo_NotaDiferente", Telerik.Reporting.FilterOperator.Equal, "TRUE"))
         formattingRule5.Style.BackgroundColor = System.Drawing.Color.Salmon
         Me.TextBox43.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule3, formattingRule4, formattingRule5})
         Me.TextBox43.Name = "TextBox43"
@@ -232,7 +232,7 @@ Partial Public Class RelatorioA01D
         formattingRule8.Filters.Add(New Telerik.Reporting.Filter("= RowNumber()%2", Telerik.Reporting.FilterOperator.Equal, "0"))
         formattingRule8.Style.BackgroundColor = System.Drawing.Color.Transparent
         formattingRule8.Style.Color = System.Drawing.Color.Navy
-        formattingRule9.Filters.Add(New Telerik.Reporting.Filter("Disciplina9_1Periodo_NotaDiferente", Telerik.Reporting.FilterOperator.Equal, "TRUE"))
+        formattingRule9.Filters.Add(New Telerik.Reporting.Filter("= Fields.Disciplina9_1Periodo_NotaDiferente", Telerik.Reporting.FilterOperator.Equal, "TRUE"))
         formattingRule9.Style.BackgroundColor = System.Drawing.Color.Salmon
         formattingRule10.Filters.Add(New Telerik.Reporting.Filter("= RowNumber()", Telerik.Reporting.FilterOperator.Equal, "1"))
         formattingRule10.Style.BorderColor.Top = System.Drawing.Color.Silver
@@ -283,7 +283,7 @@ Partial Public Class RelatorioA01D
         formattingRule13.Filters.Add(New Telerik.Reporting.Filter("= RowNumber()%2", Telerik.Reporting.FilterOperator.Equal, "0"))
         formattingRule13.Style.BackgroundColor = System.Drawing.Color.Transparent
         formattingRule13.Style.Color = System.Drawing.Color.Navy
-        formattingRule14.Filters.Add(New Telerik.Reporting.Filter("Disciplina10_1Periodo_NotaDiferente", Telerik.Reporting.FilterOperator.Equal, "TRUE"))
+        formattingRule14.Filters.Add(New Telerik.Reporting.Filter("= Fields.Disciplina10_1Periodo_NotaDiferente", Telerik.Reporting.FilterOperator.Equal, "TRUE"))
         formattingRule14.Style.BackgroundColor = System.Drawing.Color.Salmon
         formattingRule15.Filters.Add(New Telerik.Reporting.Filter("= RowNumber()", Telerik.Reporting.FilterOperator.Equal, "1"))
         formattingRule15.Style.BorderColor.Top = System.Drawing.Color.Silver
@@ -334,7 +334,7 @@ Partial Public Class RelatorioA01D
         formattingRule18.Filters.Add(New Telerik.Reporting.Filter("= RowNumber()%2", Telerik.Reporting.FilterOperator.Equal, "0"))
         formattingRule18.Style.BackgroundColor = System.Drawing.Color.Transparent
         formattingRule18.Style.Color = System.Drawing.Color.Navy
-        formattingRule19.Filters.Add(New Telerik.Reporting.Filter("Disciplina11_1Periodo_NotaDiferente", Telerik.Reporting.FilterOperator.Equal, "TRUE"))
+        formattingRule19.Filters.Add(New Telerik.Reporting.Filter("= Fields.Disciplina11_1Periodo_NotaDiferente", Telerik.Reporting.FilterOperator.Equal, "TRUE"))
         formattingRule19.Style.BackgroundColor = System.Drawing.Color.Salmon
         formattingRule20.Filters.Add(New Telerik.Reporting.Filter("= RowNumber()", Telerik.Reporting.FilterOperator.Equal, "1"))
         formattingRule20.Style.BorderColor.Top = System.Drawing.Color.Silver
@@ -385,7 +385,7 @@ Partial Public Class RelatorioA01D
         formattingRule23.Filters.Add(New Telerik.Reporting.Filter("= RowNumber()%2", Telerik.Reporting.FilterOperator.Equal, "0"))
         formattingRule23.Style.BackgroundColor = System.Drawing.Color.Transparent
         formattingRule23.Style.Color = System.Drawing.Color.Navy
-        formattingRule24.Filters.Add(New Telerik.Reporting.Filter("Disciplina12_1Periodo_NotaDiferente", Telerik.Reporting.FilterOperator.Equal, "TRUE"))
+        formattingRule24.Filters.Add(New Telerik.Reporting.Filter("= Fields.Disciplina12_1Periodo_NotaDiferente", Telerik.Reporting.FilterOperator.Equal, "TRUE"))
         formattingRule24.Style.BackgroundColor = System.Drawing.Color.Salmon
         formattingRule25.Filters.Add(New Telerik.Reporting.Filter("= RowNumber()", Telerik.Reporting.FilterOperator.Equal, "1"))
         formattingRule25.Style.BorderColor.Top = System.Drawing.Color.Silver
@@ -436,7 +436,7 @@ Partial Public Class RelatorioA01D
         formattingRule28.Filters.Add(New Telerik.Reporting.Filter("= RowNumber()%2", Telerik.Reporting.FilterOperator.Equal, "0"))
         formattingRule28.Style.BackgroundColor = System.Drawing.Color.Transparent
         formattingRule28.Style.Color = System.Drawing.Color.Navy
-        formattingRule29.Filters.Add(New Telerik.Reporting.Filter("Disciplina13_1Periodo_NotaDiferente", Telerik.Reporting.FilterOperator.Equal, "TRUE"))
+        formattingRule29.Filters.Add(New Telerik.Reporting.Filter("= Fields.Disciplina13_1Periodo_NotaDiferente", Telerik.Reporting.FilterOperator.Equal, "TRUE"))
         formattingRule29.Style.BackgroundColor = System.Drawing.Color.Salmon
         formattingRule30.Filters.Add(New Telerik.Reporting.Filter("= RowNumber()", Telerik.Reporting.FilterOperator.Equal, "1"))
         formattingRule30.Style.BorderColor.Top = System.Drawing.Color.Silver
@@ -487,7 +487,7 @@ Partial Public Class RelatorioA01D
         formattingRule33.Filters.Add(New Telerik.Reporting.Filter("= RowNumber()%2", Telerik.Reporting.FilterOperator.Equal, "0"))
         formattingRule33.Style.BackgroundColor = System.Drawing.Color.Transparent
         formattingRule33.Style.Color = System.Drawing.Color.Navy
-        formattingRule34.Filters.Add(New Telerik.Reporting.Filter("Disciplina14_1Periodo_NotaDiferente", Telerik.Reporting.FilterOperator.Equal, "TRUE"))
+        formattingRule34.Filters.Add(New Telerik.Reporting.Filter("= Fields.Disciplina14_1Periodo_NotaDiferente", Telerik.Reporting.FilterOperator.Equal, "TRUE"))
         formattingRule34.Style.BackgroundColor = System.Drawing.Color.Salmon
         formattingRule35.Filters.Add(New Telerik.Reporting.Filter("= RowNumber()", Telerik.Reporting.FilterOperator.Equal, "1"))
         formattingRule35.Style.BorderColor.Top = System.Drawing.Color.Silver

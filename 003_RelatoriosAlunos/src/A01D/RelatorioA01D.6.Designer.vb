@@ -79,7 +79,7 @@ Partial Class RelatorioA01D
         Me.TextBox261.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         Me.TextBox261.StyleName = ""
         Me.TextBox261.Value = "=Fields.Disciplina8_1Periodo_Nota"
-        FormattingRule25.Filters.Add(New Telerik.Reporting.Filter("Disciplina8_1Periodo_NotaDiferente", Telerik.Reporting.FilterOperator.Equal, "true"))
+        FormattingRule25.Filters.Add(New Telerik.Reporting.Filter("= Fields.Disciplina8_1Periodo_NotaDiferente", Telerik.Reporting.FilterOperator.Equal, "true"))
         FormattingRule25.Style.BackgroundColor = System.Drawing.Color.Salmon
         Me.TextBox266.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {FormattingRule21, FormattingRule25, FormattingRule22})
         Me.TextBox266.Culture = New System.Globalization.CultureInfo("")
@@ -138,7 +138,7 @@ Partial Class RelatorioA01D
         Me.TextBox269.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         Me.TextBox269.StyleName = ""
         Me.TextBox269.Value = "=Fields.Disciplina7_1Periodo_Nota"
-        FormattingRule28.Filters.Add(New Telerik.Reporting.Filter("Disciplina7_1Periodo_NotaDiferente", Telerik.Reporting.FilterOperator.Equal, "true"))
+        FormattingRule28.Filters.Add(New Telerik.Reporting.Filter("= Fields.Disciplina7_1Periodo_NotaDiferente", Telerik.Reporting.FilterOperator.Equal, "true"))
         FormattingRule28.Style.BackgroundColor = System.Drawing.Color.Salmon
         Me.TextBox274.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {FormattingRule21, FormattingRule28, FormattingRule22})
         Me.TextBox274.Culture = New System.Globalization.CultureInfo("")
@@ -197,7 +197,7 @@ Partial Class RelatorioA01D
         Me.TextBox277.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         Me.TextBox277.StyleName = ""
         Me.TextBox277.Value = "=Fields.Disciplina6_1Periodo_Nota"
-        FormattingRule31.Filters.Add(New Telerik.Reporting.Filter("Disciplina6_1Periodo_NotaDiferente", Telerik.Reporting.FilterOperator.Equal, "true"))
+        FormattingRule31.Filters.Add(New Telerik.Reporting.Filter("= Fields.Disciplina6_1Periodo_NotaDiferente", Telerik.Reporting.FilterOperator.Equal, "true"))
         FormattingRule31.Style.BackgroundColor = System.Drawing.Color.Salmon
         Me.TextBox272.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {FormattingRule21, FormattingRule31, FormattingRule22})
         Me.TextBox272.Culture = New System.Globalization.CultureInfo("")
@@ -256,7 +256,7 @@ Partial Class RelatorioA01D
         Me.TextBox264.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         Me.TextBox264.StyleName = ""
         Me.TextBox264.Value = "=Fields.Disciplina5_1Periodo_Nota"
-        FormattingRule34.Filters.Add(New Telerik.Reporting.Filter("Disciplina5_1Periodo_NotaDiferente", Telerik.Reporting.FilterOperator.Equal, "true"))
+        FormattingRule34.Filters.Add(New Telerik.Reporting.Filter("= Fields.Disciplina5_1Periodo_NotaDiferente", Telerik.Reporting.FilterOperator.Equal, "true"))
         FormattingRule34.Style.BackgroundColor = System.Drawing.Color.Salmon
         Me.TextBox248.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {FormattingRule21, FormattingRule34, FormattingRule22})
         Me.TextBox248.Culture = New System.Globalization.CultureInfo("")
@@ -315,7 +315,7 @@ Partial Class RelatorioA01D
         Me.TextBox240.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         Me.TextBox240.StyleName = ""
         Me.TextBox240.Value = "=Fields.Disciplina4_1Periodo_Nota"
-        FormattingRule37.Filters.Add(New Telerik.Reporting.Filter("Disciplina4_1Periodo_NotaDiferente", Telerik.Reporting.FilterOperator.Equal, "true"))
+        FormattingRule37.Filters.Add(New Telerik.Reporting.Filter("= Fields.Disciplina4_1Periodo_NotaDiferente", Telerik.Reporting.FilterOperator.Equal, "true"))
         FormattingRule37.Style.BackgroundColor = System.Drawing.Color.Salmon
         Me.TextBox224.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {FormattingRule21, FormattingRule37, FormattingRule22})
         Me.TextBox224.Culture = New System.Globalization.CultureInfo("")
@@ -419,7 +419,7 @@ Partial Class RelatorioA01D
         Me.TextBox148.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.TextBox148.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         Me.TextBox148.Value = "=Fields.Disciplina1_1Periodo_Criterio"
-        FormattingRule40.Filters.Add(New Telerik.Reporting.Filter("Disciplina1_1Periodo_NotaDiferente", Telerik.Reporting.FilterOperator.Equal, "true"))
+        FormattingRule40.Filters.Add(New Telerik.Reporting.Filter("= Fields.Disciplina1_1Periodo_NotaDiferente", Telerik.Reporting.FilterOperator.Equal, "true"))
         FormattingRule40.Style.BackgroundColor = System.Drawing.Color.Salmon
         Me.TextBox150.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {FormattingRule21, FormattingRule40, FormattingRule22})
         Me.TextBox150.Culture = New System.Globalization.CultureInfo("")
@@ -486,7 +486,7 @@ Partial Class RelatorioA01D
         FormattingRule45.Filters.Add(New Telerik.Reporting.Filter("= RowNumber()%2", Telerik.Reporting.FilterOperator.Equal, "0"))
         FormattingRule45.Style.BackgroundColor = System.Drawing.Color.Empty
         FormattingRule45.Style.Color = System.Drawing.Color.Navy
-        FormattingRule46.Filters.Add(New Telerik.Reporting.Filter("Disciplina2_1Periodo_NotaDiferente", Telerik.Reporting.FilterOperator.Equal, "true"))
+        FormattingRule46.Filters.Add(New Telerik.Reporting.Filter("= Fields.Disciplina2_1Periodo_NotaDiferente", Telerik.Reporting.FilterOperator.Equal, "true"))
         FormattingRule46.Style.BackgroundColor = System.Drawing.Color.Salmon
         FormattingRule47.Filters.Add(New Telerik.Reporting.Filter("= RowNumber()", Telerik.Reporting.FilterOperator.Equal, "1"))
         FormattingRule47.Style.BorderColor.Top = System.Drawing.Color.Silver
@@ -548,7 +548,7 @@ Partial Class RelatorioA01D
         Me.TextBox170.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         Me.TextBox170.StyleName = ""
         Me.TextBox170.Value = "=Fields.Disciplina3_1Periodo_Criterio"
-        FormattingRule50.Filters.Add(New Telerik.Reporting.Filter("Disciplina3_1Periodo_NotaDiferente", Telerik.Reporting.FilterOperator.Equal, "true"))
+        FormattingRule50.Filters.Add(New Telerik.Reporting.Filter("= Fields.Disciplina3_1Periodo_NotaDiferente", Telerik.Reporting.FilterOperator.Equal, "true"))
         FormattingRule50.Style.BackgroundColor = System.Drawing.Color.Salmon
         Me.TextBox192.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {FormattingRule21, FormattingRule50, FormattingRule22})
     End Sub
