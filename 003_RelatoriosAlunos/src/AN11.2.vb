@@ -141,16 +141,16 @@ Partial Public Class AN11
         Public Property MostraEstatistica As Boolean = False
         Public ReadOnly Property aMaisDe6Disciplinas As Boolean
             Get
-                ' Only the first row's headers are read, so Notas must hold at least one row or
-                ' indexing throws. A non-blank seventh header means more than six subjects.
-                Return Not String.IsNullOrWhiteSpace(Me.Notas(0).Disc7doCabecalho)
+                ' Only the first row's headers are read, and an empty Notas gives False.
+                ' A non-blank seventh header means more than six subjects.
+                Return Me.Notas.Any AndAlso Not String.IsNullOrWhiteSpace(Me.Notas(0).Disc7doCabecalho)
             End Get
         End Property
         Public ReadOnly Property aMaisDe12Disciplinas As Boolean
             Get
                 ' This has the same first-row rule. A non-blank thirteenth header means more than
                 ' twelve subjects.
-                Return Not String.IsNullOrWhiteSpace(Me.Notas(0).Disc13doCabecalho)
+                Return Me.Notas.Any AndAlso Not String.IsNullOrWhiteSpace(Me.Notas(0).Disc13doCabecalho)
             End Get
         End Property
 

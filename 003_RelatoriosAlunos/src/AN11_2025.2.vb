@@ -116,32 +116,32 @@ Partial Public Class AN11_2025
 
         ''' <summary>
         ''' Only the first row's headers are checked, so every row is assumed to carry the same
-        ''' headers. Notas(0) throws ArgumentOutOfRangeException when no rows were added. For
+        ''' headers. With no rows added, this is False. For
         ''' example, six subjects make this True and aMaisDe8Disciplinas False.
         ''' </summary>
         ReadOnly Property aMaisDe4Disciplinas As Boolean
             Get
                 ' Header properties have no placeholder fallback, so a blank header stays blank
                 ' and this test can see it.
-                Return Not String.IsNullOrWhiteSpace(Notas(0).Disc5doCabecalho)
+                Return Notas.Any AndAlso Not String.IsNullOrWhiteSpace(Notas(0).Disc5doCabecalho)
             End Get
         End Property
 
         ReadOnly Property aMaisDe8Disciplinas As Boolean
             Get
-                Return Not String.IsNullOrWhiteSpace(Notas(0).Disc9doCabecalho)
+                Return Notas.Any AndAlso Not String.IsNullOrWhiteSpace(Notas(0).Disc9doCabecalho)
             End Get
         End Property
 
         ReadOnly Property aMaisDe12Disciplinas As Boolean
             Get
-                Return Not String.IsNullOrWhiteSpace(Notas(0).Disc13doCabecalho)
+                Return Notas.Any AndAlso Not String.IsNullOrWhiteSpace(Notas(0).Disc13doCabecalho)
             End Get
         End Property
 
         ReadOnly Property aMaisDe16Disciplinas As Boolean
             Get
-                Return Not String.IsNullOrWhiteSpace(Notas(0).Disc17doCabecalho)
+                Return Notas.Any AndAlso Not String.IsNullOrWhiteSpace(Notas(0).Disc17doCabecalho)
             End Get
         End Property
 

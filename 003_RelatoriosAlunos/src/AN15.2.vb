@@ -65,17 +65,15 @@ Partial Public Class AN15
         Public Property MostraEstatistica As Boolean
         Public ReadOnly Property aMaisDe6Disciplinas As Boolean
             Get
-                ' The headers are read from the first row only. An empty Notas throws
-                ' ArgumentOutOfRangeException here, so at least one row must be added before the
-                ' report reads this.
-                Return Not String.IsNullOrWhiteSpace(Notas(0).Disc6doCabecalho)
+                ' The headers are read from the first row only. An empty Notas gives False.
+                Return Notas.Any AndAlso Not String.IsNullOrWhiteSpace(Notas(0).Disc6doCabecalho)
             End Get
         End Property
         Public ReadOnly Property aMaisDe12Disciplinas As Boolean
             Get
                 ' True when the first row has a non-blank Disc11doCabecalho. Like the property
                 ' above, it fails when Notas is empty.
-                Return Not String.IsNullOrWhiteSpace(Notas(0).Disc11doCabecalho)
+                Return Notas.Any AndAlso Not String.IsNullOrWhiteSpace(Notas(0).Disc11doCabecalho)
             End Get
         End Property
         Public Property Legenda As String

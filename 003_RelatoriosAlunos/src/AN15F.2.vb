@@ -134,21 +134,21 @@ Partial Public Class AN15F
 
         Public ReadOnly Property aMaisDe5Disciplinas As Boolean
             Get
-                ' These flags read only the first row, so Notas must hold at least one row, or the
-                ' indexing throws. Text that is only whitespace counts as no heading.
-                Return Not String.IsNullOrWhiteSpace(Notas(0).Disc5doCabecalho)
+                ' These flags read only the first row; an empty Notas gives False. Text that is only
+                ' whitespace counts as no heading.
+                Return Notas.Any AndAlso Not String.IsNullOrWhiteSpace(Notas(0).Disc5doCabecalho)
             End Get
         End Property
         Public ReadOnly Property aMaisDe9Disciplinas As Boolean
             Get
                 ' The same first-row rule applies here, using the ninth heading.
-                Return Not String.IsNullOrWhiteSpace(Notas(0).Disc9doCabecalho)
+                Return Notas.Any AndAlso Not String.IsNullOrWhiteSpace(Notas(0).Disc9doCabecalho)
             End Get
         End Property
         Public ReadOnly Property aMaisDe13Disciplinas As Boolean
             Get
                 ' The same first-row rule applies here, using the thirteenth heading.
-                Return Not String.IsNullOrWhiteSpace(Notas(0).Disc13doCabecalho)
+                Return Notas.Any AndAlso Not String.IsNullOrWhiteSpace(Notas(0).Disc13doCabecalho)
             End Get
         End Property
         Public Property Legenda As String

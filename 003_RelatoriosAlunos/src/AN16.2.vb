@@ -187,7 +187,7 @@ Partial Public Class AN16
             Get
                 ' Reads the first row, so Notas must hold at least one item or this throws; it is
                 ' True only when that row's Disc9doCabecalho is non-blank.
-                Return If(String.IsNullOrWhiteSpace(Notas(0).Disc9doCabecalho), False, True)
+                Return If(Notas.Count = 0 OrElse String.IsNullOrWhiteSpace(Notas(0).Disc9doCabecalho), False, True)
             End Get
         End Property
 

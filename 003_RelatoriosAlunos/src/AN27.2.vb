@@ -130,10 +130,10 @@ Partial Public Class AN27
         Public Property MostraEstatistica As Boolean = False
         Public ReadOnly Property aMaisDe10Disciplinas As Boolean
             Get
-                ' Needs at least one row in Notas, since an empty list makes the index throw. Only
+                ' An empty Notas gives False. Only
                 ' the first row's ninth subject header is checked, and it counts when it is not
                 ' blank.
-                Return Not String.IsNullOrWhiteSpace(Notas(0).Disc9doCabecalho)
+                Return Notas.Any AndAlso Not String.IsNullOrWhiteSpace(Notas(0).Disc9doCabecalho)
             End Get
         End Property
         Public Property Legenda As String

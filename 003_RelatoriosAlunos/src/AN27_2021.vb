@@ -127,12 +127,11 @@ Partial Public Class AN27_2021
 
     ''' <summary>
     ''' Reads only the first row's header, so header slots on later rows are ignored. A
-    ''' whitespace-only header counts as absent. With an empty Notas list, Notas(0) throws
-    ''' ArgumentOutOfRangeException, so at least one row must be added before the report reads this.
+    ''' whitespace-only header counts as absent. With an empty Notas list, this is False.
     ''' </summary>
     Public ReadOnly Property aMaisDe5Disciplinas As Boolean
         Get
-            Return Not String.IsNullOrWhiteSpace(Notas(0).Disc6doCabecalho)
+            Return Notas.Any AndAlso Not String.IsNullOrWhiteSpace(Notas(0).Disc6doCabecalho)
         End Get
     End Property
 
@@ -142,7 +141,7 @@ Partial Public Class AN27_2021
     ''' </summary>
     Public ReadOnly Property aMaisDe10Disciplinas As Boolean
         Get
-            Return Not String.IsNullOrWhiteSpace(Notas(0).Disc11doCabecalho)
+            Return Notas.Any AndAlso Not String.IsNullOrWhiteSpace(Notas(0).Disc11doCabecalho)
         End Get
     End Property
 
@@ -151,7 +150,7 @@ Partial Public Class AN27_2021
     ''' </summary>
     Public ReadOnly Property aMaisDe15Disciplinas As Boolean
         Get
-            Return Not String.IsNullOrWhiteSpace(Notas(0).Disc16doCabecalho)
+            Return Notas.Any AndAlso Not String.IsNullOrWhiteSpace(Notas(0).Disc16doCabecalho)
         End Get
     End Property
 

@@ -126,13 +126,12 @@ Partial Public Class AN27_2025
         Public Property MostraEstatistica As Boolean
         ''' <summary>
         ''' True when the first row names a sixth subject header. Only Notas(0) is read, so headers
-        ''' on later rows are ignored here. With no rows, Notas(0) throws
-        ''' ArgumentOutOfRangeException, so at least one row must be added before the report reads
-        ''' this. A header made only of spaces counts as absent.
+        ''' on later rows are ignored here. With no rows, this is False. A header made only of spaces
+        ''' counts as absent.
         ''' </summary>
         Public ReadOnly Property aMaisDe5Disciplinas As Boolean
             Get
-                Return If(String.IsNullOrWhiteSpace(Notas(0).Disc6doCabecalho), False, True)
+                Return If(Notas.Count = 0 OrElse String.IsNullOrWhiteSpace(Notas(0).Disc6doCabecalho), False, True)
             End Get
         End Property
         ''' <summary>
@@ -141,7 +140,7 @@ Partial Public Class AN27_2025
         ''' </summary>
         Public ReadOnly Property aMaisDe10Disciplinas As Boolean
             Get
-                Return If(String.IsNullOrWhiteSpace(Notas(0).Disc11doCabecalho), False, True)
+                Return If(Notas.Count = 0 OrElse String.IsNullOrWhiteSpace(Notas(0).Disc11doCabecalho), False, True)
             End Get
         End Property
         ''' <summary>
@@ -149,7 +148,7 @@ Partial Public Class AN27_2025
         ''' </summary>
         Public ReadOnly Property aMaisDe15Disciplinas As Boolean
             Get
-                Return If(String.IsNullOrWhiteSpace(Notas(0).Disc16doCabecalho), False, True)
+                Return If(Notas.Count = 0 OrElse String.IsNullOrWhiteSpace(Notas(0).Disc16doCabecalho), False, True)
             End Get
         End Property
         Public Property Legenda As String
