@@ -184,6 +184,25 @@ Public Class RulesTests
         Assert.DoesNotContain("«outro»", texto)
     End Sub
 
+    ' A pauta of a class with no students yet prints its header: the flags of its later subject
+    ' tables (aMaisDe#Disciplinas) read no first row then.
+    <Theory>
+    <InlineData(GetType(AN11))>
+    <InlineData(GetType(AN11_2021))>
+    <InlineData(GetType(AN11_2025))>
+    <InlineData(GetType(AN15))>
+    <InlineData(GetType(AN15F))>
+    <InlineData(GetType(AN16))>
+    <InlineData(GetType(AN27))>
+    <InlineData(GetType(AN27_2021))>
+    <InlineData(GetType(AN27_2025))>
+    Public Sub ANPautaWithNoStudentsPrintsItsHeader(tipo As Type)
+        Dim ctor = tipo.GetConstructors().OrderByDescending(Function(c) c.GetParameters().Length).First()
+        Dim rel = DirectCast(ctor.Invoke(ctor.GetParameters().Select(Function(p) If(p.ParameterType Is GetType(String), CObj("«cabecalho»"), Activator.CreateInstance(p.ParameterType))).ToArray()), Report)
+        tipo.GetMethod("SetToReport", Type.EmptyTypes).Invoke(rel, Nothing)
+        Assert.Contains("«cabecalho»", TextRendering.Render(rel))
+    End Sub
+
     <Fact>
     Public Sub EB216TimetablePrintsEachLesson()
         Dim relatorio As New EB216.RelatorioEB216()
@@ -293,6 +312,37 @@ Public Class RulesTests
             Assert.Equal(mostra, TextRendering.Render(relatorio).Contains("[8.º ano]"))
         Next
         Assert.Equal(mostra, TextRendering.Render(ae017).Contains("[escola]"))
+    End Sub
+
+    ' EB007 marks the pupil's answer to a change of school: Sim when MudarDeEscola, Não otherwise.
+    <Theory>
+    <InlineData(True)>
+    <InlineData(False)>
+    Public Sub EB007MarksTheAnswerToAChangeOfSchool(mudar As Boolean)
+        Dim rel As New EB007()
+        rel.SetFormula(New EB007.Formula With {.MudarDeEscola = mudar})
+        Assert.Equal(CObj(mudar), rel.Items.Find("chkMudarEscola_Sim", True).Cast(Of CheckBox)().Single().Value)
+        Assert.Equal(CObj(Not mudar), rel.Items.Find("chkMudarEscola_Nao", True).Cast(Of CheckBox)().Single().Value)
+    End Sub
+
+    ' AN22's form prints the mother's employment status, as it prints the father's.
+    <Fact>
+    Public Sub AN22PrintsTheMothersEmploymentStatus()
+        Dim rel As New AN22.Relatorio(New AN22.Construtor With {.SituacaoEmpregoPai = "«pai»", .SituacaoEmpregoMae = "«mae»"})
+        Dim texto = TextRendering.Render(rel)
+        Assert.Contains("«pai»", texto)
+        Assert.Contains("«mae»", texto)
+    End Sub
+
+    ' Every CEF002 diploma of a class prints the school's name, not only the first.
+    <Fact>
+    Public Sub CEF002PrintsTheSchoolOnEveryDiploma()
+        Global.Relatorios.Common.DadosComuns.Escola.Nome = "Escola Básica de Teste"
+        Dim rel As New CEF002.Relatorio(New CEF002.Construtor())
+        rel.AddSource({New CEF002.Formula With {.NomeAluno = "«ana»"}, New CEF002.Formula With {.NomeAluno = "«rui»"}})
+        rel.SetToReport()
+        Dim texto = TextRendering.Render(rel)
+        Assert.Equal(2, (texto.Length - texto.Replace("Escola Básica de Teste", "").Length) \ "Escola Básica de Teste".Length)
     End Sub
 
     ' Every text of the enrolment form prints, once: EBBM00 through SetFormula (which joins the phone
