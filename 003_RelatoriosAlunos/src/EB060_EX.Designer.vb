@@ -680,7 +680,7 @@ Namespace Relatorios.Alunos
             '
             'GroupFooterSection3
             '
-            formattingRule6.Filters.Add(New Telerik.Reporting.Filter("= Fields.Data.SinteseDescritiva", CType(11, Telerik.Reporting.FilterOperator), ""))
+            formattingRule6.Filters.Add(New Telerik.Reporting.Filter("= Fields.Data.SinteseDescritiva", Telerik.Reporting.FilterOperator.Equal, ""))
             formattingRule6.Style.Visible = False
             Me.GroupFooterSection3.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule6})
             Me.GroupFooterSection3.Height = Telerik.Reporting.Drawing.Unit.Cm(0.567708432674408R)
