@@ -65,7 +65,7 @@ Partial Public Class EBBM00_1px
             <ComponentModel.Description("S-Acompanhado")> MostraAutorizacaoSaidaEscolaAcompanhado
             <ComponentModel.Description("O-Boletim de vacinas")> MostraBoletimVacinasAtualizado
             <ComponentModel.Description("O-Ensino articulado")> MostraEnsinoArticulado
-            <ComponentModel.Description("E-Ensino articulado")> MostraAEC
+            <ComponentModel.Description("E-Atividades de enriquecimento curricular")> MostraAEC
             <ComponentModel.Description("E-Oferta de escola")> MostraOfertaEscola
             <ComponentModel.Description("E-Opções LE II")> MostraOpcaoLEII
             <ComponentModel.Description("E-Opções de curso")> MostraOpcaoCursoEDisciplinas
