@@ -150,7 +150,7 @@ Partial Class EB231
         group4.Name = "grpOutrosDados"
         Me.Groups.AddRange(New Telerik.Reporting.Group() {group1, group2, group3, group4})
         Me.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.grpHeaderIdentificacaoAluno, Me.grpHeaderEE, Me.grpHeaderFiliacao, Me.grpHeaderOutrosDados, Me.pageHeaderSection1, Me.pageFooterSection1})
-        Me.Name = "RelatorioEB131"
+        Me.Name = "RelatorioEB231"
         Me.PageSettings.Margins = New Telerik.Reporting.Drawing.MarginsU(Telerik.Reporting.Drawing.Unit.Mm(10.0R), Telerik.Reporting.Drawing.Unit.Mm(10.0R), Telerik.Reporting.Drawing.Unit.Mm(0R), Telerik.Reporting.Drawing.Unit.Mm(0R))
         Me.PageSettings.PaperKind = System.Drawing.Printing.PaperKind.A4
         Me.Style.BackgroundColor = System.Drawing.Color.White
