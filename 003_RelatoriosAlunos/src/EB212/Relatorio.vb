@@ -381,7 +381,7 @@ Public Class Relatorio
         '
         Me.DataSource = Me.ObjectDataSource1
         Me.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.pageHeaderSection1, Me.detail, Me.pageFooterSection1, Me.ReportHeaderSection1})
-        Me.Name = "RelatorioEB131"
+        Me.Name = "RelatorioEB212"
         Me.PageSettings.Margins = New Telerik.Reporting.Drawing.MarginsU(Telerik.Reporting.Drawing.Unit.Mm(10R), Telerik.Reporting.Drawing.Unit.Mm(10R), Telerik.Reporting.Drawing.Unit.Mm(0R), Telerik.Reporting.Drawing.Unit.Mm(0R))
         Me.PageSettings.PaperKind = System.Drawing.Printing.PaperKind.A4
         Me.Style.BackgroundColor = System.Drawing.Color.White
