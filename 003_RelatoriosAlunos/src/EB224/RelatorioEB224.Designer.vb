@@ -907,7 +907,7 @@ Partial Class RelatorioEB224
         Group2.Name = "group5"
         Me.Groups.AddRange(New Telerik.Reporting.Group() {Group1, Group2})
         Me.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.groupHeaderSection, Me.groupFooterSection, Me.groupHeaderSection1, Me.groupFooterSection1, Me.pageHeaderSection1, Me.pageFooterSection1})
-        Me.Name = "RelatorioEB196"
+        Me.Name = "RelatorioEB224"
         Me.PageSettings.Landscape = True
         Me.PageSettings.Margins = New Telerik.Reporting.Drawing.MarginsU(Telerik.Reporting.Drawing.Unit.Mm(10.0R), Telerik.Reporting.Drawing.Unit.Mm(10.0R), Telerik.Reporting.Drawing.Unit.Mm(0.0R), Telerik.Reporting.Drawing.Unit.Mm(0.0R))
         Me.PageSettings.PaperKind = System.Drawing.Printing.PaperKind.A4
