@@ -98,6 +98,15 @@ Public Class RulesTests
         Assert.Equal("2.5", Relatorios.Alunos.EB047.Relatorio.GetValue(2.5).Replace(",", "."))
     End Sub
 
+    ' A day's value goes under the heading of its day, past a column left without a heading.
+    <Fact>
+    Public Sub EB085ShowsAValueUnderItsDayPastABlankHeading()
+        Dim rel As New EB085(New EB085.Construtor())
+        rel.SetCabecalhoDaTabela(New EB085.CabecalhoDias With {.Dia1 = "Seg.3", .Dia3 = "Qua.5"})
+        Assert.Equal("2", EB085.GetValue(2, 5))
+        Assert.Equal("", EB085.GetValue(2, 9))
+    End Sub
+
     <Fact>
     Public Sub AN06PrintsTheSeventhSubjectTableOnlyWhenAStudentHasItsMarks()
         Dim formula As New Relatorios.Alunos.AN06.Formula()
