@@ -31,7 +31,7 @@ Partial Public Class Relatorio
         Me.TextBox19.Style.Padding.Right = Telerik.Reporting.Drawing.Unit.Point(0.0R)
         Me.TextBox19.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.TextBox19.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
-        Me.TextBox19.Value = "AV"
+        Me.TextBox19.Value = "AL"
         '
         'TextBox154
         '
