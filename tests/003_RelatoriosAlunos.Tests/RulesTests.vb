@@ -471,4 +471,18 @@ Public Class RulesTests
         Assert.Contains("«CFD1»", texto)
         Assert.Equal(mostra, texto.Contains("«CFD10»"))
     End Sub
+
+    <Theory>
+    <InlineData("", False)>
+    <InlineData("7", True)>
+    Public Sub S23aPrintsTheThirdYearsExamsTheFourthToSixthYearsWithASixthAndTheSeventhOnlyWithASeventh(ano7 As String, mostra As Boolean)
+        Dim relatorio As New Relatorios.Alunos.S23a.Relatorio()
+        Dim item As New Relatorios.Alunos.S23a.Formula With {.Ano4_Ano = "4", .Ano6_Ano = "6", .Ano7_Ano = ano7}
+        item.Disciplinas.Add(New Relatorios.Alunos.S23a.Formula.Disciplina With {.Disciplina = "Português", .Ano3_1f = "«E3»", .Ano6_cfd = "«CFD6»", .Ano7_1p = "«P7»"})
+        relatorio.SetToReport(item)
+        Dim texto = TextRendering.Render(relatorio)
+        Assert.Contains("«E3»", texto)
+        Assert.Contains("«CFD6»", texto)
+        Assert.Equal(mostra, texto.Contains("«P7»"))
+    End Sub
 End Class
