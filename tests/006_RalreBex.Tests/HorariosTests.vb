@@ -31,7 +31,7 @@ Public Class HorariosTests
         Dim h As New HorariosRelacionadosComTurmasInexistentes()
 
         Assert.Equal({40, 55}, h.ListarNomesHorariosOrfaos().Keys.ToArray())
-        Assert.Equal("Horário 1", h.ListarNomesHorariosOrfaos()(55))
+        Assert.Equal({"Horário 0", "Horário 1"}, h.ListarNomesHorariosOrfaos().Values.ToArray())
         Assert.True(h.ListarSeHaCasos())
         h.ApagarCasos("teste", "127.0.0.1")
 

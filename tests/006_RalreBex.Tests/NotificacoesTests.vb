@@ -89,6 +89,19 @@ Public Class NotificacoesTests
         Assert.Contains("1111: 15.5 » 15.3", Assert.Single(bd.Emails()))
     End Sub
 
+    ''' <summary>Nine grades summing 139 (15.4) and discipline 1006 with 16: the weighted 15.3 would lower the average.</summary>
+    <Fact>
+    Public Sub NotificaMediasDiferentes_ANovaRegraNaoBaixaAMedia()
+        Dim bd As New Bd(Matriculas)
+        Dim notas = {19, 15, 15, 15, 15, 15, 15, 15, 15}
+        For i = 0 To notas.Length - 1
+            bd.X("insert into D_HabilitacoesSecundarioNotas (FK_HabilitacoesSecundario, FK_Disciplina, FK_GrupoOpcaoDisciplinar, FK_TipoDisciplina, NotaFinal) values (1, " & (i + 100) & ", 0, " & {1, 1, 1, 2, 3, 4, 4, 5, 6}(i) & ", '" & notas(i) & "')")
+        Next
+        bd.X("insert into D_HabilitacoesSecundarioNotas (FK_HabilitacoesSecundario, FK_Disciplina, FK_GrupoOpcaoDisciplinar, FK_TipoDisciplina, NotaFinal) values (1, 1006, 0, 7, '16')")
+
+        Assert.Equal(15.4, New RalreBex.NotificaMediasDiferentes().CalculaMediasCientificoNew(1))
+    End Sub
+
     <Fact>
     Public Sub NotificaMediasDiferentes_MenosDeNoveDisciplinasDaZero()
         Dim bd As New Bd(Matriculas)

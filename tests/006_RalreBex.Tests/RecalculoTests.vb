@@ -42,7 +42,9 @@ Public Class RecalculoTests
 
         Assert.Contains("""Designacao"":""C""", Json(bd, "DataWareHouse#2023"))
         Assert.Equal({"DataWareHouse#2023", "EstatisticaProfissional#2022"}, bd.Q("select id from Ficheiros order by id").Distinct(Of String)("id"))
-        Assert.Contains("Termina tarefa", String.Join("|", bd.Q("select Descricao from D_Log").Distinct(Of String)("Descricao")))
+        Dim log = String.Join("|", bd.Q("select Descricao from D_Log").Distinct(Of String)("Descricao"))
+        Assert.Contains("Termina tarefa", log)
+        Assert.DoesNotContain(bd.Ligacao, log)
     End Sub
 
     <Fact>
@@ -74,6 +76,24 @@ Public Class RecalculoTests
 
         Assert.Equal(0, bd.Q("select count(*) from D_Log").FirstCell(-1))
         Assert.Equal("60 60 ana", String.Join(" ", bd.Q("select count(*), count(distinct Tipo), max(CreatedBy) from Log where CreatedOn = '2020-01-01 10:00:00' and ArquivadoEm is not null and Observacoes = ''").Rows(0).ItemArray))
+    End Sub
+
+    ''' <summary>A recent log written first, then 60 old ones and an undated "already sent" marker: only the old ones move.</summary>
+    <Fact>
+    Public Sub SendOldLogs_MoveSoOsAntigosQualquerQueSejaAOrdem()
+        Dim bd As New Bd("create table Log (PK_Log integer primary key, IP text, Tipo text, Descricao text, Ficheiro blob, NomeFicheiro text, CreatedOn datetime, CreatedBy text, ArquivadoEm datetime, Observacoes text)")
+        bd.X("insert into D_Log (Tipo, CreatedOn) values ('recente', datetime('now', '-3 days'))")
+        For i = 1 To 60
+            bd.X("insert into D_Log (Tipo, CreatedOn) values ('antigo" & i & "', '2020-01-01 10:00:00')")
+        Next
+        bd.X("insert into D_Log (Tipo) values ('marca')")
+        Dim tarefa As New RalreBex.SendOldLogsToArchiveDataBase()
+        tarefa.SetupDataConnections(bd.Ligacoes())
+
+        tarefa.Run()
+
+        Assert.Equal({"marca", "recente"}, bd.Q("select Tipo from D_Log order by Tipo").Distinct(Of String)("Tipo"))
+        Assert.Equal(60, bd.Q("select count(*) from Log").FirstCell(0))
     End Sub
 
     Private Shared ReadOnly Aulas As String() = {Ficheiros, AnoLectivo, HorariosTests.Horario, HorariosTests.Turma, NotificacoesTests.Escola,
@@ -123,6 +143,21 @@ Public Class RecalculoTests
         Assert.Contains("""dSource"":{""%"":25}", Json(bd, "CumprimentoDePrevistasProfessor#2024"))
     End Sub
 
+    ''' <summary>Class 2, directed by teacher 8, plans 5 lessons in the 1st period for the class itself; its one summary there is of offer 9.</summary>
+    <Fact>
+    Public Sub RecalcularCumprimentoDasPrevistas_AsPrevistasDaTurmaContamOsSumariosDaTurma()
+        Dim bd = Oferta("insert into M_Turma (PK_Turma, AnoLectivo, FK_Ano, Designacao, FK_ProfessorDirectorTurma, Previstas1P, Previstas2P, Previstas3P) values (2, 2024, 8, 'B', 8, 5, 0, 0)",
+                        "insert into P_ProfessorSumario (PK_ProfessorSumario, FK_Turma, FK_Disciplina, FK_OfertaTurno, DataSumario, HoraInicio) values (7, 2, 13, 9, '2024-10-07', '08:30')",
+                        "insert into P_ProfessorPresenteSumario values (7, 7, 8)")
+        Dim tarefa As New RalreBex.RecalcularCumprimentoDasPrevistas()
+        tarefa.SetupDataConnections(bd.Ligacoes())
+
+        tarefa.Run()
+
+        Assert.Contains("""dataSource"":{""%"":24}", Json(bd, "CumprimentoDePrevistas#2024"))
+        Assert.EndsWith("""dSource"":{""%"":20}}}", Json(bd, "CumprimentoDePrevistasProfessor#2024"))
+    End Sub
+
     <Fact>
     Public Sub RecalcularCumprimentoDasPrevistas_EmSemestresContaTodasAsAulas()
         Dim bd = Oferta("update D_Escola set UsaSemestres = 1, AnoInicialSemestres = 2020")
@@ -132,6 +167,8 @@ Public Class RecalculoTests
         tarefa.Run()
 
         Assert.Contains("""dataSource"":{""%"":37.5}", Json(bd, "CumprimentoDePrevistas#2024"))
+        ' Teacher 7 directs no class, so nothing is planned for him: his percentages are 0, not infinite.
+        Assert.DoesNotContain("Infinity", Json(bd, "CumprimentoDePrevistasProfessor#2024"))
     End Sub
 
     <Fact>

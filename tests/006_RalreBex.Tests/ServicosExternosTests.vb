@@ -64,22 +64,26 @@ Public Class ServicosExternosTests
 
     ''' <summary>
     ''' The products list joins D_Armazem to (P_Produto join P_ProdutoConfiguracao), as SQL Server reads the nested
-    ''' joins: only milk, configured for a warehouse's sector other than 20, is synchronised.
+    ''' joins: only milk, configured for a warehouse's sector other than 20, is synchronised. It goes to accounting only
+    ''' when the school uses accounting and its database answers.
     ''' </summary>
-    <Fact>
-    Public Sub SincronizacaoSige_SincronizaOsProdutosDosArmazens()
+    <Theory>
+    <InlineData(0, True)>
+    <InlineData(1, False)>
+    Public Sub SincronizacaoSige_SincronizaOsProdutosDosArmazens(usaContabilidade As Integer, ligacaoContabilidade As Boolean)
         Dim bd As New Bd(Sase.Concat({"create table D_Armazem (PK_Armazem integer primary key, FK_Setor int)", "create table D_AnoLectivo (PK_AnoLectivo integer primary key, Ano int, Activo int)"}).ToArray())
+        If Not ligacaoContabilidade Then SQL.SetConnectionString(BdItem.Sage, "")
         bd.X("insert into D_AnoLectivo values (1, 2024, 1)", "insert into D_Armazem values (1, 3)", "insert into D_Armazem values (2, 20)",
              "insert into P_Produto values (1, 'Leite', 77)", "insert into P_Produto values (2, 'Pão', 78)", "insert into P_Produto values (3, 'Sumo', 79)",
              "insert into P_ProdutoConfiguracao values (6, 1, 3)", "insert into P_ProdutoConfiguracao values (7, 2, 20)", "insert into P_ProdutoConfiguracao values (8, 3, 4)")
         File.WriteAllLines(Path.Combine(bd.Directorio, "saidas.csv"), {"77;2024-10-02;2.5;GS 2", "78;2024-10-02;9;GS 3", "79;2024-10-03;1;GS 4"})
         Using servidor As New WebServicesStandIn.Sige3(PortaLivre(), bd.Directorio)
-            bd.X("insert into D_Configuracao values (1, '" & servidor.Url & "', 0)")
+            bd.X("insert into D_Configuracao values (1, '" & servidor.Url & "', " & usaContabilidade & ")")
 
             Call New RalreBex.SincronizacaoSigeExistencias().Run("ana", "ana (127.0.0.1)", New ProgressReporter())
         End Using
 
-        Assert.Equal({"6 GS 2"}, bd.Q("select FK_ProdutoConfiguracao || ' ' || Documento from P_ProdutoSaida").Distinct(Of String)())
+        Assert.Equal({"6 GS 2 0"}, bd.Q("select FK_ProdutoConfiguracao || ' ' || Documento || ' ' || ComunicarContabilidade from P_ProdutoSaida").Distinct(Of String)())
     End Sub
 
     <Fact>
