@@ -50,6 +50,9 @@ Public Class AfterUpdateTests
         Assert.Contains("999999999", x.Descendants("basicHttpBinding").Single().ToString())
         Assert.Empty(x.Descendants("machineKey"))
         Assert.Equal("600", x.Descendants("httpRuntime").Single().@executionTimeout)
+        ' maxRequestLength is in kilobytes (at most 2097151): the 100000000 bytes that IIS is given.
+        Assert.Equal("97656", x.Descendants("httpRuntime").Single().@maxRequestLength)
+        Assert.Single(x.Root.Elements("system.webServer"))
         Assert.Equal({"SubSonicProviderContabilidade", "SubSonicProvider"}, x.Descendants("providers").Elements().Select(Function(e) e.@name))
         Dim contab = x.Descendants("connectionStrings").Elements().Single(Function(e) e.@name = "ContabilidadeCnnStr")
         Assert.Contains("Database=GalmelioContabilidade", contab.@connectionString)
@@ -107,6 +110,16 @@ Public Class AfterUpdateTests
         v18.Run(path)
         Dim added = XDocument.Load(path).Descendants("connectionStrings").Elements().Last()
         Assert.Equal("Data Source=.\SQLEXPRESS; Database=GalmelioContabilidade; Integrated Security=true;", added.@connectionString)
+        Assert.Equal(18, VersionHelper.GetVersion(path))
+    End Sub
+
+    <Fact>
+    Public Sub ContabilidadeConnectionFollowsTheStaffDatabaseAfterAClear()
+        Dim path = NewConfig(Config.Replace("<connectionStrings>", "<connectionStrings><clear />").Replace("Database=InovarPessoal", "Initial Catalog=InovarPessoal"))
+        Dim v18 As IUpdate = New v18_CreateContabilidadeConnectionStr()
+        v18.Run(path)
+        Dim added = XDocument.Load(path).Descendants("connectionStrings").Elements().Last()
+        Assert.Contains("Initial Catalog=GalmelioContabilidade;", added.@connectionString, StringComparison.OrdinalIgnoreCase)
         Assert.Equal(18, VersionHelper.GetVersion(path))
     End Sub
 End Class
