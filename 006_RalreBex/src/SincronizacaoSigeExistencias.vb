@@ -40,6 +40,7 @@ Public Class SincronizacaoSigeExistencias
 
             Dim sige3service As New GalmelioServices.SASE.Sige3Service()
             Dim checkSige As Tuple(Of Boolean, String) = sige3service.CheckExisteLigacaoSige3(wsSigeClient)
+            If checkSige.Item1 Then wsSigeClient.Close() Else wsSigeClient.Abort()
             ' A failed connection check is logged but not e-mailed or rethrown.
             If checkSige.Item1 = False Then
                 Dim smsg As String = "Não foi possível Ligar ao WebService."
@@ -98,12 +99,15 @@ Public Class SincronizacaoSigeExistencias
 				PBar.ReportProgress(cntProd, "", msgProg)
 			End If
 
+			Dim wsSigeClient As GalmelioServices.Sige3ws36.SIGE3WebServiceSoapClient = Nothing
 			Try
 				Dim sige3wsconn As New GalmelioServices.SIGE3WebServiceConn.Sige3Connection()
-				Dim wsSigeClient As GalmelioServices.Sige3ws36.SIGE3WebServiceSoapClient = sige3wsconn.OpenConnection(url)
+				wsSigeClient = sige3wsconn.OpenConnection(url)
 				' Only the date parts are sent, so the range covers whole days.
 				sige3service.SincronizeSaidaProdutoSige3_37(pSASE.IDProduto, dtInicio.Date, dtFim.Date, wsSigeClient, Utilizador, False, usaContablidade, UtilizadorLOG)
+				wsSigeClient.Close()
 			Catch ex As Exception
+				If wsSigeClient IsNot Nothing Then wsSigeClient.Abort()
 				lServ.SaveLog("ERRO SINCRONIZAÇÃO SIGE UPDATER - PRODUTO", pSASE.IDProduto, "", ex.ToString(), DateTime.Now.Year, "", UtilizadorLOG)
 			End Try
 
