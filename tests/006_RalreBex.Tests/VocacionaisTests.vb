@@ -69,4 +69,15 @@ Public Class VocacionaisTests
         ' The enrolment has no line in the new offer yet, so its module line and absence point at line 0.
         Assert.Equal(0, bd.Q("select FK_LinhaMatricula from M_MatriculaFalta").FirstCell(-1))
     End Sub
+
+    ''' <summary>A course that starts in 2016 and has no end year still gets the practice in its classes of 2016.</summary>
+    <Fact>
+    Public Sub MoverModulos_CursoDepoisDe2014SemAnoFinalTemAPraticaNasTurmas()
+        Dim bd = Cursos()
+        bd.X("update C_Curso set AnoLectivoInicio = 2016, AnoLectivoFim = 0 where PK_Curso = 2", "update M_Turma set AnoLectivo = 2016")
+
+        Call New RalreBex.CursosVocacionaisSemPraticaSimulada().MoverModulosParaPraticaSimulada({New GalmelioServices.DALDTOs.DTOModulo With {.Pk_MatrizModuloVocacional = 50, .Fk_MatrizCurricular = 5}}, 2, "teste", "")
+
+        Assert.Equal(1, bd.Q("select count(*) from M_OfertaCurricular join C_MatrizCurricular on PK_MatrizCurricular = FK_MatrizCurricular where FK_Turma = 1 and FK_Disciplina = 581").FirstCell(0))
+    End Sub
 End Class
