@@ -41,7 +41,7 @@ Partial Public Class P52
         txtLocalidadeEscola.Value = dados.LocalidadeEscola
         ' Only the class name goes inside the coloured span, so the "Turma:" label keeps the
         ' default colour.
-        htmlTurma.Value = "Turma: " & "<span style='color: #000080'>" & dados.NomeTurma & "</span>"
+        htmlTurma.Value = "Turma: " & "<span style='color: #000080'>" & Utils.ToHtml(dados.NomeTurma) & "</span>"
 
         ' TituloRelatorio is appended with no separator, so any space before it has to come from
         ' the value itself.
