@@ -60,7 +60,7 @@ Partial Public Class P110_2022_UFCD
         txtCargoDirecao.Value = dados.CargoDireccao
         txtTitutoDT.Value = dados.TituloDT
         ' The span colours only the class name. The "Turma:" label keeps the default colour.
-        txtTurma.Value = String.Format("Turma: <span style=""color: #000080"">{0}</span>", dados.NomeTurma)
+        txtTurma.Value = String.Format("Turma: <span style=""color: #000080"">{0}</span>", Utils.ToHtml(dados.NomeTurma))
 
         ' This only hides the lines. When the flag is True they keep their designer visibility.
         If (Not dados.MostraLicenciamento) Then
