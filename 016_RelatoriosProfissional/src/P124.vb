@@ -10,7 +10,7 @@ Partial Public Class P124
 
         txtAnoLetivo.Value = "Ano Letivo {0}".FormatWith(dados.AnoLetivo)
         txtNomeCursoAnoInicioFim.Value = "{0} - {1}".FormatWith(dados.NomeCurso, dados.AnoInicioFim)
-        HtmlTextBoxTurma.Value = String.Format("Turma: <span style='color: #000080'>{0}</span>", dados.NomeTurma)
+        HtmlTextBoxTurma.Value = String.Format("Turma: <span style='color: #000080'>{0}</span>", Utils.ToHtml(dados.NomeTurma))
         txtNomeMod.Value = "Mod. " & dados.NomeMod
 
     End Sub
