@@ -42,7 +42,7 @@ Partial Public Class P110_2022
 
         ' txtTurma is an HtmlTextBox, so the span is rendered and only the class name appears in
         ' colour after the "Turma:" label.
-        txtTurma.Value = String.Format("Turma: <span style=""color: #000080"">{0}</span>", dados.NomeTurma)
+        txtTurma.Value = String.Format("Turma: <span style=""color: #000080"">{0}</span>", Utils.ToHtml(dados.NomeTurma))
 
         ' The two licensing fields are only hidden when MostraLicenciamento is False; otherwise
         ' they keep their designer visibility.
