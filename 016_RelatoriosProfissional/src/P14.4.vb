@@ -33,7 +33,7 @@ Partial Public Class P14
         Me.txtPeriodo.Value = dados.Periodo
         Me.txtNomeMod.Value = dados.NomeMod
         ' Only the class name takes the colour; the "Turma: " label keeps the box's own style.
-        Me.htmlTurma.Value = "Turma: <span style='color: #000080'>" & dados.NomeTurma & "</span>"
+        Me.htmlTurma.Value = "Turma: <span style='color: #000080'>" & Utils.ToHtml(dados.NomeTurma) & "</span>"
 
         ' The legend goes to all three legend boxes because the visible panel is only chosen
         ' later, from tp.
