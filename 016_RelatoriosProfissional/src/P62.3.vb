@@ -27,7 +27,7 @@ Partial Public Class P62
         txtAnoLetivo.Value = dados.AnoLetivo
         txtNomeCursoAnoInicioFim.Value = "{0} - {1}".FormatWith(dados.NomeCurso, dados.AnoInicioFim)
 
-        txtNomeTurma.Value = "<p style='text-align: right'>Turma: <span style='color: #000080'>" + dados.NomeTurma + "</span></p>"
+        txtNomeTurma.Value = "<p style='text-align: right'>Turma: <span style='color: #000080'>" + Utils.ToHtml(dados.NomeTurma) + "</span></p>"
 
         txtCargoDireccao.Value = dados.CargoDireccao
         txtNomeDireccao.Value = dados.NomeDireccao
