@@ -17,7 +17,7 @@ Partial Public Class P37
         Me.txtNomeCursoAnoInicioFim.Value = "{0} - {1}".FormatWith(dados.NomeCurso, dados.AnoInicioFim)
         ' txtNomeTurma is an HtmlTextBox, so NomeTurma is rendered as markup inside the coloured
         ' span.
-        Me.txtNomeTurma.Value = String.Format("Turma: <span style=""color: #000080"">{0}</span>", dados.NomeTurma)
+        Me.txtNomeTurma.Value = String.Format("Turma: <span style=""color: #000080"">{0}</span>", Utils.ToHtml(dados.NomeTurma))
         Me.txtTitulo.Value = dados.Titulo
     End Sub
     ''' <summary>
