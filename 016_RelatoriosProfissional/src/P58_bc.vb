@@ -389,7 +389,7 @@ Public Class P58_bc
         '
         'Panel2
         '
-        FormattingRule1.Filters.Add(New Telerik.Reporting.Filter("IIF(PageNumber <> PageCount, True, False)", Telerik.Reporting.FilterOperator.Equal, "True"))
+        FormattingRule1.Filters.Add(New Telerik.Reporting.Filter("= IIF(PageNumber <> PageCount, True, False)", Telerik.Reporting.FilterOperator.Equal, "True"))
         FormattingRule1.Style.Visible = False
         Me.Panel2.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {FormattingRule1})
         Me.Panel2.Docking = Telerik.Reporting.DockingStyle.Bottom
