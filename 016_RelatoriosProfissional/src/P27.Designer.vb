@@ -737,7 +737,7 @@ Partial Class P27
         Group1.Sortings.Add(New Telerik.Reporting.Sorting("= Fields.Data", Telerik.Reporting.SortDirection.Asc))
         Me.Groups.AddRange(New Telerik.Reporting.Group() {Group1})
         Me.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.groupHeaderSection, Me.groupFooterSection, Me.pageHeaderSection1, Me.detail, Me.pageFooterSection1})
-        Me.Name = "P24"
+        Me.Name = "P27"
         Me.PageSettings.Margins = New Telerik.Reporting.Drawing.MarginsU(Telerik.Reporting.Drawing.Unit.Mm(10R), Telerik.Reporting.Drawing.Unit.Mm(10R), Telerik.Reporting.Drawing.Unit.Mm(0R), Telerik.Reporting.Drawing.Unit.Mm(0R))
         Me.PageSettings.PaperKind = System.Drawing.Printing.PaperKind.A4
         Me.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Top
