@@ -397,7 +397,7 @@ Partial Class P125_Moita
         Group1.Name = "group"
         Me.Groups.AddRange(New Telerik.Reporting.Group() {Group1})
         Me.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.groupHeaderSection, Me.groupFooterSection, Me.ReportHeaderSection1, Me.PageHeaderSection1, Me.ReportFooterSection1})
-        Me.Name = "P68"
+        Me.Name = "P125"
         Me.PageSettings.Margins = New Telerik.Reporting.Drawing.MarginsU(Telerik.Reporting.Drawing.Unit.Mm(10.0R), Telerik.Reporting.Drawing.Unit.Mm(10.0R), Telerik.Reporting.Drawing.Unit.Mm(0R), Telerik.Reporting.Drawing.Unit.Mm(0R))
         Me.PageSettings.PaperKind = System.Drawing.Printing.PaperKind.A4
         StyleRule1.Selectors.AddRange(New Telerik.Reporting.Drawing.ISelector() {New Telerik.Reporting.Drawing.TypeSelector(GetType(Telerik.Reporting.TextItemBase)), New Telerik.Reporting.Drawing.TypeSelector(GetType(Telerik.Reporting.HtmlTextBox))})
