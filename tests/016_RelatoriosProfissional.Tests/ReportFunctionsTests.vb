@@ -22,6 +22,8 @@ Public Class ReportFunctionsTests
             Assert.Equal("--", P16.DblToString(0))
             Assert.Equal("", P07_Professores_Turma.VerificaValorTurno("-1"))
             Assert.Equal("T2", P07_Professores_Turma.VerificaValorTurno("T2"))
+            ' A class with no training volume yet has a rate of 0, as the overall total does.
+            Assert.Equal("0.0", (New P43.Formula() With {.Total = 3}).percentag_faltas)
         Finally
             Thread.CurrentThread.CurrentCulture = culture
         End Try
@@ -80,6 +82,41 @@ Public Class ReportFunctionsTests
             Assert.Equal(campos.Select(Function(p) CDbl(p.GetValue(row))).OrderBy(Function(x) x), imprime(rpt.detail, {row}))
         Next
         Assert.Equal(campos.Select(Function(p) rows.Sum(Function(r) CDbl(p.GetValue(r)))).OrderBy(Function(x) x), imprime(rpt.groupFooterSection, rows))
+    End Sub
+
+    <Fact>
+    Public Sub P112_shows_each_students_absence_percentage()
+        Dim rpt As New P112.Relatorio(New P112.Relatorio.Construtor())
+        rpt.AddRow(New P112.Relatorio.Formula.FaltasModulosAluno() With {.Nome = "Ana", .PercentagemFaltas_Disc1 = 87})
+        rpt.SetToReport()
+        Dim text = Telerik.Reporting.TextRendering.Render(rpt)
+        Assert.Contains("87", text)
+        Assert.DoesNotContain("9.99", text)
+    End Sub
+
+    <Fact>
+    Public Sub P36b_shows_each_years_figures_in_their_own_column()
+        ' Each cell calls VerificaDados on a field of the row; it is worked out here as the renderer would.
+        Dim row As New P36b.Formula()
+        Dim campos = GetType(P36b.Formula).GetProperties().Where(Function(p) p.Name.Contains("Ano")).ToList()
+        campos.ForEach(Sub(p) p.SetValue(row, p.Name))
+        Dim rpt As New P36b(New P36b.Construtor())
+        rpt.AddSource({row})
+        Dim mostrados = Regex.Matches(Telerik.Reporting.TextRendering.Render(rpt), "VerificaDados\(Fields\.(\w+Ano\d)\)").Cast(Of Match)().
+            Select(Function(m) P36b.VerificaDados(CStr(GetType(P36b.Formula).GetProperty(m.Groups(1).Value).GetValue(row))))
+        Assert.Equal(campos.Select(Function(p) p.Name).OrderBy(Function(x) x), mostrados.OrderBy(Function(x) x))
+    End Sub
+
+    <Fact>
+    Public Sub P020_prints_the_birth_date_as_day_month_year_whatever_the_culture()
+        Dim culture = Thread.CurrentThread.CurrentCulture
+        Thread.CurrentThread.CurrentCulture = CultureInfo.InvariantCulture
+        Try
+            Dim rpt As New P020(New P020.Construtor() With {.NomeAluno = "Ana", .DataNascimento = New DateTime(2004, 3, 25)}, New P020.Configuracao())
+            Assert.Contains("nascido em 25/03/2004,", Telerik.Reporting.TextRendering.Render(rpt))
+        Finally
+            Thread.CurrentThread.CurrentCulture = culture
+        End Try
     End Sub
 
 End Class
