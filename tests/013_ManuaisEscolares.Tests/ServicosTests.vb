@@ -53,12 +53,15 @@ Public Class ServicosTests
     <Fact>
     Public Sub EmprestimoNumeraOsRegistosEMarcaACandidaturaAteNaoRestarNenhum()
         bd.X("insert into S_Candidatura (PK_Candidatura, FK_Aluno, AnoLectivo, EmprestimoLivros) values (2, 101, 2024, 0)")
-        Dim registos = {5, 0, 0}.Select(Function(n, i) New ManuaisAlunos(0, n, #9/10/2024#, Manual(10), "7B", 1, 12.5, False, #1/1/1900#, 2, 10 + (i Mod 2), False)).ToList()
+        Dim registos = {5, 0, 0}.Select(Function(n, i) New ManuaisAlunos(0, n, #9/10/2024#, Manual(10), "7B", 1, 12.5, False, #1/1/1900#, 2, 10 + (i Mod 2), i = 2)).ToList()
 
-        servico.SaveManuaisAlunos(registos, "ana")
+        ' New records are numbered after those in the list and those already stored.
+        servico.SaveManuaisAlunos(registos.Take(2).ToList(), "ana")
+        servico.SaveManuaisAlunos(registos.Skip(2).ToList(), "ana")
 
-        Assert.Equal({5, 1, 2}, registos.Select(Function(r) r.NRegisto))
-        Assert.Equal(5, servico.DevMaxNRegistoManualAluno(2))
+        Assert.Equal({5, 6, 7}, registos.Select(Function(r) r.NRegisto))
+        Assert.Equal(7, servico.DevMaxNRegistoManualAluno(2))
+        Assert.Equal({False, False, True}, bd.Q("select Bolsa from S_ManualEscolarAluno where FK_Candidatura = 2 order by NRegisto").Rows.Cast(Of DataRow)().Select(Function(r) CBool(r(0))))
         Assert.True(CBool(bd.Q("select EmprestimoLivros from S_Candidatura where PK_Candidatura = 2").Rows(0)(0)))
 
         servico.RetiraLigacaoAlunoManual(registos(0).IdManualAluno, True, 2)
