@@ -150,6 +150,34 @@ Public Class EcrasTests
     End Sub
 
     <Fact>
+    Public Sub ImportaUmXlsComUmaLinhaEmBrancoEOutraMaisLarga()
+        Dim xls = Path.Combine(bd.Directorio, "manuais.xls")
+        Dim livro As New NPOI.HSSF.UserModel.HSSFWorkbook()
+        Dim folha = livro.CreateSheet("Manuais")
+        Dim linhas = {({"Ano / Disciplina", "Título", "ISBN", "Autores", "Editora", "Preço"}),
+                      ({"7.º Ano - História", "História 7", "666", "Ivo", "Lia", "8,50"}),
+                      Nothing,
+                      ({"8.º Ano - Francês", "Francês 8", "777", "Eva", "Milo", "7", "nota"})}
+        For i = 0 To linhas.Length - 1
+            If linhas(i) Is Nothing Then Continue For
+            Dim r = folha.CreateRow(i)
+            For c = 0 To linhas(i).Length - 1
+                r.CreateCell(c).SetCellValue(linhas(i)(c))
+            Next
+        Next
+        Using f = File.Create(xls)
+            livro.Write(f)
+        End Using
+
+        Dim erros As String = Nothing
+        Dim janela = Importar(xls, True, erros)
+
+        Assert.Equal({"História 7|7|8,5|False", "Francês 8|8|7|False"},
+                     janela.lst.Select(Function(m) m.Titulo & "|" & m.DescAno & "|" & m.Preco & "|" & m.TemCamposInvalidos))
+        Assert.Equal("", erros)
+    End Sub
+
+    <Fact>
     Public Sub CopiaOsManuaisDoAnoAnteriorUmaVez()
         Dim copiar As New JCopiarManuais
         copiar.PopulateForm(TipoPrograma.ALUNOS, New List(Of Integer) From {7, 8}, Nothing, 2025, 2025, "10.0.0.9", "ana")
@@ -191,6 +219,8 @@ Public Class EcrasTests
         ' the question is answered Não, so nothing is copied.
         Modal(copiar, Sub(c)
                           QuandoAbrir(Of MyOwnMessageBox)(Sub(w) aviso = w.LblMessageText.Text, Sub() Clicar(c.rdApenasDoCurriculo))
+                          ' A second click on the same option tries again.
+                          Assert.True(QuandoAbrir(Of MyOwnMessageBox)(Sub(w) w.Close(), Sub() Clicar(c.rdApenasDoCurriculo)))
                           QuandoAbrir(Of MyOwnMessageBox)(Sub(w) aviso &= " / " & w.LblMessageText.Text,
                                                           Sub() perguntou = QuandoAbrir(Of MyYesOrNoMessageBox)(Sub(sn) sn.BtNao.PerformClick(), Sub() Clicar(c.rdTodosOsCurriculos)))
                       End Sub)
@@ -217,6 +247,7 @@ Public Class EcrasTests
         exportar.PopulateForm()
         exportar.Show()
         Dim modelo = exportar.btGravar.CustomTemplate
+        exportar.cmbAtivos.SelectedValue = 2
         exportar.cmbAtivos.SelectedValue = 1
         Assert.Equal(modelo & " AlertGravar", exportar.btGravar.CustomTemplate)
 
