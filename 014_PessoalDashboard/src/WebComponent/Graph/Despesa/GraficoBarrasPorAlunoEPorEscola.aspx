@@ -9,7 +9,7 @@
         google.charts.setOnLoadCallback(function () {
             var dados = [<%= TheData %>];
             if (dados.length == 0) return;
-            var options = { title: '<%= Titutlo %>', <%= Cor %> };
+            var options = { title: '<%= HttpUtility.JavaScriptStringEncode(Titutlo) %>', <%= Cor %> };
             new google.visualization.BarChart(document.getElementById('grafico')).draw(google.visualization.arrayToDataTable(dados[0]), options);
         });
     </script>
