@@ -22,6 +22,14 @@ Public Class PaginaGraficoTests
     End Sub
 
     <Fact>
+    Public Sub PageWritesAQuoteInTheTitleAsAScriptEscape()
+        Dim html = Servidor.Pedir("grafico.axd", "pagina=GraficoBarrasAnalogoEscolaSecundaria.aspx&titulo=" & HttpUtility.UrlEncode("Escola Secundária de Sant'Ana (€)"))
+
+        Assert.Contains("var dados = [[['Escola Secundária de Sant\u0027Ana (€)','Despesa'],", html)
+        Assert.Contains("{ title: 'Escola Secundária de Sant\u0027Ana (€)', colors:['#70ad47'] }", html)
+    End Sub
+
+    <Fact>
     Public Sub PageWritesNoDataForAnUnknownChart()
         Dim html = Servidor.Pedir("WebComponent/Graph/Despesa/GraficoCircularPorGrupo.aspx", "ID_Graf=desconhecido")
 
@@ -93,7 +101,8 @@ End Class
 
 ''' <summary>
 ''' Stores a chart in the request's session as a chart control does (400 by 300 pixels, two
-''' series out of order) and runs, in the same request, the chart page named by "pagina" for it.
+''' series out of order, titled by "titulo" if given) and runs, in the same request, the chart
+''' page named by "pagina" for it.
 ''' </summary>
 Public Class GraficoNaSessao
     Implements IHttpHandler, IRequiresSessionState
@@ -106,7 +115,7 @@ Public Class GraficoNaSessao
 
     Public Sub ProcessRequest(ByVal context As HttpContext) Implements IHttpHandler.ProcessRequest
         Dim id = Guid.NewGuid().ToString()
-        SessionH.GrafSession(id) = New GraphCashe With {.Titutlo = "Despesas por grupo (€)", .Cor = "colors:['#70ad47']", .GWidth = 400, .GHeight = 300}
+        SessionH.GrafSession(id) = New GraphCashe With {.Titutlo = If(context.Request.QueryString("titulo"), "Despesas por grupo (€)"), .Cor = "colors:['#70ad47']", .GWidth = 400, .GHeight = 300}
         SessionH.GrafSession(id).DataSource.Add(Serie("Docentes", 3000))
         SessionH.GrafSession(id).DataSource.Add(Serie("Assistentes técnicos", 950.125))
         context.Server.Execute("~/WebComponent/Graph/Despesa/" & context.Request.QueryString("pagina") & "?ID_Graf=" & id)
