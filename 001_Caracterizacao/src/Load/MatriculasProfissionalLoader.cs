@@ -91,7 +91,7 @@ where T.AnoLectivo = @anoLetivo and LM.FK_SituacaoMatricula <> 6 and I.NumeroPro
         {
             if (processos.Count() == 0)
             {
-                processos = new List<int> { 0 }.Select(x => x);
+                processos = new[] { 0 };
             }
 
             var sql = FETCH_ALUNOS.FormatWith(SQL.GetBdName(BdItem.GestaoEvolutivo), processos.ToCsv(), SQL.GetBdName(BdItem.ProfissionalGestao));
