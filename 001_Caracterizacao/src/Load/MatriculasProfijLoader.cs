@@ -98,7 +98,7 @@ where T.AnoLectivo = @anoLetivo and I.NumeroProcesso in({2})";
             var matriculas = dt.Distinct("LOAD_HELPER_IDMatricula");
             var alunos = dt.Distinct("LOAD_HELPER_IDAluno");
 
-            var estrageirasPLeNaoMaterna = DisciplinasMatriculaLoader.FetchAlunoPortuguesLinguaNaoMaterna(matriculas);
+            var portuguesLinguaNaoMaterna = DisciplinasMatriculaLoader.FetchAlunoPortuguesLinguaNaoMaterna(matriculas);
             var eas = DisciplinasMatriculaLoader.FetchEnsinoArticulado(matriculas);
             var gruposOpcaoDisciplinar = DisciplinasMatriculaLoader.HashGruposOpcaoDisciplinar(matriculas);
 
@@ -135,16 +135,16 @@ where T.AnoLectivo = @anoLetivo and I.NumeroProcesso in({2})";
                         row["LE(III)"] = tuplo.Item1;
                 }
 
-                int countRetencoesGlobal = 0;
+                int retencoesAnoAtual = 0;
 
                 // Counts how many history entries share the current level and subtracts one, which
                 // treats one entry as the current year. Two entries at level 7 give 1 retention.
                 // No entry gives -1, which is written as 0.
                 if (historicoAno.ContainsKey(idAluno))
-                    countRetencoesGlobal = historicoAno[idAluno].Where(ano => ano == anoAluno).Count() - 1;
+                    retencoesAnoAtual = historicoAno[idAluno].Where(ano => ano == anoAluno).Count() - 1;
 
-                row["Portugues lingua não materna"] = estrageirasPLeNaoMaterna.Contains(idAluno) ? "Sim" : "Não";
-                row["Retenções no ano de escolaridade atual"] = countRetencoesGlobal < 0 ? 0 : countRetencoesGlobal;
+                row["Portugues lingua não materna"] = portuguesLinguaNaoMaterna.Contains(idAluno) ? "Sim" : "Não";
+                row["Retenções no ano de escolaridade atual"] = retencoesAnoAtual < 0 ? 0 : retencoesAnoAtual;
                 row["Nº de retenções"] = retencoesGLobais.Try(idAluno, 0);
                 row["Ensino articulado"] = eas.Contains(idMatricula) ? "Sim" : "Não";
                 row["Nº de negativas no ano anterior"] = negativasAnoAnterior.Try(idAluno, new List<string>()).Count();

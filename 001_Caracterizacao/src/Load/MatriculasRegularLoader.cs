@@ -145,15 +145,15 @@ where T.AnoLectivo = @anoLetivo and I.NumeroProcesso in({2}) and M.FK_SituacaoDa
                 }
 
                 // Retenções
-                var retencoesO = 0;
+                var retencoesAnoAtual = 0;
                 // This counts entries for the student's current level and subtracts one for the
                 // current year, so two entries at the same level give 1. A student with no entry
                 // gets -1, and the clamp below turns that into 0.
                 if (retencoes.ContainsKey(idAluno))
-                    retencoesO = retencoes[idAluno].Where(ano => ano == anoAluno).Count() - 1;
+                    retencoesAnoAtual = retencoes[idAluno].Where(ano => ano == anoAluno).Count() - 1;
 
                 dr["Portugues lingua não materna"] = (portuguesLinguaNaoMaterna.Contains(idAluno)) ? "Sim" : "Não";
-                dr["Retenções no ano de escolaridade atual"] = (retencoesO < 0) ? 0 : retencoesO;
+                dr["Retenções no ano de escolaridade atual"] = (retencoesAnoAtual < 0) ? 0 : retencoesAnoAtual;
                 dr["Nº de retenções"] = retencoesTotal.Try(idAluno, 0);
                 dr["Ensino articulado"] = (ensinoArticulado.Contains(idMatricula)) ? "Sim" : "Não";
                 
