@@ -102,9 +102,9 @@ where T.AnoLectivo = @anoLetivo and I.NumeroProcesso in({2})";
             var eas = DisciplinasMatriculaLoader.FetchEnsinoArticulado(matriculas);
             var gruposOpcaoDisciplinar = DisciplinasMatriculaLoader.HashGruposOpcaoDisciplinar(matriculas);
 
-            // The previous year's negative grades are read with anoLetivo - 1.
             var historicoAno = RetencoesRegularLoader.HashHistoricoAno(alunos, anoLetivo); 
             var retencoesGLobais = RetencoesRegularLoader.HashHistoricoGlobal(alunos);
+            // The previous year's negative grades are read with anoLetivo - 1.
             var negativasAnoAnterior = NotasDoProfijLoader.DaDisciplinasComNegativasBasico(alunos, anoLetivo - 1);
             var dicAnosRetencoesGlobal = RetencoesRegularLoader.HashAnosHistoricoGlobal(alunos); 
 
