@@ -208,7 +208,7 @@ namespace Caracterizacao.ViewLogic
                         {
                             // The mean uses only numeric answers, so it can differ from Total,
                             // which counts every non-empty answer.
-                            otherItems.Add(Tuple.Create("Média", Average.Mean(ListaValor(perg.Propriadade).Select(x => x)).ToString("0.00")));
+                            otherItems.Add(Tuple.Create("Média", Average.Mean(ListaValor(perg.Propriadade)).ToString("0.00")));
                         }
 
                         if (outros && bSim) lTuples.Add(Tuple.Create(perg.Propriadade, items.FirstOrDefault(x => x.Item1.ToLower() == ("Sim").ToLower()).Item2));
@@ -230,8 +230,7 @@ namespace Caracterizacao.ViewLogic
 
             // The framing category is removed again here, as a category can still hold lines from
             // other legends.
-            var res = lOutput.Where(x => x.Categoria != DefaultConfig.GetPerguntaEnquadramento().Categoria).ToList();
-            return res;
+            return lOutput.Where(x => x.Categoria != DefaultConfig.GetPerguntaEnquadramento().Categoria).ToList();
         }
 
         private List<Tuple<string, int>> OrderBy(Pergunta c, List<Tuple<string, int>> lValores)
@@ -242,8 +241,7 @@ namespace Caracterizacao.ViewLogic
             if (c.OrdemEmLista == null || c.OrdemEmLista.Count() == 0)
             {
                 // Without a list order, labels sort descending as text, so "10" comes before "9".
-                var res = lValores.OrderByDescending(x => x.Item1).ToList();
-                return res;
+                return lValores.OrderByDescending(x => x.Item1).ToList();
             }
             else
             {
