@@ -66,8 +66,8 @@ where PK_Matricula in ({0}) and AlunoComEnsinoArticulado = 1 ";
             // An empty list becomes a single 0 so the IN clause stays valid SQL and matches no
             // real enrolment.
             if (lIDsMatricula.Count() == 0)
-                lIDsMatricula = new[] { 0 }.ToList().Select(x => x);
-            var q = FETCH_GRUPOS_OPCAO_DISCIPLINAR.FormatWith(String.Join(",", lIDsMatricula.Select(x => x)));
+                lIDsMatricula = new[] { 0 };
+            var q = FETCH_GRUPOS_OPCAO_DISCIPLINAR.FormatWith(String.Join(",", lIDsMatricula));
 
 
             using (var dt = SQL.Q(BdItem.Eb, q, SQL.EmptyParam))
@@ -85,7 +85,7 @@ where PK_Matricula in ({0}) and AlunoComEnsinoArticulado = 1 ";
         public static IEnumerable<int> FetchAlunoPortuguesLinguaNaoMaterna(IEnumerable<int> lIDsMatricula)
         {
             if (lIDsMatricula.Count() == 0)
-                lIDsMatricula = new[] { 0 }.ToList().Select(x => x);
+                lIDsMatricula = new[] { 0 };
             return SQL.Q(BdItem.Eb, FETCH_PORTUGUES_LINGUA_NAO_MATERNA.FormatWith(String.Join(",", lIDsMatricula)), SQL.EmptyParam).Distinct("FK_ALuno");
         }
 
@@ -96,7 +96,7 @@ where PK_Matricula in ({0}) and AlunoComEnsinoArticulado = 1 ";
         public static IEnumerable<int> FetchEnsinoArticulado(IEnumerable<int> lIDsMatricula)
         {
             if (lIDsMatricula.Count() == 0)
-                lIDsMatricula = new[] { 0 }.ToList().Select(x => x);
+                lIDsMatricula = new[] { 0 };
             var r = SQL.Q(BdItem.Eb, FETCH_ENSINO_ARTICULADO.FormatWith(String.Join(",", lIDsMatricula)), SQL.EmptyParam).Distinct("FK_Matricula").ToList();
 
             r.AddRange(SQL.Q(BdItem.Eb, FETCH_ENSINO_ARTICULADO_MATRICULA.FormatWith(String.Join(",", lIDsMatricula)), SQL.EmptyParam).Distinct("PK_Matricula"));
