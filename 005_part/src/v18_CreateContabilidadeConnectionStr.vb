@@ -31,7 +31,7 @@ Public Class v18_CreateContabilidadeConnectionStr
             ' The Database= or Initial Catalog= key is found ignoring case.
             Dim _dbKey = keys.FirstOrDefault(Function(x) x.StartsWith("Database=", StringComparison.OrdinalIgnoreCase) OrElse x.StartsWith("Initial Catalog=", StringComparison.OrdinalIgnoreCase))
             Dim _dbKey_Trimmed = Trim(Replace(UCase(_dbKey), "INOVARPESSOAL", "GalmelioContabilidade"))
-            ' For example, Database=GalmelioPessoal becomes DATABASE=GalmelioContabilidade and then
+            ' For example, Database=InovarPessoal becomes DATABASE=GalmelioContabilidade and then
             ' Database=GalmelioContabilidade, with the other keys kept.
             Dim _newConnStr = Replace(_value, _dbKey, Replace(_dbKey_Trimmed, "DATABASE", "Database"))
 
