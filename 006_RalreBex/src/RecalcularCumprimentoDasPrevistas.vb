@@ -264,7 +264,7 @@ Public Sub Run() Implements ITaskGalmelio.Run
             Dim previstasPorProfessor2 As Dictionary(Of Integer, List(Of Previstas)) = DataTables.ToTypedList(Of Previstas)(_dtTurmas).GroupBy(Function(x) x.IdProfessor).ToDictionary(Function(x) x.Key, Function(v) v.ToList())
 
             ' Each class's semester list is fetched once here and reused in the teacher loop.
-            ' Classes with an empty or null list are left out of the cache and skipped at 269.
+            ' Classes with an empty or null list are left out of the cache and skipped there.
             Dim previstasCache As New Dictionary(Of Integer, List(Of Semestres.CalculadorDePrevistasSemestre.Prevista))
 
             Dim turmasUnicas = DataTables.Distinct(_dtTurmas, "Id")
