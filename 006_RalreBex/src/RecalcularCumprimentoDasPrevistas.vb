@@ -109,7 +109,7 @@ Public Sub Run() Implements ITaskGalmelio.Run
                 Next
 
                 For Each _row As DataRow In _dt2.Rows
-                    Dim idOfertaTurno = _row.Try("pk_turma", 0)
+                    Dim idTurma = _row.Try("pk_turma", 0)
 
                     Dim P1 = _row.Try("P1", 0)
                     Dim P2 = _row.Try("P2", 0)
@@ -118,13 +118,13 @@ Public Sub Run() Implements ITaskGalmelio.Run
                     previstas += P1 + P2 + P3
 
                     If P1 > 0 Then
-                        p1Turma.Add(idOfertaTurno)
+                        p1Turma.Add(idTurma)
                     End If
                     If P2 > 0 Then
-                        p2Turma.Add(idOfertaTurno)
+                        p2Turma.Add(idTurma)
                     End If
                     If P3 > 0 Then
-                        p3Turma.Add(idOfertaTurno)
+                        p3Turma.Add(idTurma)
                     End If
                 Next
 
