@@ -171,24 +171,23 @@ Public Sub Run() Implements ITaskGalmelio.Run
             Dim justificados As Integer = DataTables.FirstCell(Of Integer)(SQL.Q(BdItem.Valor9, "SELECT count(PK_ProfessorFalta) FROM P_ProfessorFalta where Aplicacao = 'GalmelioAlunos' and dia between '" & anoInt & "0901' and '" & (anoInt + 1) & "0831'", SQL.EmptyParam), 0)
 
             Dim realizadas As Integer = DataTables.FirstCell(Of Integer)(_dtAulas, 0)
-            Dim prev As Integer = previstas
 
             'PERCENTAGEM PARA O BARRAS
             Dim cumprimentoDePrevistas As New Dictionary(Of String, Double)
-            ' Example: realizadas = 45 and prev = 60 give 4500 / 60 = 75.00. realizadas * 100 is
-            ' integer arithmetic.
-            cumprimentoDePrevistas("%") = Math.Round(((realizadas * 100) / prev), 2, MidpointRounding.AwayFromZero)
+            ' Example: realizadas = 45 and previstas = 60 give 4500 / 60 = 75.00. realizadas * 100
+            ' is integer arithmetic.
+            cumprimentoDePrevistas("%") = Math.Round(((realizadas * 100) / previstas), 2, MidpointRounding.AwayFromZero)
 
             'PERCENTAGEM PARA A LINHA
-            Dim percentagemRedLine As Double = Math.Round(((justificados * 100) / prev), 0, MidpointRounding.AwayFromZero)
-            ' VB's / on integers yields a Double, so prev = 0 gives Infinity, or NaN when
+            Dim percentagemRedLine As Double = Math.Round(((justificados * 100) / previstas), 0, MidpointRounding.AwayFromZero)
+            ' VB's / on integers yields a Double, so previstas = 0 gives Infinity, or NaN when
             ' justificados is also 0, instead of an exception. Math.Round passes both through, and
             ' 0 is stored in their place.
             If Double.IsInfinity(percentagemRedLine) Then percentagemRedLine = 0
             If Double.IsNaN(percentagemRedLine) Then percentagemRedLine = 0
 
             Dim cumprimentoDePrevistasMesainclusive As New Dictionary(Of String, Double)
-            cumprimentoDePrevistasMesainclusive("%") = Math.Round(((realizadas * 100) / prev), 2, MidpointRounding.AwayFromZero)
+            cumprimentoDePrevistasMesainclusive("%") = Math.Round(((realizadas * 100) / previstas), 2, MidpointRounding.AwayFromZero)
             If Double.IsInfinity(cumprimentoDePrevistasMesainclusive("%")) OrElse Double.IsNaN(cumprimentoDePrevistasMesainclusive("%")) Then cumprimentoDePrevistasMesainclusive("%") = 0
 
             Dim model As New Dashboard.CumprimentoDePrevistas()
@@ -395,15 +394,14 @@ Public Sub Run() Implements ITaskGalmelio.Run
                 Dim justificados As Integer = DataTables.FirstCell(Of Integer)(SQL.Q(BdItem.Valor9, "SELECT count(PK_ProfessorFalta) FROM P_ProfessorFalta where FK_Professor = " & idProfessor & " and Aplicacao = 'GalmelioAlunos' and dia between '" & anoInt & "0901' and '" & (anoInt + 1) & "0831'", SQL.EmptyParam), 0)
 
                 Dim realizadas As Integer = DataTables.FirstCell(Of Integer)(_dtAulas, 0)
-                Dim prev As Integer = previstas
 
                 'PERCENTAGEM PARA O BARRAS
                 Dim cumprimentoDePrevistas As New Dictionary(Of String, Double)
-                cumprimentoDePrevistas("%") = Math.Round(((realizadas * 100) / prev), 2, MidpointRounding.AwayFromZero)
+                cumprimentoDePrevistas("%") = Math.Round(((realizadas * 100) / previstas), 2, MidpointRounding.AwayFromZero)
                 If Double.IsInfinity(cumprimentoDePrevistas("%")) OrElse Double.IsNaN(cumprimentoDePrevistas("%")) Then cumprimentoDePrevistas("%") = 0
 
                 'PERCENTAGEM PARA A LINHA
-                Dim percentagemRedLine As Double = Math.Round(((justificados * 100) / prev), 0, MidpointRounding.AwayFromZero)
+                Dim percentagemRedLine As Double = Math.Round(((justificados * 100) / previstas), 0, MidpointRounding.AwayFromZero)
                 If Double.IsInfinity(percentagemRedLine) Then percentagemRedLine = 0
                 If Double.IsNaN(percentagemRedLine) Then percentagemRedLine = 0
 
