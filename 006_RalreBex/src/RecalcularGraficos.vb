@@ -32,19 +32,19 @@ Public Class RecalcularGraficos
         InovarServices.DataWareHouseMemoryCache.Init(AnoLectivo, isAcores, Escola.Nif, False)
         InovarServices.DataWareHouseMemoryCache.Reset(isAcores, AnoLectivo)
 
-        Dim v1 = Reflection.Assembly.Load("InovarServices")
-        Dim tz As IEnumerable(Of Type)
+        Dim servicesAssembly = Reflection.Assembly.Load("InovarServices")
+        Dim tipos As IEnumerable(Of Type)
 
         ' When some types cannot load, GetTypes throws and ex.Types holds the loadable ones with
         ' Nothing in place of each failure, so the loop still runs on what did load.
         Try
-            tz = v1.GetTypes()
+            tipos = servicesAssembly.GetTypes()
         Catch ex As System.Reflection.ReflectionTypeLoadException
-            tz = ex.Types
+            tipos = ex.Types
         End Try
-        v1.TryDispose()
+        servicesAssembly.TryDispose()
 
-        For Each tp In tz
+        For Each tp In tipos
             ' Skips the Nothing entries left by a partial type load.
             If tp Is Nothing Then Continue For
             ' Activator cannot instantiate abstract types.
