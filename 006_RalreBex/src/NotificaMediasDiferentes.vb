@@ -86,7 +86,7 @@ Public Class NotificaMediasDiferentes
       Dim MATEMÁTICA As Integer = 0
       Dim Fisica_Quimica As Integer = 0
       Dim Biologia_Geologia As Integer = 0
-      Dim linguasEstrangeiras As Integer = 0
+      Dim somaNotas As Integer = 0
       Dim CumpreDisciplinaEstrangeira As Boolean = False
       Dim SomatorioMediasCursoCalcultoMedia As Integer = 0
       Dim PortuguesRauziSaid20 As Integer = 0
@@ -115,7 +115,7 @@ Public Class NotificaMediasDiferentes
                ' Discipline 9 takes no type-1 place and is counted once after the loop.
                If fkDisciplina = 9 Then
                   If Valor <> 0 And Valor > 9 Then
-                     linguasEstrangeiras += CInt(Valor)
+                     somaNotas += CInt(Valor)
                      SomatorioMediasCursoCalcultoMedia += CInt(Valor)
                      CumpreDisciplinaEstrangeira = True
                      Exit Select
@@ -125,9 +125,9 @@ Public Class NotificaMediasDiferentes
                   Exit Select
                End If
                disciplinasEstrangeiras += 1
-               linguasEstrangeiras += CInt(Valor)
-               ' Discipline 20 still adds to linguasEstrangeiras and disciplinasEstrangeiras,
-               ' which give the returned average.
+               somaNotas += CInt(Valor)
+               ' Discipline 20 still adds to somaNotas and disciplinasEstrangeiras, which give the
+               ' returned average.
                If fkDisciplina <> 20 Then
                   SomatorioMediasCursoCalcultoMedia += CInt(Valor)
                   NrhabilitacoesParaCalculo += 1
@@ -137,28 +137,28 @@ Public Class NotificaMediasDiferentes
                   Exit Select
                End If
                LinguaPortuguesa += 1
-               linguasEstrangeiras += CInt(Valor)
+               somaNotas += CInt(Valor)
                SomatorioMediasCursoCalcultoMedia += CInt(Valor)
             Case 3
                If MATEMÁTICA >= 1 Then
                   Exit Select
                End If
                MATEMÁTICA += 1
-               linguasEstrangeiras += CInt(Valor)
+               somaNotas += CInt(Valor)
                SomatorioMediasCursoCalcultoMedia += CInt(Valor)
             Case 4
                If Fisica_Quimica >= 2 Then
                   Exit Select
                End If
                Fisica_Quimica += 1
-               linguasEstrangeiras += CInt(Valor)
+               somaNotas += CInt(Valor)
                SomatorioMediasCursoCalcultoMedia += CInt(Valor)
             Case 5
                If Biologia_Geologia >= 2 Then
                   Exit Select
                End If
                Biologia_Geologia += 1
-               linguasEstrangeiras += CInt(Valor)
+               somaNotas += CInt(Valor)
                SomatorioMediasCursoCalcultoMedia += CInt(Valor)
          End Select
       Next
@@ -177,11 +177,11 @@ Public Class NotificaMediasDiferentes
       End If
 
       ' For example, 9 subjects summing 134 give 14.9.
-      Dim MediaRauzi = Math.Round(linguasEstrangeiras / Numberhabilitacoes, 1, MidpointRounding.AwayFromZero)
+      Dim MediaRauzi = Math.Round(somaNotas / Numberhabilitacoes, 1, MidpointRounding.AwayFromZero)
 
       ' With 1006 graded 18, (134 + 18) / 10 = 15.2 is higher, so 15.2 is returned.
       If PortuguesRauziSaid20 > 0 Then
-         Dim MediaRauziSaid = Math.Round((linguasEstrangeiras + PortuguesRauziSaid20) / (Numberhabilitacoes + 1), 1, MidpointRounding.AwayFromZero)
+         Dim MediaRauziSaid = Math.Round((somaNotas + PortuguesRauziSaid20) / (Numberhabilitacoes + 1), 1, MidpointRounding.AwayFromZero)
          If MediaRauziSaid > MediaRauzi Then
             Return MediaRauziSaid
          End If
@@ -206,7 +206,7 @@ Public Class NotificaMediasDiferentes
       Dim MATEMÁTICA As Integer = 0
       Dim Fisica_Quimica As Integer = 0
       Dim Biologia_Geologia As Integer = 0
-      Dim linguasEstrangeiras As Integer = 0
+      Dim somaNotas As Integer = 0
       Dim CumpreDisciplinaEstrangeira As Boolean = False
       Dim SomatorioMediasCursoCalcultoMedia As Integer = 0
       Dim PortuguesRauziSaid20 As Integer = 0
@@ -226,7 +226,7 @@ Public Class NotificaMediasDiferentes
             Case 1
                If fkDisciplina = 9 Then
                   If Valor <> 0 And Valor > 9 Then
-                     linguasEstrangeiras += CInt(Valor)
+                     somaNotas += CInt(Valor)
                      SomatorioMediasCursoCalcultoMedia += CInt(Valor)
                      CumpreDisciplinaEstrangeira = True
                      Exit Select
@@ -236,7 +236,7 @@ Public Class NotificaMediasDiferentes
                   Exit Select
                End If
                disciplinasEstrangeiras += 1
-               linguasEstrangeiras += CInt(Valor)
+               somaNotas += CInt(Valor)
                If fkDisciplina <> 20 Then
                   SomatorioMediasCursoCalcultoMedia += CInt(Valor)
                   NrhabilitacoesParaCalculo += 1
@@ -246,28 +246,28 @@ Public Class NotificaMediasDiferentes
                   Exit Select
                End If
                LinguaPortuguesa += 1
-               linguasEstrangeiras += CInt(Valor)
+               somaNotas += CInt(Valor)
                SomatorioMediasCursoCalcultoMedia += CInt(Valor)
             Case 3
                If MATEMÁTICA >= 1 Then
                   Exit Select
                End If
                MATEMÁTICA += 1
-               linguasEstrangeiras += CInt(Valor)
+               somaNotas += CInt(Valor)
                SomatorioMediasCursoCalcultoMedia += CInt(Valor)
             Case 4
                If Fisica_Quimica >= 2 Then
                   Exit Select
                End If
                Fisica_Quimica += 1
-               linguasEstrangeiras += CInt(Valor)
+               somaNotas += CInt(Valor)
                SomatorioMediasCursoCalcultoMedia += CInt(Valor)
             Case 5
                If Biologia_Geologia >= 2 Then
                   Exit Select
                End If
                Biologia_Geologia += 1
-               linguasEstrangeiras += CInt(Valor)
+               somaNotas += CInt(Valor)
                SomatorioMediasCursoCalcultoMedia += CInt(Valor)
          End Select
       Next
@@ -288,18 +288,18 @@ Public Class NotificaMediasDiferentes
          ' These two round to whole numbers. For example, a sum of 135 over 9 gives MediaDoSeis
          ' 15. With 1006 graded 20, 155 / 10 = 15.5 rounds to 16, and (30 + 16) / 3 = 15.3 is
          ' returned.
-         Dim MediaDo12 = Math.Round((linguasEstrangeiras + PortuguesRauziSaid20) / (Numberhabilitacoes + 1), MidpointRounding.AwayFromZero)
-         Dim MediaDoSeis = Math.Round(linguasEstrangeiras / Numberhabilitacoes, MidpointRounding.AwayFromZero)
+         Dim MediaDo12 = Math.Round((somaNotas + PortuguesRauziSaid20) / (Numberhabilitacoes + 1), MidpointRounding.AwayFromZero)
+         Dim MediaDoSeis = Math.Round(somaNotas / Numberhabilitacoes, MidpointRounding.AwayFromZero)
          Dim DoubleMediaDoSeis = MediaDoSeis * 2
          Dim MediaDoMeiaEMeia = Math.Round((DoubleMediaDoSeis + MediaDo12) / 3, 1, MidpointRounding.AwayFromZero)
          ' The threshold is the one-decimal average returned below, not the whole-number
          ' MediaDoSeis.
-         If MediaDoMeiaEMeia > Math.Round(linguasEstrangeiras / Numberhabilitacoes, 1, MidpointRounding.AwayFromZero) Then
+         If MediaDoMeiaEMeia > Math.Round(somaNotas / Numberhabilitacoes, 1, MidpointRounding.AwayFromZero) Then
             Return MediaDoMeiaEMeia
          End If
       End If
 
-      Return Math.Round(linguasEstrangeiras / Numberhabilitacoes, 1, MidpointRounding.AwayFromZero)
+      Return Math.Round(somaNotas / Numberhabilitacoes, 1, MidpointRounding.AwayFromZero)
 
    End Function
 #End Region
