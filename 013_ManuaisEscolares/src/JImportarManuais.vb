@@ -481,9 +481,9 @@ Public Class JImportarManuais
         totalLidas = 0
         totalProcessadas = 0
         Dim IdEscola As Integer = 0
-        ' Profissional is True when rdRegular is checked, and that is the branch that uses the
+        ' ensinoRegular is True when rdRegular is checked, and that is the branch that uses the
         ' regular layout parser.
-        Dim Profissional As Boolean = Me.rdRegular.Checked
+        Dim ensinoRegular As Boolean = Me.rdRegular.Checked
         Dim rLst As New List(Of Manual)
         ErrosImportar = ""
         While Not f.EndOfData
@@ -502,7 +502,7 @@ Public Class JImportarManuais
                 ' counted.
                 If LinhaDados(0) = "Ano / Disciplina" Then Continue While
                 Dim Boo As Boolean = False
-                If Profissional = True Then
+                If ensinoRegular = True Then
                     Boo = LinhaCSV_ValidaRegular(LinhaDados, Disciplina,
                                         AnoStr, IsbnStr, Titulo, Editora, Autor, rPrecoManual, strPrecoManual)
                 Else
@@ -528,10 +528,10 @@ Public Class JImportarManuais
                     linha.Disponivel = True
                     linha.TemCamposInvalidos = False
                     totalProcessadas += 1
-                    ' A row is added as-is only in the Profissional branch with a known year.
-                    ' Otherwise it is expanded into three year rows, including in the Profissional
+                    ' A row is added as-is only in the regular branch with a known year.
+                    ' Otherwise it is expanded into three year rows, including in the regular
                     ' branch when the year is unknown.
-                    If Profissional = True And IdAno > 0 Then rLst.Add(linha) Else rLst.AddRange(CriarLinhasPorAnoProfissionalRecorrente(linha, rdProfissional.Checked, False))
+                    If ensinoRegular = True And IdAno > 0 Then rLst.Add(linha) Else rLst.AddRange(CriarLinhasPorAnoProfissionalRecorrente(linha, rdProfissional.Checked, False))
                 Else
                     ' Invalid rows are still listed (shown red and not selectable) so the user can
                     ' see what failed.
@@ -651,15 +651,15 @@ Public Class JImportarManuais
         totalLidas = 0
         totalProcessadas = 0
         Dim IdEscola As Integer = 0
-        Dim Profissional As Boolean = Me.rdRegular.Checked
+        Dim ensinoRegular As Boolean = Me.rdRegular.Checked
         Dim rLst As New List(Of Manual)
 
         ErrosImportar = ""
 
         For Each row As DataRow In d.Rows
             Try
-                ' With Profissional False, the first three rows are skipped as heading rows.
-                If totalLidas < 3 And Profissional = False Then
+                ' With ensinoRegular False, the first three rows are skipped as heading rows.
+                If totalLidas < 3 And ensinoRegular = False Then
                     totalLidas += 1
                     Continue For
                 End If
@@ -684,7 +684,7 @@ Public Class JImportarManuais
                     Continue For
                 End If
                 Dim Boo As Boolean = False
-                If Profissional = True Then
+                If ensinoRegular = True Then
                     Boo = LinhaCSV_ValidaRegular(buffer, Disciplina,
                                                    AnoStr, IsbnStr, Titulo, Editora, Autor, rPrecoManual, sPrecoManual)
                 Else
@@ -710,7 +710,7 @@ Public Class JImportarManuais
                     linha.Disponivel = True
                     linha.TemCamposInvalidos = False
                     totalProcessadas += 1
-                    If Profissional = True And IdAno > 0 Then rLst.Add(linha) Else rLst.AddRange(CriarLinhasPorAnoProfissionalRecorrente(linha, rdProfissional.Checked, False))
+                    If ensinoRegular = True And IdAno > 0 Then rLst.Add(linha) Else rLst.AddRange(CriarLinhasPorAnoProfissionalRecorrente(linha, rdProfissional.Checked, False))
                 Else
 
                     Dim linha As New Manual(0, Titulo, Editora, IsbnStr, Autor, "", 0, Disciplina, 0, IdEscola,
