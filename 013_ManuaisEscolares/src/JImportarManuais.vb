@@ -501,18 +501,18 @@ Public Class JImportarManuais
                 ' The header row is skipped before totalLidas is incremented, so it is not
                 ' counted.
                 If LinhaDados(0) = "Ano / Disciplina" Then Continue While
-                Dim Boo As Boolean = False
+                Dim linhaValida As Boolean = False
                 If ensinoRegular = True Then
-                    Boo = LinhaCSV_ValidaRegular(LinhaDados, Disciplina,
+                    linhaValida = LinhaCSV_ValidaRegular(LinhaDados, Disciplina,
                                         AnoStr, IsbnStr, Titulo, Editora, Autor, rPrecoManual, strPrecoManual)
                 Else
-                    Boo = LinhaCSV_ValidaProfissionalRecorrente(LinhaDados, Disciplina,
+                    linhaValida = LinhaCSV_ValidaProfissionalRecorrente(LinhaDados, Disciplina,
                                        AnoStr, IsbnStr, Titulo, Editora, Autor, rPrecoManual, strPrecoManual)
                 End If
 
                 ' The structure check applies only when totalLidas is 1. Failing it discards every
                 ' row read so far and stops reading.
-                If Boo = False And totalLidas = 1 Then
+                If linhaValida = False And totalLidas = 1 Then
                     ErrosImportar = "A Estrutura do Ficheiro Não é Válida para a Importação."
                     rLst.Clear()
                     Exit While
@@ -521,7 +521,7 @@ Public Class JImportarManuais
                 IdAno = 0
                 ' An unknown year text leaves IdAno at 0.
                 DicAnosEscolares.TryGetValue(AnoStr, IdAno)
-                If Boo = True Then
+                If linhaValida = True Then
                     Dim linha As New Manual(0, Titulo, Editora, IsbnStr, Autor, "", rPrecoManual, Disciplina, IdAno, IdEscola, AnoLetivo, 0, True, 0, False, False, IdAno, rPrecoManual, True)
                     linha.DescAno = AnoStr
                     linha.PrecoStr = If(strPrecoManual <> "", strPrecoManual, CDbl(0).ToString("0.00"))
@@ -541,7 +541,7 @@ Public Class JImportarManuais
                     linha.PrecoStr = strPrecoManual
                     linha.TemCamposInvalidos = True
                     rLst.Add(linha)
-                    If Not Boo Then
+                    If Not linhaValida Then
                         ErrosImportar &= "O Manual '" & Titulo & "', tem preço " & strPrecoManual & " inválido" & vbNewLine
                     End If
                     If IdAno = 0 Then
@@ -683,12 +683,12 @@ Public Class JImportarManuais
                 If buffer(0) = "Ano / Disciplina" Then
                     Continue For
                 End If
-                Dim Boo As Boolean = False
+                Dim linhaValida As Boolean = False
                 If ensinoRegular = True Then
-                    Boo = LinhaCSV_ValidaRegular(buffer, Disciplina,
+                    linhaValida = LinhaCSV_ValidaRegular(buffer, Disciplina,
                                                    AnoStr, IsbnStr, Titulo, Editora, Autor, rPrecoManual, sPrecoManual)
                 Else
-                    Boo = LinhaCSV_ValidaProfissionalRecorrente(buffer, Disciplina,
+                    linhaValida = LinhaCSV_ValidaProfissionalRecorrente(buffer, Disciplina,
                                                   AnoStr, IsbnStr, Titulo, Editora, Autor, rPrecoManual, sPrecoManual)
                 End If
                 ' Checked before the current row is added. If the first row in the list is
@@ -703,7 +703,7 @@ Public Class JImportarManuais
 
                 IdAno = 0
                 DicAnosEscolares.TryGetValue(AnoStr, IdAno)
-                If Boo = True Then
+                If linhaValida = True Then
                     Dim linha As New Manual(0, Titulo, Editora, IsbnStr, Autor, "", rPrecoManual, Disciplina, IdAno, IdEscola, AnoLetivo, 0, True, 0, False, False, IdAno, rPrecoManual, True)
                     linha.DescAno = AnoStr
                     linha.PrecoStr = If(sPrecoManual <> "", sPrecoManual, CDbl(0).ToString("0.00"))
@@ -719,7 +719,7 @@ Public Class JImportarManuais
                     linha.PrecoStr = sPrecoManual
                     linha.TemCamposInvalidos = True
                     rLst.Add(linha)
-                    If Not Boo Then
+                    If Not linhaValida Then
                         ErrosImportar &= "O Manual '" & Titulo & "', tem preço " & sPrecoManual & " inválido" & vbNewLine
                     End If
                     If IdAno = 0 Then
