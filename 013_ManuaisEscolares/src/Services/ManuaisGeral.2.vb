@@ -28,11 +28,11 @@ Namespace Services
             Dim listamaniguais As List(Of ManuaisAlunos) = DevListaManuaisAlunoIguais(Manual.ID_ManualEscolarAnoLetivo)
 
             'ID MANUAL ESCOLAR ANO LETIVO
-            Dim lidsCandidat As List(Of Integer) = (From c In listamaniguais
+            Dim lidsManualEscolarAnoLetivo As List(Of Integer) = (From c In listamaniguais
                                       Select c.Manual.ID_ManualEscolarAnoLetivo).Distinct.ToList
 
             ' Seleciona os nomes dos alunos
-            Dim dicAlunosNome As Dictionary(Of Integer, String) = GetAlunosComEstesManuais(lidsCandidat)
+            Dim dicAlunosNome As Dictionary(Of Integer, String) = GetAlunosComEstesManuais(lidsManualEscolarAnoLetivo)
 
             If listamaniguais.Count > 0 Then
                 For Each man In listamaniguais
@@ -59,7 +59,7 @@ Namespace Services
 
             If listaregistosman IsNot Nothing Then
 
-                ' Listar todos os id Candidaturas associadas e quantos manuais    
+                ' Listar os id dos manuais escolares (ano letivo) dos registos
                 Dim lidsregistoman As List(Of Integer) = (From c In listaregistosman
                                           Select c.ID_ManualEscolarAnoLetivo).Distinct.ToList
 
