@@ -309,8 +309,8 @@ Namespace Services
 
         ''' <summary>
         ''' Other manual years matching this one on trimmed discipline name, class year and DGIDC
-        ''' code (Codigo); Manual holds the discipline as its name. The manual itself is excluded. An unknown id gives an empty
-        ''' list.
+        ''' code (Codigo); Manual holds the discipline as its name. The manual itself is excluded.
+        ''' An unknown id gives an empty list.
         ''' </summary>
         Function ProcuraManuaisIguais(ByVal PK_ManualEscolarAnoLetivo As Integer) As List(Of Manual)
             Dim ManualIgual As Manual
