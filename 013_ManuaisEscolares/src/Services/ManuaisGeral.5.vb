@@ -197,9 +197,9 @@ Partial Public Class ManuaisGeral
         For Each registo In lmanuais
             Dim nmanualaluno As New ManualEscolarAluno(registo.IdManualAluno)
             Dim numReg = registo.NRegisto
-            ' Only records arriving with NRegisto 0 are numbered. They get consecutive numbers
-            ' in list order, after the highest number stored for the application or present in the list.
-            ' For NRegisto values 5, 0, 0 with nothing stored the saved values are 5, 6, 7.
+            ' Only records arriving with NRegisto 0 are numbered. They get consecutive numbers in
+            ' list order, after the highest number stored for the application or present in the
+            ' list. For NRegisto values 5, 0, 0 with nothing stored the saved values are 5, 6, 7.
             If numReg = 0 Then
                 numReg = nreg + 1
                 nreg = numReg
