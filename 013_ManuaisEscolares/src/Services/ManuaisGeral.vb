@@ -213,7 +213,7 @@ Namespace Services
                 ' out. A textbook with no equivalents never gets a key.
                 Dim LstManIguais = LstMan.FindAll(Function(x) x.IDManual = Man.IDManual And x.ID_ManualEscolarAnoLetivo <> Man.ID_ManualEscolarAnoLetivo)
                 For index = 0 To LstManIguais.Count - 1
-                    Dim LstCan = LstManRegEntradaSaida.FindAll(Function(x) x.ID_ManualEscolarAnoLetivo = LstManIguais.Item(index).ID_ManualEscolarAnoLetivo)
+                    Dim LstRegistos = LstManRegEntradaSaida.FindAll(Function(x) x.ID_ManualEscolarAnoLetivo = LstManIguais.Item(index).ID_ManualEscolarAnoLetivo)
 
                     ' The key is the textbook's ID_ManualEscolarAnoLetivo, and it gathers the
                     ' records of every equivalent textbook. Textbooks sharing that id merge into
@@ -222,9 +222,9 @@ Namespace Services
                     If Not Dic.ContainsKey(key) Then
                         ' FindAll returns a new list, so appending to it later leaves
                         ' LstManRegEntradaSaida unchanged.
-                        Dic.Add(key, LstCan)
+                        Dic.Add(key, LstRegistos)
                     Else
-                        Dic(key).AddRange(LstCan)
+                        Dic(key).AddRange(LstRegistos)
                     End If
                 Next
             Next
