@@ -3,9 +3,9 @@ Imports Gizmox.WebGUI.Common
 Imports Gizmox.WebGUI.Forms
 
 Class rNovidade
-    Dim myn As Novidades
+    Dim novidade As Novidades
     Sub Populate(n As Novidades)
-        myn = n
+        novidade = n
         lblTitulo.Text = n.Titulo
 
         ' Hidden on every call, so an item without a link description shows no link.
@@ -32,8 +32,8 @@ Class rNovidade
 
     Private Sub PictureBox1_Click(sender As Object, e As EventArgs) Handles PictureBox1.Click
         Using j As New JAlteracoes
-            ' Populate must run first, or myn is Nothing.
-            j.Populate(myn.GetImageByteArray)
+            ' Populate must run first, or novidade is Nothing.
+            j.Populate(novidade.GetImageByteArray)
             j.ShowPopup()
         End Using
     End Sub
