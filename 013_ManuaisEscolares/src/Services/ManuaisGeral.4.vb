@@ -16,17 +16,17 @@ Namespace Services
         ''' </summary>
         Public Function GetManuaisEscolares(ByVal FKAno As Integer, ByVal Ativos As Boolean, ByVal AnoLetivo As Integer) As List(Of Models.Manual)
             Dim lista As New List(Of Models.Manual)
-            Dim where2 As String
+            Dim whereAno As String
             ' The active filter is always applied here. The overload without Ativos returns active
             ' and inactive rows alike.
             Dim where = DALIDENT.ManualEscolarAnoLetivo.Columns.Ativo + "=@Ativos "
             Dim strSql As String
-            where2 = ""
+            whereAno = ""
 
             ' FKAno of zero or less means every grade. Only a positive value narrows the list to
             ' one grade.
             If (FKAno > 0) Then
-                where2 = " and " + DALIDENT.ManualEscolarAnoLetivo.Columns.Fk_AnoEscolar + " = @FKAno "
+                whereAno = " and " + DALIDENT.ManualEscolarAnoLetivo.Columns.Fk_AnoEscolar + " = @FKAno "
             End If
 
             strSql = DALIDENT.DB.Select(
@@ -53,7 +53,7 @@ Namespace Services
             ' BuildSqlStatement and before ORDER BY. The optional grade condition follows inside
             ' the same clause.
             strSql += "WHERE (" + where + ")"
-            strSql += where2
+            strSql += whereAno
             strSql += " and " + DALIDENT.ManualEscolarAnoLetivo.Columns.AnoLectivo + "=@AnoLetivo "
             strSql = strSql +
                      " ORDER BY " + DALIDENT.ManualEscolar.Columns.Titulo + " asc, " + DALIDENT.ManualEscolar.Columns.Disciplina + " asc"
