@@ -260,7 +260,7 @@ Public Sub Run() Implements ITaskGalmelio.Run
             ' Class-level planned lessons are credited to the class director, through
             ' FK_ProfessorDirectorTurma.
             Dim _dtTurmas As DataTable = SQL.Q(BdItem.Valor2, "select pk_turma Id, sum(previstas1p)P1, sum(previstas2p)P2, sum(previstas3p)P3, FK_ProfessorDirectorTurma IdProfessor from m_turma where AnoLectivo = " & anoInt & " and FK_ProfessorDirectorTurma IN (" & idsProfessores & ") group by pk_turma, FK_ProfessorDirectorTurma", SQL.EmptyParam)
-            Dim previstasPorProfessor2 As Dictionary(Of Integer, List(Of Previstas)) = DataTables.ToTypedList(Of Previstas)(_dtTurmas).GroupBy(Function(x) x.IdProfessor).ToDictionary(Function(x) x.Key, Function(v) v.ToList())
+            Dim previstasPorDirectorTurma As Dictionary(Of Integer, List(Of Previstas)) = DataTables.ToTypedList(Of Previstas)(_dtTurmas).GroupBy(Function(x) x.IdProfessor).ToDictionary(Function(x) x.Key, Function(v) v.ToList())
 
             ' Each class's semester list is fetched once here and reused in the teacher loop.
             ' Classes with an empty or null list are left out of the cache and skipped there.
@@ -286,7 +286,7 @@ Public Sub Run() Implements ITaskGalmelio.Run
             For Each idProfessor As Integer In listaProfessores
 
                 Dim previstasNasOfertas = previstasPorProfessor.Try(idProfessor, New List(Of Previstas))
-                Dim previstasNasTurmas = previstasPorProfessor2.Try(idProfessor, New List(Of Previstas))
+                Dim previstasNasTurmas = previstasPorDirectorTurma.Try(idProfessor, New List(Of Previstas))
 
                 ' A teacher with no ofertas and no directed classes gets no entry in the stored
                 ' dictionary.
