@@ -51,7 +51,6 @@ Public Class CelulasNANoHorario
 
         Dim queries As New List(Of String)
         For Each row As DataRow In dt.Rows
-            Dim pk = row.Try(h.Columns.Pk_Horario, 0)
             queries.Add("update h_horario set fk_turma = -" & row.Try(h.Columns.Fk_Turma, 0) & ", fk_disciplina = -" & row.Try(h.Columns.Fk_Disciplina, 0) & ", modifiedby = 'TASK_CelulasNANoHorario', modifiedon = GETDATE() " &
                         " where pk_horario = " & row.Try(h.Columns.Pk_Horario, 0))
         Next
