@@ -116,8 +116,8 @@ Partial Public Class AN11_2025
 
         ''' <summary>
         ''' Only the first row's headers are checked, so every row is assumed to carry the same
-        ''' headers. With no rows added, this is False. For
-        ''' example, six subjects make this True and aMaisDe8Disciplinas False.
+        ''' headers. With no rows added, this is False. For example, six subjects make this True
+        ''' and aMaisDe8Disciplinas False.
         ''' </summary>
         ReadOnly Property aMaisDe4Disciplinas As Boolean
             Get

@@ -72,7 +72,7 @@ Partial Public Class AN15
         Public ReadOnly Property aMaisDe12Disciplinas As Boolean
             Get
                 ' True when the first row has a non-blank Disc11doCabecalho. Like the property
-                ' above, it fails when Notas is empty.
+                ' above, it gives False when Notas is empty.
                 Return Notas.Any AndAlso Not String.IsNullOrWhiteSpace(Notas(0).Disc11doCabecalho)
             End Get
         End Property

@@ -185,8 +185,8 @@ Partial Public Class AN16
 
         ReadOnly Property aMaisDe10Disciplinas As Boolean
             Get
-                ' Reads the first row, so Notas must hold at least one item or this throws; it is
-                ' True only when that row's Disc9doCabecalho is non-blank.
+                ' Reads the first row, so an empty Notas gives False; it is True only when that
+                ' row's Disc9doCabecalho is non-blank.
                 Return If(Notas.Count = 0 OrElse String.IsNullOrWhiteSpace(Notas(0).Disc9doCabecalho), False, True)
             End Get
         End Property

@@ -130,9 +130,8 @@ Partial Public Class AN27
         Public Property MostraEstatistica As Boolean = False
         Public ReadOnly Property aMaisDe10Disciplinas As Boolean
             Get
-                ' An empty Notas gives False. Only
-                ' the first row's ninth subject header is checked, and it counts when it is not
-                ' blank.
+                ' An empty Notas gives False. Only the first row's ninth subject header is
+                ' checked, and it counts when it is not blank.
                 Return Notas.Any AndAlso Not String.IsNullOrWhiteSpace(Notas(0).Disc9doCabecalho)
             End Get
         End Property

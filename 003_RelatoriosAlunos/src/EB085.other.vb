@@ -76,8 +76,8 @@ Namespace Relatorios.Alunos
         Public Shared Function GetValue(ByVal valor As Double, ByVal dia As Integer) As String
             ' Split breaks the heading at every ".", and (1) takes the piece after the first one,
             ' so "x.5.y" gives "5". That piece is compared to the Integer as a number, so "05"
-            ' also matches 5. Blank headings are skipped. A heading with no "." or with a non-numeric piece there makes this
-            ' line throw.
+            ' also matches 5. Blank headings are skipped. A heading with no "." or with a
+            ' non-numeric piece there makes this line throw.
             Dim txtDia = GetTxtsDias.Find(Function(txtDia1) txtDia1 IsNot Nothing AndAlso Not String.IsNullOrWhiteSpace(txtDia1.Value) AndAlso txtDia1.Value.Split(".")(1) = dia)
             If txtDia Is Nothing OrElse String.IsNullOrWhiteSpace(txtDia.Value) Then Return "" 'se não tem valor, não funciona.
             ' ToString uses the current culture, so 2.5 may show as "2,5".
