@@ -15,10 +15,10 @@ Partial Public Class EB143
         Dim lista = CType(Me.Report, ReportItemBase).Items.Find(GetType(TextBox), True).ToList
         ' Titles and detail fields pair by numeric suffix; only 1 to 4 exist, so entries of
         ' colunas past the fourth find no box and are dropped.
-        Dim itensDudosos = (From item In lista Where item.Name.StartsWith("txtTitulo") OrElse item.Name.StartsWith("txtField")).ToList
+        Dim itensColunas = (From item In lista Where item.Name.StartsWith("txtTitulo") OrElse item.Name.StartsWith("txtField")).ToList
 
         'Esconder as colunas todas
-        For Each item In itensDudosos
+        For Each item In itensColunas
             ' Hide every grade column first, so an empty colunas leaves only number, name and
             ' status.
             item.Visible = False
@@ -28,21 +28,21 @@ Partial Public Class EB143
         Dim total = colunas.Count
         For i = 0 To total - 1
             Dim numero = i + 1
-            Dim campo = itensDudosos.Find(Function(x) x.Name = "txtTitulo" & numero)
+            Dim campo = itensColunas.Find(Function(x) x.Name = "txtTitulo" & numero)
             If Not campo Is Nothing Then
                 Dim texto = CType(campo, TextBox)
                 texto.Value = colunas(i)
                 texto.Visible = True
 
                 'Coluna Final
-                If i = total - 1 OrElse itensDudosos.Find(Function(x) x.Name = "txtTitulo" & (numero + 1)) Is Nothing Then
+                If i = total - 1 OrElse itensColunas.Find(Function(x) x.Name = "txtTitulo" & (numero + 1)) Is Nothing Then
                     ' The last shown title gets a silver right edge instead of the white
                     ' separator, closing the header band.
                     texto.Style.BorderColor.Right = System.Drawing.Color.Silver
                 End If
             End If
 
-            Dim campoField = itensDudosos.Find(Function(x) x.Name = "txtField" & numero)
+            Dim campoField = itensColunas.Find(Function(x) x.Name = "txtField" & numero)
             If Not campoField Is Nothing Then
                 campoField.Visible = True
             End If
