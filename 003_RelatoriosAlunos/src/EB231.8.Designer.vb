@@ -21,16 +21,14 @@ Partial Public Class EB231
 			Public ReadOnly Property TemIrmaosColegio_Sim As String
 				Get
 					Dim res As System.Nullable(Of Boolean)
-					Dim tres = 1
-					res = If(Me.TemIrmaosColegio_Numeros Is Nothing, Nothing, New System.Nullable(Of Boolean)(Me.TemIrmaosColegio_Numeros.Value >= tres))
+					res = If(Me.TemIrmaosColegio_Numeros Is Nothing, Nothing, New System.Nullable(Of Boolean)(Me.TemIrmaosColegio_Numeros.Value >= 1))
 					Return If(res Is Nothing OrElse Not res.Value, String.Empty, "X")
 				End Get
 			End Property
 			Public ReadOnly Property TemIrmaosColegio_Nao As String
 				Get
 					Dim res As System.Nullable(Of Boolean)
-					Dim tres = 1
-					res = If(Me.TemIrmaosColegio_Numeros Is Nothing, Nothing, New System.Nullable(Of Boolean)(Me.TemIrmaosColegio_Numeros.Value >= tres))
+					res = If(Me.TemIrmaosColegio_Numeros Is Nothing, Nothing, New System.Nullable(Of Boolean)(Me.TemIrmaosColegio_Numeros.Value >= 1))
 					Return If(res Is Nothing, String.Empty, If(res.Value, String.Empty, "X"))
 				End Get
 			End Property
