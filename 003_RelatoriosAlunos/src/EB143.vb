@@ -12,7 +12,7 @@ Partial Public Class EB143
         Utils.SetDadosComuns(Me)
 
         'Find all the TextBoxes within current report
-        Dim lista = CType(Me.Report, ReportItemBase).Items.Find(GetType(TextBox), True).ToList
+        Dim lista = Me.Items.Find(GetType(TextBox), True).ToList
         ' Titles and detail fields pair by numeric suffix; only 1 to 4 exist, so entries of
         ' colunas past the fourth find no box and are dropped.
         Dim itensColunas = (From item In lista Where item.Name.StartsWith("txtTitulo") OrElse item.Name.StartsWith("txtField")).ToList

@@ -3,7 +3,7 @@ Partial Public Class Relatorio
     Inherits Telerik.Reporting.Report
     Private Sub InitializeComponentPart3()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Relatorio))
-        CType(Me.Panel14, Telerik.Reporting.ReportItemBase).Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.txtDoutPai, Me.TextBox194, Me.txtDoutMae, Me.TextBox192, Me.txtDoutEE, Me.TextBox190})
+        Me.Panel14.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.txtDoutPai, Me.TextBox194, Me.txtDoutMae, Me.TextBox192, Me.txtDoutEE, Me.TextBox190})
         Me.Panel14.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(9.6199998855590820R), Telerik.Reporting.Drawing.Unit.Cm(31.151456832885742R))
         Me.Panel14.Name = "Panel14"
         Me.Panel14.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(7.2829003334045410R), Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R))
@@ -94,7 +94,7 @@ Partial Public Class Relatorio
         Me.TextBox190.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.TextBox190.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         resources.ApplyResources(Me.TextBox190, "TextBox190")
-        CType(Me.Panel16, Telerik.Reporting.ReportItemBase).Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.TextBox59, Me.txtSemHabPai, Me.TextBox62, Me.txtSemHabMae, Me.TextBox64, Me.txtSemHabEE, Me.TextBox66})
+        Me.Panel16.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.TextBox59, Me.txtSemHabPai, Me.TextBox62, Me.txtSemHabMae, Me.TextBox64, Me.txtSemHabEE, Me.TextBox66})
         Me.Panel16.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0R), Telerik.Reporting.Drawing.Unit.Cm(26.631458282470703R))
         Me.Panel16.Name = "Panel16"
         Me.Panel16.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(16.8999996185302734R), Telerik.Reporting.Drawing.Unit.Cm(0.3999992609024048R))
@@ -197,7 +197,7 @@ Partial Public Class Relatorio
         Me.TextBox66.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.TextBox66.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         resources.ApplyResources(Me.TextBox66, "TextBox66")
-        CType(Me.Panel17, Telerik.Reporting.ReportItemBase).Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.TextBox14, Me.txtPrimeiroCicloPai, Me.TextBox68, Me.txtPrimeiroCicloMae, Me.TextBox70, Me.txtPrimeiroCicloEE, Me.TextBox74})
+        Me.Panel17.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.TextBox14, Me.txtPrimeiroCicloPai, Me.TextBox68, Me.txtPrimeiroCicloMae, Me.TextBox70, Me.txtPrimeiroCicloEE, Me.TextBox74})
         Me.Panel17.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0R), Telerik.Reporting.Drawing.Unit.Cm(27.161458969116211R))
         Me.Panel17.Name = "Panel17"
         Me.Panel17.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(16.8999996185302734R), Telerik.Reporting.Drawing.Unit.Cm(0.3999992609024048R))
@@ -300,7 +300,7 @@ Partial Public Class Relatorio
         Me.TextBox74.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.TextBox74.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         resources.ApplyResources(Me.TextBox74, "TextBox74")
-        CType(Me.Panel18, Telerik.Reporting.ReportItemBase).Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.TextBox21, Me.txtSegundoCicloPai, Me.TextBox63, Me.txtSegundoCicloMae, Me.TextBox67, Me.txtSegundoCicloEE, Me.TextBox72})
+        Me.Panel18.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.TextBox21, Me.txtSegundoCicloPai, Me.TextBox63, Me.txtSegundoCicloMae, Me.TextBox67, Me.txtSegundoCicloEE, Me.TextBox72})
         Me.Panel18.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0R), Telerik.Reporting.Drawing.Unit.Cm(27.661457061767578R))
         Me.Panel18.Name = "Panel18"
         Me.Panel18.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(16.8999996185302734R), Telerik.Reporting.Drawing.Unit.Cm(0.3999992609024048R))
