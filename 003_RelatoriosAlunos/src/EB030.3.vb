@@ -11,11 +11,6 @@ Partial Class EB030
         Dim formattingRule16, formattingRule17, formattingRule18 As Telerik.Reporting.Drawing.FormattingRule
         Dim formattingRule19, formattingRule20, formattingRule21 As Telerik.Reporting.Drawing.FormattingRule
         Dim formattingRule22 As Telerik.Reporting.Drawing.FormattingRule
-        Dim size1, size2, size3, size4, size5, size6 As Telerik.Reporting.Drawing.SizeU
-        Dim size7, size8, size9, size10, size11, size12 As Telerik.Reporting.Drawing.SizeU
-        Dim size13, size14, size15, size16, size17, size18 As Telerik.Reporting.Drawing.SizeU
-        Dim size19, size20, size21, size22, size23 As Telerik.Reporting.Drawing.SizeU
-        Dim pointU1 As Telerik.Reporting.Drawing.PointU
         Me.TextBox5.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(7)
         Me.TextBox5.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         Me.TextBox5.Value = "= Fields.Idade"
@@ -29,8 +24,7 @@ Partial Class EB030
         Me.txtRowDisc8.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule1})
         Me.txtRowDisc8.KeepTogether = False
         Me.txtRowDisc8.Name = "txtRowDisc8"
-        size1 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5), Telerik.Reporting.Drawing.Unit.Cm(0.5))
-        Me.txtRowDisc8.Size = size1
+        Me.txtRowDisc8.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5), Telerik.Reporting.Drawing.Unit.Cm(0.5))
         Me.txtRowDisc8.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.txtRowDisc8.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Dashed
         Me.txtRowDisc8.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
@@ -48,8 +42,7 @@ Partial Class EB030
         Me.txtRowDisc9.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule2})
         Me.txtRowDisc9.KeepTogether = False
         Me.txtRowDisc9.Name = "txtRowDisc9"
-        size2 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5), Telerik.Reporting.Drawing.Unit.Cm(0.5))
-        Me.txtRowDisc9.Size = size2
+        Me.txtRowDisc9.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5), Telerik.Reporting.Drawing.Unit.Cm(0.5))
         Me.txtRowDisc9.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.txtRowDisc9.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Dashed
         Me.txtRowDisc9.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
@@ -67,8 +60,7 @@ Partial Class EB030
         Me.txtRowDisc10.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule3})
         Me.txtRowDisc10.KeepTogether = False
         Me.txtRowDisc10.Name = "txtRowDisc10"
-        size3 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5), Telerik.Reporting.Drawing.Unit.Cm(0.5))
-        Me.txtRowDisc10.Size = size3
+        Me.txtRowDisc10.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5), Telerik.Reporting.Drawing.Unit.Cm(0.5))
         Me.txtRowDisc10.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.txtRowDisc10.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Dashed
         Me.txtRowDisc10.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
@@ -86,8 +78,7 @@ Partial Class EB030
         Me.txtRowDisc11.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule4})
         Me.txtRowDisc11.KeepTogether = False
         Me.txtRowDisc11.Name = "txtRowDisc11"
-        size4 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5), Telerik.Reporting.Drawing.Unit.Cm(0.5))
-        Me.txtRowDisc11.Size = size4
+        Me.txtRowDisc11.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5), Telerik.Reporting.Drawing.Unit.Cm(0.5))
         Me.txtRowDisc11.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.txtRowDisc11.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Dashed
         Me.txtRowDisc11.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
@@ -105,8 +96,7 @@ Partial Class EB030
         Me.txtRowDisc12.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule5})
         Me.txtRowDisc12.KeepTogether = False
         Me.txtRowDisc12.Name = "txtRowDisc12"
-        size5 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5), Telerik.Reporting.Drawing.Unit.Cm(0.5))
-        Me.txtRowDisc12.Size = size5
+        Me.txtRowDisc12.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5), Telerik.Reporting.Drawing.Unit.Cm(0.5))
         Me.txtRowDisc12.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.txtRowDisc12.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Dashed
         Me.txtRowDisc12.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
@@ -124,8 +114,7 @@ Partial Class EB030
         Me.txtRowDisc13.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule6})
         Me.txtRowDisc13.KeepTogether = False
         Me.txtRowDisc13.Name = "txtRowDisc13"
-        size6 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5), Telerik.Reporting.Drawing.Unit.Cm(0.5))
-        Me.txtRowDisc13.Size = size6
+        Me.txtRowDisc13.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5), Telerik.Reporting.Drawing.Unit.Cm(0.5))
         Me.txtRowDisc13.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.txtRowDisc13.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Dashed
         Me.txtRowDisc13.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
@@ -143,8 +132,7 @@ Partial Class EB030
         Me.TextBox13.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule7})
         Me.TextBox13.KeepTogether = False
         Me.TextBox13.Name = "TextBox13"
-        size7 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5), Telerik.Reporting.Drawing.Unit.Cm(0.5))
-        Me.TextBox13.Size = size7
+        Me.TextBox13.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5), Telerik.Reporting.Drawing.Unit.Cm(0.5))
         Me.TextBox13.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox13.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Dashed
         Me.TextBox13.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
@@ -162,8 +150,7 @@ Partial Class EB030
         Me.TextBox14.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule8})
         Me.TextBox14.KeepTogether = False
         Me.TextBox14.Name = "TextBox14"
-        size8 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(1.1844435930252075), Telerik.Reporting.Drawing.Unit.Cm(0.5))
-        Me.TextBox14.Size = size8
+        Me.TextBox14.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(1.1844435930252075), Telerik.Reporting.Drawing.Unit.Cm(0.5))
         Me.TextBox14.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox14.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Dashed
         Me.TextBox14.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
@@ -181,8 +168,7 @@ Partial Class EB030
         Me.TextBox15.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule9})
         Me.TextBox15.KeepTogether = False
         Me.TextBox15.Name = "TextBox15"
-        size9 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(1.4037089347839355), Telerik.Reporting.Drawing.Unit.Cm(0.5))
-        Me.TextBox15.Size = size9
+        Me.TextBox15.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(1.4037089347839355), Telerik.Reporting.Drawing.Unit.Cm(0.5))
         Me.TextBox15.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox15.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Dashed
         Me.TextBox15.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
@@ -199,8 +185,7 @@ Partial Class EB030
         Me.TextBox16.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule10})
         Me.TextBox16.KeepTogether = False
         Me.TextBox16.Name = "TextBox16"
-        size10 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(6.182379245758057), Telerik.Reporting.Drawing.Unit.Cm(0.5))
-        Me.TextBox16.Size = size10
+        Me.TextBox16.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(6.182379245758057), Telerik.Reporting.Drawing.Unit.Cm(0.5))
         Me.TextBox16.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox16.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Dashed
         Me.TextBox16.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
@@ -219,8 +204,7 @@ Partial Class EB030
         Me.TextBox17.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule11})
         Me.TextBox17.KeepTogether = False
         Me.TextBox17.Name = "TextBox17"
-        size11 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5), Telerik.Reporting.Drawing.Unit.Cm(0.5))
-        Me.TextBox17.Size = size11
+        Me.TextBox17.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5), Telerik.Reporting.Drawing.Unit.Cm(0.5))
         Me.TextBox17.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox17.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Dashed
         Me.TextBox17.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
@@ -237,8 +221,7 @@ Partial Class EB030
         formattingRule22.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         Me.txtRowDisc14.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule22})
         Me.txtRowDisc14.Name = "txtRowDisc14"
-        size12 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.49957892298698425), Telerik.Reporting.Drawing.Unit.Cm(0.5))
-        Me.txtRowDisc14.Size = size12
+        Me.txtRowDisc14.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.49957892298698425), Telerik.Reporting.Drawing.Unit.Cm(0.5))
         Me.txtRowDisc14.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.txtRowDisc14.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Dashed
         Me.txtRowDisc14.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
@@ -255,8 +238,7 @@ Partial Class EB030
         formattingRule12.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         Me.txtRowDisc15.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule12})
         Me.txtRowDisc15.Name = "txtRowDisc15"
-        size13 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.49957892298698425), Telerik.Reporting.Drawing.Unit.Cm(0.5))
-        Me.txtRowDisc15.Size = size13
+        Me.txtRowDisc15.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.49957892298698425), Telerik.Reporting.Drawing.Unit.Cm(0.5))
         Me.txtRowDisc15.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.txtRowDisc15.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Dashed
         Me.txtRowDisc15.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
@@ -273,8 +255,7 @@ Partial Class EB030
         formattingRule13.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         Me.txtRowDisc16.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule13})
         Me.txtRowDisc16.Name = "txtRowDisc16"
-        size14 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.49957892298698425), Telerik.Reporting.Drawing.Unit.Cm(0.5))
-        Me.txtRowDisc16.Size = size14
+        Me.txtRowDisc16.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.49957892298698425), Telerik.Reporting.Drawing.Unit.Cm(0.5))
         Me.txtRowDisc16.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.txtRowDisc16.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Dashed
         Me.txtRowDisc16.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
@@ -291,8 +272,7 @@ Partial Class EB030
         formattingRule14.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         Me.txtRowDisc17.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule14})
         Me.txtRowDisc17.Name = "txtRowDisc17"
-        size15 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5000000596046448), Telerik.Reporting.Drawing.Unit.Cm(0.5))
-        Me.txtRowDisc17.Size = size15
+        Me.txtRowDisc17.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5000000596046448), Telerik.Reporting.Drawing.Unit.Cm(0.5))
         Me.txtRowDisc17.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.txtRowDisc17.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Dashed
         Me.txtRowDisc17.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
@@ -310,8 +290,7 @@ Partial Class EB030
         Me.txtRowDisc1.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule15})
         Me.txtRowDisc1.KeepTogether = False
         Me.txtRowDisc1.Name = "txtRowDisc1"
-        size16 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.4999999701976776), Telerik.Reporting.Drawing.Unit.Cm(0.5))
-        Me.txtRowDisc1.Size = size16
+        Me.txtRowDisc1.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.4999999701976776), Telerik.Reporting.Drawing.Unit.Cm(0.5))
         Me.txtRowDisc1.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.txtRowDisc1.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Dashed
         Me.txtRowDisc1.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
@@ -330,8 +309,7 @@ Partial Class EB030
         Me.txtRowDisc2.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule16})
         Me.txtRowDisc2.KeepTogether = False
         Me.txtRowDisc2.Name = "txtRowDisc2"
-        size17 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5), Telerik.Reporting.Drawing.Unit.Cm(0.5))
-        Me.txtRowDisc2.Size = size17
+        Me.txtRowDisc2.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5), Telerik.Reporting.Drawing.Unit.Cm(0.5))
         Me.txtRowDisc2.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.txtRowDisc2.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Dashed
         Me.txtRowDisc2.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
@@ -349,8 +327,7 @@ Partial Class EB030
         Me.txtRowDisc3.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule17})
         Me.txtRowDisc3.KeepTogether = False
         Me.txtRowDisc3.Name = "txtRowDisc3"
-        size18 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5), Telerik.Reporting.Drawing.Unit.Cm(0.5))
-        Me.txtRowDisc3.Size = size18
+        Me.txtRowDisc3.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5), Telerik.Reporting.Drawing.Unit.Cm(0.5))
         Me.txtRowDisc3.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.txtRowDisc3.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Dashed
         Me.txtRowDisc3.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
@@ -368,8 +345,7 @@ Partial Class EB030
         Me.txtRowDisc4.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule18})
         Me.txtRowDisc4.KeepTogether = False
         Me.txtRowDisc4.Name = "txtRowDisc4"
-        size19 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5), Telerik.Reporting.Drawing.Unit.Cm(0.5))
-        Me.txtRowDisc4.Size = size19
+        Me.txtRowDisc4.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5), Telerik.Reporting.Drawing.Unit.Cm(0.5))
         Me.txtRowDisc4.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.txtRowDisc4.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Dashed
         Me.txtRowDisc4.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
@@ -387,8 +363,7 @@ Partial Class EB030
         Me.txtRowDisc5.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule19})
         Me.txtRowDisc5.KeepTogether = False
         Me.txtRowDisc5.Name = "txtRowDisc5"
-        size20 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5), Telerik.Reporting.Drawing.Unit.Cm(0.5))
-        Me.txtRowDisc5.Size = size20
+        Me.txtRowDisc5.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5), Telerik.Reporting.Drawing.Unit.Cm(0.5))
         Me.txtRowDisc5.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.txtRowDisc5.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Dashed
         Me.txtRowDisc5.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
@@ -406,8 +381,7 @@ Partial Class EB030
         Me.txtRowDisc6.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule20})
         Me.txtRowDisc6.KeepTogether = False
         Me.txtRowDisc6.Name = "txtRowDisc6"
-        size21 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5), Telerik.Reporting.Drawing.Unit.Cm(0.5))
-        Me.txtRowDisc6.Size = size21
+        Me.txtRowDisc6.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5), Telerik.Reporting.Drawing.Unit.Cm(0.5))
         Me.txtRowDisc6.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.txtRowDisc6.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Dashed
         Me.txtRowDisc6.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
@@ -425,8 +399,7 @@ Partial Class EB030
         Me.txtRowDisc7.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule21})
         Me.txtRowDisc7.KeepTogether = False
         Me.txtRowDisc7.Name = "txtRowDisc7"
-        size22 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5), Telerik.Reporting.Drawing.Unit.Cm(0.5))
-        Me.txtRowDisc7.Size = size22
+        Me.txtRowDisc7.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5), Telerik.Reporting.Drawing.Unit.Cm(0.5))
         Me.txtRowDisc7.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.txtRowDisc7.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Dashed
         Me.txtRowDisc7.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
@@ -435,11 +408,9 @@ Partial Class EB030
         Me.txtRowDisc7.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         Me.txtRowDisc7.Value = "=Fields.Disc7"
         Me.TextBox107.Angle = 0.0R
-        pointU1 = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(7.5), Telerik.Reporting.Drawing.Unit.Cm(3.06770920753479))
-        Me.TextBox107.Location = pointU1
+        Me.TextBox107.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(7.5), Telerik.Reporting.Drawing.Unit.Cm(3.06770920753479))
         Me.TextBox107.Name = "TextBox107"
-        size23 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(1.0053092241287231), Telerik.Reporting.Drawing.Unit.Cm(0.599999725818634))
-        Me.TextBox107.Size = size23
+        Me.TextBox107.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(1.0053092241287231), Telerik.Reporting.Drawing.Unit.Cm(0.599999725818634))
         Me.TextBox107.Style.Color = System.Drawing.Color.Gray
         Me.TextBox107.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(7)
         Me.TextBox107.Value = "Média" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Idades"

@@ -35,9 +35,7 @@ Partial Class EB030a
         Dim TableGroup75 As Telerik.Reporting.TableGroup = New Telerik.Reporting.TableGroup()
         Dim TableGroup76 As Telerik.Reporting.TableGroup = New Telerik.Reporting.TableGroup()
         Dim FormattingRule17 As Telerik.Reporting.Drawing.FormattingRule = New Telerik.Reporting.Drawing.FormattingRule()
-        Dim SizeU5 As Telerik.Reporting.Drawing.SizeU
         Dim ReportItemBase9 As Telerik.Reporting.ReportItemBase()
-        Dim PointU5 As Telerik.Reporting.Drawing.PointU
         '
         'TextBox22
         '
@@ -60,8 +58,7 @@ Partial Class EB030a
         FormattingRule9.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         Me.TextBox23.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {FormattingRule9})
         Me.TextBox23.Name = "TextBox23"
-        SizeU5 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.4999997615814209R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox23.Size = SizeU5
+        Me.TextBox23.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.4999997615814209R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox23.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox23.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox23.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
@@ -81,8 +78,7 @@ Partial Class EB030a
         FormattingRule10.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         Me.TextBox24.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {FormattingRule10})
         Me.TextBox24.Name = "TextBox24"
-        SizeU5 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.49999988079071045R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox24.Size = SizeU5
+        Me.TextBox24.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.49999988079071045R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox24.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox24.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox24.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
@@ -102,8 +98,7 @@ Partial Class EB030a
         FormattingRule11.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         Me.TextBox25.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {FormattingRule11})
         Me.TextBox25.Name = "TextBox25"
-        SizeU5 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.49999988079071045R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox25.Size = SizeU5
+        Me.TextBox25.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.49999988079071045R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox25.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox25.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox25.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
@@ -123,8 +118,7 @@ Partial Class EB030a
         FormattingRule12.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         Me.TextBox26.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {FormattingRule12})
         Me.TextBox26.Name = "TextBox26"
-        SizeU5 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.49999988079071045R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox26.Size = SizeU5
+        Me.TextBox26.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.49999988079071045R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox26.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox26.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox26.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
@@ -144,8 +138,7 @@ Partial Class EB030a
         FormattingRule13.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         Me.TextBox35.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {FormattingRule13})
         Me.TextBox35.Name = "TextBox35"
-        SizeU5 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.49999988079071045R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox35.Size = SizeU5
+        Me.TextBox35.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.49999988079071045R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox35.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox35.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox35.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
@@ -165,8 +158,7 @@ Partial Class EB030a
         FormattingRule14.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         Me.TextBox38.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {FormattingRule14})
         Me.TextBox38.Name = "TextBox38"
-        SizeU5 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.49999988079071045R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox38.Size = SizeU5
+        Me.TextBox38.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.49999988079071045R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox38.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox38.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox38.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
@@ -186,8 +178,7 @@ Partial Class EB030a
         FormattingRule15.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         Me.TextBox44.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {FormattingRule15})
         Me.TextBox44.Name = "TextBox44"
-        SizeU5 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.49999988079071045R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox44.Size = SizeU5
+        Me.TextBox44.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.49999988079071045R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox44.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox44.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox44.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
@@ -207,8 +198,7 @@ Partial Class EB030a
         FormattingRule16.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         Me.TextBox45.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {FormattingRule16})
         Me.TextBox45.Name = "TextBox45"
-        SizeU5 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.49999988079071045R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox45.Size = SizeU5
+        Me.TextBox45.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.49999988079071045R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox45.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox45.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox45.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
@@ -375,14 +365,12 @@ Partial Class EB030a
         ReportItemBase9(42) = Me.TextBox42
         ReportItemBase9(43) = Me.TextBox63
         Me.Table4.Items.AddRange(ReportItemBase9)
-        PointU5 = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0R), Telerik.Reporting.Drawing.Unit.Cm(2.600399971008301R))
-        Me.Table4.Location = PointU5
+        Me.Table4.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0R), Telerik.Reporting.Drawing.Unit.Cm(2.600399971008301R))
         Me.Table4.Name = "Table4"
         TableGroup76.Groupings.Add(New Telerik.Reporting.Grouping(Nothing))
         TableGroup76.Name = "DetailGroup"
         Me.Table4.RowGroups.Add(TableGroup76)
-        SizeU5 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Mm(189.98008728027344R), Telerik.Reporting.Drawing.Unit.Cm(0.4999999403953552R))
-        Me.Table4.Size = SizeU5
+        Me.Table4.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Mm(189.98008728027344R), Telerik.Reporting.Drawing.Unit.Cm(0.4999999403953552R))
         Me.Table4.Style.Color = System.Drawing.Color.Gray
         Me.Table4.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.Table4.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
@@ -390,153 +378,131 @@ Partial Class EB030a
         'TextBox78
         '
         Me.TextBox78.Name = "TextBox78"
-        SizeU5 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(5.954374313354492R), Telerik.Reporting.Drawing.Unit.Cm(0R))
-        Me.TextBox78.Size = SizeU5
+        Me.TextBox78.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(5.954374313354492R), Telerik.Reporting.Drawing.Unit.Cm(0R))
         '
         'TextBox79
         '
         Me.TextBox79.Name = "TextBox79"
-        SizeU5 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.7170000076293945R), Telerik.Reporting.Drawing.Unit.Cm(0R))
-        Me.TextBox79.Size = SizeU5
+        Me.TextBox79.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.7170000076293945R), Telerik.Reporting.Drawing.Unit.Cm(0R))
         Me.TextBox79.Value = ""
         '
         'TextBox80
         '
         Me.TextBox80.Name = "TextBox80"
-        SizeU5 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.4999999701976776R), Telerik.Reporting.Drawing.Unit.Cm(0R))
-        Me.TextBox80.Size = SizeU5
+        Me.TextBox80.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.4999999701976776R), Telerik.Reporting.Drawing.Unit.Cm(0R))
         '
         'TextBox81
         '
         Me.TextBox81.Name = "TextBox81"
-        SizeU5 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0R))
-        Me.TextBox81.Size = SizeU5
+        Me.TextBox81.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0R))
         Me.TextBox81.StyleName = ""
         '
         'TextBox82
         '
         Me.TextBox82.Name = "TextBox82"
-        SizeU5 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5R), Telerik.Reporting.Drawing.Unit.Cm(0R))
-        Me.TextBox82.Size = SizeU5
+        Me.TextBox82.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5R), Telerik.Reporting.Drawing.Unit.Cm(0R))
         Me.TextBox82.StyleName = ""
         '
         'TextBox83
         '
         Me.TextBox83.Name = "TextBox83"
-        SizeU5 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5R), Telerik.Reporting.Drawing.Unit.Cm(0R))
-        Me.TextBox83.Size = SizeU5
+        Me.TextBox83.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5R), Telerik.Reporting.Drawing.Unit.Cm(0R))
         Me.TextBox83.StyleName = ""
         '
         'TextBox87
         '
         Me.TextBox87.Name = "TextBox87"
-        SizeU5 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0R))
-        Me.TextBox87.Size = SizeU5
+        Me.TextBox87.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0R))
         Me.TextBox87.StyleName = ""
         '
         'TextBox88
         '
         Me.TextBox88.Name = "TextBox88"
-        SizeU5 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.4999999701976776R), Telerik.Reporting.Drawing.Unit.Cm(0R))
-        Me.TextBox88.Size = SizeU5
+        Me.TextBox88.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.4999999701976776R), Telerik.Reporting.Drawing.Unit.Cm(0R))
         Me.TextBox88.StyleName = ""
         '
         'TextBox89
         '
         Me.TextBox89.Name = "TextBox89"
-        SizeU5 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.4999999701976776R), Telerik.Reporting.Drawing.Unit.Cm(0R))
-        Me.TextBox89.Size = SizeU5
+        Me.TextBox89.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.4999999701976776R), Telerik.Reporting.Drawing.Unit.Cm(0R))
         Me.TextBox89.StyleName = ""
         '
         'TextBox94
         '
         Me.TextBox94.Name = "TextBox94"
-        SizeU5 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.4999999701976776R), Telerik.Reporting.Drawing.Unit.Cm(0R))
-        Me.TextBox94.Size = SizeU5
+        Me.TextBox94.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.4999999701976776R), Telerik.Reporting.Drawing.Unit.Cm(0R))
         Me.TextBox94.StyleName = ""
         '
         'TextBox117
         '
         Me.TextBox117.Name = "TextBox117"
-        SizeU5 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5R), Telerik.Reporting.Drawing.Unit.Cm(0R))
-        Me.TextBox117.Size = SizeU5
+        Me.TextBox117.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5R), Telerik.Reporting.Drawing.Unit.Cm(0R))
         Me.TextBox117.StyleName = ""
         '
         'TextBox119
         '
         Me.TextBox119.Name = "TextBox119"
-        SizeU5 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5R), Telerik.Reporting.Drawing.Unit.Cm(0R))
-        Me.TextBox119.Size = SizeU5
+        Me.TextBox119.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5R), Telerik.Reporting.Drawing.Unit.Cm(0R))
         Me.TextBox119.StyleName = ""
         '
         'TextBox121
         '
         Me.TextBox121.Name = "TextBox121"
-        SizeU5 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5R), Telerik.Reporting.Drawing.Unit.Cm(0R))
-        Me.TextBox121.Size = SizeU5
+        Me.TextBox121.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5R), Telerik.Reporting.Drawing.Unit.Cm(0R))
         Me.TextBox121.StyleName = ""
         '
         'TextBox123
         '
         Me.TextBox123.Name = "TextBox123"
-        SizeU5 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0R))
-        Me.TextBox123.Size = SizeU5
+        Me.TextBox123.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0R))
         Me.TextBox123.StyleName = ""
         '
         'TextBox127
         '
         Me.TextBox127.Name = "TextBox127"
-        SizeU5 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5R), Telerik.Reporting.Drawing.Unit.Cm(0R))
-        Me.TextBox127.Size = SizeU5
+        Me.TextBox127.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5R), Telerik.Reporting.Drawing.Unit.Cm(0R))
         Me.TextBox127.StyleName = ""
         '
         'TextBox129
         '
         Me.TextBox129.Name = "TextBox129"
-        SizeU5 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.4999999701976776R), Telerik.Reporting.Drawing.Unit.Cm(0R))
-        Me.TextBox129.Size = SizeU5
+        Me.TextBox129.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.4999999701976776R), Telerik.Reporting.Drawing.Unit.Cm(0R))
         Me.TextBox129.StyleName = ""
         '
         'TextBox131
         '
         Me.TextBox131.Name = "TextBox131"
-        SizeU5 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5R), Telerik.Reporting.Drawing.Unit.Cm(0R))
-        Me.TextBox131.Size = SizeU5
+        Me.TextBox131.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5R), Telerik.Reporting.Drawing.Unit.Cm(0R))
         Me.TextBox131.StyleName = ""
         '
         'TextBox155
         '
         Me.TextBox155.Name = "TextBox155"
-        SizeU5 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.4999999701976776R), Telerik.Reporting.Drawing.Unit.Cm(0R))
-        Me.TextBox155.Size = SizeU5
+        Me.TextBox155.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.4999999701976776R), Telerik.Reporting.Drawing.Unit.Cm(0R))
         Me.TextBox155.StyleName = ""
         '
         'TextBox157
         '
         Me.TextBox157.Name = "TextBox157"
-        SizeU5 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5R), Telerik.Reporting.Drawing.Unit.Cm(0R))
-        Me.TextBox157.Size = SizeU5
+        Me.TextBox157.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5R), Telerik.Reporting.Drawing.Unit.Cm(0R))
         Me.TextBox157.StyleName = ""
         '
         'TextBox180
         '
         Me.TextBox180.Name = "TextBox180"
-        SizeU5 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(1.955625057220459R), Telerik.Reporting.Drawing.Unit.Cm(0R))
-        Me.TextBox180.Size = SizeU5
+        Me.TextBox180.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(1.955625057220459R), Telerik.Reporting.Drawing.Unit.Cm(0R))
         Me.TextBox180.StyleName = ""
         '
         'TextBox30
         '
         Me.TextBox30.Name = "TextBox30"
-        SizeU5 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.4999999701976776R), Telerik.Reporting.Drawing.Unit.Cm(0R))
-        Me.TextBox30.Size = SizeU5
+        Me.TextBox30.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.4999999701976776R), Telerik.Reporting.Drawing.Unit.Cm(0R))
         Me.TextBox30.StyleName = ""
         '
         'TextBox33
         '
         Me.TextBox33.Name = "TextBox33"
-        SizeU5 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(1.3710007667541504R), Telerik.Reporting.Drawing.Unit.Cm(0R))
-        Me.TextBox33.Size = SizeU5
+        Me.TextBox33.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(1.3710007667541504R), Telerik.Reporting.Drawing.Unit.Cm(0R))
         Me.TextBox33.StyleName = ""
         '
         'FormattingRule17
@@ -544,11 +510,9 @@ Partial Class EB030a
         FormattingRule17.Filters.Add(New Telerik.Reporting.Filter("= Fields.MostraAssinatura", Telerik.Reporting.FilterOperator.Equal, "False"))
         FormattingRule17.Style.Visible = False
         Me.Txtdiretor.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {FormattingRule17})
-        PointU5 = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(14.300000190734863R), Telerik.Reporting.Drawing.Unit.Cm(3.8677079677581787R))
-        Me.Txtdiretor.Location = PointU5
+        Me.Txtdiretor.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(14.300000190734863R), Telerik.Reporting.Drawing.Unit.Cm(3.8677079677581787R))
         Me.Txtdiretor.Name = "Txtdiretor"
-        SizeU5 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(4.627306938171387R), Telerik.Reporting.Drawing.Unit.Cm(0.4001992344856262R))
-        Me.Txtdiretor.Size = SizeU5
+        Me.Txtdiretor.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(4.627306938171387R), Telerik.Reporting.Drawing.Unit.Cm(0.4001992344856262R))
         Me.Txtdiretor.Style.BorderColor.Default = System.Drawing.Color.DarkGray
         Me.Txtdiretor.Style.BorderStyle.Top = Telerik.Reporting.Drawing.BorderType.None
         Me.Txtdiretor.Style.BorderWidth.Default = Telerik.Reporting.Drawing.Unit.Point(0.5R)
@@ -576,20 +540,16 @@ Partial Class EB030a
         '
         'TextBox56
         '
-        PointU5 = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0R), Telerik.Reporting.Drawing.Unit.Cm(0.49999943375587463R))
-        Me.TextBox56.Location = PointU5
+        Me.TextBox56.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0R), Telerik.Reporting.Drawing.Unit.Cm(0.49999943375587463R))
         Me.TextBox56.Name = "TextBox56"
-        SizeU5 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(18.989381790161133R), Telerik.Reporting.Drawing.Unit.Cm(0.13229165971279144R))
-        Me.TextBox56.Size = SizeU5
+        Me.TextBox56.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(18.989381790161133R), Telerik.Reporting.Drawing.Unit.Cm(0.13229165971279144R))
         Me.TextBox56.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.None
         '
         'txtTelfEscola
         '
-        PointU5 = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(16R), Telerik.Reporting.Drawing.Unit.Cm(0.8199999928474426R))
-        Me.txtTelfEscola.Location = PointU5
+        Me.txtTelfEscola.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(16R), Telerik.Reporting.Drawing.Unit.Cm(0.8199999928474426R))
         Me.txtTelfEscola.Name = "txtTelfEscola"
-        SizeU5 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(3R), Telerik.Reporting.Drawing.Unit.Cm(0.4000000059604645R))
-        Me.txtTelfEscola.Size = SizeU5
+        Me.txtTelfEscola.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(3R), Telerik.Reporting.Drawing.Unit.Cm(0.4000000059604645R))
         Me.txtTelfEscola.Style.Color = System.Drawing.Color.Gray
         Me.txtTelfEscola.Style.Font.Bold = False
         Me.txtTelfEscola.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(8.0R)
@@ -599,11 +559,9 @@ Partial Class EB030a
         '
         'txtFaxEscola
         '
-        PointU5 = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(9.498541831970215R), Telerik.Reporting.Drawing.Unit.Cm(1.298750638961792R))
-        Me.txtFaxEscola.Location = PointU5
+        Me.txtFaxEscola.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(9.498541831970215R), Telerik.Reporting.Drawing.Unit.Cm(1.298750638961792R))
         Me.txtFaxEscola.Name = "txtFaxEscola"
-        SizeU5 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(9.5R), Telerik.Reporting.Drawing.Unit.Cm(0.4000002145767212R))
-        Me.txtFaxEscola.Size = SizeU5
+        Me.txtFaxEscola.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(9.5R), Telerik.Reporting.Drawing.Unit.Cm(0.4000002145767212R))
         Me.txtFaxEscola.Style.Color = System.Drawing.Color.Gray
         Me.txtFaxEscola.Style.Font.Bold = False
         Me.txtFaxEscola.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(8.0R)
@@ -613,11 +571,9 @@ Partial Class EB030a
         '
         'txtEmailEscola
         '
-        PointU5 = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(9.498541831970215R), Telerik.Reporting.Drawing.Unit.Cm(1.7750005722045898R))
-        Me.txtEmailEscola.Location = PointU5
+        Me.txtEmailEscola.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(9.498541831970215R), Telerik.Reporting.Drawing.Unit.Cm(1.7750005722045898R))
         Me.txtEmailEscola.Name = "txtEmailEscola"
-        SizeU5 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(9.5R), Telerik.Reporting.Drawing.Unit.Cm(0.4000002145767212R))
-        Me.txtEmailEscola.Size = SizeU5
+        Me.txtEmailEscola.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(9.5R), Telerik.Reporting.Drawing.Unit.Cm(0.4000002145767212R))
         Me.txtEmailEscola.Style.Color = System.Drawing.Color.Gray
         Me.txtEmailEscola.Style.Font.Bold = False
         Me.txtEmailEscola.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(8.0R)
@@ -627,11 +583,9 @@ Partial Class EB030a
         '
         'txtIDRelatorio
         '
-        PointU5 = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0R), Telerik.Reporting.Drawing.Unit.Cm(0.7960414886474609R))
-        Me.txtIDRelatorio.Location = PointU5
+        Me.txtIDRelatorio.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0R), Telerik.Reporting.Drawing.Unit.Cm(0.7960414886474609R))
         Me.txtIDRelatorio.Name = "txtIDRelatorio"
-        SizeU5 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(3R), Telerik.Reporting.Drawing.Unit.Cm(0.4000000059604645R))
-        Me.txtIDRelatorio.Size = SizeU5
+        Me.txtIDRelatorio.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(3R), Telerik.Reporting.Drawing.Unit.Cm(0.4000000059604645R))
         Me.txtIDRelatorio.Style.Color = System.Drawing.Color.Gray
         Me.txtIDRelatorio.Style.Font.Bold = False
         Me.txtIDRelatorio.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(8.0R)
@@ -641,11 +595,9 @@ Partial Class EB030a
         '
         'txtMoradaEscola
         '
-        PointU5 = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(3.0002002716064453R), Telerik.Reporting.Drawing.Unit.Cm(0.8199999928474426R))
-        Me.txtMoradaEscola.Location = PointU5
+        Me.txtMoradaEscola.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(3.0002002716064453R), Telerik.Reporting.Drawing.Unit.Cm(0.8199999928474426R))
         Me.txtMoradaEscola.Name = "txtMoradaEscola"
-        SizeU5 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(12.999598503112793R), Telerik.Reporting.Drawing.Unit.Cm(0.4000000059604645R))
-        Me.txtMoradaEscola.Size = SizeU5
+        Me.txtMoradaEscola.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(12.999598503112793R), Telerik.Reporting.Drawing.Unit.Cm(0.4000000059604645R))
         Me.txtMoradaEscola.Style.Color = System.Drawing.Color.Gray
         Me.txtMoradaEscola.Style.Font.Bold = False
         Me.txtMoradaEscola.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(8.0R)
@@ -655,11 +607,9 @@ Partial Class EB030a
         '
         'TextBox65
         '
-        PointU5 = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0R), Telerik.Reporting.Drawing.Unit.Cm(0.022499432787299156R))
-        Me.TextBox65.Location = PointU5
+        Me.TextBox65.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0R), Telerik.Reporting.Drawing.Unit.Cm(0.022499432787299156R))
         Me.TextBox65.Name = "TextBox65"
-        SizeU5 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(18.989381790161133R), Telerik.Reporting.Drawing.Unit.Cm(0.4000002145767212R))
-        Me.TextBox65.Size = SizeU5
+        Me.TextBox65.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(18.989381790161133R), Telerik.Reporting.Drawing.Unit.Cm(0.4000002145767212R))
         Me.TextBox65.Style.Color = System.Drawing.Color.Black
         Me.TextBox65.Style.Font.Bold = False
         Me.TextBox65.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(7.0R)
@@ -670,11 +620,9 @@ Partial Class EB030a
         'TextBox5
         '
         Me.TextBox5.Format = "{0:d}"
-        PointU5 = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(2.4812498092651367R), Telerik.Reporting.Drawing.Unit.Cm(1.7749998569488525R))
-        Me.TextBox5.Location = PointU5
+        Me.TextBox5.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(2.4812498092651367R), Telerik.Reporting.Drawing.Unit.Cm(1.7749998569488525R))
         Me.TextBox5.Name = "TextBox5"
-        SizeU5 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(4.71875R), Telerik.Reporting.Drawing.Unit.Cm(0.4000002145767212R))
-        Me.TextBox5.Size = SizeU5
+        Me.TextBox5.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(4.71875R), Telerik.Reporting.Drawing.Unit.Cm(0.4000002145767212R))
         Me.TextBox5.Style.Color = System.Drawing.Color.Gray
         Me.TextBox5.Style.Font.Bold = False
         Me.TextBox5.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(8.0R)
@@ -685,11 +633,9 @@ Partial Class EB030a
         'TextBox28
         '
         Me.TextBox28.Format = "{0:d}"
-        PointU5 = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0R), Telerik.Reporting.Drawing.Unit.Cm(1.7749998569488525R))
-        Me.TextBox28.Location = PointU5
+        Me.TextBox28.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0R), Telerik.Reporting.Drawing.Unit.Cm(1.7749998569488525R))
         Me.TextBox28.Name = "TextBox28"
-        SizeU5 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(2.4810495376586914R), Telerik.Reporting.Drawing.Unit.Cm(0.4000002145767212R))
-        Me.TextBox28.Size = SizeU5
+        Me.TextBox28.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(2.4810495376586914R), Telerik.Reporting.Drawing.Unit.Cm(0.4000002145767212R))
         Me.TextBox28.Style.Color = System.Drawing.Color.Gray
         Me.TextBox28.Style.Font.Bold = False
         Me.TextBox28.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(8.0R)

@@ -104,8 +104,6 @@ Partial Public Class EB079a
         Dim formattingRule4 As Telerik.Reporting.Drawing.FormattingRule = New Telerik.Reporting.Drawing.FormattingRule()
         Dim formattingRule5 As Telerik.Reporting.Drawing.FormattingRule = New Telerik.Reporting.Drawing.FormattingRule()
         Dim formattingRule6 As Telerik.Reporting.Drawing.FormattingRule = New Telerik.Reporting.Drawing.FormattingRule()
-        Dim sizeU1 As Telerik.Reporting.Drawing.SizeU
-        Dim pointU1 As Telerik.Reporting.Drawing.PointU
         Me.Table1.Body.SetCellContent(0, 64, Me.TextBox292)
         Me.Table1.Body.SetCellContent(0, 65, Me.TextBox294)
         tableGroup.Name = "tableGroup"
@@ -377,14 +375,12 @@ Partial Public Class EB079a
         Me.Table1.ColumnGroups.Add(group69)
         Me.Table1.DataSource = Me.ObjectDataSource2
         Me.Table1.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.TextBox2, Me.TextBox5, Me.txtAbcense74, Me.txtAbcense13, Me.TextBox34, Me.txtAbcense55, Me.txtAbcense71, Me.textbox79, Me.txtAbcense89, Me.txtAbcense137, Me.TextBox138, Me.txtAbcense140, Me.txtAbcense141, Me.TextBox143, Me.txtAbcense146, Me.txtAbcense147, Me.TextBox177, Me.txtAbcense179, Me.txtAbcense180, Me.TextBox181, Me.txtAbcense183, Me.txtAbcense184, Me.TextBox185, Me.TextBox187, Me.txtAbcense213, Me.txtAbcense193, Me.TextBox198, Me.txtAbcense204, Me.txtAbcense209, Me.TextBox214, Me.txtAbcense216, Me.txtAbcense217, Me.TextBox218, Me.TextBox219, Me.txtAbcense242, Me.txtAbcense224, Me.TextBox230, Me.txtAbcense235, Me.txtAbcense240, Me.TextBox244, Me.txtAbcense245, Me.txtAbcense246, Me.TextBox248, Me.txtAbcense249, Me.txtAbcense250, Me.TextBox252, Me.txtAbcense253, Me.txtAbcense254, Me.TextBox256, Me.txtAbcense257, Me.txtAbcense258, Me.TextBox260, Me.txtAbcense261, Me.txtAbcense262, Me.TextBox264, Me.TextBox265, Me.txtAbcense277, Me.txtAbcense270, Me.TextBox276, Me.txtAbcense278, Me.txtAbcense281, Me.TextBox282, Me.TextBox283, Me.TextBox293, Me.TextBox292, Me.TextBox294, Me.TextBox19, Me.TextBox128, Me.TextBox231, Me.txtDisc1, Me.TextBox225, Me.TextBox37, Me.TextBox29, Me.txtDisc2, Me.TextBox52, Me.TextBox66, Me.TextBox84, Me.txtDisc3, Me.TextBox139, Me.TextBox145, Me.TextBox178, Me.txtDisc4, Me.TextBox182, Me.TextBox186, Me.TextBox191, Me.txtDisc5, Me.TextBox195, Me.TextBox199, Me.TextBox203, Me.txtDisc6, Me.TextBox207, Me.TextBox211, Me.TextBox215, Me.txtDisc7, Me.TextBox237, Me.TextBox223, Me.TextBox227, Me.TextBox63, Me.TextBox194, Me.txtDisc8, Me.TextBox200, Me.TextBox192, Me.TextBox197, Me.txtDisc9, Me.TextBox201, Me.TextBox202, Me.TextBox205, Me.txtDisc10, Me.TextBox206, Me.TextBox208, Me.TextBox210, Me.TextBox212, Me.TextBox226, Me.txtDisc11, Me.TextBox285, Me.TextBox222, Me.TextBox229, Me.txtDisc12, Me.TextBox234, Me.TextBox239, Me.TextBox243, Me.txtDisc13, Me.TextBox247, Me.TextBox251, Me.TextBox255, Me.txtDisc14, Me.TextBox259, Me.TextBox263, Me.TextBox267, Me.txtDisc15, Me.TextBox271, Me.TextBox275, Me.TextBox279, Me.txtDisc16, Me.TextBox313, Me.TextBox287, Me.TextBox291, Me.txtDisc17, Me.TextBox295, Me.TextBox299, Me.TextBox303, Me.TextBox241, Me.TextBox130, Me.txtDisc18, Me.TextBox304, Me.TextBox269, Me.TextBox274, Me.txtDisc19, Me.TextBox280, Me.TextBox284, Me.TextBox290, Me.TextBox272, Me.TextBox288, Me.TextBox286, Me.TextBox289})
-        pointU1 = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0R), Telerik.Reporting.Drawing.Unit.Cm(0R))
-        Me.Table1.Location = pointU1
+        Me.Table1.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0R), Telerik.Reporting.Drawing.Unit.Cm(0R))
         Me.Table1.Name = "Table1"
         detailTableGroup.Groupings.Add(New Telerik.Reporting.Grouping(Nothing))
         detailTableGroup.Name = "detailTableGroup"
         Me.Table1.RowGroups.Add(detailTableGroup)
-        sizeU1 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(27.695003509521484R), Telerik.Reporting.Drawing.Unit.Cm(1.8000004291534424R))
-        Me.Table1.Size = sizeU1
+        Me.Table1.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(27.695003509521484R), Telerik.Reporting.Drawing.Unit.Cm(1.8000004291534424R))
         Me.Table1.Style.BorderColor.Bottom = System.Drawing.Color.Silver
         Me.Table1.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox2.Bindings.Add(New Telerik.Reporting.Binding("Value", "= Fields.NumMatric"))
@@ -406,8 +402,7 @@ Partial Public Class EB079a
         formattingRule3.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         TextBox2.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule1, formattingRule3})
         TextBox2.Name = "TextBox2"
-        sizeU1 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.99999994039535522R), Telerik.Reporting.Drawing.Unit.Cm(0.40000042319297791R))
-        Me.TextBox2.Size = sizeU1
+        Me.TextBox2.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.99999994039535522R), Telerik.Reporting.Drawing.Unit.Cm(0.40000042319297791R))
         Me.TextBox2.Style.BackgroundColor = System.Drawing.Color.White
         Me.TextBox2.Style.BorderColor.Bottom = System.Drawing.Color.Silver
         Me.TextBox2.Style.BorderColor.Default = System.Drawing.Color.Silver
@@ -441,8 +436,7 @@ Partial Public Class EB079a
         formattingRule9.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         TextBox5.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule8, formattingRule9})
         TextBox5.Name = "TextBox5"
-        sizeU1 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(3.695000171661377R), Telerik.Reporting.Drawing.Unit.Cm(0.40000039339065552R))
-        Me.TextBox5.Size = sizeU1
+        Me.TextBox5.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(3.695000171661377R), Telerik.Reporting.Drawing.Unit.Cm(0.40000039339065552R))
         Me.TextBox5.Style.BackgroundColor = System.Drawing.Color.White
         Me.TextBox5.Style.BorderColor.Bottom = System.Drawing.Color.Silver
         Me.TextBox5.Style.BorderColor.Default = System.Drawing.Color.Silver
@@ -476,8 +470,7 @@ Partial Public Class EB079a
         formattingRule11.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         txtAbcense74.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule10, formattingRule11})
         txtAbcense74.Name = "txtAbcense74"
-        sizeU1 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.30000001192092896R), Telerik.Reporting.Drawing.Unit.Cm(0.40000039339065552R))
-        Me.txtAbcense74.Size = sizeU1
+        Me.txtAbcense74.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.30000001192092896R), Telerik.Reporting.Drawing.Unit.Cm(0.40000039339065552R))
         Me.txtAbcense74.Style.BackgroundColor = System.Drawing.Color.White
         Me.txtAbcense74.Style.BorderColor.Bottom = System.Drawing.Color.Silver
         Me.txtAbcense74.Style.BorderColor.Default = System.Drawing.Color.Silver
@@ -513,8 +506,7 @@ Partial Public Class EB079a
         formattingRule13.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         txtAbcense13.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule12, formattingRule13})
         txtAbcense13.Name = "txtAbcense13"
-        sizeU1 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.30000001192092896R), Telerik.Reporting.Drawing.Unit.Cm(0.40000042319297791R))
-        Me.txtAbcense13.Size = sizeU1
+        Me.txtAbcense13.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.30000001192092896R), Telerik.Reporting.Drawing.Unit.Cm(0.40000042319297791R))
         Me.txtAbcense13.Style.BackgroundColor = System.Drawing.Color.White
         Me.txtAbcense13.Style.BorderColor.Bottom = System.Drawing.Color.Silver
         Me.txtAbcense13.Style.BorderColor.Default = System.Drawing.Color.Silver
@@ -550,8 +542,7 @@ Partial Public Class EB079a
         formattingRule4.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         TextBox34.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule2, formattingRule4})
         TextBox34.Name = "TextBox34"
-        sizeU1 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.29999998211860657R), Telerik.Reporting.Drawing.Unit.Cm(0.40000039339065552R))
-        Me.TextBox34.Size = sizeU1
+        Me.TextBox34.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.29999998211860657R), Telerik.Reporting.Drawing.Unit.Cm(0.40000039339065552R))
         Me.TextBox34.Style.BackgroundColor = System.Drawing.Color.White
         Me.TextBox34.Style.BorderColor.Bottom = System.Drawing.Color.Silver
         Me.TextBox34.Style.BorderColor.Default = System.Drawing.Color.Silver
@@ -587,8 +578,7 @@ Partial Public Class EB079a
         formattingRule6.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         txtAbcense55.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule5, formattingRule6})
         txtAbcense55.Name = "txtAbcense55"
-        sizeU1 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.30000001192092896R), Telerik.Reporting.Drawing.Unit.Cm(0.40000039339065552R))
-        Me.txtAbcense55.Size = sizeU1
+        Me.txtAbcense55.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.30000001192092896R), Telerik.Reporting.Drawing.Unit.Cm(0.40000039339065552R))
         Me.txtAbcense55.Style.BackgroundColor = System.Drawing.Color.White
         Me.txtAbcense55.Style.BorderColor.Bottom = System.Drawing.Color.Silver
         Me.txtAbcense55.Style.BorderColor.Default = System.Drawing.Color.Silver

@@ -24,15 +24,13 @@ Partial Class EB086
         Dim formattingRule19 As Telerik.Reporting.Drawing.FormattingRule = New Telerik.Reporting.Drawing.FormattingRule()
         Dim formattingRule20 As Telerik.Reporting.Drawing.FormattingRule = New Telerik.Reporting.Drawing.FormattingRule()
         Dim formattingRule21 As Telerik.Reporting.Drawing.FormattingRule = New Telerik.Reporting.Drawing.FormattingRule()
-        Dim sizeu1 As Telerik.Reporting.Drawing.SizeU
         Dim formattingRuleArray1() As Telerik.Reporting.Drawing.FormattingRule
         '
         'TextBox68
         '
         Me.TextBox68.Name = "TextBox68"
-        sizeu1 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.7499998!), Telerik.Reporting.Drawing.Unit.Cm(CType(0.55562526! _
+        Me.TextBox68.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.7499998!), Telerik.Reporting.Drawing.Unit.Cm(CType(0.55562526! _
                             , Single)))
-        Me.TextBox68.Size = sizeu1
         Me.TextBox68.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox68.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox68.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
@@ -59,9 +57,8 @@ Partial Class EB086
         Me.TextBox69.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule3})
         Me.TextBox69.Format = "{0:N2}"
         Me.TextBox69.Name = "TextBox69"
-        sizeu1 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.900102317!), Telerik.Reporting.Drawing.Unit.Cm(CType(0.55562526! _
+        Me.TextBox69.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.900102317!), Telerik.Reporting.Drawing.Unit.Cm(CType(0.55562526! _
                             , Single)))
-        Me.TextBox69.Size = sizeu1
         Me.TextBox69.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox69.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox69.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
@@ -88,9 +85,8 @@ Partial Class EB086
         Me.TextBox64.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule4})
         Me.TextBox64.Format = "{0:N1}"
         Me.TextBox64.Name = "TextBox64"
-        sizeu1 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.7499998!), Telerik.Reporting.Drawing.Unit.Cm(CType(0.55562526! _
+        Me.TextBox64.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.7499998!), Telerik.Reporting.Drawing.Unit.Cm(CType(0.55562526! _
                             , Single)))
-        Me.TextBox64.Size = sizeu1
         Me.TextBox64.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox64.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox64.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
@@ -117,9 +113,8 @@ Partial Class EB086
         Me.TextBox65.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule5})
         Me.TextBox65.Format = "{0:N2}"
         Me.TextBox65.Name = "TextBox65"
-        sizeu1 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.900102317!), Telerik.Reporting.Drawing.Unit.Cm(CType(0.55562526! _
+        Me.TextBox65.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.900102317!), Telerik.Reporting.Drawing.Unit.Cm(CType(0.55562526! _
                             , Single)))
-        Me.TextBox65.Size = sizeu1
         Me.TextBox65.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox65.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox65.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
@@ -146,9 +141,8 @@ Partial Class EB086
         Me.TextBox67.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule6})
         Me.TextBox67.Format = "{0:N1}"
         Me.TextBox67.Name = "TextBox67"
-        sizeu1 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.7499998!), Telerik.Reporting.Drawing.Unit.Cm(CType(0.55562526! _
+        Me.TextBox67.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.7499998!), Telerik.Reporting.Drawing.Unit.Cm(CType(0.55562526! _
                             , Single)))
-        Me.TextBox67.Size = sizeu1
         Me.TextBox67.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox67.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox67.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
@@ -175,9 +169,8 @@ Partial Class EB086
         Me.TextBox66.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule7})
         Me.TextBox66.Format = "{0:N2}"
         Me.TextBox66.Name = "TextBox66"
-        sizeu1 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.900102317!), Telerik.Reporting.Drawing.Unit.Cm(CType(0.55562526! _
+        Me.TextBox66.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.900102317!), Telerik.Reporting.Drawing.Unit.Cm(CType(0.55562526! _
                             , Single)))
-        Me.TextBox66.Size = sizeu1
         Me.TextBox66.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox66.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox66.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
@@ -204,9 +197,8 @@ Partial Class EB086
         Me.TextBox56.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule8})
         Me.TextBox56.Format = "{0:N1}"
         Me.TextBox56.Name = "TextBox56"
-        sizeu1 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.7499998!), Telerik.Reporting.Drawing.Unit.Cm(CType(0.55562526! _
+        Me.TextBox56.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.7499998!), Telerik.Reporting.Drawing.Unit.Cm(CType(0.55562526! _
                             , Single)))
-        Me.TextBox56.Size = sizeu1
         Me.TextBox56.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox56.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox56.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
@@ -233,9 +225,8 @@ Partial Class EB086
         Me.TextBox57.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule9})
         Me.TextBox57.Format = "{0:N2}"
         Me.TextBox57.Name = "TextBox57"
-        sizeu1 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.9001033!), Telerik.Reporting.Drawing.Unit.Cm(CType(0.55562526! _
+        Me.TextBox57.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.9001033!), Telerik.Reporting.Drawing.Unit.Cm(CType(0.55562526! _
                             , Single)))
-        Me.TextBox57.Size = sizeu1
         Me.TextBox57.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox57.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox57.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
@@ -262,9 +253,8 @@ Partial Class EB086
         Me.TextBox59.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule10})
         Me.TextBox59.Format = "{0:N1}"
         Me.TextBox59.Name = "TextBox59"
-        sizeu1 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.7499998!), Telerik.Reporting.Drawing.Unit.Cm(CType(0.55562526! _
+        Me.TextBox59.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.7499998!), Telerik.Reporting.Drawing.Unit.Cm(CType(0.55562526! _
                             , Single)))
-        Me.TextBox59.Size = sizeu1
         Me.TextBox59.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox59.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox59.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
@@ -291,9 +281,8 @@ Partial Class EB086
         Me.TextBox58.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule11})
         Me.TextBox58.Format = "{0:N2}"
         Me.TextBox58.Name = "TextBox58"
-        sizeu1 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.9001033!), Telerik.Reporting.Drawing.Unit.Cm(CType(0.55562526! _
+        Me.TextBox58.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.9001033!), Telerik.Reporting.Drawing.Unit.Cm(CType(0.55562526! _
                             , Single)))
-        Me.TextBox58.Size = sizeu1
         Me.TextBox58.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox58.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox58.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
@@ -320,9 +309,8 @@ Partial Class EB086
         Me.TextBox63.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule12})
         Me.TextBox63.Format = "{0:N1}"
         Me.TextBox63.Name = "TextBox63"
-        sizeu1 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.7499998!), Telerik.Reporting.Drawing.Unit.Cm(CType(0.55562526! _
+        Me.TextBox63.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.7499998!), Telerik.Reporting.Drawing.Unit.Cm(CType(0.55562526! _
                             , Single)))
-        Me.TextBox63.Size = sizeu1
         Me.TextBox63.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox63.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox63.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
@@ -349,9 +337,8 @@ Partial Class EB086
         Me.TextBox62.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule13})
         Me.TextBox62.Format = "{0:N2}"
         Me.TextBox62.Name = "TextBox62"
-        sizeu1 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.9001033!), Telerik.Reporting.Drawing.Unit.Cm(CType(0.55562526! _
+        Me.TextBox62.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.9001033!), Telerik.Reporting.Drawing.Unit.Cm(CType(0.55562526! _
                             , Single)))
-        Me.TextBox62.Size = sizeu1
         Me.TextBox62.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox62.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox62.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
@@ -378,9 +365,8 @@ Partial Class EB086
         Me.TextBox60.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule14})
         Me.TextBox60.Format = "{0:N1}"
         Me.TextBox60.Name = "TextBox60"
-        sizeu1 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.7499998!), Telerik.Reporting.Drawing.Unit.Cm(CType(0.55562526! _
+        Me.TextBox60.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.7499998!), Telerik.Reporting.Drawing.Unit.Cm(CType(0.55562526! _
                             , Single)))
-        Me.TextBox60.Size = sizeu1
         Me.TextBox60.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox60.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox60.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
@@ -407,9 +393,8 @@ Partial Class EB086
         Me.TextBox61.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule15})
         Me.TextBox61.Format = "{0:N2}"
         Me.TextBox61.Name = "TextBox61"
-        sizeu1 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.900102317!), Telerik.Reporting.Drawing.Unit.Cm(CType(0.55562526! _
+        Me.TextBox61.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.900102317!), Telerik.Reporting.Drawing.Unit.Cm(CType(0.55562526! _
                             , Single)))
-        Me.TextBox61.Size = sizeu1
         Me.TextBox61.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox61.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox61.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
@@ -436,9 +421,8 @@ Partial Class EB086
         Me.TextBox55.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule16})
         Me.TextBox55.Format = "{0:N1}"
         Me.TextBox55.Name = "TextBox55"
-        sizeu1 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.7500001!), Telerik.Reporting.Drawing.Unit.Cm(CType(0.55562526! _
+        Me.TextBox55.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.7500001!), Telerik.Reporting.Drawing.Unit.Cm(CType(0.55562526! _
                             , Single)))
-        Me.TextBox55.Size = sizeu1
         Me.TextBox55.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox55.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox55.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
@@ -465,9 +449,8 @@ Partial Class EB086
         Me.TextBox54.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule17})
         Me.TextBox54.Format = "{0:N2}"
         Me.TextBox54.Name = "TextBox54"
-        sizeu1 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.900102317!), Telerik.Reporting.Drawing.Unit.Cm(CType(0.55562526! _
+        Me.TextBox54.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.900102317!), Telerik.Reporting.Drawing.Unit.Cm(CType(0.55562526! _
                             , Single)))
-        Me.TextBox54.Size = sizeu1
         Me.TextBox54.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox54.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox54.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
@@ -494,9 +477,8 @@ Partial Class EB086
         Me.TextBox52.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule18})
         Me.TextBox52.Format = "{0:N1}"
         Me.TextBox52.Name = "TextBox52"
-        sizeu1 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.7499998!), Telerik.Reporting.Drawing.Unit.Cm(CType(0.55562526! _
+        Me.TextBox52.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.7499998!), Telerik.Reporting.Drawing.Unit.Cm(CType(0.55562526! _
                             , Single)))
-        Me.TextBox52.Size = sizeu1
         Me.TextBox52.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox52.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox52.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
@@ -523,9 +505,8 @@ Partial Class EB086
         Me.TextBox53.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule19})
         Me.TextBox53.Format = "{0:N2}"
         Me.TextBox53.Name = "TextBox53"
-        sizeu1 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.900102317!), Telerik.Reporting.Drawing.Unit.Cm(CType(0.55562526! _
+        Me.TextBox53.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.900102317!), Telerik.Reporting.Drawing.Unit.Cm(CType(0.55562526! _
                             , Single)))
-        Me.TextBox53.Size = sizeu1
         Me.TextBox53.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox53.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox53.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
@@ -552,9 +533,8 @@ Partial Class EB086
         Me.TextBox48.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule20})
         Me.TextBox48.Format = "{0:N1}"
         Me.TextBox48.Name = "TextBox48"
-        sizeu1 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.7499998!), Telerik.Reporting.Drawing.Unit.Cm(CType(0.55562526! _
+        Me.TextBox48.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.7499998!), Telerik.Reporting.Drawing.Unit.Cm(CType(0.55562526! _
                             , Single)))
-        Me.TextBox48.Size = sizeu1
         Me.TextBox48.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox48.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox48.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
@@ -581,9 +561,8 @@ Partial Class EB086
         Me.TextBox49.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule21})
         Me.TextBox49.Format = "{0:N2}"
         Me.TextBox49.Name = "TextBox49"
-        sizeu1 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.900102317!), Telerik.Reporting.Drawing.Unit.Cm(CType(0.55562526! _
+        Me.TextBox49.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.900102317!), Telerik.Reporting.Drawing.Unit.Cm(CType(0.55562526! _
                             , Single)))
-        Me.TextBox49.Size = sizeu1
         Me.TextBox49.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox49.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox49.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid

@@ -9,8 +9,6 @@ Partial Public Class EB152_Profissionalizante
 		Dim formattingRule8 As Telerik.Reporting.Drawing.FormattingRule = New Telerik.Reporting.Drawing.FormattingRule()
 		Dim group2 As Telerik.Reporting.Group = New Telerik.Reporting.Group()
 		Dim styleRule2 As Telerik.Reporting.Drawing.StyleRule = New Telerik.Reporting.Drawing.StyleRule()
-		Dim pointU9 As Telerik.Reporting.Drawing.PointU
-		Dim sizeU9 As Telerik.Reporting.Drawing.SizeU
 		'
 		'formattingRule4
 		'
@@ -20,11 +18,9 @@ Partial Public Class EB152_Profissionalizante
 		'txtTituloDocente
 		'
 		Me.txtTituloDocente.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule4})
-		pointU9 = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(25.100000381469727R), Telerik.Reporting.Drawing.Unit.Cm(0.21145834028720856R))
-		Me.txtTituloDocente.Location = pointU9
+		Me.txtTituloDocente.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(25.100000381469727R), Telerik.Reporting.Drawing.Unit.Cm(0.21145834028720856R))
 		Me.txtTituloDocente.Name = "txtTituloDocente"
-		sizeU9 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(4.402707576751709R), Telerik.Reporting.Drawing.Unit.Cm(1.099799633026123R))
-		Me.txtTituloDocente.Size = sizeU9
+		Me.txtTituloDocente.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(4.402707576751709R), Telerik.Reporting.Drawing.Unit.Cm(1.099799633026123R))
 		Me.txtTituloDocente.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
 		Me.txtTituloDocente.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(7R)
 		Me.txtTituloDocente.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
@@ -39,11 +35,9 @@ Partial Public Class EB152_Profissionalizante
 		'txtTituloSecretario
 		'
 		Me.txtTituloSecretario.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule5})
-		pointU9 = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(20.200000762939453R), Telerik.Reporting.Drawing.Unit.Cm(0.21145834028720856R))
-		Me.txtTituloSecretario.Location = pointU9
+		Me.txtTituloSecretario.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(20.200000762939453R), Telerik.Reporting.Drawing.Unit.Cm(0.21145834028720856R))
 		Me.txtTituloSecretario.Name = "txtTituloSecretario"
-		sizeU9 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(4.402707576751709R), Telerik.Reporting.Drawing.Unit.Cm(1.099799633026123R))
-		Me.txtTituloSecretario.Size = sizeU9
+		Me.txtTituloSecretario.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(4.402707576751709R), Telerik.Reporting.Drawing.Unit.Cm(1.099799633026123R))
 		Me.txtTituloSecretario.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
 		Me.txtTituloSecretario.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(7R)
 		Me.txtTituloSecretario.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
@@ -53,11 +47,9 @@ Partial Public Class EB152_Profissionalizante
 		'txtSecretario
 		'
 		Me.txtSecretario.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule5})
-		pointU9 = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(20.200000762939453R), Telerik.Reporting.Drawing.Unit.Cm(1.3756250143051147R))
-		Me.txtSecretario.Location = pointU9
+		Me.txtSecretario.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(20.200000762939453R), Telerik.Reporting.Drawing.Unit.Cm(1.3756250143051147R))
 		Me.txtSecretario.Name = "txtSecretario"
-		sizeU9 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(4.402707576751709R), Telerik.Reporting.Drawing.Unit.Cm(0.5000001788139343R))
-		Me.txtSecretario.Size = sizeU9
+		Me.txtSecretario.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(4.402707576751709R), Telerik.Reporting.Drawing.Unit.Cm(0.5000001788139343R))
 		Me.txtSecretario.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(7R)
 		Me.txtSecretario.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
 		Me.txtSecretario.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Top
@@ -66,11 +58,9 @@ Partial Public Class EB152_Profissionalizante
 		'txtDTNome
 		'
 		Me.txtDTNome.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule4})
-		pointU9 = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(25.100000381469727R), Telerik.Reporting.Drawing.Unit.Cm(1.3756250143051147R))
-		Me.txtDTNome.Location = pointU9
+		Me.txtDTNome.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(25.100000381469727R), Telerik.Reporting.Drawing.Unit.Cm(1.3756250143051147R))
 		Me.txtDTNome.Name = "txtDTNome"
-		sizeU9 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(4.402707576751709R), Telerik.Reporting.Drawing.Unit.Cm(0.5000001788139343R))
-		Me.txtDTNome.Size = sizeU9
+		Me.txtDTNome.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(4.402707576751709R), Telerik.Reporting.Drawing.Unit.Cm(0.5000001788139343R))
 		Me.txtDTNome.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(7R)
 		Me.txtDTNome.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
 		Me.txtDTNome.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Top
@@ -84,11 +74,9 @@ Partial Public Class EB152_Profissionalizante
 		'txtNomeOrgaoGestao
 		'
 		Me.txtNomeOrgaoGestao.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule6})
-		pointU9 = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(30.0R), Telerik.Reporting.Drawing.Unit.Cm(1.3756250143051147R))
-		Me.txtNomeOrgaoGestao.Location = pointU9
+		Me.txtNomeOrgaoGestao.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(30.0R), Telerik.Reporting.Drawing.Unit.Cm(1.3756250143051147R))
 		Me.txtNomeOrgaoGestao.Name = "txtNomeOrgaoGestao"
-		sizeU9 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(4.402707576751709R), Telerik.Reporting.Drawing.Unit.Cm(0.5000001788139343R))
-		Me.txtNomeOrgaoGestao.Size = sizeU9
+		Me.txtNomeOrgaoGestao.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(4.402707576751709R), Telerik.Reporting.Drawing.Unit.Cm(0.5000001788139343R))
 		Me.txtNomeOrgaoGestao.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(7R)
 		Me.txtNomeOrgaoGestao.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
 		Me.txtNomeOrgaoGestao.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Top
@@ -96,11 +84,9 @@ Partial Public Class EB152_Profissionalizante
 		'
 		'txtIDRelatorio
 		'
-		pointU9 = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(37.900001525878906R), Telerik.Reporting.Drawing.Unit.Cm(0.21145834028720856R))
-		Me.txtIDRelatorio.Location = pointU9
+		Me.txtIDRelatorio.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(37.900001525878906R), Telerik.Reporting.Drawing.Unit.Cm(0.21145834028720856R))
 		Me.txtIDRelatorio.Name = "txtIDRelatorio"
-		sizeU9 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(1.7798089981079102R), Telerik.Reporting.Drawing.Unit.Cm(0.49999934434890747R))
-		Me.txtIDRelatorio.Size = sizeU9
+		Me.txtIDRelatorio.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(1.7798089981079102R), Telerik.Reporting.Drawing.Unit.Cm(0.49999934434890747R))
 		Me.txtIDRelatorio.Style.Color = System.Drawing.Color.Gray
 		Me.txtIDRelatorio.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(8R)
 		Me.txtIDRelatorio.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Right
@@ -114,11 +100,9 @@ Partial Public Class EB152_Profissionalizante
 		'TextBox53
 		'
 		Me.TextBox53.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule7})
-		pointU9 = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(34.650001525878906R), Telerik.Reporting.Drawing.Unit.Cm(0.21145834028720856R))
-		Me.TextBox53.Location = pointU9
+		Me.TextBox53.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(34.650001525878906R), Telerik.Reporting.Drawing.Unit.Cm(0.21145834028720856R))
 		Me.TextBox53.Name = "TextBox53"
-		sizeU9 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(3.050001382827759R), Telerik.Reporting.Drawing.Unit.Cm(0.6060490608215332R))
-		Me.TextBox53.Size = sizeU9
+		Me.TextBox53.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(3.050001382827759R), Telerik.Reporting.Drawing.Unit.Cm(0.6060490608215332R))
 		Me.TextBox53.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(7R)
 		Me.TextBox53.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
 		Me.TextBox53.Value = "Data Reunião:"
@@ -131,11 +115,9 @@ Partial Public Class EB152_Profissionalizante
 		'TextBox100
 		'
 		Me.TextBox100.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule8})
-		pointU9 = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(34.650001525878906R), Telerik.Reporting.Drawing.Unit.Cm(0.8177076578140259R))
-		Me.TextBox100.Location = pointU9
+		Me.TextBox100.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(34.650001525878906R), Telerik.Reporting.Drawing.Unit.Cm(0.8177076578140259R))
 		Me.TextBox100.Name = "TextBox100"
-		sizeU9 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(3.050001382827759R), Telerik.Reporting.Drawing.Unit.Cm(0.49999934434890747R))
-		Me.TextBox100.Size = sizeU9
+		Me.TextBox100.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(3.050001382827759R), Telerik.Reporting.Drawing.Unit.Cm(0.49999934434890747R))
 		Me.TextBox100.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(7R)
 		Me.TextBox100.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
 		Me.TextBox100.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
@@ -143,11 +125,9 @@ Partial Public Class EB152_Profissionalizante
 		'
 		'htmlLegenda
 		'
-		pointU9 = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0.0R), Telerik.Reporting.Drawing.Unit.Cm(0.21145834028720856R))
-		Me.htmlLegenda.Location = pointU9
+		Me.htmlLegenda.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0.0R), Telerik.Reporting.Drawing.Unit.Cm(0.21145834028720856R))
 		Me.htmlLegenda.Name = "htmlLegenda"
-		sizeU9 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(20.029998779296875R), Telerik.Reporting.Drawing.Unit.Cm(1.664166808128357R))
-		Me.htmlLegenda.Size = sizeU9
+		Me.htmlLegenda.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(20.029998779296875R), Telerik.Reporting.Drawing.Unit.Cm(1.664166808128357R))
 		Me.htmlLegenda.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(7R)
 		Me.htmlLegenda.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Justify
 		Me.htmlLegenda.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Top

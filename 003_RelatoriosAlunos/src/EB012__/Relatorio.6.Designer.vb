@@ -40,8 +40,6 @@ Partial Class Relatorio
         Dim group52 As Telerik.Reporting.TableGroup = New Telerik.Reporting.TableGroup()
         Dim detailTableGroup1 As Telerik.Reporting.TableGroup = New Telerik.Reporting.TableGroup()
         Dim group11 As Telerik.Reporting.TableGroup = New Telerik.Reporting.TableGroup()
-        Dim sizeU14 As Telerik.Reporting.Drawing.SizeU
-        Dim pointU6 As Telerik.Reporting.Drawing.PointU
         ' 
         ' tableGroup1
         ' 
@@ -217,8 +215,7 @@ Partial Class Relatorio
         Me.Table2.ColumnGroups.Add(group39)
         Me.Table2.ColumnHeadersPrintOnEveryPage = True
         Me.Table2.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.TextBox37, Me.TextBox49, Me.TextBox53, Me.TextBox57, Me.TextBox61, Me.TextBox63, Me.TextBox65, Me.TextBox66, Me.TextBox93, Me.TextBox95, Me.TextBox115, Me.TextBox69, Me.TextBox71, Me.TextBox73, Me.TextBox75, Me.TextBox79, Me.TextBox120, Me.TextBox83, Me.TextBox85, Me.TextBox87, Me.TextBox89, Me.TextBox125, Me.TextBox97, Me.TextBox99, Me.TextBox101, Me.TextBox103, Me.TextBox105, Me.TextBox107, Me.TextBox81, Me.TextBox39, Me.Panel3, Me.Panel4, Me.Panel5, Me.Panel6})
-        pointU6 = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(1.2699999809265137R), Telerik.Reporting.Drawing.Unit.Cm(1.600000023841858R))
-        Me.Table2.Location = pointU6
+        Me.Table2.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(1.2699999809265137R), Telerik.Reporting.Drawing.Unit.Cm(1.600000023841858R))
         Me.Table2.Name = "Table2"
         ' 
         ' group11
@@ -231,14 +228,12 @@ Partial Class Relatorio
         detailTableGroup1.Groupings.Add(New Telerik.Reporting.Grouping(Nothing))
         detailTableGroup1.Name = "detailTableGroup1"
         Me.Table2.RowGroups.Add(detailTableGroup1)
-        sizeU14 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(16.478261947631836R), Telerik.Reporting.Drawing.Unit.Cm(2.2999989986419678R))
-        Me.Table2.Size = sizeU14
+        Me.Table2.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(16.478261947631836R), Telerik.Reporting.Drawing.Unit.Cm(2.2999989986419678R))
         ' 
         ' TextBox37
         ' 
         Me.TextBox37.Name = "TextBox37"
-        sizeU14 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(2.478262424468994R), Telerik.Reporting.Drawing.Unit.Cm(0.5000001192092896R))
-        Me.TextBox37.Size = sizeU14
+        Me.TextBox37.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(2.478262424468994R), Telerik.Reporting.Drawing.Unit.Cm(0.5000001192092896R))
         Me.TextBox37.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox37.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox37.Style.BorderWidth.Default = Telerik.Reporting.Drawing.Unit.Point(0.5R)
@@ -250,8 +245,7 @@ Partial Class Relatorio
         ' TextBox49
         ' 
         Me.TextBox49.Name = "TextBox49"
-        sizeU14 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox49.Size = sizeU14
+        Me.TextBox49.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox49.Style.BackgroundColor = System.Drawing.Color.White
         Me.TextBox49.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox49.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
@@ -266,8 +260,7 @@ Partial Class Relatorio
         ' TextBox53
         ' 
         Me.TextBox53.Name = "TextBox53"
-        sizeU14 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox53.Size = sizeU14
+        Me.TextBox53.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox53.Style.BackgroundColor = System.Drawing.Color.White
         Me.TextBox53.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox53.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
@@ -282,8 +275,7 @@ Partial Class Relatorio
         ' TextBox57
         ' 
         Me.TextBox57.Name = "TextBox57"
-        sizeU14 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox57.Size = sizeU14
+        Me.TextBox57.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox57.Style.BackgroundColor = System.Drawing.Color.White
         Me.TextBox57.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox57.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
@@ -298,8 +290,7 @@ Partial Class Relatorio
         ' TextBox61
         ' 
         Me.TextBox61.Name = "TextBox61"
-        sizeU14 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox61.Size = sizeU14
+        Me.TextBox61.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox61.Style.BackgroundColor = System.Drawing.Color.White
         Me.TextBox61.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox61.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
@@ -314,8 +305,7 @@ Partial Class Relatorio
         ' TextBox63
         ' 
         Me.TextBox63.Name = "TextBox63"
-        sizeU14 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.4999999701976776R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox63.Size = sizeU14
+        Me.TextBox63.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.4999999701976776R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox63.Style.BackgroundColor = System.Drawing.Color.White
         Me.TextBox63.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox63.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
@@ -330,8 +320,7 @@ Partial Class Relatorio
         ' TextBox65
         ' 
         Me.TextBox65.Name = "TextBox65"
-        sizeU14 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5R), Telerik.Reporting.Drawing.Unit.Cm(0.4999999701976776R))
-        Me.TextBox65.Size = sizeU14
+        Me.TextBox65.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5R), Telerik.Reporting.Drawing.Unit.Cm(0.4999999701976776R))
         Me.TextBox65.Style.BackgroundColor = System.Drawing.Color.White
         Me.TextBox65.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox65.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
@@ -346,8 +335,7 @@ Partial Class Relatorio
         ' TextBox66
         ' 
         Me.TextBox66.Name = "TextBox66"
-        sizeU14 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox66.Size = sizeU14
+        Me.TextBox66.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox66.Style.BackgroundColor = System.Drawing.Color.White
         Me.TextBox66.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox66.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
@@ -362,8 +350,7 @@ Partial Class Relatorio
         ' TextBox93
         ' 
         Me.TextBox93.Name = "TextBox93"
-        sizeU14 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5R), Telerik.Reporting.Drawing.Unit.Cm(0.4999999701976776R))
-        Me.TextBox93.Size = sizeU14
+        Me.TextBox93.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5R), Telerik.Reporting.Drawing.Unit.Cm(0.4999999701976776R))
         Me.TextBox93.Style.BackgroundColor = System.Drawing.Color.White
         Me.TextBox93.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox93.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
@@ -377,8 +364,7 @@ Partial Class Relatorio
         ' TextBox95
         ' 
         Me.TextBox95.Name = "TextBox95"
-        sizeU14 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox95.Size = sizeU14
+        Me.TextBox95.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox95.Style.BackgroundColor = System.Drawing.Color.White
         Me.TextBox95.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox95.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
@@ -392,8 +378,7 @@ Partial Class Relatorio
         ' TextBox115
         ' 
         Me.TextBox115.Name = "TextBox115"
-        sizeU14 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox115.Size = sizeU14
+        Me.TextBox115.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox115.Style.BackgroundColor = System.Drawing.Color.White
         Me.TextBox115.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox115.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
@@ -408,8 +393,7 @@ Partial Class Relatorio
         ' TextBox69
         ' 
         Me.TextBox69.Name = "TextBox69"
-        sizeU14 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox69.Size = sizeU14
+        Me.TextBox69.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox69.Style.BackgroundColor = System.Drawing.Color.White
         Me.TextBox69.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox69.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
@@ -424,8 +408,7 @@ Partial Class Relatorio
         ' TextBox71
         ' 
         Me.TextBox71.Name = "TextBox71"
-        sizeU14 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox71.Size = sizeU14
+        Me.TextBox71.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox71.Style.BackgroundColor = System.Drawing.Color.White
         Me.TextBox71.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox71.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
@@ -440,8 +423,7 @@ Partial Class Relatorio
         ' TextBox73
         ' 
         Me.TextBox73.Name = "TextBox73"
-        sizeU14 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox73.Size = sizeU14
+        Me.TextBox73.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox73.Style.BackgroundColor = System.Drawing.Color.White
         Me.TextBox73.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox73.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
@@ -456,8 +438,7 @@ Partial Class Relatorio
         ' TextBox75
         ' 
         Me.TextBox75.Name = "TextBox75"
-        sizeU14 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox75.Size = sizeU14
+        Me.TextBox75.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox75.Style.BackgroundColor = System.Drawing.Color.White
         Me.TextBox75.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox75.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
@@ -472,8 +453,7 @@ Partial Class Relatorio
         ' TextBox79
         ' 
         Me.TextBox79.Name = "TextBox79"
-        sizeU14 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox79.Size = sizeU14
+        Me.TextBox79.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox79.Style.BackgroundColor = System.Drawing.Color.White
         Me.TextBox79.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox79.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
@@ -488,8 +468,7 @@ Partial Class Relatorio
         ' TextBox120
         ' 
         Me.TextBox120.Name = "TextBox120"
-        sizeU14 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox120.Size = sizeU14
+        Me.TextBox120.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox120.Style.BackgroundColor = System.Drawing.Color.White
         Me.TextBox120.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox120.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
@@ -504,8 +483,7 @@ Partial Class Relatorio
         ' TextBox83
         ' 
         Me.TextBox83.Name = "TextBox83"
-        sizeU14 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox83.Size = sizeU14
+        Me.TextBox83.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox83.Style.BackgroundColor = System.Drawing.Color.White
         Me.TextBox83.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox83.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
@@ -520,8 +498,7 @@ Partial Class Relatorio
         ' TextBox85
         ' 
         Me.TextBox85.Name = "TextBox85"
-        sizeU14 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5R), Telerik.Reporting.Drawing.Unit.Cm(0.4999999701976776R))
-        Me.TextBox85.Size = sizeU14
+        Me.TextBox85.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5R), Telerik.Reporting.Drawing.Unit.Cm(0.4999999701976776R))
         Me.TextBox85.Style.BackgroundColor = System.Drawing.Color.White
         Me.TextBox85.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox85.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
@@ -536,8 +513,7 @@ Partial Class Relatorio
         ' TextBox87
         ' 
         Me.TextBox87.Name = "TextBox87"
-        sizeU14 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox87.Size = sizeU14
+        Me.TextBox87.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox87.Style.BackgroundColor = System.Drawing.Color.White
         Me.TextBox87.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox87.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
@@ -552,8 +528,7 @@ Partial Class Relatorio
         ' TextBox89
         ' 
         Me.TextBox89.Name = "TextBox89"
-        sizeU14 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox89.Size = sizeU14
+        Me.TextBox89.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox89.Style.BackgroundColor = System.Drawing.Color.White
         Me.TextBox89.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox89.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
@@ -568,8 +543,7 @@ Partial Class Relatorio
         ' TextBox125
         ' 
         Me.TextBox125.Name = "TextBox125"
-        sizeU14 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.4999999701976776R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox125.Size = sizeU14
+        Me.TextBox125.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.4999999701976776R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox125.Style.BackgroundColor = System.Drawing.Color.White
         Me.TextBox125.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox125.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
@@ -584,8 +558,7 @@ Partial Class Relatorio
         ' TextBox97
         ' 
         Me.TextBox97.Name = "TextBox97"
-        sizeU14 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.4999999701976776R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox97.Size = sizeU14
+        Me.TextBox97.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.4999999701976776R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox97.Style.BackgroundColor = System.Drawing.Color.White
         Me.TextBox97.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox97.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
@@ -600,8 +573,7 @@ Partial Class Relatorio
         ' TextBox99
         ' 
         Me.TextBox99.Name = "TextBox99"
-        sizeU14 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox99.Size = sizeU14
+        Me.TextBox99.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox99.Style.BackgroundColor = System.Drawing.Color.White
         Me.TextBox99.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox99.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
@@ -616,8 +588,7 @@ Partial Class Relatorio
         ' TextBox101
         ' 
         Me.TextBox101.Name = "TextBox101"
-        sizeU14 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox101.Size = sizeU14
+        Me.TextBox101.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox101.Style.BackgroundColor = System.Drawing.Color.White
         Me.TextBox101.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox101.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
@@ -632,8 +603,7 @@ Partial Class Relatorio
         ' TextBox103
         ' 
         Me.TextBox103.Name = "TextBox103"
-        sizeU14 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox103.Size = sizeU14
+        Me.TextBox103.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox103.Style.BackgroundColor = System.Drawing.Color.White
         Me.TextBox103.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox103.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
@@ -648,8 +618,7 @@ Partial Class Relatorio
         ' TextBox105
         ' 
         Me.TextBox105.Name = "TextBox105"
-        sizeU14 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5R), Telerik.Reporting.Drawing.Unit.Cm(0.4999999701976776R))
-        Me.TextBox105.Size = sizeU14
+        Me.TextBox105.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5R), Telerik.Reporting.Drawing.Unit.Cm(0.4999999701976776R))
         Me.TextBox105.Style.BackgroundColor = System.Drawing.Color.White
         Me.TextBox105.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox105.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
@@ -663,8 +632,7 @@ Partial Class Relatorio
         ' TextBox107
         ' 
         Me.TextBox107.Name = "TextBox107"
-        sizeU14 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox107.Size = sizeU14
+        Me.TextBox107.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox107.Style.BackgroundColor = System.Drawing.Color.White
         Me.TextBox107.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox107.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
@@ -678,8 +646,7 @@ Partial Class Relatorio
         ' TextBox81
         ' 
         Me.TextBox81.Name = "TextBox81"
-        sizeU14 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5R), Telerik.Reporting.Drawing.Unit.Cm(0.4999999701976776R))
-        Me.TextBox81.Size = sizeU14
+        Me.TextBox81.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5R), Telerik.Reporting.Drawing.Unit.Cm(0.4999999701976776R))
         Me.TextBox81.Style.BackgroundColor = System.Drawing.Color.White
         Me.TextBox81.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox81.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
@@ -693,11 +660,9 @@ Partial Class Relatorio
         ' 
         ' TextBox160
         ' 
-        pointU6 = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(1.2563024759292603R), Telerik.Reporting.Drawing.Unit.Cm(4.900001049041748R))
-        Me.TextBox160.Location = pointU6
+        Me.TextBox160.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(1.2563024759292603R), Telerik.Reporting.Drawing.Unit.Cm(4.900001049041748R))
         Me.TextBox160.Name = "TextBox160"
-        sizeU14 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(2.487295389175415R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox160.Size = sizeU14
+        Me.TextBox160.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(2.487295389175415R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox160.Style.BackgroundColor = System.Drawing.Color.Navy
         Me.TextBox160.Style.BorderColor.Default = System.Drawing.Color.Navy
         Me.TextBox160.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
@@ -713,11 +678,9 @@ Partial Class Relatorio
         ' 
         ' TextBox159
         ' 
-        pointU6 = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(3.743898391723633R), Telerik.Reporting.Drawing.Unit.Cm(4.900001049041748R))
-        Me.TextBox159.Location = pointU6
+        Me.TextBox159.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(3.743898391723633R), Telerik.Reporting.Drawing.Unit.Cm(4.900001049041748R))
         Me.TextBox159.Name = "TextBox159"
-        sizeU14 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(3.5190844535827637R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox159.Size = sizeU14
+        Me.TextBox159.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(3.5190844535827637R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox159.Style.BackgroundColor = System.Drawing.Color.White
         Me.TextBox159.Style.BorderColor.Default = System.Drawing.Color.Navy
         Me.TextBox159.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
@@ -737,11 +700,9 @@ Partial Class Relatorio
         ' 
         ' TextBox158
         ' 
-        pointU6 = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(7.263184070587158R), Telerik.Reporting.Drawing.Unit.Cm(4.900001049041748R))
-        Me.TextBox158.Location = pointU6
+        Me.TextBox158.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(7.263184070587158R), Telerik.Reporting.Drawing.Unit.Cm(4.900001049041748R))
         Me.TextBox158.Name = "TextBox158"
-        sizeU14 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(3.481714963912964R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox158.Size = sizeU14
+        Me.TextBox158.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(3.481714963912964R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox158.Style.BackgroundColor = System.Drawing.Color.White
         Me.TextBox158.Style.BorderColor.Default = System.Drawing.Color.Navy
         Me.TextBox158.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
@@ -758,11 +719,9 @@ Partial Class Relatorio
         ' 
         ' TextBox157
         ' 
-        pointU6 = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(10.74966812133789R), Telerik.Reporting.Drawing.Unit.Cm(4.900001049041748R))
-        Me.TextBox157.Location = pointU6
+        Me.TextBox157.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(10.74966812133789R), Telerik.Reporting.Drawing.Unit.Cm(4.900001049041748R))
         Me.TextBox157.Name = "TextBox157"
-        sizeU14 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(3.497537136077881R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox157.Size = sizeU14
+        Me.TextBox157.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(3.497537136077881R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
     End Sub
     
     #End Region

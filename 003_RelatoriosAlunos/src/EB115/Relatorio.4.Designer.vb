@@ -34,10 +34,8 @@ Partial Public Class Relatorio
         Dim group29 As Telerik.Reporting.TableGroup = New Telerik.Reporting.TableGroup()
         Dim formattingRule2 As Telerik.Reporting.Drawing.FormattingRule = New Telerik.Reporting.Drawing.FormattingRule()
         Dim formattingRule3 As Telerik.Reporting.Drawing.FormattingRule = New Telerik.Reporting.Drawing.FormattingRule()
-        Dim sizeU As Telerik.Reporting.Drawing.SizeU
         Dim formattingRuleArray As Telerik.Reporting.Drawing.FormattingRule()
         Dim reportItemBaseArray As Telerik.Reporting.ReportItemBase()
-        Dim pointU As Telerik.Reporting.Drawing.PointU
         formattingRule7.Filters.Add(New Telerik.Reporting.Filter("= RowNumber()%2", Telerik.Reporting.FilterOperator.Equal, "0"))
         formattingRule7.Style.Color = System.Drawing.Color.Navy
         formattingRule7.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(7.0R)
@@ -54,8 +52,7 @@ Partial Public Class Relatorio
         conditionalFormatting3.AddRange(formattingRuleArray)
         TextBox138.Name = "TextBox138"
         Dim textItem3 As Telerik.Reporting.TextBox = TextBox138
-        sizeU = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.9150000214576721R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        textItem3.Size = sizeU
+        textItem3.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.9150000214576721R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         TextBox138.Style.BackgroundColor = System.Drawing.Color.Transparent
         TextBox138.Style.BorderColor.Default = System.Drawing.Color.Silver
         TextBox138.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Dotted
@@ -79,8 +76,7 @@ Partial Public Class Relatorio
         conditionalFormatting4.AddRange(formattingRuleArray)
         TextBox139.Name = "TextBox139"
         Dim textItem4 As Telerik.Reporting.TextBox = TextBox139
-        sizeU = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.9150000214576721R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        textItem4.Size = sizeU
+        textItem4.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.9150000214576721R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         TextBox139.Style.BackgroundColor = System.Drawing.Color.Transparent
         TextBox139.Style.BorderColor.Default = System.Drawing.Color.Silver
         TextBox139.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Dotted
@@ -104,8 +100,7 @@ Partial Public Class Relatorio
         conditionalFormatting5.AddRange(formattingRuleArray)
         TextBox140.Name = "TextBox140"
         Dim textItem5 As Telerik.Reporting.TextBox = TextBox140
-        sizeU = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.9150000214576721R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        textItem5.Size = sizeU
+        textItem5.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.9150000214576721R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         TextBox140.Style.BackgroundColor = System.Drawing.Color.Transparent
         TextBox140.Style.BorderColor.Default = System.Drawing.Color.Silver
         TextBox140.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Dotted
@@ -129,8 +124,7 @@ Partial Public Class Relatorio
         conditionalFormatting6.AddRange(formattingRuleArray)
         TextBox141.Name = "TextBox141"
         Dim textItem6 As Telerik.Reporting.TextBox = TextBox141
-        sizeU = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.9149999618530273R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        textItem6.Size = sizeU
+        textItem6.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.9149999618530273R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         TextBox141.Style.BackgroundColor = System.Drawing.Color.Transparent
         TextBox141.Style.BorderColor.Default = System.Drawing.Color.Silver
         TextBox141.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Dotted
@@ -154,8 +148,7 @@ Partial Public Class Relatorio
         conditionalFormatting7.AddRange(formattingRuleArray)
         TextBox142.Name = "TextBox142"
         Dim textItem7 As Telerik.Reporting.TextBox = TextBox142
-        sizeU = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.9150000214576721R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        textItem7.Size = sizeU
+        textItem7.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.9150000214576721R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         TextBox142.Style.BackgroundColor = System.Drawing.Color.Transparent
         TextBox142.Style.BorderColor.Default = System.Drawing.Color.Silver
         TextBox142.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Dotted
@@ -179,8 +172,7 @@ Partial Public Class Relatorio
         conditionalFormatting8.AddRange(formattingRuleArray)
         TextBox143.Name = "TextBox143"
         Dim textItem8 As Telerik.Reporting.TextBox = TextBox143
-        sizeU = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.9149999618530273R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        textItem8.Size = sizeU
+        textItem8.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.9149999618530273R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         TextBox143.Style.BackgroundColor = System.Drawing.Color.Transparent
         TextBox143.Style.BorderColor.Default = System.Drawing.Color.Silver
         TextBox143.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Dotted
@@ -204,8 +196,7 @@ Partial Public Class Relatorio
         conditionalFormatting9.AddRange(formattingRuleArray)
         TextBox144.Name = "TextBox144"
         Dim textItem9 As Telerik.Reporting.TextBox = TextBox144
-        sizeU = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.9150000214576721R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        textItem9.Size = sizeU
+        textItem9.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.9150000214576721R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         TextBox144.Style.BackgroundColor = System.Drawing.Color.Transparent
         TextBox144.Style.BorderColor.Default = System.Drawing.Color.Silver
         TextBox144.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Dotted
@@ -229,8 +220,7 @@ Partial Public Class Relatorio
         conditionalFormatting10.AddRange(formattingRuleArray)
         TextBox145.Name = "TextBox145"
         Dim textItem10 As Telerik.Reporting.TextBox = TextBox145
-        sizeU = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.9150000810623169R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        textItem10.Size = sizeU
+        textItem10.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.9150000810623169R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         TextBox145.Style.BackgroundColor = System.Drawing.Color.Transparent
         TextBox145.Style.BorderColor.Default = System.Drawing.Color.Silver
         TextBox145.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Dotted
@@ -254,8 +244,7 @@ Partial Public Class Relatorio
         conditionalFormatting11.AddRange(formattingRuleArray)
         TextBox146.Name = "TextBox146"
         Dim textItem11 As Telerik.Reporting.TextBox = TextBox146
-        sizeU = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.9150000810623169R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        textItem11.Size = sizeU
+        textItem11.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.9150000810623169R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         TextBox146.Style.BackgroundColor = System.Drawing.Color.Transparent
         TextBox146.Style.BorderColor.Default = System.Drawing.Color.Silver
         TextBox146.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Dotted
@@ -279,8 +268,7 @@ Partial Public Class Relatorio
         conditionalFormatting12.AddRange(formattingRuleArray)
         TextBox147.Name = "TextBox147"
         Dim textItem12 As Telerik.Reporting.TextBox = TextBox147
-        sizeU = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.9150000214576721R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        textItem12.Size = sizeU
+        textItem12.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.9150000214576721R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         TextBox147.Style.BackgroundColor = System.Drawing.Color.Transparent
         TextBox147.Style.BorderColor.Default = System.Drawing.Color.Silver
         TextBox147.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Dotted
@@ -304,8 +292,7 @@ Partial Public Class Relatorio
         conditionalFormatting13.AddRange(formattingRuleArray)
         TextBox148.Name = "TextBox148"
         Dim textItem13 As Telerik.Reporting.TextBox = TextBox148
-        sizeU = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.9149999618530273R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        textItem13.Size = sizeU
+        textItem13.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.9149999618530273R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         TextBox148.Style.BackgroundColor = System.Drawing.Color.Transparent
         TextBox148.Style.BorderColor.Default = System.Drawing.Color.Silver
         TextBox148.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Dotted
@@ -329,8 +316,7 @@ Partial Public Class Relatorio
         conditionalFormatting14.AddRange(formattingRuleArray)
         TextBox149.Name = "TextBox149"
         Dim textItem14 As Telerik.Reporting.TextBox = TextBox149
-        sizeU = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.9150000214576721R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        textItem14.Size = sizeU
+        textItem14.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.9150000214576721R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         TextBox149.Style.BackgroundColor = System.Drawing.Color.Transparent
         TextBox149.Style.BorderColor.Default = System.Drawing.Color.Silver
         TextBox149.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Dotted
@@ -342,12 +328,10 @@ Partial Public Class Relatorio
         TextBox149.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         TextBox149.Value = "= Fields.C49"
         Dim textItem43 As Telerik.Reporting.TextBox = TextBox166
-        pointU = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0R), Telerik.Reporting.Drawing.Unit.Cm(3.9089505672454834R))
-        textItem43.Location = pointU
+        textItem43.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0R), Telerik.Reporting.Drawing.Unit.Cm(3.9089505672454834R))
         TextBox166.Name = "TextBox166"
         Dim textItem44 As Telerik.Reporting.TextBox = TextBox166
-        sizeU = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(18.989582061767578R), Telerik.Reporting.Drawing.Unit.Cm(0.2717106342315674R))
-        textItem44.Size = sizeU
+        textItem44.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(18.989582061767578R), Telerik.Reporting.Drawing.Unit.Cm(0.2717106342315674R))
         TextBox166.Style.BorderColor.Default = System.Drawing.Color.Silver
         TextBox166.Style.BorderStyle.Top = Telerik.Reporting.Drawing.BorderType.Solid
         TextBox166.Style.Color = System.Drawing.Color.Black
@@ -364,12 +348,10 @@ Partial Public Class Relatorio
         GroupHeaderSection1.Name = "GroupHeaderSection1"
         GroupHeaderSection1.PrintOnEveryPage = True
         Dim textItem28 As Telerik.Reporting.TextBox = TextBox4
-        pointU = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0R), Telerik.Reporting.Drawing.Unit.Cm(2.4166805669665337E-002R))
-        textItem28.Location = pointU
+        textItem28.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0R), Telerik.Reporting.Drawing.Unit.Cm(2.4166805669665337E-002R))
         TextBox4.Name = "TextBox4"
         Dim textItem29 As Telerik.Reporting.TextBox = TextBox4
-        sizeU = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(18.999797821044922R), Telerik.Reporting.Drawing.Unit.Cm(0.5999999046325684R))
-        textItem29.Size = sizeU
+        textItem29.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(18.999797821044922R), Telerik.Reporting.Drawing.Unit.Cm(0.5999999046325684R))
         TextBox4.Style.BackgroundColor = System.Drawing.Color.Navy
         TextBox4.Style.Color = System.Drawing.Color.White
         TextBox4.Style.Font.Bold = True
@@ -381,12 +363,10 @@ Partial Public Class Relatorio
         TextBox4.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         TextBox4.Value = "REGISTO DE AVALIAÇÃO INTERCALAR"
         Dim textItem30 As Telerik.Reporting.TextBox = TextBox3
-        pointU = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(3.995208263397217R), Telerik.Reporting.Drawing.Unit.Cm(1.4000000953674316R))
-        textItem30.Location = pointU
+        textItem30.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(3.995208263397217R), Telerik.Reporting.Drawing.Unit.Cm(1.4000000953674316R))
         TextBox3.Name = "TextBox3"
         Dim textItem31 As Telerik.Reporting.TextBox = TextBox3
-        sizeU = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(2R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        textItem31.Size = sizeU
+        textItem31.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(2R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         TextBox3.Style.BackgroundColor = System.Drawing.Color.Navy
         TextBox3.Style.BorderColor.Default = System.Drawing.Color.Silver
         TextBox3.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
@@ -396,12 +376,10 @@ Partial Public Class Relatorio
         TextBox3.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         TextBox3.Value = "Disciplina"
         Dim textItem32 As Telerik.Reporting.TextBox = TextBox6
-        pointU = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(5.979583263397217R), Telerik.Reporting.Drawing.Unit.Cm(1.4000000953674316R))
-        textItem32.Location = pointU
+        textItem32.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(5.979583263397217R), Telerik.Reporting.Drawing.Unit.Cm(1.4000000953674316R))
         TextBox6.Name = "TextBox6"
         Dim textItem33 As Telerik.Reporting.TextBox = TextBox6
-        sizeU = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(12.99959659576416R), Telerik.Reporting.Drawing.Unit.Cm(0.5000001788139343R))
-        textItem33.Size = sizeU
+        textItem33.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(12.99959659576416R), Telerik.Reporting.Drawing.Unit.Cm(0.5000001788139343R))
         TextBox6.Style.BackgroundColor = System.Drawing.Color.Transparent
         TextBox6.Style.BorderColor.Default = System.Drawing.Color.Silver
         TextBox6.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
@@ -411,12 +389,10 @@ Partial Public Class Relatorio
         TextBox6.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         TextBox6.Value = "= Fields.Disciplina"
         Dim textItem34 As Telerik.Reporting.TextBox = TextBox5
-        pointU = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0R), Telerik.Reporting.Drawing.Unit.Cm(0.923750102519989R))
-        textItem34.Location = pointU
+        textItem34.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0R), Telerik.Reporting.Drawing.Unit.Cm(0.923750102519989R))
         TextBox5.Name = "TextBox5"
         Dim textItem35 As Telerik.Reporting.TextBox = TextBox5
-        sizeU = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(3.699899911880493R), Telerik.Reporting.Drawing.Unit.Cm(0.9999998807907104R))
-        textItem35.Size = sizeU
+        textItem35.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(3.699899911880493R), Telerik.Reporting.Drawing.Unit.Cm(0.9999998807907104R))
         TextBox5.Style.BackgroundColor = System.Drawing.Color.Silver
         TextBox5.Style.BorderColor.Default = System.Drawing.Color.Silver
         TextBox5.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
@@ -427,12 +403,10 @@ Partial Public Class Relatorio
         TextBox5.Value = "{Fields.AnoLetivo}" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "{Fields.Ano} - {Field" & _
             "s.Turma}"
         Dim textItem36 As Telerik.Reporting.TextBox = TextBox43
-        pointU = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0.4999999701976776R), Telerik.Reporting.Drawing.Unit.Cm(2.4166805669665337E-002R))
-        textItem36.Location = pointU
+        textItem36.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0.4999999701976776R), Telerik.Reporting.Drawing.Unit.Cm(2.4166805669665337E-002R))
         TextBox43.Name = "TextBox43"
         Dim textItem37 As Telerik.Reporting.TextBox = TextBox43
-        sizeU = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(9.27229118347168R), Telerik.Reporting.Drawing.Unit.Cm(0.6000000834465027R))
-        textItem37.Size = sizeU
+        textItem37.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(9.27229118347168R), Telerik.Reporting.Drawing.Unit.Cm(0.6000000834465027R))
         TextBox43.Style.BackgroundColor = System.Drawing.Color.Transparent
         TextBox43.Style.Color = System.Drawing.Color.White
         TextBox43.Style.Font.Bold = True
@@ -455,12 +429,10 @@ Partial Public Class Relatorio
         itemCollection1.AddRange(reportItemBaseArray)
         GroupFooterSection2.Name = "GroupFooterSection2"
         Dim textItem38 As Telerik.Reporting.TextBox = TextBox2
-        pointU = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0R), Telerik.Reporting.Drawing.Unit.Cm(3.9677083492279053R))
-        textItem38.Location = pointU
+        textItem38.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0R), Telerik.Reporting.Drawing.Unit.Cm(3.9677083492279053R))
         TextBox2.Name = "TextBox2"
         Dim textItem39 As Telerik.Reporting.TextBox = TextBox2
-        sizeU = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(18.989582061767578R), Telerik.Reporting.Drawing.Unit.Cm(0.24959957599639893R))
-        textItem39.Size = sizeU
+        textItem39.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(18.989582061767578R), Telerik.Reporting.Drawing.Unit.Cm(0.24959957599639893R))
         TextBox2.Style.BorderColor.Default = System.Drawing.Color.Silver
         TextBox2.Style.BorderStyle.Top = Telerik.Reporting.Drawing.BorderType.Solid
         TextBox2.Style.Color = System.Drawing.Color.Black
@@ -573,15 +545,13 @@ Partial Public Class Relatorio
         reportItemBaseArray(28) = TextBox53
         itemCollection3.AddRange(reportItemBaseArray)
         Dim tableItem2 As Telerik.Reporting.Table = Table1
-        pointU = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0R), Telerik.Reporting.Drawing.Unit.Cm(0.21750770509243011R))
-        tableItem2.Location = pointU
+        tableItem2.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0R), Telerik.Reporting.Drawing.Unit.Cm(0.21750770509243011R))
         Table1.Name = "Table1"
         group29.Groupings.Add(New Telerik.Reporting.Grouping(Nothing))
         group29.Name = "DetailGroup"
         Table1.RowGroups.Add(group29)
         Dim tableItem3 As Telerik.Reporting.Table = Table1
-        sizeU = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(18.98000144958496R), Telerik.Reporting.Drawing.Unit.Cm(3.749999761581421R))
-        tableItem3.Size = sizeU
+        tableItem3.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(18.98000144958496R), Telerik.Reporting.Drawing.Unit.Cm(3.749999761581421R))
         TextBox7.CanGrow = False
         formattingRule2.Filters.Add(New Telerik.Reporting.Filter("= RowNumber()%2", Telerik.Reporting.FilterOperator.Equal, "0"))
         formattingRule2.Style.Color = System.Drawing.Color.Navy
@@ -594,8 +564,7 @@ Partial Public Class Relatorio
         conditionalFormatting2.AddRange(formattingRuleArray)
         TextBox7.Name = "TextBox7"
         Dim textItem40 As Telerik.Reporting.TextBox = TextBox7
-        sizeU = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.9999998211860657R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        textItem40.Size = sizeU
+        textItem40.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.9999998211860657R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         TextBox7.Style.BackgroundColor = System.Drawing.Color.Transparent
         TextBox7.Style.BorderColor.Default = System.Drawing.Color.Silver
         TextBox7.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Dotted
@@ -617,8 +586,7 @@ Partial Public Class Relatorio
         conditionalFormatting15.AddRange(formattingRuleArray)
         TextBox8.Name = "TextBox8"
         Dim textItem41 As Telerik.Reporting.TextBox = TextBox8
-        sizeU = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(7.0R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        textItem41.Size = sizeU
+        textItem41.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(7.0R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         TextBox8.Style.BackgroundColor = System.Drawing.Color.Transparent
         TextBox8.Style.BorderColor.Default = System.Drawing.Color.Silver
         TextBox8.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Dotted

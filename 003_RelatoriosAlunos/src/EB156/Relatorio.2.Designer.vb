@@ -2,8 +2,6 @@ Namespace Relatorios.Alunos.EB156
 Partial Public Class Relatorio
     Inherits Telerik.Reporting.Report
     Private Sub InitializeComponentPart2()
-        Dim sizeInfo As Telerik.Reporting.Drawing.SizeU
-        Dim pointInfo As Telerik.Reporting.Drawing.PointU
         '
         'TextBox26
         '
@@ -11,11 +9,9 @@ Partial Public Class Relatorio
         '
         'TextBox27
         '
-        pointInfo = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(CType(9.382403373718262!, Single)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.89999997615814209!, Single)))
-        Me.TextBox27.Location = pointInfo
+        Me.TextBox27.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(CType(9.382403373718262!, Single)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.89999997615814209!, Single)))
         Me.TextBox27.Name = "TextBox27"
-        sizeInfo = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.69999998807907104!, Single)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.43999999761581421!, Single)))
-        Me.TextBox27.Size = sizeInfo
+        Me.TextBox27.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.69999998807907104!, Single)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.43999999761581421!, Single)))
         Me.TextBox27.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox27.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox27.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Solid
@@ -29,11 +25,9 @@ Partial Public Class Relatorio
         '
         'TextBox28
         '
-        pointInfo = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(CType(10.08260345458984!, Single)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.89999997615814209!, Single)))
-        Me.TextBox28.Location = pointInfo
+        Me.TextBox28.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(CType(10.08260345458984!, Single)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.89999997615814209!, Single)))
         Me.TextBox28.Name = "TextBox28"
-        sizeInfo = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.69999998807907104!, Single)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.43999999761581421!, Single)))
-        Me.TextBox28.Size = sizeInfo
+        Me.TextBox28.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.69999998807907104!, Single)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.43999999761581421!, Single)))
         Me.TextBox28.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox28.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox28.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Solid
@@ -47,11 +41,9 @@ Partial Public Class Relatorio
         '
         'TextBox29
         '
-        pointInfo = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(CType(10.78280448913574!, Single)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.89999997615814209!, Single)))
-        Me.TextBox29.Location = pointInfo
+        Me.TextBox29.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(CType(10.78280448913574!, Single)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.89999997615814209!, Single)))
         Me.TextBox29.Name = "TextBox29"
-        sizeInfo = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.69999998807907104!, Single)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.43999999761581421!, Single)))
-        Me.TextBox29.Size = sizeInfo
+        Me.TextBox29.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.69999998807907104!, Single)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.43999999761581421!, Single)))
         Me.TextBox29.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox29.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox29.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Solid
@@ -65,11 +57,9 @@ Partial Public Class Relatorio
         '
         'TextBox30
         '
-        pointInfo = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(CType(11.4830045700073!, Single)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.89999997615814209!, Single)))
-        Me.TextBox30.Location = pointInfo
+        Me.TextBox30.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(CType(11.4830045700073!, Single)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.89999997615814209!, Single)))
         Me.TextBox30.Name = "TextBox30"
-        sizeInfo = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.69999998807907104!, Single)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.43999999761581421!, Single)))
-        Me.TextBox30.Size = sizeInfo
+        Me.TextBox30.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.69999998807907104!, Single)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.43999999761581421!, Single)))
         Me.TextBox30.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox30.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox30.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Solid
@@ -83,11 +73,9 @@ Partial Public Class Relatorio
         '
         'TextBox31
         '
-        pointInfo = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(CType(12.18320465087891!, Single)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.89999997615814209!, Single)))
-        Me.TextBox31.Location = pointInfo
+        Me.TextBox31.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(CType(12.18320465087891!, Single)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.89999997615814209!, Single)))
         Me.TextBox31.Name = "TextBox31"
-        sizeInfo = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.69999998807907104!, Single)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.43999999761581421!, Single)))
-        Me.TextBox31.Size = sizeInfo
+        Me.TextBox31.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.69999998807907104!, Single)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.43999999761581421!, Single)))
         Me.TextBox31.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox31.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox31.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Solid
@@ -101,11 +89,9 @@ Partial Public Class Relatorio
         '
         'TextBox32
         '
-        pointInfo = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(CType(12.88340377807617!, Single)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.89999997615814209!, Single)))
-        Me.TextBox32.Location = pointInfo
+        Me.TextBox32.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(CType(12.88340377807617!, Single)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.89999997615814209!, Single)))
         Me.TextBox32.Name = "TextBox32"
-        sizeInfo = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.69999998807907104!, Single)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.43999999761581421!, Single)))
-        Me.TextBox32.Size = sizeInfo
+        Me.TextBox32.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.69999998807907104!, Single)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.43999999761581421!, Single)))
         Me.TextBox32.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox32.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox32.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Solid
@@ -119,11 +105,9 @@ Partial Public Class Relatorio
         '
         'TextBox33
         '
-        pointInfo = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(CType(13.58360385894775!, Single)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.89999997615814209!, Single)))
-        Me.TextBox33.Location = pointInfo
+        Me.TextBox33.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(CType(13.58360385894775!, Single)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.89999997615814209!, Single)))
         Me.TextBox33.Name = "TextBox33"
-        sizeInfo = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.69999998807907104!, Single)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.43999999761581421!, Single)))
-        Me.TextBox33.Size = sizeInfo
+        Me.TextBox33.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.69999998807907104!, Single)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.43999999761581421!, Single)))
         Me.TextBox33.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox33.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox33.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Solid
@@ -137,11 +121,9 @@ Partial Public Class Relatorio
         '
         'TextBox34
         '
-        pointInfo = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(CType(14.28380298614502!, Single)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.89999997615814209!, Single)))
-        Me.TextBox34.Location = pointInfo
+        Me.TextBox34.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(CType(14.28380298614502!, Single)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.89999997615814209!, Single)))
         Me.TextBox34.Name = "TextBox34"
-        sizeInfo = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.69999998807907104!, Single)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.43999999761581421!, Single)))
-        Me.TextBox34.Size = sizeInfo
+        Me.TextBox34.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.69999998807907104!, Single)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.43999999761581421!, Single)))
         Me.TextBox34.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox34.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox34.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Solid
@@ -155,11 +137,9 @@ Partial Public Class Relatorio
         '
         'TextBox35
         '
-        pointInfo = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(CType(14.9840030670166!, Single)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.89999997615814209!, Single)))
-        Me.TextBox35.Location = pointInfo
+        Me.TextBox35.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(CType(14.9840030670166!, Single)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.89999997615814209!, Single)))
         Me.TextBox35.Name = "TextBox35"
-        sizeInfo = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.69999998807907104!, Single)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.43999999761581421!, Single)))
-        Me.TextBox35.Size = sizeInfo
+        Me.TextBox35.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.69999998807907104!, Single)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.43999999761581421!, Single)))
         Me.TextBox35.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox35.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox35.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Solid
@@ -173,11 +153,9 @@ Partial Public Class Relatorio
         '
         'TextBox36
         '
-        pointInfo = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(CType(15.6842021942139!, Single)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.89999997615814209!, Single)))
-        Me.TextBox36.Location = pointInfo
+        Me.TextBox36.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(CType(15.6842021942139!, Single)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.89999997615814209!, Single)))
         Me.TextBox36.Name = "TextBox36"
-        sizeInfo = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.69999998807907104!, Single)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.43999999761581421!, Single)))
-        Me.TextBox36.Size = sizeInfo
+        Me.TextBox36.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.69999998807907104!, Single)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.43999999761581421!, Single)))
         Me.TextBox36.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox36.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox36.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Solid
@@ -191,11 +169,9 @@ Partial Public Class Relatorio
         '
         'TextBox37
         '
-        pointInfo = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(CType(16.38440132141113!, Single)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.89999997615814209!, Single)))
-        Me.TextBox37.Location = pointInfo
+        Me.TextBox37.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(CType(16.38440132141113!, Single)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.89999997615814209!, Single)))
         Me.TextBox37.Name = "TextBox37"
-        sizeInfo = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.69999998807907104!, Single)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.43999999761581421!, Single)))
-        Me.TextBox37.Size = sizeInfo
+        Me.TextBox37.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.69999998807907104!, Single)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.43999999761581421!, Single)))
         Me.TextBox37.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox37.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox37.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Solid
@@ -209,11 +185,9 @@ Partial Public Class Relatorio
         '
         'TextBox40
         '
-        pointInfo = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(CType(17.7848014831543!, Single)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.89999997615814209!, Single)))
-        Me.TextBox40.Location = pointInfo
+        Me.TextBox40.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(CType(17.7848014831543!, Single)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.89999997615814209!, Single)))
         Me.TextBox40.Name = "TextBox40"
-        sizeInfo = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.74000000953674316!, Single)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.43999999761581421!, Single)))
-        Me.TextBox40.Size = sizeInfo
+        Me.TextBox40.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.74000000953674316!, Single)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.43999999761581421!, Single)))
         Me.TextBox40.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox40.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox40.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Solid
@@ -227,11 +201,9 @@ Partial Public Class Relatorio
         '
         'TextBox44
         '
-        pointInfo = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(CType(17.0846004486084!, Single)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.89999997615814209!, Single)))
-        Me.TextBox44.Location = pointInfo
+        Me.TextBox44.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(CType(17.0846004486084!, Single)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.89999997615814209!, Single)))
         Me.TextBox44.Name = "TextBox44"
-        sizeInfo = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.69999998807907104!, Single)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.43999999761581421!, Single)))
-        Me.TextBox44.Size = sizeInfo
+        Me.TextBox44.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.69999998807907104!, Single)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.43999999761581421!, Single)))
         Me.TextBox44.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox44.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox44.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Solid
@@ -245,11 +217,9 @@ Partial Public Class Relatorio
         '
         'TextBox45
         '
-        pointInfo = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(CType(17.0846004486084!, Single)), Telerik.Reporting.Drawing.Unit.Cm(CType(1.340199947357178!, Single)))
-        Me.TextBox45.Location = pointInfo
+        Me.TextBox45.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(CType(17.0846004486084!, Single)), Telerik.Reporting.Drawing.Unit.Cm(CType(1.340199947357178!, Single)))
         Me.TextBox45.Name = "TextBox45"
-        sizeInfo = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.69999998807907104!, Single)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.43999999761581421!, Single)))
-        Me.TextBox45.Size = sizeInfo
+        Me.TextBox45.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.69999998807907104!, Single)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.43999999761581421!, Single)))
         Me.TextBox45.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox45.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox45.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Solid
@@ -263,11 +233,9 @@ Partial Public Class Relatorio
         '
         'TextBox46
         '
-        pointInfo = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(CType(17.7848014831543!, Single)), Telerik.Reporting.Drawing.Unit.Cm(CType(1.340199947357178!, Single)))
-        Me.TextBox46.Location = pointInfo
+        Me.TextBox46.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(CType(17.7848014831543!, Single)), Telerik.Reporting.Drawing.Unit.Cm(CType(1.340199947357178!, Single)))
         Me.TextBox46.Name = "TextBox46"
-        sizeInfo = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.74000000953674316!, Single)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.43999999761581421!, Single)))
-        Me.TextBox46.Size = sizeInfo
+        Me.TextBox46.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.74000000953674316!, Single)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.43999999761581421!, Single)))
         Me.TextBox46.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox46.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox46.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Solid
@@ -280,11 +248,9 @@ Partial Public Class Relatorio
         '
         'TextBox47
         '
-        pointInfo = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(CType(16.38440132141113!, Single)), Telerik.Reporting.Drawing.Unit.Cm(CType(1.340199947357178!, Single)))
-        Me.TextBox47.Location = pointInfo
+        Me.TextBox47.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(CType(16.38440132141113!, Single)), Telerik.Reporting.Drawing.Unit.Cm(CType(1.340199947357178!, Single)))
         Me.TextBox47.Name = "TextBox47"
-        sizeInfo = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.69999998807907104!, Single)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.43999999761581421!, Single)))
-        Me.TextBox47.Size = sizeInfo
+        Me.TextBox47.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.69999998807907104!, Single)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.43999999761581421!, Single)))
         Me.TextBox47.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox47.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox47.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Solid
@@ -298,11 +264,9 @@ Partial Public Class Relatorio
         '
         'TextBox48
         '
-        pointInfo = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(CType(15.6842021942139!, Single)), Telerik.Reporting.Drawing.Unit.Cm(CType(1.340199947357178!, Single)))
-        Me.TextBox48.Location = pointInfo
+        Me.TextBox48.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(CType(15.6842021942139!, Single)), Telerik.Reporting.Drawing.Unit.Cm(CType(1.340199947357178!, Single)))
         Me.TextBox48.Name = "TextBox48"
-        sizeInfo = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.69999998807907104!, Single)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.43999999761581421!, Single)))
-        Me.TextBox48.Size = sizeInfo
+        Me.TextBox48.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.69999998807907104!, Single)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.43999999761581421!, Single)))
         Me.TextBox48.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox48.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox48.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Solid
@@ -316,11 +280,9 @@ Partial Public Class Relatorio
         '
         'TextBox49
         '
-        pointInfo = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(CType(14.9840030670166!, Single)), Telerik.Reporting.Drawing.Unit.Cm(CType(1.340199947357178!, Single)))
-        Me.TextBox49.Location = pointInfo
+        Me.TextBox49.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(CType(14.9840030670166!, Single)), Telerik.Reporting.Drawing.Unit.Cm(CType(1.340199947357178!, Single)))
         Me.TextBox49.Name = "TextBox49"
-        sizeInfo = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.69999998807907104!, Single)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.43999999761581421!, Single)))
-        Me.TextBox49.Size = sizeInfo
+        Me.TextBox49.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.69999998807907104!, Single)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.43999999761581421!, Single)))
         Me.TextBox49.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox49.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox49.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Solid
@@ -334,11 +296,9 @@ Partial Public Class Relatorio
         '
         'TextBox50
         '
-        pointInfo = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(CType(14.28380298614502!, Single)), Telerik.Reporting.Drawing.Unit.Cm(CType(1.340199947357178!, Single)))
-        Me.TextBox50.Location = pointInfo
+        Me.TextBox50.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(CType(14.28380298614502!, Single)), Telerik.Reporting.Drawing.Unit.Cm(CType(1.340199947357178!, Single)))
         Me.TextBox50.Name = "TextBox50"
-        sizeInfo = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.69999998807907104!, Single)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.43999999761581421!, Single)))
-        Me.TextBox50.Size = sizeInfo
+        Me.TextBox50.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.69999998807907104!, Single)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.43999999761581421!, Single)))
         Me.TextBox50.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox50.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox50.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Solid
@@ -352,11 +312,9 @@ Partial Public Class Relatorio
         '
         'TextBox51
         '
-        pointInfo = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(CType(13.58360385894775!, Single)), Telerik.Reporting.Drawing.Unit.Cm(CType(1.340199947357178!, Single)))
-        Me.TextBox51.Location = pointInfo
+        Me.TextBox51.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(CType(13.58360385894775!, Single)), Telerik.Reporting.Drawing.Unit.Cm(CType(1.340199947357178!, Single)))
         Me.TextBox51.Name = "TextBox51"
-        sizeInfo = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.69999998807907104!, Single)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.43999999761581421!, Single)))
-        Me.TextBox51.Size = sizeInfo
+        Me.TextBox51.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.69999998807907104!, Single)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.43999999761581421!, Single)))
         Me.TextBox51.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox51.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox51.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Solid
@@ -370,11 +328,9 @@ Partial Public Class Relatorio
         '
         'TextBox52
         '
-        pointInfo = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(CType(12.88340377807617!, Single)), Telerik.Reporting.Drawing.Unit.Cm(CType(1.340199947357178!, Single)))
-        Me.TextBox52.Location = pointInfo
+        Me.TextBox52.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(CType(12.88340377807617!, Single)), Telerik.Reporting.Drawing.Unit.Cm(CType(1.340199947357178!, Single)))
         Me.TextBox52.Name = "TextBox52"
-        sizeInfo = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.69999998807907104!, Single)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.43999999761581421!, Single)))
-        Me.TextBox52.Size = sizeInfo
+        Me.TextBox52.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.69999998807907104!, Single)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.43999999761581421!, Single)))
         Me.TextBox52.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox52.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox52.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Solid
@@ -388,11 +344,9 @@ Partial Public Class Relatorio
         '
         'TextBox54
         '
-        pointInfo = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(CType(12.18320465087891!, Single)), Telerik.Reporting.Drawing.Unit.Cm(CType(1.340199947357178!, Single)))
-        Me.TextBox54.Location = pointInfo
+        Me.TextBox54.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(CType(12.18320465087891!, Single)), Telerik.Reporting.Drawing.Unit.Cm(CType(1.340199947357178!, Single)))
         Me.TextBox54.Name = "TextBox54"
-        sizeInfo = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.69999998807907104!, Single)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.43999999761581421!, Single)))
-        Me.TextBox54.Size = sizeInfo
+        Me.TextBox54.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.69999998807907104!, Single)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.43999999761581421!, Single)))
         Me.TextBox54.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox54.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox54.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Solid
@@ -406,11 +360,9 @@ Partial Public Class Relatorio
         '
         'TextBox55
         '
-        pointInfo = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(CType(11.4830045700073!, Single)), Telerik.Reporting.Drawing.Unit.Cm(CType(1.340199947357178!, Single)))
-        Me.TextBox55.Location = pointInfo
+        Me.TextBox55.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(CType(11.4830045700073!, Single)), Telerik.Reporting.Drawing.Unit.Cm(CType(1.340199947357178!, Single)))
         Me.TextBox55.Name = "TextBox55"
-        sizeInfo = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.69999998807907104!, Single)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.43999999761581421!, Single)))
-        Me.TextBox55.Size = sizeInfo
+        Me.TextBox55.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.69999998807907104!, Single)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.43999999761581421!, Single)))
         Me.TextBox55.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox55.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox55.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Solid
@@ -424,11 +376,9 @@ Partial Public Class Relatorio
         '
         'TextBox57
         '
-        pointInfo = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(CType(10.78280448913574!, Single)), Telerik.Reporting.Drawing.Unit.Cm(CType(1.340199947357178!, Single)))
-        Me.TextBox57.Location = pointInfo
+        Me.TextBox57.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(CType(10.78280448913574!, Single)), Telerik.Reporting.Drawing.Unit.Cm(CType(1.340199947357178!, Single)))
         Me.TextBox57.Name = "TextBox57"
-        sizeInfo = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.69999998807907104!, Single)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.43999999761581421!, Single)))
-        Me.TextBox57.Size = sizeInfo
+        Me.TextBox57.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.69999998807907104!, Single)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.43999999761581421!, Single)))
         Me.TextBox57.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox57.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox57.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Solid
@@ -442,11 +392,9 @@ Partial Public Class Relatorio
         '
         'TextBox58
         '
-        pointInfo = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(CType(10.08260345458984!, Single)), Telerik.Reporting.Drawing.Unit.Cm(CType(1.340199947357178!, Single)))
-        Me.TextBox58.Location = pointInfo
+        Me.TextBox58.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(CType(10.08260345458984!, Single)), Telerik.Reporting.Drawing.Unit.Cm(CType(1.340199947357178!, Single)))
         Me.TextBox58.Name = "TextBox58"
-        sizeInfo = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.69999998807907104!, Single)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.43999999761581421!, Single)))
-        Me.TextBox58.Size = sizeInfo
+        Me.TextBox58.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.69999998807907104!, Single)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.43999999761581421!, Single)))
         Me.TextBox58.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox58.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox58.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Solid
@@ -460,11 +408,9 @@ Partial Public Class Relatorio
         '
         'TextBox59
         '
-        pointInfo = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(CType(9.382403373718262!, Single)), Telerik.Reporting.Drawing.Unit.Cm(CType(1.340199947357178!, Single)))
-        Me.TextBox59.Location = pointInfo
+        Me.TextBox59.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(CType(9.382403373718262!, Single)), Telerik.Reporting.Drawing.Unit.Cm(CType(1.340199947357178!, Single)))
         Me.TextBox59.Name = "TextBox59"
-        sizeInfo = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.69999998807907104!, Single)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.43999999761581421!, Single)))
-        Me.TextBox59.Size = sizeInfo
+        Me.TextBox59.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.69999998807907104!, Single)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.43999999761581421!, Single)))
         Me.TextBox59.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox59.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox59.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Solid
@@ -478,11 +424,9 @@ Partial Public Class Relatorio
         '
         'TextBox60
         '
-        pointInfo = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(CType(8.68220329284668!, Single)), Telerik.Reporting.Drawing.Unit.Cm(CType(1.340199947357178!, Single)))
-        Me.TextBox60.Location = pointInfo
+        Me.TextBox60.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(CType(8.68220329284668!, Single)), Telerik.Reporting.Drawing.Unit.Cm(CType(1.340199947357178!, Single)))
         Me.TextBox60.Name = "TextBox60"
-        sizeInfo = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.69999998807907104!, Single)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.43999999761581421!, Single)))
-        Me.TextBox60.Size = sizeInfo
+        Me.TextBox60.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.69999998807907104!, Single)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.43999999761581421!, Single)))
         Me.TextBox60.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox60.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox60.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Solid
@@ -496,11 +440,9 @@ Partial Public Class Relatorio
         '
         'TextBox61
         '
-        pointInfo = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(CType(7.98200273513794!, Single)), Telerik.Reporting.Drawing.Unit.Cm(CType(1.340199947357178!, Single)))
-        Me.TextBox61.Location = pointInfo
+        Me.TextBox61.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(CType(7.98200273513794!, Single)), Telerik.Reporting.Drawing.Unit.Cm(CType(1.340199947357178!, Single)))
         Me.TextBox61.Name = "TextBox61"
-        sizeInfo = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.69999998807907104!, Single)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.43999999761581421!, Single)))
-        Me.TextBox61.Size = sizeInfo
+        Me.TextBox61.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.69999998807907104!, Single)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.43999999761581421!, Single)))
         Me.TextBox61.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox61.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox61.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Solid
@@ -514,11 +456,9 @@ Partial Public Class Relatorio
         '
         'TextBox62
         '
-        pointInfo = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(CType(7.28180265426636!, Single)), Telerik.Reporting.Drawing.Unit.Cm(CType(1.340199947357178!, Single)))
-        Me.TextBox62.Location = pointInfo
+        Me.TextBox62.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(CType(7.28180265426636!, Single)), Telerik.Reporting.Drawing.Unit.Cm(CType(1.340199947357178!, Single)))
         Me.TextBox62.Name = "TextBox62"
-        sizeInfo = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.69999998807907104!, Single)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.43999999761581421!, Single)))
-        Me.TextBox62.Size = sizeInfo
+        Me.TextBox62.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.69999998807907104!, Single)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.43999999761581421!, Single)))
         Me.TextBox62.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox62.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox62.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Solid
@@ -532,11 +472,9 @@ Partial Public Class Relatorio
         '
         'TextBox63
         '
-        pointInfo = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(CType(6.58160209655762!, Single)), Telerik.Reporting.Drawing.Unit.Cm(CType(1.340199947357178!, Single)))
-        Me.TextBox63.Location = pointInfo
+        Me.TextBox63.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(CType(6.58160209655762!, Single)), Telerik.Reporting.Drawing.Unit.Cm(CType(1.340199947357178!, Single)))
         Me.TextBox63.Name = "TextBox63"
-        sizeInfo = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.69999998807907104!, Single)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.43999999761581421!, Single)))
-        Me.TextBox63.Size = sizeInfo
+        Me.TextBox63.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.69999998807907104!, Single)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.43999999761581421!, Single)))
         Me.TextBox63.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox63.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox63.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Solid
@@ -550,11 +488,9 @@ Partial Public Class Relatorio
         '
         'TextBox64
         '
-        pointInfo = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(CType(5.8814010620117!, Single)), Telerik.Reporting.Drawing.Unit.Cm(CType(1.340199947357178!, Single)))
-        Me.TextBox64.Location = pointInfo
+        Me.TextBox64.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(CType(5.8814010620117!, Single)), Telerik.Reporting.Drawing.Unit.Cm(CType(1.340199947357178!, Single)))
         Me.TextBox64.Name = "TextBox64"
-        sizeInfo = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.69999998807907104!, Single)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.43999999761581421!, Single)))
-        Me.TextBox64.Size = sizeInfo
+        Me.TextBox64.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.69999998807907104!, Single)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.43999999761581421!, Single)))
         Me.TextBox64.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox64.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox64.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Solid
@@ -568,11 +504,9 @@ Partial Public Class Relatorio
         '
         'TextBox65
         '
-        pointInfo = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(CType(5.18120098114014!, Single)), Telerik.Reporting.Drawing.Unit.Cm(CType(1.340199947357178!, Single)))
-        Me.TextBox65.Location = pointInfo
+        Me.TextBox65.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(CType(5.18120098114014!, Single)), Telerik.Reporting.Drawing.Unit.Cm(CType(1.340199947357178!, Single)))
         Me.TextBox65.Name = "TextBox65"
-        sizeInfo = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.69999998807907104!, Single)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.43999999761581421!, Single)))
-        Me.TextBox65.Size = sizeInfo
+        Me.TextBox65.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.69999998807907104!, Single)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.43999999761581421!, Single)))
         Me.TextBox65.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox65.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox65.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Solid

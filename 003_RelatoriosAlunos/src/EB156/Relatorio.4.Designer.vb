@@ -11,8 +11,6 @@ Partial Class Relatorio
         Dim Group4 As Telerik.Reporting.Group = New Telerik.Reporting.Group()
         Dim group7 As Telerik.Reporting.Group = New Telerik.Reporting.Group()
         Dim StyleRule8 As Telerik.Reporting.Drawing.StyleRule = New Telerik.Reporting.Drawing.StyleRule()
-        Dim sizeItemA3 As Telerik.Reporting.Drawing.SizeU
-        Dim pointItem13 As Telerik.Reporting.Drawing.PointU
         '
         'TextBox73
         '
@@ -28,11 +26,9 @@ Partial Class Relatorio
         '
         'TextBox74
         '
-        pointItem13 = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0.5R), Telerik.Reporting.Drawing.Unit.Cm(-0.00000026809672704075642R))
-        Me.TextBox74.Location = pointItem13
+        Me.TextBox74.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0.5R), Telerik.Reporting.Drawing.Unit.Cm(-0.00000026809672704075642R))
         Me.TextBox74.Name = "TextBox74"
-        sizeItemA3 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(15.059593200683594R), Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R))
-        Me.TextBox74.Size = sizeItemA3
+        Me.TextBox74.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(15.059593200683594R), Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R))
         Me.TextBox74.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox74.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox74.Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.Solid
@@ -55,11 +51,9 @@ Partial Class Relatorio
         'txtMoradaEscola
         '
         Me.txtMoradaEscola.Anchoring = Telerik.Reporting.AnchoringStyles.Top
-        pointItem13 = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(3.9952082633972168R), Telerik.Reporting.Drawing.Unit.Cm(0.099999472498893738R))
-        Me.txtMoradaEscola.Location = pointItem13
+        Me.txtMoradaEscola.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(3.9952082633972168R), Telerik.Reporting.Drawing.Unit.Cm(0.099999472498893738R))
         Me.txtMoradaEscola.Name = "txtMoradaEscola"
-        sizeItemA3 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(11.0R), Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R))
-        Me.txtMoradaEscola.Size = sizeItemA3
+        Me.txtMoradaEscola.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(11.0R), Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R))
         Me.txtMoradaEscola.Style.Color = System.Drawing.Color.Gray
         Me.txtMoradaEscola.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(10.0R)
         Me.txtMoradaEscola.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
@@ -68,11 +62,9 @@ Partial Class Relatorio
         'txtEmailEscola
         '
         Me.txtEmailEscola.Anchoring = Telerik.Reporting.AnchoringStyles.Top
-        pointItem13 = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(9.4985418319702148R), Telerik.Reporting.Drawing.Unit.Cm(1.0789601802825928R))
-        Me.txtEmailEscola.Location = pointItem13
+        Me.txtEmailEscola.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(9.4985418319702148R), Telerik.Reporting.Drawing.Unit.Cm(1.0789601802825928R))
         Me.txtEmailEscola.Name = "txtEmailEscola"
-        sizeItemA3 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(9.4950265884399414R), Telerik.Reporting.Drawing.Unit.Cm(0.40000021457672119R))
-        Me.txtEmailEscola.Size = sizeItemA3
+        Me.txtEmailEscola.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(9.4950265884399414R), Telerik.Reporting.Drawing.Unit.Cm(0.40000021457672119R))
         Me.txtEmailEscola.Style.Color = System.Drawing.Color.Gray
         Me.txtEmailEscola.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(10.0R)
         Me.txtEmailEscola.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Right
@@ -81,11 +73,9 @@ Partial Class Relatorio
         'txtFaxEscola
         '
         Me.txtFaxEscola.Anchoring = Telerik.Reporting.AnchoringStyles.Top
-        pointItem13 = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(9.4985418319702148R), Telerik.Reporting.Drawing.Unit.Cm(0.60270947217941284R))
-        Me.txtFaxEscola.Location = pointItem13
+        Me.txtFaxEscola.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(9.4985418319702148R), Telerik.Reporting.Drawing.Unit.Cm(0.60270947217941284R))
         Me.txtFaxEscola.Name = "txtFaxEscola"
-        sizeItemA3 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(9.5R), Telerik.Reporting.Drawing.Unit.Cm(0.40000021457672119R))
-        Me.txtFaxEscola.Size = sizeItemA3
+        Me.txtFaxEscola.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(9.5R), Telerik.Reporting.Drawing.Unit.Cm(0.40000021457672119R))
         Me.txtFaxEscola.Style.Color = System.Drawing.Color.Gray
         Me.txtFaxEscola.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(10.0R)
         Me.txtFaxEscola.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Right
@@ -94,11 +84,9 @@ Partial Class Relatorio
         'txtImpresso
         '
         Me.txtImpresso.Anchoring = Telerik.Reporting.AnchoringStyles.Top
-        pointItem13 = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0R), Telerik.Reporting.Drawing.Unit.Cm(1.0789601802825928R))
-        Me.txtImpresso.Location = pointItem13
+        Me.txtImpresso.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0R), Telerik.Reporting.Drawing.Unit.Cm(1.0789601802825928R))
         Me.txtImpresso.Name = "txtImpresso"
-        sizeItemA3 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(9.4983425140380859R), Telerik.Reporting.Drawing.Unit.Cm(0.40000021457672119R))
-        Me.txtImpresso.Size = sizeItemA3
+        Me.txtImpresso.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(9.4983425140380859R), Telerik.Reporting.Drawing.Unit.Cm(0.40000021457672119R))
         Me.txtImpresso.Style.Color = System.Drawing.Color.Gray
         Me.txtImpresso.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(10.0R)
         Me.txtImpresso.Value = ""
@@ -106,11 +94,9 @@ Partial Class Relatorio
         'txtTelfEscola
         '
         Me.txtTelfEscola.Anchoring = Telerik.Reporting.AnchoringStyles.Top
-        pointItem13 = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(15.001874923706055R), Telerik.Reporting.Drawing.Unit.Cm(0.099999472498893738R))
-        Me.txtTelfEscola.Location = pointItem13
+        Me.txtTelfEscola.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(15.001874923706055R), Telerik.Reporting.Drawing.Unit.Cm(0.099999472498893738R))
         Me.txtTelfEscola.Name = "txtTelfEscola"
-        sizeItemA3 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(3.9966831207275391R), Telerik.Reporting.Drawing.Unit.Cm(0.40000021457672119R))
-        Me.txtTelfEscola.Size = sizeItemA3
+        Me.txtTelfEscola.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(3.9966831207275391R), Telerik.Reporting.Drawing.Unit.Cm(0.40000021457672119R))
         Me.txtTelfEscola.Style.Color = System.Drawing.Color.Gray
         Me.txtTelfEscola.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(10.0R)
         Me.txtTelfEscola.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Right
@@ -119,11 +105,9 @@ Partial Class Relatorio
         'txtIDRelatorio
         '
         Me.txtIDRelatorio.Anchoring = Telerik.Reporting.AnchoringStyles.Top
-        pointItem13 = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0R), Telerik.Reporting.Drawing.Unit.Cm(0.099999472498893738R))
-        Me.txtIDRelatorio.Location = pointItem13
+        Me.txtIDRelatorio.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0R), Telerik.Reporting.Drawing.Unit.Cm(0.099999472498893738R))
         Me.txtIDRelatorio.Name = "txtIDRelatorio"
-        sizeItemA3 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(3.9950079917907715R), Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R))
-        Me.txtIDRelatorio.Size = sizeItemA3
+        Me.txtIDRelatorio.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(3.9950079917907715R), Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R))
         Me.txtIDRelatorio.Style.Color = System.Drawing.Color.Gray
         Me.txtIDRelatorio.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(10.0R)
         Me.txtIDRelatorio.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Left
@@ -137,11 +121,9 @@ Partial Class Relatorio
         '
         'TextBox7
         '
-        pointItem13 = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0R), Telerik.Reporting.Drawing.Unit.Cm(0.19999989867210388R))
-        Me.TextBox7.Location = pointItem13
+        Me.TextBox7.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0R), Telerik.Reporting.Drawing.Unit.Cm(0.19999989867210388R))
         Me.TextBox7.Name = "TextBox7"
-        sizeItemA3 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(18.980415344238281R), Telerik.Reporting.Drawing.Unit.Cm(0.6000009179115295R))
-        Me.TextBox7.Size = sizeItemA3
+        Me.TextBox7.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(18.980415344238281R), Telerik.Reporting.Drawing.Unit.Cm(0.6000009179115295R))
         Me.TextBox7.Style.BackgroundColor = System.Drawing.Color.Navy
         Me.TextBox7.Style.Color = System.Drawing.Color.White
         Me.TextBox7.Style.Font.Bold = True
@@ -153,11 +135,9 @@ Partial Class Relatorio
         '
         'txtAnoLetivo
         '
-        pointItem13 = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0.00010012308484874666R), Telerik.Reporting.Drawing.Unit.Cm(0.99999964237213135R))
-        Me.txtAnoLetivo.Location = pointItem13
+        Me.txtAnoLetivo.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0.00010012308484874666R), Telerik.Reporting.Drawing.Unit.Cm(0.99999964237213135R))
         Me.txtAnoLetivo.Name = "txtAnoLetivo"
-        sizeItemA3 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(3.6998999118804932R), Telerik.Reporting.Drawing.Unit.Cm(0.59999972581863403R))
-        Me.txtAnoLetivo.Size = sizeItemA3
+        Me.txtAnoLetivo.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(3.6998999118804932R), Telerik.Reporting.Drawing.Unit.Cm(0.59999972581863403R))
         Me.txtAnoLetivo.Style.BackgroundColor = System.Drawing.Color.Silver
         Me.txtAnoLetivo.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.txtAnoLetivo.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
@@ -168,11 +148,9 @@ Partial Class Relatorio
         '
         'txtAnoTurma
         '
-        pointItem13 = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(10.900000572204589R), Telerik.Reporting.Drawing.Unit.Cm(0.99999964237213135R))
-        Me.txtAnoTurma.Location = pointItem13
+        Me.txtAnoTurma.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(10.900000572204589R), Telerik.Reporting.Drawing.Unit.Cm(0.99999964237213135R))
         Me.txtAnoTurma.Name = "txtAnoTurma"
-        sizeItemA3 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(8.0781240463256836R), Telerik.Reporting.Drawing.Unit.Cm(0.59999972581863403R))
-        Me.txtAnoTurma.Size = sizeItemA3
+        Me.txtAnoTurma.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(8.0781240463256836R), Telerik.Reporting.Drawing.Unit.Cm(0.59999972581863403R))
         Me.txtAnoTurma.Style.BackgroundColor = System.Drawing.Color.Silver
         Me.txtAnoTurma.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.txtAnoTurma.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
@@ -198,19 +176,15 @@ Partial Class Relatorio
         '
         Me.Panel1.Docking = Telerik.Reporting.DockingStyle.Top
         Me.Panel1.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.txtMedidasApoio, Me.TextBox75})
-        pointItem13 = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0R), Telerik.Reporting.Drawing.Unit.Cm(0R))
-        Me.Panel1.Location = pointItem13
+        Me.Panel1.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0R), Telerik.Reporting.Drawing.Unit.Cm(0R))
         Me.Panel1.Name = "Panel1"
-        sizeItemA3 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(19.0R), Telerik.Reporting.Drawing.Unit.Cm(1.6000007390975952R))
-        Me.Panel1.Size = sizeItemA3
+        Me.Panel1.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(19.0R), Telerik.Reporting.Drawing.Unit.Cm(1.6000007390975952R))
         '
         'txtMedidasApoio
         '
-        pointItem13 = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0.0006976317963562906R), Telerik.Reporting.Drawing.Unit.Cm(0.8999999761581421R))
-        Me.txtMedidasApoio.Location = pointItem13
+        Me.txtMedidasApoio.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0.0006976317963562906R), Telerik.Reporting.Drawing.Unit.Cm(0.8999999761581421R))
         Me.txtMedidasApoio.Name = "txtMedidasApoio"
-        sizeItemA3 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(18.999698638916016R), Telerik.Reporting.Drawing.Unit.Cm(0.64001059532165527R))
-        Me.txtMedidasApoio.Size = sizeItemA3
+        Me.txtMedidasApoio.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(18.999698638916016R), Telerik.Reporting.Drawing.Unit.Cm(0.64001059532165527R))
         Me.txtMedidasApoio.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.txtMedidasApoio.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
         Me.txtMedidasApoio.Style.Color = System.Drawing.Color.Black
@@ -224,11 +198,9 @@ Partial Class Relatorio
         '
         'TextBox75
         '
-        pointItem13 = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0.0006976317963562906R), Telerik.Reporting.Drawing.Unit.Cm(0.34437495470046997R))
-        Me.TextBox75.Location = pointItem13
+        Me.TextBox75.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0.0006976317963562906R), Telerik.Reporting.Drawing.Unit.Cm(0.34437495470046997R))
         Me.TextBox75.Name = "TextBox75"
-        sizeItemA3 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(3.9792749881744385R), Telerik.Reporting.Drawing.Unit.Cm(0.49979948997497559R))
-        Me.TextBox75.Size = sizeItemA3
+        Me.TextBox75.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(3.9792749881744385R), Telerik.Reporting.Drawing.Unit.Cm(0.49979948997497559R))
         Me.TextBox75.Style.BackgroundColor = System.Drawing.Color.Silver
         Me.TextBox75.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox75.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
@@ -244,19 +216,15 @@ Partial Class Relatorio
         '
         Me.Panel2.Docking = Telerik.Reporting.DockingStyle.Top
         Me.Panel2.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.TextBox78, Me.txtApreciacaoGlobal})
-        pointItem13 = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0R), Telerik.Reporting.Drawing.Unit.Cm(1.600000739097595R))
-        Me.Panel2.Location = pointItem13
+        Me.Panel2.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0R), Telerik.Reporting.Drawing.Unit.Cm(1.600000739097595R))
         Me.Panel2.Name = "Panel2"
-        sizeItemA3 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(19.0R), Telerik.Reporting.Drawing.Unit.Cm(1.9000002145767212R))
-        Me.Panel2.Size = sizeItemA3
+        Me.Panel2.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(19.0R), Telerik.Reporting.Drawing.Unit.Cm(1.9000002145767212R))
         '
         'TextBox78
         '
-        pointItem13 = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0R), Telerik.Reporting.Drawing.Unit.Cm(0.2999994456768036R))
-        Me.TextBox78.Location = pointItem13
+        Me.TextBox78.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0R), Telerik.Reporting.Drawing.Unit.Cm(0.2999994456768036R))
         Me.TextBox78.Name = "TextBox78"
-        sizeItemA3 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(3.9792749881744385R), Telerik.Reporting.Drawing.Unit.Cm(0.49980029463768005R))
-        Me.TextBox78.Size = sizeItemA3
+        Me.TextBox78.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(3.9792749881744385R), Telerik.Reporting.Drawing.Unit.Cm(0.49980029463768005R))
         Me.TextBox78.Style.BackgroundColor = System.Drawing.Color.Silver
         Me.TextBox78.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox78.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
@@ -270,11 +238,9 @@ Partial Class Relatorio
         '
         'txtApreciacaoGlobal
         '
-        pointItem13 = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0R), Telerik.Reporting.Drawing.Unit.Cm(0.89311242103576660R))
-        Me.txtApreciacaoGlobal.Location = pointItem13
+        Me.txtApreciacaoGlobal.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0R), Telerik.Reporting.Drawing.Unit.Cm(0.89311242103576660R))
         Me.txtApreciacaoGlobal.Name = "txtApreciacaoGlobal"
-        sizeItemA3 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(19.0R), Telerik.Reporting.Drawing.Unit.Cm(0.63999998569488525R))
-        Me.txtApreciacaoGlobal.Size = sizeItemA3
+        Me.txtApreciacaoGlobal.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(19.0R), Telerik.Reporting.Drawing.Unit.Cm(0.63999998569488525R))
         Me.txtApreciacaoGlobal.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.txtApreciacaoGlobal.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
         Me.txtApreciacaoGlobal.Style.Color = System.Drawing.Color.Black
@@ -290,19 +256,15 @@ Partial Class Relatorio
         '
         Me.Panel3.Docking = Telerik.Reporting.DockingStyle.Top
         Me.Panel3.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.TextBox1, Me.txtObservacoes})
-        pointItem13 = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0R), Telerik.Reporting.Drawing.Unit.Cm(3.5000009536743164R))
-        Me.Panel3.Location = pointItem13
+        Me.Panel3.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0R), Telerik.Reporting.Drawing.Unit.Cm(3.5000009536743164R))
         Me.Panel3.Name = "Panel3"
-        sizeItemA3 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(19.0R), Telerik.Reporting.Drawing.Unit.Cm(1.6999995708465576R))
-        Me.Panel3.Size = sizeItemA3
+        Me.Panel3.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(19.0R), Telerik.Reporting.Drawing.Unit.Cm(1.6999995708465576R))
         '
         'TextBox1
         '
-        pointItem13 = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0R), Telerik.Reporting.Drawing.Unit.Cm(0R))
-        Me.TextBox1.Location = pointItem13
+        Me.TextBox1.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0R), Telerik.Reporting.Drawing.Unit.Cm(0R))
         Me.TextBox1.Name = "TextBox1"
-        sizeItemA3 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(2.5824036598205566R), Telerik.Reporting.Drawing.Unit.Cm(0.39999979734420776R))
-        Me.TextBox1.Size = sizeItemA3
+        Me.TextBox1.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(2.5824036598205566R), Telerik.Reporting.Drawing.Unit.Cm(0.39999979734420776R))
         Me.TextBox1.Style.Color = System.Drawing.Color.Gray
         Me.TextBox1.Style.Font.Italic = False
         Me.TextBox1.Style.Font.Name = "Microsoft Sans Serif"
@@ -310,22 +272,18 @@ Partial Class Relatorio
         '
         'txtObservacoes
         '
-        pointItem13 = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0R), Telerik.Reporting.Drawing.Unit.Cm(0.40020003914833069R))
-        Me.txtObservacoes.Location = pointItem13
+        Me.txtObservacoes.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0R), Telerik.Reporting.Drawing.Unit.Cm(0.40020003914833069R))
         Me.txtObservacoes.Name = "txtObservacoes"
-        sizeItemA3 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(18.978122711181641R), Telerik.Reporting.Drawing.Unit.Cm(1.2996994256973267R))
-        Me.txtObservacoes.Size = sizeItemA3
+        Me.txtObservacoes.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(18.978122711181641R), Telerik.Reporting.Drawing.Unit.Cm(1.2996994256973267R))
         Me.txtObservacoes.Value = ""
         '
         'PanelAvaliacaoGlobal
         '
         Me.PanelAvaliacaoGlobal.Docking = Telerik.Reporting.DockingStyle.Top
         Me.PanelAvaliacaoGlobal.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.Table1, Me.TextBox38})
-        pointItem13 = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0R), Telerik.Reporting.Drawing.Unit.Cm(5.2000007629394531R))
-        Me.PanelAvaliacaoGlobal.Location = pointItem13
+        Me.PanelAvaliacaoGlobal.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0R), Telerik.Reporting.Drawing.Unit.Cm(5.2000007629394531R))
         Me.PanelAvaliacaoGlobal.Name = "PanelAvaliacaoGlobal"
-        sizeItemA3 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(19.0R), Telerik.Reporting.Drawing.Unit.Cm(1.4597865343093872R))
-        Me.PanelAvaliacaoGlobal.Size = sizeItemA3
+        Me.PanelAvaliacaoGlobal.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(19.0R), Telerik.Reporting.Drawing.Unit.Cm(1.4597865343093872R))
         '
         'Table1
         '
@@ -346,20 +304,17 @@ Partial Class Relatorio
         Me.Table1.ColumnGroups.Add(tableGroup1)
         Me.Table1.ColumnGroups.Add(tableGroup2)
         Me.Table1.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.TextBox41, Me.TextBox4, Me.TextBox3, Me.TextBox5, Me.TextBox39})
-        pointItem13 = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0R), Telerik.Reporting.Drawing.Unit.Cm(0.18270421028137207R))
-        Me.Table1.Location = pointItem13
+        Me.Table1.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0R), Telerik.Reporting.Drawing.Unit.Cm(0.18270421028137207R))
         Me.Table1.Name = "Table1"
         detailTableGroup.Groupings.Add(New Telerik.Reporting.Grouping(Nothing))
         detailTableGroup.Name = "detailTableGroup"
         Me.Table1.RowGroups.Add(detailTableGroup)
-        sizeItemA3 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(18.99707794189453R), Telerik.Reporting.Drawing.Unit.Cm(0.98777770996093750R))
-        Me.Table1.Size = sizeItemA3
+        Me.Table1.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(18.99707794189453R), Telerik.Reporting.Drawing.Unit.Cm(0.98777770996093750R))
         '
         'TextBox41
         '
         Me.TextBox41.Name = "TextBox41"
-        sizeItemA3 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(3.7041664123535156R), Telerik.Reporting.Drawing.Unit.Cm(0.42333331704139709R))
-        Me.TextBox41.Size = sizeItemA3
+        Me.TextBox41.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(3.7041664123535156R), Telerik.Reporting.Drawing.Unit.Cm(0.42333331704139709R))
         Me.TextBox41.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox41.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
         Me.TextBox41.Style.BorderStyle.Top = Telerik.Reporting.Drawing.BorderType.None
@@ -372,8 +327,7 @@ Partial Class Relatorio
         'TextBox4
         '
         Me.TextBox4.Name = "TextBox4"
-        sizeItemA3 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(15.292910575866699R), Telerik.Reporting.Drawing.Unit.Cm(0.42333331704139709R))
-        Me.TextBox4.Size = sizeItemA3
+        Me.TextBox4.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(15.292910575866699R), Telerik.Reporting.Drawing.Unit.Cm(0.42333331704139709R))
         Me.TextBox4.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox4.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
         Me.TextBox4.Style.BorderStyle.Top = Telerik.Reporting.Drawing.BorderType.None
@@ -385,22 +339,18 @@ Partial Class Relatorio
         'TextBox38
         '
         Me.TextBox38.Docking = Telerik.Reporting.DockingStyle.Bottom
-        pointItem13 = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0R), Telerik.Reporting.Drawing.Unit.Cm(1.1706806421279907R))
-        Me.TextBox38.Location = pointItem13
+        Me.TextBox38.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0R), Telerik.Reporting.Drawing.Unit.Cm(1.1706806421279907R))
         Me.TextBox38.Name = "TextBox38"
-        sizeItemA3 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(19.0R), Telerik.Reporting.Drawing.Unit.Cm(0.28910595178604126R))
-        Me.TextBox38.Size = sizeItemA3
+        Me.TextBox38.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(19.0R), Telerik.Reporting.Drawing.Unit.Cm(0.28910595178604126R))
         Me.TextBox38.Value = " "
         '
         'txtTransita
         '
         Me.txtTransita.CanGrow = False
         Me.txtTransita.Docking = Telerik.Reporting.DockingStyle.Top
-        pointItem13 = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0R), Telerik.Reporting.Drawing.Unit.Cm(6.659787178039551R))
-        Me.txtTransita.Location = pointItem13
+        Me.txtTransita.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0R), Telerik.Reporting.Drawing.Unit.Cm(6.659787178039551R))
         Me.txtTransita.Name = "txtTransita"
-        sizeItemA3 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(19.0R), Telerik.Reporting.Drawing.Unit.Cm(0.60020023584365845R))
-        Me.txtTransita.Size = sizeItemA3
+        Me.txtTransita.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(19.0R), Telerik.Reporting.Drawing.Unit.Cm(0.60020023584365845R))
         Me.txtTransita.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.txtTransita.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
         Me.txtTransita.Style.Color = System.Drawing.Color.Black
@@ -414,19 +364,15 @@ Partial Class Relatorio
         '
         Me.Panel5.Docking = Telerik.Reporting.DockingStyle.Top
         Me.Panel5.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.txtDiretoraTurma, Me.TextBox86, Me.TextBox85, Me.Shape4, Me.Shape3, Me.TextBox84, Me.TextBox83})
-        pointItem13 = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0R), Telerik.Reporting.Drawing.Unit.Cm(7.2599873542785645R))
-        Me.Panel5.Location = pointItem13
+        Me.Panel5.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0R), Telerik.Reporting.Drawing.Unit.Cm(7.2599873542785645R))
         Me.Panel5.Name = "Panel5"
-        sizeItemA3 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(19.0R), Telerik.Reporting.Drawing.Unit.Cm(3.9000008106231689R))
-        Me.Panel5.Size = sizeItemA3
+        Me.Panel5.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(19.0R), Telerik.Reporting.Drawing.Unit.Cm(3.9000008106231689R))
         '
         'txtDiretoraTurma
         '
-        pointItem13 = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(6.2458329200744629R), Telerik.Reporting.Drawing.Unit.Cm(2.0458343029022217R))
-        Me.txtDiretoraTurma.Location = pointItem13
+        Me.txtDiretoraTurma.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(6.2458329200744629R), Telerik.Reporting.Drawing.Unit.Cm(2.0458343029022217R))
         Me.txtDiretoraTurma.Name = "txtDiretoraTurma"
-        sizeItemA3 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(6.0R), Telerik.Reporting.Drawing.Unit.Cm(0.39999905228614807R))
-        Me.txtDiretoraTurma.Size = sizeItemA3
+        Me.txtDiretoraTurma.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(6.0R), Telerik.Reporting.Drawing.Unit.Cm(0.39999905228614807R))
         Me.txtDiretoraTurma.Style.Color = System.Drawing.Color.Black
         Me.txtDiretoraTurma.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(8.0R)
         Me.txtDiretoraTurma.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
@@ -435,11 +381,9 @@ Partial Class Relatorio
         '
         'TextBox86
         '
-        pointItem13 = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(12.939791679382324R), Telerik.Reporting.Drawing.Unit.Cm(2.8395843505859375R))
-        Me.TextBox86.Location = pointItem13
+        Me.TextBox86.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(12.939791679382324R), Telerik.Reporting.Drawing.Unit.Cm(2.8395843505859375R))
         Me.TextBox86.Name = "TextBox86"
-        sizeItemA3 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(5.9999985694885254R), Telerik.Reporting.Drawing.Unit.Cm(0.40000066161155701R))
-        Me.TextBox86.Size = sizeItemA3
+        Me.TextBox86.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(5.9999985694885254R), Telerik.Reporting.Drawing.Unit.Cm(0.40000066161155701R))
         Me.TextBox86.Style.Color = System.Drawing.Color.Black
         Me.TextBox86.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(7.0R)
         Me.TextBox86.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
@@ -448,11 +392,9 @@ Partial Class Relatorio
         '
         'TextBox85
         '
-        pointItem13 = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(6.2458329200744629R), Telerik.Reporting.Drawing.Unit.Cm(2.8395843505859375R))
-        Me.TextBox85.Location = pointItem13
+        Me.TextBox85.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(6.2458329200744629R), Telerik.Reporting.Drawing.Unit.Cm(2.8395843505859375R))
         Me.TextBox85.Name = "TextBox85"
-        sizeItemA3 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(6.0R), Telerik.Reporting.Drawing.Unit.Cm(0.40000066161155701R))
-        Me.TextBox85.Size = sizeItemA3
+        Me.TextBox85.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(6.0R), Telerik.Reporting.Drawing.Unit.Cm(0.40000066161155701R))
         Me.TextBox85.Style.Color = System.Drawing.Color.Black
         Me.TextBox85.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(7.0R)
         Me.TextBox85.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
@@ -461,29 +403,23 @@ Partial Class Relatorio
         '
         'Shape4
         '
-        pointItem13 = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(12.939791679382324R), Telerik.Reporting.Drawing.Unit.Cm(1.834167718887329R))
-        Me.Shape4.Location = pointItem13
+        Me.Shape4.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(12.939791679382324R), Telerik.Reporting.Drawing.Unit.Cm(1.834167718887329R))
         Me.Shape4.Name = "Shape4"
         Me.Shape4.ShapeType = New Telerik.Reporting.Drawing.Shapes.LineShape(Telerik.Reporting.Drawing.Shapes.LineDirection.EW)
-        sizeItemA3 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(5.9999995231628418R), Telerik.Reporting.Drawing.Unit.Cm(0.19999913871288300R))
-        Me.Shape4.Size = sizeItemA3
+        Me.Shape4.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(5.9999995231628418R), Telerik.Reporting.Drawing.Unit.Cm(0.19999913871288300R))
         '
         'Shape3
         '
-        pointItem13 = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(6.2458329200744629R), Telerik.Reporting.Drawing.Unit.Cm(1.834167718887329R))
-        Me.Shape3.Location = pointItem13
+        Me.Shape3.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(6.2458329200744629R), Telerik.Reporting.Drawing.Unit.Cm(1.834167718887329R))
         Me.Shape3.Name = "Shape3"
         Me.Shape3.ShapeType = New Telerik.Reporting.Drawing.Shapes.LineShape(Telerik.Reporting.Drawing.Shapes.LineDirection.EW)
-        sizeItemA3 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(6.0R), Telerik.Reporting.Drawing.Unit.Cm(0.19999913871288300R))
-        Me.Shape3.Size = sizeItemA3
+        Me.Shape3.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(6.0R), Telerik.Reporting.Drawing.Unit.Cm(0.19999913871288300R))
         '
         'TextBox84
         '
-        pointItem13 = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(12.939791679382324R), Telerik.Reporting.Drawing.Unit.Cm(0.45833441615104675R))
-        Me.TextBox84.Location = pointItem13
+        Me.TextBox84.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(12.939791679382324R), Telerik.Reporting.Drawing.Unit.Cm(0.45833441615104675R))
         Me.TextBox84.Name = "TextBox84"
-        sizeItemA3 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(6.0R), Telerik.Reporting.Drawing.Unit.Cm(0.60000002384185791R))
-        Me.TextBox84.Size = sizeItemA3
+        Me.TextBox84.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(6.0R), Telerik.Reporting.Drawing.Unit.Cm(0.60000002384185791R))
         Me.TextBox84.Style.Color = System.Drawing.Color.Black
         Me.TextBox84.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(8.0R)
         Me.TextBox84.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
@@ -492,11 +428,9 @@ Partial Class Relatorio
         '
         'TextBox83
         '
-        pointItem13 = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(6.2458329200744629R), Telerik.Reporting.Drawing.Unit.Cm(0.45833441615104675R))
-        Me.TextBox83.Location = pointItem13
+        Me.TextBox83.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(6.2458329200744629R), Telerik.Reporting.Drawing.Unit.Cm(0.45833441615104675R))
         Me.TextBox83.Name = "TextBox83"
-        sizeItemA3 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(6.0R), Telerik.Reporting.Drawing.Unit.Cm(0.60000002384185791R))
-        Me.TextBox83.Size = sizeItemA3
+        Me.TextBox83.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(6.0R), Telerik.Reporting.Drawing.Unit.Cm(0.60000002384185791R))
         Me.TextBox83.Style.Color = System.Drawing.Color.Black
         Me.TextBox83.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(8.0R)
         Me.TextBox83.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center

@@ -52,7 +52,6 @@ Namespace Relatorios.Alunos.EB203_FaltasPorMotivo
             Dim tableGroup62 As Telerik.Reporting.TableGroup = New Telerik.Reporting.TableGroup()
             Dim tableGroup63 As Telerik.Reporting.TableGroup = New Telerik.Reporting.TableGroup()
             Dim tableGroup64 As Telerik.Reporting.TableGroup = New Telerik.Reporting.TableGroup()
-            Dim sizeU1 As Telerik.Reporting.Drawing.SizeU
             Dim reportItemBaseArray3 As Telerik.Reporting.ReportItemBase() = New Telerik.Reporting.ReportItemBase(93) {}
             Me.Table1.Body.SetCellContent(0, 0, Me.TextBox57)
             Me.Table1.Body.SetCellContent(0, 1, Me.TextBox59)
@@ -354,14 +353,12 @@ Namespace Relatorios.Alunos.EB203_FaltasPorMotivo
             Me.Table1.RowGroups.Add(tableGroup61)
             Me.Table1.RowGroups.Add(tableGroup63)
             Me.Table1.RowHeadersPrintOnEveryPage = False
-            sizeU1 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(27.672019958496094R), Telerik.Reporting.Drawing.Unit.Cm(7.4500012397766113R))
-            Me.Table1.Size = sizeU1
+            Me.Table1.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(27.672019958496094R), Telerik.Reporting.Drawing.Unit.Cm(7.4500012397766113R))
             Me.Table1.Style.BorderColor.Default = System.Drawing.Color.Silver
             Me.Table1.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
             Me.TextBox57.KeepTogether = False
             Me.TextBox57.Name = "TextBox57"
-            sizeU1 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(8.1300001144409180R), Telerik.Reporting.Drawing.Unit.Cm(0.50000119209289551R))
-            Me.TextBox57.Size = sizeU1
+            Me.TextBox57.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(8.1300001144409180R), Telerik.Reporting.Drawing.Unit.Cm(0.50000119209289551R))
             Me.TextBox57.Style.BackgroundColor = System.Drawing.Color.Transparent
             Me.TextBox57.Style.BorderColor.Default = System.Drawing.Color.Silver
             Me.TextBox57.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
@@ -378,8 +375,7 @@ Namespace Relatorios.Alunos.EB203_FaltasPorMotivo
             Me.TextBox59.KeepTogether = False
             Me.TextBox59.Multiline = False
             Me.TextBox59.Name = "TextBox59"
-            sizeU1 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.84499996900558472R), Telerik.Reporting.Drawing.Unit.Cm(0.50000119209289551R))
-            Me.TextBox59.Size = sizeU1
+            Me.TextBox59.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.84499996900558472R), Telerik.Reporting.Drawing.Unit.Cm(0.50000119209289551R))
             Me.TextBox59.Style.BackgroundColor = System.Drawing.Color.Transparent
             Me.TextBox59.Style.BorderColor.Default = System.Drawing.Color.Silver
             Me.TextBox59.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
@@ -399,8 +395,7 @@ Namespace Relatorios.Alunos.EB203_FaltasPorMotivo
             Me.TextBox59.Value = "= IIF(Fields.F1 = 0,""--"",Fields.F1)"
             Me.TextBox126.KeepTogether = False
             Me.TextBox126.Name = "TextBox126"
-            sizeU1 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.84499996900558472R), Telerik.Reporting.Drawing.Unit.Cm(0.50000119209289551R))
-            Me.TextBox126.Size = sizeU1
+            Me.TextBox126.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.84499996900558472R), Telerik.Reporting.Drawing.Unit.Cm(0.50000119209289551R))
             Me.TextBox126.Style.BackgroundColor = System.Drawing.Color.Transparent
             Me.TextBox126.Style.BorderColor.Default = System.Drawing.Color.Silver
             Me.TextBox126.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
@@ -419,8 +414,7 @@ Namespace Relatorios.Alunos.EB203_FaltasPorMotivo
             Me.TextBox126.Value = "= IIF(Fields.F2 = 0,""--"",Fields.F2)"
             Me.TextBox125.KeepTogether = False
             Me.TextBox125.Name = "TextBox125"
-            sizeU1 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.84500002861022949R), Telerik.Reporting.Drawing.Unit.Cm(0.50000119209289551R))
-            Me.TextBox125.Size = sizeU1
+            Me.TextBox125.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.84500002861022949R), Telerik.Reporting.Drawing.Unit.Cm(0.50000119209289551R))
             Me.TextBox125.Style.BackgroundColor = System.Drawing.Color.Transparent
             Me.TextBox125.Style.BorderColor.Default = System.Drawing.Color.Silver
             Me.TextBox125.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
@@ -440,8 +434,7 @@ Namespace Relatorios.Alunos.EB203_FaltasPorMotivo
             Me.TextBox134.KeepTogether = False
             Me.TextBox134.Multiline = False
             Me.TextBox134.Name = "TextBox134"
-            sizeU1 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.95201271772384644R), Telerik.Reporting.Drawing.Unit.Cm(0.50000119209289551R))
-            Me.TextBox134.Size = sizeU1
+            Me.TextBox134.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.95201271772384644R), Telerik.Reporting.Drawing.Unit.Cm(0.50000119209289551R))
             Me.TextBox134.Style.BackgroundColor = System.Drawing.Color.Silver
             Me.TextBox134.Style.BorderColor.Bottom = System.Drawing.Color.White
             Me.TextBox134.Style.BorderColor.Default = System.Drawing.Color.Silver
@@ -460,8 +453,7 @@ Namespace Relatorios.Alunos.EB203_FaltasPorMotivo
             Me.TextBox134.Value = "= IIF(Fields.Total = 0,"""",Fields.Total)"
             Me.TextBox121.KeepTogether = False
             Me.TextBox121.Name = "TextBox121"
-            sizeU1 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.84499996900558472R), Telerik.Reporting.Drawing.Unit.Cm(0.50000119209289551R))
-            Me.TextBox121.Size = sizeU1
+            Me.TextBox121.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.84499996900558472R), Telerik.Reporting.Drawing.Unit.Cm(0.50000119209289551R))
             Me.TextBox121.Style.BackgroundColor = System.Drawing.Color.Transparent
             Me.TextBox121.Style.BorderColor.Default = System.Drawing.Color.Silver
             Me.TextBox121.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
@@ -480,8 +472,7 @@ Namespace Relatorios.Alunos.EB203_FaltasPorMotivo
             Me.TextBox121.Value = "= IIF(Fields.F4 = 0,""--"",Fields.F4)"
             Me.TextBox117.KeepTogether = False
             Me.TextBox117.Name = "TextBox117"
-            sizeU1 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.84500002861022949R), Telerik.Reporting.Drawing.Unit.Cm(0.50000119209289551R))
-            Me.TextBox117.Size = sizeU1
+            Me.TextBox117.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.84500002861022949R), Telerik.Reporting.Drawing.Unit.Cm(0.50000119209289551R))
             Me.TextBox117.Style.BackgroundColor = System.Drawing.Color.Transparent
             Me.TextBox117.Style.BorderColor.Default = System.Drawing.Color.Silver
             Me.TextBox117.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
@@ -500,8 +491,7 @@ Namespace Relatorios.Alunos.EB203_FaltasPorMotivo
             Me.TextBox117.Value = "= IIF(Fields.F5 = 0,""--"",Fields.F5)"
             Me.TextBox110.KeepTogether = False
             Me.TextBox110.Name = "TextBox110"
-            sizeU1 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.84499996900558472R), Telerik.Reporting.Drawing.Unit.Cm(0.50000119209289551R))
-            Me.TextBox110.Size = sizeU1
+            Me.TextBox110.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.84499996900558472R), Telerik.Reporting.Drawing.Unit.Cm(0.50000119209289551R))
             Me.TextBox110.Style.BackgroundColor = System.Drawing.Color.Transparent
             Me.TextBox110.Style.BorderColor.Default = System.Drawing.Color.Silver
             Me.TextBox110.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
@@ -520,8 +510,7 @@ Namespace Relatorios.Alunos.EB203_FaltasPorMotivo
             Me.TextBox110.Value = "= IIF(Fields.F6 = 0,""--"",Fields.F6)"
             Me.TextBox108.KeepTogether = False
             Me.TextBox108.Name = "TextBox108"
-            sizeU1 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.84499996900558472R), Telerik.Reporting.Drawing.Unit.Cm(0.50000119209289551R))
-            Me.TextBox108.Size = sizeU1
+            Me.TextBox108.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.84499996900558472R), Telerik.Reporting.Drawing.Unit.Cm(0.50000119209289551R))
             Me.TextBox108.Style.BackgroundColor = System.Drawing.Color.Transparent
             Me.TextBox108.Style.BorderColor.Default = System.Drawing.Color.Silver
             Me.TextBox108.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
@@ -539,8 +528,7 @@ Namespace Relatorios.Alunos.EB203_FaltasPorMotivo
             Me.TextBox108.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
             Me.TextBox108.Value = "= IIF(Fields.F7 = 0,""--"",Fields.F7)"
             Me.TextBox10.Name = "TextBox10"
-            sizeU1 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.84500002861022949R), Telerik.Reporting.Drawing.Unit.Cm(0.50000119209289551R))
-            Me.TextBox10.Size = sizeU1
+            Me.TextBox10.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.84500002861022949R), Telerik.Reporting.Drawing.Unit.Cm(0.50000119209289551R))
             Me.TextBox10.Style.BackgroundColor = System.Drawing.Color.Transparent
             Me.TextBox10.Style.BorderColor.Default = System.Drawing.Color.Silver
             Me.TextBox10.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
@@ -556,8 +544,7 @@ Namespace Relatorios.Alunos.EB203_FaltasPorMotivo
             Me.TextBox10.StyleName = ""
             Me.TextBox10.Value = "= IIF(Fields.F10 = 0,""--"",Fields.F10)"
             Me.TextBox15.Name = "TextBox15"
-            sizeU1 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.84499996900558472R), Telerik.Reporting.Drawing.Unit.Cm(0.50000119209289551R))
-            Me.TextBox15.Size = sizeU1
+            Me.TextBox15.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.84499996900558472R), Telerik.Reporting.Drawing.Unit.Cm(0.50000119209289551R))
             Me.TextBox15.Style.BackgroundColor = System.Drawing.Color.Transparent
             Me.TextBox15.Style.BorderColor.Default = System.Drawing.Color.Silver
             Me.TextBox15.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
@@ -573,8 +560,7 @@ Namespace Relatorios.Alunos.EB203_FaltasPorMotivo
             Me.TextBox15.StyleName = ""
             Me.TextBox15.Value = "= IIF(Fields.F8 = 0,""--"",Fields.F8)"
             Me.TextBox18.Name = "TextBox18"
-            sizeU1 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.84499990940093994R), Telerik.Reporting.Drawing.Unit.Cm(0.50000119209289551R))
-            Me.TextBox18.Size = sizeU1
+            Me.TextBox18.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.84499990940093994R), Telerik.Reporting.Drawing.Unit.Cm(0.50000119209289551R))
             Me.TextBox18.Style.BackgroundColor = System.Drawing.Color.Transparent
             Me.TextBox18.Style.BorderColor.Default = System.Drawing.Color.Silver
             Me.TextBox18.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
@@ -590,8 +576,7 @@ Namespace Relatorios.Alunos.EB203_FaltasPorMotivo
             Me.TextBox18.StyleName = ""
             Me.TextBox18.Value = "= IIF(Fields.F9 = 0,""--"",Fields.F9)"
             Me.TextBox25.Name = "TextBox25"
-            sizeU1 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.84500002861022949R), Telerik.Reporting.Drawing.Unit.Cm(0.50000119209289551R))
-            Me.TextBox25.Size = sizeU1
+            Me.TextBox25.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.84500002861022949R), Telerik.Reporting.Drawing.Unit.Cm(0.50000119209289551R))
             Me.TextBox25.Style.BackgroundColor = System.Drawing.Color.Transparent
             Me.TextBox25.Style.BorderColor.Default = System.Drawing.Color.Silver
             Me.TextBox25.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
@@ -607,8 +592,7 @@ Namespace Relatorios.Alunos.EB203_FaltasPorMotivo
             Me.TextBox25.StyleName = ""
             Me.TextBox25.Value = "= IIF(Fields.F13 = 0,""--"",Fields.F13)"
             Me.TextBox28.Name = "TextBox28"
-            sizeU1 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.84500002861022949R), Telerik.Reporting.Drawing.Unit.Cm(0.50000119209289551R))
-            Me.TextBox28.Size = sizeU1
+            Me.TextBox28.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.84500002861022949R), Telerik.Reporting.Drawing.Unit.Cm(0.50000119209289551R))
             Me.TextBox28.Style.BackgroundColor = System.Drawing.Color.Transparent
             Me.TextBox28.Style.BorderColor.Default = System.Drawing.Color.Silver
             Me.TextBox28.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
@@ -624,8 +608,7 @@ Namespace Relatorios.Alunos.EB203_FaltasPorMotivo
             Me.TextBox28.StyleName = ""
             Me.TextBox28.Value = "= IIF(Fields.F12 = 0,""--"",Fields.F12)"
             Me.TextBox34.Name = "TextBox34"
-            sizeU1 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.84500002861022949R), Telerik.Reporting.Drawing.Unit.Cm(0.50000119209289551R))
-            Me.TextBox34.Size = sizeU1
+            Me.TextBox34.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.84500002861022949R), Telerik.Reporting.Drawing.Unit.Cm(0.50000119209289551R))
             Me.TextBox34.Style.BackgroundColor = System.Drawing.Color.Transparent
             Me.TextBox34.Style.BorderColor.Default = System.Drawing.Color.Silver
             Me.TextBox34.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
@@ -641,8 +624,7 @@ Namespace Relatorios.Alunos.EB203_FaltasPorMotivo
             Me.TextBox34.StyleName = ""
             Me.TextBox34.Value = "= IIF(Fields.F11 = 0,""--"",Fields.F11)"
             Me.TextBox40.Name = "TextBox40"
-            sizeU1 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.84499990940093994R), Telerik.Reporting.Drawing.Unit.Cm(0.50000119209289551R))
-            Me.TextBox40.Size = sizeU1
+            Me.TextBox40.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.84499990940093994R), Telerik.Reporting.Drawing.Unit.Cm(0.50000119209289551R))
         End Sub
     End Class
 End Namespace

@@ -15,8 +15,6 @@ Partial Class RelatorioEB216
     Private Sub InitializeComponentPart4()
         Dim group1 As Telerik.Reporting.Group = New Telerik.Reporting.Group()
         Dim styleRule1 As Telerik.Reporting.Drawing.StyleRule = New Telerik.Reporting.Drawing.StyleRule()
-        Dim sizeLocal As Telerik.Reporting.Drawing.SizeU
-        Dim locationLocal As Telerik.Reporting.Drawing.PointU
         '
         'TextBox40
         '
@@ -39,8 +37,7 @@ Partial Class RelatorioEB216
         '
         Me.TextBox42.CanGrow = False
         Me.TextBox42.Name = "TextBox42"
-        sizeLocal = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.4999999701976776R))
-        Me.TextBox42.Size = sizeLocal
+        Me.TextBox42.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.4999999701976776R))
         Me.TextBox42.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox42.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox42.Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.Solid
@@ -60,8 +57,7 @@ Partial Class RelatorioEB216
         '
         Me.TextBox44.CanGrow = False
         Me.TextBox44.Name = "TextBox44"
-        sizeLocal = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5000002384185791R), Telerik.Reporting.Drawing.Unit.Cm(0.4999999701976776R))
-        Me.TextBox44.Size = sizeLocal
+        Me.TextBox44.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5000002384185791R), Telerik.Reporting.Drawing.Unit.Cm(0.4999999701976776R))
         Me.TextBox44.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox44.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox44.Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.Solid
@@ -81,8 +77,7 @@ Partial Class RelatorioEB216
         '
         Me.TextBox46.CanGrow = False
         Me.TextBox46.Name = "TextBox46"
-        sizeLocal = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.4999999701976776R))
-        Me.TextBox46.Size = sizeLocal
+        Me.TextBox46.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.4999999701976776R))
         Me.TextBox46.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox46.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox46.Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.Solid
@@ -102,8 +97,7 @@ Partial Class RelatorioEB216
         '
         Me.TextBox48.CanGrow = False
         Me.TextBox48.Name = "TextBox48"
-        sizeLocal = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.4999999701976776R), Telerik.Reporting.Drawing.Unit.Cm(0.4999999701976776R))
-        Me.TextBox48.Size = sizeLocal
+        Me.TextBox48.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.4999999701976776R), Telerik.Reporting.Drawing.Unit.Cm(0.4999999701976776R))
         Me.TextBox48.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox48.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox48.Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.Solid
@@ -123,8 +117,7 @@ Partial Class RelatorioEB216
         '
         Me.TextBox50.CanGrow = False
         Me.TextBox50.Name = "TextBox50"
-        sizeLocal = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.4999999701976776R), Telerik.Reporting.Drawing.Unit.Cm(0.4999999701976776R))
-        Me.TextBox50.Size = sizeLocal
+        Me.TextBox50.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.4999999701976776R), Telerik.Reporting.Drawing.Unit.Cm(0.4999999701976776R))
         Me.TextBox50.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox50.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox50.Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.Solid
@@ -143,8 +136,7 @@ Partial Class RelatorioEB216
         'TextBox52
         '
         Me.TextBox52.Name = "TextBox52"
-        sizeLocal = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(1.9999982118606567R), Telerik.Reporting.Drawing.Unit.Cm(0.4999999701976776R))
-        Me.TextBox52.Size = sizeLocal
+        Me.TextBox52.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(1.9999982118606567R), Telerik.Reporting.Drawing.Unit.Cm(0.4999999701976776R))
         Me.TextBox52.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox52.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox52.Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.Solid
@@ -160,11 +152,9 @@ Partial Class RelatorioEB216
         '
         'TextBox69
         '
-        locationLocal = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(25.647085189819336R), Telerik.Reporting.Drawing.Unit.Cm(2.9000000953674316R))
-        Me.TextBox69.Location = locationLocal
+        Me.TextBox69.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(25.647085189819336R), Telerik.Reporting.Drawing.Unit.Cm(2.9000000953674316R))
         Me.TextBox69.Name = "TextBox69"
-        sizeLocal = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(2.0000035762786865R), Telerik.Reporting.Drawing.Unit.Cm(0.50937515497207642R))
-        Me.TextBox69.Size = sizeLocal
+        Me.TextBox69.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(2.0000035762786865R), Telerik.Reporting.Drawing.Unit.Cm(0.50937515497207642R))
         Me.TextBox69.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox69.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox69.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
@@ -180,11 +170,9 @@ Partial Class RelatorioEB216
         '
         'TextBox72
         '
-        locationLocal = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(21.44709014892578R), Telerik.Reporting.Drawing.Unit.Cm(2.9000000953674316R))
-        Me.TextBox72.Location = locationLocal
+        Me.TextBox72.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(21.44709014892578R), Telerik.Reporting.Drawing.Unit.Cm(2.9000000953674316R))
         Me.TextBox72.Name = "TextBox72"
-        sizeLocal = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(2.1999998092651367R), Telerik.Reporting.Drawing.Unit.Cm(0.50937515497207642R))
-        Me.TextBox72.Size = sizeLocal
+        Me.TextBox72.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(2.1999998092651367R), Telerik.Reporting.Drawing.Unit.Cm(0.50937515497207642R))
         Me.TextBox72.Style.BackgroundColor = System.Drawing.Color.Navy
         Me.TextBox72.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox72.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
@@ -200,11 +188,9 @@ Partial Class RelatorioEB216
         '
         'TextBox75
         '
-        locationLocal = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(23.647279739379883R), Telerik.Reporting.Drawing.Unit.Cm(2.9000000953674316R))
-        Me.TextBox75.Location = locationLocal
+        Me.TextBox75.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(23.647279739379883R), Telerik.Reporting.Drawing.Unit.Cm(2.9000000953674316R))
         Me.TextBox75.Name = "TextBox75"
-        sizeLocal = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(1.9998066425323486R), Telerik.Reporting.Drawing.Unit.Cm(0.50937515497207642R))
-        Me.TextBox75.Size = sizeLocal
+        Me.TextBox75.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(1.9998066425323486R), Telerik.Reporting.Drawing.Unit.Cm(0.50937515497207642R))
         Me.TextBox75.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox75.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox75.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
@@ -228,11 +214,9 @@ Partial Class RelatorioEB216
         '
         'txtEmailEscola
         '
-        locationLocal = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(12.488332748413086R), Telerik.Reporting.Drawing.Unit.Cm(0.99062478542327881R))
-        Me.txtEmailEscola.Location = locationLocal
+        Me.txtEmailEscola.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(12.488332748413086R), Telerik.Reporting.Drawing.Unit.Cm(0.99062478542327881R))
         Me.txtEmailEscola.Name = "txtEmailEscola"
-        sizeLocal = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(15.199800491333008R), Telerik.Reporting.Drawing.Unit.Cm(0.39999979734420776R))
-        Me.txtEmailEscola.Size = sizeLocal
+        Me.txtEmailEscola.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(15.199800491333008R), Telerik.Reporting.Drawing.Unit.Cm(0.39999979734420776R))
         Me.txtEmailEscola.Style.Color = System.Drawing.Color.Gray
         Me.txtEmailEscola.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(8.0R)
         Me.txtEmailEscola.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Right
@@ -240,11 +224,9 @@ Partial Class RelatorioEB216
         '
         'txtTelfEscola
         '
-        locationLocal = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(23.700197219848633R), Telerik.Reporting.Drawing.Unit.Cm(0.10937478393316269R))
-        Me.txtTelfEscola.Location = locationLocal
+        Me.txtTelfEscola.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(23.700197219848633R), Telerik.Reporting.Drawing.Unit.Cm(0.10937478393316269R))
         Me.txtTelfEscola.Name = "txtTelfEscola"
-        sizeLocal = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(3.9996025562286377R), Telerik.Reporting.Drawing.Unit.Cm(0.408541738986969R))
-        Me.txtTelfEscola.Size = sizeLocal
+        Me.txtTelfEscola.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(3.9996025562286377R), Telerik.Reporting.Drawing.Unit.Cm(0.408541738986969R))
         Me.txtTelfEscola.Style.Color = System.Drawing.Color.Gray
         Me.txtTelfEscola.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(8.0R)
         Me.txtTelfEscola.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Right
@@ -252,11 +234,9 @@ Partial Class RelatorioEB216
         '
         'txtFaxEscola
         '
-        locationLocal = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(23.700197219848633R), Telerik.Reporting.Drawing.Unit.Cm(0.590624988079071R))
-        Me.txtFaxEscola.Location = locationLocal
+        Me.txtFaxEscola.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(23.700197219848633R), Telerik.Reporting.Drawing.Unit.Cm(0.590624988079071R))
         Me.txtFaxEscola.Name = "txtFaxEscola"
-        sizeLocal = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(3.9879367351531982R), Telerik.Reporting.Drawing.Unit.Cm(0.39999979734420776R))
-        Me.txtFaxEscola.Size = sizeLocal
+        Me.txtFaxEscola.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(3.9879367351531982R), Telerik.Reporting.Drawing.Unit.Cm(0.39999979734420776R))
         Me.txtFaxEscola.Style.Color = System.Drawing.Color.Gray
         Me.txtFaxEscola.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(8.0R)
         Me.txtFaxEscola.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Right
@@ -264,22 +244,18 @@ Partial Class RelatorioEB216
         '
         'TextBox6
         '
-        locationLocal = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0R), Telerik.Reporting.Drawing.Unit.Cm(0.10937478393316269R))
-        Me.TextBox6.Location = locationLocal
+        Me.TextBox6.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0R), Telerik.Reporting.Drawing.Unit.Cm(0.10937478393316269R))
         Me.TextBox6.Name = "TextBox6"
-        sizeLocal = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(4R), Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R))
-        Me.TextBox6.Size = sizeLocal
+        Me.TextBox6.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(4R), Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R))
         Me.TextBox6.Style.Color = System.Drawing.Color.Gray
         Me.TextBox6.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(8.0R)
         Me.TextBox6.Value = "= Fields.IDRelatorio"
         '
         'txtMoradaEscola
         '
-        locationLocal = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(4R), Telerik.Reporting.Drawing.Unit.Cm(0.10999999940395355R))
-        Me.txtMoradaEscola.Location = locationLocal
+        Me.txtMoradaEscola.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(4R), Telerik.Reporting.Drawing.Unit.Cm(0.10999999940395355R))
         Me.txtMoradaEscola.Name = "txtMoradaEscola"
-        sizeLocal = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(19.700000762939453R), Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R))
-        Me.txtMoradaEscola.Size = sizeLocal
+        Me.txtMoradaEscola.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(19.700000762939453R), Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R))
         Me.txtMoradaEscola.Style.Color = System.Drawing.Color.Gray
         Me.txtMoradaEscola.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(8.0R)
         Me.txtMoradaEscola.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
@@ -288,11 +264,9 @@ Partial Class RelatorioEB216
         'txtImpresso
         '
         Me.txtImpresso.Format = "{0:d}"
-        locationLocal = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0.00010012308484874666R), Telerik.Reporting.Drawing.Unit.Cm(0.84312438964843753R))
-        Me.txtImpresso.Location = locationLocal
+        Me.txtImpresso.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0.00010012308484874666R), Telerik.Reporting.Drawing.Unit.Cm(0.84312438964843753R))
         Me.txtImpresso.Name = "txtImpresso"
-        sizeLocal = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(9.499898910522461R), Telerik.Reporting.Drawing.Unit.Cm(0.54750031232833862R))
-        Me.txtImpresso.Size = sizeLocal
+        Me.txtImpresso.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(9.499898910522461R), Telerik.Reporting.Drawing.Unit.Cm(0.54750031232833862R))
         Me.txtImpresso.Style.Color = System.Drawing.Color.Gray
         Me.txtImpresso.Style.Font.Bold = False
         Me.txtImpresso.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(8.0R)
@@ -315,20 +289,16 @@ Partial Class RelatorioEB216
         '
         'pbLogoCentral
         '
-        locationLocal = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(12.699999809265137R), Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R))
-        Me.pbLogoCentral.Location = locationLocal
+        Me.pbLogoCentral.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(12.699999809265137R), Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R))
         Me.pbLogoCentral.Name = "pbLogoCentral"
-        sizeLocal = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(2.299999237060547R), Telerik.Reporting.Drawing.Unit.Cm(1.7997997999191284R))
-        Me.pbLogoCentral.Size = sizeLocal
+        Me.pbLogoCentral.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(2.299999237060547R), Telerik.Reporting.Drawing.Unit.Cm(1.7997997999191284R))
         Me.pbLogoCentral.Sizing = Telerik.Reporting.Drawing.ImageSizeMode.Stretch
         '
         'txtNomeEscola
         '
-        locationLocal = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0R), Telerik.Reporting.Drawing.Unit.Cm(2.4902083873748779R))
-        Me.txtNomeEscola.Location = locationLocal
+        Me.txtNomeEscola.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0R), Telerik.Reporting.Drawing.Unit.Cm(2.4902083873748779R))
         Me.txtNomeEscola.Name = "txtNomeEscola"
-        sizeLocal = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(27.699800491333008R), Telerik.Reporting.Drawing.Unit.Cm(0.50000017881393433R))
-        Me.txtNomeEscola.Size = sizeLocal
+        Me.txtNomeEscola.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(27.699800491333008R), Telerik.Reporting.Drawing.Unit.Cm(0.50000017881393433R))
         Me.txtNomeEscola.Style.Color = System.Drawing.Color.Navy
         Me.txtNomeEscola.Style.Font.Bold = True
         Me.txtNomeEscola.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(10.0R)
@@ -338,12 +308,10 @@ Partial Class RelatorioEB216
         '
         'Shape2
         '
-        locationLocal = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0R), Telerik.Reporting.Drawing.Unit.Cm(3.299999952316284R))
-        Me.Shape2.Location = locationLocal
+        Me.Shape2.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0R), Telerik.Reporting.Drawing.Unit.Cm(3.299999952316284R))
         Me.Shape2.Name = "Shape2"
         Me.Shape2.ShapeType = New Telerik.Reporting.Drawing.Shapes.LineShape(Telerik.Reporting.Drawing.Shapes.LineDirection.EW)
-        sizeLocal = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(27.69016456604004R), Telerik.Reporting.Drawing.Unit.Cm(0.13229165971279144R))
-        Me.Shape2.Size = sizeLocal
+        Me.Shape2.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(27.69016456604004R), Telerik.Reporting.Drawing.Unit.Cm(0.13229165971279144R))
         Me.Shape2.Style.Color = System.Drawing.Color.Silver
         Me.Shape2.Style.LineWidth = Telerik.Reporting.Drawing.Unit.Point(1.0R)
         Me.Shape2.Style.Padding.Top = Telerik.Reporting.Drawing.Unit.Point(-1.0R)
@@ -351,12 +319,10 @@ Partial Class RelatorioEB216
         '
         'Shape1
         '
-        locationLocal = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0R), Telerik.Reporting.Drawing.Unit.Cm(3.1677083969116211R))
-        Me.Shape1.Location = locationLocal
+        Me.Shape1.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0R), Telerik.Reporting.Drawing.Unit.Cm(3.1677083969116211R))
         Me.Shape1.Name = "Shape1"
         Me.Shape1.ShapeType = New Telerik.Reporting.Drawing.Shapes.LineShape(Telerik.Reporting.Drawing.Shapes.LineDirection.EW)
-        sizeLocal = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(27.69016456604004R), Telerik.Reporting.Drawing.Unit.Cm(0.13229165971279144R))
-        Me.Shape1.Size = sizeLocal
+        Me.Shape1.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(27.69016456604004R), Telerik.Reporting.Drawing.Unit.Cm(0.13229165971279144R))
         Me.Shape1.Style.Color = System.Drawing.Color.Navy
         Me.Shape1.Style.LineWidth = Telerik.Reporting.Drawing.Unit.Point(2.0R)
         Me.Shape1.Style.Padding.Bottom = Telerik.Reporting.Drawing.Unit.Point(0.0R)
