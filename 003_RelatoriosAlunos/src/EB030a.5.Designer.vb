@@ -35,7 +35,6 @@ Partial Class EB030a
         Dim TableGroup75 As Telerik.Reporting.TableGroup = New Telerik.Reporting.TableGroup()
         Dim TableGroup76 As Telerik.Reporting.TableGroup = New Telerik.Reporting.TableGroup()
         Dim FormattingRule17 As Telerik.Reporting.Drawing.FormattingRule = New Telerik.Reporting.Drawing.FormattingRule()
-        Dim ReportItemBase9 As Telerik.Reporting.ReportItemBase()
         '
         'TextBox22
         '
@@ -319,52 +318,7 @@ Partial Class EB030a
         Me.Table4.ColumnGroups.Add(TableGroup73)
         Me.Table4.ColumnGroups.Add(TableGroup74)
         Me.Table4.ColumnGroups.Add(TableGroup75)
-        ReportItemBase9 = New Telerik.Reporting.ReportItemBase(43) {}
-        ReportItemBase9(0) = Me.TextBox78
-        ReportItemBase9(1) = Me.TextBox79
-        ReportItemBase9(2) = Me.TextBox80
-        ReportItemBase9(3) = Me.TextBox81
-        ReportItemBase9(4) = Me.TextBox82
-        ReportItemBase9(5) = Me.TextBox83
-        ReportItemBase9(6) = Me.TextBox87
-        ReportItemBase9(7) = Me.TextBox88
-        ReportItemBase9(8) = Me.TextBox89
-        ReportItemBase9(9) = Me.TextBox94
-        ReportItemBase9(10) = Me.TextBox117
-        ReportItemBase9(11) = Me.TextBox119
-        ReportItemBase9(12) = Me.TextBox121
-        ReportItemBase9(13) = Me.TextBox123
-        ReportItemBase9(14) = Me.TextBox127
-        ReportItemBase9(15) = Me.TextBox129
-        ReportItemBase9(16) = Me.TextBox131
-        ReportItemBase9(17) = Me.TextBox155
-        ReportItemBase9(18) = Me.TextBox157
-        ReportItemBase9(19) = Me.TextBox180
-        ReportItemBase9(20) = Me.TextBox30
-        ReportItemBase9(21) = Me.TextBox33
-        ReportItemBase9(22) = Me.TextBox179
-        ReportItemBase9(23) = Me.TextBox95
-        ReportItemBase9(24) = Me.TextBox96
-        ReportItemBase9(25) = Me.TextBox108
-        ReportItemBase9(26) = Me.TextBox109
-        ReportItemBase9(27) = Me.TextBox110
-        ReportItemBase9(28) = Me.TextBox111
-        ReportItemBase9(29) = Me.TextBox112
-        ReportItemBase9(30) = Me.TextBox113
-        ReportItemBase9(31) = Me.TextBox114
-        ReportItemBase9(32) = Me.TextBox115
-        ReportItemBase9(33) = Me.TextBox116
-        ReportItemBase9(34) = Me.TextBox118
-        ReportItemBase9(35) = Me.TextBox120
-        ReportItemBase9(36) = Me.TextBox124
-        ReportItemBase9(37) = Me.TextBox122
-        ReportItemBase9(38) = Me.TextBox130
-        ReportItemBase9(39) = Me.TextBox62
-        ReportItemBase9(40) = Me.TextBox128
-        ReportItemBase9(41) = Me.TextBox156
-        ReportItemBase9(42) = Me.TextBox42
-        ReportItemBase9(43) = Me.TextBox63
-        Me.Table4.Items.AddRange(ReportItemBase9)
+        Me.Table4.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.TextBox78, Me.TextBox79, Me.TextBox80, Me.TextBox81, Me.TextBox82, Me.TextBox83, Me.TextBox87, Me.TextBox88, Me.TextBox89, Me.TextBox94, Me.TextBox117, Me.TextBox119, Me.TextBox121, Me.TextBox123, Me.TextBox127, Me.TextBox129, Me.TextBox131, Me.TextBox155, Me.TextBox157, Me.TextBox180, Me.TextBox30, Me.TextBox33, Me.TextBox179, Me.TextBox95, Me.TextBox96, Me.TextBox108, Me.TextBox109, Me.TextBox110, Me.TextBox111, Me.TextBox112, Me.TextBox113, Me.TextBox114, Me.TextBox115, Me.TextBox116, Me.TextBox118, Me.TextBox120, Me.TextBox124, Me.TextBox122, Me.TextBox130, Me.TextBox62, Me.TextBox128, Me.TextBox156, Me.TextBox42, Me.TextBox63})
         Me.Table4.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0R), Telerik.Reporting.Drawing.Unit.Cm(2.600399971008301R))
         Me.Table4.Name = "Table4"
         TableGroup76.Groupings.Add(New Telerik.Reporting.Grouping(Nothing))
@@ -525,17 +479,7 @@ Partial Class EB030a
         'pageFooterSection1
         '
         Me.pageFooterSection1.Height = Telerik.Reporting.Drawing.Unit.Cm(2.40000057220459R)
-        ReportItemBase9 = New Telerik.Reporting.ReportItemBase(8) {}
-        ReportItemBase9(0) = Me.TextBox56
-        ReportItemBase9(1) = Me.txtTelfEscola
-        ReportItemBase9(2) = Me.txtFaxEscola
-        ReportItemBase9(3) = Me.txtEmailEscola
-        ReportItemBase9(4) = Me.txtIDRelatorio
-        ReportItemBase9(5) = Me.txtMoradaEscola
-        ReportItemBase9(6) = Me.TextBox65
-        ReportItemBase9(7) = Me.TextBox5
-        ReportItemBase9(8) = Me.TextBox28
-        Me.pageFooterSection1.Items.AddRange(ReportItemBase9)
+        Me.pageFooterSection1.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.TextBox56, Me.txtTelfEscola, Me.txtFaxEscola, Me.txtEmailEscola, Me.txtIDRelatorio, Me.txtMoradaEscola, Me.TextBox65, Me.TextBox5, Me.TextBox28})
         Me.pageFooterSection1.Name = "pageFooterSection1"
         '
         'TextBox56

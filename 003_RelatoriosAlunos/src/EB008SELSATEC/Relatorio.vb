@@ -8,7 +8,6 @@ Partial Public Class Relatorio
 
     Private Sub InitializeComponentPart4()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Relatorio))
-        Dim items4 As Telerik.Reporting.ReportItemBase()
         Me.TextBox32.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox32.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
         Me.TextBox32.Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.Solid
@@ -247,10 +246,7 @@ Partial Public Class Relatorio
         Me.TextBox70.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.TextBox70.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Top
         resources.ApplyResources(Me.TextBox70, "TextBox70")
-        items4 = New Telerik.Reporting.ReportItemBase(1) {}
-        items4(0) = Me.TextBox72
-        items4(1) = Me.TextBox73
-        Me.Panel19.Items.AddRange(items4)
+        Me.Panel19.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.TextBox72, Me.TextBox73})
         Me.Panel19.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(5.0R), Telerik.Reporting.Drawing.Unit.Cm(33.20000076293945R))
         Me.Panel19.Name = "Panel19"
         Me.Panel19.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(13.916483879089355R), Telerik.Reporting.Drawing.Unit.Cm(0.8033262491226196R))
@@ -309,12 +305,7 @@ Partial Public Class Relatorio
         Me.TextBox75.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Left
         Me.TextBox75.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         resources.ApplyResources(Me.TextBox75, "TextBox75")
-        items4 = New Telerik.Reporting.ReportItemBase(3) {}
-        items4(0) = Me.TextBox76
-        items4(1) = Me.txtNatacaoFacultativaSim
-        items4(2) = Me.TextBox78
-        items4(3) = Me.txtNatacaoFacultativaNao
-        Me.Panel21.Items.AddRange(items4)
+        Me.Panel21.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.TextBox76, Me.txtNatacaoFacultativaSim, Me.TextBox78, Me.txtNatacaoFacultativaNao})
         Me.Panel21.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(5.005154609680176R), Telerik.Reporting.Drawing.Unit.Cm(36.20000076293945R))
         Me.Panel21.Name = "Panel21"
         Me.Panel21.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(13.985352516174316R), Telerik.Reporting.Drawing.Unit.Cm(0.4000028669834137R))
@@ -376,14 +367,7 @@ Partial Public Class Relatorio
         Me.txtNatacaoFacultativaNao.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.txtNatacaoFacultativaNao.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         resources.ApplyResources(Me.txtNatacaoFacultativaNao, "txtNatacaoFacultativaNao")
-        items4 = New Telerik.Reporting.ReportItemBase(5) {}
-        items4(0) = Me.TextBox58
-        items4(1) = Me.Panel53
-        items4(2) = Me.Panel54
-        items4(3) = Me.Panel55
-        items4(4) = Me.Panel57
-        items4(5) = Me.Panel56
-        Me.Panel5.Items.AddRange(items4)
+        Me.Panel5.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.TextBox58, Me.Panel53, Me.Panel54, Me.Panel55, Me.Panel57, Me.Panel56})
         Me.Panel5.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(-6.308157995960073E-09R), Telerik.Reporting.Drawing.Unit.Cm(4.7921576499938965R))
         Me.Panel5.Name = "Panel5"
         Me.Panel5.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(18.964616775512695R), Telerik.Reporting.Drawing.Unit.Mm(19.531530380249023R))
@@ -400,11 +384,7 @@ Partial Public Class Relatorio
         Me.TextBox58.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(7.0R)
         Me.TextBox58.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         resources.ApplyResources(Me.TextBox58, "TextBox58")
-        items4 = New Telerik.Reporting.ReportItemBase(2) {}
-        items4(0) = Me.txt_moradaREs
-        items4(1) = Me.txtResidencia
-        items4(2) = Me.TextBox30
-        Me.Panel53.Items.AddRange(items4)
+        Me.Panel53.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.txt_moradaREs, Me.txtResidencia, Me.TextBox30})
         Me.Panel53.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0.4897986352443695R), Telerik.Reporting.Drawing.Unit.Cm(0.00010119967919308692R))
         Me.Panel53.Name = "Panel53"
         Me.Panel53.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(18.456775665283203R), Telerik.Reporting.Drawing.Unit.Cm(0.3904498815536499R))

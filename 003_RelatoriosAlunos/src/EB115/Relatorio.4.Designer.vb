@@ -34,8 +34,6 @@ Partial Public Class Relatorio
         Dim group29 As Telerik.Reporting.TableGroup = New Telerik.Reporting.TableGroup()
         Dim formattingRule2 As Telerik.Reporting.Drawing.FormattingRule = New Telerik.Reporting.Drawing.FormattingRule()
         Dim formattingRule3 As Telerik.Reporting.Drawing.FormattingRule = New Telerik.Reporting.Drawing.FormattingRule()
-        Dim formattingRuleArray As Telerik.Reporting.Drawing.FormattingRule()
-        Dim reportItemBaseArray As Telerik.Reporting.ReportItemBase()
         formattingRule7.Filters.Add(New Telerik.Reporting.Filter("= RowNumber()%2", Telerik.Reporting.FilterOperator.Equal, "0"))
         formattingRule7.Style.Color = System.Drawing.Color.Navy
         formattingRule7.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(7.0R)
@@ -45,14 +43,9 @@ Partial Public Class Relatorio
         formattingRule8.Style.BackgroundColor = System.Drawing.Color.Silver
         formattingRule8.Style.BorderColor.Default = System.Drawing.Color.White
         formattingRule8.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
-        Dim conditionalFormatting3 As Telerik.Reporting.Drawing.ConditionalFormatting = TextBox138.ConditionalFormatting
-        formattingRuleArray = New Telerik.Reporting.Drawing.FormattingRule(1) {}
-        formattingRuleArray(0) = formattingRule7
-        formattingRuleArray(1) = formattingRule8
-        conditionalFormatting3.AddRange(formattingRuleArray)
+        TextBox138.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule7, formattingRule8})
         TextBox138.Name = "TextBox138"
-        Dim textItem3 As Telerik.Reporting.TextBox = TextBox138
-        textItem3.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.9150000214576721R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
+        TextBox138.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.9150000214576721R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         TextBox138.Style.BackgroundColor = System.Drawing.Color.Transparent
         TextBox138.Style.BorderColor.Default = System.Drawing.Color.Silver
         TextBox138.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Dotted
@@ -69,14 +62,9 @@ Partial Public Class Relatorio
         formattingRule10.Style.BackgroundColor = System.Drawing.Color.Silver
         formattingRule10.Style.BorderColor.Default = System.Drawing.Color.White
         formattingRule10.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
-        Dim conditionalFormatting4 As Telerik.Reporting.Drawing.ConditionalFormatting = TextBox139.ConditionalFormatting
-        formattingRuleArray = New Telerik.Reporting.Drawing.FormattingRule(1) {}
-        formattingRuleArray(0) = formattingRule10
-        formattingRuleArray(1) = formattingRule7
-        conditionalFormatting4.AddRange(formattingRuleArray)
+        TextBox139.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule10, formattingRule7})
         TextBox139.Name = "TextBox139"
-        Dim textItem4 As Telerik.Reporting.TextBox = TextBox139
-        textItem4.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.9150000214576721R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
+        TextBox139.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.9150000214576721R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         TextBox139.Style.BackgroundColor = System.Drawing.Color.Transparent
         TextBox139.Style.BorderColor.Default = System.Drawing.Color.Silver
         TextBox139.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Dotted
@@ -93,14 +81,9 @@ Partial Public Class Relatorio
         formattingRule18.Style.BackgroundColor = System.Drawing.Color.Silver
         formattingRule18.Style.BorderColor.Default = System.Drawing.Color.White
         formattingRule18.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
-        Dim conditionalFormatting5 As Telerik.Reporting.Drawing.ConditionalFormatting = TextBox140.ConditionalFormatting
-        formattingRuleArray = New Telerik.Reporting.Drawing.FormattingRule(1) {}
-        formattingRuleArray(0) = formattingRule18
-        formattingRuleArray(1) = formattingRule7
-        conditionalFormatting5.AddRange(formattingRuleArray)
+        TextBox140.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule18, formattingRule7})
         TextBox140.Name = "TextBox140"
-        Dim textItem5 As Telerik.Reporting.TextBox = TextBox140
-        textItem5.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.9150000214576721R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
+        TextBox140.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.9150000214576721R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         TextBox140.Style.BackgroundColor = System.Drawing.Color.Transparent
         TextBox140.Style.BorderColor.Default = System.Drawing.Color.Silver
         TextBox140.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Dotted
@@ -117,14 +100,9 @@ Partial Public Class Relatorio
         formattingRule19.Style.BackgroundColor = System.Drawing.Color.Silver
         formattingRule19.Style.BorderColor.Default = System.Drawing.Color.White
         formattingRule19.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
-        Dim conditionalFormatting6 As Telerik.Reporting.Drawing.ConditionalFormatting = TextBox141.ConditionalFormatting
-        formattingRuleArray = New Telerik.Reporting.Drawing.FormattingRule(1) {}
-        formattingRuleArray(0) = formattingRule19
-        formattingRuleArray(1) = formattingRule7
-        conditionalFormatting6.AddRange(formattingRuleArray)
+        TextBox141.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule19, formattingRule7})
         TextBox141.Name = "TextBox141"
-        Dim textItem6 As Telerik.Reporting.TextBox = TextBox141
-        textItem6.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.9149999618530273R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
+        TextBox141.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.9149999618530273R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         TextBox141.Style.BackgroundColor = System.Drawing.Color.Transparent
         TextBox141.Style.BorderColor.Default = System.Drawing.Color.Silver
         TextBox141.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Dotted
@@ -141,14 +119,9 @@ Partial Public Class Relatorio
         formattingRule20.Style.BackgroundColor = System.Drawing.Color.Silver
         formattingRule20.Style.BorderColor.Default = System.Drawing.Color.White
         formattingRule20.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
-        Dim conditionalFormatting7 As Telerik.Reporting.Drawing.ConditionalFormatting = TextBox142.ConditionalFormatting
-        formattingRuleArray = New Telerik.Reporting.Drawing.FormattingRule(1) {}
-        formattingRuleArray(0) = formattingRule20
-        formattingRuleArray(1) = formattingRule7
-        conditionalFormatting7.AddRange(formattingRuleArray)
+        TextBox142.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule20, formattingRule7})
         TextBox142.Name = "TextBox142"
-        Dim textItem7 As Telerik.Reporting.TextBox = TextBox142
-        textItem7.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.9150000214576721R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
+        TextBox142.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.9150000214576721R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         TextBox142.Style.BackgroundColor = System.Drawing.Color.Transparent
         TextBox142.Style.BorderColor.Default = System.Drawing.Color.Silver
         TextBox142.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Dotted
@@ -165,14 +138,9 @@ Partial Public Class Relatorio
         formattingRule21.Style.BackgroundColor = System.Drawing.Color.Silver
         formattingRule21.Style.BorderColor.Default = System.Drawing.Color.White
         formattingRule21.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
-        Dim conditionalFormatting8 As Telerik.Reporting.Drawing.ConditionalFormatting = TextBox143.ConditionalFormatting
-        formattingRuleArray = New Telerik.Reporting.Drawing.FormattingRule(1) {}
-        formattingRuleArray(0) = formattingRule21
-        formattingRuleArray(1) = formattingRule7
-        conditionalFormatting8.AddRange(formattingRuleArray)
+        TextBox143.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule21, formattingRule7})
         TextBox143.Name = "TextBox143"
-        Dim textItem8 As Telerik.Reporting.TextBox = TextBox143
-        textItem8.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.9149999618530273R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
+        TextBox143.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.9149999618530273R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         TextBox143.Style.BackgroundColor = System.Drawing.Color.Transparent
         TextBox143.Style.BorderColor.Default = System.Drawing.Color.Silver
         TextBox143.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Dotted
@@ -189,14 +157,9 @@ Partial Public Class Relatorio
         formattingRule22.Style.BackgroundColor = System.Drawing.Color.Silver
         formattingRule22.Style.BorderColor.Default = System.Drawing.Color.White
         formattingRule22.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
-        Dim conditionalFormatting9 As Telerik.Reporting.Drawing.ConditionalFormatting = TextBox144.ConditionalFormatting
-        formattingRuleArray = New Telerik.Reporting.Drawing.FormattingRule(1) {}
-        formattingRuleArray(0) = formattingRule22
-        formattingRuleArray(1) = formattingRule7
-        conditionalFormatting9.AddRange(formattingRuleArray)
+        TextBox144.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule22, formattingRule7})
         TextBox144.Name = "TextBox144"
-        Dim textItem9 As Telerik.Reporting.TextBox = TextBox144
-        textItem9.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.9150000214576721R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
+        TextBox144.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.9150000214576721R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         TextBox144.Style.BackgroundColor = System.Drawing.Color.Transparent
         TextBox144.Style.BorderColor.Default = System.Drawing.Color.Silver
         TextBox144.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Dotted
@@ -213,14 +176,9 @@ Partial Public Class Relatorio
         formattingRule23.Style.BackgroundColor = System.Drawing.Color.Silver
         formattingRule23.Style.BorderColor.Default = System.Drawing.Color.White
         formattingRule23.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
-        Dim conditionalFormatting10 As Telerik.Reporting.Drawing.ConditionalFormatting = TextBox145.ConditionalFormatting
-        formattingRuleArray = New Telerik.Reporting.Drawing.FormattingRule(1) {}
-        formattingRuleArray(0) = formattingRule23
-        formattingRuleArray(1) = formattingRule7
-        conditionalFormatting10.AddRange(formattingRuleArray)
+        TextBox145.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule23, formattingRule7})
         TextBox145.Name = "TextBox145"
-        Dim textItem10 As Telerik.Reporting.TextBox = TextBox145
-        textItem10.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.9150000810623169R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
+        TextBox145.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.9150000810623169R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         TextBox145.Style.BackgroundColor = System.Drawing.Color.Transparent
         TextBox145.Style.BorderColor.Default = System.Drawing.Color.Silver
         TextBox145.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Dotted
@@ -237,14 +195,9 @@ Partial Public Class Relatorio
         formattingRule24.Style.BackgroundColor = System.Drawing.Color.Silver
         formattingRule24.Style.BorderColor.Default = System.Drawing.Color.White
         formattingRule24.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
-        Dim conditionalFormatting11 As Telerik.Reporting.Drawing.ConditionalFormatting = TextBox146.ConditionalFormatting
-        formattingRuleArray = New Telerik.Reporting.Drawing.FormattingRule(1) {}
-        formattingRuleArray(0) = formattingRule24
-        formattingRuleArray(1) = formattingRule7
-        conditionalFormatting11.AddRange(formattingRuleArray)
+        TextBox146.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule24, formattingRule7})
         TextBox146.Name = "TextBox146"
-        Dim textItem11 As Telerik.Reporting.TextBox = TextBox146
-        textItem11.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.9150000810623169R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
+        TextBox146.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.9150000810623169R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         TextBox146.Style.BackgroundColor = System.Drawing.Color.Transparent
         TextBox146.Style.BorderColor.Default = System.Drawing.Color.Silver
         TextBox146.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Dotted
@@ -261,14 +214,9 @@ Partial Public Class Relatorio
         formattingRule25.Style.BackgroundColor = System.Drawing.Color.Silver
         formattingRule25.Style.BorderColor.Default = System.Drawing.Color.White
         formattingRule25.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
-        Dim conditionalFormatting12 As Telerik.Reporting.Drawing.ConditionalFormatting = TextBox147.ConditionalFormatting
-        formattingRuleArray = New Telerik.Reporting.Drawing.FormattingRule(1) {}
-        formattingRuleArray(0) = formattingRule25
-        formattingRuleArray(1) = formattingRule7
-        conditionalFormatting12.AddRange(formattingRuleArray)
+        TextBox147.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule25, formattingRule7})
         TextBox147.Name = "TextBox147"
-        Dim textItem12 As Telerik.Reporting.TextBox = TextBox147
-        textItem12.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.9150000214576721R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
+        TextBox147.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.9150000214576721R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         TextBox147.Style.BackgroundColor = System.Drawing.Color.Transparent
         TextBox147.Style.BorderColor.Default = System.Drawing.Color.Silver
         TextBox147.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Dotted
@@ -285,14 +233,9 @@ Partial Public Class Relatorio
         formattingRule26.Style.BackgroundColor = System.Drawing.Color.Silver
         formattingRule26.Style.BorderColor.Default = System.Drawing.Color.White
         formattingRule26.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
-        Dim conditionalFormatting13 As Telerik.Reporting.Drawing.ConditionalFormatting = TextBox148.ConditionalFormatting
-        formattingRuleArray = New Telerik.Reporting.Drawing.FormattingRule(1) {}
-        formattingRuleArray(0) = formattingRule26
-        formattingRuleArray(1) = formattingRule7
-        conditionalFormatting13.AddRange(formattingRuleArray)
+        TextBox148.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule26, formattingRule7})
         TextBox148.Name = "TextBox148"
-        Dim textItem13 As Telerik.Reporting.TextBox = TextBox148
-        textItem13.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.9149999618530273R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
+        TextBox148.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.9149999618530273R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         TextBox148.Style.BackgroundColor = System.Drawing.Color.Transparent
         TextBox148.Style.BorderColor.Default = System.Drawing.Color.Silver
         TextBox148.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Dotted
@@ -309,14 +252,9 @@ Partial Public Class Relatorio
         formattingRule27.Style.BackgroundColor = System.Drawing.Color.Silver
         formattingRule27.Style.BorderColor.Default = System.Drawing.Color.White
         formattingRule27.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
-        Dim conditionalFormatting14 As Telerik.Reporting.Drawing.ConditionalFormatting = TextBox149.ConditionalFormatting
-        formattingRuleArray = New Telerik.Reporting.Drawing.FormattingRule(1) {}
-        formattingRuleArray(0) = formattingRule27
-        formattingRuleArray(1) = formattingRule7
-        conditionalFormatting14.AddRange(formattingRuleArray)
+        TextBox149.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule27, formattingRule7})
         TextBox149.Name = "TextBox149"
-        Dim textItem14 As Telerik.Reporting.TextBox = TextBox149
-        textItem14.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.9150000214576721R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
+        TextBox149.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.9150000214576721R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         TextBox149.Style.BackgroundColor = System.Drawing.Color.Transparent
         TextBox149.Style.BorderColor.Default = System.Drawing.Color.Silver
         TextBox149.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Dotted
@@ -327,31 +265,20 @@ Partial Public Class Relatorio
         TextBox149.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         TextBox149.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         TextBox149.Value = "= Fields.C49"
-        Dim textItem43 As Telerik.Reporting.TextBox = TextBox166
-        textItem43.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0R), Telerik.Reporting.Drawing.Unit.Cm(3.9089505672454834R))
+        TextBox166.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0R), Telerik.Reporting.Drawing.Unit.Cm(3.9089505672454834R))
         TextBox166.Name = "TextBox166"
-        Dim textItem44 As Telerik.Reporting.TextBox = TextBox166
-        textItem44.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(18.989582061767578R), Telerik.Reporting.Drawing.Unit.Cm(0.2717106342315674R))
+        TextBox166.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(18.989582061767578R), Telerik.Reporting.Drawing.Unit.Cm(0.2717106342315674R))
         TextBox166.Style.BorderColor.Default = System.Drawing.Color.Silver
         TextBox166.Style.BorderStyle.Top = Telerik.Reporting.Drawing.BorderType.Solid
         TextBox166.Style.Color = System.Drawing.Color.Black
         TextBox166.Value = ""
         GroupHeaderSection1.Height = Telerik.Reporting.Drawing.Unit.Cm(2.1000001430511475R)
-        Dim itemCollection2 As Telerik.Reporting.ReportItemBase.ItemCollection = GroupHeaderSection1.Items
-        reportItemBaseArray = New Telerik.Reporting.ReportItemBase(4) {}
-        reportItemBaseArray(0) = TextBox4
-        reportItemBaseArray(1) = TextBox3
-        reportItemBaseArray(2) = TextBox6
-        reportItemBaseArray(3) = TextBox5
-        reportItemBaseArray(4) = TextBox43
-        itemCollection2.AddRange(reportItemBaseArray)
+        GroupHeaderSection1.Items.AddRange(New Telerik.Reporting.ReportItemBase() {TextBox4, TextBox3, TextBox6, TextBox5, TextBox43})
         GroupHeaderSection1.Name = "GroupHeaderSection1"
         GroupHeaderSection1.PrintOnEveryPage = True
-        Dim textItem28 As Telerik.Reporting.TextBox = TextBox4
-        textItem28.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0R), Telerik.Reporting.Drawing.Unit.Cm(2.4166805669665337E-002R))
+        TextBox4.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0R), Telerik.Reporting.Drawing.Unit.Cm(2.4166805669665337E-002R))
         TextBox4.Name = "TextBox4"
-        Dim textItem29 As Telerik.Reporting.TextBox = TextBox4
-        textItem29.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(18.999797821044922R), Telerik.Reporting.Drawing.Unit.Cm(0.5999999046325684R))
+        TextBox4.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(18.999797821044922R), Telerik.Reporting.Drawing.Unit.Cm(0.5999999046325684R))
         TextBox4.Style.BackgroundColor = System.Drawing.Color.Navy
         TextBox4.Style.Color = System.Drawing.Color.White
         TextBox4.Style.Font.Bold = True
@@ -362,11 +289,9 @@ Partial Public Class Relatorio
         TextBox4.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Right
         TextBox4.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         TextBox4.Value = "REGISTO DE AVALIAÇÃO INTERCALAR"
-        Dim textItem30 As Telerik.Reporting.TextBox = TextBox3
-        textItem30.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(3.995208263397217R), Telerik.Reporting.Drawing.Unit.Cm(1.4000000953674316R))
+        TextBox3.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(3.995208263397217R), Telerik.Reporting.Drawing.Unit.Cm(1.4000000953674316R))
         TextBox3.Name = "TextBox3"
-        Dim textItem31 As Telerik.Reporting.TextBox = TextBox3
-        textItem31.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(2R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
+        TextBox3.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(2R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         TextBox3.Style.BackgroundColor = System.Drawing.Color.Navy
         TextBox3.Style.BorderColor.Default = System.Drawing.Color.Silver
         TextBox3.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
@@ -375,11 +300,9 @@ Partial Public Class Relatorio
         TextBox3.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         TextBox3.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         TextBox3.Value = "Disciplina"
-        Dim textItem32 As Telerik.Reporting.TextBox = TextBox6
-        textItem32.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(5.979583263397217R), Telerik.Reporting.Drawing.Unit.Cm(1.4000000953674316R))
+        TextBox6.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(5.979583263397217R), Telerik.Reporting.Drawing.Unit.Cm(1.4000000953674316R))
         TextBox6.Name = "TextBox6"
-        Dim textItem33 As Telerik.Reporting.TextBox = TextBox6
-        textItem33.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(12.99959659576416R), Telerik.Reporting.Drawing.Unit.Cm(0.5000001788139343R))
+        TextBox6.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(12.99959659576416R), Telerik.Reporting.Drawing.Unit.Cm(0.5000001788139343R))
         TextBox6.Style.BackgroundColor = System.Drawing.Color.Transparent
         TextBox6.Style.BorderColor.Default = System.Drawing.Color.Silver
         TextBox6.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
@@ -388,11 +311,9 @@ Partial Public Class Relatorio
         TextBox6.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         TextBox6.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         TextBox6.Value = "= Fields.Disciplina"
-        Dim textItem34 As Telerik.Reporting.TextBox = TextBox5
-        textItem34.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0R), Telerik.Reporting.Drawing.Unit.Cm(0.923750102519989R))
+        TextBox5.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0R), Telerik.Reporting.Drawing.Unit.Cm(0.923750102519989R))
         TextBox5.Name = "TextBox5"
-        Dim textItem35 As Telerik.Reporting.TextBox = TextBox5
-        textItem35.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(3.699899911880493R), Telerik.Reporting.Drawing.Unit.Cm(0.9999998807907104R))
+        TextBox5.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(3.699899911880493R), Telerik.Reporting.Drawing.Unit.Cm(0.9999998807907104R))
         TextBox5.Style.BackgroundColor = System.Drawing.Color.Silver
         TextBox5.Style.BorderColor.Default = System.Drawing.Color.Silver
         TextBox5.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
@@ -402,11 +323,9 @@ Partial Public Class Relatorio
         TextBox5.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         TextBox5.Value = "{Fields.AnoLetivo}" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "{Fields.Ano} - {Field" & _
             "s.Turma}"
-        Dim textItem36 As Telerik.Reporting.TextBox = TextBox43
-        textItem36.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0.4999999701976776R), Telerik.Reporting.Drawing.Unit.Cm(2.4166805669665337E-002R))
+        TextBox43.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0.4999999701976776R), Telerik.Reporting.Drawing.Unit.Cm(2.4166805669665337E-002R))
         TextBox43.Name = "TextBox43"
-        Dim textItem37 As Telerik.Reporting.TextBox = TextBox43
-        textItem37.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(9.27229118347168R), Telerik.Reporting.Drawing.Unit.Cm(0.6000000834465027R))
+        TextBox43.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(9.27229118347168R), Telerik.Reporting.Drawing.Unit.Cm(0.6000000834465027R))
         TextBox43.Style.BackgroundColor = System.Drawing.Color.Transparent
         TextBox43.Style.Color = System.Drawing.Color.White
         TextBox43.Style.Font.Bold = True
@@ -417,22 +336,13 @@ Partial Public Class Relatorio
         TextBox43.Value = "{ToUpper(Fields.CicloEnsino)} - {Fields.DL}"
         formattingRule1.Filters.Add(New Telerik.Reporting.Filter("=Fields.Maisde36", Telerik.Reporting.FilterOperator.Equal, "False"))
         formattingRule1.Style.Visible = False
-        Dim conditionalFormatting1 As Telerik.Reporting.Drawing.ConditionalFormatting = GroupFooterSection2.ConditionalFormatting
-        formattingRuleArray = New Telerik.Reporting.Drawing.FormattingRule(0) {}
-        formattingRuleArray(0) = formattingRule1
-        conditionalFormatting1.AddRange(formattingRuleArray)
+        GroupFooterSection2.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule1})
         GroupFooterSection2.Height = Telerik.Reporting.Drawing.Unit.Cm(4.217308044433594R)
-        Dim itemCollection1 As Telerik.Reporting.ReportItemBase.ItemCollection = GroupFooterSection2.Items
-        reportItemBaseArray = New Telerik.Reporting.ReportItemBase(1) {}
-        reportItemBaseArray(0) = TextBox2
-        reportItemBaseArray(1) = Table1
-        itemCollection1.AddRange(reportItemBaseArray)
+        GroupFooterSection2.Items.AddRange(New Telerik.Reporting.ReportItemBase() {TextBox2, Table1})
         GroupFooterSection2.Name = "GroupFooterSection2"
-        Dim textItem38 As Telerik.Reporting.TextBox = TextBox2
-        textItem38.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0R), Telerik.Reporting.Drawing.Unit.Cm(3.9677083492279053R))
+        TextBox2.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0R), Telerik.Reporting.Drawing.Unit.Cm(3.9677083492279053R))
         TextBox2.Name = "TextBox2"
-        Dim textItem39 As Telerik.Reporting.TextBox = TextBox2
-        textItem39.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(18.989582061767578R), Telerik.Reporting.Drawing.Unit.Cm(0.24959957599639893R))
+        TextBox2.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(18.989582061767578R), Telerik.Reporting.Drawing.Unit.Cm(0.24959957599639893R))
         TextBox2.Style.BorderColor.Default = System.Drawing.Color.Silver
         TextBox2.Style.BorderStyle.Top = Telerik.Reporting.Drawing.BorderType.Solid
         TextBox2.Style.Color = System.Drawing.Color.Black
@@ -512,59 +422,22 @@ Partial Public Class Relatorio
         Table1.ColumnGroups.Add(group23)
         Table1.ColumnGroups.Add(group24)
         Table1.ColumnGroups.Add(group25)
-        Dim itemCollection3 As Telerik.Reporting.ReportItemBase.ItemCollection = Table1.Items
-        reportItemBaseArray = New Telerik.Reporting.ReportItemBase(28) {}
-        reportItemBaseArray(0) = TextBox7
-        reportItemBaseArray(1) = TextBox8
-        reportItemBaseArray(2) = TextBox9
-        reportItemBaseArray(3) = TextBox10
-        reportItemBaseArray(4) = TextBox11
-        reportItemBaseArray(5) = TextBox12
-        reportItemBaseArray(6) = TextBox13
-        reportItemBaseArray(7) = TextBox15
-        reportItemBaseArray(8) = TextBox16
-        reportItemBaseArray(9) = TextBox18
-        reportItemBaseArray(10) = TextBox23
-        reportItemBaseArray(11) = TextBox24
-        reportItemBaseArray(12) = TextBox25
-        reportItemBaseArray(13) = TextBox27
-        reportItemBaseArray(14) = TextBox30
-        reportItemBaseArray(15) = TextBox28
-        reportItemBaseArray(16) = TextBox29
-        reportItemBaseArray(17) = TextBox31
-        reportItemBaseArray(18) = TextBox32
-        reportItemBaseArray(19) = TextBox33
-        reportItemBaseArray(20) = TextBox34
-        reportItemBaseArray(21) = TextBox35
-        reportItemBaseArray(22) = TextBox37
-        reportItemBaseArray(23) = TextBox38
-        reportItemBaseArray(24) = TextBox39
-        reportItemBaseArray(25) = TextBox40
-        reportItemBaseArray(26) = TextBox41
-        reportItemBaseArray(27) = TextBox42
-        reportItemBaseArray(28) = TextBox53
-        itemCollection3.AddRange(reportItemBaseArray)
-        Dim tableItem2 As Telerik.Reporting.Table = Table1
-        tableItem2.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0R), Telerik.Reporting.Drawing.Unit.Cm(0.21750770509243011R))
+        Table1.Items.AddRange(New Telerik.Reporting.ReportItemBase() {TextBox7, TextBox8, TextBox9, TextBox10, TextBox11, TextBox12, TextBox13, TextBox15, TextBox16, TextBox18, TextBox23, TextBox24, TextBox25, TextBox27, TextBox30, TextBox28, TextBox29, TextBox31, TextBox32, TextBox33, TextBox34, TextBox35, TextBox37, TextBox38, TextBox39, TextBox40, TextBox41, TextBox42, TextBox53})
+        Table1.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0R), Telerik.Reporting.Drawing.Unit.Cm(0.21750770509243011R))
         Table1.Name = "Table1"
         group29.Groupings.Add(New Telerik.Reporting.Grouping(Nothing))
         group29.Name = "DetailGroup"
         Table1.RowGroups.Add(group29)
-        Dim tableItem3 As Telerik.Reporting.Table = Table1
-        tableItem3.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(18.98000144958496R), Telerik.Reporting.Drawing.Unit.Cm(3.749999761581421R))
+        Table1.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(18.98000144958496R), Telerik.Reporting.Drawing.Unit.Cm(3.749999761581421R))
         TextBox7.CanGrow = False
         formattingRule2.Filters.Add(New Telerik.Reporting.Filter("= RowNumber()%2", Telerik.Reporting.FilterOperator.Equal, "0"))
         formattingRule2.Style.Color = System.Drawing.Color.Navy
         formattingRule2.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(7.0R)
         formattingRule2.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         formattingRule2.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
-        Dim conditionalFormatting2 As Telerik.Reporting.Drawing.ConditionalFormatting = TextBox7.ConditionalFormatting
-        formattingRuleArray = New Telerik.Reporting.Drawing.FormattingRule(0) {}
-        formattingRuleArray(0) = formattingRule2
-        conditionalFormatting2.AddRange(formattingRuleArray)
+        TextBox7.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule2})
         TextBox7.Name = "TextBox7"
-        Dim textItem40 As Telerik.Reporting.TextBox = TextBox7
-        textItem40.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.9999998211860657R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
+        TextBox7.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.9999998211860657R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         TextBox7.Style.BackgroundColor = System.Drawing.Color.Transparent
         TextBox7.Style.BorderColor.Default = System.Drawing.Color.Silver
         TextBox7.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Dotted
@@ -580,13 +453,9 @@ Partial Public Class Relatorio
         formattingRule3.Style.Color = System.Drawing.Color.Navy
         formattingRule3.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(7.0R)
         formattingRule3.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
-        Dim conditionalFormatting15 As Telerik.Reporting.Drawing.ConditionalFormatting = TextBox8.ConditionalFormatting
-        formattingRuleArray = New Telerik.Reporting.Drawing.FormattingRule(0) {}
-        formattingRuleArray(0) = formattingRule3
-        conditionalFormatting15.AddRange(formattingRuleArray)
+        TextBox8.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule3})
         TextBox8.Name = "TextBox8"
-        Dim textItem41 As Telerik.Reporting.TextBox = TextBox8
-        textItem41.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(7.0R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
+        TextBox8.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(7.0R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         TextBox8.Style.BackgroundColor = System.Drawing.Color.Transparent
         TextBox8.Style.BorderColor.Default = System.Drawing.Color.Silver
         TextBox8.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Dotted
