@@ -143,9 +143,8 @@ Partial Public Class AN12
         Public ReadOnly Property aMaisDe10Disciplinas As Boolean
             Get
                 ' Row 0 doubles as the subject header, so this is true only when the eleventh
-                ' header slot holds visible text. With no rows in Notas, Item(0) throws
-                ' ArgumentOutOfRangeException.
-                Return If(String.IsNullOrWhiteSpace(Notas.Item(0).Disc11doCabecalho), False, True)
+                ' header slot holds visible text. An empty Notas gives False.
+                Return Notas.Any AndAlso Not String.IsNullOrWhiteSpace(Notas.Item(0).Disc11doCabecalho)
             End Get
         End Property
 

@@ -199,6 +199,7 @@ Public Class RulesTests
     <InlineData(GetType(AN11))>
     <InlineData(GetType(AN11_2021))>
     <InlineData(GetType(AN11_2025))>
+    <InlineData(GetType(AN12))>
     <InlineData(GetType(AN15))>
     <InlineData(GetType(AN15F))>
     <InlineData(GetType(AN16))>
