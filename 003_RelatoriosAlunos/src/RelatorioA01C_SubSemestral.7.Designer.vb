@@ -30,7 +30,6 @@ Partial Public Class RelatorioA01C_SubSemestral
         Dim FormattingRule78 As Telerik.Reporting.Drawing.FormattingRule = New Telerik.Reporting.Drawing.FormattingRule()
         Dim FormattingRule79 As Telerik.Reporting.Drawing.FormattingRule = New Telerik.Reporting.Drawing.FormattingRule()
         Dim FormattingRule80 As Telerik.Reporting.Drawing.FormattingRule = New Telerik.Reporting.Drawing.FormattingRule()
-        Dim SizeU1 As Telerik.Reporting.Drawing.SizeU
         'TextBox415
         '
         FormattingRule53.Filters.Add(New Telerik.Reporting.Filter("= RowNumber()%2", Telerik.Reporting.FilterOperator.Equal, "0"))
@@ -43,8 +42,7 @@ Partial Public Class RelatorioA01C_SubSemestral
         Me.TextBox415.Culture = New System.Globalization.CultureInfo("")
         Me.TextBox415.KeepTogether = False
         Me.TextBox415.Name = "TextBox415"
-        SizeU1 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(1.5034637451171875R), Telerik.Reporting.Drawing.Unit.Cm(0.40569445490837097R))
-        Me.TextBox415.Size = SizeU1
+        Me.TextBox415.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(1.5034637451171875R), Telerik.Reporting.Drawing.Unit.Cm(0.40569445490837097R))
         Me.TextBox415.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox415.Style.BorderColor.Right = System.Drawing.Color.Silver
         Me.TextBox415.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
@@ -72,8 +70,7 @@ Partial Public Class RelatorioA01C_SubSemestral
         Me.TextBox416.Culture = New System.Globalization.CultureInfo("")
         Me.TextBox416.KeepTogether = False
         Me.TextBox416.Name = "TextBox416"
-        SizeU1 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.41999998688697815R), Telerik.Reporting.Drawing.Unit.Cm(0.4056943356990814R))
-        Me.TextBox416.Size = SizeU1
+        Me.TextBox416.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.41999998688697815R), Telerik.Reporting.Drawing.Unit.Cm(0.4056943356990814R))
         Me.TextBox416.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox416.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox416.Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.Solid
@@ -94,8 +91,7 @@ Partial Public Class RelatorioA01C_SubSemestral
         Me.TextBox417.Culture = New System.Globalization.CultureInfo("")
         Me.TextBox417.KeepTogether = False
         Me.TextBox417.Name = "TextBox417"
-        SizeU1 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.41999998688697815R), Telerik.Reporting.Drawing.Unit.Cm(0.4056943356990814R))
-        Me.TextBox417.Size = SizeU1
+        Me.TextBox417.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.41999998688697815R), Telerik.Reporting.Drawing.Unit.Cm(0.4056943356990814R))
         Me.TextBox417.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox417.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox417.Style.BorderWidth.Bottom = Telerik.Reporting.Drawing.Unit.Point(0.5R)
@@ -115,8 +111,7 @@ Partial Public Class RelatorioA01C_SubSemestral
         Me.TextBox418.Culture = New System.Globalization.CultureInfo("")
         Me.TextBox418.KeepTogether = False
         Me.TextBox418.Name = "TextBox418"
-        SizeU1 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.41999998688697815R), Telerik.Reporting.Drawing.Unit.Cm(0.4056943356990814R))
-        Me.TextBox418.Size = SizeU1
+        Me.TextBox418.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.41999998688697815R), Telerik.Reporting.Drawing.Unit.Cm(0.4056943356990814R))
         Me.TextBox418.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox418.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox418.Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.Solid
@@ -137,8 +132,7 @@ Partial Public Class RelatorioA01C_SubSemestral
         Me.TextBox419.Culture = New System.Globalization.CultureInfo("")
         Me.TextBox419.KeepTogether = False
         Me.TextBox419.Name = "TextBox419"
-        SizeU1 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.41999998688697815R), Telerik.Reporting.Drawing.Unit.Cm(0.4056943356990814R))
-        Me.TextBox419.Size = SizeU1
+        Me.TextBox419.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.41999998688697815R), Telerik.Reporting.Drawing.Unit.Cm(0.4056943356990814R))
         Me.TextBox419.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox419.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox419.Style.BorderWidth.Bottom = Telerik.Reporting.Drawing.Unit.Point(0.5R)
@@ -158,8 +152,7 @@ Partial Public Class RelatorioA01C_SubSemestral
         Me.TextBox420.Culture = New System.Globalization.CultureInfo("")
         Me.TextBox420.KeepTogether = False
         Me.TextBox420.Name = "TextBox420"
-        SizeU1 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.41999995708465576R), Telerik.Reporting.Drawing.Unit.Cm(0.4056943356990814R))
-        Me.TextBox420.Size = SizeU1
+        Me.TextBox420.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.41999995708465576R), Telerik.Reporting.Drawing.Unit.Cm(0.4056943356990814R))
         Me.TextBox420.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox420.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox420.Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.Solid
@@ -180,8 +173,7 @@ Partial Public Class RelatorioA01C_SubSemestral
         Me.TextBox421.Culture = New System.Globalization.CultureInfo("")
         Me.TextBox421.KeepTogether = False
         Me.TextBox421.Name = "TextBox421"
-        SizeU1 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.41999998688697815R), Telerik.Reporting.Drawing.Unit.Cm(0.4056943356990814R))
-        Me.TextBox421.Size = SizeU1
+        Me.TextBox421.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.41999998688697815R), Telerik.Reporting.Drawing.Unit.Cm(0.4056943356990814R))
         Me.TextBox421.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox421.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox421.Style.BorderWidth.Bottom = Telerik.Reporting.Drawing.Unit.Point(0.5R)
@@ -201,8 +193,7 @@ Partial Public Class RelatorioA01C_SubSemestral
         Me.TextBox422.Culture = New System.Globalization.CultureInfo("")
         Me.TextBox422.KeepTogether = False
         Me.TextBox422.Name = "TextBox422"
-        SizeU1 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.41999998688697815R), Telerik.Reporting.Drawing.Unit.Cm(0.4056943655014038R))
-        Me.TextBox422.Size = SizeU1
+        Me.TextBox422.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.41999998688697815R), Telerik.Reporting.Drawing.Unit.Cm(0.4056943655014038R))
         Me.TextBox422.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox422.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox422.Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.Solid
@@ -223,8 +214,7 @@ Partial Public Class RelatorioA01C_SubSemestral
         Me.TextBox423.Culture = New System.Globalization.CultureInfo("")
         Me.TextBox423.KeepTogether = False
         Me.TextBox423.Name = "TextBox423"
-        SizeU1 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.42000001668930054R), Telerik.Reporting.Drawing.Unit.Cm(0.4056943356990814R))
-        Me.TextBox423.Size = SizeU1
+        Me.TextBox423.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.42000001668930054R), Telerik.Reporting.Drawing.Unit.Cm(0.4056943356990814R))
         Me.TextBox423.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox423.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox423.Style.BorderWidth.Bottom = Telerik.Reporting.Drawing.Unit.Point(0.5R)
@@ -244,8 +234,7 @@ Partial Public Class RelatorioA01C_SubSemestral
         Me.TextBox424.Culture = New System.Globalization.CultureInfo("")
         Me.TextBox424.KeepTogether = False
         Me.TextBox424.Name = "TextBox424"
-        SizeU1 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.41999998688697815R), Telerik.Reporting.Drawing.Unit.Cm(0.4056943356990814R))
-        Me.TextBox424.Size = SizeU1
+        Me.TextBox424.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.41999998688697815R), Telerik.Reporting.Drawing.Unit.Cm(0.4056943356990814R))
         Me.TextBox424.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox424.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox424.Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.Solid
@@ -266,8 +255,7 @@ Partial Public Class RelatorioA01C_SubSemestral
         Me.TextBox425.Culture = New System.Globalization.CultureInfo("")
         Me.TextBox425.KeepTogether = False
         Me.TextBox425.Name = "TextBox425"
-        SizeU1 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.41999995708465576R), Telerik.Reporting.Drawing.Unit.Cm(0.4056943356990814R))
-        Me.TextBox425.Size = SizeU1
+        Me.TextBox425.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.41999995708465576R), Telerik.Reporting.Drawing.Unit.Cm(0.4056943356990814R))
         Me.TextBox425.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox425.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox425.Style.BorderWidth.Bottom = Telerik.Reporting.Drawing.Unit.Point(0.5R)
@@ -287,8 +275,7 @@ Partial Public Class RelatorioA01C_SubSemestral
         Me.TextBox426.Culture = New System.Globalization.CultureInfo("")
         Me.TextBox426.KeepTogether = False
         Me.TextBox426.Name = "TextBox426"
-        SizeU1 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.42000001668930054R), Telerik.Reporting.Drawing.Unit.Cm(0.4056943356990814R))
-        Me.TextBox426.Size = SizeU1
+        Me.TextBox426.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.42000001668930054R), Telerik.Reporting.Drawing.Unit.Cm(0.4056943356990814R))
         Me.TextBox426.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox426.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox426.Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.Solid
@@ -309,8 +296,7 @@ Partial Public Class RelatorioA01C_SubSemestral
         Me.TextBox427.Culture = New System.Globalization.CultureInfo("")
         Me.TextBox427.KeepTogether = False
         Me.TextBox427.Name = "TextBox427"
-        SizeU1 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.41999998688697815R), Telerik.Reporting.Drawing.Unit.Cm(0.4056943356990814R))
-        Me.TextBox427.Size = SizeU1
+        Me.TextBox427.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.41999998688697815R), Telerik.Reporting.Drawing.Unit.Cm(0.4056943356990814R))
         Me.TextBox427.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox427.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox427.Style.BorderWidth.Bottom = Telerik.Reporting.Drawing.Unit.Point(0.5R)
@@ -330,8 +316,7 @@ Partial Public Class RelatorioA01C_SubSemestral
         Me.TextBox428.Culture = New System.Globalization.CultureInfo("")
         Me.TextBox428.KeepTogether = False
         Me.TextBox428.Name = "TextBox428"
-        SizeU1 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.41999998688697815R), Telerik.Reporting.Drawing.Unit.Cm(0.40569430589675903R))
-        Me.TextBox428.Size = SizeU1
+        Me.TextBox428.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.41999998688697815R), Telerik.Reporting.Drawing.Unit.Cm(0.40569430589675903R))
         Me.TextBox428.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox428.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox428.Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.Solid
@@ -352,8 +337,7 @@ Partial Public Class RelatorioA01C_SubSemestral
         Me.TextBox429.Culture = New System.Globalization.CultureInfo("")
         Me.TextBox429.KeepTogether = False
         Me.TextBox429.Name = "TextBox429"
-        SizeU1 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.41999998688697815R), Telerik.Reporting.Drawing.Unit.Cm(0.4056943356990814R))
-        Me.TextBox429.Size = SizeU1
+        Me.TextBox429.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.41999998688697815R), Telerik.Reporting.Drawing.Unit.Cm(0.4056943356990814R))
         Me.TextBox429.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox429.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox429.Style.BorderWidth.Bottom = Telerik.Reporting.Drawing.Unit.Point(0.5R)
@@ -373,8 +357,7 @@ Partial Public Class RelatorioA01C_SubSemestral
         Me.TextBox430.Culture = New System.Globalization.CultureInfo("")
         Me.TextBox430.KeepTogether = False
         Me.TextBox430.Name = "TextBox430"
-        SizeU1 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.41999998688697815R), Telerik.Reporting.Drawing.Unit.Cm(0.4056943356990814R))
-        Me.TextBox430.Size = SizeU1
+        Me.TextBox430.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.41999998688697815R), Telerik.Reporting.Drawing.Unit.Cm(0.4056943356990814R))
         Me.TextBox430.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox430.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox430.Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.Solid
@@ -395,8 +378,7 @@ Partial Public Class RelatorioA01C_SubSemestral
         Me.TextBox431.Culture = New System.Globalization.CultureInfo("")
         Me.TextBox431.KeepTogether = False
         Me.TextBox431.Name = "TextBox431"
-        SizeU1 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.41999998688697815R), Telerik.Reporting.Drawing.Unit.Cm(0.4056943356990814R))
-        Me.TextBox431.Size = SizeU1
+        Me.TextBox431.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.41999998688697815R), Telerik.Reporting.Drawing.Unit.Cm(0.4056943356990814R))
         Me.TextBox431.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox431.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox431.Style.BorderWidth.Bottom = Telerik.Reporting.Drawing.Unit.Point(0.5R)
@@ -416,8 +398,7 @@ Partial Public Class RelatorioA01C_SubSemestral
         Me.TextBox432.Culture = New System.Globalization.CultureInfo("")
         Me.TextBox432.KeepTogether = False
         Me.TextBox432.Name = "TextBox432"
-        SizeU1 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.41999995708465576R), Telerik.Reporting.Drawing.Unit.Cm(0.4056943655014038R))
-        Me.TextBox432.Size = SizeU1
+        Me.TextBox432.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.41999995708465576R), Telerik.Reporting.Drawing.Unit.Cm(0.4056943655014038R))
         Me.TextBox432.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox432.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox432.Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.Solid
@@ -438,8 +419,7 @@ Partial Public Class RelatorioA01C_SubSemestral
         Me.TextBox433.Culture = New System.Globalization.CultureInfo("")
         Me.TextBox433.KeepTogether = False
         Me.TextBox433.Name = "TextBox433"
-        SizeU1 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.41999998688697815R), Telerik.Reporting.Drawing.Unit.Cm(0.4056943655014038R))
-        Me.TextBox433.Size = SizeU1
+        Me.TextBox433.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.41999998688697815R), Telerik.Reporting.Drawing.Unit.Cm(0.4056943655014038R))
         Me.TextBox433.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox433.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox433.Style.BorderWidth.Bottom = Telerik.Reporting.Drawing.Unit.Point(0.5R)
@@ -459,8 +439,7 @@ Partial Public Class RelatorioA01C_SubSemestral
         Me.TextBox434.Culture = New System.Globalization.CultureInfo("")
         Me.TextBox434.KeepTogether = False
         Me.TextBox434.Name = "TextBox434"
-        SizeU1 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.41999998688697815R), Telerik.Reporting.Drawing.Unit.Cm(0.4056943655014038R))
-        Me.TextBox434.Size = SizeU1
+        Me.TextBox434.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.41999998688697815R), Telerik.Reporting.Drawing.Unit.Cm(0.4056943655014038R))
         Me.TextBox434.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox434.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox434.Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.Solid
@@ -481,8 +460,7 @@ Partial Public Class RelatorioA01C_SubSemestral
         Me.TextBox435.Culture = New System.Globalization.CultureInfo("")
         Me.TextBox435.KeepTogether = False
         Me.TextBox435.Name = "TextBox435"
-        SizeU1 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.41999995708465576R), Telerik.Reporting.Drawing.Unit.Cm(0.4056943655014038R))
-        Me.TextBox435.Size = SizeU1
+        Me.TextBox435.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.41999995708465576R), Telerik.Reporting.Drawing.Unit.Cm(0.4056943655014038R))
         Me.TextBox435.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox435.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox435.Style.BorderWidth.Bottom = Telerik.Reporting.Drawing.Unit.Point(0.5R)
@@ -500,8 +478,7 @@ Partial Public Class RelatorioA01C_SubSemestral
         Me.TextBox436.Culture = New System.Globalization.CultureInfo("")
         Me.TextBox436.KeepTogether = False
         Me.TextBox436.Name = "TextBox436"
-        SizeU1 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(1.497835636138916R), Telerik.Reporting.Drawing.Unit.Cm(0.4056943356990814R))
-        Me.TextBox436.Size = SizeU1
+        Me.TextBox436.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(1.497835636138916R), Telerik.Reporting.Drawing.Unit.Cm(0.4056943356990814R))
         Me.TextBox436.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox436.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox436.Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.Solid
@@ -519,8 +496,7 @@ Partial Public Class RelatorioA01C_SubSemestral
         Me.TextBox437.Culture = New System.Globalization.CultureInfo("")
         Me.TextBox437.KeepTogether = False
         Me.TextBox437.Name = "TextBox437"
-        SizeU1 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(4.519999980926514R), Telerik.Reporting.Drawing.Unit.Cm(0.40569430589675903R))
-        Me.TextBox437.Size = SizeU1
+        Me.TextBox437.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(4.519999980926514R), Telerik.Reporting.Drawing.Unit.Cm(0.40569430589675903R))
         Me.TextBox437.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox437.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox437.Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.Solid
@@ -538,8 +514,7 @@ Partial Public Class RelatorioA01C_SubSemestral
         Me.TextBox438.Culture = New System.Globalization.CultureInfo("")
         Me.TextBox438.KeepTogether = False
         Me.TextBox438.Name = "TextBox438"
-        SizeU1 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.41999998688697815R), Telerik.Reporting.Drawing.Unit.Cm(0.4056943356990814R))
-        Me.TextBox438.Size = SizeU1
+        Me.TextBox438.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.41999998688697815R), Telerik.Reporting.Drawing.Unit.Cm(0.4056943356990814R))
         Me.TextBox438.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox438.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox438.Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.Solid
@@ -559,8 +534,7 @@ Partial Public Class RelatorioA01C_SubSemestral
         Me.TextBox439.Culture = New System.Globalization.CultureInfo("")
         Me.TextBox439.KeepTogether = False
         Me.TextBox439.Name = "TextBox439"
-        SizeU1 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.41999995708465576R), Telerik.Reporting.Drawing.Unit.Cm(0.40569430589675903R))
-        Me.TextBox439.Size = SizeU1
+        Me.TextBox439.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.41999995708465576R), Telerik.Reporting.Drawing.Unit.Cm(0.40569430589675903R))
         Me.TextBox439.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox439.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox439.Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.Solid
@@ -580,8 +554,7 @@ Partial Public Class RelatorioA01C_SubSemestral
         Me.TextBox440.Culture = New System.Globalization.CultureInfo("")
         Me.TextBox440.KeepTogether = False
         Me.TextBox440.Name = "TextBox440"
-        SizeU1 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.42000001668930054R), Telerik.Reporting.Drawing.Unit.Cm(0.4056943356990814R))
-        Me.TextBox440.Size = SizeU1
+        Me.TextBox440.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.42000001668930054R), Telerik.Reporting.Drawing.Unit.Cm(0.4056943356990814R))
         Me.TextBox440.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox440.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox440.Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.Solid
@@ -602,8 +575,7 @@ Partial Public Class RelatorioA01C_SubSemestral
         Me.TextBox441.Culture = New System.Globalization.CultureInfo("")
         Me.TextBox441.KeepTogether = False
         Me.TextBox441.Name = "TextBox441"
-        SizeU1 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.41999995708465576R), Telerik.Reporting.Drawing.Unit.Cm(0.4056943356990814R))
-        Me.TextBox441.Size = SizeU1
+        Me.TextBox441.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.41999995708465576R), Telerik.Reporting.Drawing.Unit.Cm(0.4056943356990814R))
         Me.TextBox441.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox441.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox441.Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.Solid
@@ -623,8 +595,7 @@ Partial Public Class RelatorioA01C_SubSemestral
         Me.TextBox442.Culture = New System.Globalization.CultureInfo("")
         Me.TextBox442.KeepTogether = False
         Me.TextBox442.Name = "TextBox442"
-        SizeU1 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.41999998688697815R), Telerik.Reporting.Drawing.Unit.Cm(0.4056943655014038R))
-        Me.TextBox442.Size = SizeU1
+        Me.TextBox442.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.41999998688697815R), Telerik.Reporting.Drawing.Unit.Cm(0.4056943655014038R))
         Me.TextBox442.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox442.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox442.Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.Solid
@@ -645,8 +616,7 @@ Partial Public Class RelatorioA01C_SubSemestral
         Me.TextBox443.Culture = New System.Globalization.CultureInfo("")
         Me.TextBox443.KeepTogether = False
         Me.TextBox443.Name = "TextBox443"
-        SizeU1 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.41999998688697815R), Telerik.Reporting.Drawing.Unit.Cm(0.4056943655014038R))
-        Me.TextBox443.Size = SizeU1
+        Me.TextBox443.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.41999998688697815R), Telerik.Reporting.Drawing.Unit.Cm(0.4056943655014038R))
         Me.TextBox443.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox443.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox443.Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.Solid
@@ -667,8 +637,7 @@ Partial Public Class RelatorioA01C_SubSemestral
         Me.TextBox444.Culture = New System.Globalization.CultureInfo("")
         Me.TextBox444.KeepTogether = False
         Me.TextBox444.Name = "TextBox444"
-        SizeU1 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.41999998688697815R), Telerik.Reporting.Drawing.Unit.Cm(0.4056943655014038R))
-        Me.TextBox444.Size = SizeU1
+        Me.TextBox444.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.41999998688697815R), Telerik.Reporting.Drawing.Unit.Cm(0.4056943655014038R))
         Me.TextBox444.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox444.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox444.Style.BorderWidth.Bottom = Telerik.Reporting.Drawing.Unit.Point(0.5R)
@@ -688,8 +657,7 @@ Partial Public Class RelatorioA01C_SubSemestral
         Me.TextBox445.Culture = New System.Globalization.CultureInfo("")
         Me.TextBox445.KeepTogether = False
         Me.TextBox445.Name = "TextBox445"
-        SizeU1 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.41999998688697815R), Telerik.Reporting.Drawing.Unit.Cm(0.4056943356990814R))
-        Me.TextBox445.Size = SizeU1
+        Me.TextBox445.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.41999998688697815R), Telerik.Reporting.Drawing.Unit.Cm(0.4056943356990814R))
         Me.TextBox445.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox445.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox445.Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.Solid
@@ -710,8 +678,7 @@ Partial Public Class RelatorioA01C_SubSemestral
         Me.TextBox446.Culture = New System.Globalization.CultureInfo("")
         Me.TextBox446.KeepTogether = False
         Me.TextBox446.Name = "TextBox446"
-        SizeU1 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.41999998688697815R), Telerik.Reporting.Drawing.Unit.Cm(0.4056943655014038R))
-        Me.TextBox446.Size = SizeU1
+        Me.TextBox446.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.41999998688697815R), Telerik.Reporting.Drawing.Unit.Cm(0.4056943655014038R))
         Me.TextBox446.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox446.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox446.Style.BorderWidth.Bottom = Telerik.Reporting.Drawing.Unit.Point(0.5R)
@@ -731,8 +698,7 @@ Partial Public Class RelatorioA01C_SubSemestral
         Me.TextBox447.Culture = New System.Globalization.CultureInfo("")
         Me.TextBox447.KeepTogether = False
         Me.TextBox447.Name = "TextBox447"
-        SizeU1 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.42000001668930054R), Telerik.Reporting.Drawing.Unit.Cm(0.4056943655014038R))
-        Me.TextBox447.Size = SizeU1
+        Me.TextBox447.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.42000001668930054R), Telerik.Reporting.Drawing.Unit.Cm(0.4056943655014038R))
         Me.TextBox447.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox447.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox447.Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.Solid
@@ -753,8 +719,7 @@ Partial Public Class RelatorioA01C_SubSemestral
         Me.TextBox448.Culture = New System.Globalization.CultureInfo("")
         Me.TextBox448.KeepTogether = False
         Me.TextBox448.Name = "TextBox448"
-        SizeU1 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.41999998688697815R), Telerik.Reporting.Drawing.Unit.Cm(0.4056943655014038R))
-        Me.TextBox448.Size = SizeU1
+        Me.TextBox448.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.41999998688697815R), Telerik.Reporting.Drawing.Unit.Cm(0.4056943655014038R))
         Me.TextBox448.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox448.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox448.Style.BorderWidth.Bottom = Telerik.Reporting.Drawing.Unit.Point(0.5R)
@@ -774,8 +739,7 @@ Partial Public Class RelatorioA01C_SubSemestral
         Me.TextBox449.Culture = New System.Globalization.CultureInfo("")
         Me.TextBox449.KeepTogether = False
         Me.TextBox449.Name = "TextBox449"
-        SizeU1 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.41999995708465576R), Telerik.Reporting.Drawing.Unit.Cm(0.4056943655014038R))
-        Me.TextBox449.Size = SizeU1
+        Me.TextBox449.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.41999995708465576R), Telerik.Reporting.Drawing.Unit.Cm(0.4056943655014038R))
         Me.TextBox449.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox449.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox449.Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.Solid
@@ -796,8 +760,7 @@ Partial Public Class RelatorioA01C_SubSemestral
         Me.TextBox450.Culture = New System.Globalization.CultureInfo("")
         Me.TextBox450.KeepTogether = False
         Me.TextBox450.Name = "TextBox450"
-        SizeU1 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.41999998688697815R), Telerik.Reporting.Drawing.Unit.Cm(0.4056943356990814R))
-        Me.TextBox450.Size = SizeU1
+        Me.TextBox450.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.41999998688697815R), Telerik.Reporting.Drawing.Unit.Cm(0.4056943356990814R))
         Me.TextBox450.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox450.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox450.Style.BorderWidth.Bottom = Telerik.Reporting.Drawing.Unit.Point(0.5R)
@@ -817,8 +780,7 @@ Partial Public Class RelatorioA01C_SubSemestral
         Me.TextBox451.Culture = New System.Globalization.CultureInfo("")
         Me.TextBox451.KeepTogether = False
         Me.TextBox451.Name = "TextBox451"
-        SizeU1 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.41999998688697815R), Telerik.Reporting.Drawing.Unit.Cm(0.4056943356990814R))
-        Me.TextBox451.Size = SizeU1
+        Me.TextBox451.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.41999998688697815R), Telerik.Reporting.Drawing.Unit.Cm(0.4056943356990814R))
         Me.TextBox451.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox451.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox451.Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.Solid
@@ -839,8 +801,7 @@ Partial Public Class RelatorioA01C_SubSemestral
         Me.TextBox452.Culture = New System.Globalization.CultureInfo("")
         Me.TextBox452.KeepTogether = False
         Me.TextBox452.Name = "TextBox452"
-        SizeU1 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.41999998688697815R), Telerik.Reporting.Drawing.Unit.Cm(0.4056943356990814R))
-        Me.TextBox452.Size = SizeU1
+        Me.TextBox452.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.41999998688697815R), Telerik.Reporting.Drawing.Unit.Cm(0.4056943356990814R))
         Me.TextBox452.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox452.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox452.Style.BorderWidth.Bottom = Telerik.Reporting.Drawing.Unit.Point(0.5R)
@@ -860,8 +821,7 @@ Partial Public Class RelatorioA01C_SubSemestral
         Me.TextBox453.Culture = New System.Globalization.CultureInfo("")
         Me.TextBox453.KeepTogether = False
         Me.TextBox453.Name = "TextBox453"
-        SizeU1 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.41999998688697815R), Telerik.Reporting.Drawing.Unit.Cm(0.4056943356990814R))
-        Me.TextBox453.Size = SizeU1
+        Me.TextBox453.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.41999998688697815R), Telerik.Reporting.Drawing.Unit.Cm(0.4056943356990814R))
         Me.TextBox453.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox453.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox453.Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.Solid
@@ -882,8 +842,7 @@ Partial Public Class RelatorioA01C_SubSemestral
         Me.TextBox454.Culture = New System.Globalization.CultureInfo("")
         Me.TextBox454.KeepTogether = False
         Me.TextBox454.Name = "TextBox454"
-        SizeU1 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.41999998688697815R), Telerik.Reporting.Drawing.Unit.Cm(0.4056943356990814R))
-        Me.TextBox454.Size = SizeU1
+        Me.TextBox454.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.41999998688697815R), Telerik.Reporting.Drawing.Unit.Cm(0.4056943356990814R))
         Me.TextBox454.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox454.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox454.Style.BorderWidth.Bottom = Telerik.Reporting.Drawing.Unit.Point(0.5R)
@@ -903,8 +862,7 @@ Partial Public Class RelatorioA01C_SubSemestral
         Me.TextBox455.Culture = New System.Globalization.CultureInfo("")
         Me.TextBox455.KeepTogether = False
         Me.TextBox455.Name = "TextBox455"
-        SizeU1 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.41999998688697815R), Telerik.Reporting.Drawing.Unit.Cm(0.4056943356990814R))
-        Me.TextBox455.Size = SizeU1
+        Me.TextBox455.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.41999998688697815R), Telerik.Reporting.Drawing.Unit.Cm(0.4056943356990814R))
         Me.TextBox455.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox455.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox455.Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.Solid
@@ -925,8 +883,7 @@ Partial Public Class RelatorioA01C_SubSemestral
         Me.TextBox456.Culture = New System.Globalization.CultureInfo("")
         Me.TextBox456.KeepTogether = False
         Me.TextBox456.Name = "TextBox456"
-        SizeU1 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.41999998688697815R), Telerik.Reporting.Drawing.Unit.Cm(0.4056943356990814R))
-        Me.TextBox456.Size = SizeU1
+        Me.TextBox456.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.41999998688697815R), Telerik.Reporting.Drawing.Unit.Cm(0.4056943356990814R))
         Me.TextBox456.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox456.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox456.Style.BorderWidth.Bottom = Telerik.Reporting.Drawing.Unit.Point(0.5R)
@@ -946,8 +903,7 @@ Partial Public Class RelatorioA01C_SubSemestral
         Me.TextBox457.Culture = New System.Globalization.CultureInfo("")
         Me.TextBox457.KeepTogether = False
         Me.TextBox457.Name = "TextBox457"
-        SizeU1 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.41999998688697815R), Telerik.Reporting.Drawing.Unit.Cm(0.4056943356990814R))
-        Me.TextBox457.Size = SizeU1
+        Me.TextBox457.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.41999998688697815R), Telerik.Reporting.Drawing.Unit.Cm(0.4056943356990814R))
         Me.TextBox457.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox457.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox457.Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.Solid
@@ -968,8 +924,7 @@ Partial Public Class RelatorioA01C_SubSemestral
         Me.TextBox458.Culture = New System.Globalization.CultureInfo("")
         Me.TextBox458.KeepTogether = False
         Me.TextBox458.Name = "TextBox458"
-        SizeU1 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.41999998688697815R), Telerik.Reporting.Drawing.Unit.Cm(0.4056943356990814R))
-        Me.TextBox458.Size = SizeU1
+        Me.TextBox458.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.41999998688697815R), Telerik.Reporting.Drawing.Unit.Cm(0.4056943356990814R))
         Me.TextBox458.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox458.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox458.Style.BorderWidth.Bottom = Telerik.Reporting.Drawing.Unit.Point(0.5R)
@@ -989,8 +944,7 @@ Partial Public Class RelatorioA01C_SubSemestral
         Me.TextBox459.Culture = New System.Globalization.CultureInfo("")
         Me.TextBox459.KeepTogether = False
         Me.TextBox459.Name = "TextBox459"
-        SizeU1 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.41999998688697815R), Telerik.Reporting.Drawing.Unit.Cm(0.4056943356990814R))
-        Me.TextBox459.Size = SizeU1
+        Me.TextBox459.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.41999998688697815R), Telerik.Reporting.Drawing.Unit.Cm(0.4056943356990814R))
         Me.TextBox459.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox459.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox459.Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.Solid
@@ -1011,8 +965,7 @@ Partial Public Class RelatorioA01C_SubSemestral
         Me.TextBox460.Culture = New System.Globalization.CultureInfo("")
         Me.TextBox460.KeepTogether = False
         Me.TextBox460.Name = "TextBox460"
-        SizeU1 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.41999998688697815R), Telerik.Reporting.Drawing.Unit.Cm(0.4056943356990814R))
-        Me.TextBox460.Size = SizeU1
+        Me.TextBox460.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.41999998688697815R), Telerik.Reporting.Drawing.Unit.Cm(0.4056943356990814R))
         Me.TextBox460.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox460.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox460.Style.BorderWidth.Bottom = Telerik.Reporting.Drawing.Unit.Point(0.5R)
@@ -1032,8 +985,7 @@ Partial Public Class RelatorioA01C_SubSemestral
         Me.TextBox461.Culture = New System.Globalization.CultureInfo("")
         Me.TextBox461.KeepTogether = False
         Me.TextBox461.Name = "TextBox461"
-        SizeU1 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.41999998688697815R), Telerik.Reporting.Drawing.Unit.Cm(0.4056943356990814R))
-        Me.TextBox461.Size = SizeU1
+        Me.TextBox461.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.41999998688697815R), Telerik.Reporting.Drawing.Unit.Cm(0.4056943356990814R))
         Me.TextBox461.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox461.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox461.Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.Solid
@@ -1054,8 +1006,7 @@ Partial Public Class RelatorioA01C_SubSemestral
         Me.TextBox462.Culture = New System.Globalization.CultureInfo("")
         Me.TextBox462.KeepTogether = False
         Me.TextBox462.Name = "TextBox462"
-        SizeU1 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.41999998688697815R), Telerik.Reporting.Drawing.Unit.Cm(0.4056943356990814R))
-        Me.TextBox462.Size = SizeU1
+        Me.TextBox462.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.41999998688697815R), Telerik.Reporting.Drawing.Unit.Cm(0.4056943356990814R))
         Me.TextBox462.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox462.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox462.Style.BorderWidth.Bottom = Telerik.Reporting.Drawing.Unit.Point(0.5R)
@@ -1075,8 +1026,7 @@ Partial Public Class RelatorioA01C_SubSemestral
         Me.TextBox463.Culture = New System.Globalization.CultureInfo("")
         Me.TextBox463.KeepTogether = False
         Me.TextBox463.Name = "TextBox463"
-        SizeU1 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.41999998688697815R), Telerik.Reporting.Drawing.Unit.Cm(0.4056943356990814R))
-        Me.TextBox463.Size = SizeU1
+        Me.TextBox463.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.41999998688697815R), Telerik.Reporting.Drawing.Unit.Cm(0.4056943356990814R))
         Me.TextBox463.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox463.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox463.Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.Solid
@@ -1097,8 +1047,7 @@ Partial Public Class RelatorioA01C_SubSemestral
         Me.TextBox464.Culture = New System.Globalization.CultureInfo("")
         Me.TextBox464.KeepTogether = False
         Me.TextBox464.Name = "TextBox464"
-        SizeU1 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.41999998688697815R), Telerik.Reporting.Drawing.Unit.Cm(0.4056943356990814R))
-        Me.TextBox464.Size = SizeU1
+        Me.TextBox464.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.41999998688697815R), Telerik.Reporting.Drawing.Unit.Cm(0.4056943356990814R))
         Me.TextBox464.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox464.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox464.Style.BorderWidth.Bottom = Telerik.Reporting.Drawing.Unit.Point(0.5R)

@@ -20,7 +20,6 @@ Partial Class RelatorioA01C_SubTrimestral
         Dim formattingRule24 As Telerik.Reporting.Drawing.FormattingRule = New Telerik.Reporting.Drawing.FormattingRule
         Dim formattingRule25 As Telerik.Reporting.Drawing.FormattingRule = New Telerik.Reporting.Drawing.FormattingRule
         Dim formattingRule26 As Telerik.Reporting.Drawing.FormattingRule = New Telerik.Reporting.Drawing.FormattingRule
-        Dim SizeU1 As Telerik.Reporting.Drawing.SizeU
         Dim formattingRuleArray1 As Telerik.Reporting.Drawing.FormattingRule()
         formattingRule9.Filters.Add(New Telerik.Reporting.Filter("= RowNumber()%2", Telerik.Reporting.FilterOperator.Equal, "0"))
         formattingRule9.Style.BackgroundColor = System.Drawing.Color.Empty
@@ -39,8 +38,7 @@ Partial Class RelatorioA01C_SubTrimestral
         Me.TextBox706.Culture = New System.Globalization.CultureInfo("")
         Me.TextBox706.KeepTogether = False
         Me.TextBox706.Name = "TextBox706"
-        SizeU1 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.41999995708465576, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.40569436550140381, Double)))
-        Me.TextBox706.Size = SizeU1
+        Me.TextBox706.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.41999995708465576, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.40569436550140381, Double)))
         Me.TextBox706.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox706.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox706.Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.Solid
@@ -56,8 +54,7 @@ Partial Class RelatorioA01C_SubTrimestral
         Me.TextBox707.Culture = New System.Globalization.CultureInfo("")
         Me.TextBox707.KeepTogether = False
         Me.TextBox707.Name = "TextBox707"
-        SizeU1 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.41999998688697815, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.40569436550140381, Double)))
-        Me.TextBox707.Size = SizeU1
+        Me.TextBox707.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.41999998688697815, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.40569436550140381, Double)))
         Me.TextBox707.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox707.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox707.Style.BorderWidth.Bottom = Telerik.Reporting.Drawing.Unit.Point(0.5)
@@ -78,8 +75,7 @@ Partial Class RelatorioA01C_SubTrimestral
         Me.TextBox708.Culture = New System.Globalization.CultureInfo("")
         Me.TextBox708.KeepTogether = False
         Me.TextBox708.Name = "TextBox708"
-        SizeU1 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.41999998688697815, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.40569436550140381, Double)))
-        Me.TextBox708.Size = SizeU1
+        Me.TextBox708.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.41999998688697815, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.40569436550140381, Double)))
         Me.TextBox708.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox708.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox708.Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.Solid
@@ -95,8 +91,7 @@ Partial Class RelatorioA01C_SubTrimestral
         Me.TextBox709.Culture = New System.Globalization.CultureInfo("")
         Me.TextBox709.KeepTogether = False
         Me.TextBox709.Name = "TextBox709"
-        SizeU1 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.41999995708465576, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.40569436550140381, Double)))
-        Me.TextBox709.Size = SizeU1
+        Me.TextBox709.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.41999995708465576, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.40569436550140381, Double)))
         Me.TextBox709.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox709.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox709.Style.BorderWidth.Bottom = Telerik.Reporting.Drawing.Unit.Point(0.5)
@@ -109,8 +104,7 @@ Partial Class RelatorioA01C_SubTrimestral
         Me.TextBox710.Culture = New System.Globalization.CultureInfo("")
         Me.TextBox710.KeepTogether = False
         Me.TextBox710.Name = "TextBox710"
-        SizeU1 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(1.4978356361389161, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.40569433569908142, Double)))
-        Me.TextBox710.Size = SizeU1
+        Me.TextBox710.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(1.4978356361389161, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.40569433569908142, Double)))
         Me.TextBox710.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox710.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox710.Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.Solid
@@ -124,8 +118,7 @@ Partial Class RelatorioA01C_SubTrimestral
         Me.TextBox711.Culture = New System.Globalization.CultureInfo("")
         Me.TextBox711.KeepTogether = False
         Me.TextBox711.Name = "TextBox711"
-        SizeU1 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(4.5199999809265137, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.40569430589675903, Double)))
-        Me.TextBox711.Size = SizeU1
+        Me.TextBox711.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(4.5199999809265137, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.40569430589675903, Double)))
         Me.TextBox711.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox711.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox711.Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.Solid
@@ -150,8 +143,7 @@ Partial Class RelatorioA01C_SubTrimestral
         Me.TextBox712.Culture = New System.Globalization.CultureInfo("")
         Me.TextBox712.KeepTogether = False
         Me.TextBox712.Name = "TextBox712"
-        SizeU1 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.41999998688697815, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.40569433569908142, Double)))
-        Me.TextBox712.Size = SizeU1
+        Me.TextBox712.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.41999998688697815, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.40569433569908142, Double)))
         Me.TextBox712.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox712.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox712.Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.Solid
@@ -173,8 +165,7 @@ Partial Class RelatorioA01C_SubTrimestral
         Me.TextBox713.Culture = New System.Globalization.CultureInfo("")
         Me.TextBox713.KeepTogether = False
         Me.TextBox713.Name = "TextBox713"
-        SizeU1 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.41999995708465576, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.40569430589675903, Double)))
-        Me.TextBox713.Size = SizeU1
+        Me.TextBox713.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.41999995708465576, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.40569430589675903, Double)))
         Me.TextBox713.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox713.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox713.Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.Solid
@@ -189,8 +180,7 @@ Partial Class RelatorioA01C_SubTrimestral
         Me.TextBox714.Culture = New System.Globalization.CultureInfo("")
         Me.TextBox714.KeepTogether = False
         Me.TextBox714.Name = "TextBox714"
-        SizeU1 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.42000001668930054, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.40569433569908142, Double)))
-        Me.TextBox714.Size = SizeU1
+        Me.TextBox714.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.42000001668930054, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.40569433569908142, Double)))
         Me.TextBox714.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox714.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox714.Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.Solid
@@ -212,8 +202,7 @@ Partial Class RelatorioA01C_SubTrimestral
         Me.TextBox715.Culture = New System.Globalization.CultureInfo("")
         Me.TextBox715.KeepTogether = False
         Me.TextBox715.Name = "TextBox715"
-        SizeU1 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.41999995708465576, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.40569433569908142, Double)))
-        Me.TextBox715.Size = SizeU1
+        Me.TextBox715.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.41999995708465576, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.40569433569908142, Double)))
         Me.TextBox715.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox715.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox715.Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.Solid
@@ -228,8 +217,7 @@ Partial Class RelatorioA01C_SubTrimestral
         Me.TextBox716.Culture = New System.Globalization.CultureInfo("")
         Me.TextBox716.KeepTogether = False
         Me.TextBox716.Name = "TextBox716"
-        SizeU1 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.41999998688697815, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.40569436550140381, Double)))
-        Me.TextBox716.Size = SizeU1
+        Me.TextBox716.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.41999998688697815, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.40569436550140381, Double)))
         Me.TextBox716.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox716.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox716.Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.Solid
@@ -251,8 +239,7 @@ Partial Class RelatorioA01C_SubTrimestral
         Me.TextBox717.Culture = New System.Globalization.CultureInfo("")
         Me.TextBox717.KeepTogether = False
         Me.TextBox717.Name = "TextBox717"
-        SizeU1 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.41999998688697815, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.40569436550140381, Double)))
-        Me.TextBox717.Size = SizeU1
+        Me.TextBox717.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.41999998688697815, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.40569436550140381, Double)))
         Me.TextBox717.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox717.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox717.Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.Solid
@@ -268,8 +255,7 @@ Partial Class RelatorioA01C_SubTrimestral
         Me.TextBox718.Culture = New System.Globalization.CultureInfo("")
         Me.TextBox718.KeepTogether = False
         Me.TextBox718.Name = "TextBox718"
-        SizeU1 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.41999998688697815, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.40569436550140381, Double)))
-        Me.TextBox718.Size = SizeU1
+        Me.TextBox718.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.41999998688697815, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.40569436550140381, Double)))
         Me.TextBox718.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox718.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox718.Style.BorderWidth.Bottom = Telerik.Reporting.Drawing.Unit.Point(0.5)
@@ -290,8 +276,7 @@ Partial Class RelatorioA01C_SubTrimestral
         Me.TextBox719.Culture = New System.Globalization.CultureInfo("")
         Me.TextBox719.KeepTogether = False
         Me.TextBox719.Name = "TextBox719"
-        SizeU1 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.41999998688697815, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.40569433569908142, Double)))
-        Me.TextBox719.Size = SizeU1
+        Me.TextBox719.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.41999998688697815, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.40569433569908142, Double)))
         Me.TextBox719.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox719.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox719.Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.Solid
@@ -307,8 +292,7 @@ Partial Class RelatorioA01C_SubTrimestral
         Me.TextBox720.Culture = New System.Globalization.CultureInfo("")
         Me.TextBox720.KeepTogether = False
         Me.TextBox720.Name = "TextBox720"
-        SizeU1 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.41999998688697815, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.40569436550140381, Double)))
-        Me.TextBox720.Size = SizeU1
+        Me.TextBox720.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.41999998688697815, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.40569436550140381, Double)))
         Me.TextBox720.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox720.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox720.Style.BorderWidth.Bottom = Telerik.Reporting.Drawing.Unit.Point(0.5)
@@ -329,8 +313,7 @@ Partial Class RelatorioA01C_SubTrimestral
         Me.TextBox721.Culture = New System.Globalization.CultureInfo("")
         Me.TextBox721.KeepTogether = False
         Me.TextBox721.Name = "TextBox721"
-        SizeU1 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.42000001668930054, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.40569436550140381, Double)))
-        Me.TextBox721.Size = SizeU1
+        Me.TextBox721.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.42000001668930054, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.40569436550140381, Double)))
         Me.TextBox721.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox721.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox721.Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.Solid
@@ -346,8 +329,7 @@ Partial Class RelatorioA01C_SubTrimestral
         Me.TextBox722.Culture = New System.Globalization.CultureInfo("")
         Me.TextBox722.KeepTogether = False
         Me.TextBox722.Name = "TextBox722"
-        SizeU1 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.41999998688697815, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.40569436550140381, Double)))
-        Me.TextBox722.Size = SizeU1
+        Me.TextBox722.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.41999998688697815, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.40569436550140381, Double)))
         Me.TextBox722.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox722.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox722.Style.BorderWidth.Bottom = Telerik.Reporting.Drawing.Unit.Point(0.5)
@@ -368,8 +350,7 @@ Partial Class RelatorioA01C_SubTrimestral
         Me.TextBox723.Culture = New System.Globalization.CultureInfo("")
         Me.TextBox723.KeepTogether = False
         Me.TextBox723.Name = "TextBox723"
-        SizeU1 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.41999995708465576, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.40569436550140381, Double)))
-        Me.TextBox723.Size = SizeU1
+        Me.TextBox723.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.41999995708465576, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.40569436550140381, Double)))
         Me.TextBox723.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox723.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox723.Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.Solid
@@ -396,8 +377,7 @@ Partial Class RelatorioA01C_SubTrimestral
         Me.TextBox724.Culture = New System.Globalization.CultureInfo("")
         Me.TextBox724.KeepTogether = False
         Me.TextBox724.Name = "TextBox724"
-        SizeU1 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.41999998688697815, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.40569433569908142, Double)))
-        Me.TextBox724.Size = SizeU1
+        Me.TextBox724.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.41999998688697815, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.40569433569908142, Double)))
         Me.TextBox724.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox724.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox724.Style.BorderWidth.Bottom = Telerik.Reporting.Drawing.Unit.Point(0.5)
@@ -418,8 +398,7 @@ Partial Class RelatorioA01C_SubTrimestral
         Me.TextBox725.Culture = New System.Globalization.CultureInfo("")
         Me.TextBox725.KeepTogether = False
         Me.TextBox725.Name = "TextBox725"
-        SizeU1 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.41999998688697815, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.40569433569908142, Double)))
-        Me.TextBox725.Size = SizeU1
+        Me.TextBox725.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.41999998688697815, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.40569433569908142, Double)))
         Me.TextBox725.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox725.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox725.Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.Solid
@@ -435,8 +414,7 @@ Partial Class RelatorioA01C_SubTrimestral
         Me.TextBox726.Culture = New System.Globalization.CultureInfo("")
         Me.TextBox726.KeepTogether = False
         Me.TextBox726.Name = "TextBox726"
-        SizeU1 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.41999998688697815, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.40569433569908142, Double)))
-        Me.TextBox726.Size = SizeU1
+        Me.TextBox726.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.41999998688697815, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.40569433569908142, Double)))
         Me.TextBox726.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox726.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox726.Style.BorderWidth.Bottom = Telerik.Reporting.Drawing.Unit.Point(0.5)
@@ -457,8 +435,7 @@ Partial Class RelatorioA01C_SubTrimestral
         Me.TextBox727.Culture = New System.Globalization.CultureInfo("")
         Me.TextBox727.KeepTogether = False
         Me.TextBox727.Name = "TextBox727"
-        SizeU1 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.41999998688697815, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.40569433569908142, Double)))
-        Me.TextBox727.Size = SizeU1
+        Me.TextBox727.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.41999998688697815, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.40569433569908142, Double)))
         Me.TextBox727.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox727.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox727.Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.Solid
@@ -475,8 +452,7 @@ Partial Class RelatorioA01C_SubTrimestral
         Me.TextBox728.Culture = New System.Globalization.CultureInfo("")
         Me.TextBox728.KeepTogether = False
         Me.TextBox728.Name = "TextBox728"
-        SizeU1 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.41999998688697815, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.40569433569908142, Double)))
-        Me.TextBox728.Size = SizeU1
+        Me.TextBox728.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.41999998688697815, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.40569433569908142, Double)))
         Me.TextBox728.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox728.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox728.Style.BorderWidth.Bottom = Telerik.Reporting.Drawing.Unit.Point(0.5)
@@ -497,8 +473,7 @@ Partial Class RelatorioA01C_SubTrimestral
         Me.TextBox729.Culture = New System.Globalization.CultureInfo("")
         Me.TextBox729.KeepTogether = False
         Me.TextBox729.Name = "TextBox729"
-        SizeU1 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.41999998688697815, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.40569433569908142, Double)))
-        Me.TextBox729.Size = SizeU1
+        Me.TextBox729.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.41999998688697815, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.40569433569908142, Double)))
         Me.TextBox729.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox729.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox729.Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.Solid
@@ -514,8 +489,7 @@ Partial Class RelatorioA01C_SubTrimestral
         Me.TextBox730.Culture = New System.Globalization.CultureInfo("")
         Me.TextBox730.KeepTogether = False
         Me.TextBox730.Name = "TextBox730"
-        SizeU1 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.41999998688697815, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.40569433569908142, Double)))
-        Me.TextBox730.Size = SizeU1
+        Me.TextBox730.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.41999998688697815, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.40569433569908142, Double)))
         Me.TextBox730.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox730.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox730.Style.BorderWidth.Bottom = Telerik.Reporting.Drawing.Unit.Point(0.5)
@@ -536,8 +510,7 @@ Partial Class RelatorioA01C_SubTrimestral
         Me.TextBox731.Culture = New System.Globalization.CultureInfo("")
         Me.TextBox731.KeepTogether = False
         Me.TextBox731.Name = "TextBox731"
-        SizeU1 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.41999998688697815, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.40569433569908142, Double)))
-        Me.TextBox731.Size = SizeU1
+        Me.TextBox731.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.41999998688697815, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.40569433569908142, Double)))
         Me.TextBox731.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox731.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox731.Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.Solid

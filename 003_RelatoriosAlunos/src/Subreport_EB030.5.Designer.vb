@@ -27,9 +27,7 @@ Namespace Relatorios.Alunos
             Dim Group14 As Telerik.Reporting.TableGroup = New Telerik.Reporting.TableGroup()
             Dim Group19 As Telerik.Reporting.TableGroup = New Telerik.Reporting.TableGroup()
             Dim tblDisciplinas1a17_Detail_Group As Telerik.Reporting.TableGroup = New Telerik.Reporting.TableGroup()
-            Dim tblDisciplinas1a17_Width As Telerik.Reporting.Drawing.SizeU
             Dim tblDisciplinas1a17_Item_Collection() As Telerik.Reporting.ReportItemBase
-            Dim tblDisciplinas1a17_Location As Telerik.Reporting.Drawing.PointU
             Me.tblDisciplinas1a17.Body.Columns.Add(New Telerik.Reporting.TableBodyColumn(Telerik.Reporting.Drawing.Unit.Mm(61.823883056640625R)))
             Me.tblDisciplinas1a17.Body.Columns.Add(New Telerik.Reporting.TableBodyColumn(Telerik.Reporting.Drawing.Unit.Mm(7.192155838012695R)))
             Me.tblDisciplinas1a17.Body.Columns.Add(New Telerik.Reporting.TableBodyColumn(Telerik.Reporting.Drawing.Unit.Mm(5.000000476837158R)))
@@ -191,21 +189,18 @@ Namespace Relatorios.Alunos
             tblDisciplinas1a17_Item_Collection(44) = Me.txtRepetentes1a17
             tblDisciplinas1a17_Item_Collection(45) = Me.TextBox134
             Me.tblDisciplinas1a17.Items.AddRange(tblDisciplinas1a17_Item_Collection)
-            tblDisciplinas1a17_Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0.0R), Telerik.Reporting.Drawing.Unit.Cm(0.0R))
-            Me.tblDisciplinas1a17.Location = tblDisciplinas1a17_Location
+            Me.tblDisciplinas1a17.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0.0R), Telerik.Reporting.Drawing.Unit.Cm(0.0R))
             Me.tblDisciplinas1a17.Name = "tblDisciplinas1a17"
             tblDisciplinas1a17_Detail_Group.Groupings.Add(New Telerik.Reporting.Grouping(Nothing))
             tblDisciplinas1a17_Detail_Group.Name = "DetailGroup"
             Me.tblDisciplinas1a17.RowGroups.Add(tblDisciplinas1a17_Detail_Group)
             Me.tblDisciplinas1a17.RowHeadersPrintOnEveryPage = True
-            tblDisciplinas1a17_Width = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Mm(189.88494873046875R), Telerik.Reporting.Drawing.Unit.Cm(2.4000000953674316R))
-            Me.tblDisciplinas1a17.Size = tblDisciplinas1a17_Width
+            Me.tblDisciplinas1a17.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Mm(189.88494873046875R), Telerik.Reporting.Drawing.Unit.Cm(2.4000000953674316R))
             Me.tblDisciplinas1a17.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
             Me.tblDisciplinas1a17.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
             Me.TextBox5.KeepTogether = False
             Me.TextBox5.Name = "TextBox5"
-            tblDisciplinas1a17_Width = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.719214916229248R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-            Me.TextBox5.Size = tblDisciplinas1a17_Width
+            Me.TextBox5.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.719214916229248R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
             Me.TextBox5.Style.BorderColor.Default = System.Drawing.Color.Silver
             Me.TextBox5.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
             Me.TextBox5.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
@@ -215,8 +210,7 @@ Namespace Relatorios.Alunos
             Me.TextBox5.Value = "= Fields.Idade"
             Me.txtRowDisc8.KeepTogether = False
             Me.txtRowDisc8.Name = "txtRowDisc8"
-            tblDisciplinas1a17_Width = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-            Me.txtRowDisc8.Size = tblDisciplinas1a17_Width
+            Me.txtRowDisc8.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
             Me.txtRowDisc8.Style.BorderColor.Default = System.Drawing.Color.Silver
             Me.txtRowDisc8.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
             Me.txtRowDisc8.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
@@ -226,8 +220,7 @@ Namespace Relatorios.Alunos
             Me.txtRowDisc8.Value = "=Fields.Disc8"
             Me.txtRowDisc9.KeepTogether = False
             Me.txtRowDisc9.Name = "txtRowDisc9"
-            tblDisciplinas1a17_Width = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-            Me.txtRowDisc9.Size = tblDisciplinas1a17_Width
+            Me.txtRowDisc9.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
             Me.txtRowDisc9.Style.BorderColor.Default = System.Drawing.Color.Silver
             Me.txtRowDisc9.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
             Me.txtRowDisc9.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
@@ -237,8 +230,7 @@ Namespace Relatorios.Alunos
             Me.txtRowDisc9.Value = "=Fields.Disc9"
             Me.txtRowDisc10.KeepTogether = False
             Me.txtRowDisc10.Name = "txtRowDisc10"
-            tblDisciplinas1a17_Width = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-            Me.txtRowDisc10.Size = tblDisciplinas1a17_Width
+            Me.txtRowDisc10.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
             Me.txtRowDisc10.Style.BorderColor.Default = System.Drawing.Color.Silver
             Me.txtRowDisc10.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
             Me.txtRowDisc10.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
@@ -248,8 +240,7 @@ Namespace Relatorios.Alunos
             Me.txtRowDisc10.Value = "=Fields.Disc10"
             Me.txtRowDisc11.KeepTogether = False
             Me.txtRowDisc11.Name = "txtRowDisc11"
-            tblDisciplinas1a17_Width = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-            Me.txtRowDisc11.Size = tblDisciplinas1a17_Width
+            Me.txtRowDisc11.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
             Me.txtRowDisc11.Style.BorderColor.Default = System.Drawing.Color.Silver
             Me.txtRowDisc11.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
             Me.txtRowDisc11.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
@@ -259,8 +250,7 @@ Namespace Relatorios.Alunos
             Me.txtRowDisc11.Value = "=Fields.Disc11"
             Me.txtRowDisc12.KeepTogether = False
             Me.txtRowDisc12.Name = "txtRowDisc12"
-            tblDisciplinas1a17_Width = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-            Me.txtRowDisc12.Size = tblDisciplinas1a17_Width
+            Me.txtRowDisc12.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
             Me.txtRowDisc12.Style.BorderColor.Default = System.Drawing.Color.Silver
             Me.txtRowDisc12.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
             Me.txtRowDisc12.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
@@ -270,8 +260,7 @@ Namespace Relatorios.Alunos
             Me.txtRowDisc12.Value = "=Fields.Disc12"
             Me.txtRowDisc13.KeepTogether = False
             Me.txtRowDisc13.Name = "txtRowDisc13"
-            tblDisciplinas1a17_Width = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-            Me.txtRowDisc13.Size = tblDisciplinas1a17_Width
+            Me.txtRowDisc13.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
             Me.txtRowDisc13.Style.BorderColor.Default = System.Drawing.Color.Silver
             Me.txtRowDisc13.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
             Me.txtRowDisc13.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
@@ -281,8 +270,7 @@ Namespace Relatorios.Alunos
             Me.txtRowDisc13.Value = "=Fields.Disc13"
             Me.TextBox13.KeepTogether = False
             Me.TextBox13.Name = "TextBox13"
-            tblDisciplinas1a17_Width = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-            Me.TextBox13.Size = tblDisciplinas1a17_Width
+            Me.TextBox13.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
             Me.TextBox13.Style.BorderColor.Default = System.Drawing.Color.Silver
             Me.TextBox13.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
             Me.TextBox13.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
@@ -292,8 +280,7 @@ Namespace Relatorios.Alunos
             Me.TextBox13.Value = "=Fields.Situacao"
             Me.TextBox14.KeepTogether = False
             Me.TextBox14.Name = "TextBox14"
-            tblDisciplinas1a17_Width = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(1.1844435930252075R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-            Me.TextBox14.Size = tblDisciplinas1a17_Width
+            Me.TextBox14.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(1.1844435930252075R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
             Me.TextBox14.Style.BorderColor.Default = System.Drawing.Color.Silver
             Me.TextBox14.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
             Me.TextBox14.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
@@ -303,8 +290,7 @@ Namespace Relatorios.Alunos
             Me.TextBox14.Value = "=Fields.Num_Proc"
             Me.TextBox15.KeepTogether = False
             Me.TextBox15.Name = "TextBox15"
-            tblDisciplinas1a17_Width = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(1.4037089347839355R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-            Me.TextBox15.Size = tblDisciplinas1a17_Width
+            Me.TextBox15.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(1.4037089347839355R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
             Me.TextBox15.Style.BorderColor.Default = System.Drawing.Color.Silver
             Me.TextBox15.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
             Me.TextBox15.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
@@ -314,8 +300,7 @@ Namespace Relatorios.Alunos
             Me.TextBox15.Value = "= Fields.Num_Matric"
             Me.TextBox16.KeepTogether = False
             Me.TextBox16.Name = "TextBox16"
-            tblDisciplinas1a17_Width = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(6.182379245758057R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-            Me.TextBox16.Size = tblDisciplinas1a17_Width
+            Me.TextBox16.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(6.182379245758057R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
             Me.TextBox16.Style.BorderColor.Default = System.Drawing.Color.Silver
             Me.TextBox16.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
             Me.TextBox16.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
@@ -326,8 +311,7 @@ Namespace Relatorios.Alunos
             Me.TextBox16.Value = "= Fields.Nome"
             Me.TextBox17.KeepTogether = False
             Me.TextBox17.Name = "TextBox17"
-            tblDisciplinas1a17_Width = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-            Me.TextBox17.Size = tblDisciplinas1a17_Width
+            Me.TextBox17.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
             Me.TextBox17.Style.BorderColor.Default = System.Drawing.Color.Silver
             Me.TextBox17.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
             Me.TextBox17.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
@@ -336,8 +320,7 @@ Namespace Relatorios.Alunos
             Me.TextBox17.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
             Me.TextBox17.Value = "= Fields.Repetente"
             Me.txtRowDisc14.Name = "txtRowDisc14"
-            tblDisciplinas1a17_Width = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.49957892298698425R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-            Me.txtRowDisc14.Size = tblDisciplinas1a17_Width
+            Me.txtRowDisc14.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.49957892298698425R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
             Me.txtRowDisc14.Style.BorderColor.Default = System.Drawing.Color.Silver
             Me.txtRowDisc14.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
             Me.txtRowDisc14.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
@@ -346,8 +329,7 @@ Namespace Relatorios.Alunos
             Me.txtRowDisc14.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
             Me.txtRowDisc14.Value = "=Fields.Disc14"
             Me.txtRowDisc15.Name = "txtRowDisc15"
-            tblDisciplinas1a17_Width = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.49957892298698425R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-            Me.txtRowDisc15.Size = tblDisciplinas1a17_Width
+            Me.txtRowDisc15.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.49957892298698425R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
             Me.txtRowDisc15.Style.BorderColor.Default = System.Drawing.Color.Silver
             Me.txtRowDisc15.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
             Me.txtRowDisc15.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
@@ -356,8 +338,7 @@ Namespace Relatorios.Alunos
             Me.txtRowDisc15.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
             Me.txtRowDisc15.Value = "=Fields.Disc15"
             Me.txtRowDisc16.Name = "txtRowDisc16"
-            tblDisciplinas1a17_Width = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.49957892298698425R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-            Me.txtRowDisc16.Size = tblDisciplinas1a17_Width
+            Me.txtRowDisc16.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.49957892298698425R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
             Me.txtRowDisc16.Style.BorderColor.Default = System.Drawing.Color.Silver
             Me.txtRowDisc16.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
             Me.txtRowDisc16.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
@@ -366,8 +347,7 @@ Namespace Relatorios.Alunos
             Me.txtRowDisc16.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
             Me.txtRowDisc16.Value = "=Fields.Disc16"
             Me.txtRowDisc17.Name = "txtRowDisc17"
-            tblDisciplinas1a17_Width = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-            Me.txtRowDisc17.Size = tblDisciplinas1a17_Width
+            Me.txtRowDisc17.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
             Me.txtRowDisc17.Style.BorderColor.Default = System.Drawing.Color.Silver
             Me.txtRowDisc17.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
             Me.txtRowDisc17.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
@@ -377,8 +357,7 @@ Namespace Relatorios.Alunos
             Me.txtRowDisc17.Value = "=Fields.Disc17"
             Me.txtRowDisc1.KeepTogether = False
             Me.txtRowDisc1.Name = "txtRowDisc1"
-            tblDisciplinas1a17_Width = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.4999999701976776R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-            Me.txtRowDisc1.Size = tblDisciplinas1a17_Width
+            Me.txtRowDisc1.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.4999999701976776R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
             Me.txtRowDisc1.Style.BorderColor.Default = System.Drawing.Color.Silver
             Me.txtRowDisc1.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
             Me.txtRowDisc1.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
@@ -389,8 +368,7 @@ Namespace Relatorios.Alunos
             Me.txtRowDisc1.Value = "=Fields.Disc1"
             Me.txtRowDisc2.KeepTogether = False
             Me.txtRowDisc2.Name = "txtRowDisc2"
-            tblDisciplinas1a17_Width = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-            Me.txtRowDisc2.Size = tblDisciplinas1a17_Width
+            Me.txtRowDisc2.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
             Me.txtRowDisc2.Style.BorderColor.Default = System.Drawing.Color.Silver
             Me.txtRowDisc2.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
             Me.txtRowDisc2.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
@@ -400,8 +378,7 @@ Namespace Relatorios.Alunos
             Me.txtRowDisc2.Value = "=Fields.Disc2"
             Me.txtRowDisc3.KeepTogether = False
             Me.txtRowDisc3.Name = "txtRowDisc3"
-            tblDisciplinas1a17_Width = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-            Me.txtRowDisc3.Size = tblDisciplinas1a17_Width
+            Me.txtRowDisc3.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
             Me.txtRowDisc3.Style.BorderColor.Default = System.Drawing.Color.Silver
             Me.txtRowDisc3.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
             Me.txtRowDisc3.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
@@ -411,8 +388,7 @@ Namespace Relatorios.Alunos
             Me.txtRowDisc3.Value = "=Fields.Disc3"
             Me.txtRowDisc4.KeepTogether = False
             Me.txtRowDisc4.Name = "txtRowDisc4"
-            tblDisciplinas1a17_Width = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-            Me.txtRowDisc4.Size = tblDisciplinas1a17_Width
+            Me.txtRowDisc4.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
             Me.txtRowDisc4.Style.BorderColor.Default = System.Drawing.Color.Silver
             Me.txtRowDisc4.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
             Me.txtRowDisc4.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
@@ -422,8 +398,7 @@ Namespace Relatorios.Alunos
             Me.txtRowDisc4.Value = "=Fields.Disc4"
             Me.txtRowDisc5.KeepTogether = False
             Me.txtRowDisc5.Name = "txtRowDisc5"
-            tblDisciplinas1a17_Width = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-            Me.txtRowDisc5.Size = tblDisciplinas1a17_Width
+            Me.txtRowDisc5.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
             Me.txtRowDisc5.Style.BorderColor.Default = System.Drawing.Color.Silver
             Me.txtRowDisc5.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
             Me.txtRowDisc5.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
@@ -433,8 +408,7 @@ Namespace Relatorios.Alunos
             Me.txtRowDisc5.Value = "=Fields.Disc5"
             Me.txtRowDisc6.KeepTogether = False
             Me.txtRowDisc6.Name = "txtRowDisc6"
-            tblDisciplinas1a17_Width = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-            Me.txtRowDisc6.Size = tblDisciplinas1a17_Width
+            Me.txtRowDisc6.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
             Me.txtRowDisc6.Style.BorderColor.Default = System.Drawing.Color.Silver
             Me.txtRowDisc6.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
             Me.txtRowDisc6.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
@@ -444,8 +418,7 @@ Namespace Relatorios.Alunos
             Me.txtRowDisc6.Value = "=Fields.Disc6"
             Me.txtRowDisc7.KeepTogether = False
             Me.txtRowDisc7.Name = "txtRowDisc7"
-            tblDisciplinas1a17_Width = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-            Me.txtRowDisc7.Size = tblDisciplinas1a17_Width
+            Me.txtRowDisc7.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
             Me.txtRowDisc7.Style.BorderColor.Default = System.Drawing.Color.Silver
             Me.txtRowDisc7.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
             Me.txtRowDisc7.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
@@ -454,11 +427,9 @@ Namespace Relatorios.Alunos
             Me.txtRowDisc7.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
             Me.txtRowDisc7.Value = "=Fields.Disc7"
             Me.TextBox107.Angle = 0.0R
-            tblDisciplinas1a17_Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(7.5R), Telerik.Reporting.Drawing.Unit.Cm(3.06770920753479R))
-            Me.TextBox107.Location = tblDisciplinas1a17_Location
+            Me.TextBox107.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(7.5R), Telerik.Reporting.Drawing.Unit.Cm(3.06770920753479R))
             Me.TextBox107.Name = "TextBox107"
-            tblDisciplinas1a17_Width = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(1.0053092241287231R), Telerik.Reporting.Drawing.Unit.Cm(0.599999725818634R))
-            Me.TextBox107.Size = tblDisciplinas1a17_Width
+            Me.TextBox107.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(1.0053092241287231R), Telerik.Reporting.Drawing.Unit.Cm(0.599999725818634R))
             Me.TextBox107.Style.Color = System.Drawing.Color.Gray
             Me.TextBox107.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(7.0R)
             Me.TextBox107.Value = "Média" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Idades"

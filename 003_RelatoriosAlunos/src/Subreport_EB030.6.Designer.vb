@@ -55,9 +55,7 @@ Partial Public Class Subreport_EB030
         Dim Group1 As Telerik.Reporting.Group = New Telerik.Reporting.Group()
         Dim Group2 As Telerik.Reporting.Group = New Telerik.Reporting.Group()
         Dim StyleRule1 As Telerik.Reporting.Drawing.StyleRule = New Telerik.Reporting.Drawing.StyleRule()
-        Dim sizeTemp As Telerik.Reporting.Drawing.SizeU
         Dim itemsTemp As Telerik.Reporting.ReportItemBase()
-        Dim locationTemp As Telerik.Reporting.Drawing.PointU
         '
         'TableGroup1
         '
@@ -244,14 +242,12 @@ Partial Public Class Subreport_EB030
         itemsTemp(44) = Me.TextBox140
         itemsTemp(45) = Me.TextBox142
         Me.tblTotais1a17.Items.AddRange(itemsTemp)
-        locationTemp = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.0R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(2.4002001285552979R, Double)))
-        Me.tblTotais1a17.Location = locationTemp
+        Me.tblTotais1a17.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.0R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(2.4002001285552979R, Double)))
         Me.tblTotais1a17.Name = "tblTotais1a17"
         TableGroup24.Groupings.Add(New Telerik.Reporting.Grouping(Nothing))
         TableGroup24.Name = "DetailGroup"
         Me.tblTotais1a17.RowGroups.Add(TableGroup24)
-        sizeTemp = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Mm(CType(189.88999938964844R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.49999994039535522R, Double)))
-        Me.tblTotais1a17.Size = sizeTemp
+        Me.tblTotais1a17.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Mm(CType(189.88999938964844R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.49999994039535522R, Double)))
         Me.tblTotais1a17.Style.Color = System.Drawing.Color.Gray
         Me.tblTotais1a17.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.tblTotais1a17.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
@@ -259,140 +255,117 @@ Partial Public Class Subreport_EB030
         'TextBox78
         '
         Me.TextBox78.Name = "TextBox78"
-        sizeTemp = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(5.8644986152648926R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.0R, Double)))
-        Me.TextBox78.Size = sizeTemp
+        Me.TextBox78.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(5.8644986152648926R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.0R, Double)))
         '
         'TextBox79
         '
         Me.TextBox79.Name = "TextBox79"
-        sizeTemp = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.71899998188018799R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.0R, Double)))
-        Me.TextBox79.Size = sizeTemp
+        Me.TextBox79.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.71899998188018799R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.0R, Double)))
         '
         'TextBox80
         '
         Me.TextBox80.Name = "TextBox80"
-        sizeTemp = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.49999997019767761R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.0R, Double)))
-        Me.TextBox80.Size = sizeTemp
+        Me.TextBox80.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.49999997019767761R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.0R, Double)))
         '
         'TextBox81
         '
         Me.TextBox81.Name = "TextBox81"
-        sizeTemp = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.50000005960464478R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.0R, Double)))
-        Me.TextBox81.Size = sizeTemp
+        Me.TextBox81.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.50000005960464478R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.0R, Double)))
         '
         'TextBox82
         '
         Me.TextBox82.Name = "TextBox82"
-        sizeTemp = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.5R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.0R, Double)))
-        Me.TextBox82.Size = sizeTemp
+        Me.TextBox82.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.5R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.0R, Double)))
         '
         'TextBox83
         '
         Me.TextBox83.Name = "TextBox83"
-        sizeTemp = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.5R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.0R, Double)))
-        Me.TextBox83.Size = sizeTemp
+        Me.TextBox83.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.5R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.0R, Double)))
         '
         'TextBox87
         '
         Me.TextBox87.Name = "TextBox87"
-        sizeTemp = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.50000005960464478R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.0R, Double)))
-        Me.TextBox87.Size = sizeTemp
+        Me.TextBox87.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.50000005960464478R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.0R, Double)))
         '
         'TextBox88
         '
         Me.TextBox88.Name = "TextBox88"
-        sizeTemp = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.49999997019767761R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.0R, Double)))
-        Me.TextBox88.Size = sizeTemp
+        Me.TextBox88.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.49999997019767761R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.0R, Double)))
         '
         'TextBox89
         '
         Me.TextBox89.Name = "TextBox89"
-        sizeTemp = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.49999997019767761R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.0R, Double)))
-        Me.TextBox89.Size = sizeTemp
+        Me.TextBox89.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.49999997019767761R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.0R, Double)))
         '
         'TextBox94
         '
         Me.TextBox94.Name = "TextBox94"
-        sizeTemp = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.49999997019767761R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.0R, Double)))
-        Me.TextBox94.Size = sizeTemp
+        Me.TextBox94.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.49999997019767761R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.0R, Double)))
         '
         'TextBox117
         '
         Me.TextBox117.Name = "TextBox117"
-        sizeTemp = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.5R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.0R, Double)))
-        Me.TextBox117.Size = sizeTemp
+        Me.TextBox117.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.5R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.0R, Double)))
         '
         'TextBox119
         '
         Me.TextBox119.Name = "TextBox119"
-        sizeTemp = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.5R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.0R, Double)))
-        Me.TextBox119.Size = sizeTemp
+        Me.TextBox119.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.5R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.0R, Double)))
         '
         'TextBox121
         '
         Me.TextBox121.Name = "TextBox121"
-        sizeTemp = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.5R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.0R, Double)))
-        Me.TextBox121.Size = sizeTemp
+        Me.TextBox121.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.5R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.0R, Double)))
         '
         'TextBox123
         '
         Me.TextBox123.Name = "TextBox123"
-        sizeTemp = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.50000005960464478R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.0R, Double)))
-        Me.TextBox123.Size = sizeTemp
+        Me.TextBox123.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.50000005960464478R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.0R, Double)))
         '
         'TextBox127
         '
         Me.TextBox127.Name = "TextBox127"
-        sizeTemp = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.5R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.0R, Double)))
-        Me.TextBox127.Size = sizeTemp
+        Me.TextBox127.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.5R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.0R, Double)))
         '
         'TextBox129
         '
         Me.TextBox129.Name = "TextBox129"
-        sizeTemp = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.49999997019767761R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.0R, Double)))
-        Me.TextBox129.Size = sizeTemp
+        Me.TextBox129.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.49999997019767761R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.0R, Double)))
         '
         'TextBox131
         '
         Me.TextBox131.Name = "TextBox131"
-        sizeTemp = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.5R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.0R, Double)))
-        Me.TextBox131.Size = sizeTemp
+        Me.TextBox131.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.5R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.0R, Double)))
         '
         'TextBox155
         '
         Me.TextBox155.Name = "TextBox155"
-        sizeTemp = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.49999997019767761R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.0R, Double)))
-        Me.TextBox155.Size = sizeTemp
+        Me.TextBox155.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.49999997019767761R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.0R, Double)))
         '
         'TextBox157
         '
         Me.TextBox157.Name = "TextBox157"
-        sizeTemp = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.5R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.0R, Double)))
-        Me.TextBox157.Size = sizeTemp
+        Me.TextBox157.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.5R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.0R, Double)))
         '
         'TextBox180
         '
         Me.TextBox180.Name = "TextBox180"
-        sizeTemp = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(1.7214990854263306R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.0R, Double)))
-        Me.TextBox180.Size = sizeTemp
+        Me.TextBox180.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(1.7214990854263306R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.0R, Double)))
         '
         'TextBox139
         '
         Me.TextBox139.Name = "TextBox139"
-        sizeTemp = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.5R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.0R, Double)))
-        Me.TextBox139.Size = sizeTemp
+        Me.TextBox139.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.5R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.0R, Double)))
         '
         'TextBox141
         '
         Me.TextBox141.Name = "TextBox141"
-        sizeTemp = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.49999997019767761R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.0R, Double)))
-        Me.TextBox141.Size = sizeTemp
+        Me.TextBox141.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.49999997019767761R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.0R, Double)))
         '
         'TextBox143
         '
         Me.TextBox143.Name = "TextBox143"
-        sizeTemp = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(1.1840000152587891R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.0R, Double)))
-        Me.TextBox143.Size = sizeTemp
+        Me.TextBox143.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(1.1840000152587891R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.0R, Double)))
         '
         'ObjectDataSource1
         '
@@ -634,14 +607,12 @@ Partial Public Class Subreport_EB030
         itemsTemp(44) = Me.TextBox154
         itemsTemp(45) = Me.TextBox159
         Me.Table5.Items.AddRange(itemsTemp)
-        locationTemp = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.0R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(2.4601986408233643R, Double)))
-        Me.Table5.Location = locationTemp
+        Me.Table5.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.0R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(2.4601986408233643R, Double)))
         Me.Table5.Name = "Table5"
         TableGroup48.Groupings.Add(New Telerik.Reporting.Grouping(Nothing))
         TableGroup48.Name = "DetailGroup"
         Me.Table5.RowGroups.Add(TableGroup48)
-        sizeTemp = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Mm(CType(189.62911987304688R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.49999994039535522R, Double)))
-        Me.Table5.Size = sizeTemp
+        Me.Table5.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Mm(CType(189.62911987304688R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.49999994039535522R, Double)))
         Me.Table5.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.Table5.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.Table5.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
@@ -654,140 +625,117 @@ Partial Public Class Subreport_EB030
         'TextBox181
         '
         Me.TextBox181.Name = "TextBox181"
-        sizeTemp = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(5.8909525871276855R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.0R, Double)))
-        Me.TextBox181.Size = sizeTemp
+        Me.TextBox181.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(5.8909525871276855R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.0R, Double)))
         '
         'TextBox182
         '
         Me.TextBox182.Name = "TextBox182"
-        sizeTemp = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.71899998188018799R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.0R, Double)))
-        Me.TextBox182.Size = sizeTemp
+        Me.TextBox182.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.71899998188018799R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.0R, Double)))
         '
         'TextBox183
         '
         Me.TextBox183.Name = "TextBox183"
-        sizeTemp = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.49999997019767761R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.0R, Double)))
-        Me.TextBox183.Size = sizeTemp
+        Me.TextBox183.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.49999997019767761R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.0R, Double)))
         '
         'TextBox184
         '
         Me.TextBox184.Name = "TextBox184"
-        sizeTemp = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.50000005960464478R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.0R, Double)))
-        Me.TextBox184.Size = sizeTemp
+        Me.TextBox184.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.50000005960464478R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.0R, Double)))
         '
         'TextBox185
         '
         Me.TextBox185.Name = "TextBox185"
-        sizeTemp = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.5R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.0R, Double)))
-        Me.TextBox185.Size = sizeTemp
+        Me.TextBox185.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.5R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.0R, Double)))
         '
         'TextBox186
         '
         Me.TextBox186.Name = "TextBox186"
-        sizeTemp = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.5R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.0R, Double)))
-        Me.TextBox186.Size = sizeTemp
+        Me.TextBox186.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.5R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.0R, Double)))
         '
         'TextBox187
         '
         Me.TextBox187.Name = "TextBox187"
-        sizeTemp = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.50000005960464478R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.0R, Double)))
-        Me.TextBox187.Size = sizeTemp
+        Me.TextBox187.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.50000005960464478R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.0R, Double)))
         '
         'TextBox188
         '
         Me.TextBox188.Name = "TextBox188"
-        sizeTemp = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.49999997019767761R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.0R, Double)))
-        Me.TextBox188.Size = sizeTemp
+        Me.TextBox188.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.49999997019767761R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.0R, Double)))
         '
         'TextBox189
         '
         Me.TextBox189.Name = "TextBox189"
-        sizeTemp = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.49999997019767761R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.0R, Double)))
-        Me.TextBox189.Size = sizeTemp
+        Me.TextBox189.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.49999997019767761R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.0R, Double)))
         '
         'TextBox190
         '
         Me.TextBox190.Name = "TextBox190"
-        sizeTemp = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.49999997019767761R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.0R, Double)))
-        Me.TextBox190.Size = sizeTemp
+        Me.TextBox190.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.49999997019767761R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.0R, Double)))
         '
         'TextBox191
         '
         Me.TextBox191.Name = "TextBox191"
-        sizeTemp = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.5R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.0R, Double)))
-        Me.TextBox191.Size = sizeTemp
+        Me.TextBox191.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.5R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.0R, Double)))
         '
         'TextBox192
         '
         Me.TextBox192.Name = "TextBox192"
-        sizeTemp = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.5R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.0R, Double)))
-        Me.TextBox192.Size = sizeTemp
+        Me.TextBox192.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.5R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.0R, Double)))
         '
         'TextBox193
         '
         Me.TextBox193.Name = "TextBox193"
-        sizeTemp = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.5R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.0R, Double)))
-        Me.TextBox193.Size = sizeTemp
+        Me.TextBox193.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.5R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.0R, Double)))
         '
         'TextBox194
         '
         Me.TextBox194.Name = "TextBox194"
-        sizeTemp = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.50000005960464478R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.0R, Double)))
-        Me.TextBox194.Size = sizeTemp
+        Me.TextBox194.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.50000005960464478R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.0R, Double)))
         '
         'TextBox195
         '
         Me.TextBox195.Name = "TextBox195"
-        sizeTemp = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.5R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.0R, Double)))
-        Me.TextBox195.Size = sizeTemp
+        Me.TextBox195.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.5R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.0R, Double)))
         '
         'TextBox200
         '
         Me.TextBox200.Name = "TextBox200"
-        sizeTemp = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(1.6950397491455078R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.0R, Double)))
-        Me.TextBox200.Size = sizeTemp
+        Me.TextBox200.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(1.6950397491455078R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.0R, Double)))
         '
         'TextBox145
         '
         Me.TextBox145.Name = "TextBox145"
-        sizeTemp = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.49999997019767761R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.0R, Double)))
-        Me.TextBox145.Size = sizeTemp
+        Me.TextBox145.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.49999997019767761R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.0R, Double)))
         '
         'TextBox147
         '
         Me.TextBox147.Name = "TextBox147"
-        sizeTemp = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.49999997019767761R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.0R, Double)))
-        Me.TextBox147.Size = sizeTemp
+        Me.TextBox147.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.49999997019767761R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.0R, Double)))
         '
         'TextBox149
         '
         Me.TextBox149.Name = "TextBox149"
-        sizeTemp = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.5R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.0R, Double)))
-        Me.TextBox149.Size = sizeTemp
+        Me.TextBox149.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.5R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.0R, Double)))
         '
         'TextBox151
         '
         Me.TextBox151.Name = "TextBox151"
-        sizeTemp = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.5R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.0R, Double)))
-        Me.TextBox151.Size = sizeTemp
+        Me.TextBox151.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.5R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.0R, Double)))
         '
         'TextBox153
         '
         Me.TextBox153.Name = "TextBox153"
-        sizeTemp = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.5R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.0R, Double)))
-        Me.TextBox153.Size = sizeTemp
+        Me.TextBox153.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.5R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.0R, Double)))
         '
         'TextBox158
         '
         Me.TextBox158.Name = "TextBox158"
-        sizeTemp = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.49999997019767761R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.0R, Double)))
-        Me.TextBox158.Size = sizeTemp
+        Me.TextBox158.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.49999997019767761R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.0R, Double)))
         '
         'TextBox160
         '
         Me.TextBox160.Name = "TextBox160"
-        sizeTemp = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(1.1579166650772095R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.0R, Double)))
-        Me.TextBox160.Size = sizeTemp
+        Me.TextBox160.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(1.1579166650772095R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.0R, Double)))
         '
         'ReportHeaderSection1
         '
@@ -799,11 +747,9 @@ Partial Public Class Subreport_EB030
         '
         'txtTextBox40
         '
-        locationTemp = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.0R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.0R, Double)))
-        Me.txtTextBox40.Location = locationTemp
+        Me.txtTextBox40.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.0R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.0R, Double)))
         Me.txtTextBox40.Name = "txtTextBox40"
-        sizeTemp = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(18.999799728393555R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.74000000953674316R, Double)))
-        Me.txtTextBox40.Size = sizeTemp
+        Me.txtTextBox40.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(18.999799728393555R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.74000000953674316R, Double)))
         Me.txtTextBox40.Style.Font.Bold = True
         Me.txtTextBox40.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(CType(12.0R, Double))
         Me.txtTextBox40.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center

@@ -47,12 +47,6 @@ Partial Class Subreport_EB077
         Dim group101 As Telerik.Reporting.TableGroup = New Telerik.Reporting.TableGroup()
         Dim group102 As Telerik.Reporting.TableGroup = New Telerik.Reporting.TableGroup()
         Dim detailGroup1 As Telerik.Reporting.TableGroup = New Telerik.Reporting.TableGroup()
-        '*** Elemento(s) adicionados por Conversão de relatório :3
-        Dim sizeItem0 As Telerik.Reporting.Drawing.SizeU
-        Dim formatingItem0 As Telerik.Reporting.Drawing.FormattingRule()
-        Dim subItems0 As Telerik.Reporting.ReportItemBase()
-        Dim pointItem0 As Telerik.Reporting.Drawing.PointU
-        '*** Fim Conversão de relatório :3
 
         Me.TextBox162.Style.BorderStyle.Top = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox162.Style.BorderWidth.Left = Telerik.Reporting.Drawing.Unit.Point(1.0R)
@@ -68,9 +62,7 @@ Partial Class Subreport_EB077
         Me.TextBox10.KeepTogether = False
         Me.TextBox10.Multiline = False
         Me.TextBox10.Name = "TextBox10"
-        '*** Elemento(s) modificado(s) por Conversão de relatório :3
-        sizeItem0 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.46000000834465027R), Telerik.Reporting.Drawing.Unit.Cm(0.3999999761581421R))
-        Me.TextBox10.Size = sizeItem0
+        Me.TextBox10.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.46000000834465027R), Telerik.Reporting.Drawing.Unit.Cm(0.3999999761581421R))
         '*** Fim da conversão de relatório :3
         Me.TextBox10.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox10.Style.BorderColor.Default = System.Drawing.Color.Silver
@@ -91,9 +83,7 @@ Partial Class Subreport_EB077
         Me.TextBox14.KeepTogether = False
         Me.TextBox14.Multiline = False
         Me.TextBox14.Name = "TextBox14"
-        '*** Elemento(s) modificado(s) por Conversão de relatório :3
-        sizeItem0 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.46000000834465027R), Telerik.Reporting.Drawing.Unit.Cm(0.3999999761581421R))
-        Me.TextBox14.Size = sizeItem0
+        Me.TextBox14.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.46000000834465027R), Telerik.Reporting.Drawing.Unit.Cm(0.3999999761581421R))
         '*** Fim da conversão de relatório :3
         Me.TextBox14.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox14.Style.BorderColor.Default = System.Drawing.Color.Silver
@@ -114,9 +104,7 @@ Partial Class Subreport_EB077
         Me.TextBox16.KeepTogether = False
         Me.TextBox16.Multiline = False
         Me.TextBox16.Name = "TextBox16"
-        '*** Elemento(s) modificado(s) por Conversão de relatório :3
-        sizeItem0 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.46000000834465027R), Telerik.Reporting.Drawing.Unit.Cm(0.3999999761581421R))
-        Me.TextBox16.Size = sizeItem0
+        Me.TextBox16.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.46000000834465027R), Telerik.Reporting.Drawing.Unit.Cm(0.3999999761581421R))
         '*** Fim da conversão de relatório :3
         Me.TextBox16.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox16.Style.BorderColor.Default = System.Drawing.Color.Silver
@@ -137,9 +125,7 @@ Partial Class Subreport_EB077
         Me.TextBox18.KeepTogether = False
         Me.TextBox18.Multiline = False
         Me.TextBox18.Name = "TextBox18"
-        '*** Elemento(s) modificado(s) por Conversão de relatório :3
-        sizeItem0 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.46000000834465027R), Telerik.Reporting.Drawing.Unit.Cm(0.3999999761581421R))
-        Me.TextBox18.Size = sizeItem0
+        Me.TextBox18.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.46000000834465027R), Telerik.Reporting.Drawing.Unit.Cm(0.3999999761581421R))
         '*** Fim da conversão de relatório :3
         Me.TextBox18.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox18.Style.BorderColor.Default = System.Drawing.Color.Silver
@@ -160,9 +146,7 @@ Partial Class Subreport_EB077
         Me.TextBox31.KeepTogether = False
         Me.TextBox31.Multiline = False
         Me.TextBox31.Name = "TextBox31"
-        '*** Elemento(s) modificado(s) por Conversão de relatório :3
-        sizeItem0 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.46000000834465027R), Telerik.Reporting.Drawing.Unit.Cm(0.3999999761581421R))
-        Me.TextBox31.Size = sizeItem0
+        Me.TextBox31.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.46000000834465027R), Telerik.Reporting.Drawing.Unit.Cm(0.3999999761581421R))
         '*** Fim da conversão de relatório :3
         Me.TextBox31.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox31.Style.BorderColor.Default = System.Drawing.Color.Silver
@@ -183,9 +167,7 @@ Partial Class Subreport_EB077
         Me.TextBox9.KeepTogether = False
         Me.TextBox9.Multiline = False
         Me.TextBox9.Name = "TextBox9"
-        '*** Elemento(s) modificado(s) por Conversão de relatório :3
-        sizeItem0 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.46000000834465027R), Telerik.Reporting.Drawing.Unit.Cm(0.3999999761581421R))
-        Me.TextBox9.Size = sizeItem0
+        Me.TextBox9.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.46000000834465027R), Telerik.Reporting.Drawing.Unit.Cm(0.3999999761581421R))
         '*** Fim da conversão de relatório :3
         Me.TextBox9.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox9.Style.BorderColor.Default = System.Drawing.Color.Silver
@@ -476,9 +458,7 @@ Partial Class Subreport_EB077
         Me.Table2.ColumnHeadersPrintOnEveryPage = True
         Me.Table2.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.TextBox60, Me.TextBox61, Me.TextBox62, Me.TextBox63, Me.TextBox64, Me.TextBox65, Me.TextBox66, Me.TextBox67, Me.TextBox68, Me.TextBox69, Me.TextBox70, Me.TextBox71, Me.TextBox72, Me.TextBox73, Me.TextBox74, Me.TextBox75, Me.TextBox76, Me.TextBox77, Me.TextBox78, Me.TextBox79, Me.TextBox80, Me.TextBox81, Me.TextBox133, Me.TextBox138, Me.TextBox139, Me.TextBox140, Me.TextBox144, Me.TextBox147, Me.TextBox149, Me.TextBox150, Me.TextBox153, Me.TextBox170, Me.TextBox173, Me.TextBox176, Me.TextBox232, Me.TextBox239, Me.TextBox167, Me.TextBox233, Me.TextBox40, Me.TextBox42, Me.TextBox53, Me.TextBox89, Me.TextBox92, Me.TextBox98, Me.TextBox100, Me.TextBox178, Me.TextBox179, Me.txtDisc8, Me.TextBox180, Me.TextBox181, Me.TextBox182, Me.TextBox183, Me.TextBox164, Me.TextBox244, Me.txtDisc9, Me.TextBox186, Me.TextBox187, Me.TextBox188, Me.TextBox189, Me.TextBox29, Me.TextBox97, Me.txtDisc10, Me.TextBox192, Me.TextBox193, Me.TextBox194, Me.TextBox195, Me.TextBox52, Me.TextBox172, Me.txtDisc11, Me.TextBox198, Me.TextBox199, Me.TextBox200, Me.TextBox201, Me.TextBox88, Me.TextBox175, Me.txtDisc12, Me.TextBox203, Me.TextBox204, Me.TextBox206, Me.TextBox207, Me.TextBox90, Me.TextBox184, Me.txtDisc13, Me.TextBox209, Me.TextBox210, Me.TextBox211, Me.TextBox212, Me.TextBox95, Me.TextBox238, Me.txtDisc14, Me.TextBox215, Me.TextBox216, Me.TextBox217, Me.TextBox218, Me.TextBox99, Me.TextBox166, Me.TextBox248})
         Me.Table2.KeepTogether = False
-        '*** Elemento(s) modificado(s) por Conversão de relatório :3
-        pointItem0 = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0R), Telerik.Reporting.Drawing.Unit.Cm(0R))
-        Me.Table2.Location = pointItem0
+        Me.Table2.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0R), Telerik.Reporting.Drawing.Unit.Cm(0R))
         '*** Fim da conversão de relatório :3
         Me.Table2.Name = "Table2"
         detailGroup1.Groupings.Add(New Telerik.Reporting.Grouping(Nothing))
@@ -486,8 +466,7 @@ Partial Class Subreport_EB077
         Me.Table2.RowGroups.Add(detailGroup1)
         Me.Table2.RowHeadersPrintOnEveryPage = True
         '*** Elemento(s) modificado(s) por conversão de relatório :3
-        sizeItem0 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(27.70000457763672R), Telerik.Reporting.Drawing.Unit.Cm(1.299999713897705R))
-        Me.Table2.Size = sizeItem0
+        Me.Table2.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(27.70000457763672R), Telerik.Reporting.Drawing.Unit.Cm(1.299999713897705R))
         '
         'Table2.Style
         '
@@ -495,8 +474,7 @@ Partial Class Subreport_EB077
         Me.Table2.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.None
         Me.TextBox60.Name = "TextBox60"
         '*** Elemento(s) modificado(s) por conversão de relatório :3
-        sizeItem0 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(1R), Telerik.Reporting.Drawing.Unit.Cm(0.3999999463558197R))
-        Me.TextBox60.Size = sizeItem0
+        Me.TextBox60.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(1R), Telerik.Reporting.Drawing.Unit.Cm(0.3999999463558197R))
         '
         'TextBox60.Style
         '
@@ -515,8 +493,7 @@ Partial Class Subreport_EB077
         Me.TextBox61.Multiline = False
         Me.TextBox61.Name = "TextBox61"
         '*** Elemento(s) modificado(s) por conversão de relatório :3
-        sizeItem0 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(6.099999904632568R), Telerik.Reporting.Drawing.Unit.Cm(0.3999999463558197R))
-        Me.TextBox61.Size = sizeItem0
+        Me.TextBox61.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(6.099999904632568R), Telerik.Reporting.Drawing.Unit.Cm(0.3999999463558197R))
         '
         'TextBox61.Style
         '
@@ -534,8 +511,7 @@ Partial Class Subreport_EB077
         Me.TextBox61.Value = "= Fields.Nome"
         Me.TextBox62.Name = "TextBox62"
         '*** Elemento(s) modificado(s) por conversão de relatório :3
-        sizeItem0 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.4599999785423279R), Telerik.Reporting.Drawing.Unit.Cm(0.3999999463558197R))
-        Me.TextBox62.Size = sizeItem0
+        Me.TextBox62.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.4599999785423279R), Telerik.Reporting.Drawing.Unit.Cm(0.3999999463558197R))
         '
         'TextBox62.Style
         '
@@ -556,8 +532,7 @@ Partial Class Subreport_EB077
         Me.TextBox62.Value = "= Fields.FJ8"
         Me.TextBox63.Name = "TextBox63"
         '*** Elemento(s) modificado(s) por conversão de relatório :3
-        sizeItem0 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.46000000834465027R), Telerik.Reporting.Drawing.Unit.Cm(0.3999999463558197R))
-        Me.TextBox63.Size = sizeItem0
+        Me.TextBox63.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.46000000834465027R), Telerik.Reporting.Drawing.Unit.Cm(0.3999999463558197R))
         '
         'TextBox63.Style
         '

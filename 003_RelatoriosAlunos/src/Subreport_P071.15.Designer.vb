@@ -10,19 +10,15 @@ Partial Class Subreport_P071
     Private Sub InitializeComponentPart17()
         Dim group1 As Telerik.Reporting.Group = New Telerik.Reporting.Group()
         Dim styleRule1 As Telerik.Reporting.Drawing.StyleRule = New Telerik.Reporting.Drawing.StyleRule()
-        Dim sizeable1 As Telerik.Reporting.Drawing.SizeU
-        Dim pointable1 As Telerik.Reporting.Drawing.PointU
         Me.TextBox291.Style.Color = System.Drawing.Color.Black
         Me.TextBox291.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(8.0R)
         Me.TextBox291.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.TextBox291.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         Me.TextBox291.Value = "=VerificaSeEZero(Fields.FJ_15)"
         Me.TextBox292.Docking = Telerik.Reporting.DockingStyle.Left
-        pointable1 = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(34.400001525878906R), Telerik.Reporting.Drawing.Unit.Cm(0R))
-        Me.TextBox292.Location = pointable1
+        Me.TextBox292.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(34.400001525878906R), Telerik.Reporting.Drawing.Unit.Cm(0R))
         Me.TextBox292.Name = "TextBox292"
-        sizeable1 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.550000011920929R), Telerik.Reporting.Drawing.Unit.Cm(0.4675080478191376R))
-        Me.TextBox292.Size = sizeable1
+        Me.TextBox292.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.550000011920929R), Telerik.Reporting.Drawing.Unit.Cm(0.4675080478191376R))
         Me.TextBox292.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox292.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox292.Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.Solid
@@ -33,11 +29,9 @@ Partial Class Subreport_P071
         Me.TextBox292.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         Me.TextBox292.Value = "= VerificaSeEZero(Fields.FI_15)"
         Me.TextBox293.Docking = Telerik.Reporting.DockingStyle.Left
-        pointable1 = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(34.95000076293945R), Telerik.Reporting.Drawing.Unit.Cm(0R))
-        Me.TextBox293.Location = pointable1
+        Me.TextBox293.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(34.95000076293945R), Telerik.Reporting.Drawing.Unit.Cm(0R))
         Me.TextBox293.Name = "TextBox293"
-        sizeable1 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.8000000715255737R), Telerik.Reporting.Drawing.Unit.Cm(0.4675080478191376R))
-        Me.TextBox293.Size = sizeable1
+        Me.TextBox293.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.8000000715255737R), Telerik.Reporting.Drawing.Unit.Cm(0.4675080478191376R))
         Me.TextBox293.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox293.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox293.Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.Solid
@@ -49,11 +43,9 @@ Partial Class Subreport_P071
         Me.TextBox293.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         Me.TextBox293.Value = "= VerificaSeEZero(Fields.FT_15)"
         Me.TextBox294.Docking = Telerik.Reporting.DockingStyle.Left
-        pointable1 = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(35.75R), Telerik.Reporting.Drawing.Unit.Cm(0R))
-        Me.TextBox294.Location = pointable1
+        Me.TextBox294.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(35.75R), Telerik.Reporting.Drawing.Unit.Cm(0R))
         Me.TextBox294.Name = "TextBox294"
-        sizeable1 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.550000011920929R), Telerik.Reporting.Drawing.Unit.Cm(0.4675080478191376R))
-        Me.TextBox294.Size = sizeable1
+        Me.TextBox294.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.550000011920929R), Telerik.Reporting.Drawing.Unit.Cm(0.4675080478191376R))
         Me.TextBox294.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox294.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox294.Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.Solid
@@ -64,11 +56,9 @@ Partial Class Subreport_P071
         Me.TextBox294.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         Me.TextBox294.Value = "=Fields.T_FJ"
         Me.TextBox296.Docking = Telerik.Reporting.DockingStyle.Left
-        pointable1 = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(36.29999923706055R), Telerik.Reporting.Drawing.Unit.Cm(0R))
-        Me.TextBox296.Location = pointable1
+        Me.TextBox296.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(36.29999923706055R), Telerik.Reporting.Drawing.Unit.Cm(0R))
         Me.TextBox296.Name = "TextBox296"
-        sizeable1 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.550000011920929R), Telerik.Reporting.Drawing.Unit.Cm(0.4675080478191376R))
-        Me.TextBox296.Size = sizeable1
+        Me.TextBox296.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.550000011920929R), Telerik.Reporting.Drawing.Unit.Cm(0.4675080478191376R))
         Me.TextBox296.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox296.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox296.Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.Solid
@@ -79,11 +69,9 @@ Partial Class Subreport_P071
         Me.TextBox296.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         Me.TextBox296.Value = "=Fields.T_FI"
         Me.TextBox297.Docking = Telerik.Reporting.DockingStyle.Left
-        pointable1 = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(36.85000228881836R), Telerik.Reporting.Drawing.Unit.Cm(0R))
-        Me.TextBox297.Location = pointable1
+        Me.TextBox297.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(36.85000228881836R), Telerik.Reporting.Drawing.Unit.Cm(0R))
         Me.TextBox297.Name = "TextBox297"
-        sizeable1 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.8000000715255737R), Telerik.Reporting.Drawing.Unit.Cm(0.4675080478191376R))
-        Me.TextBox297.Size = sizeable1
+        Me.TextBox297.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.8000000715255737R), Telerik.Reporting.Drawing.Unit.Cm(0.4675080478191376R))
         Me.TextBox297.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox297.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox297.Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.Solid

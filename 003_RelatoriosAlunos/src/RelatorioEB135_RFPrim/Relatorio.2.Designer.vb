@@ -10,18 +10,13 @@ Partial Public Class Relatorio
         Dim FormattingRule64 As Telerik.Reporting.Drawing.FormattingRule = New Telerik.Reporting.Drawing.FormattingRule()
         Dim FormattingRule65 As Telerik.Reporting.Drawing.FormattingRule = New Telerik.Reporting.Drawing.FormattingRule()
         Dim FormattingRule66 As Telerik.Reporting.Drawing.FormattingRule = New Telerik.Reporting.Drawing.FormattingRule()
-        Dim sizeU24 As Telerik.Reporting.Drawing.SizeU
-        Dim items28 As Telerik.Reporting.ReportItemBase()
-        Dim pointU41 As Telerik.Reporting.Drawing.PointU
-        Dim formattingRuleArray5 As Telerik.Reporting.Drawing.FormattingRule()
         FormattingRule63.Filters.Add(New Telerik.Reporting.Filter("= RowNumber(""Table3"") % 2", Telerik.Reporting.FilterOperator.Equal, "0"))
         FormattingRule63.Style.Color = System.Drawing.Color.Navy
         FormattingRule64.Filters.Add(New Telerik.Reporting.Filter("= RowNumber(""Table3"")", Telerik.Reporting.FilterOperator.Equal, "1"))
         FormattingRule64.Style.BorderStyle.Top = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox80.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {FormattingRule63, FormattingRule64})
         Me.TextBox80.Name = "TextBox80"
-        sizeU24 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(2.9897913932800293R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox80.Size = sizeU24
+        Me.TextBox80.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(2.9897913932800293R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox80.Style.BorderColor.Default = System.Drawing.Color.Gainsboro
         Me.TextBox80.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
         Me.TextBox80.Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.Solid
@@ -31,8 +26,7 @@ Partial Public Class Relatorio
         Me.TextBox80.Value = "=Fields.Aluno"
         Me.TextBox82.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {FormattingRule63, FormattingRule64})
         Me.TextBox82.Name = "TextBox82"
-        sizeU24 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.7999994158744812R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox82.Size = sizeU24
+        Me.TextBox82.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.7999994158744812R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox82.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox82.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
         Me.TextBox82.Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.Solid
@@ -43,8 +37,7 @@ Partial Public Class Relatorio
         Me.TextBox82.Value = "=Fields.NotaDisc1"
         Me.TextBox84.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {FormattingRule63, FormattingRule64})
         Me.TextBox84.Name = "TextBox84"
-        sizeU24 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.7999994158744812R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox84.Size = sizeU24
+        Me.TextBox84.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.7999994158744812R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox84.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox84.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
         Me.TextBox84.Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.Solid
@@ -55,8 +48,7 @@ Partial Public Class Relatorio
         Me.TextBox84.Value = "=Fields.NotaDisc2"
         Me.TextBox86.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {FormattingRule63, FormattingRule64})
         Me.TextBox86.Name = "TextBox86"
-        sizeU24 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.7999994158744812R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox86.Size = sizeU24
+        Me.TextBox86.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.7999994158744812R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox86.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox86.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
         Me.TextBox86.Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.Solid
@@ -68,8 +60,7 @@ Partial Public Class Relatorio
         Me.TextBox86.Value = "=Fields.NotaDisc3"
         Me.TextBox88.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {FormattingRule63, FormattingRule64})
         Me.TextBox88.Name = "TextBox88"
-        sizeU24 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.7999994158744812R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox88.Size = sizeU24
+        Me.TextBox88.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.7999994158744812R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox88.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox88.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
         Me.TextBox88.Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.Solid
@@ -81,8 +72,7 @@ Partial Public Class Relatorio
         Me.TextBox88.Value = "=Fields.NotaDisc4"
         Me.TextBox90.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {FormattingRule63, FormattingRule64})
         Me.TextBox90.Name = "TextBox90"
-        sizeU24 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.7999994158744812R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox90.Size = sizeU24
+        Me.TextBox90.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.7999994158744812R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox90.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox90.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
         Me.TextBox90.Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.Solid
@@ -94,8 +84,7 @@ Partial Public Class Relatorio
         Me.TextBox90.Value = "=Fields.NotaDisc5"
         Me.TextBox92.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {FormattingRule63, FormattingRule64})
         Me.TextBox92.Name = "TextBox92"
-        sizeU24 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.7999994158744812R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox92.Size = sizeU24
+        Me.TextBox92.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.7999994158744812R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox92.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox92.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
         Me.TextBox92.Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.Solid
@@ -107,8 +96,7 @@ Partial Public Class Relatorio
         Me.TextBox92.Value = "=Fields.NotaDisc6"
         Me.TextBox94.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {FormattingRule63, FormattingRule64})
         Me.TextBox94.Name = "TextBox94"
-        sizeU24 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.7999994158744812R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox94.Size = sizeU24
+        Me.TextBox94.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.7999994158744812R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox94.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox94.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
         Me.TextBox94.Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.Solid
@@ -120,8 +108,7 @@ Partial Public Class Relatorio
         Me.TextBox94.Value = "=Fields.NotaDisc7"
         Me.TextBox96.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {FormattingRule63, FormattingRule64})
         Me.TextBox96.Name = "TextBox96"
-        sizeU24 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.7999994158744812R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox96.Size = sizeU24
+        Me.TextBox96.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.7999994158744812R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox96.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox96.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
         Me.TextBox96.Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.Solid
@@ -133,8 +120,7 @@ Partial Public Class Relatorio
         Me.TextBox96.Value = "=Fields.NotaDisc8"
         Me.TextBox98.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {FormattingRule63, FormattingRule64})
         Me.TextBox98.Name = "TextBox98"
-        sizeU24 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.7999994158744812R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox98.Size = sizeU24
+        Me.TextBox98.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.7999994158744812R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox98.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox98.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
         Me.TextBox98.Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.Solid
@@ -146,8 +132,7 @@ Partial Public Class Relatorio
         Me.TextBox98.Value = "=Fields.NotaDisc9"
         Me.TextBox100.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {FormattingRule63, FormattingRule64})
         Me.TextBox100.Name = "TextBox100"
-        sizeU24 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.7999994158744812R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox100.Size = sizeU24
+        Me.TextBox100.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.7999994158744812R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox100.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox100.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
         Me.TextBox100.Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.Solid
@@ -159,8 +144,7 @@ Partial Public Class Relatorio
         Me.TextBox100.Value = "=Fields.NotaDisc10"
         Me.TextBox102.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {FormattingRule63, FormattingRule64})
         Me.TextBox102.Name = "TextBox102"
-        sizeU24 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.7999994158744812R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox102.Size = sizeU24
+        Me.TextBox102.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.7999994158744812R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox102.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox102.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
         Me.TextBox102.Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.Solid
@@ -172,8 +156,7 @@ Partial Public Class Relatorio
         Me.TextBox102.Value = "=Fields.NotaDisc11"
         Me.TextBox104.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {FormattingRule63, FormattingRule64})
         Me.TextBox104.Name = "TextBox104"
-        sizeU24 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.7999994158744812R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox104.Size = sizeU24
+        Me.TextBox104.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.7999994158744812R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox104.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox104.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
         Me.TextBox104.Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.Solid
@@ -185,8 +168,7 @@ Partial Public Class Relatorio
         Me.TextBox104.Value = "=Fields.NotaDisc12"
         Me.TextBox106.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {FormattingRule63, FormattingRule64})
         Me.TextBox106.Name = "TextBox106"
-        sizeU24 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.7999994158744812R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox106.Size = sizeU24
+        Me.TextBox106.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.7999994158744812R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox106.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox106.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
         Me.TextBox106.Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.Solid
@@ -198,8 +180,7 @@ Partial Public Class Relatorio
         Me.TextBox106.Value = "=Fields.NotaDisc13"
         Me.TextBox108.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {FormattingRule63, FormattingRule64})
         Me.TextBox108.Name = "TextBox108"
-        sizeU24 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.7999994158744812R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox108.Size = sizeU24
+        Me.TextBox108.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.7999994158744812R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox108.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox108.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
         Me.TextBox108.Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.Solid
@@ -211,8 +192,7 @@ Partial Public Class Relatorio
         Me.TextBox108.Value = "=Fields.NotaDisc14"
         Me.TextBox110.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {FormattingRule63, FormattingRule64})
         Me.TextBox110.Name = "TextBox110"
-        sizeU24 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.7999994158744812R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox110.Size = sizeU24
+        Me.TextBox110.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.7999994158744812R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox110.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox110.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
         Me.TextBox110.Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.Solid
@@ -224,8 +204,7 @@ Partial Public Class Relatorio
         Me.TextBox110.Value = "=Fields.NotaDisc15"
         Me.TextBox112.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {FormattingRule63, FormattingRule64})
         Me.TextBox112.Name = "TextBox112"
-        sizeU24 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.7999994158744812R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox112.Size = sizeU24
+        Me.TextBox112.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.7999994158744812R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox112.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox112.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
         Me.TextBox112.Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.Solid
@@ -237,8 +216,7 @@ Partial Public Class Relatorio
         Me.TextBox112.Value = "=Fields.NotaDisc16"
         Me.TextBox114.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {FormattingRule63, FormattingRule64})
         Me.TextBox114.Name = "TextBox114"
-        sizeU24 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.7999994158744812R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox114.Size = sizeU24
+        Me.TextBox114.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.7999994158744812R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox114.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox114.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
         Me.TextBox114.Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.Solid
@@ -250,8 +228,7 @@ Partial Public Class Relatorio
         Me.TextBox114.Value = "=Fields.NotaDisc17"
         Me.TextBox116.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {FormattingRule63, FormattingRule64})
         Me.TextBox116.Name = "TextBox116"
-        sizeU24 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.7999994158744812R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox116.Size = sizeU24
+        Me.TextBox116.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.7999994158744812R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox116.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox116.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
         Me.TextBox116.Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.Solid
@@ -267,8 +244,7 @@ Partial Public Class Relatorio
         FormattingRule66.Style.BorderStyle.Top = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox118.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {FormattingRule65, FormattingRule66})
         Me.TextBox118.Name = "TextBox118"
-        sizeU24 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.7999994158744812R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox118.Size = sizeU24
+        Me.TextBox118.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.7999994158744812R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox118.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox118.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
         Me.TextBox118.Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.Solid
@@ -280,8 +256,7 @@ Partial Public Class Relatorio
         Me.TextBox118.Value = "=Fields.NumNegativas"
         Me.TextBox120.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {FormattingRule65, FormattingRule66})
         Me.TextBox120.Name = "TextBox120"
-        sizeU24 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.7999994158744812R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox120.Size = sizeU24
+        Me.TextBox120.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.7999994158744812R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox120.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox120.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
         Me.TextBox120.Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.Solid
@@ -291,173 +266,138 @@ Partial Public Class Relatorio
         Me.TextBox120.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         Me.TextBox120.StyleName = ""
         Me.TextBox120.Value = "=Fields.Faltas"
-        pointU41 = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0R), Telerik.Reporting.Drawing.Unit.Cm(4.222984790802002R))
-        Me.TextBox121.Location = pointU41
+        Me.TextBox121.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0R), Telerik.Reporting.Drawing.Unit.Cm(4.222984790802002R))
         Me.TextBox121.Name = "TextBox121"
-        sizeU24 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(1.9454511404037476R), Telerik.Reporting.Drawing.Unit.Cm(0.4000014066696167R))
-        Me.TextBox121.Size = sizeU24
+        Me.TextBox121.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(1.9454511404037476R), Telerik.Reporting.Drawing.Unit.Cm(0.4000014066696167R))
         Me.TextBox121.Style.Color = System.Drawing.Color.Gray
         Me.TextBox121.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(8R)
         Me.TextBox121.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Left
         Me.TextBox121.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         Me.TextBox121.Value = "Nº alunos - {Fields.NumAlunos}"
-        pointU41 = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(1.9456511735916138R), Telerik.Reporting.Drawing.Unit.Cm(4.2229814529418945R))
-        Me.TextBox122.Location = pointU41
+        Me.TextBox122.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(1.9456511735916138R), Telerik.Reporting.Drawing.Unit.Cm(4.2229814529418945R))
         Me.TextBox122.Name = "TextBox122"
-        sizeU24 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(2.510098457336426R), Telerik.Reporting.Drawing.Unit.Cm(0.4000014066696167R))
-        Me.TextBox122.Size = sizeU24
+        Me.TextBox122.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(2.510098457336426R), Telerik.Reporting.Drawing.Unit.Cm(0.4000014066696167R))
         Me.TextBox122.Style.Color = System.Drawing.Color.Gray
         Me.TextBox122.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(8R)
         Me.TextBox122.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         Me.TextBox122.Value = "= Fields.AlunosGenero"
-        items28 = New Telerik.Reporting.ReportItemBase() {Me.TextBox123, Me.TextBox124, Me.TextBox125, Me.TextBox126, Me.TextBox129, Me.TextBox132, Me.TextBox135, Me.TextBox138, Me.TextBox141, Me.TextBox144, Me.Panel10, Me.TextBox147, Me.TextBox150, Me.Panel11, Me.TextBox171, Me.TextBox172, Me.TextBox173, Me.TextBox174, Me.TextBox175, Me.TextBox176, Me.TextBox177, Me.TextBox178, Me.TextBox179}
-        Me.Panel9.Items.AddRange(items28)
-        pointU41 = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0R), Telerik.Reporting.Drawing.Unit.Cm(4.922713279724121R))
-        Me.Panel9.Location = pointU41
+        Me.Panel9.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.TextBox123, Me.TextBox124, Me.TextBox125, Me.TextBox126, Me.TextBox129, Me.TextBox132, Me.TextBox135, Me.TextBox138, Me.TextBox141, Me.TextBox144, Me.Panel10, Me.TextBox147, Me.TextBox150, Me.Panel11, Me.TextBox171, Me.TextBox172, Me.TextBox173, Me.TextBox174, Me.TextBox175, Me.TextBox176, Me.TextBox177, Me.TextBox178, Me.TextBox179})
+        Me.Panel9.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0R), Telerik.Reporting.Drawing.Unit.Cm(4.922713279724121R))
         Me.Panel9.Name = "Panel9"
-        sizeU24 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(17.399999618530273R), Telerik.Reporting.Drawing.Unit.Cm(1.5105557441711426R))
-        Me.Panel9.Size = sizeU24
-        pointU41 = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0.3687498867511749R), Telerik.Reporting.Drawing.Unit.Cm(9.904649050440639E-05R))
-        Me.TextBox123.Location = pointU41
+        Me.Panel9.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(17.399999618530273R), Telerik.Reporting.Drawing.Unit.Cm(1.5105557441711426R))
+        Me.TextBox123.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0.3687498867511749R), Telerik.Reporting.Drawing.Unit.Cm(9.904649050440639E-05R))
         Me.TextBox123.Name = "TextBox123"
-        sizeU24 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(2.6208407878875732R), Telerik.Reporting.Drawing.Unit.Cm(0.4105542004108429R))
-        Me.TextBox123.Size = sizeU24
+        Me.TextBox123.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(2.6208407878875732R), Telerik.Reporting.Drawing.Unit.Cm(0.4105542004108429R))
         Me.TextBox123.Style.BorderColor.Default = System.Drawing.Color.Gray
         Me.TextBox123.Style.Color = System.Drawing.Color.Gray
         Me.TextBox123.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(8R)
         Me.TextBox123.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.TextBox123.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         Me.TextBox123.Value = "% Sucesso Turma"
-        pointU41 = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0.3687498867511749R), Telerik.Reporting.Drawing.Unit.Cm(0.5190940499305725R))
-        Me.TextBox124.Location = pointU41
+        Me.TextBox124.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0.3687498867511749R), Telerik.Reporting.Drawing.Unit.Cm(0.5190940499305725R))
         Me.TextBox124.Name = "TextBox124"
-        sizeU24 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(2.6208407878875732R), Telerik.Reporting.Drawing.Unit.Cm(0.4105542004108429R))
-        Me.TextBox124.Size = sizeU24
+        Me.TextBox124.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(2.6208407878875732R), Telerik.Reporting.Drawing.Unit.Cm(0.4105542004108429R))
         Me.TextBox124.Style.BorderColor.Default = System.Drawing.Color.Gray
         Me.TextBox124.Style.Color = System.Drawing.Color.Gray
         Me.TextBox124.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(8R)
         Me.TextBox124.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.TextBox124.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         Me.TextBox124.Value = "% Sucesso Ano"
-        pointU41 = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0.3687499463558197R), Telerik.Reporting.Drawing.Unit.Cm(0.9999023079872131R))
-        Me.TextBox125.Location = pointU41
+        Me.TextBox125.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0.3687499463558197R), Telerik.Reporting.Drawing.Unit.Cm(0.9999023079872131R))
         Me.TextBox125.Name = "TextBox125"
-        sizeU24 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(2.620840311050415R), Telerik.Reporting.Drawing.Unit.Cm(0.4163828194141388R))
-        Me.TextBox125.Size = sizeU24
+        Me.TextBox125.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(2.620840311050415R), Telerik.Reporting.Drawing.Unit.Cm(0.4163828194141388R))
         Me.TextBox125.Style.BorderColor.Default = System.Drawing.Color.Gray
         Me.TextBox125.Style.Color = System.Drawing.Color.Gray
         Me.TextBox125.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(8R)
         Me.TextBox125.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.TextBox125.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         Me.TextBox125.Value = "Desvio"
-        pointU41 = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(2.98979115486145R), Telerik.Reporting.Drawing.Unit.Cm(9.904649050440639E-05R))
-        Me.TextBox126.Location = pointU41
+        Me.TextBox126.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(2.98979115486145R), Telerik.Reporting.Drawing.Unit.Cm(9.904649050440639E-05R))
         Me.TextBox126.Name = "TextBox126"
-        sizeU24 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.7999985814094543R), Telerik.Reporting.Drawing.Unit.Cm(0.41055455803871155R))
-        Me.TextBox126.Size = sizeU24
+        Me.TextBox126.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.7999985814094543R), Telerik.Reporting.Drawing.Unit.Cm(0.41055455803871155R))
         Me.TextBox126.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox126.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox126.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(8R)
         Me.TextBox126.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.TextBox126.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         Me.TextBox126.Value = "=Fields.DistribAvaliacoesPAluno_MT1"
-        pointU41 = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(3.7899909019470215R), Telerik.Reporting.Drawing.Unit.Cm(0R))
-        Me.TextBox129.Location = pointU41
+        Me.TextBox129.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(3.7899909019470215R), Telerik.Reporting.Drawing.Unit.Cm(0R))
         Me.TextBox129.Name = "TextBox129"
-        sizeU24 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.7999994158744812R), Telerik.Reporting.Drawing.Unit.Cm(0.41055455803871155R))
-        Me.TextBox129.Size = sizeU24
+        Me.TextBox129.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.7999994158744812R), Telerik.Reporting.Drawing.Unit.Cm(0.41055455803871155R))
         Me.TextBox129.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox129.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox129.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(8R)
         Me.TextBox129.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.TextBox129.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         Me.TextBox129.Value = "= Fields.DistribAvaliacoesPAluno_MT2"
-        pointU41 = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(4.590190887451172R), Telerik.Reporting.Drawing.Unit.Cm(0.00010012308484874666R))
-        Me.TextBox132.Location = pointU41
+        Me.TextBox132.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(4.590190887451172R), Telerik.Reporting.Drawing.Unit.Cm(0.00010012308484874666R))
         Me.TextBox132.Name = "TextBox132"
-        sizeU24 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.7999994158744812R), Telerik.Reporting.Drawing.Unit.Cm(0.41055455803871155R))
-        Me.TextBox132.Size = sizeU24
+        Me.TextBox132.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.7999994158744812R), Telerik.Reporting.Drawing.Unit.Cm(0.41055455803871155R))
         Me.TextBox132.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox132.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox132.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(8R)
         Me.TextBox132.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.TextBox132.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         Me.TextBox132.Value = "= Fields.DistribAvaliacoesPAluno_MT3"
-        pointU41 = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(5.390389919281006R), Telerik.Reporting.Drawing.Unit.Cm(0.00010119967919308692R))
-        Me.TextBox135.Location = pointU41
+        Me.TextBox135.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(5.390389919281006R), Telerik.Reporting.Drawing.Unit.Cm(0.00010119967919308692R))
         Me.TextBox135.Name = "TextBox135"
-        sizeU24 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.7993983030319214R), Telerik.Reporting.Drawing.Unit.Cm(0.41055455803871155R))
-        Me.TextBox135.Size = sizeU24
+        Me.TextBox135.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.7993983030319214R), Telerik.Reporting.Drawing.Unit.Cm(0.41055455803871155R))
         Me.TextBox135.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox135.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox135.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(8R)
         Me.TextBox135.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.TextBox135.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         Me.TextBox135.Value = "= Fields.DistribAvaliacoesPAluno_MT4"
-        pointU41 = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(6.1903910636901855R), Telerik.Reporting.Drawing.Unit.Cm(0.00010173797636525705R))
-        Me.TextBox138.Location = pointU41
+        Me.TextBox138.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(6.1903910636901855R), Telerik.Reporting.Drawing.Unit.Cm(0.00010173797636525705R))
         Me.TextBox138.Name = "TextBox138"
-        sizeU24 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.7993983030319214R), Telerik.Reporting.Drawing.Unit.Cm(0.41055455803871155R))
-        Me.TextBox138.Size = sizeU24
+        Me.TextBox138.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.7993983030319214R), Telerik.Reporting.Drawing.Unit.Cm(0.41055455803871155R))
         Me.TextBox138.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox138.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox138.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(8R)
         Me.TextBox138.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.TextBox138.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         Me.TextBox138.Value = "= Fields.DistribAvaliacoesPAluno_MT5"
-        pointU41 = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(6.989788055419922R), Telerik.Reporting.Drawing.Unit.Cm(0R))
-        Me.TextBox141.Location = pointU41
+        Me.TextBox141.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(6.989788055419922R), Telerik.Reporting.Drawing.Unit.Cm(0R))
         Me.TextBox141.Name = "TextBox141"
-        sizeU24 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.7993983030319214R), Telerik.Reporting.Drawing.Unit.Cm(0.41055455803871155R))
-        Me.TextBox141.Size = sizeU24
+        Me.TextBox141.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.7993983030319214R), Telerik.Reporting.Drawing.Unit.Cm(0.41055455803871155R))
         Me.TextBox141.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox141.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox141.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(8R)
         Me.TextBox141.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.TextBox141.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         Me.TextBox141.Value = "= Fields.DistribAvaliacoesPAluno_MT6"
-        pointU41 = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(7.790389537811279R), Telerik.Reporting.Drawing.Unit.Cm(0.00010119967919308692R))
-        Me.TextBox144.Location = pointU41
+        Me.TextBox144.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(7.790389537811279R), Telerik.Reporting.Drawing.Unit.Cm(0.00010119967919308692R))
         Me.TextBox144.Name = "TextBox144"
-        sizeU24 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.7993983030319214R), Telerik.Reporting.Drawing.Unit.Cm(0.41055455803871155R))
-        Me.TextBox144.Size = sizeU24
+        Me.TextBox144.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.7993983030319214R), Telerik.Reporting.Drawing.Unit.Cm(0.41055455803871155R))
         Me.TextBox144.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox144.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox144.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(8R)
         Me.TextBox144.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.TextBox144.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         Me.TextBox144.Value = "= Fields.DistribAvaliacoesPAluno_MT7"
-        items28 = New Telerik.Reporting.ReportItemBase() {Me.TextBox143, Me.TextBox140, Me.TextBox137, Me.TextBox134, Me.TextBox131, Me.TextBox128, Me.TextBox146, Me.TextBox151, Me.TextBox152, Me.TextBox153, Me.TextBox154, Me.TextBox155, Me.TextBox156, Me.TextBox157, Me.TextBox158, Me.TextBox159, Me.TextBox160, Me.TextBox161}
-        Me.Panel10.Items.AddRange(items28)
-        pointU41 = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(2.989790439605713R), Telerik.Reporting.Drawing.Unit.Cm(1.0057309865951538R))
-        Me.Panel10.Location = pointU41
+        Me.Panel10.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.TextBox143, Me.TextBox140, Me.TextBox137, Me.TextBox134, Me.TextBox131, Me.TextBox128, Me.TextBox146, Me.TextBox151, Me.TextBox152, Me.TextBox153, Me.TextBox154, Me.TextBox155, Me.TextBox156, Me.TextBox157, Me.TextBox158, Me.TextBox159, Me.TextBox160, Me.TextBox161})
+        Me.Panel10.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(2.989790439605713R), Telerik.Reporting.Drawing.Unit.Cm(1.0057309865951538R))
         Me.Panel10.Name = "Panel10"
-        sizeU24 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(14.399991989135742R), Telerik.Reporting.Drawing.Unit.Cm(0.4105541706085205R))
-        Me.Panel10.Size = sizeU24
-        pointU41 = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(4.001157283782959R), Telerik.Reporting.Drawing.Unit.Cm(0.00010012308484874666R))
-        Me.TextBox143.Location = pointU41
+        Me.Panel10.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(14.399991989135742R), Telerik.Reporting.Drawing.Unit.Cm(0.4105541706085205R))
+        Me.TextBox143.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(4.001157283782959R), Telerik.Reporting.Drawing.Unit.Cm(0.00010012308484874666R))
         Me.TextBox143.Name = "TextBox143"
-        sizeU24 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.798238217830658R), Telerik.Reporting.Drawing.Unit.Cm(0.41055455803871155R))
-        Me.TextBox143.Size = sizeU24
+        Me.TextBox143.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.798238217830658R), Telerik.Reporting.Drawing.Unit.Cm(0.41055455803871155R))
         Me.TextBox143.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox143.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox143.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(8R)
         Me.TextBox143.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.TextBox143.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         Me.TextBox143.Value = "= Fields.DistribAvaliacoesPAluno_D6"
-        pointU41 = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(3.208008050918579R), Telerik.Reporting.Drawing.Unit.Cm(0R))
-        Me.TextBox140.Location = pointU41
+        Me.TextBox140.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(3.208008050918579R), Telerik.Reporting.Drawing.Unit.Cm(0R))
         Me.TextBox140.Name = "TextBox140"
-        sizeU24 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.7925915122032166R), Telerik.Reporting.Drawing.Unit.Cm(0.41055455803871155R))
-        Me.TextBox140.Size = sizeU24
+        Me.TextBox140.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.7925915122032166R), Telerik.Reporting.Drawing.Unit.Cm(0.41055455803871155R))
         Me.TextBox140.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox140.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox140.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(8R)
         Me.TextBox140.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.TextBox140.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         Me.TextBox140.Value = "= Fields.DistribAvaliacoesPAluno_D5"
-        pointU41 = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(2.407809019088745R), Telerik.Reporting.Drawing.Unit.Cm(0.00010012308484874666R))
-        Me.TextBox137.Location = pointU41
+        Me.TextBox137.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(2.407809019088745R), Telerik.Reporting.Drawing.Unit.Cm(0.00010012308484874666R))
         Me.TextBox137.Name = "TextBox137"
         End Sub
     End Class

@@ -3,14 +3,12 @@ Partial Public Class Relatorio
     Inherits Telerik.Reporting.Report
     Private Sub InitializeComponentPart5()
         Dim formattingRule3 As Telerik.Reporting.Drawing.FormattingRule = New Telerik.Reporting.Drawing.FormattingRule()
-        Dim sizeU15 As Telerik.Reporting.Drawing.SizeU
         formattingRule3.Filters.Add(New Telerik.Reporting.Filter("= ReportItem.parent.parent.DataObject.ComSombreado", Telerik.Reporting.FilterOperator.Equal, "true"))
         formattingRule3.Filters.Add(New Telerik.Reporting.Filter("= RowNumber() % 2", Telerik.Reporting.FilterOperator.Equal, "0"))
         formattingRule3.Style.BackgroundColor = System.Drawing.Color.LightGray
         Me.TextBox138.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule3})
         Me.TextBox138.Name = "TextBox138"
-        sizeU15 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(1.0807636976242065R), Telerik.Reporting.Drawing.Unit.Cm(0.39999994635581967R))
-        Me.TextBox138.Size = sizeU15
+        Me.TextBox138.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(1.0807636976242065R), Telerik.Reporting.Drawing.Unit.Cm(0.39999994635581967R))
         Me.TextBox138.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox138.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox138.Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.Dotted
@@ -23,8 +21,7 @@ Partial Public Class Relatorio
         Me.TextBox138.Value = "=Fields.NMatricula"
         Me.TextBox140.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule3})
         Me.TextBox140.Name = "TextBox140"
-        sizeU15 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(5.577182769775391R), Telerik.Reporting.Drawing.Unit.Cm(0.39999994635581967R))
-        Me.TextBox140.Size = sizeU15
+        Me.TextBox140.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(5.577182769775391R), Telerik.Reporting.Drawing.Unit.Cm(0.39999994635581967R))
         Me.TextBox140.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox140.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox140.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Solid
@@ -35,8 +32,7 @@ Partial Public Class Relatorio
         Me.TextBox140.Value = "=Fields.Nome"
         Me.TextBox155.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule3})
         Me.TextBox155.Name = "TextBox155"
-        sizeU15 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.4002830684185028R), Telerik.Reporting.Drawing.Unit.Cm(0.39999991655349731R))
-        Me.TextBox155.Size = sizeU15
+        Me.TextBox155.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.4002830684185028R), Telerik.Reporting.Drawing.Unit.Cm(0.39999991655349731R))
         Me.TextBox155.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox155.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox155.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Solid
@@ -50,8 +46,7 @@ Partial Public Class Relatorio
         Me.TextBox155.Value = "= Fields.AV1"
         Me.TextBox126.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule3})
         Me.TextBox126.Name = "TextBox126"
-        sizeU15 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.4002830684185028R), Telerik.Reporting.Drawing.Unit.Cm(0.39999991655349731R))
-        Me.TextBox126.Size = sizeU15
+        Me.TextBox126.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.4002830684185028R), Telerik.Reporting.Drawing.Unit.Cm(0.39999991655349731R))
         Me.TextBox126.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox126.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox126.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
@@ -68,8 +63,7 @@ Partial Public Class Relatorio
         Me.TextBox126.Value = "= Fields.FJ1"
         Me.TextBox125.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule3})
         Me.TextBox125.Name = "TextBox125"
-        sizeU15 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.4002830684185028R), Telerik.Reporting.Drawing.Unit.Cm(0.39999991655349731R))
-        Me.TextBox125.Size = sizeU15
+        Me.TextBox125.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.4002830684185028R), Telerik.Reporting.Drawing.Unit.Cm(0.39999991655349731R))
         Me.TextBox125.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox125.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox125.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
@@ -86,8 +80,7 @@ Partial Public Class Relatorio
         Me.TextBox125.Value = "= Fields.FI1"
         Me.TextBox124.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule3})
         Me.TextBox124.Name = "TextBox124"
-        sizeU15 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.4002830684185028R), Telerik.Reporting.Drawing.Unit.Cm(0.39999991655349731R))
-        Me.TextBox124.Size = sizeU15
+        Me.TextBox124.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.4002830684185028R), Telerik.Reporting.Drawing.Unit.Cm(0.39999991655349731R))
         Me.TextBox124.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox124.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox124.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
@@ -104,8 +97,7 @@ Partial Public Class Relatorio
         Me.TextBox124.Value = "= Fields.CF1"
         Me.TextBox123.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule3})
         Me.TextBox123.Name = "TextBox123"
-        sizeU15 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.4002830684185028R), Telerik.Reporting.Drawing.Unit.Cm(0.39999991655349731R))
-        Me.TextBox123.Size = sizeU15
+        Me.TextBox123.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.4002830684185028R), Telerik.Reporting.Drawing.Unit.Cm(0.39999991655349731R))
         Me.TextBox123.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox123.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox123.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
@@ -122,8 +114,7 @@ Partial Public Class Relatorio
         Me.TextBox123.Value = "= Fields.CIF1"
         Me.TextBox113.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule3})
         Me.TextBox113.Name = "TextBox113"
-        sizeU15 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.4002830684185028R), Telerik.Reporting.Drawing.Unit.Cm(0.39999991655349731R))
-        Me.TextBox113.Size = sizeU15
+        Me.TextBox113.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.4002830684185028R), Telerik.Reporting.Drawing.Unit.Cm(0.39999991655349731R))
         Me.TextBox113.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox113.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox113.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
@@ -140,8 +131,7 @@ Partial Public Class Relatorio
         Me.TextBox113.Value = "= Fields.FJ2"
         Me.TextBox114.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule3})
         Me.TextBox114.Name = "TextBox114"
-        sizeU15 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.4002830684185028R), Telerik.Reporting.Drawing.Unit.Cm(0.39999991655349731R))
-        Me.TextBox114.Size = sizeU15
+        Me.TextBox114.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.4002830684185028R), Telerik.Reporting.Drawing.Unit.Cm(0.39999991655349731R))
         Me.TextBox114.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox114.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox114.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
@@ -158,8 +148,7 @@ Partial Public Class Relatorio
         Me.TextBox114.Value = "= Fields.FI2"
         Me.TextBox115.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule3})
         Me.TextBox115.Name = "TextBox115"
-        sizeU15 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.4002830684185028R), Telerik.Reporting.Drawing.Unit.Cm(0.39999991655349731R))
-        Me.TextBox115.Size = sizeU15
+        Me.TextBox115.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.4002830684185028R), Telerik.Reporting.Drawing.Unit.Cm(0.39999991655349731R))
         Me.TextBox115.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox115.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox115.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
@@ -176,8 +165,7 @@ Partial Public Class Relatorio
         Me.TextBox115.Value = "= Fields.CF2"
         Me.TextBox116.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule3})
         Me.TextBox116.Name = "TextBox116"
-        sizeU15 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.4002830684185028R), Telerik.Reporting.Drawing.Unit.Cm(0.39999991655349731R))
-        Me.TextBox116.Size = sizeU15
+        Me.TextBox116.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.4002830684185028R), Telerik.Reporting.Drawing.Unit.Cm(0.39999991655349731R))
         Me.TextBox116.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox116.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox116.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
@@ -194,8 +182,7 @@ Partial Public Class Relatorio
         Me.TextBox116.Value = "= Fields.CIF2"
         Me.TextBox118.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule3})
         Me.TextBox118.Name = "TextBox118"
-        sizeU15 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.4002830684185028R), Telerik.Reporting.Drawing.Unit.Cm(0.39999991655349731R))
-        Me.TextBox118.Size = sizeU15
+        Me.TextBox118.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.4002830684185028R), Telerik.Reporting.Drawing.Unit.Cm(0.39999991655349731R))
         Me.TextBox118.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox118.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox118.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
@@ -212,8 +199,7 @@ Partial Public Class Relatorio
         Me.TextBox118.Value = "= Fields.AV2"
         Me.TextBox163.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule3})
         Me.TextBox163.Name = "TextBox163"
-        sizeU15 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.4002830684185028R), Telerik.Reporting.Drawing.Unit.Cm(0.39999991655349731R))
-        Me.TextBox163.Size = sizeU15
+        Me.TextBox163.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.4002830684185028R), Telerik.Reporting.Drawing.Unit.Cm(0.39999991655349731R))
         Me.TextBox163.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox163.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox163.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
@@ -230,8 +216,7 @@ Partial Public Class Relatorio
         Me.TextBox163.Value = "= Fields.FJ3"
         Me.TextBox153.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule3})
         Me.TextBox153.Name = "TextBox153"
-        sizeU15 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.4002830684185028R), Telerik.Reporting.Drawing.Unit.Cm(0.39999991655349731R))
-        Me.TextBox153.Size = sizeU15
+        Me.TextBox153.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.4002830684185028R), Telerik.Reporting.Drawing.Unit.Cm(0.39999991655349731R))
         Me.TextBox153.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox153.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox153.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
@@ -248,8 +233,7 @@ Partial Public Class Relatorio
         Me.TextBox153.Value = "= Fields.FI3"
         Me.TextBox158.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule3})
         Me.TextBox158.Name = "TextBox158"
-        sizeU15 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.4002830684185028R), Telerik.Reporting.Drawing.Unit.Cm(0.39999991655349731R))
-        Me.TextBox158.Size = sizeU15
+        Me.TextBox158.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.4002830684185028R), Telerik.Reporting.Drawing.Unit.Cm(0.39999991655349731R))
         Me.TextBox158.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox158.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox158.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
@@ -266,8 +250,7 @@ Partial Public Class Relatorio
         Me.TextBox158.Value = "= Fields.CF3"
         Me.TextBox162.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule3})
         Me.TextBox162.Name = "TextBox162"
-        sizeU15 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.4002830684185028R), Telerik.Reporting.Drawing.Unit.Cm(0.39999991655349731R))
-        Me.TextBox162.Size = sizeU15
+        Me.TextBox162.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.4002830684185028R), Telerik.Reporting.Drawing.Unit.Cm(0.39999991655349731R))
         Me.TextBox162.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox162.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox162.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
@@ -284,8 +267,7 @@ Partial Public Class Relatorio
         Me.TextBox162.Value = "= Fields.CIF3"
         Me.TextBox107.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule3})
         Me.TextBox107.Name = "TextBox107"
-        sizeU15 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.4002830684185028R), Telerik.Reporting.Drawing.Unit.Cm(0.39999991655349731R))
-        Me.TextBox107.Size = sizeU15
+        Me.TextBox107.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.4002830684185028R), Telerik.Reporting.Drawing.Unit.Cm(0.39999991655349731R))
         Me.TextBox107.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox107.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox107.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
@@ -302,8 +284,7 @@ Partial Public Class Relatorio
         Me.TextBox107.Value = "= Fields.AV3"
         Me.TextBox166.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule3})
         Me.TextBox166.Name = "TextBox166"
-        sizeU15 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.4002830684185028R), Telerik.Reporting.Drawing.Unit.Cm(0.39999991655349731R))
-        Me.TextBox166.Size = sizeU15
+        Me.TextBox166.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.4002830684185028R), Telerik.Reporting.Drawing.Unit.Cm(0.39999991655349731R))
         Me.TextBox166.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox166.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox166.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
@@ -320,8 +301,7 @@ Partial Public Class Relatorio
         Me.TextBox166.Value = "= Fields.FJ4"
         Me.TextBox169.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule3})
         Me.TextBox169.Name = "TextBox169"
-        sizeU15 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.4002830684185028R), Telerik.Reporting.Drawing.Unit.Cm(0.39999991655349731R))
-        Me.TextBox169.Size = sizeU15
+        Me.TextBox169.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.4002830684185028R), Telerik.Reporting.Drawing.Unit.Cm(0.39999991655349731R))
         Me.TextBox169.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox169.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox169.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
@@ -338,8 +318,7 @@ Partial Public Class Relatorio
         Me.TextBox169.Value = "= Fields.FI4"
         Me.TextBox173.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule3})
         Me.TextBox173.Name = "TextBox173"
-        sizeU15 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.4002830684185028R), Telerik.Reporting.Drawing.Unit.Cm(0.39999991655349731R))
-        Me.TextBox173.Size = sizeU15
+        Me.TextBox173.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.4002830684185028R), Telerik.Reporting.Drawing.Unit.Cm(0.39999991655349731R))
         Me.TextBox173.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox173.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox173.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
@@ -356,8 +335,7 @@ Partial Public Class Relatorio
         Me.TextBox173.Value = "= Fields.CF4"
         Me.TextBox177.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule3})
         Me.TextBox177.Name = "TextBox177"
-        sizeU15 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.4002830684185028R), Telerik.Reporting.Drawing.Unit.Cm(0.39999991655349731R))
-        Me.TextBox177.Size = sizeU15
+        Me.TextBox177.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.4002830684185028R), Telerik.Reporting.Drawing.Unit.Cm(0.39999991655349731R))
         Me.TextBox177.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox177.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox177.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
@@ -374,8 +352,7 @@ Partial Public Class Relatorio
         Me.TextBox177.Value = "= Fields.CIF4"
         Me.TextBox181.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule3})
         Me.TextBox181.Name = "TextBox181"
-        sizeU15 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.4002830684185028R), Telerik.Reporting.Drawing.Unit.Cm(0.39999991655349731R))
-        Me.TextBox181.Size = sizeU15
+        Me.TextBox181.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.4002830684185028R), Telerik.Reporting.Drawing.Unit.Cm(0.39999991655349731R))
         Me.TextBox181.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox181.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox181.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
@@ -392,8 +369,7 @@ Partial Public Class Relatorio
         Me.TextBox181.Value = "= Fields.AV4"
         Me.TextBox227.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule3})
         Me.TextBox227.Name = "TextBox227"
-        sizeU15 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(2.1014835834503174R), Telerik.Reporting.Drawing.Unit.Cm(0.39999994635581967R))
-        Me.TextBox227.Size = sizeU15
+        Me.TextBox227.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(2.1014835834503174R), Telerik.Reporting.Drawing.Unit.Cm(0.39999994635581967R))
         Me.TextBox227.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox227.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox227.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
@@ -408,8 +384,7 @@ Partial Public Class Relatorio
         Me.TextBox227.Value = "= Fields.Averbamentos"
         Me.TextBox231.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule3})
         Me.TextBox231.Name = "TextBox231"
-        sizeU15 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.94066596031188965R), Telerik.Reporting.Drawing.Unit.Cm(0.39999994635581967R))
-        Me.TextBox231.Size = sizeU15
+        Me.TextBox231.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.94066596031188965R), Telerik.Reporting.Drawing.Unit.Cm(0.39999994635581967R))
         Me.TextBox231.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox231.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox231.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
@@ -424,8 +399,7 @@ Partial Public Class Relatorio
         Me.TextBox231.Value = "= Fields.NProcesso"
         Me.TextBox40.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule3})
         Me.TextBox40.Name = "TextBox40"
-        sizeU15 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.4002830684185028R), Telerik.Reporting.Drawing.Unit.Cm(0.39999991655349731R))
-        Me.TextBox40.Size = sizeU15
+        Me.TextBox40.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.4002830684185028R), Telerik.Reporting.Drawing.Unit.Cm(0.39999991655349731R))
         Me.TextBox40.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox40.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox40.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
@@ -442,8 +416,7 @@ Partial Public Class Relatorio
         Me.TextBox40.Value = "= Fields.FJ5"
         Me.TextBox14.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule3})
         Me.TextBox14.Name = "TextBox14"
-        sizeU15 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.4002830684185028R), Telerik.Reporting.Drawing.Unit.Cm(0.39999991655349731R))
-        Me.TextBox14.Size = sizeU15
+        Me.TextBox14.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.4002830684185028R), Telerik.Reporting.Drawing.Unit.Cm(0.39999991655349731R))
         Me.TextBox14.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox14.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox14.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
@@ -460,8 +433,7 @@ Partial Public Class Relatorio
         Me.TextBox14.Value = "= Fields.FI5"
         Me.TextBox24.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule3})
         Me.TextBox24.Name = "TextBox24"
-        sizeU15 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.4002830684185028R), Telerik.Reporting.Drawing.Unit.Cm(0.39999991655349731R))
-        Me.TextBox24.Size = sizeU15
+        Me.TextBox24.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.4002830684185028R), Telerik.Reporting.Drawing.Unit.Cm(0.39999991655349731R))
         Me.TextBox24.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox24.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox24.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
@@ -478,8 +450,7 @@ Partial Public Class Relatorio
         Me.TextBox24.Value = "= Fields.CF5"
         Me.TextBox39.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule3})
         Me.TextBox39.Name = "TextBox39"
-        sizeU15 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.4002830684185028R), Telerik.Reporting.Drawing.Unit.Cm(0.39999991655349731R))
-        Me.TextBox39.Size = sizeU15
+        Me.TextBox39.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.4002830684185028R), Telerik.Reporting.Drawing.Unit.Cm(0.39999991655349731R))
         Me.TextBox39.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox39.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox39.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
@@ -496,8 +467,7 @@ Partial Public Class Relatorio
         Me.TextBox39.Value = "= Fields.CIF5"
         Me.TextBox44.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule3})
         Me.TextBox44.Name = "TextBox44"
-        sizeU15 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.4002830684185028R), Telerik.Reporting.Drawing.Unit.Cm(0.39999991655349731R))
-        Me.TextBox44.Size = sizeU15
+        Me.TextBox44.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.4002830684185028R), Telerik.Reporting.Drawing.Unit.Cm(0.39999991655349731R))
         Me.TextBox44.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox44.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox44.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
@@ -514,8 +484,7 @@ Partial Public Class Relatorio
         Me.TextBox44.Value = "= Fields.AV5"
         Me.TextBox45.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule3})
         Me.TextBox45.Name = "TextBox45"
-        sizeU15 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.4002830684185028R), Telerik.Reporting.Drawing.Unit.Cm(0.39999991655349731R))
-        Me.TextBox45.Size = sizeU15
+        Me.TextBox45.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.4002830684185028R), Telerik.Reporting.Drawing.Unit.Cm(0.39999991655349731R))
         Me.TextBox45.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox45.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox45.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
@@ -532,8 +501,7 @@ Partial Public Class Relatorio
         Me.TextBox45.Value = "= Fields.FJ6"
         Me.TextBox47.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule3})
         Me.TextBox47.Name = "TextBox47"
-        sizeU15 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.4002830684185028R), Telerik.Reporting.Drawing.Unit.Cm(0.39999991655349731R))
-        Me.TextBox47.Size = sizeU15
+        Me.TextBox47.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.4002830684185028R), Telerik.Reporting.Drawing.Unit.Cm(0.39999991655349731R))
         Me.TextBox47.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox47.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox47.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
@@ -550,8 +518,7 @@ Partial Public Class Relatorio
         Me.TextBox47.Value = "= Fields.FI6"
         Me.TextBox48.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule3})
         Me.TextBox48.Name = "TextBox48"
-        sizeU15 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.4002830684185028R), Telerik.Reporting.Drawing.Unit.Cm(0.39999991655349731R))
-        Me.TextBox48.Size = sizeU15
+        Me.TextBox48.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.4002830684185028R), Telerik.Reporting.Drawing.Unit.Cm(0.39999991655349731R))
         Me.TextBox48.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox48.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox48.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
@@ -568,8 +535,7 @@ Partial Public Class Relatorio
         Me.TextBox48.Value = "= Fields.CF6"
         Me.TextBox49.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule3})
         Me.TextBox49.Name = "TextBox49"
-        sizeU15 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.4002830684185028R), Telerik.Reporting.Drawing.Unit.Cm(0.39999991655349731R))
-        Me.TextBox49.Size = sizeU15
+        Me.TextBox49.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.4002830684185028R), Telerik.Reporting.Drawing.Unit.Cm(0.39999991655349731R))
         Me.TextBox49.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox49.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox49.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
@@ -586,8 +552,7 @@ Partial Public Class Relatorio
         Me.TextBox49.Value = "= Fields.CIF6"
         Me.TextBox53.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule3})
         Me.TextBox53.Name = "TextBox53"
-        sizeU15 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40028369426727295R), Telerik.Reporting.Drawing.Unit.Cm(0.39999991655349731R))
-        Me.TextBox53.Size = sizeU15
+        Me.TextBox53.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40028369426727295R), Telerik.Reporting.Drawing.Unit.Cm(0.39999991655349731R))
         Me.TextBox53.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox53.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox53.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
@@ -604,8 +569,7 @@ Partial Public Class Relatorio
         Me.TextBox53.Value = "= Fields.AV6"
         Me.TextBox55.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule3})
         Me.TextBox55.Name = "TextBox55"
-        sizeU15 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.4002830684185028R), Telerik.Reporting.Drawing.Unit.Cm(0.39999991655349731R))
-        Me.TextBox55.Size = sizeU15
+        Me.TextBox55.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.4002830684185028R), Telerik.Reporting.Drawing.Unit.Cm(0.39999991655349731R))
         Me.TextBox55.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox55.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox55.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
@@ -622,8 +586,7 @@ Partial Public Class Relatorio
         Me.TextBox55.Value = "= Fields.FJ7"
         Me.TextBox56.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule3})
         Me.TextBox56.Name = "TextBox56"
-        sizeU15 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.4002830684185028R), Telerik.Reporting.Drawing.Unit.Cm(0.39999991655349731R))
-        Me.TextBox56.Size = sizeU15
+        Me.TextBox56.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.4002830684185028R), Telerik.Reporting.Drawing.Unit.Cm(0.39999991655349731R))
         Me.TextBox56.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox56.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox56.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
@@ -640,8 +603,7 @@ Partial Public Class Relatorio
         Me.TextBox56.Value = "= Fields.FI7"
         Me.TextBox99.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule3})
         Me.TextBox99.Name = "TextBox99"
-        sizeU15 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.4002830684185028R), Telerik.Reporting.Drawing.Unit.Cm(0.39999991655349731R))
-        Me.TextBox99.Size = sizeU15
+        Me.TextBox99.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.4002830684185028R), Telerik.Reporting.Drawing.Unit.Cm(0.39999991655349731R))
         Me.TextBox99.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox99.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox99.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
@@ -658,8 +620,7 @@ Partial Public Class Relatorio
         Me.TextBox99.Value = "= Fields.CF7"
         Me.TextBox101.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule3})
         Me.TextBox101.Name = "TextBox101"
-        sizeU15 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.4002830684185028R), Telerik.Reporting.Drawing.Unit.Cm(0.39999991655349731R))
-        Me.TextBox101.Size = sizeU15
+        Me.TextBox101.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.4002830684185028R), Telerik.Reporting.Drawing.Unit.Cm(0.39999991655349731R))
         Me.TextBox101.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox101.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox101.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
@@ -676,8 +637,7 @@ Partial Public Class Relatorio
         Me.TextBox101.Value = "= Fields.CIF7"
         Me.TextBox105.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule3})
         Me.TextBox105.Name = "TextBox105"
-        sizeU15 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40028369426727295R), Telerik.Reporting.Drawing.Unit.Cm(0.39999991655349731R))
-        Me.TextBox105.Size = sizeU15
+        Me.TextBox105.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40028369426727295R), Telerik.Reporting.Drawing.Unit.Cm(0.39999991655349731R))
         Me.TextBox105.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox105.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox105.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
@@ -694,8 +654,7 @@ Partial Public Class Relatorio
         Me.TextBox105.Value = "= Fields.AV7"
         Me.TextBox61.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule3})
         Me.TextBox61.Name = "TextBox61"
-        sizeU15 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.39999985694885254R), Telerik.Reporting.Drawing.Unit.Cm(0.39999991655349731R))
-        Me.TextBox61.Size = sizeU15
+        Me.TextBox61.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.39999985694885254R), Telerik.Reporting.Drawing.Unit.Cm(0.39999991655349731R))
         Me.TextBox61.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox61.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox61.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
@@ -712,8 +671,7 @@ Partial Public Class Relatorio
         Me.TextBox61.Value = "= Fields.FJ8"
         Me.TextBox21.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule3})
         Me.TextBox21.Name = "TextBox21"
-        sizeU15 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.39999985694885254R), Telerik.Reporting.Drawing.Unit.Cm(0.39999991655349731R))
-        Me.TextBox21.Size = sizeU15
+        Me.TextBox21.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.39999985694885254R), Telerik.Reporting.Drawing.Unit.Cm(0.39999991655349731R))
         Me.TextBox21.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox21.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox21.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
@@ -730,8 +688,7 @@ Partial Public Class Relatorio
         Me.TextBox21.Value = "= Fields.FJ9"
         Me.TextBox46.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule3})
         Me.TextBox46.Name = "TextBox46"
-        sizeU15 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.39999985694885254R), Telerik.Reporting.Drawing.Unit.Cm(0.39999991655349731R))
-        Me.TextBox46.Size = sizeU15
+        Me.TextBox46.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.39999985694885254R), Telerik.Reporting.Drawing.Unit.Cm(0.39999991655349731R))
         Me.TextBox46.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox46.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox46.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
@@ -748,8 +705,7 @@ Partial Public Class Relatorio
         Me.TextBox46.Value = "= Fields.FI8"
         Me.TextBox28.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule3})
         Me.TextBox28.Name = "TextBox28"
-        sizeU15 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.39999985694885254R), Telerik.Reporting.Drawing.Unit.Cm(0.39999991655349731R))
-        Me.TextBox28.Size = sizeU15
+        Me.TextBox28.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.39999985694885254R), Telerik.Reporting.Drawing.Unit.Cm(0.39999991655349731R))
         Me.TextBox28.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox28.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox28.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
@@ -766,8 +722,7 @@ Partial Public Class Relatorio
         Me.TextBox28.Value = "= Fields.FI9"
         Me.TextBox58.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule3})
         Me.TextBox58.Name = "TextBox58"
-        sizeU15 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.39999985694885254R), Telerik.Reporting.Drawing.Unit.Cm(0.39999991655349731R))
-        Me.TextBox58.Size = sizeU15
+        Me.TextBox58.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.39999985694885254R), Telerik.Reporting.Drawing.Unit.Cm(0.39999991655349731R))
         Me.TextBox58.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox58.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox58.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
@@ -784,8 +739,7 @@ Partial Public Class Relatorio
         Me.TextBox58.Value = "= Fields.CF8"
         Me.TextBox41.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule3})
         Me.TextBox41.Name = "TextBox41"
-        sizeU15 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.39999985694885254R), Telerik.Reporting.Drawing.Unit.Cm(0.39999991655349731R))
-        Me.TextBox41.Size = sizeU15
+        Me.TextBox41.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.39999985694885254R), Telerik.Reporting.Drawing.Unit.Cm(0.39999991655349731R))
         Me.TextBox41.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox41.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox41.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
@@ -802,8 +756,7 @@ Partial Public Class Relatorio
         Me.TextBox41.Value = "= Fields.CF9"
         Me.TextBox62.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule3})
         Me.TextBox62.Name = "TextBox62"
-        sizeU15 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.39999985694885254R), Telerik.Reporting.Drawing.Unit.Cm(0.39999991655349731R))
-        Me.TextBox62.Size = sizeU15
+        Me.TextBox62.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.39999985694885254R), Telerik.Reporting.Drawing.Unit.Cm(0.39999991655349731R))
         Me.TextBox62.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox62.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox62.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
@@ -820,8 +773,7 @@ Partial Public Class Relatorio
         Me.TextBox62.Value = "= Fields.CIF8"
         Me.TextBox51.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule3})
         Me.TextBox51.Name = "TextBox51"
-        sizeU15 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.39999985694885254R), Telerik.Reporting.Drawing.Unit.Cm(0.39999991655349731R))
-        Me.TextBox51.Size = sizeU15
+        Me.TextBox51.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.39999985694885254R), Telerik.Reporting.Drawing.Unit.Cm(0.39999991655349731R))
         Me.TextBox51.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox51.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox51.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
@@ -838,8 +790,7 @@ Partial Public Class Relatorio
         Me.TextBox51.Value = "= Fields.CIF9"
         Me.TextBox63.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule3})
         Me.TextBox63.Name = "TextBox63"
-        sizeU15 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.39999985694885254R), Telerik.Reporting.Drawing.Unit.Cm(0.39999991655349731R))
-        Me.TextBox63.Size = sizeU15
+        Me.TextBox63.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.39999985694885254R), Telerik.Reporting.Drawing.Unit.Cm(0.39999991655349731R))
         Me.TextBox63.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox63.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox63.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid

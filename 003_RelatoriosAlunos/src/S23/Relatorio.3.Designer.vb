@@ -3,9 +3,6 @@ Partial Public Class Relatorio
     Inherits Telerik.Reporting.Report
     Private Sub InitializeComponentPart3()
         Dim FormattingRule1 As Telerik.Reporting.Drawing.FormattingRule = New Telerik.Reporting.Drawing.FormattingRule()
-        Dim sizeU_17 As Telerik.Reporting.Drawing.SizeU
-        Dim itemArray_20 As Telerik.Reporting.ReportItemBase()
-        Dim pointU_41 As Telerik.Reporting.Drawing.PointU
         '
         'TextBox8
         '
@@ -18,11 +15,9 @@ Partial Public Class Relatorio
         '
         'TextBox9
         '
-        pointU_41 = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0.0R), Telerik.Reporting.Drawing.Unit.Cm(1.4984923601150513R))
-        Me.TextBox9.Location = pointU_41
+        Me.TextBox9.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0.0R), Telerik.Reporting.Drawing.Unit.Cm(1.4984923601150513R))
         Me.TextBox9.Name = "TextBox9"
-        sizeU_17 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.98000001907348633R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox9.Size = sizeU_17
+        Me.TextBox9.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.98000001907348633R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox9.Style.BorderWidth.Left = Telerik.Reporting.Drawing.Unit.Point(1.0R)
         Me.TextBox9.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(7.0R)
         Me.TextBox9.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
@@ -32,11 +27,9 @@ Partial Public Class Relatorio
         'TextBox10
         '
         Me.TextBox10.Angle = 270.0R
-        pointU_41 = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(3.9208011627197266R), Telerik.Reporting.Drawing.Unit.Cm(0.99829179048538208R))
-        Me.TextBox10.Location = pointU_41
+        Me.TextBox10.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(3.9208011627197266R), Telerik.Reporting.Drawing.Unit.Cm(0.99829179048538208R))
         Me.TextBox10.Name = "TextBox10"
-        sizeU_17 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.62639224529266357R), Telerik.Reporting.Drawing.Unit.Cm(1.0017082691192627R))
-        Me.TextBox10.Size = sizeU_17
+        Me.TextBox10.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.62639224529266357R), Telerik.Reporting.Drawing.Unit.Cm(1.0017082691192627R))
         Me.TextBox10.Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox10.Style.BorderStyle.Top = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox10.Style.BorderWidth.Default = Telerik.Reporting.Drawing.Unit.Point(0.5R)
@@ -48,11 +41,9 @@ Partial Public Class Relatorio
         '
         'TextBox11
         '
-        pointU_41 = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(4.547393798828125R), Telerik.Reporting.Drawing.Unit.Cm(0.99829202890396118R))
-        Me.TextBox11.Location = pointU_41
+        Me.TextBox11.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(4.547393798828125R), Telerik.Reporting.Drawing.Unit.Cm(0.99829202890396118R))
         Me.TextBox11.Name = "TextBox11"
-        sizeU_17 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(1.9565055370330811R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox11.Size = sizeU_17
+        Me.TextBox11.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(1.9565055370330811R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox11.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox11.Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox11.Style.BorderStyle.Top = Telerik.Reporting.Drawing.BorderType.Solid
@@ -68,11 +59,9 @@ Partial Public Class Relatorio
         'TextBox12
         '
         Me.TextBox12.Angle = 270.0R
-        pointU_41 = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(6.5077953338623047R), Telerik.Reporting.Drawing.Unit.Cm(0.99829214811325073R))
-        Me.TextBox12.Location = pointU_41
+        Me.TextBox12.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(6.5077953338623047R), Telerik.Reporting.Drawing.Unit.Cm(0.99829214811325073R))
         Me.TextBox12.Name = "TextBox12"
-        sizeU_17 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.6222043037414551R), Telerik.Reporting.Drawing.Unit.Cm(1.0004674196243286R))
-        Me.TextBox12.Size = sizeU_17
+        Me.TextBox12.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.6222043037414551R), Telerik.Reporting.Drawing.Unit.Cm(1.0004674196243286R))
         Me.TextBox12.Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox12.Style.BorderStyle.Top = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox12.Style.BorderWidth.Default = Telerik.Reporting.Drawing.Unit.Point(0.5R)
@@ -84,11 +73,9 @@ Partial Public Class Relatorio
         '
         'TextBox13
         '
-        pointU_41 = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(4.547393798828125R), Telerik.Reporting.Drawing.Unit.Cm(1.4984925985336304R))
-        Me.TextBox13.Location = pointU_41
+        Me.TextBox13.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(4.547393798828125R), Telerik.Reporting.Drawing.Unit.Cm(1.4984925985336304R))
         Me.TextBox13.Name = "TextBox13"
-        sizeU_17 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.98000001907348633R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox13.Size = sizeU_17
+        Me.TextBox13.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.98000001907348633R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox13.Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox13.Style.BorderWidth.Default = Telerik.Reporting.Drawing.Unit.Point(0.5R)
         Me.TextBox13.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(7.0R)
@@ -100,11 +87,9 @@ Partial Public Class Relatorio
         '
         'TextBox14
         '
-        pointU_41 = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(2.9406003952026367R), Telerik.Reporting.Drawing.Unit.Cm(1.5000002384185791R))
-        Me.TextBox14.Location = pointU_41
+        Me.TextBox14.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(2.9406003952026367R), Telerik.Reporting.Drawing.Unit.Cm(1.5000002384185791R))
         Me.TextBox14.Name = "TextBox14"
-        sizeU_17 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.98000001907348633R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox14.Size = sizeU_17
+        Me.TextBox14.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.98000001907348633R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox14.Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox14.Style.BorderWidth.Default = Telerik.Reporting.Drawing.Unit.Point(0.5R)
         Me.TextBox14.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(7.0R)
@@ -114,11 +99,9 @@ Partial Public Class Relatorio
         '
         'TextBox15
         '
-        pointU_41 = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(5.527594566345215R), Telerik.Reporting.Drawing.Unit.Cm(1.4984925985336304R))
-        Me.TextBox15.Location = pointU_41
+        Me.TextBox15.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(5.527594566345215R), Telerik.Reporting.Drawing.Unit.Cm(1.4984925985336304R))
         Me.TextBox15.Name = "TextBox15"
-        sizeU_17 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.98000001907348633R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox15.Size = sizeU_17
+        Me.TextBox15.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.98000001907348633R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox15.Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox15.Style.BorderWidth.Default = Telerik.Reporting.Drawing.Unit.Point(0.5R)
         Me.TextBox15.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(7.0R)
@@ -130,13 +113,10 @@ Partial Public Class Relatorio
         '
         'Panel3
         '
-        itemArray_20 = New Telerik.Reporting.ReportItemBase() {Me.TextBox16, Me.TextBox17, Me.TextBox18, Me.TextBox19, Me.TextBox20, Me.TextBox21, Me.TextBox22, Me.TextBox23, Me.TextBox24, Me.TextBox25, Me.TextBox26}
-        Me.Panel3.Items.AddRange(itemArray_20)
-        pointU_41 = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(20.569904327392578R), Telerik.Reporting.Drawing.Unit.Cm(0.0R))
-        Me.Panel3.Location = pointU_41
+        Me.Panel3.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.TextBox16, Me.TextBox17, Me.TextBox18, Me.TextBox19, Me.TextBox20, Me.TextBox21, Me.TextBox22, Me.TextBox23, Me.TextBox24, Me.TextBox25, Me.TextBox26})
+        Me.Panel3.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(20.569904327392578R), Telerik.Reporting.Drawing.Unit.Cm(0.0R))
         Me.Panel3.Name = "Panel3"
-        sizeU_17 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(7.1299972534179688R), Telerik.Reporting.Drawing.Unit.Cm(2.0R))
-        Me.Panel3.Size = sizeU_17
+        Me.Panel3.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(7.1299972534179688R), Telerik.Reporting.Drawing.Unit.Cm(2.0R))
         Me.Panel3.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
         Me.Panel3.Style.BorderWidth.Default = Telerik.Reporting.Drawing.Unit.Point(0.5R)
         Me.Panel3.Style.BorderWidth.Left = Telerik.Reporting.Drawing.Unit.Point(0.5R)
@@ -145,11 +125,9 @@ Partial Public Class Relatorio
         'TextBox16
         '
         Me.TextBox16.CanGrow = False
-        pointU_41 = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0.0R), Telerik.Reporting.Drawing.Unit.Cm(0.00010012308484874666R))
-        Me.TextBox16.Location = pointU_41
+        Me.TextBox16.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0.0R), Telerik.Reporting.Drawing.Unit.Cm(0.00010012308484874666R))
         Me.TextBox16.Name = "TextBox16"
-        sizeU_17 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(7.1271877288818359R), Telerik.Reporting.Drawing.Unit.Cm(0.9979913830757141R))
-        Me.TextBox16.Size = sizeU_17
+        Me.TextBox16.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(7.1271877288818359R), Telerik.Reporting.Drawing.Unit.Cm(0.9979913830757141R))
         Me.TextBox16.Style.BorderColor.Default = System.Drawing.Color.DimGray
         Me.TextBox16.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.None
         Me.TextBox16.Style.BorderStyle.Top = Telerik.Reporting.Drawing.BorderType.None
@@ -166,11 +144,9 @@ Partial Public Class Relatorio
         '
         'TextBox17
         '
-        pointU_41 = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0.0R), Telerik.Reporting.Drawing.Unit.Cm(0.99829202890396118R))
-        Me.TextBox17.Location = pointU_41
+        Me.TextBox17.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0.0R), Telerik.Reporting.Drawing.Unit.Cm(0.99829202890396118R))
         Me.TextBox17.Name = "TextBox17"
-        sizeU_17 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(3.9206011295318604R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox17.Size = sizeU_17
+        Me.TextBox17.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(3.9206011295318604R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox17.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox17.Style.BorderStyle.Top = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox17.Style.BorderWidth.Default = Telerik.Reporting.Drawing.Unit.Point(0.5R)
@@ -185,11 +161,9 @@ Partial Public Class Relatorio
         '
         'TextBox18
         '
-        pointU_41 = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0.98020017147064209R), Telerik.Reporting.Drawing.Unit.Cm(1.5000002384185791R))
-        Me.TextBox18.Location = pointU_41
+        Me.TextBox18.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0.98020017147064209R), Telerik.Reporting.Drawing.Unit.Cm(1.5000002384185791R))
         Me.TextBox18.Name = "TextBox18"
-        sizeU_17 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.98000001907348633R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox18.Size = sizeU_17
+        Me.TextBox18.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.98000001907348633R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox18.Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox18.Style.BorderWidth.Default = Telerik.Reporting.Drawing.Unit.Point(0.5R)
         Me.TextBox18.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(7.0R)
@@ -199,11 +173,9 @@ Partial Public Class Relatorio
         '
         'TextBox19
         '
-        pointU_41 = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(1.9604003429412842R), Telerik.Reporting.Drawing.Unit.Cm(1.5000002384185791R))
-        Me.TextBox19.Location = pointU_41
+        Me.TextBox19.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(1.9604003429412842R), Telerik.Reporting.Drawing.Unit.Cm(1.5000002384185791R))
         Me.TextBox19.Name = "TextBox19"
-        sizeU_17 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.98000001907348633R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox19.Size = sizeU_17
+        Me.TextBox19.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.98000001907348633R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox19.Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox19.Style.BorderWidth.Default = Telerik.Reporting.Drawing.Unit.Point(0.5R)
         Me.TextBox19.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(7.0R)
@@ -213,11 +185,9 @@ Partial Public Class Relatorio
         '
         'TextBox20
         '
-        pointU_41 = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0.0R), Telerik.Reporting.Drawing.Unit.Cm(1.4984923601150513R))
-        Me.TextBox20.Location = pointU_41
+        Me.TextBox20.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0.0R), Telerik.Reporting.Drawing.Unit.Cm(1.4984923601150513R))
         Me.TextBox20.Name = "TextBox20"
-        sizeU_17 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.98000001907348633R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox20.Size = sizeU_17
+        Me.TextBox20.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.98000001907348633R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox20.Style.BorderWidth.Left = Telerik.Reporting.Drawing.Unit.Point(1.0R)
         Me.TextBox20.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(7.0R)
         Me.TextBox20.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
@@ -227,11 +197,9 @@ Partial Public Class Relatorio
         'TextBox21
         '
         Me.TextBox21.Angle = 270.0R
-        pointU_41 = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(3.9208011627197266R), Telerik.Reporting.Drawing.Unit.Cm(0.99829179048538208R))
-        Me.TextBox21.Location = pointU_41
+        Me.TextBox21.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(3.9208011627197266R), Telerik.Reporting.Drawing.Unit.Cm(0.99829179048538208R))
         Me.TextBox21.Name = "TextBox21"
-        sizeU_17 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.62639224529266357R), Telerik.Reporting.Drawing.Unit.Cm(1.0017082691192627R))
-        Me.TextBox21.Size = sizeU_17
+        Me.TextBox21.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.62639224529266357R), Telerik.Reporting.Drawing.Unit.Cm(1.0017082691192627R))
         Me.TextBox21.Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox21.Style.BorderStyle.Top = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox21.Style.BorderWidth.Default = Telerik.Reporting.Drawing.Unit.Point(0.5R)
@@ -243,11 +211,9 @@ Partial Public Class Relatorio
         '
         'TextBox22
         '
-        pointU_41 = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(4.547393798828125R), Telerik.Reporting.Drawing.Unit.Cm(0.99829202890396118R))
-        Me.TextBox22.Location = pointU_41
+        Me.TextBox22.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(4.547393798828125R), Telerik.Reporting.Drawing.Unit.Cm(0.99829202890396118R))
         Me.TextBox22.Name = "TextBox22"
-        sizeU_17 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(1.9565055370330811R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox22.Size = sizeU_17
+        Me.TextBox22.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(1.9565055370330811R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox22.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox22.Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox22.Style.BorderStyle.Top = Telerik.Reporting.Drawing.BorderType.Solid
@@ -263,11 +229,9 @@ Partial Public Class Relatorio
         'TextBox23
         '
         Me.TextBox23.Angle = 270.0R
-        pointU_41 = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(6.5077953338623047R), Telerik.Reporting.Drawing.Unit.Cm(0.99829214811325073R))
-        Me.TextBox23.Location = pointU_41
+        Me.TextBox23.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(6.5077953338623047R), Telerik.Reporting.Drawing.Unit.Cm(0.99829214811325073R))
         Me.TextBox23.Name = "TextBox23"
-        sizeU_17 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.62220215797424316R), Telerik.Reporting.Drawing.Unit.Cm(1.0004674196243286R))
-        Me.TextBox23.Size = sizeU_17
+        Me.TextBox23.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.62220215797424316R), Telerik.Reporting.Drawing.Unit.Cm(1.0004674196243286R))
         Me.TextBox23.Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox23.Style.BorderStyle.Top = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox23.Style.BorderWidth.Default = Telerik.Reporting.Drawing.Unit.Point(0.5R)
@@ -279,11 +243,9 @@ Partial Public Class Relatorio
         '
         'TextBox24
         '
-        pointU_41 = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(4.547393798828125R), Telerik.Reporting.Drawing.Unit.Cm(1.4984925985336304R))
-        Me.TextBox24.Location = pointU_41
+        Me.TextBox24.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(4.547393798828125R), Telerik.Reporting.Drawing.Unit.Cm(1.4984925985336304R))
         Me.TextBox24.Name = "TextBox24"
-        sizeU_17 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.98000001907348633R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox24.Size = sizeU_17
+        Me.TextBox24.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.98000001907348633R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox24.Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox24.Style.BorderWidth.Default = Telerik.Reporting.Drawing.Unit.Point(0.5R)
         Me.TextBox24.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(7.0R)
@@ -295,11 +257,9 @@ Partial Public Class Relatorio
         '
         'TextBox25
         '
-        pointU_41 = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(2.9406003952026367R), Telerik.Reporting.Drawing.Unit.Cm(1.5000002384185791R))
-        Me.TextBox25.Location = pointU_41
+        Me.TextBox25.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(2.9406003952026367R), Telerik.Reporting.Drawing.Unit.Cm(1.5000002384185791R))
         Me.TextBox25.Name = "TextBox25"
-        sizeU_17 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.98000001907348633R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox25.Size = sizeU_17
+        Me.TextBox25.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.98000001907348633R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox25.Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox25.Style.BorderWidth.Default = Telerik.Reporting.Drawing.Unit.Point(0.5R)
         Me.TextBox25.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(7.0R)
@@ -309,11 +269,9 @@ Partial Public Class Relatorio
         '
         'TextBox26
         '
-        pointU_41 = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(5.527594566345215R), Telerik.Reporting.Drawing.Unit.Cm(1.4984925985336304R))
-        Me.TextBox26.Location = pointU_41
+        Me.TextBox26.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(5.527594566345215R), Telerik.Reporting.Drawing.Unit.Cm(1.4984925985336304R))
         Me.TextBox26.Name = "TextBox26"
-        sizeU_17 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.98000001907348633R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox26.Size = sizeU_17
+        Me.TextBox26.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.98000001907348633R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox26.Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox26.Style.BorderWidth.Default = Telerik.Reporting.Drawing.Unit.Point(0.5R)
         Me.TextBox26.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(7.0R)
@@ -325,13 +283,10 @@ Partial Public Class Relatorio
         '
         'Panel4
         '
-        itemArray_20 = New Telerik.Reporting.ReportItemBase() {Me.TextBox28, Me.TextBox29, Me.TextBox30, Me.TextBox31, Me.TextBox32, Me.TextBox33, Me.TextBox34}
-        Me.Panel4.Items.AddRange(itemArray_20)
-        pointU_41 = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0.0R), Telerik.Reporting.Drawing.Unit.Cm(2.4602003097534180R))
-        Me.Panel4.Location = pointU_41
+        Me.Panel4.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.TextBox28, Me.TextBox29, Me.TextBox30, Me.TextBox31, Me.TextBox32, Me.TextBox33, Me.TextBox34})
+        Me.Panel4.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0.0R), Telerik.Reporting.Drawing.Unit.Cm(2.4602003097534180R))
         Me.Panel4.Name = "Panel4"
-        sizeU_17 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(27.700000762939453R), Telerik.Reporting.Drawing.Unit.Cm(1.0R))
-        Me.Panel4.Size = sizeU_17
+        Me.Panel4.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(27.700000762939453R), Telerik.Reporting.Drawing.Unit.Cm(1.0R))
         Me.Panel4.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.None
         Me.Panel4.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
         Me.Panel4.Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.None
@@ -341,11 +296,9 @@ Partial Public Class Relatorio
         '
         'TextBox28
         '
-        pointU_41 = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0.0R), Telerik.Reporting.Drawing.Unit.Cm(0.00010012308484874666R))
-        Me.TextBox28.Location = pointU_41
+        Me.TextBox28.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0.0R), Telerik.Reporting.Drawing.Unit.Cm(0.00010012308484874666R))
         Me.TextBox28.Name = "TextBox28"
-        sizeU_17 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(6.309999942779541R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox28.Size = sizeU_17
+        Me.TextBox28.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(6.309999942779541R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox28.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox28.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox28.Style.BorderStyle.Top = Telerik.Reporting.Drawing.BorderType.Solid
@@ -358,11 +311,9 @@ Partial Public Class Relatorio
         '
         'TextBox29
         '
-        pointU_41 = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0.0R), Telerik.Reporting.Drawing.Unit.Cm(0.5003005266189575R))
-        Me.TextBox29.Location = pointU_41
+        Me.TextBox29.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0.0R), Telerik.Reporting.Drawing.Unit.Cm(0.5003005266189575R))
         Me.TextBox29.Name = "TextBox29"
-        sizeU_17 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(6.309999942779541R), Telerik.Reporting.Drawing.Unit.Cm(0.49959909915924072R))
-        Me.TextBox29.Size = sizeU_17
+        Me.TextBox29.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(6.309999942779541R), Telerik.Reporting.Drawing.Unit.Cm(0.49959909915924072R))
         Me.TextBox29.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox29.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox29.Style.BorderStyle.Top = Telerik.Reporting.Drawing.BorderType.Solid
@@ -375,11 +326,9 @@ Partial Public Class Relatorio
         '
         'TextBox30
         '
-        pointU_41 = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(6.3102002143859863R), Telerik.Reporting.Drawing.Unit.Cm(0.0R))
-        Me.TextBox30.Location = pointU_41
+        Me.TextBox30.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(6.3102002143859863R), Telerik.Reporting.Drawing.Unit.Cm(0.0R))
         Me.TextBox30.Name = "TextBox30"
-        sizeU_17 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(7.1292085647583008R), Telerik.Reporting.Drawing.Unit.Cm(0.49969908595085144R))
-        Me.TextBox30.Size = sizeU_17
+        Me.TextBox30.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(7.1292085647583008R), Telerik.Reporting.Drawing.Unit.Cm(0.49969908595085144R))
         Me.TextBox30.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox30.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox30.Style.BorderStyle.Top = Telerik.Reporting.Drawing.BorderType.Solid
@@ -392,11 +341,9 @@ Partial Public Class Relatorio
         '
         'TextBox31
         '
-        pointU_41 = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(6.3103656768798828R), Telerik.Reporting.Drawing.Unit.Cm(0.49989962577819824R))
-        Me.TextBox31.Location = pointU_41
+        Me.TextBox31.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(6.3103656768798828R), Telerik.Reporting.Drawing.Unit.Cm(0.49989962577819824R))
         Me.TextBox31.Name = "TextBox31"
-        sizeU_17 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(7.1292085647583008R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox31.Size = sizeU_17
+        Me.TextBox31.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(7.1292085647583008R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox31.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox31.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox31.Style.BorderStyle.Top = Telerik.Reporting.Drawing.BorderType.Solid
@@ -409,11 +356,9 @@ Partial Public Class Relatorio
         '
         'TextBox32
         '
-        pointU_41 = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(13.440499305725098R), Telerik.Reporting.Drawing.Unit.Cm(0.5003005266189575R))
-        Me.TextBox32.Location = pointU_41
+        Me.TextBox32.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(13.440499305725098R), Telerik.Reporting.Drawing.Unit.Cm(0.5003005266189575R))
         Me.TextBox32.Name = "TextBox32"
-        sizeU_17 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(7.1292085647583008R), Telerik.Reporting.Drawing.Unit.Cm(0.49959897994995117R))
-        Me.TextBox32.Size = sizeU_17
+        Me.TextBox32.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(7.1292085647583008R), Telerik.Reporting.Drawing.Unit.Cm(0.49959897994995117R))
         Me.TextBox32.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox32.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox32.Style.BorderStyle.Top = Telerik.Reporting.Drawing.BorderType.Solid
@@ -426,11 +371,9 @@ Partial Public Class Relatorio
         '
         'TextBox33
         '
-        pointU_41 = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(13.440501213073730R), Telerik.Reporting.Drawing.Unit.Cm(0.0R))
-        Me.TextBox33.Location = pointU_41
+        Me.TextBox33.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(13.440501213073730R), Telerik.Reporting.Drawing.Unit.Cm(0.0R))
         Me.TextBox33.Name = "TextBox33"
-        sizeU_17 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(7.1292085647583008R), Telerik.Reporting.Drawing.Unit.Cm(0.49969908595085144R))
-        Me.TextBox33.Size = sizeU_17
+        Me.TextBox33.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(7.1292085647583008R), Telerik.Reporting.Drawing.Unit.Cm(0.49969908595085144R))
         Me.TextBox33.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox33.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox33.Style.BorderStyle.Top = Telerik.Reporting.Drawing.BorderType.Solid
@@ -443,11 +386,9 @@ Partial Public Class Relatorio
         '
         'TextBox34
         '
-        pointU_41 = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(20.570793151855469R), Telerik.Reporting.Drawing.Unit.Cm(0.00040103064384311438R))
-        Me.TextBox34.Location = pointU_41
+        Me.TextBox34.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(20.570793151855469R), Telerik.Reporting.Drawing.Unit.Cm(0.00040103064384311438R))
         Me.TextBox34.Name = "TextBox34"
-        sizeU_17 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(7.1292085647583008R), Telerik.Reporting.Drawing.Unit.Cm(0.49969908595085144R))
-        Me.TextBox34.Size = sizeU_17
+        Me.TextBox34.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(7.1292085647583008R), Telerik.Reporting.Drawing.Unit.Cm(0.49969908595085144R))
         Me.TextBox34.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox34.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.None
         Me.TextBox34.Style.BorderStyle.Top = Telerik.Reporting.Drawing.BorderType.Solid
@@ -470,19 +411,16 @@ Partial Public Class Relatorio
         FormattingRule1.Style.Visible = False
         Me.groupHeaderSection2.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {FormattingRule1})
         Me.groupHeaderSection2.Height = Telerik.Reporting.Drawing.Unit.Cm(4.5102005004882812R)
-        itemArray_20 = New Telerik.Reporting.ReportItemBase() {Me.txtCurso2, Me.Panel9}
-        Me.groupHeaderSection2.Items.AddRange(itemArray_20)
+        Me.groupHeaderSection2.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.txtCurso2, Me.Panel9})
         Me.groupHeaderSection2.Name = "groupHeaderSection2"
         Me.groupHeaderSection2.PageBreak = Telerik.Reporting.PageBreak.Before
         '
         'txtCurso2
         '
         Me.txtCurso2.Docking = Telerik.Reporting.DockingStyle.Top
-        pointU_41 = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0.0R), Telerik.Reporting.Drawing.Unit.Cm(0.0R))
-        Me.txtCurso2.Location = pointU_41
+        Me.txtCurso2.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0.0R), Telerik.Reporting.Drawing.Unit.Cm(0.0R))
         Me.txtCurso2.Name = "txtCurso2"
-        sizeU_17 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(27.700000762939453R), Telerik.Reporting.Drawing.Unit.Cm(0.60000002384185791R))
-        Me.txtCurso2.Size = sizeU_17
+        Me.txtCurso2.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(27.700000762939453R), Telerik.Reporting.Drawing.Unit.Cm(0.60000002384185791R))
         Me.txtCurso2.Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.None
         Me.txtCurso2.Style.BorderStyle.Top = Telerik.Reporting.Drawing.BorderType.None
         Me.txtCurso2.Style.BorderWidth.Default = Telerik.Reporting.Drawing.Unit.Point(0.5R)
@@ -496,24 +434,19 @@ Partial Public Class Relatorio
         'Panel9
         '
         Me.Panel9.Docking = Telerik.Reporting.DockingStyle.Top
-        itemArray_20 = New Telerik.Reporting.ReportItemBase() {Me.TextBox92, Me.Panel11}
-        Me.Panel9.Items.AddRange(itemArray_20)
-        pointU_41 = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0.0R), Telerik.Reporting.Drawing.Unit.Cm(0.60000002384185791R))
-        Me.Panel9.Location = pointU_41
+        Me.Panel9.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.TextBox92, Me.Panel11})
+        Me.Panel9.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0.0R), Telerik.Reporting.Drawing.Unit.Cm(0.60000002384185791R))
         Me.Panel9.Name = "Panel9"
-        sizeU_17 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(27.700000762939453R), Telerik.Reporting.Drawing.Unit.Cm(3.9102001190185547R))
-        Me.Panel9.Size = sizeU_17
+        Me.Panel9.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(27.700000762939453R), Telerik.Reporting.Drawing.Unit.Cm(3.9102001190185547R))
         Me.Panel9.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
         Me.Panel9.Style.BorderWidth.Default = Telerik.Reporting.Drawing.Unit.Point(0.5R)
         '
         'TextBox92
         '
         Me.TextBox92.Docking = Telerik.Reporting.DockingStyle.Top
-        pointU_41 = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0.0R), Telerik.Reporting.Drawing.Unit.Cm(0.0R))
-        Me.TextBox92.Location = pointU_41
+        Me.TextBox92.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0.0R), Telerik.Reporting.Drawing.Unit.Cm(0.0R))
         Me.TextBox92.Name = "TextBox92"
-        sizeU_17 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(27.700000762939453R), Telerik.Reporting.Drawing.Unit.Cm(0.44999998807907104R))
-        Me.TextBox92.Size = sizeU_17
+        Me.TextBox92.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(27.700000762939453R), Telerik.Reporting.Drawing.Unit.Cm(0.44999998807907104R))
         Me.TextBox92.Style.BackgroundColor = System.Drawing.Color.Gainsboro
         Me.TextBox92.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.None
         Me.TextBox92.Style.BorderWidth.Bottom = Telerik.Reporting.Drawing.Unit.Point(0.0R)
@@ -527,13 +460,10 @@ Partial Public Class Relatorio
         'Panel11
         '
         Me.Panel11.Docking = Telerik.Reporting.DockingStyle.Top
-        itemArray_20 = New Telerik.Reporting.ReportItemBase() {Me.Table2, Me.Panel12, Me.Panel16}
-        Me.Panel11.Items.AddRange(itemArray_20)
-        pointU_41 = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0.0R), Telerik.Reporting.Drawing.Unit.Cm(0.44999998807907104R))
-        Me.Panel11.Location = pointU_41
+        Me.Panel11.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.Table2, Me.Panel12, Me.Panel16})
+        Me.Panel11.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0.0R), Telerik.Reporting.Drawing.Unit.Cm(0.44999998807907104R))
         Me.Panel11.Name = "Panel11"
-        sizeU_17 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(27.700000762939453R), Telerik.Reporting.Drawing.Unit.Cm(3.4602000713348389R))
-        Me.Panel11.Size = sizeU_17
+        Me.Panel11.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(27.700000762939453R), Telerik.Reporting.Drawing.Unit.Cm(3.4602000713348389R))
         '
         'Table2
         '

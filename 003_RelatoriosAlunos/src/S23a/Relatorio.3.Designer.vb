@@ -29,8 +29,6 @@ Partial Public Class Relatorio
         Dim group As Telerik.Reporting.TableGroup = New Telerik.Reporting.TableGroup
         Dim rowGroup As Telerik.Reporting.TableGroup = New Telerik.Reporting.TableGroup
         Dim detailTableGroup As Telerik.Reporting.TableGroup = New Telerik.Reporting.TableGroup
-        Dim size As Telerik.Reporting.Drawing.SizeU
-        Dim location As Telerik.Reporting.Drawing.PointU
         
         '
         'tableGroup
@@ -163,8 +161,7 @@ Partial Public Class Relatorio
         Me.Table1.ColumnHeadersPrintOnEveryPage = True
         Me.Table1.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.TextBox40, Me.TextBox42, Me.TextBox45, Me.TextBox47, Me.TextBox49, Me.TextBox51, Me.TextBox53, Me.TextBox55, Me.TextBox57, Me.TextBox59, Me.TextBox61, Me.TextBox63, Me.TextBox65, Me.TextBox67, Me.TextBox182, Me.TextBox183, Me.TextBox184, Me.TextBox185, Me.TextBox186, Me.TextBox187, Me.TextBox188, Me.TextBox189, Me.TextBox190, Me.TextBox191, Me.TextBox27, Me.TextBox38})
         Me.Table1.KeepTogether = False
-        location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0R), Telerik.Reporting.Drawing.Unit.Cm(1.9999997615814209R))
-        Me.Table1.Location = location
+        Me.Table1.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0R), Telerik.Reporting.Drawing.Unit.Cm(1.9999997615814209R))
         Me.Table1.Name = "Table1"
         detailTableGroup.Groupings.Add(New Telerik.Reporting.Grouping(Nothing))
         detailTableGroup.Name = "detailTableGroup"
@@ -174,15 +171,13 @@ Partial Public Class Relatorio
         rowGroup.Name = "rowGroup"
         rowGroup.ReportItem = Me.TextBox38
         Me.Table1.RowGroups.Add(rowGroup)
-        size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(27.699850082397461R), Telerik.Reporting.Drawing.Unit.Cm(0.46000000834465027R))
-        Me.Table1.Size = size
+        Me.Table1.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(27.699850082397461R), Telerik.Reporting.Drawing.Unit.Cm(0.46000000834465027R))
         Me.Table1.Style.BackgroundColor = System.Drawing.Color.Empty
         '
         'TextBox40
         '
         Me.TextBox40.Name = "TextBox40"
-        size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(5.809179782867432R), Telerik.Reporting.Drawing.Unit.Cm(0.46000000834465027R))
-        Me.TextBox40.Size = size
+        Me.TextBox40.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(5.809179782867432R), Telerik.Reporting.Drawing.Unit.Cm(0.46000000834465027R))
         Me.TextBox40.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox40.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox40.Style.BorderStyle.Top = Telerik.Reporting.Drawing.BorderType.Solid
@@ -196,8 +191,7 @@ Partial Public Class Relatorio
         'TextBox42
         '
         Me.TextBox42.Name = "TextBox42"
-        size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.97999995946884155R), Telerik.Reporting.Drawing.Unit.Cm(0.46000000834465027R))
-        Me.TextBox42.Size = size
+        Me.TextBox42.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.97999995946884155R), Telerik.Reporting.Drawing.Unit.Cm(0.46000000834465027R))
         Me.TextBox42.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox42.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox42.Style.BorderStyle.Top = Telerik.Reporting.Drawing.BorderType.Solid
@@ -211,8 +205,7 @@ Partial Public Class Relatorio
         'TextBox45
         '
         Me.TextBox45.Name = "TextBox45"
-        size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.98000001907348633R), Telerik.Reporting.Drawing.Unit.Cm(0.46000000834465027R))
-        Me.TextBox45.Size = size
+        Me.TextBox45.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.98000001907348633R), Telerik.Reporting.Drawing.Unit.Cm(0.46000000834465027R))
         Me.TextBox45.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox45.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox45.Style.BorderStyle.Top = Telerik.Reporting.Drawing.BorderType.Solid
@@ -227,8 +220,7 @@ Partial Public Class Relatorio
         'TextBox47
         '
         Me.TextBox47.Name = "TextBox47"
-        size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.97999995946884155R), Telerik.Reporting.Drawing.Unit.Cm(0.46000000834465027R))
-        Me.TextBox47.Size = size
+        Me.TextBox47.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.97999995946884155R), Telerik.Reporting.Drawing.Unit.Cm(0.46000000834465027R))
         Me.TextBox47.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox47.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox47.Style.BorderStyle.Top = Telerik.Reporting.Drawing.BorderType.Solid
@@ -243,8 +235,7 @@ Partial Public Class Relatorio
         'TextBox49
         '
         Me.TextBox49.Name = "TextBox49"
-        size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.97999995946884155R), Telerik.Reporting.Drawing.Unit.Cm(0.46000000834465027R))
-        Me.TextBox49.Size = size
+        Me.TextBox49.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.97999995946884155R), Telerik.Reporting.Drawing.Unit.Cm(0.46000000834465027R))
         Me.TextBox49.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox49.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox49.Style.BorderStyle.Top = Telerik.Reporting.Drawing.BorderType.Solid
@@ -258,8 +249,7 @@ Partial Public Class Relatorio
         'TextBox51
         '
         Me.TextBox51.Name = "TextBox51"
-        size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.62999999523162842R), Telerik.Reporting.Drawing.Unit.Cm(0.46000000834465027R))
-        Me.TextBox51.Size = size
+        Me.TextBox51.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.62999999523162842R), Telerik.Reporting.Drawing.Unit.Cm(0.46000000834465027R))
         Me.TextBox51.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox51.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox51.Style.BorderStyle.Top = Telerik.Reporting.Drawing.BorderType.Solid
@@ -273,8 +263,7 @@ Partial Public Class Relatorio
         'TextBox53
         '
         Me.TextBox53.Name = "TextBox53"
-        size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.98000001907348633R), Telerik.Reporting.Drawing.Unit.Cm(0.46000000834465027R))
-        Me.TextBox53.Size = size
+        Me.TextBox53.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.98000001907348633R), Telerik.Reporting.Drawing.Unit.Cm(0.46000000834465027R))
         Me.TextBox53.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox53.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox53.Style.BorderStyle.Top = Telerik.Reporting.Drawing.BorderType.Solid
@@ -288,8 +277,7 @@ Partial Public Class Relatorio
         'TextBox55
         '
         Me.TextBox55.Name = "TextBox55"
-        size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.98000001907348633R), Telerik.Reporting.Drawing.Unit.Cm(0.46000000834465027R))
-        Me.TextBox55.Size = size
+        Me.TextBox55.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.98000001907348633R), Telerik.Reporting.Drawing.Unit.Cm(0.46000000834465027R))
         Me.TextBox55.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox55.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox55.Style.BorderStyle.Top = Telerik.Reporting.Drawing.BorderType.Solid
@@ -303,8 +291,7 @@ Partial Public Class Relatorio
         'TextBox57
         '
         Me.TextBox57.Name = "TextBox57"
-        size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.62000000476837158R), Telerik.Reporting.Drawing.Unit.Cm(0.46000000834465027R))
-        Me.TextBox57.Size = size
+        Me.TextBox57.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.62000000476837158R), Telerik.Reporting.Drawing.Unit.Cm(0.46000000834465027R))
         Me.TextBox57.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox57.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox57.Style.BorderStyle.Top = Telerik.Reporting.Drawing.BorderType.Solid
@@ -319,8 +306,7 @@ Partial Public Class Relatorio
         'TextBox59
         '
         Me.TextBox59.Name = "TextBox59"
-        size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.98000001907348633R), Telerik.Reporting.Drawing.Unit.Cm(0.46000000834465027R))
-        Me.TextBox59.Size = size
+        Me.TextBox59.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.98000001907348633R), Telerik.Reporting.Drawing.Unit.Cm(0.46000000834465027R))
         Me.TextBox59.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox59.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox59.Style.BorderStyle.Top = Telerik.Reporting.Drawing.BorderType.Solid
@@ -334,8 +320,7 @@ Partial Public Class Relatorio
         'TextBox61
         '
         Me.TextBox61.Name = "TextBox61"
-        size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.9800000786781311R), Telerik.Reporting.Drawing.Unit.Cm(0.46000000834465027R))
-        Me.TextBox61.Size = size
+        Me.TextBox61.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.9800000786781311R), Telerik.Reporting.Drawing.Unit.Cm(0.46000000834465027R))
         Me.TextBox61.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox61.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox61.Style.BorderStyle.Top = Telerik.Reporting.Drawing.BorderType.Solid
@@ -349,8 +334,7 @@ Partial Public Class Relatorio
         'TextBox63
         '
         Me.TextBox63.Name = "TextBox63"
-        size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.9800000786781311R), Telerik.Reporting.Drawing.Unit.Cm(0.46000000834465027R))
-        Me.TextBox63.Size = size
+        Me.TextBox63.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.9800000786781311R), Telerik.Reporting.Drawing.Unit.Cm(0.46000000834465027R))
         Me.TextBox63.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox63.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox63.Style.BorderStyle.Top = Telerik.Reporting.Drawing.BorderType.Solid
@@ -364,8 +348,7 @@ Partial Public Class Relatorio
         'TextBox65
         '
         Me.TextBox65.Name = "TextBox65"
-        size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.97999995946884155R), Telerik.Reporting.Drawing.Unit.Cm(0.46000000834465027R))
-        Me.TextBox65.Size = size
+        Me.TextBox65.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.97999995946884155R), Telerik.Reporting.Drawing.Unit.Cm(0.46000000834465027R))
         Me.TextBox65.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox65.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox65.Style.BorderStyle.Top = Telerik.Reporting.Drawing.BorderType.Solid
@@ -379,8 +362,7 @@ Partial Public Class Relatorio
         'TextBox67
         '
         Me.TextBox67.Name = "TextBox67"
-        size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.6275195479393005R), Telerik.Reporting.Drawing.Unit.Cm(0.46000000834465027R))
-        Me.TextBox67.Size = size
+        Me.TextBox67.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.6275195479393005R), Telerik.Reporting.Drawing.Unit.Cm(0.46000000834465027R))
         Me.TextBox67.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox67.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox67.Style.BorderStyle.Top = Telerik.Reporting.Drawing.BorderType.Solid
@@ -395,8 +377,7 @@ Partial Public Class Relatorio
         'TextBox182
         '
         Me.TextBox182.Name = "TextBox182"
-        size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.9800000786781311R), Telerik.Reporting.Drawing.Unit.Cm(0.46000000834465027R))
-        Me.TextBox182.Size = size
+        Me.TextBox182.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.9800000786781311R), Telerik.Reporting.Drawing.Unit.Cm(0.46000000834465027R))
         Me.TextBox182.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox182.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox182.Style.BorderStyle.Top = Telerik.Reporting.Drawing.BorderType.Solid
@@ -410,8 +391,7 @@ Partial Public Class Relatorio
         'TextBox183
         '
         Me.TextBox183.Name = "TextBox183"
-        size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.97999995946884155R), Telerik.Reporting.Drawing.Unit.Cm(0.46000000834465027R))
-        Me.TextBox183.Size = size
+        Me.TextBox183.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.97999995946884155R), Telerik.Reporting.Drawing.Unit.Cm(0.46000000834465027R))
         Me.TextBox183.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox183.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox183.Style.BorderStyle.Top = Telerik.Reporting.Drawing.BorderType.Solid
@@ -425,8 +405,7 @@ Partial Public Class Relatorio
         'TextBox184
         '
         Me.TextBox184.Name = "TextBox184"
-        size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.61999994516372681R), Telerik.Reporting.Drawing.Unit.Cm(0.46000000834465027R))
-        Me.TextBox184.Size = size
+        Me.TextBox184.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.61999994516372681R), Telerik.Reporting.Drawing.Unit.Cm(0.46000000834465027R))
         Me.TextBox184.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox184.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox184.Style.BorderStyle.Top = Telerik.Reporting.Drawing.BorderType.Solid
@@ -441,8 +420,7 @@ Partial Public Class Relatorio
         'TextBox185
         '
         Me.TextBox185.Name = "TextBox185"
-        size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.98000001907348633R), Telerik.Reporting.Drawing.Unit.Cm(0.46000000834465027R))
-        Me.TextBox185.Size = size
+        Me.TextBox185.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.98000001907348633R), Telerik.Reporting.Drawing.Unit.Cm(0.46000000834465027R))
         Me.TextBox185.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox185.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox185.Style.BorderStyle.Top = Telerik.Reporting.Drawing.BorderType.Solid
@@ -456,8 +434,7 @@ Partial Public Class Relatorio
         'TextBox186
         '
         Me.TextBox186.Name = "TextBox186"
-        size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.98000001907348633R), Telerik.Reporting.Drawing.Unit.Cm(0.46000000834465027R))
-        Me.TextBox186.Size = size
+        Me.TextBox186.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.98000001907348633R), Telerik.Reporting.Drawing.Unit.Cm(0.46000000834465027R))
         Me.TextBox186.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox186.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox186.Style.BorderStyle.Top = Telerik.Reporting.Drawing.BorderType.Solid
@@ -471,8 +448,7 @@ Partial Public Class Relatorio
         'TextBox187
         '
         Me.TextBox187.Name = "TextBox187"
-        size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.98000001907348633R), Telerik.Reporting.Drawing.Unit.Cm(0.46000000834465027R))
-        Me.TextBox187.Size = size
+        Me.TextBox187.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.98000001907348633R), Telerik.Reporting.Drawing.Unit.Cm(0.46000000834465027R))
         Me.TextBox187.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox187.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox187.Style.BorderStyle.Top = Telerik.Reporting.Drawing.BorderType.Solid
@@ -486,8 +462,7 @@ Partial Public Class Relatorio
         'TextBox188
         '
         Me.TextBox188.Name = "TextBox188"
-        size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.9800000786781311R), Telerik.Reporting.Drawing.Unit.Cm(0.46000000834465027R))
-        Me.TextBox188.Size = size
+        Me.TextBox188.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.9800000786781311R), Telerik.Reporting.Drawing.Unit.Cm(0.46000000834465027R))
         Me.TextBox188.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox188.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox188.Style.BorderStyle.Top = Telerik.Reporting.Drawing.BorderType.Solid
@@ -501,8 +476,7 @@ Partial Public Class Relatorio
         'TextBox189
         '
         Me.TextBox189.Name = "TextBox189"
-        size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.62999999523162842R), Telerik.Reporting.Drawing.Unit.Cm(0.46000000834465027R))
-        Me.TextBox189.Size = size
+        Me.TextBox189.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.62999999523162842R), Telerik.Reporting.Drawing.Unit.Cm(0.46000000834465027R))
         Me.TextBox189.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox189.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox189.Style.BorderStyle.Top = Telerik.Reporting.Drawing.BorderType.Solid
@@ -516,8 +490,7 @@ Partial Public Class Relatorio
         'TextBox190
         '
         Me.TextBox190.Name = "TextBox190"
-        size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.98000001907348633R), Telerik.Reporting.Drawing.Unit.Cm(0.46000000834465027R))
-        Me.TextBox190.Size = size
+        Me.TextBox190.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.98000001907348633R), Telerik.Reporting.Drawing.Unit.Cm(0.46000000834465027R))
         Me.TextBox190.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox190.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox190.Style.BorderStyle.Top = Telerik.Reporting.Drawing.BorderType.Solid
@@ -531,8 +504,7 @@ Partial Public Class Relatorio
         'TextBox191
         '
         Me.TextBox191.Name = "TextBox191"
-        size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.98000001907348633R), Telerik.Reporting.Drawing.Unit.Cm(0.46000000834465027R))
-        Me.TextBox191.Size = size
+        Me.TextBox191.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.98000001907348633R), Telerik.Reporting.Drawing.Unit.Cm(0.46000000834465027R))
         Me.TextBox191.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox191.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox191.Style.BorderStyle.Top = Telerik.Reporting.Drawing.BorderType.Solid
@@ -546,8 +518,7 @@ Partial Public Class Relatorio
         'TextBox27
         '
         Me.TextBox27.Name = "TextBox27"
-        size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.62275612354278564R), Telerik.Reporting.Drawing.Unit.Cm(0.46000000834465027R))
-        Me.TextBox27.Size = size
+        Me.TextBox27.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.62275612354278564R), Telerik.Reporting.Drawing.Unit.Cm(0.46000000834465027R))
         Me.TextBox27.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox27.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox27.Style.BorderStyle.Top = Telerik.Reporting.Drawing.BorderType.Solid
@@ -562,11 +533,9 @@ Partial Public Class Relatorio
         '
         Me.Panel2.Docking = Telerik.Reporting.DockingStyle.Fill
         Me.Panel2.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.TextBox39, Me.Panel5, Me.TextBox3, Me.Panel1, Me.Panel3})
-        location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0R), Telerik.Reporting.Drawing.Unit.Cm(0R))
-        Me.Panel2.Location = location
+        Me.Panel2.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0R), Telerik.Reporting.Drawing.Unit.Cm(0R))
         Me.Panel2.Name = "Panel2"
-        size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(27.736049652099609R), Telerik.Reporting.Drawing.Unit.Cm(2R))
-        Me.Panel2.Size = size
+        Me.Panel2.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(27.736049652099609R), Telerik.Reporting.Drawing.Unit.Cm(2R))
         Me.Panel2.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
         Me.Panel2.Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.None
         Me.Panel2.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.None
@@ -575,11 +544,9 @@ Partial Public Class Relatorio
         '
         'TextBox39
         '
-        location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0.4999999403953552R), Telerik.Reporting.Drawing.Unit.Cm(0.9982917308807373R))
-        Me.TextBox39.Location = location
+        Me.TextBox39.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0.4999999403953552R), Telerik.Reporting.Drawing.Unit.Cm(0.9982917308807373R))
         Me.TextBox39.Name = "TextBox39"
-        size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(5.8093070983886719R), Telerik.Reporting.Drawing.Unit.Cm(0.99799126386642456R))
-        Me.TextBox39.Size = size
+        Me.TextBox39.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(5.8093070983886719R), Telerik.Reporting.Drawing.Unit.Cm(0.99799126386642456R))
         Me.TextBox39.Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox39.Style.BorderStyle.Top = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox39.Style.BorderWidth.Default = Telerik.Reporting.Drawing.Unit.Point(0.5R)
@@ -593,11 +560,9 @@ Partial Public Class Relatorio
         'Panel5
         '
         Me.Panel5.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.TextBox120, Me.TextBox124, Me.TextBox126, Me.TextBox127, Me.TextBox128, Me.TextBox131, Me.TextBox139, Me.TextBox140, Me.TextBox145, Me.TextBox1, Me.TextBox2})
-        location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(6.3095064163208008R), Telerik.Reporting.Drawing.Unit.Cm(0R))
-        Me.Panel5.Location = location
+        Me.Panel5.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(6.3095064163208008R), Telerik.Reporting.Drawing.Unit.Cm(0R))
         Me.Panel5.Name = "Panel5"
-        size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(7.130000114440918R), Telerik.Reporting.Drawing.Unit.Cm(2R))
-        Me.Panel5.Size = size
+        Me.Panel5.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(7.130000114440918R), Telerik.Reporting.Drawing.Unit.Cm(2R))
         Me.Panel5.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
         Me.Panel5.Style.BorderWidth.Default = Telerik.Reporting.Drawing.Unit.Point(0.5R)
         Me.Panel5.Style.BorderWidth.Left = Telerik.Reporting.Drawing.Unit.Point(1R)
@@ -606,11 +571,9 @@ Partial Public Class Relatorio
         'TextBox120
         '
         Me.TextBox120.CanGrow = False
-        location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0R), Telerik.Reporting.Drawing.Unit.Cm(0.00010012308484874666R))
-        Me.TextBox120.Location = location
+        Me.TextBox120.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0R), Telerik.Reporting.Drawing.Unit.Cm(0.00010012308484874666R))
         Me.TextBox120.Name = "TextBox120"
-        size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(7.1299009323120117R), Telerik.Reporting.Drawing.Unit.Cm(0.99799138307571411R))
-        Me.TextBox120.Size = size
+        Me.TextBox120.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(7.1299009323120117R), Telerik.Reporting.Drawing.Unit.Cm(0.99799138307571411R))
         Me.TextBox120.Style.BorderColor.Default = System.Drawing.Color.DimGray
         Me.TextBox120.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.None
         Me.TextBox120.Style.BorderStyle.Top = Telerik.Reporting.Drawing.BorderType.None
@@ -627,11 +590,9 @@ Partial Public Class Relatorio
         '
         'TextBox124
         '
-        location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0R), Telerik.Reporting.Drawing.Unit.Cm(0.9982920289039612R))
-        Me.TextBox124.Location = location
+        Me.TextBox124.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0R), Telerik.Reporting.Drawing.Unit.Cm(0.9982920289039612R))
         Me.TextBox124.Name = "TextBox124"
-        size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(3.9206011295318604R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox124.Size = size
+        Me.TextBox124.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(3.9206011295318604R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox124.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox124.Style.BorderStyle.Top = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox124.Style.BorderWidth.Default = Telerik.Reporting.Drawing.Unit.Point(0.5R)
@@ -646,11 +607,9 @@ Partial Public Class Relatorio
         '
         'TextBox126
         '
-        location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0.980070173740387R), Telerik.Reporting.Drawing.Unit.Cm(1.500000238418579R))
-        Me.TextBox126.Location = location
+        Me.TextBox126.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0.980070173740387R), Telerik.Reporting.Drawing.Unit.Cm(1.500000238418579R))
         Me.TextBox126.Name = "TextBox126"
-        size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.98013001680374146R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox126.Size = size
+        Me.TextBox126.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.98013001680374146R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox126.Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox126.Style.BorderWidth.Default = Telerik.Reporting.Drawing.Unit.Point(0.5R)
         Me.TextBox126.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(7R)
@@ -660,11 +619,9 @@ Partial Public Class Relatorio
         '
         'TextBox127
         '
-        location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(1.9604003429412842R), Telerik.Reporting.Drawing.Unit.Cm(1.500000238418579R))
-        Me.TextBox127.Location = location
+        Me.TextBox127.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(1.9604003429412842R), Telerik.Reporting.Drawing.Unit.Cm(1.500000238418579R))
         Me.TextBox127.Name = "TextBox127"
-        size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.98000001907348633R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox127.Size = size
+        Me.TextBox127.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.98000001907348633R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox127.Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox127.Style.BorderWidth.Default = Telerik.Reporting.Drawing.Unit.Point(0.5R)
         Me.TextBox127.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(7R)
@@ -674,11 +631,9 @@ Partial Public Class Relatorio
         '
         'TextBox128
         '
-        location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0R), Telerik.Reporting.Drawing.Unit.Cm(1.4984923601150513R))
-        Me.TextBox128.Location = location
+        Me.TextBox128.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0R), Telerik.Reporting.Drawing.Unit.Cm(1.4984923601150513R))
         Me.TextBox128.Name = "TextBox128"
-        size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.9798700213432312R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox128.Size = size
+        Me.TextBox128.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.9798700213432312R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox128.Style.BorderWidth.Left = Telerik.Reporting.Drawing.Unit.Point(1R)
         Me.TextBox128.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(7R)
         Me.TextBox128.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
@@ -688,11 +643,9 @@ Partial Public Class Relatorio
         'TextBox131
         '
         Me.TextBox131.Angle = 270R
-        location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(3.9208011627197266R), Telerik.Reporting.Drawing.Unit.Cm(0.9982917904853821R))
-        Me.TextBox131.Location = location
+        Me.TextBox131.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(3.9208011627197266R), Telerik.Reporting.Drawing.Unit.Cm(0.9982917904853821R))
         Me.TextBox131.Name = "TextBox131"
-        size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.62639224529266357R), Telerik.Reporting.Drawing.Unit.Cm(1.0017082691192627R))
-        Me.TextBox131.Size = size
+        Me.TextBox131.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.62639224529266357R), Telerik.Reporting.Drawing.Unit.Cm(1.0017082691192627R))
     End Sub
 End Class
 End Namespace

@@ -42,7 +42,6 @@ Private Sub InitializeComponentPart3()
 		Dim whenTrue32 As Telerik.Reporting.Drawing.FormattingRule = New Telerik.Reporting.Drawing.FormattingRule()
 		Dim whenTrue33 As Telerik.Reporting.Drawing.FormattingRule = New Telerik.Reporting.Drawing.FormattingRule()
 		Dim whenTrue34 As Telerik.Reporting.Drawing.FormattingRule = New Telerik.Reporting.Drawing.FormattingRule()
-		Dim width2 As Telerik.Reporting.Drawing.Unit
 		'
 		'TextBox134
 		'
@@ -61,8 +60,7 @@ Private Sub InitializeComponentPart3()
 		'TextBox179
 		'
 		Me.TextBox179.Name = "TextBox179"
-		width2 = Telerik.Reporting.Drawing.Unit.Cm(1.7192916870117188R)
-		Me.TextBox179.Size = New Telerik.Reporting.Drawing.SizeU(width2, Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R))
+		Me.TextBox179.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(1.7192916870117188R), Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R))
 		Me.TextBox179.Style.BorderColor.Default = System.Drawing.Color.Silver
 		Me.TextBox179.Style.BorderStyle.Top = Telerik.Reporting.Drawing.BorderType.Solid
 		Me.TextBox179.Style.Font.Bold = True
@@ -75,8 +73,7 @@ Private Sub InitializeComponentPart3()
 		'TextBox95
 		'
 		Me.TextBox95.Name = "TextBox95"
-		width2 = Telerik.Reporting.Drawing.Unit.Cm(6.4300603866577148R)
-		Me.TextBox95.Size = New Telerik.Reporting.Drawing.SizeU(width2, Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R))
+		Me.TextBox95.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(6.4300603866577148R), Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R))
 		Me.TextBox95.Style.BorderColor.Default = System.Drawing.Color.Silver
 		Me.TextBox95.Style.BorderStyle.Top = Telerik.Reporting.Drawing.BorderType.Solid
 		Me.TextBox95.Style.Color = System.Drawing.Color.Gray
@@ -90,8 +87,7 @@ Private Sub InitializeComponentPart3()
 		'
 		Me.TextBox96.Format = "{0:#.0}"
 		Me.TextBox96.Name = "TextBox96"
-		width2 = Telerik.Reporting.Drawing.Unit.Cm(0.49999997019767761R)
-		Me.TextBox96.Size = New Telerik.Reporting.Drawing.SizeU(width2, Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R))
+		Me.TextBox96.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.49999997019767761R), Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R))
 		Me.TextBox96.Style.BorderColor.Default = System.Drawing.Color.Silver
 		Me.TextBox96.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
 		Me.TextBox96.Style.Color = System.Drawing.Color.Black
@@ -104,8 +100,7 @@ Private Sub InitializeComponentPart3()
 		'TextBox108
 		'
 		Me.TextBox108.Name = "TextBox108"
-		width2 = Telerik.Reporting.Drawing.Unit.Cm(0.49999997019767761R)
-		Me.TextBox108.Size = New Telerik.Reporting.Drawing.SizeU(width2, Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R))
+		Me.TextBox108.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.49999997019767761R), Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R))
 		Me.TextBox108.Style.BorderColor.Default = System.Drawing.Color.Silver
 		Me.TextBox108.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
 		Me.TextBox108.Style.Color = System.Drawing.Color.Black
@@ -116,8 +111,7 @@ Private Sub InitializeComponentPart3()
 		'TextBox109
 		'
 		Me.TextBox109.Name = "TextBox109"
-		width2 = Telerik.Reporting.Drawing.Unit.Cm(0.5R)
-		Me.TextBox109.Size = New Telerik.Reporting.Drawing.SizeU(width2, Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R))
+		Me.TextBox109.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5R), Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R))
 		Me.TextBox109.Style.BorderColor.Default = System.Drawing.Color.Silver
 		Me.TextBox109.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
 		Me.TextBox109.Style.Color = System.Drawing.Color.Black
@@ -129,8 +123,7 @@ Private Sub InitializeComponentPart3()
 		'TextBox110
 		'
 		Me.TextBox110.Name = "TextBox110"
-		width2 = Telerik.Reporting.Drawing.Unit.Cm(0.5R)
-		Me.TextBox110.Size = New Telerik.Reporting.Drawing.SizeU(width2, Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R))
+		Me.TextBox110.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5R), Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R))
 		Me.TextBox110.Style.BorderColor.Default = System.Drawing.Color.Silver
 		Me.TextBox110.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
 		Me.TextBox110.Style.Color = System.Drawing.Color.Black
@@ -142,8 +135,7 @@ Private Sub InitializeComponentPart3()
 		'TextBox111
 		'
 		Me.TextBox111.Name = "TextBox111"
-		width2 = Telerik.Reporting.Drawing.Unit.Cm(0.5R)
-		Me.TextBox111.Size = New Telerik.Reporting.Drawing.SizeU(width2, Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R))
+		Me.TextBox111.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5R), Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R))
 		Me.TextBox111.Style.BorderColor.Default = System.Drawing.Color.Silver
 		Me.TextBox111.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
 		Me.TextBox111.Style.Color = System.Drawing.Color.Black
@@ -155,8 +147,7 @@ Private Sub InitializeComponentPart3()
 		'TextBox112
 		'
 		Me.TextBox112.Name = "TextBox112"
-		width2 = Telerik.Reporting.Drawing.Unit.Cm(0.5R)
-		Me.TextBox112.Size = New Telerik.Reporting.Drawing.SizeU(width2, Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R))
+		Me.TextBox112.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5R), Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R))
 		Me.TextBox112.Style.BorderColor.Default = System.Drawing.Color.Silver
 		Me.TextBox112.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
 		Me.TextBox112.Style.Color = System.Drawing.Color.Black
@@ -168,8 +159,7 @@ Private Sub InitializeComponentPart3()
 		'TextBox113
 		'
 		Me.TextBox113.Name = "TextBox113"
-		width2 = Telerik.Reporting.Drawing.Unit.Cm(0.49999997019767761R)
-		Me.TextBox113.Size = New Telerik.Reporting.Drawing.SizeU(width2, Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R))
+		Me.TextBox113.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.49999997019767761R), Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R))
 		Me.TextBox113.Style.BorderColor.Default = System.Drawing.Color.Silver
 		Me.TextBox113.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
 		Me.TextBox113.Style.Color = System.Drawing.Color.Black
@@ -181,8 +171,7 @@ Private Sub InitializeComponentPart3()
 		'TextBox114
 		'
 		Me.TextBox114.Name = "TextBox114"
-		width2 = Telerik.Reporting.Drawing.Unit.Cm(0.49999997019767761R)
-		Me.TextBox114.Size = New Telerik.Reporting.Drawing.SizeU(width2, Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R))
+		Me.TextBox114.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.49999997019767761R), Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R))
 		Me.TextBox114.Style.BorderColor.Default = System.Drawing.Color.Silver
 		Me.TextBox114.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
 		Me.TextBox114.Style.Color = System.Drawing.Color.Black
@@ -194,8 +183,7 @@ Private Sub InitializeComponentPart3()
 		'TextBox115
 		'
 		Me.TextBox115.Name = "TextBox115"
-		width2 = Telerik.Reporting.Drawing.Unit.Cm(0.5R)
-		Me.TextBox115.Size = New Telerik.Reporting.Drawing.SizeU(width2, Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R))
+		Me.TextBox115.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5R), Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R))
 		Me.TextBox115.Style.BorderColor.Default = System.Drawing.Color.Silver
 		Me.TextBox115.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
 		Me.TextBox115.Style.Color = System.Drawing.Color.Black
@@ -207,8 +195,7 @@ Private Sub InitializeComponentPart3()
 		'TextBox116
 		'
 		Me.TextBox116.Name = "TextBox116"
-		width2 = Telerik.Reporting.Drawing.Unit.Cm(0.5R)
-		Me.TextBox116.Size = New Telerik.Reporting.Drawing.SizeU(width2, Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R))
+		Me.TextBox116.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5R), Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R))
 		Me.TextBox116.Style.BorderColor.Default = System.Drawing.Color.Silver
 		Me.TextBox116.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
 		Me.TextBox116.Style.Color = System.Drawing.Color.Black
@@ -220,8 +207,7 @@ Private Sub InitializeComponentPart3()
 		'TextBox118
 		'
 		Me.TextBox118.Name = "TextBox118"
-		width2 = Telerik.Reporting.Drawing.Unit.Cm(0.5R)
-		Me.TextBox118.Size = New Telerik.Reporting.Drawing.SizeU(width2, Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R))
+		Me.TextBox118.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5R), Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R))
 		Me.TextBox118.Style.BorderColor.Default = System.Drawing.Color.Silver
 		Me.TextBox118.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
 		Me.TextBox118.Style.Color = System.Drawing.Color.Black
@@ -233,8 +219,7 @@ Private Sub InitializeComponentPart3()
 		'TextBox120
 		'
 		Me.TextBox120.Name = "TextBox120"
-		width2 = Telerik.Reporting.Drawing.Unit.Cm(0.5R)
-		Me.TextBox120.Size = New Telerik.Reporting.Drawing.SizeU(width2, Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R))
+		Me.TextBox120.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5R), Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R))
 		Me.TextBox120.Style.BorderColor.Default = System.Drawing.Color.Silver
 		Me.TextBox120.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
 		Me.TextBox120.Style.Color = System.Drawing.Color.Black
@@ -247,8 +232,7 @@ Private Sub InitializeComponentPart3()
 		'TextBox27
 		'
 		Me.TextBox27.Name = "TextBox27"
-		width2 = Telerik.Reporting.Drawing.Unit.Cm(0.5R)
-		Me.TextBox27.Size = New Telerik.Reporting.Drawing.SizeU(width2, Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R))
+		Me.TextBox27.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5R), Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R))
 		Me.TextBox27.Style.BorderColor.Default = System.Drawing.Color.Silver
 		Me.TextBox27.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
 		Me.TextBox27.Style.Color = System.Drawing.Color.Black
@@ -260,8 +244,7 @@ Private Sub InitializeComponentPart3()
 		'TextBox122
 		'
 		Me.TextBox122.Name = "TextBox122"
-		width2 = Telerik.Reporting.Drawing.Unit.Cm(0.5R)
-		Me.TextBox122.Size = New Telerik.Reporting.Drawing.SizeU(width2, Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R))
+		Me.TextBox122.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5R), Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R))
 		Me.TextBox122.Style.BorderColor.Default = System.Drawing.Color.Silver
 		Me.TextBox122.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
 		Me.TextBox122.Style.Color = System.Drawing.Color.Black
@@ -273,8 +256,7 @@ Private Sub InitializeComponentPart3()
 		'TextBox130
 		'
 		Me.TextBox130.Name = "TextBox130"
-		width2 = Telerik.Reporting.Drawing.Unit.Cm(0.5R)
-		Me.TextBox130.Size = New Telerik.Reporting.Drawing.SizeU(width2, Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R))
+		Me.TextBox130.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5R), Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R))
 		Me.TextBox130.Style.BorderColor.Default = System.Drawing.Color.Silver
 		Me.TextBox130.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
 		Me.TextBox130.Style.Color = System.Drawing.Color.Black
@@ -286,8 +268,7 @@ Private Sub InitializeComponentPart3()
 		'TextBox62
 		'
 		Me.TextBox62.Name = "TextBox62"
-		width2 = Telerik.Reporting.Drawing.Unit.Cm(0.5R)
-		Me.TextBox62.Size = New Telerik.Reporting.Drawing.SizeU(width2, Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R))
+		Me.TextBox62.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5R), Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R))
 		Me.TextBox62.Style.BorderColor.Default = System.Drawing.Color.Silver
 		Me.TextBox62.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
 		Me.TextBox62.Style.Color = System.Drawing.Color.Black
@@ -299,8 +280,7 @@ Private Sub InitializeComponentPart3()
 		'TextBox128
 		'
 		Me.TextBox128.Name = "TextBox128"
-		width2 = Telerik.Reporting.Drawing.Unit.Cm(0.5R)
-		Me.TextBox128.Size = New Telerik.Reporting.Drawing.SizeU(width2, Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R))
+		Me.TextBox128.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5R), Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R))
 		Me.TextBox128.Style.BorderColor.Default = System.Drawing.Color.Silver
 		Me.TextBox128.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.None
 		Me.TextBox128.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
@@ -312,8 +292,7 @@ Private Sub InitializeComponentPart3()
 		'TextBox156
 		'
 		Me.TextBox156.Name = "TextBox156"
-		width2 = Telerik.Reporting.Drawing.Unit.Cm(0.5R)
-		Me.TextBox156.Size = New Telerik.Reporting.Drawing.SizeU(width2, Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R))
+		Me.TextBox156.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5R), Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R))
 		Me.TextBox156.Style.BorderColor.Default = System.Drawing.Color.Silver
 		Me.TextBox156.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.None
 		Me.TextBox156.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
@@ -326,8 +305,7 @@ Private Sub InitializeComponentPart3()
 		'TextBox142
 		'
 		Me.TextBox142.Name = "TextBox142"
-		width2 = Telerik.Reporting.Drawing.Unit.Cm(1.8331835269927979R)
-		Me.TextBox142.Size = New Telerik.Reporting.Drawing.SizeU(width2, Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R))
+		Me.TextBox142.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(1.8331835269927979R), Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R))
 		Me.TextBox142.Style.BorderColor.Default = System.Drawing.Color.Silver
 		Me.TextBox142.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.None
 		Me.TextBox142.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
@@ -479,8 +457,7 @@ Private Sub InitializeComponentPart3()
 		Me.TextBox64.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {whenTrue29})
 		Me.TextBox64.KeepTogether = False
 		Me.TextBox64.Name = "TextBox64"
-		width2 = Telerik.Reporting.Drawing.Unit.Cm(0.5R)
-		Me.TextBox64.Size = New Telerik.Reporting.Drawing.SizeU(width2, Telerik.Reporting.Drawing.Unit.Cm(0.49999997019767761R))
+		Me.TextBox64.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5R), Telerik.Reporting.Drawing.Unit.Cm(0.49999997019767761R))
 		Me.TextBox64.Style.BorderColor.Default = System.Drawing.Color.Silver
 		Me.TextBox64.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.None
 		Me.TextBox64.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
@@ -500,8 +477,7 @@ Private Sub InitializeComponentPart3()
 		Me.TextBox66.KeepTogether = False
 		Me.TextBox66.Multiline = False
 		Me.TextBox66.Name = "TextBox66"
-		width2 = Telerik.Reporting.Drawing.Unit.Cm(0.5R)
-		Me.TextBox66.Size = New Telerik.Reporting.Drawing.SizeU(width2, Telerik.Reporting.Drawing.Unit.Cm(0.5R))
+		Me.TextBox66.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
 		Me.TextBox66.Style.BorderColor.Default = System.Drawing.Color.Silver
 		Me.TextBox66.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.None
 		Me.TextBox66.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
@@ -524,8 +500,7 @@ Private Sub InitializeComponentPart3()
 		Me.TextBox67.KeepTogether = False
 		Me.TextBox67.Multiline = False
 		Me.TextBox67.Name = "TextBox67"
-		width2 = Telerik.Reporting.Drawing.Unit.Cm(0.5R)
-		Me.TextBox67.Size = New Telerik.Reporting.Drawing.SizeU(width2, Telerik.Reporting.Drawing.Unit.Cm(0.5R))
+		Me.TextBox67.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
 		Me.TextBox67.Style.BorderColor.Default = System.Drawing.Color.Silver
 		Me.TextBox67.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.None
 		Me.TextBox67.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
@@ -548,8 +523,7 @@ Private Sub InitializeComponentPart3()
 		Me.TextBox68.KeepTogether = False
 		Me.TextBox68.Multiline = False
 		Me.TextBox68.Name = "TextBox68"
-		width2 = Telerik.Reporting.Drawing.Unit.Cm(0.5R)
-		Me.TextBox68.Size = New Telerik.Reporting.Drawing.SizeU(width2, Telerik.Reporting.Drawing.Unit.Cm(0.5R))
+		Me.TextBox68.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
 		Me.TextBox68.Style.BorderColor.Default = System.Drawing.Color.Silver
 		Me.TextBox68.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.None
 		Me.TextBox68.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
@@ -572,8 +546,7 @@ Private Sub InitializeComponentPart3()
 		Me.TextBox69.KeepTogether = False
 		Me.TextBox69.Multiline = False
 		Me.TextBox69.Name = "TextBox69"
-		width2 = Telerik.Reporting.Drawing.Unit.Cm(0.5R)
-		Me.TextBox69.Size = New Telerik.Reporting.Drawing.SizeU(width2, Telerik.Reporting.Drawing.Unit.Cm(0.5R))
+		Me.TextBox69.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
 		Me.TextBox69.Style.BorderColor.Default = System.Drawing.Color.Silver
 		Me.TextBox69.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.None
 		Me.TextBox69.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
@@ -596,8 +569,7 @@ Private Sub InitializeComponentPart3()
 		Me.TextBox70.KeepTogether = False
 		Me.TextBox70.Multiline = False
 		Me.TextBox70.Name = "TextBox70"
-		width2 = Telerik.Reporting.Drawing.Unit.Cm(0.5R)
-		Me.TextBox70.Size = New Telerik.Reporting.Drawing.SizeU(width2, Telerik.Reporting.Drawing.Unit.Cm(0.5R))
+		Me.TextBox70.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
 		Me.TextBox70.Style.BorderColor.Default = System.Drawing.Color.Silver
 		Me.TextBox70.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.None
 		Me.TextBox70.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid

@@ -38,10 +38,8 @@ Partial Public Class Relatorio
         Dim formattingRule50 As Telerik.Reporting.Drawing.FormattingRule = New Telerik.Reporting.Drawing.FormattingRule()
         Dim formattingRule51 As Telerik.Reporting.Drawing.FormattingRule = New Telerik.Reporting.Drawing.FormattingRule()
         Dim formattingRule52 As Telerik.Reporting.Drawing.FormattingRule = New Telerik.Reporting.Drawing.FormattingRule()
-        Dim sizeU20 As Telerik.Reporting.Drawing.SizeU
         Dim formattingRuleArray10 As Telerik.Reporting.Drawing.FormattingRule()
         Dim expressionArray10 As Telerik.Reporting.ReportItemBase()
-        Dim pointU10 As Telerik.Reporting.Drawing.PointU
 
         Me.Table1.Body.Columns.Add(New Telerik.Reporting.TableBodyColumn(Telerik.Reporting.Drawing.Unit.Mm(4.995791435241699R)))
         Me.Table1.Body.Columns.Add(New Telerik.Reporting.TableBodyColumn(Telerik.Reporting.Drawing.Unit.Mm(4.999999523162842R)))
@@ -167,14 +165,12 @@ Partial Public Class Relatorio
         expressionArray10(39) = Me.TextBox134
         Me.Table1.Items.AddRange(expressionArray10)
         Me.Table1.KeepTogether = False
-        pointU10 = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0.0R), Telerik.Reporting.Drawing.Unit.Cm(0.067708238959312439R))
-        Me.Table1.Location = pointU10
+        Me.Table1.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0.0R), Telerik.Reporting.Drawing.Unit.Cm(0.067708238959312439R))
         Me.Table1.Name = "Table1"
         tableGroup29.Groupings.Add(New Telerik.Reporting.Grouping(Nothing))
         tableGroup29.Name = "DetailGroup"
         Me.Table1.RowGroups.Add(tableGroup29)
-        sizeU20 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Mm(189.705810546875R), Telerik.Reporting.Drawing.Unit.Cm(2.2999999523162842R))
-        Me.Table1.Size = sizeU20
+        Me.Table1.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Mm(189.705810546875R), Telerik.Reporting.Drawing.Unit.Cm(2.2999999523162842R))
         Me.Table1.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.Table1.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         formattingRule38.Filters.Add(New Telerik.Reporting.Filter("= RowNumber()%2", Telerik.Reporting.FilterOperator.Equal, "0"))
@@ -186,8 +182,7 @@ Partial Public Class Relatorio
         Me.TextBox11.ConditionalFormatting.AddRange(formattingRuleArray10)
         Me.TextBox11.KeepTogether = False
         Me.TextBox11.Name = "TextBox11"
-        sizeU20 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.71921491622924805R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox11.Size = sizeU20
+        Me.TextBox11.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.71921491622924805R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox11.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox11.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox11.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
@@ -202,8 +197,7 @@ Partial Public Class Relatorio
         Me.TextBox12.KeepTogether = False
         Me.TextBox12.Multiline = False
         Me.TextBox12.Name = "TextBox12"
-        sizeU20 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox12.Size = sizeU20
+        Me.TextBox12.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox12.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox12.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox12.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
@@ -221,8 +215,7 @@ Partial Public Class Relatorio
         Me.TextBox15.KeepTogether = False
         Me.TextBox15.Multiline = False
         Me.TextBox15.Name = "TextBox15"
-        sizeU20 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox15.Size = sizeU20
+        Me.TextBox15.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox15.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox15.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox15.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
@@ -240,8 +233,7 @@ Partial Public Class Relatorio
         Me.TextBox16.KeepTogether = False
         Me.TextBox16.Multiline = False
         Me.TextBox16.Name = "TextBox16"
-        sizeU20 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox16.Size = sizeU20
+        Me.TextBox16.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox16.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox16.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox16.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
@@ -259,8 +251,7 @@ Partial Public Class Relatorio
         Me.TextBox17.KeepTogether = False
         Me.TextBox17.Multiline = False
         Me.TextBox17.Name = "TextBox17"
-        sizeU20 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox17.Size = sizeU20
+        Me.TextBox17.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox17.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox17.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox17.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
@@ -278,8 +269,7 @@ Partial Public Class Relatorio
         Me.TextBox18.KeepTogether = False
         Me.TextBox18.Multiline = False
         Me.TextBox18.Name = "TextBox18"
-        sizeU20 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox18.Size = sizeU20
+        Me.TextBox18.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox18.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox18.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox18.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
@@ -297,8 +287,7 @@ Partial Public Class Relatorio
         Me.TextBox19.KeepTogether = False
         Me.TextBox19.Multiline = False
         Me.TextBox19.Name = "TextBox19"
-        sizeU20 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox19.Size = sizeU20
+        Me.TextBox19.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox19.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox19.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox19.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
@@ -316,8 +305,7 @@ Partial Public Class Relatorio
         Me.TextBox20.KeepTogether = False
         Me.TextBox20.Multiline = False
         Me.TextBox20.Name = "TextBox20"
-        sizeU20 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox20.Size = sizeU20
+        Me.TextBox20.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox20.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox20.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox20.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
@@ -333,8 +321,7 @@ Partial Public Class Relatorio
         Me.TextBox21.ConditionalFormatting.AddRange(formattingRuleArray10)
         Me.TextBox21.KeepTogether = False
         Me.TextBox21.Name = "TextBox21"
-        sizeU20 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(1.1844435930252075R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox21.Size = sizeU20
+        Me.TextBox21.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(1.1844435930252075R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox21.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox21.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox21.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
@@ -348,8 +335,7 @@ Partial Public Class Relatorio
         Me.TextBox22.ConditionalFormatting.AddRange(formattingRuleArray10)
         Me.TextBox22.KeepTogether = False
         Me.TextBox22.Name = "TextBox22"
-        sizeU20 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(1.4037089347839355R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox22.Size = sizeU20
+        Me.TextBox22.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(1.4037089347839355R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox22.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox22.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox22.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
@@ -364,8 +350,7 @@ Partial Public Class Relatorio
         Me.TextBox23.KeepTogether = False
         Me.TextBox23.Multiline = False
         Me.TextBox23.Name = "TextBox23"
-        sizeU20 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(7.6640529632568359R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox23.Size = sizeU20
+        Me.TextBox23.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(7.6640529632568359R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox23.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox23.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox23.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
@@ -377,8 +362,7 @@ Partial Public Class Relatorio
         Me.TextBox25.CanGrow = False
         Me.TextBox25.Multiline = False
         Me.TextBox25.Name = "TextBox25"
-        sizeU20 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.49957892298698425R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox25.Size = sizeU20
+        Me.TextBox25.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.49957892298698425R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox25.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox25.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox25.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
@@ -392,8 +376,7 @@ Partial Public Class Relatorio
         Me.TextBox26.CanGrow = False
         Me.TextBox26.Multiline = False
         Me.TextBox26.Name = "TextBox26"
-        sizeU20 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.49957892298698425R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox26.Size = sizeU20
+        Me.TextBox26.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.49957892298698425R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox26.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox26.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox26.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
@@ -424,8 +407,7 @@ Partial Public Class Relatorio
         Me.TextBox29.KeepTogether = False
         Me.TextBox29.Multiline = False
         Me.TextBox29.Name = "TextBox29"
-        sizeU20 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox29.Size = sizeU20
+        Me.TextBox29.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox29.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox29.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox29.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
@@ -456,8 +438,7 @@ Partial Public Class Relatorio
         Me.TextBox30.KeepTogether = False
         Me.TextBox30.Multiline = False
         Me.TextBox30.Name = "TextBox30"
-        sizeU20 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox30.Size = sizeU20
+        Me.TextBox30.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox30.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox30.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox30.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
@@ -488,8 +469,7 @@ Partial Public Class Relatorio
         Me.TextBox31.KeepTogether = False
         Me.TextBox31.Multiline = False
         Me.TextBox31.Name = "TextBox31"
-        sizeU20 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox31.Size = sizeU20
+        Me.TextBox31.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox31.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox31.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox31.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
@@ -520,8 +500,7 @@ Partial Public Class Relatorio
         Me.TextBox32.KeepTogether = False
         Me.TextBox32.Multiline = False
         Me.TextBox32.Name = "TextBox32"
-        sizeU20 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox32.Size = sizeU20
+        Me.TextBox32.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox32.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox32.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox32.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
@@ -552,8 +531,7 @@ Partial Public Class Relatorio
         Me.TextBox33.KeepTogether = False
         Me.TextBox33.Multiline = False
         Me.TextBox33.Name = "TextBox33"
-        sizeU20 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox33.Size = sizeU20
+        Me.TextBox33.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox33.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox33.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox33.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
@@ -584,8 +562,7 @@ Partial Public Class Relatorio
         Me.TextBox34.KeepTogether = False
         Me.TextBox34.Multiline = False
         Me.TextBox34.Name = "TextBox34"
-        sizeU20 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox34.Size = sizeU20
+        Me.TextBox34.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox34.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox34.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox34.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
@@ -616,8 +593,7 @@ Partial Public Class Relatorio
         Me.TextBox35.KeepTogether = False
         Me.TextBox35.Multiline = False
         Me.TextBox35.Name = "TextBox35"
-        sizeU20 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox35.Size = sizeU20
+        Me.TextBox35.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox35.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox35.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox35.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None

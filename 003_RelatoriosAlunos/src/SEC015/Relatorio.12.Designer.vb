@@ -76,8 +76,7 @@ Partial Public Class Relatorio
         Dim FormattingRule1 As Telerik.Reporting.Drawing.FormattingRule = New Telerik.Reporting.Drawing.FormattingRule()
         Dim FormattingRule2 As Telerik.Reporting.Drawing.FormattingRule = New Telerik.Reporting.Drawing.FormattingRule()
         Me.TextBox110.Name = "TextBox110"
-        Dim Value18_31 As Telerik.Reporting.Drawing.SizeU = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.4000000059604645R), Telerik.Reporting.Drawing.Unit.Cm(0.49999991059303284R))
-        Me.TextBox110.Size = Value18_31
+        Me.TextBox110.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.4000000059604645R), Telerik.Reporting.Drawing.Unit.Cm(0.49999991059303284R))
         Me.TextBox110.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox110.Style.BorderColor.Default = System.Drawing.Color.LightGray
         Me.TextBox110.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
@@ -399,14 +398,12 @@ Partial Public Class Relatorio
         Me.Table5.ColumnGroups.Add(TableGroup136)
         Me.Table5.ColumnGroups.Add(TableGroup137)
         Me.Table5.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.TextBox492, Me.TextBox493, Me.TextBox494, Me.TextBox495, Me.TextBox496, Me.TextBox497, Me.TextBox498, Me.TextBox499, Me.TextBox500, Me.TextBox501, Me.TextBox502, Me.TextBox503, Me.TextBox504, Me.TextBox505, Me.TextBox506, Me.TextBox507, Me.TextBox508, Me.TextBox509, Me.TextBox510, Me.TextBox511, Me.TextBox512, Me.TextBox513, Me.TextBox514, Me.TextBox515, Me.TextBox516, Me.TextBox517, Me.TextBox518, Me.TextBox519, Me.TextBox520, Me.TextBox521, Me.TextBox522, Me.TextBox523, Me.TextBox524, Me.TextBox525, Me.TextBox526, Me.TextBox527, Me.TextBox528, Me.TextBox529, Me.TextBox530, Me.TextBox531, Me.TextBox532, Me.TextBox533, Me.TextBox534, Me.TextBox535, Me.TextBox536, Me.TextBox537, Me.TextBox538, Me.TextBox539, Me.TextBox540, Me.TextBox541, Me.TextBox542, Me.TextBox543, Me.TextBox550, Me.TextBox549, Me.TextBox544, Me.TextBox545, Me.TextBox546, Me.TextBox547, Me.TextBox548, Me.TextBox557, Me.TextBox674, Me.TextBox551, Me.TextBox552, Me.TextBox553, Me.TextBox554, Me.TextBox555, Me.TextBox564, Me.TextBox563, Me.TextBox558, Me.TextBox559, Me.TextBox560, Me.TextBox561, Me.TextBox562, Me.TextBox571, Me.TextBox570, Me.TextBox565, Me.TextBox566, Me.TextBox567, Me.TextBox568, Me.TextBox569, Me.TextBox578, Me.TextBox577, Me.TextBox572, Me.TextBox573, Me.TextBox574, Me.TextBox575, Me.TextBox576, Me.TextBox585, Me.TextBox584, Me.TextBox579, Me.TextBox580, Me.TextBox581, Me.TextBox582, Me.TextBox583, Me.TextBox592, Me.TextBox591, Me.TextBox586, Me.TextBox587, Me.TextBox588, Me.TextBox589, Me.TextBox590, Me.TextBox599, Me.TextBox598, Me.TextBox593, Me.TextBox594, Me.TextBox595, Me.TextBox596, Me.TextBox597, Me.TextBox606, Me.TextBox605, Me.TextBox600, Me.TextBox601, Me.TextBox602, Me.TextBox603, Me.TextBox604, Me.TextBox607, Me.TextBox608, Me.TextBox609})
-        Dim Value18_32 As Telerik.Reporting.Drawing.PointU = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0.0R), Telerik.Reporting.Drawing.Unit.Cm(0.059481993317604065R))
-        Me.Table5.Location = Value18_32
+        Me.Table5.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0.0R), Telerik.Reporting.Drawing.Unit.Cm(0.059481993317604065R))
         Me.Table5.Name = "Table5"
         TableGroup138.Groupings.Add(New Telerik.Reporting.Grouping(Nothing))
         TableGroup138.Name = "DetailGroup"
         Me.Table5.RowGroups.Add(TableGroup138)
-        Dim Value18_33 As Telerik.Reporting.Drawing.SizeU = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(27.663745880126953R), Telerik.Reporting.Drawing.Unit.Cm(2.0R))
-        Me.Table5.Size = Value18_33
+        Me.Table5.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(27.663745880126953R), Telerik.Reporting.Drawing.Unit.Cm(2.0R))
         FormattingRule1.Filters.Add(New Telerik.Reporting.Filter("= RowNumber()%2", Telerik.Reporting.FilterOperator.Equal, "0"))
         FormattingRule1.Style.Color = System.Drawing.Color.Navy
         FormattingRule1.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(7.0R)
@@ -414,8 +411,7 @@ Partial Public Class Relatorio
         FormattingRule1.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         Me.TextBox492.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {FormattingRule1})
         Me.TextBox492.Name = "TextBox492"
-        Dim Value18_34 As Telerik.Reporting.Drawing.SizeU = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.9998998045921326R), Telerik.Reporting.Drawing.Unit.Cm(0.5000001788139343R))
-        Me.TextBox492.Size = Value18_34
+        Me.TextBox492.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.9998998045921326R), Telerik.Reporting.Drawing.Unit.Cm(0.5000001788139343R))
         Me.TextBox492.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox492.Style.BorderColor.Default = System.Drawing.Color.LightGray
         Me.TextBox492.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
@@ -430,8 +426,7 @@ Partial Public Class Relatorio
         FormattingRule2.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         Me.TextBox493.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {FormattingRule2})
         Me.TextBox493.Name = "TextBox493"
-        Dim Value18_35 As Telerik.Reporting.Drawing.SizeU = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(5.3050007820129395R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox493.Size = Value18_35
+        Me.TextBox493.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(5.3050007820129395R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox493.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox493.Style.BorderColor.Default = System.Drawing.Color.LightGray
         Me.TextBox493.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None

@@ -8,7 +8,6 @@ Partial Public Class Relatorio
 
         Dim formattingRule25 As Telerik.Reporting.Drawing.FormattingRule = New Telerik.Reporting.Drawing.FormattingRule()
         Dim formattingRule26 As Telerik.Reporting.Drawing.FormattingRule = New Telerik.Reporting.Drawing.FormattingRule()
-        Dim sizeU35 As Telerik.Reporting.Drawing.SizeU
         Dim formattingRuleArray122() As Telerik.Reporting.Drawing.FormattingRule
         '
         'formattingRule25
@@ -26,8 +25,7 @@ Partial Public Class Relatorio
         formattingRuleArray122(0) = formattingRule25
         Me.TextBox18.ConditionalFormatting.AddRange(formattingRuleArray122)
         Me.TextBox18.Name = "TextBox18"
-        sizeU35 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.9998998045921326R), Telerik.Reporting.Drawing.Unit.Cm(0.5000001788139343R))
-        Me.TextBox18.Size = sizeU35
+        Me.TextBox18.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.9998998045921326R), Telerik.Reporting.Drawing.Unit.Cm(0.5000001788139343R))
         Me.TextBox18.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox18.Style.BorderColor.Default = System.Drawing.Color.LightGray
         Me.TextBox18.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
@@ -51,8 +49,7 @@ Partial Public Class Relatorio
         formattingRuleArray122(0) = formattingRule26
         Me.TextBox19.ConditionalFormatting.AddRange(formattingRuleArray122)
         Me.TextBox19.Name = "TextBox19"
-        sizeU35 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(5.3050007820129395R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox19.Size = sizeU35
+        Me.TextBox19.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(5.3050007820129395R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox19.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox19.Style.BorderColor.Default = System.Drawing.Color.LightGray
         Me.TextBox19.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
@@ -68,8 +65,7 @@ Partial Public Class Relatorio
         formattingRuleArray122(0) = formattingRule25
         Me.TextBox20.ConditionalFormatting.AddRange(formattingRuleArray122)
         Me.TextBox20.Name = "TextBox20"
-        sizeU35 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox20.Size = sizeU35
+        Me.TextBox20.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox20.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox20.Style.BorderColor.Default = System.Drawing.Color.LightGray
         Me.TextBox20.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
@@ -86,8 +82,7 @@ Partial Public Class Relatorio
         formattingRuleArray122(0) = formattingRule25
         Me.TextBox21.ConditionalFormatting.AddRange(formattingRuleArray122)
         Me.TextBox21.Name = "TextBox21"
-        sizeU35 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox21.Size = sizeU35
+        Me.TextBox21.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox21.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox21.Style.BorderColor.Default = System.Drawing.Color.LightGray
         Me.TextBox21.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
@@ -104,8 +99,7 @@ Partial Public Class Relatorio
         formattingRuleArray122(0) = formattingRule25
         Me.TextBox22.ConditionalFormatting.AddRange(formattingRuleArray122)
         Me.TextBox22.Name = "TextBox22"
-        sizeU35 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.39999997615814209R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox22.Size = sizeU35
+        Me.TextBox22.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.39999997615814209R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox22.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox22.Style.BorderColor.Default = System.Drawing.Color.LightGray
         Me.TextBox22.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
@@ -122,8 +116,7 @@ Partial Public Class Relatorio
         formattingRuleArray122(0) = formattingRule25
         Me.TextBox23.ConditionalFormatting.AddRange(formattingRuleArray122)
         Me.TextBox23.Name = "TextBox23"
-        sizeU35 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.85875010490417481R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox23.Size = sizeU35
+        Me.TextBox23.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.85875010490417481R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox23.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox23.Style.BorderColor.Default = System.Drawing.Color.LightGray
         Me.TextBox23.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
@@ -139,8 +132,7 @@ Partial Public Class Relatorio
         formattingRuleArray122(0) = formattingRule25
         Me.TextBox24.ConditionalFormatting.AddRange(formattingRuleArray122)
         Me.TextBox24.Name = "TextBox24"
-        sizeU35 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(2.0R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox24.Size = sizeU35
+        Me.TextBox24.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(2.0R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox24.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox24.Style.BorderColor.Default = System.Drawing.Color.LightGray
         Me.TextBox24.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
@@ -156,8 +148,7 @@ Partial Public Class Relatorio
         formattingRuleArray122(0) = formattingRule25
         Me.TextBox26.ConditionalFormatting.AddRange(formattingRuleArray122)
         Me.TextBox26.Name = "TextBox26"
-        sizeU35 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox26.Size = sizeU35
+        Me.TextBox26.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox26.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox26.Style.BorderColor.Default = System.Drawing.Color.LightGray
         Me.TextBox26.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
@@ -173,8 +164,7 @@ Partial Public Class Relatorio
         formattingRuleArray122(0) = formattingRule25
         Me.TextBox29.ConditionalFormatting.AddRange(formattingRuleArray122)
         Me.TextBox29.Name = "TextBox29"
-        sizeU35 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.49999991059303284R))
-        Me.TextBox29.Size = sizeU35
+        Me.TextBox29.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.49999991059303284R))
         Me.TextBox29.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox29.Style.BorderColor.Default = System.Drawing.Color.LightGray
         Me.TextBox29.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
@@ -191,8 +181,7 @@ Partial Public Class Relatorio
         formattingRuleArray122(0) = formattingRule25
         Me.TextBox30.ConditionalFormatting.AddRange(formattingRuleArray122)
         Me.TextBox30.Name = "TextBox30"
-        sizeU35 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.39999997615814209R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox30.Size = sizeU35
+        Me.TextBox30.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.39999997615814209R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox30.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox30.Style.BorderColor.Default = System.Drawing.Color.LightGray
         Me.TextBox30.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
@@ -209,8 +198,7 @@ Partial Public Class Relatorio
         formattingRuleArray122(0) = formattingRule25
         Me.TextBox31.ConditionalFormatting.AddRange(formattingRuleArray122)
         Me.TextBox31.Name = "TextBox31"
-        sizeU35 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox31.Size = sizeU35
+        Me.TextBox31.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox31.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox31.Style.BorderColor.Default = System.Drawing.Color.LightGray
         Me.TextBox31.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
@@ -227,8 +215,7 @@ Partial Public Class Relatorio
         formattingRuleArray122(0) = formattingRule25
         Me.TextBox32.ConditionalFormatting.AddRange(formattingRuleArray122)
         Me.TextBox32.Name = "TextBox32"
-        sizeU35 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox32.Size = sizeU35
+        Me.TextBox32.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox32.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox32.Style.BorderColor.Default = System.Drawing.Color.LightGray
         Me.TextBox32.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
@@ -245,8 +232,7 @@ Partial Public Class Relatorio
         formattingRuleArray122(0) = formattingRule25
         Me.TextBox33.ConditionalFormatting.AddRange(formattingRuleArray122)
         Me.TextBox33.Name = "TextBox33"
-        sizeU35 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox33.Size = sizeU35
+        Me.TextBox33.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox33.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox33.Style.BorderColor.Default = System.Drawing.Color.LightGray
         Me.TextBox33.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
@@ -263,8 +249,7 @@ Partial Public Class Relatorio
         formattingRuleArray122(0) = formattingRule25
         Me.TextBox34.ConditionalFormatting.AddRange(formattingRuleArray122)
         Me.TextBox34.Name = "TextBox34"
-        sizeU35 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.49999991059303284R))
-        Me.TextBox34.Size = sizeU35
+        Me.TextBox34.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.49999991059303284R))
         Me.TextBox34.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox34.Style.BorderColor.Default = System.Drawing.Color.LightGray
         Me.TextBox34.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
@@ -281,8 +266,7 @@ Partial Public Class Relatorio
         formattingRuleArray122(0) = formattingRule25
         Me.TextBox35.ConditionalFormatting.AddRange(formattingRuleArray122)
         Me.TextBox35.Name = "TextBox35"
-        sizeU35 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox35.Size = sizeU35
+        Me.TextBox35.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox35.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox35.Style.BorderColor.Default = System.Drawing.Color.LightGray
         Me.TextBox35.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
@@ -299,8 +283,7 @@ Partial Public Class Relatorio
         formattingRuleArray122(0) = formattingRule25
         Me.TextBox36.ConditionalFormatting.AddRange(formattingRuleArray122)
         Me.TextBox36.Name = "TextBox36"
-        sizeU35 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox36.Size = sizeU35
+        Me.TextBox36.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox36.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox36.Style.BorderColor.Default = System.Drawing.Color.LightGray
         Me.TextBox36.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
@@ -317,8 +300,7 @@ Partial Public Class Relatorio
         formattingRuleArray122(0) = formattingRule25
         Me.TextBox37.ConditionalFormatting.AddRange(formattingRuleArray122)
         Me.TextBox37.Name = "TextBox37"
-        sizeU35 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox37.Size = sizeU35
+        Me.TextBox37.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox37.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox37.Style.BorderColor.Default = System.Drawing.Color.LightGray
         Me.TextBox37.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
@@ -335,8 +317,7 @@ Partial Public Class Relatorio
         formattingRuleArray122(0) = formattingRule25
         Me.TextBox38.ConditionalFormatting.AddRange(formattingRuleArray122)
         Me.TextBox38.Name = "TextBox38"
-        sizeU35 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox38.Size = sizeU35
+        Me.TextBox38.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox38.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox38.Style.BorderColor.Default = System.Drawing.Color.LightGray
         Me.TextBox38.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
@@ -353,8 +334,7 @@ Partial Public Class Relatorio
         formattingRuleArray122(0) = formattingRule25
         Me.TextBox39.ConditionalFormatting.AddRange(formattingRuleArray122)
         Me.TextBox39.Name = "TextBox39"
-        sizeU35 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.49999991059303284R))
-        Me.TextBox39.Size = sizeU35
+        Me.TextBox39.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.49999991059303284R))
         Me.TextBox39.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox39.Style.BorderColor.Default = System.Drawing.Color.LightGray
         Me.TextBox39.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
@@ -371,8 +351,7 @@ Partial Public Class Relatorio
         formattingRuleArray122(0) = formattingRule25
         Me.TextBox40.ConditionalFormatting.AddRange(formattingRuleArray122)
         Me.TextBox40.Name = "TextBox40"
-        sizeU35 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox40.Size = sizeU35
+        Me.TextBox40.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox40.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox40.Style.BorderColor.Default = System.Drawing.Color.LightGray
         Me.TextBox40.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
@@ -389,8 +368,7 @@ Partial Public Class Relatorio
         formattingRuleArray122(0) = formattingRule25
         Me.TextBox41.ConditionalFormatting.AddRange(formattingRuleArray122)
         Me.TextBox41.Name = "TextBox41"
-        sizeU35 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox41.Size = sizeU35
+        Me.TextBox41.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox41.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox41.Style.BorderColor.Default = System.Drawing.Color.LightGray
         Me.TextBox41.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
@@ -407,8 +385,7 @@ Partial Public Class Relatorio
         formattingRuleArray122(0) = formattingRule25
         Me.TextBox42.ConditionalFormatting.AddRange(formattingRuleArray122)
         Me.TextBox42.Name = "TextBox42"
-        sizeU35 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox42.Size = sizeU35
+        Me.TextBox42.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox42.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox42.Style.BorderColor.Default = System.Drawing.Color.LightGray
         Me.TextBox42.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
@@ -425,8 +402,7 @@ Partial Public Class Relatorio
         formattingRuleArray122(0) = formattingRule25
         Me.TextBox43.ConditionalFormatting.AddRange(formattingRuleArray122)
         Me.TextBox43.Name = "TextBox43"
-        sizeU35 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox43.Size = sizeU35
+        Me.TextBox43.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox43.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox43.Style.BorderColor.Default = System.Drawing.Color.LightGray
         Me.TextBox43.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
@@ -443,8 +419,7 @@ Partial Public Class Relatorio
         formattingRuleArray122(0) = formattingRule25
         Me.TextBox44.ConditionalFormatting.AddRange(formattingRuleArray122)
         Me.TextBox44.Name = "TextBox44"
-        sizeU35 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.49999991059303284R))
-        Me.TextBox44.Size = sizeU35
+        Me.TextBox44.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.49999991059303284R))
         Me.TextBox44.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox44.Style.BorderColor.Default = System.Drawing.Color.LightGray
         Me.TextBox44.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
@@ -461,8 +436,7 @@ Partial Public Class Relatorio
         formattingRuleArray122(0) = formattingRule25
         Me.TextBox45.ConditionalFormatting.AddRange(formattingRuleArray122)
         Me.TextBox45.Name = "TextBox45"
-        sizeU35 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox45.Size = sizeU35
+        Me.TextBox45.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox45.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox45.Style.BorderColor.Default = System.Drawing.Color.LightGray
         Me.TextBox45.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
@@ -479,8 +453,7 @@ Partial Public Class Relatorio
         formattingRuleArray122(0) = formattingRule25
         Me.TextBox46.ConditionalFormatting.AddRange(formattingRuleArray122)
         Me.TextBox46.Name = "TextBox46"
-        sizeU35 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox46.Size = sizeU35
+        Me.TextBox46.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox46.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox46.Style.BorderColor.Default = System.Drawing.Color.LightGray
         Me.TextBox46.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
@@ -497,8 +470,7 @@ Partial Public Class Relatorio
         formattingRuleArray122(0) = formattingRule25
         Me.TextBox47.ConditionalFormatting.AddRange(formattingRuleArray122)
         Me.TextBox47.Name = "TextBox47"
-        sizeU35 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox47.Size = sizeU35
+        Me.TextBox47.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox47.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox47.Style.BorderColor.Default = System.Drawing.Color.LightGray
         Me.TextBox47.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
@@ -515,8 +487,7 @@ Partial Public Class Relatorio
         formattingRuleArray122(0) = formattingRule25
         Me.TextBox48.ConditionalFormatting.AddRange(formattingRuleArray122)
         Me.TextBox48.Name = "TextBox48"
-        sizeU35 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox48.Size = sizeU35
+        Me.TextBox48.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox48.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox48.Style.BorderColor.Default = System.Drawing.Color.LightGray
         Me.TextBox48.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
@@ -533,8 +504,7 @@ Partial Public Class Relatorio
         formattingRuleArray122(0) = formattingRule25
         Me.TextBox49.ConditionalFormatting.AddRange(formattingRuleArray122)
         Me.TextBox49.Name = "TextBox49"
-        sizeU35 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox49.Size = sizeU35
+        Me.TextBox49.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox49.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox49.Style.BorderColor.Default = System.Drawing.Color.LightGray
         Me.TextBox49.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
@@ -551,8 +521,7 @@ Partial Public Class Relatorio
         formattingRuleArray122(0) = formattingRule25
         Me.TextBox50.ConditionalFormatting.AddRange(formattingRuleArray122)
         Me.TextBox50.Name = "TextBox50"
-        sizeU35 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.49999991059303284R))
-        Me.TextBox50.Size = sizeU35
+        Me.TextBox50.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.49999991059303284R))
         Me.TextBox50.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox50.Style.BorderColor.Default = System.Drawing.Color.LightGray
         Me.TextBox50.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
@@ -569,8 +538,7 @@ Partial Public Class Relatorio
         formattingRuleArray122(0) = formattingRule25
         Me.TextBox51.ConditionalFormatting.AddRange(formattingRuleArray122)
         Me.TextBox51.Name = "TextBox51"
-        sizeU35 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000003576278687R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox51.Size = sizeU35
+        Me.TextBox51.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000003576278687R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox51.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox51.Style.BorderColor.Default = System.Drawing.Color.LightGray
         Me.TextBox51.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
@@ -587,8 +555,7 @@ Partial Public Class Relatorio
         formattingRuleArray122(0) = formattingRule25
         Me.TextBox52.ConditionalFormatting.AddRange(formattingRuleArray122)
         Me.TextBox52.Name = "TextBox52"
-        sizeU35 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox52.Size = sizeU35
+        Me.TextBox52.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox52.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox52.Style.BorderColor.Default = System.Drawing.Color.LightGray
         Me.TextBox52.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
@@ -605,8 +572,7 @@ Partial Public Class Relatorio
         formattingRuleArray122(0) = formattingRule25
         Me.TextBox53.ConditionalFormatting.AddRange(formattingRuleArray122)
         Me.TextBox53.Name = "TextBox53"
-        sizeU35 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000003576278687R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox53.Size = sizeU35
+        Me.TextBox53.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000003576278687R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox53.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox53.Style.BorderColor.Default = System.Drawing.Color.LightGray
         Me.TextBox53.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
@@ -623,8 +589,7 @@ Partial Public Class Relatorio
         formattingRuleArray122(0) = formattingRule25
         Me.TextBox54.ConditionalFormatting.AddRange(formattingRuleArray122)
         Me.TextBox54.Name = "TextBox54"
-        sizeU35 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox54.Size = sizeU35
+        Me.TextBox54.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox54.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox54.Style.BorderColor.Default = System.Drawing.Color.LightGray
         Me.TextBox54.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
@@ -641,8 +606,7 @@ Partial Public Class Relatorio
         formattingRuleArray122(0) = formattingRule25
         Me.TextBox55.ConditionalFormatting.AddRange(formattingRuleArray122)
         Me.TextBox55.Name = "TextBox55"
-        sizeU35 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.49999985098838806R))
-        Me.TextBox55.Size = sizeU35
+        Me.TextBox55.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.49999985098838806R))
         Me.TextBox55.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox55.Style.BorderColor.Default = System.Drawing.Color.LightGray
         Me.TextBox55.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
@@ -659,8 +623,7 @@ Partial Public Class Relatorio
         formattingRuleArray122(0) = formattingRule25
         Me.TextBox56.ConditionalFormatting.AddRange(formattingRuleArray122)
         Me.TextBox56.Name = "TextBox56"
-        sizeU35 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox56.Size = sizeU35
+        Me.TextBox56.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox56.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox56.Style.BorderColor.Default = System.Drawing.Color.LightGray
         Me.TextBox56.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
@@ -677,8 +640,7 @@ Partial Public Class Relatorio
         formattingRuleArray122(0) = formattingRule25
         Me.TextBox57.ConditionalFormatting.AddRange(formattingRuleArray122)
         Me.TextBox57.Name = "TextBox57"
-        sizeU35 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox57.Size = sizeU35
+        Me.TextBox57.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox57.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox57.Style.BorderColor.Default = System.Drawing.Color.LightGray
         Me.TextBox57.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
@@ -695,8 +657,7 @@ Partial Public Class Relatorio
         formattingRuleArray122(0) = formattingRule25
         Me.TextBox58.ConditionalFormatting.AddRange(formattingRuleArray122)
         Me.TextBox58.Name = "TextBox58"
-        sizeU35 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox58.Size = sizeU35
+        Me.TextBox58.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox58.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox58.Style.BorderColor.Default = System.Drawing.Color.LightGray
         Me.TextBox58.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
@@ -713,8 +674,7 @@ Partial Public Class Relatorio
         formattingRuleArray122(0) = formattingRule25
         Me.TextBox59.ConditionalFormatting.AddRange(formattingRuleArray122)
         Me.TextBox59.Name = "TextBox59"
-        sizeU35 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox59.Size = sizeU35
+        Me.TextBox59.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox59.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox59.Style.BorderColor.Default = System.Drawing.Color.LightGray
         Me.TextBox59.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
@@ -731,8 +691,7 @@ Partial Public Class Relatorio
         formattingRuleArray122(0) = formattingRule25
         Me.TextBox60.ConditionalFormatting.AddRange(formattingRuleArray122)
         Me.TextBox60.Name = "TextBox60"
-        sizeU35 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.49999991059303284R))
-        Me.TextBox60.Size = sizeU35
+        Me.TextBox60.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.49999991059303284R))
         Me.TextBox60.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox60.Style.BorderColor.Default = System.Drawing.Color.LightGray
         Me.TextBox60.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
@@ -749,8 +708,7 @@ Partial Public Class Relatorio
         formattingRuleArray122(0) = formattingRule25
         Me.TextBox61.ConditionalFormatting.AddRange(formattingRuleArray122)
         Me.TextBox61.Name = "TextBox61"
-        sizeU35 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox61.Size = sizeU35
+        Me.TextBox61.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox61.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox61.Style.BorderColor.Default = System.Drawing.Color.LightGray
         Me.TextBox61.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
@@ -767,8 +725,7 @@ Partial Public Class Relatorio
         formattingRuleArray122(0) = formattingRule25
         Me.TextBox62.ConditionalFormatting.AddRange(formattingRuleArray122)
         Me.TextBox62.Name = "TextBox62"
-        sizeU35 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox62.Size = sizeU35
+        Me.TextBox62.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox62.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox62.Style.BorderColor.Default = System.Drawing.Color.LightGray
         Me.TextBox62.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
@@ -785,8 +742,7 @@ Partial Public Class Relatorio
         formattingRuleArray122(0) = formattingRule25
         Me.TextBox63.ConditionalFormatting.AddRange(formattingRuleArray122)
         Me.TextBox63.Name = "TextBox63"
-        sizeU35 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox63.Size = sizeU35
+        Me.TextBox63.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox63.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox63.Style.BorderColor.Default = System.Drawing.Color.LightGray
         Me.TextBox63.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
@@ -803,8 +759,7 @@ Partial Public Class Relatorio
         formattingRuleArray122(0) = formattingRule25
         Me.TextBox64.ConditionalFormatting.AddRange(formattingRuleArray122)
         Me.TextBox64.Name = "TextBox64"
-        sizeU35 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox64.Size = sizeU35
+        Me.TextBox64.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox64.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox64.Style.BorderColor.Default = System.Drawing.Color.LightGray
         Me.TextBox64.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
@@ -821,8 +776,7 @@ Partial Public Class Relatorio
         formattingRuleArray122(0) = formattingRule25
         Me.TextBox65.ConditionalFormatting.AddRange(formattingRuleArray122)
         Me.TextBox65.Name = "TextBox65"
-        sizeU35 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.49999991059303284R))
-        Me.TextBox65.Size = sizeU35
+        Me.TextBox65.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.49999991059303284R))
         Me.TextBox65.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox65.Style.BorderColor.Default = System.Drawing.Color.LightGray
         Me.TextBox65.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
@@ -839,8 +793,7 @@ Partial Public Class Relatorio
         formattingRuleArray122(0) = formattingRule25
         Me.TextBox66.ConditionalFormatting.AddRange(formattingRuleArray122)
         Me.TextBox66.Name = "TextBox66"
-        sizeU35 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox66.Size = sizeU35
+        Me.TextBox66.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox66.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox66.Style.BorderColor.Default = System.Drawing.Color.LightGray
         Me.TextBox66.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
@@ -857,8 +810,7 @@ Partial Public Class Relatorio
         formattingRuleArray122(0) = formattingRule25
         Me.TextBox67.ConditionalFormatting.AddRange(formattingRuleArray122)
         Me.TextBox67.Name = "TextBox67"
-        sizeU35 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox67.Size = sizeU35
+        Me.TextBox67.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox67.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox67.Style.BorderColor.Default = System.Drawing.Color.LightGray
         Me.TextBox67.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
@@ -875,8 +827,7 @@ Partial Public Class Relatorio
         formattingRuleArray122(0) = formattingRule25
         Me.TextBox68.ConditionalFormatting.AddRange(formattingRuleArray122)
         Me.TextBox68.Name = "TextBox68"
-        sizeU35 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox68.Size = sizeU35
+        Me.TextBox68.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox68.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox68.Style.BorderColor.Default = System.Drawing.Color.LightGray
         Me.TextBox68.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
@@ -893,8 +844,7 @@ Partial Public Class Relatorio
         formattingRuleArray122(0) = formattingRule25
         Me.TextBox69.ConditionalFormatting.AddRange(formattingRuleArray122)
         Me.TextBox69.Name = "TextBox69"
-        sizeU35 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox69.Size = sizeU35
+        Me.TextBox69.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox69.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox69.Style.BorderColor.Default = System.Drawing.Color.LightGray
         Me.TextBox69.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid

@@ -72,7 +72,6 @@ Partial Public Class Relatorio
         Dim tableGroup16 As New Telerik.Reporting.TableGroup()
         Dim tableGroup17 As New Telerik.Reporting.TableGroup()
         Dim tableGroup18 As New Telerik.Reporting.TableGroup()
-        Dim size4 As Telerik.Reporting.Drawing.SizeU
         '
         'TextBox233
         '
@@ -89,8 +88,7 @@ Partial Public Class Relatorio
         'TextBox235
         '
         Me.TextBox235.Name = "TextBox235"
-        size4 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(2.0R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox235.Size = size4
+        Me.TextBox235.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(2.0R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox235.Style.BackgroundColor = System.Drawing.Color.Silver
         Me.TextBox235.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox235.Style.BorderColor.Left = System.Drawing.Color.White
@@ -105,8 +103,7 @@ Partial Public Class Relatorio
         'TextBox237
         '
         Me.TextBox237.Name = "TextBox237"
-        size4 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.50000005960464478R))
-        Me.TextBox237.Size = size4
+        Me.TextBox237.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.50000005960464478R))
         Me.TextBox237.Style.BackgroundColor = System.Drawing.Color.Silver
         Me.TextBox237.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox237.Style.BorderColor.Left = System.Drawing.Color.White
@@ -125,8 +122,7 @@ Partial Public Class Relatorio
         'TextBox241
         '
         Me.TextBox241.Name = "TextBox241"
-        size4 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.50000005960464478R))
-        Me.TextBox241.Size = size4
+        Me.TextBox241.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.50000005960464478R))
         Me.TextBox241.Style.BackgroundColor = System.Drawing.Color.Silver
         Me.TextBox241.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox241.Style.BorderColor.Left = System.Drawing.Color.White
@@ -145,8 +141,7 @@ Partial Public Class Relatorio
         'TextBox243
         '
         Me.TextBox243.Name = "TextBox243"
-        size4 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.39999997615814209R), Telerik.Reporting.Drawing.Unit.Cm(0.50000005960464478R))
-        Me.TextBox243.Size = size4
+        Me.TextBox243.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.39999997615814209R), Telerik.Reporting.Drawing.Unit.Cm(0.50000005960464478R))
         Me.TextBox243.Style.BackgroundColor = System.Drawing.Color.Silver
         Me.TextBox243.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox243.Style.BorderColor.Left = System.Drawing.Color.White
@@ -165,8 +160,7 @@ Partial Public Class Relatorio
         'TextBox245
         '
         Me.TextBox245.Name = "TextBox245"
-        size4 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.50000005960464478R))
-        Me.TextBox245.Size = size4
+        Me.TextBox245.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.50000005960464478R))
         Me.TextBox245.Style.BackgroundColor = System.Drawing.Color.Silver
         Me.TextBox245.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox245.Style.BorderColor.Left = System.Drawing.Color.White
@@ -185,8 +179,7 @@ Partial Public Class Relatorio
         'TextBox246
         '
         Me.TextBox246.Name = "TextBox246"
-        size4 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.39999997615814209R), Telerik.Reporting.Drawing.Unit.Cm(0.50000005960464478R))
-        Me.TextBox246.Size = size4
+        Me.TextBox246.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.39999997615814209R), Telerik.Reporting.Drawing.Unit.Cm(0.50000005960464478R))
         Me.TextBox246.Style.BackgroundColor = System.Drawing.Color.Silver
         Me.TextBox246.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox246.Style.BorderColor.Left = System.Drawing.Color.White
@@ -205,8 +198,7 @@ Partial Public Class Relatorio
         'TextBox247
         '
         Me.TextBox247.Name = "TextBox247"
-        size4 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(2.0000002384185791R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox247.Size = size4
+        Me.TextBox247.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(2.0000002384185791R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox247.Style.BackgroundColor = System.Drawing.Color.Silver
         Me.TextBox247.Style.BorderColor.Bottom = System.Drawing.Color.White
         Me.TextBox247.Style.BorderColor.Default = System.Drawing.Color.White
@@ -223,8 +215,7 @@ Partial Public Class Relatorio
         'TextBox249
         '
         Me.TextBox249.Name = "TextBox249"
-        size4 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(2.0000002384185791R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox249.Size = size4
+        Me.TextBox249.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(2.0000002384185791R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox249.Style.BackgroundColor = System.Drawing.Color.Silver
         Me.TextBox249.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox249.Style.BorderColor.Left = System.Drawing.Color.White
@@ -240,8 +231,7 @@ Partial Public Class Relatorio
         '
         Me.TextBox251.Angle = 270.0R
         Me.TextBox251.Name = "TextBox251"
-        size4 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5R), Telerik.Reporting.Drawing.Unit.Cm(1.5R))
-        Me.TextBox251.Size = size4
+        Me.TextBox251.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5R), Telerik.Reporting.Drawing.Unit.Cm(1.5R))
         Me.TextBox251.Style.BackgroundColor = System.Drawing.Color.Silver
         Me.TextBox251.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox251.Style.BorderColor.Left = System.Drawing.Color.White
@@ -255,8 +245,7 @@ Partial Public Class Relatorio
         'TextBox253
         '
         Me.TextBox253.Name = "TextBox253"
-        size4 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(2.0R), Telerik.Reporting.Drawing.Unit.Cm(1.5R))
-        Me.TextBox253.Size = size4
+        Me.TextBox253.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(2.0R), Telerik.Reporting.Drawing.Unit.Cm(1.5R))
         Me.TextBox253.Style.BackgroundColor = System.Drawing.Color.Silver
         Me.TextBox253.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox253.Style.BorderColor.Left = System.Drawing.Color.White
@@ -271,8 +260,7 @@ Partial Public Class Relatorio
         'TextBox255
         '
         Me.TextBox255.Name = "TextBox255"
-        size4 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.85875010490417481R), Telerik.Reporting.Drawing.Unit.Cm(1.5R))
-        Me.TextBox255.Size = size4
+        Me.TextBox255.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.85875010490417481R), Telerik.Reporting.Drawing.Unit.Cm(1.5R))
         Me.TextBox255.Style.BackgroundColor = System.Drawing.Color.Silver
         Me.TextBox255.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox255.Style.BorderColor.Left = System.Drawing.Color.White

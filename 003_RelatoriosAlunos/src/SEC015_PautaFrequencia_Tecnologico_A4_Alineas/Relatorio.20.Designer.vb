@@ -5,7 +5,6 @@ Partial Public Class Relatorio
     Private Sub InitializeComponentPart24()
         Dim FormattingRule226 As Telerik.Reporting.Drawing.FormattingRule = New Telerik.Reporting.Drawing.FormattingRule()
         Dim FormattingRule227 As Telerik.Reporting.Drawing.FormattingRule = New Telerik.Reporting.Drawing.FormattingRule()
-        Dim sizeUnit98 As Telerik.Reporting.Drawing.SizeU
         Dim formattingRules As Telerik.Reporting.Drawing.FormattingRule()
         FormattingRule226.Filters.Add(New Telerik.Reporting.Filter("= RowNumber()%2", Telerik.Reporting.FilterOperator.Equal, "0"))
         FormattingRule226.Style.BackgroundColor = System.Drawing.Color.Silver
@@ -17,8 +16,7 @@ Partial Public Class Relatorio
         formattingRules(0) = FormattingRule226
         Me.TextBox227.ConditionalFormatting.AddRange(formattingRules)
         Me.TextBox227.Name = "TextBox227"
-        sizeUnit98 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.99989980459213257R), Telerik.Reporting.Drawing.Unit.Cm(0.50000017881393433R))
-        Me.TextBox227.Size = sizeUnit98
+        Me.TextBox227.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.99989980459213257R), Telerik.Reporting.Drawing.Unit.Cm(0.50000017881393433R))
         Me.TextBox227.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox227.Style.BorderColor.Default = System.Drawing.Color.LightGray
         Me.TextBox227.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
@@ -37,8 +35,7 @@ Partial Public Class Relatorio
         formattingRules(0) = FormattingRule227
         Me.TextBox228.ConditionalFormatting.AddRange(formattingRules)
         Me.TextBox228.Name = "TextBox228"
-        sizeUnit98 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(6.5220861434936523R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox228.Size = sizeUnit98
+        Me.TextBox228.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(6.5220861434936523R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox228.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox228.Style.BorderColor.Default = System.Drawing.Color.LightGray
         Me.TextBox228.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
@@ -51,8 +48,7 @@ Partial Public Class Relatorio
         formattingRules(0) = FormattingRule226
         Me.TextBox229.ConditionalFormatting.AddRange(formattingRules)
         Me.TextBox229.Name = "TextBox229"
-        sizeUnit98 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox229.Size = sizeUnit98
+        Me.TextBox229.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox229.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox229.Style.BorderColor.Default = System.Drawing.Color.LightGray
         Me.TextBox229.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
@@ -66,8 +62,7 @@ Partial Public Class Relatorio
         formattingRules(0) = FormattingRule226
         Me.TextBox231.ConditionalFormatting.AddRange(formattingRules)
         Me.TextBox231.Name = "TextBox231"
-        sizeUnit98 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox231.Size = sizeUnit98
+        Me.TextBox231.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox231.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox231.Style.BorderColor.Default = System.Drawing.Color.LightGray
         Me.TextBox231.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
@@ -81,8 +76,7 @@ Partial Public Class Relatorio
         formattingRules(0) = FormattingRule226
         Me.TextBox232.ConditionalFormatting.AddRange(formattingRules)
         Me.TextBox232.Name = "TextBox232"
-        sizeUnit98 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.39999997615814209R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox232.Size = sizeUnit98
+        Me.TextBox232.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.39999997615814209R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox232.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox232.Style.BorderColor.Default = System.Drawing.Color.LightGray
         Me.TextBox232.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
@@ -96,8 +90,7 @@ Partial Public Class Relatorio
         formattingRules(0) = FormattingRule226
         Me.TextBox233.ConditionalFormatting.AddRange(formattingRules)
         Me.TextBox233.Name = "TextBox233"
-        sizeUnit98 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.85875010490417481R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox233.Size = sizeUnit98
+        Me.TextBox233.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.85875010490417481R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox233.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox233.Style.BorderColor.Default = System.Drawing.Color.LightGray
         Me.TextBox233.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
@@ -110,8 +103,7 @@ Partial Public Class Relatorio
         formattingRules(0) = FormattingRule226
         Me.TextBox235.ConditionalFormatting.AddRange(formattingRules)
         Me.TextBox235.Name = "TextBox235"
-        sizeUnit98 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(2R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox235.Size = sizeUnit98
+        Me.TextBox235.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(2R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox235.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox235.Style.BorderColor.Default = System.Drawing.Color.LightGray
         Me.TextBox235.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
@@ -124,8 +116,7 @@ Partial Public Class Relatorio
         formattingRules(0) = FormattingRule226
         Me.TextBox236.ConditionalFormatting.AddRange(formattingRules)
         Me.TextBox236.Name = "TextBox236"
-        sizeUnit98 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox236.Size = sizeUnit98
+        Me.TextBox236.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox236.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox236.Style.BorderColor.Default = System.Drawing.Color.LightGray
         Me.TextBox236.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
@@ -138,8 +129,7 @@ Partial Public Class Relatorio
         formattingRules(0) = FormattingRule226
         Me.TextBox237.ConditionalFormatting.AddRange(formattingRules)
         Me.TextBox237.Name = "TextBox237"
-        sizeUnit98 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.49999991059303284R))
-        Me.TextBox237.Size = sizeUnit98
+        Me.TextBox237.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.49999991059303284R))
         Me.TextBox237.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox237.Style.BorderColor.Default = System.Drawing.Color.LightGray
         Me.TextBox237.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
@@ -153,8 +143,7 @@ Partial Public Class Relatorio
         formattingRules(0) = FormattingRule226
         Me.TextBox238.ConditionalFormatting.AddRange(formattingRules)
         Me.TextBox238.Name = "TextBox238"
-        sizeUnit98 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox238.Size = sizeUnit98
+        Me.TextBox238.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox238.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox238.Style.BorderColor.Default = System.Drawing.Color.LightGray
         Me.TextBox238.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
@@ -168,8 +157,7 @@ Partial Public Class Relatorio
         formattingRules(0) = FormattingRule226
         Me.TextBox240.ConditionalFormatting.AddRange(formattingRules)
         Me.TextBox240.Name = "TextBox240"
-        sizeUnit98 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox240.Size = sizeUnit98
+        Me.TextBox240.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox240.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox240.Style.BorderColor.Default = System.Drawing.Color.LightGray
         Me.TextBox240.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
@@ -183,8 +171,7 @@ Partial Public Class Relatorio
         formattingRules(0) = FormattingRule226
         Me.TextBox241.ConditionalFormatting.AddRange(formattingRules)
         Me.TextBox241.Name = "TextBox241"
-        sizeUnit98 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox241.Size = sizeUnit98
+        Me.TextBox241.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox241.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox241.Style.BorderColor.Default = System.Drawing.Color.LightGray
         Me.TextBox241.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
@@ -198,8 +185,7 @@ Partial Public Class Relatorio
         formattingRules(0) = FormattingRule226
         Me.TextBox243.ConditionalFormatting.AddRange(formattingRules)
         Me.TextBox243.Name = "TextBox243"
-        sizeUnit98 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox243.Size = sizeUnit98
+        Me.TextBox243.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox243.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox243.Style.BorderColor.Default = System.Drawing.Color.LightGray
         Me.TextBox243.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
@@ -213,8 +199,7 @@ Partial Public Class Relatorio
         formattingRules(0) = FormattingRule226
         Me.TextBox244.ConditionalFormatting.AddRange(formattingRules)
         Me.TextBox244.Name = "TextBox244"
-        sizeUnit98 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.49999991059303284R))
-        Me.TextBox244.Size = sizeUnit98
+        Me.TextBox244.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.49999991059303284R))
         Me.TextBox244.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox244.Style.BorderColor.Default = System.Drawing.Color.LightGray
         Me.TextBox244.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
@@ -228,8 +213,7 @@ Partial Public Class Relatorio
         formattingRules(0) = FormattingRule226
         Me.TextBox245.ConditionalFormatting.AddRange(formattingRules)
         Me.TextBox245.Name = "TextBox245"
-        sizeUnit98 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox245.Size = sizeUnit98
+        Me.TextBox245.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox245.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox245.Style.BorderColor.Default = System.Drawing.Color.LightGray
         Me.TextBox245.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
@@ -243,8 +227,7 @@ Partial Public Class Relatorio
         formattingRules(0) = FormattingRule226
         Me.TextBox246.ConditionalFormatting.AddRange(formattingRules)
         Me.TextBox246.Name = "TextBox246"
-        sizeUnit98 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox246.Size = sizeUnit98
+        Me.TextBox246.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox246.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox246.Style.BorderColor.Default = System.Drawing.Color.LightGray
         Me.TextBox246.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
@@ -258,8 +241,7 @@ Partial Public Class Relatorio
         formattingRules(0) = FormattingRule226
         Me.TextBox247.ConditionalFormatting.AddRange(formattingRules)
         Me.TextBox247.Name = "TextBox247"
-        sizeUnit98 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox247.Size = sizeUnit98
+        Me.TextBox247.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox247.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox247.Style.BorderColor.Default = System.Drawing.Color.LightGray
         Me.TextBox247.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
@@ -273,8 +255,7 @@ Partial Public Class Relatorio
         formattingRules(0) = FormattingRule226
         Me.TextBox249.ConditionalFormatting.AddRange(formattingRules)
         Me.TextBox249.Name = "TextBox249"
-        sizeUnit98 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox249.Size = sizeUnit98
+        Me.TextBox249.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox249.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox249.Style.BorderColor.Default = System.Drawing.Color.LightGray
         Me.TextBox249.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
@@ -288,8 +269,7 @@ Partial Public Class Relatorio
         formattingRules(0) = FormattingRule226
         Me.TextBox251.ConditionalFormatting.AddRange(formattingRules)
         Me.TextBox251.Name = "TextBox251"
-        sizeUnit98 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox251.Size = sizeUnit98
+        Me.TextBox251.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox251.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox251.Style.BorderColor.Default = System.Drawing.Color.LightGray
         Me.TextBox251.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
@@ -303,8 +283,7 @@ Partial Public Class Relatorio
         formattingRules(0) = FormattingRule226
         Me.TextBox253.ConditionalFormatting.AddRange(formattingRules)
         Me.TextBox253.Name = "TextBox253"
-        sizeUnit98 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.49999991059303284R))
-        Me.TextBox253.Size = sizeUnit98
+        Me.TextBox253.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.49999991059303284R))
         Me.TextBox253.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox253.Style.BorderColor.Default = System.Drawing.Color.LightGray
         Me.TextBox253.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
@@ -318,8 +297,7 @@ Partial Public Class Relatorio
         formattingRules(0) = FormattingRule226
         Me.TextBox255.ConditionalFormatting.AddRange(formattingRules)
         Me.TextBox255.Name = "TextBox255"
-        sizeUnit98 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000003576278687R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox255.Size = sizeUnit98
+        Me.TextBox255.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000003576278687R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox255.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox255.Style.BorderColor.Default = System.Drawing.Color.LightGray
         Me.TextBox255.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
@@ -333,8 +311,7 @@ Partial Public Class Relatorio
         formattingRules(0) = FormattingRule226
         Me.TextBox256.ConditionalFormatting.AddRange(formattingRules)
         Me.TextBox256.Name = "TextBox256"
-        sizeUnit98 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox256.Size = sizeUnit98
+        Me.TextBox256.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox256.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox256.Style.BorderColor.Default = System.Drawing.Color.LightGray
         Me.TextBox256.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
@@ -348,8 +325,7 @@ Partial Public Class Relatorio
         formattingRules(0) = FormattingRule226
         Me.TextBox257.ConditionalFormatting.AddRange(formattingRules)
         Me.TextBox257.Name = "TextBox257"
-        sizeUnit98 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000003576278687R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox257.Size = sizeUnit98
+        Me.TextBox257.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000003576278687R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox257.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox257.Style.BorderColor.Default = System.Drawing.Color.LightGray
         Me.TextBox257.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
@@ -363,8 +339,7 @@ Partial Public Class Relatorio
         formattingRules(0) = FormattingRule226
         Me.TextBox258.ConditionalFormatting.AddRange(formattingRules)
         Me.TextBox258.Name = "TextBox258"
-        sizeUnit98 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox258.Size = sizeUnit98
+        Me.TextBox258.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox258.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox258.Style.BorderColor.Default = System.Drawing.Color.LightGray
         Me.TextBox258.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
@@ -378,8 +353,7 @@ Partial Public Class Relatorio
         formattingRules(0) = FormattingRule226
         Me.TextBox259.ConditionalFormatting.AddRange(formattingRules)
         Me.TextBox259.Name = "TextBox259"
-        sizeUnit98 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.49999985098838806R))
-        Me.TextBox259.Size = sizeUnit98
+        Me.TextBox259.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.49999985098838806R))
         Me.TextBox259.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox259.Style.BorderColor.Default = System.Drawing.Color.LightGray
         Me.TextBox259.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
@@ -393,8 +367,7 @@ Partial Public Class Relatorio
         formattingRules(0) = FormattingRule226
         Me.TextBox260.ConditionalFormatting.AddRange(formattingRules)
         Me.TextBox260.Name = "TextBox260"
-        sizeUnit98 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox260.Size = sizeUnit98
+        Me.TextBox260.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox260.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox260.Style.BorderColor.Default = System.Drawing.Color.LightGray
         Me.TextBox260.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
@@ -408,8 +381,7 @@ Partial Public Class Relatorio
         formattingRules(0) = FormattingRule226
         Me.TextBox261.ConditionalFormatting.AddRange(formattingRules)
         Me.TextBox261.Name = "TextBox261"
-        sizeUnit98 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox261.Size = sizeUnit98
+        Me.TextBox261.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox261.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox261.Style.BorderColor.Default = System.Drawing.Color.LightGray
         Me.TextBox261.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
@@ -423,8 +395,7 @@ Partial Public Class Relatorio
         formattingRules(0) = FormattingRule226
         Me.TextBox262.ConditionalFormatting.AddRange(formattingRules)
         Me.TextBox262.Name = "TextBox262"
-        sizeUnit98 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox262.Size = sizeUnit98
+        Me.TextBox262.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox262.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox262.Style.BorderColor.Default = System.Drawing.Color.LightGray
         Me.TextBox262.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
@@ -438,8 +409,7 @@ Partial Public Class Relatorio
         formattingRules(0) = FormattingRule226
         Me.TextBox263.ConditionalFormatting.AddRange(formattingRules)
         Me.TextBox263.Name = "TextBox263"
-        sizeUnit98 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox263.Size = sizeUnit98
+        Me.TextBox263.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox263.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox263.Style.BorderColor.Default = System.Drawing.Color.LightGray
         Me.TextBox263.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
@@ -453,8 +423,7 @@ Partial Public Class Relatorio
         formattingRules(0) = FormattingRule226
         Me.TextBox264.ConditionalFormatting.AddRange(formattingRules)
         Me.TextBox264.Name = "TextBox264"
-        sizeUnit98 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.49999991059303284R))
-        Me.TextBox264.Size = sizeUnit98
+        Me.TextBox264.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.49999991059303284R))
         Me.TextBox264.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox264.Style.BorderColor.Default = System.Drawing.Color.LightGray
         Me.TextBox264.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
@@ -468,8 +437,7 @@ Partial Public Class Relatorio
         formattingRules(0) = FormattingRule226
         Me.TextBox265.ConditionalFormatting.AddRange(formattingRules)
         Me.TextBox265.Name = "TextBox265"
-        sizeUnit98 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox265.Size = sizeUnit98
+        Me.TextBox265.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox265.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox265.Style.BorderColor.Default = System.Drawing.Color.LightGray
         Me.TextBox265.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
@@ -483,8 +451,7 @@ Partial Public Class Relatorio
         formattingRules(0) = FormattingRule226
         Me.TextBox266.ConditionalFormatting.AddRange(formattingRules)
         Me.TextBox266.Name = "TextBox266"
-        sizeUnit98 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox266.Size = sizeUnit98
+        Me.TextBox266.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox266.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox266.Style.BorderColor.Default = System.Drawing.Color.LightGray
         Me.TextBox266.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
@@ -498,8 +465,7 @@ Partial Public Class Relatorio
         formattingRules(0) = FormattingRule226
         Me.TextBox267.ConditionalFormatting.AddRange(formattingRules)
         Me.TextBox267.Name = "TextBox267"
-        sizeUnit98 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox267.Size = sizeUnit98
+        Me.TextBox267.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox267.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox267.Style.BorderColor.Default = System.Drawing.Color.LightGray
         Me.TextBox267.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
@@ -513,8 +479,7 @@ Partial Public Class Relatorio
         formattingRules(0) = FormattingRule226
         Me.TextBox268.ConditionalFormatting.AddRange(formattingRules)
         Me.TextBox268.Name = "TextBox268"
-        sizeUnit98 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox268.Size = sizeUnit98
+        Me.TextBox268.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox268.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox268.Style.BorderColor.Default = System.Drawing.Color.LightGray
         Me.TextBox268.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
@@ -528,8 +493,7 @@ Partial Public Class Relatorio
         formattingRules(0) = FormattingRule226
         Me.TextBox269.ConditionalFormatting.AddRange(formattingRules)
         Me.TextBox269.Name = "TextBox269"
-        sizeUnit98 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.49999991059303284R))
-        Me.TextBox269.Size = sizeUnit98
+        Me.TextBox269.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.49999991059303284R))
         Me.TextBox269.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox269.Style.BorderColor.Default = System.Drawing.Color.LightGray
         Me.TextBox269.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
@@ -543,8 +507,7 @@ Partial Public Class Relatorio
         formattingRules(0) = FormattingRule226
         Me.TextBox270.ConditionalFormatting.AddRange(formattingRules)
         Me.TextBox270.Name = "TextBox270"
-        sizeUnit98 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox270.Size = sizeUnit98
+        Me.TextBox270.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox270.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox270.Style.BorderColor.Default = System.Drawing.Color.LightGray
         Me.TextBox270.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
@@ -558,8 +521,7 @@ Partial Public Class Relatorio
         formattingRules(0) = FormattingRule226
         Me.TextBox271.ConditionalFormatting.AddRange(formattingRules)
         Me.TextBox271.Name = "TextBox271"
-        sizeUnit98 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox271.Size = sizeUnit98
+        Me.TextBox271.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox271.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox271.Style.BorderColor.Default = System.Drawing.Color.LightGray
         Me.TextBox271.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
@@ -573,8 +535,7 @@ Partial Public Class Relatorio
         formattingRules(0) = FormattingRule226
         Me.TextBox272.ConditionalFormatting.AddRange(formattingRules)
         Me.TextBox272.Name = "TextBox272"
-        sizeUnit98 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox272.Size = sizeUnit98
+        Me.TextBox272.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox272.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox272.Style.BorderColor.Default = System.Drawing.Color.LightGray
         Me.TextBox272.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
@@ -588,8 +549,7 @@ Partial Public Class Relatorio
         formattingRules(0) = FormattingRule226
         Me.TextBox273.ConditionalFormatting.AddRange(formattingRules)
         Me.TextBox273.Name = "TextBox273"
-        sizeUnit98 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox273.Size = sizeUnit98
+        Me.TextBox273.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox273.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox273.Style.BorderColor.Default = System.Drawing.Color.LightGray
         Me.TextBox273.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
@@ -603,8 +563,7 @@ Partial Public Class Relatorio
         formattingRules(0) = FormattingRule226
         Me.TextBox274.ConditionalFormatting.AddRange(formattingRules)
         Me.TextBox274.Name = "TextBox274"
-        sizeUnit98 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.49999991059303284R))
-        Me.TextBox274.Size = sizeUnit98
+        Me.TextBox274.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.49999991059303284R))
         Me.TextBox274.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox274.Style.BorderColor.Default = System.Drawing.Color.LightGray
         Me.TextBox274.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
@@ -618,8 +577,7 @@ Partial Public Class Relatorio
         formattingRules(0) = FormattingRule226
         Me.TextBox275.ConditionalFormatting.AddRange(formattingRules)
         Me.TextBox275.Name = "TextBox275"
-        sizeUnit98 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox275.Size = sizeUnit98
+        Me.TextBox275.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox275.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox275.Style.BorderColor.Default = System.Drawing.Color.LightGray
         Me.TextBox275.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
@@ -633,8 +591,7 @@ Partial Public Class Relatorio
         formattingRules(0) = FormattingRule226
         Me.TextBox276.ConditionalFormatting.AddRange(formattingRules)
         Me.TextBox276.Name = "TextBox276"
-        sizeUnit98 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox276.Size = sizeUnit98
+        Me.TextBox276.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox276.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox276.Style.BorderColor.Default = System.Drawing.Color.LightGray
         Me.TextBox276.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
@@ -648,8 +605,7 @@ Partial Public Class Relatorio
         formattingRules(0) = FormattingRule226
         Me.TextBox277.ConditionalFormatting.AddRange(formattingRules)
         Me.TextBox277.Name = "TextBox277"
-        sizeUnit98 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox277.Size = sizeUnit98
+        Me.TextBox277.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox277.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox277.Style.BorderColor.Default = System.Drawing.Color.LightGray
         Me.TextBox277.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
@@ -663,8 +619,7 @@ Partial Public Class Relatorio
         formattingRules(0) = FormattingRule226
         Me.TextBox278.ConditionalFormatting.AddRange(formattingRules)
         Me.TextBox278.Name = "TextBox278"
-        sizeUnit98 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.39999997615814209R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox278.Size = sizeUnit98
+        Me.TextBox278.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.39999997615814209R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox278.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox278.Style.BorderColor.Default = System.Drawing.Color.LightGray
         Me.TextBox278.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
@@ -678,8 +633,7 @@ Partial Public Class Relatorio
         formattingRules(0) = FormattingRule226
         Me.TextBox279.ConditionalFormatting.AddRange(formattingRules)
         Me.TextBox279.Name = "TextBox279"
-        sizeUnit98 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox279.Size = sizeUnit98
+        Me.TextBox279.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox279.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox279.Style.BorderColor.Default = System.Drawing.Color.LightGray
         Me.TextBox279.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
@@ -693,8 +647,7 @@ Partial Public Class Relatorio
         formattingRules(0) = FormattingRule226
         Me.TextBox280.ConditionalFormatting.AddRange(formattingRules)
         Me.TextBox280.Name = "TextBox280"
-        sizeUnit98 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.39999997615814209R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox280.Size = sizeUnit98
+        Me.TextBox280.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.39999997615814209R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox280.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox280.Style.BorderColor.Default = System.Drawing.Color.LightGray
         Me.TextBox280.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
