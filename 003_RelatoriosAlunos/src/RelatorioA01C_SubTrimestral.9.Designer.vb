@@ -20,7 +20,6 @@ Partial Class RelatorioA01C_SubTrimestral
         Dim formattingRule24 As Telerik.Reporting.Drawing.FormattingRule = New Telerik.Reporting.Drawing.FormattingRule
         Dim formattingRule25 As Telerik.Reporting.Drawing.FormattingRule = New Telerik.Reporting.Drawing.FormattingRule
         Dim formattingRule26 As Telerik.Reporting.Drawing.FormattingRule = New Telerik.Reporting.Drawing.FormattingRule
-        Dim formattingRuleArray1 As Telerik.Reporting.Drawing.FormattingRule()
         formattingRule9.Filters.Add(New Telerik.Reporting.Filter("= RowNumber()%2", Telerik.Reporting.FilterOperator.Equal, "0"))
         formattingRule9.Style.BackgroundColor = System.Drawing.Color.Empty
         formattingRule9.Style.Color = System.Drawing.Color.Navy
@@ -29,12 +28,7 @@ Partial Class RelatorioA01C_SubTrimestral
         formattingRule11.Filters.Add(New Telerik.Reporting.Filter("= RowNumber()", Telerik.Reporting.FilterOperator.Equal, "1"))
         formattingRule11.Style.BorderColor.Top = System.Drawing.Color.Silver
         formattingRule11.Style.BorderStyle.Top = Telerik.Reporting.Drawing.BorderType.Solid
-        Dim formattingRule1_4 As Telerik.Reporting.Drawing.ConditionalFormatting = Me.TextBox706.ConditionalFormatting
-        formattingRuleArray1 = New Telerik.Reporting.Drawing.FormattingRule(2) {}
-        formattingRuleArray1(0) = formattingRule9
-        formattingRuleArray1(1) = formattingRule10
-        formattingRuleArray1(2) = formattingRule11
-        formattingRule1_4.AddRange(formattingRuleArray1)
+        Me.TextBox706.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule9, formattingRule10, formattingRule11})
         Me.TextBox706.Culture = New System.Globalization.CultureInfo("")
         Me.TextBox706.KeepTogether = False
         Me.TextBox706.Name = "TextBox706"
@@ -66,12 +60,7 @@ Partial Class RelatorioA01C_SubTrimestral
         Me.TextBox707.Value = "= GetValue(Fields.Disciplina8_4_Criterio)"
         formattingRule12.Filters.Add(New Telerik.Reporting.Filter("Disciplina8_3_NotaDiferente", Telerik.Reporting.FilterOperator.Equal, "true"))
         formattingRule12.Style.BackgroundColor = System.Drawing.Color.Salmon
-        Dim formattingRule1_5 As Telerik.Reporting.Drawing.ConditionalFormatting = Me.TextBox708.ConditionalFormatting
-        formattingRuleArray1 = New Telerik.Reporting.Drawing.FormattingRule(2) {}
-        formattingRuleArray1(0) = formattingRule12
-        formattingRuleArray1(1) = formattingRule9
-        formattingRuleArray1(2) = formattingRule11
-        formattingRule1_5.AddRange(formattingRuleArray1)
+        Me.TextBox708.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule12, formattingRule9, formattingRule11})
         Me.TextBox708.Culture = New System.Globalization.CultureInfo("")
         Me.TextBox708.KeepTogether = False
         Me.TextBox708.Name = "TextBox708"
@@ -135,11 +124,7 @@ Partial Class RelatorioA01C_SubTrimestral
         formattingRule14.Filters.Add(New Telerik.Reporting.Filter("= RowNumber()", Telerik.Reporting.FilterOperator.Equal, "1"))
         formattingRule14.Style.BorderColor.Top = System.Drawing.Color.Silver
         formattingRule14.Style.BorderStyle.Top = Telerik.Reporting.Drawing.BorderType.Solid
-        Dim formattingRule1_6 As Telerik.Reporting.Drawing.ConditionalFormatting = Me.TextBox712.ConditionalFormatting
-        formattingRuleArray1 = New Telerik.Reporting.Drawing.FormattingRule(1) {}
-        formattingRuleArray1(0) = formattingRule13
-        formattingRuleArray1(1) = formattingRule14
-        formattingRule1_6.AddRange(formattingRuleArray1)
+        Me.TextBox712.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule13, formattingRule14})
         Me.TextBox712.Culture = New System.Globalization.CultureInfo("")
         Me.TextBox712.KeepTogether = False
         Me.TextBox712.Name = "TextBox712"
@@ -156,12 +141,7 @@ Partial Class RelatorioA01C_SubTrimestral
         Me.TextBox712.Value = "= GetValue(Fields.Disciplina7_1_Criterio)"
         formattingRule15.Filters.Add(New Telerik.Reporting.Filter("Disciplina7_1_NotaDiferente", Telerik.Reporting.FilterOperator.Equal, "true"))
         formattingRule15.Style.BackgroundColor = System.Drawing.Color.Salmon
-        Dim formattingRule1_7 As Telerik.Reporting.Drawing.ConditionalFormatting = Me.TextBox713.ConditionalFormatting
-        formattingRuleArray1 = New Telerik.Reporting.Drawing.FormattingRule(2) {}
-        formattingRuleArray1(0) = formattingRule15
-        formattingRuleArray1(1) = formattingRule13
-        formattingRuleArray1(2) = formattingRule14
-        formattingRule1_7.AddRange(formattingRuleArray1)
+        Me.TextBox713.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule15, formattingRule13, formattingRule14})
         Me.TextBox713.Culture = New System.Globalization.CultureInfo("")
         Me.TextBox713.KeepTogether = False
         Me.TextBox713.Name = "TextBox713"
@@ -193,12 +173,7 @@ Partial Class RelatorioA01C_SubTrimestral
         Me.TextBox714.Value = "= GetValue(Fields.Disciplina7_2_Criterio)"
         formattingRule16.Filters.Add(New Telerik.Reporting.Filter("Disciplina7_2_NotaDiferente", Telerik.Reporting.FilterOperator.Equal, "true"))
         formattingRule16.Style.BackgroundColor = System.Drawing.Color.Salmon
-        Dim formattingRule1_8 As Telerik.Reporting.Drawing.ConditionalFormatting = Me.TextBox715.ConditionalFormatting
-        formattingRuleArray1 = New Telerik.Reporting.Drawing.FormattingRule(2) {}
-        formattingRuleArray1(0) = formattingRule16
-        formattingRuleArray1(1) = formattingRule13
-        formattingRuleArray1(2) = formattingRule14
-        formattingRule1_8.AddRange(formattingRuleArray1)
+        Me.TextBox715.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule16, formattingRule13, formattingRule14})
         Me.TextBox715.Culture = New System.Globalization.CultureInfo("")
         Me.TextBox715.KeepTogether = False
         Me.TextBox715.Name = "TextBox715"
@@ -230,12 +205,7 @@ Partial Class RelatorioA01C_SubTrimestral
         Me.TextBox716.Value = "= GetValue(Fields.Disciplina7_3_Criterio)"
         formattingRule17.Filters.Add(New Telerik.Reporting.Filter("Disciplina7_3_NotaDiferente", Telerik.Reporting.FilterOperator.Equal, "true"))
         formattingRule17.Style.BackgroundColor = System.Drawing.Color.Salmon
-        Dim formattingRule1_9 As Telerik.Reporting.Drawing.ConditionalFormatting = Me.TextBox717.ConditionalFormatting
-        formattingRuleArray1 = New Telerik.Reporting.Drawing.FormattingRule(2) {}
-        formattingRuleArray1(0) = formattingRule17
-        formattingRuleArray1(1) = formattingRule13
-        formattingRuleArray1(2) = formattingRule14
-        formattingRule1_9.AddRange(formattingRuleArray1)
+        Me.TextBox717.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule17, formattingRule13, formattingRule14})
         Me.TextBox717.Culture = New System.Globalization.CultureInfo("")
         Me.TextBox717.KeepTogether = False
         Me.TextBox717.Name = "TextBox717"
@@ -267,12 +237,7 @@ Partial Class RelatorioA01C_SubTrimestral
         Me.TextBox718.Value = "= GetValue(Fields.Disciplina7_4_Criterio)"
         formattingRule18.Filters.Add(New Telerik.Reporting.Filter("Disciplina7_4_NotaDiferente", Telerik.Reporting.FilterOperator.Equal, "true"))
         formattingRule18.Style.BackgroundColor = System.Drawing.Color.Salmon
-        Dim formattingRule1_10 As Telerik.Reporting.Drawing.ConditionalFormatting = Me.TextBox719.ConditionalFormatting
-        formattingRuleArray1 = New Telerik.Reporting.Drawing.FormattingRule(2) {}
-        formattingRuleArray1(0) = formattingRule13
-        formattingRuleArray1(1) = formattingRule18
-        formattingRuleArray1(2) = formattingRule14
-        formattingRule1_10.AddRange(formattingRuleArray1)
+        Me.TextBox719.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule13, formattingRule18, formattingRule14})
         Me.TextBox719.Culture = New System.Globalization.CultureInfo("")
         Me.TextBox719.KeepTogether = False
         Me.TextBox719.Name = "TextBox719"
@@ -304,12 +269,7 @@ Partial Class RelatorioA01C_SubTrimestral
         Me.TextBox720.Value = "= GetValue(Fields.Disciplina8_1_Criterio)"
         formattingRule19.Filters.Add(New Telerik.Reporting.Filter("Disciplina8_1_NotaDiferente", Telerik.Reporting.FilterOperator.Equal, "true"))
         formattingRule19.Style.BackgroundColor = System.Drawing.Color.Salmon
-        Dim formattingRule1_11 As Telerik.Reporting.Drawing.ConditionalFormatting = Me.TextBox721.ConditionalFormatting
-        formattingRuleArray1 = New Telerik.Reporting.Drawing.FormattingRule(2) {}
-        formattingRuleArray1(0) = formattingRule19
-        formattingRuleArray1(1) = formattingRule9
-        formattingRuleArray1(2) = formattingRule11
-        formattingRule1_11.AddRange(formattingRuleArray1)
+        Me.TextBox721.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule19, formattingRule9, formattingRule11})
         Me.TextBox721.Culture = New System.Globalization.CultureInfo("")
         Me.TextBox721.KeepTogether = False
         Me.TextBox721.Name = "TextBox721"
@@ -341,12 +301,7 @@ Partial Class RelatorioA01C_SubTrimestral
         Me.TextBox722.Value = "= GetValue(Fields.Disciplina8_2_Criterio)"
         formattingRule20.Filters.Add(New Telerik.Reporting.Filter("Disciplina8_2_NotaDiferente", Telerik.Reporting.FilterOperator.Equal, "true"))
         formattingRule20.Style.BackgroundColor = System.Drawing.Color.Salmon
-        Dim formattingRule1_12 As Telerik.Reporting.Drawing.ConditionalFormatting = Me.TextBox723.ConditionalFormatting
-        formattingRuleArray1 = New Telerik.Reporting.Drawing.FormattingRule(2) {}
-        formattingRuleArray1(0) = formattingRule20
-        formattingRuleArray1(1) = formattingRule9
-        formattingRuleArray1(2) = formattingRule11
-        formattingRule1_12.AddRange(formattingRuleArray1)
+        Me.TextBox723.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule20, formattingRule9, formattingRule11})
         Me.TextBox723.Culture = New System.Globalization.CultureInfo("")
         Me.TextBox723.KeepTogether = False
         Me.TextBox723.Name = "TextBox723"
@@ -369,11 +324,7 @@ Partial Class RelatorioA01C_SubTrimestral
         formattingRule22.Filters.Add(New Telerik.Reporting.Filter("= RowNumber()", Telerik.Reporting.FilterOperator.Equal, "1"))
         formattingRule22.Style.BorderColor.Top = System.Drawing.Color.Silver
         formattingRule22.Style.BorderStyle.Top = Telerik.Reporting.Drawing.BorderType.Solid
-        Dim formattingRule1_13 As Telerik.Reporting.Drawing.ConditionalFormatting = Me.TextBox724.ConditionalFormatting
-        formattingRuleArray1 = New Telerik.Reporting.Drawing.FormattingRule(1) {}
-        formattingRuleArray1(0) = formattingRule21
-        formattingRuleArray1(1) = formattingRule22
-        formattingRule1_13.AddRange(formattingRuleArray1)
+        Me.TextBox724.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule21, formattingRule22})
         Me.TextBox724.Culture = New System.Globalization.CultureInfo("")
         Me.TextBox724.KeepTogether = False
         Me.TextBox724.Name = "TextBox724"
@@ -389,12 +340,7 @@ Partial Class RelatorioA01C_SubTrimestral
         Me.TextBox724.Value = "= GetValue(Fields.Disciplina11_1_Criterio)"
         formattingRule23.Filters.Add(New Telerik.Reporting.Filter("Disciplina11_1_NotaDiferente", Telerik.Reporting.FilterOperator.Equal, "true"))
         formattingRule23.Style.BackgroundColor = System.Drawing.Color.Salmon
-        Dim formattingRule1_14 As Telerik.Reporting.Drawing.ConditionalFormatting = Me.TextBox725.ConditionalFormatting
-        formattingRuleArray1 = New Telerik.Reporting.Drawing.FormattingRule(2) {}
-        formattingRuleArray1(0) = formattingRule23
-        formattingRuleArray1(1) = formattingRule21
-        formattingRuleArray1(2) = formattingRule22
-        formattingRule1_14.AddRange(formattingRuleArray1)
+        Me.TextBox725.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule23, formattingRule21, formattingRule22})
         Me.TextBox725.Culture = New System.Globalization.CultureInfo("")
         Me.TextBox725.KeepTogether = False
         Me.TextBox725.Name = "TextBox725"
@@ -426,12 +372,7 @@ Partial Class RelatorioA01C_SubTrimestral
         Me.TextBox726.Value = "= GetValue(Fields.Disciplina11_2_Criterio)"
         formattingRule24.Filters.Add(New Telerik.Reporting.Filter("Disciplina11_2_NotaDiferente", Telerik.Reporting.FilterOperator.Equal, "true"))
         formattingRule24.Style.BackgroundColor = System.Drawing.Color.Salmon
-        Dim formattingRule1_15 As Telerik.Reporting.Drawing.ConditionalFormatting = Me.TextBox727.ConditionalFormatting
-        formattingRuleArray1 = New Telerik.Reporting.Drawing.FormattingRule(2) {}
-        formattingRuleArray1(0) = formattingRule24
-        formattingRuleArray1(1) = formattingRule21
-        formattingRuleArray1(2) = formattingRule22
-        formattingRule1_15.AddRange(formattingRuleArray1)
+        Me.TextBox727.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule24, formattingRule21, formattingRule22})
         Me.TextBox727.Culture = New System.Globalization.CultureInfo("")
         Me.TextBox727.KeepTogether = False
         Me.TextBox727.Name = "TextBox727"
@@ -464,12 +405,7 @@ Partial Class RelatorioA01C_SubTrimestral
         Me.TextBox728.Value = "= GetValue(Fields.Disciplina11_3_Criterio)"
         formattingRule25.Filters.Add(New Telerik.Reporting.Filter("Disciplina11_3_NotaDiferente", Telerik.Reporting.FilterOperator.Equal, "true"))
         formattingRule25.Style.BackgroundColor = System.Drawing.Color.Salmon
-        Dim formattingRule1_16 As Telerik.Reporting.Drawing.ConditionalFormatting = Me.TextBox729.ConditionalFormatting
-        formattingRuleArray1 = New Telerik.Reporting.Drawing.FormattingRule(2) {}
-        formattingRuleArray1(0) = formattingRule25
-        formattingRuleArray1(1) = formattingRule21
-        formattingRuleArray1(2) = formattingRule22
-        formattingRule1_16.AddRange(formattingRuleArray1)
+        Me.TextBox729.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule25, formattingRule21, formattingRule22})
         Me.TextBox729.Culture = New System.Globalization.CultureInfo("")
         Me.TextBox729.KeepTogether = False
         Me.TextBox729.Name = "TextBox729"
@@ -501,12 +437,7 @@ Partial Class RelatorioA01C_SubTrimestral
         Me.TextBox730.Value = "= GetValue(Fields.Disciplina11_4_Criterio)"
         formattingRule26.Filters.Add(New Telerik.Reporting.Filter("Disciplina11_4_NotaDiferente", Telerik.Reporting.FilterOperator.Equal, "true"))
         formattingRule26.Style.BackgroundColor = System.Drawing.Color.Salmon
-        Dim formattingRule1_17 As Telerik.Reporting.Drawing.ConditionalFormatting = Me.TextBox731.ConditionalFormatting
-        formattingRuleArray1 = New Telerik.Reporting.Drawing.FormattingRule(2) {}
-        formattingRuleArray1(0) = formattingRule26
-        formattingRuleArray1(1) = formattingRule21
-        formattingRuleArray1(2) = formattingRule22
-        formattingRule1_17.AddRange(formattingRuleArray1)
+        Me.TextBox731.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule26, formattingRule21, formattingRule22})
         Me.TextBox731.Culture = New System.Globalization.CultureInfo("")
         Me.TextBox731.KeepTogether = False
         Me.TextBox731.Name = "TextBox731"

@@ -55,7 +55,6 @@ Partial Public Class Subreport_EB030
         Dim Group1 As Telerik.Reporting.Group = New Telerik.Reporting.Group()
         Dim Group2 As Telerik.Reporting.Group = New Telerik.Reporting.Group()
         Dim StyleRule1 As Telerik.Reporting.Drawing.StyleRule = New Telerik.Reporting.Drawing.StyleRule()
-        Dim itemsTemp As Telerik.Reporting.ReportItemBase()
         '
         'TableGroup1
         '
@@ -194,54 +193,7 @@ Partial Public Class Subreport_EB030
         Me.tblTotais1a17.ColumnGroups.Add(TableGroup21)
         Me.tblTotais1a17.ColumnGroups.Add(TableGroup22)
         Me.tblTotais1a17.ColumnGroups.Add(TableGroup23)
-        itemsTemp = New Telerik.Reporting.ReportItemBase(45) {}
-        itemsTemp(0) = Me.TextBox78
-        itemsTemp(1) = Me.TextBox79
-        itemsTemp(2) = Me.TextBox80
-        itemsTemp(3) = Me.TextBox81
-        itemsTemp(4) = Me.TextBox82
-        itemsTemp(5) = Me.TextBox83
-        itemsTemp(6) = Me.TextBox87
-        itemsTemp(7) = Me.TextBox88
-        itemsTemp(8) = Me.TextBox89
-        itemsTemp(9) = Me.TextBox94
-        itemsTemp(10) = Me.TextBox117
-        itemsTemp(11) = Me.TextBox119
-        itemsTemp(12) = Me.TextBox121
-        itemsTemp(13) = Me.TextBox123
-        itemsTemp(14) = Me.TextBox127
-        itemsTemp(15) = Me.TextBox129
-        itemsTemp(16) = Me.TextBox131
-        itemsTemp(17) = Me.TextBox155
-        itemsTemp(18) = Me.TextBox157
-        itemsTemp(19) = Me.TextBox180
-        itemsTemp(20) = Me.TextBox139
-        itemsTemp(21) = Me.TextBox141
-        itemsTemp(22) = Me.TextBox143
-        itemsTemp(23) = Me.TextBox179
-        itemsTemp(24) = Me.TextBox95
-        itemsTemp(25) = Me.TextBox96
-        itemsTemp(26) = Me.TextBox108
-        itemsTemp(27) = Me.TextBox109
-        itemsTemp(28) = Me.TextBox110
-        itemsTemp(29) = Me.TextBox111
-        itemsTemp(30) = Me.TextBox112
-        itemsTemp(31) = Me.TextBox113
-        itemsTemp(32) = Me.TextBox114
-        itemsTemp(33) = Me.TextBox115
-        itemsTemp(34) = Me.TextBox116
-        itemsTemp(35) = Me.TextBox118
-        itemsTemp(36) = Me.TextBox120
-        itemsTemp(37) = Me.TextBox124
-        itemsTemp(38) = Me.TextBox122
-        itemsTemp(39) = Me.TextBox130
-        itemsTemp(40) = Me.TextBox62
-        itemsTemp(41) = Me.TextBox128
-        itemsTemp(42) = Me.TextBox156
-        itemsTemp(43) = Me.TextBox136
-        itemsTemp(44) = Me.TextBox140
-        itemsTemp(45) = Me.TextBox142
-        Me.tblTotais1a17.Items.AddRange(itemsTemp)
+        Me.tblTotais1a17.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.TextBox78, Me.TextBox79, Me.TextBox80, Me.TextBox81, Me.TextBox82, Me.TextBox83, Me.TextBox87, Me.TextBox88, Me.TextBox89, Me.TextBox94, Me.TextBox117, Me.TextBox119, Me.TextBox121, Me.TextBox123, Me.TextBox127, Me.TextBox129, Me.TextBox131, Me.TextBox155, Me.TextBox157, Me.TextBox180, Me.TextBox139, Me.TextBox141, Me.TextBox143, Me.TextBox179, Me.TextBox95, Me.TextBox96, Me.TextBox108, Me.TextBox109, Me.TextBox110, Me.TextBox111, Me.TextBox112, Me.TextBox113, Me.TextBox114, Me.TextBox115, Me.TextBox116, Me.TextBox118, Me.TextBox120, Me.TextBox124, Me.TextBox122, Me.TextBox130, Me.TextBox62, Me.TextBox128, Me.TextBox156, Me.TextBox136, Me.TextBox140, Me.TextBox142})
         Me.tblTotais1a17.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.0R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(2.4002001285552979R, Double)))
         Me.tblTotais1a17.Name = "tblTotais1a17"
         TableGroup24.Groupings.Add(New Telerik.Reporting.Grouping(Nothing))
@@ -559,54 +511,7 @@ Partial Public Class Subreport_EB030
         Me.Table5.ColumnGroups.Add(TableGroup45)
         Me.Table5.ColumnGroups.Add(TableGroup46)
         Me.Table5.ColumnGroups.Add(TableGroup47)
-        itemsTemp = New Telerik.Reporting.ReportItemBase(45) {}
-        itemsTemp(0) = Me.TextBox181
-        itemsTemp(1) = Me.TextBox182
-        itemsTemp(2) = Me.TextBox183
-        itemsTemp(3) = Me.TextBox184
-        itemsTemp(4) = Me.TextBox185
-        itemsTemp(5) = Me.TextBox186
-        itemsTemp(6) = Me.TextBox187
-        itemsTemp(7) = Me.TextBox188
-        itemsTemp(8) = Me.TextBox189
-        itemsTemp(9) = Me.TextBox190
-        itemsTemp(10) = Me.TextBox191
-        itemsTemp(11) = Me.TextBox192
-        itemsTemp(12) = Me.TextBox193
-        itemsTemp(13) = Me.TextBox194
-        itemsTemp(14) = Me.TextBox195
-        itemsTemp(15) = Me.TextBox200
-        itemsTemp(16) = Me.TextBox145
-        itemsTemp(17) = Me.TextBox147
-        itemsTemp(18) = Me.TextBox149
-        itemsTemp(19) = Me.TextBox151
-        itemsTemp(20) = Me.TextBox153
-        itemsTemp(21) = Me.TextBox158
-        itemsTemp(22) = Me.TextBox160
-        itemsTemp(23) = Me.TextBox201
-        itemsTemp(24) = Me.TextBox202
-        itemsTemp(25) = Me.TextBox203
-        itemsTemp(26) = Me.TextBox221
-        itemsTemp(27) = Me.TextBox204
-        itemsTemp(28) = Me.TextBox206
-        itemsTemp(29) = Me.TextBox207
-        itemsTemp(30) = Me.TextBox208
-        itemsTemp(31) = Me.TextBox209
-        itemsTemp(32) = Me.TextBox210
-        itemsTemp(33) = Me.TextBox211
-        itemsTemp(34) = Me.TextBox212
-        itemsTemp(35) = Me.TextBox213
-        itemsTemp(36) = Me.TextBox214
-        itemsTemp(37) = Me.TextBox215
-        itemsTemp(38) = Me.TextBox216
-        itemsTemp(39) = Me.TextBox144
-        itemsTemp(40) = Me.TextBox146
-        itemsTemp(41) = Me.TextBox148
-        itemsTemp(42) = Me.TextBox150
-        itemsTemp(43) = Me.TextBox152
-        itemsTemp(44) = Me.TextBox154
-        itemsTemp(45) = Me.TextBox159
-        Me.Table5.Items.AddRange(itemsTemp)
+        Me.Table5.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.TextBox181, Me.TextBox182, Me.TextBox183, Me.TextBox184, Me.TextBox185, Me.TextBox186, Me.TextBox187, Me.TextBox188, Me.TextBox189, Me.TextBox190, Me.TextBox191, Me.TextBox192, Me.TextBox193, Me.TextBox194, Me.TextBox195, Me.TextBox200, Me.TextBox145, Me.TextBox147, Me.TextBox149, Me.TextBox151, Me.TextBox153, Me.TextBox158, Me.TextBox160, Me.TextBox201, Me.TextBox202, Me.TextBox203, Me.TextBox221, Me.TextBox204, Me.TextBox206, Me.TextBox207, Me.TextBox208, Me.TextBox209, Me.TextBox210, Me.TextBox211, Me.TextBox212, Me.TextBox213, Me.TextBox214, Me.TextBox215, Me.TextBox216, Me.TextBox144, Me.TextBox146, Me.TextBox148, Me.TextBox150, Me.TextBox152, Me.TextBox154, Me.TextBox159})
         Me.Table5.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.0R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(2.4601986408233643R, Double)))
         Me.Table5.Name = "Table5"
         TableGroup48.Groupings.Add(New Telerik.Reporting.Grouping(Nothing))
@@ -740,9 +645,7 @@ Partial Public Class Subreport_EB030
         'ReportHeaderSection1
         '
         Me.ReportHeaderSection1.Height = Telerik.Reporting.Drawing.Unit.Cm(CType(1.1999999284744263R, Double))
-        itemsTemp = New Telerik.Reporting.ReportItemBase(0) {}
-        itemsTemp(0) = Me.txtTextBox40
-        Me.ReportHeaderSection1.Items.AddRange(itemsTemp)
+        Me.ReportHeaderSection1.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.txtTextBox40})
         Me.ReportHeaderSection1.Name = "ReportHeaderSection1"
         '
         'txtTextBox40
@@ -778,16 +681,7 @@ Partial Public Class Subreport_EB030
         Group2.GroupHeader = Me.HeaderDisciplinas18a34
         Group2.Name = "Disciplinas18a34"
         Me.Groups.AddRange(New Telerik.Reporting.Group() {Group1, Group2})
-        itemsTemp = New Telerik.Reporting.ReportItemBase(7) {}
-        itemsTemp(0) = Me.HeaderDisciplinas35a51
-        itemsTemp(1) = Me.FooterDisciplinas35a51
-        itemsTemp(2) = Me.HeaderDisciplinas18a34
-        itemsTemp(3) = Me.FooterDisciplinas18a34
-        itemsTemp(4) = Me.detail
-        itemsTemp(5) = Me.ReportHeaderSection1
-        itemsTemp(6) = Me.PageFooterSection1
-        itemsTemp(7) = Me.PageHeaderSection1
-        Me.Items.AddRange(itemsTemp)
+        Me.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.HeaderDisciplinas35a51, Me.FooterDisciplinas35a51, Me.HeaderDisciplinas18a34, Me.FooterDisciplinas18a34, Me.detail, Me.ReportHeaderSection1, Me.PageFooterSection1, Me.PageHeaderSection1})
         Me.Name = "RelatorioEB030"
         Me.PageSettings.Landscape = False
         Me.PageSettings.Margins = New Telerik.Reporting.Drawing.MarginsU(Telerik.Reporting.Drawing.Unit.Mm(CType(10.0R, Double)), Telerik.Reporting.Drawing.Unit.Mm(CType(5.0R, Double)), Telerik.Reporting.Drawing.Unit.Mm(CType(0.0R, Double)), Telerik.Reporting.Drawing.Unit.Mm(CType(0.0R, Double)))

@@ -38,8 +38,6 @@ Partial Public Class Relatorio
         Dim formattingRule50 As Telerik.Reporting.Drawing.FormattingRule = New Telerik.Reporting.Drawing.FormattingRule()
         Dim formattingRule51 As Telerik.Reporting.Drawing.FormattingRule = New Telerik.Reporting.Drawing.FormattingRule()
         Dim formattingRule52 As Telerik.Reporting.Drawing.FormattingRule = New Telerik.Reporting.Drawing.FormattingRule()
-        Dim formattingRuleArray10 As Telerik.Reporting.Drawing.FormattingRule()
-        Dim expressionArray10 As Telerik.Reporting.ReportItemBase()
 
         Me.Table1.Body.Columns.Add(New Telerik.Reporting.TableBodyColumn(Telerik.Reporting.Drawing.Unit.Mm(4.995791435241699R)))
         Me.Table1.Body.Columns.Add(New Telerik.Reporting.TableBodyColumn(Telerik.Reporting.Drawing.Unit.Mm(4.999999523162842R)))
@@ -122,48 +120,7 @@ Partial Public Class Relatorio
         Me.Table1.ColumnGroups.Add(tableGroup26)
         Me.Table1.ColumnGroups.Add(tableGroup27)
         Me.Table1.ColumnGroups.Add(tableGroup28)
-        expressionArray10 = New Telerik.Reporting.ReportItemBase(39) {}
-        expressionArray10(0) = Me.TextBox11
-        expressionArray10(1) = Me.TextBox12
-        expressionArray10(2) = Me.TextBox15
-        expressionArray10(3) = Me.TextBox16
-        expressionArray10(4) = Me.TextBox17
-        expressionArray10(5) = Me.TextBox18
-        expressionArray10(6) = Me.TextBox19
-        expressionArray10(7) = Me.TextBox20
-        expressionArray10(8) = Me.TextBox21
-        expressionArray10(9) = Me.TextBox22
-        expressionArray10(10) = Me.TextBox23
-        expressionArray10(11) = Me.TextBox25
-        expressionArray10(12) = Me.TextBox26
-        expressionArray10(13) = Me.TextBox29
-        expressionArray10(14) = Me.TextBox30
-        expressionArray10(15) = Me.TextBox31
-        expressionArray10(16) = Me.TextBox32
-        expressionArray10(17) = Me.TextBox33
-        expressionArray10(18) = Me.TextBox34
-        expressionArray10(19) = Me.TextBox35
-        expressionArray10(20) = Me.TextBox37
-        expressionArray10(21) = Me.TextBox38
-        expressionArray10(22) = Me.TextBox132
-        expressionArray10(23) = Me.TextBox161
-        expressionArray10(24) = Me.TextBox42
-        expressionArray10(25) = Me.TextBox44
-        expressionArray10(26) = Me.TextBox45
-        expressionArray10(27) = Me.TextBox163
-        expressionArray10(28) = Me.TextBox47
-        expressionArray10(29) = Me.TextBox48
-        expressionArray10(30) = Me.TextBox49
-        expressionArray10(31) = Me.TextBox50
-        expressionArray10(32) = Me.TextBox51
-        expressionArray10(33) = Me.TextBox39
-        expressionArray10(34) = Me.TextBox40
-        expressionArray10(35) = Me.TextBox41
-        expressionArray10(36) = Me.TextBox43
-        expressionArray10(37) = Me.TextBox46
-        expressionArray10(38) = Me.TextBox124
-        expressionArray10(39) = Me.TextBox134
-        Me.Table1.Items.AddRange(expressionArray10)
+        Me.Table1.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.TextBox11, Me.TextBox12, Me.TextBox15, Me.TextBox16, Me.TextBox17, Me.TextBox18, Me.TextBox19, Me.TextBox20, Me.TextBox21, Me.TextBox22, Me.TextBox23, Me.TextBox25, Me.TextBox26, Me.TextBox29, Me.TextBox30, Me.TextBox31, Me.TextBox32, Me.TextBox33, Me.TextBox34, Me.TextBox35, Me.TextBox37, Me.TextBox38, Me.TextBox132, Me.TextBox161, Me.TextBox42, Me.TextBox44, Me.TextBox45, Me.TextBox163, Me.TextBox47, Me.TextBox48, Me.TextBox49, Me.TextBox50, Me.TextBox51, Me.TextBox39, Me.TextBox40, Me.TextBox41, Me.TextBox43, Me.TextBox46, Me.TextBox124, Me.TextBox134})
         Me.Table1.KeepTogether = False
         Me.Table1.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0.0R), Telerik.Reporting.Drawing.Unit.Cm(0.067708238959312439R))
         Me.Table1.Name = "Table1"
@@ -177,9 +134,7 @@ Partial Public Class Relatorio
         formattingRule38.StopIfTrue = True
         formattingRule38.Style.Color = System.Drawing.Color.Navy
         formattingRule38.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(7.0R)
-        formattingRuleArray10 = New Telerik.Reporting.Drawing.FormattingRule(0) {}
-        formattingRuleArray10(0) = formattingRule38
-        Me.TextBox11.ConditionalFormatting.AddRange(formattingRuleArray10)
+        Me.TextBox11.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule38})
         Me.TextBox11.KeepTogether = False
         Me.TextBox11.Name = "TextBox11"
         Me.TextBox11.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.71921491622924805R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
@@ -191,9 +146,7 @@ Partial Public Class Relatorio
         Me.TextBox11.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         Me.TextBox11.Value = "= Fields.Idade"
         Me.TextBox12.CanGrow = False
-        formattingRuleArray10 = New Telerik.Reporting.Drawing.FormattingRule(0) {}
-        formattingRuleArray10(0) = formattingRule38
-        Me.TextBox12.ConditionalFormatting.AddRange(formattingRuleArray10)
+        Me.TextBox12.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule38})
         Me.TextBox12.KeepTogether = False
         Me.TextBox12.Multiline = False
         Me.TextBox12.Name = "TextBox12"
@@ -209,9 +162,7 @@ Partial Public Class Relatorio
         Me.TextBox12.StyleName = ""
         Me.TextBox12.Value = "=Fields.Disc8"
         Me.TextBox15.CanGrow = False
-        formattingRuleArray10 = New Telerik.Reporting.Drawing.FormattingRule(0) {}
-        formattingRuleArray10(0) = formattingRule38
-        Me.TextBox15.ConditionalFormatting.AddRange(formattingRuleArray10)
+        Me.TextBox15.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule38})
         Me.TextBox15.KeepTogether = False
         Me.TextBox15.Multiline = False
         Me.TextBox15.Name = "TextBox15"
@@ -227,9 +178,7 @@ Partial Public Class Relatorio
         Me.TextBox15.StyleName = ""
         Me.TextBox15.Value = "=Fields.Disc9"
         Me.TextBox16.CanGrow = False
-        formattingRuleArray10 = New Telerik.Reporting.Drawing.FormattingRule(0) {}
-        formattingRuleArray10(0) = formattingRule38
-        Me.TextBox16.ConditionalFormatting.AddRange(formattingRuleArray10)
+        Me.TextBox16.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule38})
         Me.TextBox16.KeepTogether = False
         Me.TextBox16.Multiline = False
         Me.TextBox16.Name = "TextBox16"
@@ -245,9 +194,7 @@ Partial Public Class Relatorio
         Me.TextBox16.StyleName = ""
         Me.TextBox16.Value = "=Fields.Disc10"
         Me.TextBox17.CanGrow = False
-        formattingRuleArray10 = New Telerik.Reporting.Drawing.FormattingRule(0) {}
-        formattingRuleArray10(0) = formattingRule38
-        Me.TextBox17.ConditionalFormatting.AddRange(formattingRuleArray10)
+        Me.TextBox17.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule38})
         Me.TextBox17.KeepTogether = False
         Me.TextBox17.Multiline = False
         Me.TextBox17.Name = "TextBox17"
@@ -263,9 +210,7 @@ Partial Public Class Relatorio
         Me.TextBox17.StyleName = ""
         Me.TextBox17.Value = "=Fields.Disc11"
         Me.TextBox18.CanGrow = False
-        formattingRuleArray10 = New Telerik.Reporting.Drawing.FormattingRule(0) {}
-        formattingRuleArray10(0) = formattingRule38
-        Me.TextBox18.ConditionalFormatting.AddRange(formattingRuleArray10)
+        Me.TextBox18.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule38})
         Me.TextBox18.KeepTogether = False
         Me.TextBox18.Multiline = False
         Me.TextBox18.Name = "TextBox18"
@@ -281,9 +226,7 @@ Partial Public Class Relatorio
         Me.TextBox18.StyleName = ""
         Me.TextBox18.Value = "=Fields.Disc12"
         Me.TextBox19.CanGrow = False
-        formattingRuleArray10 = New Telerik.Reporting.Drawing.FormattingRule(0) {}
-        formattingRuleArray10(0) = formattingRule38
-        Me.TextBox19.ConditionalFormatting.AddRange(formattingRuleArray10)
+        Me.TextBox19.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule38})
         Me.TextBox19.KeepTogether = False
         Me.TextBox19.Multiline = False
         Me.TextBox19.Name = "TextBox19"
@@ -299,9 +242,7 @@ Partial Public Class Relatorio
         Me.TextBox19.StyleName = ""
         Me.TextBox19.Value = "=Fields.Disc13"
         Me.TextBox20.CanGrow = False
-        formattingRuleArray10 = New Telerik.Reporting.Drawing.FormattingRule(0) {}
-        formattingRuleArray10(0) = formattingRule38
-        Me.TextBox20.ConditionalFormatting.AddRange(formattingRuleArray10)
+        Me.TextBox20.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule38})
         Me.TextBox20.KeepTogether = False
         Me.TextBox20.Multiline = False
         Me.TextBox20.Name = "TextBox20"
@@ -316,9 +257,7 @@ Partial Public Class Relatorio
         Me.TextBox20.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         Me.TextBox20.StyleName = ""
         Me.TextBox20.Value = "=Fields.Repetente"
-        formattingRuleArray10 = New Telerik.Reporting.Drawing.FormattingRule(0) {}
-        formattingRuleArray10(0) = formattingRule38
-        Me.TextBox21.ConditionalFormatting.AddRange(formattingRuleArray10)
+        Me.TextBox21.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule38})
         Me.TextBox21.KeepTogether = False
         Me.TextBox21.Name = "TextBox21"
         Me.TextBox21.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(1.1844435930252075R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
@@ -330,9 +269,7 @@ Partial Public Class Relatorio
         Me.TextBox21.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         Me.TextBox21.StyleName = ""
         Me.TextBox21.Value = "=Fields.Num_Proc"
-        formattingRuleArray10 = New Telerik.Reporting.Drawing.FormattingRule(0) {}
-        formattingRuleArray10(0) = formattingRule38
-        Me.TextBox22.ConditionalFormatting.AddRange(formattingRuleArray10)
+        Me.TextBox22.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule38})
         Me.TextBox22.KeepTogether = False
         Me.TextBox22.Name = "TextBox22"
         Me.TextBox22.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(1.4037089347839355R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
@@ -344,9 +281,7 @@ Partial Public Class Relatorio
         Me.TextBox22.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         Me.TextBox22.Value = "= Fields.Num_Matric"
         Me.TextBox23.CanGrow = False
-        formattingRuleArray10 = New Telerik.Reporting.Drawing.FormattingRule(0) {}
-        formattingRuleArray10(0) = formattingRule38
-        Me.TextBox23.ConditionalFormatting.AddRange(formattingRuleArray10)
+        Me.TextBox23.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule38})
         Me.TextBox23.KeepTogether = False
         Me.TextBox23.Multiline = False
         Me.TextBox23.Name = "TextBox23"
@@ -400,10 +335,7 @@ Partial Public Class Relatorio
         formattingRule40.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(7.0R)
         formattingRule40.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         formattingRule40.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
-        formattingRuleArray10 = New Telerik.Reporting.Drawing.FormattingRule(1) {}
-        formattingRuleArray10(0) = formattingRule39
-        formattingRuleArray10(1) = formattingRule40
-        Me.TextBox29.ConditionalFormatting.AddRange(formattingRuleArray10)
+        Me.TextBox29.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule39, formattingRule40})
         Me.TextBox29.KeepTogether = False
         Me.TextBox29.Multiline = False
         Me.TextBox29.Name = "TextBox29"
@@ -431,10 +363,7 @@ Partial Public Class Relatorio
         formattingRule42.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(7.0R)
         formattingRule42.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         formattingRule42.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
-        formattingRuleArray10 = New Telerik.Reporting.Drawing.FormattingRule(1) {}
-        formattingRuleArray10(0) = formattingRule41
-        formattingRuleArray10(1) = formattingRule42
-        Me.TextBox30.ConditionalFormatting.AddRange(formattingRuleArray10)
+        Me.TextBox30.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule41, formattingRule42})
         Me.TextBox30.KeepTogether = False
         Me.TextBox30.Multiline = False
         Me.TextBox30.Name = "TextBox30"
@@ -462,10 +391,7 @@ Partial Public Class Relatorio
         formattingRule44.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(7.0R)
         formattingRule44.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         formattingRule44.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
-        formattingRuleArray10 = New Telerik.Reporting.Drawing.FormattingRule(1) {}
-        formattingRuleArray10(0) = formattingRule43
-        formattingRuleArray10(1) = formattingRule44
-        Me.TextBox31.ConditionalFormatting.AddRange(formattingRuleArray10)
+        Me.TextBox31.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule43, formattingRule44})
         Me.TextBox31.KeepTogether = False
         Me.TextBox31.Multiline = False
         Me.TextBox31.Name = "TextBox31"
@@ -493,10 +419,7 @@ Partial Public Class Relatorio
         formattingRule46.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(7.0R)
         formattingRule46.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         formattingRule46.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
-        formattingRuleArray10 = New Telerik.Reporting.Drawing.FormattingRule(1) {}
-        formattingRuleArray10(0) = formattingRule45
-        formattingRuleArray10(1) = formattingRule46
-        Me.TextBox32.ConditionalFormatting.AddRange(formattingRuleArray10)
+        Me.TextBox32.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule45, formattingRule46})
         Me.TextBox32.KeepTogether = False
         Me.TextBox32.Multiline = False
         Me.TextBox32.Name = "TextBox32"
@@ -524,10 +447,7 @@ Partial Public Class Relatorio
         formattingRule48.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(7.0R)
         formattingRule48.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         formattingRule48.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
-        formattingRuleArray10 = New Telerik.Reporting.Drawing.FormattingRule(1) {}
-        formattingRuleArray10(0) = formattingRule47
-        formattingRuleArray10(1) = formattingRule48
-        Me.TextBox33.ConditionalFormatting.AddRange(formattingRuleArray10)
+        Me.TextBox33.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule47, formattingRule48})
         Me.TextBox33.KeepTogether = False
         Me.TextBox33.Multiline = False
         Me.TextBox33.Name = "TextBox33"
@@ -555,10 +475,7 @@ Partial Public Class Relatorio
         formattingRule50.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(7.0R)
         formattingRule50.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         formattingRule50.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
-        formattingRuleArray10 = New Telerik.Reporting.Drawing.FormattingRule(1) {}
-        formattingRuleArray10(0) = formattingRule49
-        formattingRuleArray10(1) = formattingRule50
-        Me.TextBox34.ConditionalFormatting.AddRange(formattingRuleArray10)
+        Me.TextBox34.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule49, formattingRule50})
         Me.TextBox34.KeepTogether = False
         Me.TextBox34.Multiline = False
         Me.TextBox34.Name = "TextBox34"
@@ -586,10 +503,7 @@ Partial Public Class Relatorio
         formattingRule52.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(7.0R)
         formattingRule52.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         formattingRule52.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
-        formattingRuleArray10 = New Telerik.Reporting.Drawing.FormattingRule(1) {}
-        formattingRuleArray10(0) = formattingRule51
-        formattingRuleArray10(1) = formattingRule52
-        Me.TextBox35.ConditionalFormatting.AddRange(formattingRuleArray10)
+        Me.TextBox35.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule51, formattingRule52})
         Me.TextBox35.KeepTogether = False
         Me.TextBox35.Multiline = False
         Me.TextBox35.Name = "TextBox35"

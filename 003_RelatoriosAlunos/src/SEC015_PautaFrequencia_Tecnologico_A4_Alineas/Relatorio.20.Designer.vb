@@ -5,16 +5,13 @@ Partial Public Class Relatorio
     Private Sub InitializeComponentPart24()
         Dim FormattingRule226 As Telerik.Reporting.Drawing.FormattingRule = New Telerik.Reporting.Drawing.FormattingRule()
         Dim FormattingRule227 As Telerik.Reporting.Drawing.FormattingRule = New Telerik.Reporting.Drawing.FormattingRule()
-        Dim formattingRules As Telerik.Reporting.Drawing.FormattingRule()
         FormattingRule226.Filters.Add(New Telerik.Reporting.Filter("= RowNumber()%2", Telerik.Reporting.FilterOperator.Equal, "0"))
         FormattingRule226.Style.BackgroundColor = System.Drawing.Color.Silver
         FormattingRule226.Style.Color = System.Drawing.Color.Navy
         FormattingRule226.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(7.0R)
         FormattingRule226.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         FormattingRule226.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
-        formattingRules = New Telerik.Reporting.Drawing.FormattingRule(0) {}
-        formattingRules(0) = FormattingRule226
-        Me.TextBox227.ConditionalFormatting.AddRange(formattingRules)
+        Me.TextBox227.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {FormattingRule226})
         Me.TextBox227.Name = "TextBox227"
         Me.TextBox227.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.99989980459213257R), Telerik.Reporting.Drawing.Unit.Cm(0.50000017881393433R))
         Me.TextBox227.Style.BackgroundColor = System.Drawing.Color.Transparent
@@ -31,9 +28,7 @@ Partial Public Class Relatorio
         FormattingRule227.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(7.0R)
         FormattingRule227.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Left
         FormattingRule227.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
-        formattingRules = New Telerik.Reporting.Drawing.FormattingRule(0) {}
-        formattingRules(0) = FormattingRule227
-        Me.TextBox228.ConditionalFormatting.AddRange(formattingRules)
+        Me.TextBox228.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {FormattingRule227})
         Me.TextBox228.Name = "TextBox228"
         Me.TextBox228.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(6.5220861434936523R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox228.Style.BackgroundColor = System.Drawing.Color.Transparent
@@ -44,9 +39,7 @@ Partial Public Class Relatorio
         Me.TextBox228.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Left
         Me.TextBox228.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         Me.TextBox228.Value = "= Fields.Nome"
-        formattingRules = New Telerik.Reporting.Drawing.FormattingRule(0) {}
-        formattingRules(0) = FormattingRule226
-        Me.TextBox229.ConditionalFormatting.AddRange(formattingRules)
+        Me.TextBox229.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {FormattingRule226})
         Me.TextBox229.Name = "TextBox229"
         Me.TextBox229.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox229.Style.BackgroundColor = System.Drawing.Color.Transparent
@@ -58,9 +51,7 @@ Partial Public Class Relatorio
         Me.TextBox229.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.TextBox229.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         Me.TextBox229.Value = "= Fields.FJ1"
-        formattingRules = New Telerik.Reporting.Drawing.FormattingRule(0) {}
-        formattingRules(0) = FormattingRule226
-        Me.TextBox231.ConditionalFormatting.AddRange(formattingRules)
+        Me.TextBox231.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {FormattingRule226})
         Me.TextBox231.Name = "TextBox231"
         Me.TextBox231.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox231.Style.BackgroundColor = System.Drawing.Color.Transparent
@@ -72,9 +63,7 @@ Partial Public Class Relatorio
         Me.TextBox231.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.TextBox231.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         Me.TextBox231.Value = "= Fields.FI1"
-        formattingRules = New Telerik.Reporting.Drawing.FormattingRule(0) {}
-        formattingRules(0) = FormattingRule226
-        Me.TextBox232.ConditionalFormatting.AddRange(formattingRules)
+        Me.TextBox232.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {FormattingRule226})
         Me.TextBox232.Name = "TextBox232"
         Me.TextBox232.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.39999997615814209R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox232.Style.BackgroundColor = System.Drawing.Color.Transparent
@@ -86,9 +75,7 @@ Partial Public Class Relatorio
         Me.TextBox232.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.TextBox232.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         Me.TextBox232.Value = "= Fields.CF1"
-        formattingRules = New Telerik.Reporting.Drawing.FormattingRule(0) {}
-        formattingRules(0) = FormattingRule226
-        Me.TextBox233.ConditionalFormatting.AddRange(formattingRules)
+        Me.TextBox233.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {FormattingRule226})
         Me.TextBox233.Name = "TextBox233"
         Me.TextBox233.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.85875010490417481R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox233.Style.BackgroundColor = System.Drawing.Color.Transparent
@@ -99,9 +86,7 @@ Partial Public Class Relatorio
         Me.TextBox233.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.TextBox233.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         Me.TextBox233.Value = "= Fields.NProcesso"
-        formattingRules = New Telerik.Reporting.Drawing.FormattingRule(0) {}
-        formattingRules(0) = FormattingRule226
-        Me.TextBox235.ConditionalFormatting.AddRange(formattingRules)
+        Me.TextBox235.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {FormattingRule226})
         Me.TextBox235.Name = "TextBox235"
         Me.TextBox235.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(2R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox235.Style.BackgroundColor = System.Drawing.Color.Transparent
@@ -112,9 +97,7 @@ Partial Public Class Relatorio
         Me.TextBox235.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.TextBox235.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         Me.TextBox235.Value = "= Fields.Averbamentos"
-        formattingRules = New Telerik.Reporting.Drawing.FormattingRule(0) {}
-        formattingRules(0) = FormattingRule226
-        Me.TextBox236.ConditionalFormatting.AddRange(formattingRules)
+        Me.TextBox236.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {FormattingRule226})
         Me.TextBox236.Name = "TextBox236"
         Me.TextBox236.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox236.Style.BackgroundColor = System.Drawing.Color.Transparent
@@ -125,9 +108,7 @@ Partial Public Class Relatorio
         Me.TextBox236.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.TextBox236.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         Me.TextBox236.Value = "= Fields.Pat"
-        formattingRules = New Telerik.Reporting.Drawing.FormattingRule(0) {}
-        formattingRules(0) = FormattingRule226
-        Me.TextBox237.ConditionalFormatting.AddRange(formattingRules)
+        Me.TextBox237.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {FormattingRule226})
         Me.TextBox237.Name = "TextBox237"
         Me.TextBox237.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.49999991059303284R))
         Me.TextBox237.Style.BackgroundColor = System.Drawing.Color.Transparent
@@ -139,9 +120,7 @@ Partial Public Class Relatorio
         Me.TextBox237.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.TextBox237.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         Me.TextBox237.Value = "= Fields.AV7"
-        formattingRules = New Telerik.Reporting.Drawing.FormattingRule(0) {}
-        formattingRules(0) = FormattingRule226
-        Me.TextBox238.ConditionalFormatting.AddRange(formattingRules)
+        Me.TextBox238.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {FormattingRule226})
         Me.TextBox238.Name = "TextBox238"
         Me.TextBox238.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox238.Style.BackgroundColor = System.Drawing.Color.Transparent
@@ -153,9 +132,7 @@ Partial Public Class Relatorio
         Me.TextBox238.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.TextBox238.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         Me.TextBox238.Value = "= Fields.CI7"
-        formattingRules = New Telerik.Reporting.Drawing.FormattingRule(0) {}
-        formattingRules(0) = FormattingRule226
-        Me.TextBox240.ConditionalFormatting.AddRange(formattingRules)
+        Me.TextBox240.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {FormattingRule226})
         Me.TextBox240.Name = "TextBox240"
         Me.TextBox240.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox240.Style.BackgroundColor = System.Drawing.Color.Transparent
@@ -167,9 +144,7 @@ Partial Public Class Relatorio
         Me.TextBox240.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.TextBox240.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         Me.TextBox240.Value = "= Fields.CF7"
-        formattingRules = New Telerik.Reporting.Drawing.FormattingRule(0) {}
-        formattingRules(0) = FormattingRule226
-        Me.TextBox241.ConditionalFormatting.AddRange(formattingRules)
+        Me.TextBox241.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {FormattingRule226})
         Me.TextBox241.Name = "TextBox241"
         Me.TextBox241.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox241.Style.BackgroundColor = System.Drawing.Color.Transparent
@@ -181,9 +156,7 @@ Partial Public Class Relatorio
         Me.TextBox241.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.TextBox241.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         Me.TextBox241.Value = "= Fields.FI7"
-        formattingRules = New Telerik.Reporting.Drawing.FormattingRule(0) {}
-        formattingRules(0) = FormattingRule226
-        Me.TextBox243.ConditionalFormatting.AddRange(formattingRules)
+        Me.TextBox243.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {FormattingRule226})
         Me.TextBox243.Name = "TextBox243"
         Me.TextBox243.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox243.Style.BackgroundColor = System.Drawing.Color.Transparent
@@ -195,9 +168,7 @@ Partial Public Class Relatorio
         Me.TextBox243.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.TextBox243.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         Me.TextBox243.Value = "= Fields.FJ7"
-        formattingRules = New Telerik.Reporting.Drawing.FormattingRule(0) {}
-        formattingRules(0) = FormattingRule226
-        Me.TextBox244.ConditionalFormatting.AddRange(formattingRules)
+        Me.TextBox244.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {FormattingRule226})
         Me.TextBox244.Name = "TextBox244"
         Me.TextBox244.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.49999991059303284R))
         Me.TextBox244.Style.BackgroundColor = System.Drawing.Color.Transparent
@@ -209,9 +180,7 @@ Partial Public Class Relatorio
         Me.TextBox244.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.TextBox244.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         Me.TextBox244.Value = "= Fields.AV6"
-        formattingRules = New Telerik.Reporting.Drawing.FormattingRule(0) {}
-        formattingRules(0) = FormattingRule226
-        Me.TextBox245.ConditionalFormatting.AddRange(formattingRules)
+        Me.TextBox245.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {FormattingRule226})
         Me.TextBox245.Name = "TextBox245"
         Me.TextBox245.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox245.Style.BackgroundColor = System.Drawing.Color.Transparent
@@ -223,9 +192,7 @@ Partial Public Class Relatorio
         Me.TextBox245.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.TextBox245.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         Me.TextBox245.Value = "= Fields.CI6"
-        formattingRules = New Telerik.Reporting.Drawing.FormattingRule(0) {}
-        formattingRules(0) = FormattingRule226
-        Me.TextBox246.ConditionalFormatting.AddRange(formattingRules)
+        Me.TextBox246.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {FormattingRule226})
         Me.TextBox246.Name = "TextBox246"
         Me.TextBox246.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox246.Style.BackgroundColor = System.Drawing.Color.Transparent
@@ -237,9 +204,7 @@ Partial Public Class Relatorio
         Me.TextBox246.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.TextBox246.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         Me.TextBox246.Value = "= Fields.CF6"
-        formattingRules = New Telerik.Reporting.Drawing.FormattingRule(0) {}
-        formattingRules(0) = FormattingRule226
-        Me.TextBox247.ConditionalFormatting.AddRange(formattingRules)
+        Me.TextBox247.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {FormattingRule226})
         Me.TextBox247.Name = "TextBox247"
         Me.TextBox247.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox247.Style.BackgroundColor = System.Drawing.Color.Transparent
@@ -251,9 +216,7 @@ Partial Public Class Relatorio
         Me.TextBox247.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.TextBox247.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         Me.TextBox247.Value = "= Fields.FI6"
-        formattingRules = New Telerik.Reporting.Drawing.FormattingRule(0) {}
-        formattingRules(0) = FormattingRule226
-        Me.TextBox249.ConditionalFormatting.AddRange(formattingRules)
+        Me.TextBox249.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {FormattingRule226})
         Me.TextBox249.Name = "TextBox249"
         Me.TextBox249.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox249.Style.BackgroundColor = System.Drawing.Color.Transparent
@@ -265,9 +228,7 @@ Partial Public Class Relatorio
         Me.TextBox249.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.TextBox249.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         Me.TextBox249.Value = "= Fields.FJ6"
-        formattingRules = New Telerik.Reporting.Drawing.FormattingRule(0) {}
-        formattingRules(0) = FormattingRule226
-        Me.TextBox251.ConditionalFormatting.AddRange(formattingRules)
+        Me.TextBox251.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {FormattingRule226})
         Me.TextBox251.Name = "TextBox251"
         Me.TextBox251.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox251.Style.BackgroundColor = System.Drawing.Color.Transparent
@@ -279,9 +240,7 @@ Partial Public Class Relatorio
         Me.TextBox251.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.TextBox251.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         Me.TextBox251.Value = "= Fields.CI1"
-        formattingRules = New Telerik.Reporting.Drawing.FormattingRule(0) {}
-        formattingRules(0) = FormattingRule226
-        Me.TextBox253.ConditionalFormatting.AddRange(formattingRules)
+        Me.TextBox253.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {FormattingRule226})
         Me.TextBox253.Name = "TextBox253"
         Me.TextBox253.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.49999991059303284R))
         Me.TextBox253.Style.BackgroundColor = System.Drawing.Color.Transparent
@@ -293,9 +252,7 @@ Partial Public Class Relatorio
         Me.TextBox253.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.TextBox253.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         Me.TextBox253.Value = "= Fields.AV1"
-        formattingRules = New Telerik.Reporting.Drawing.FormattingRule(0) {}
-        formattingRules(0) = FormattingRule226
-        Me.TextBox255.ConditionalFormatting.AddRange(formattingRules)
+        Me.TextBox255.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {FormattingRule226})
         Me.TextBox255.Name = "TextBox255"
         Me.TextBox255.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000003576278687R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox255.Style.BackgroundColor = System.Drawing.Color.Transparent
@@ -307,9 +264,7 @@ Partial Public Class Relatorio
         Me.TextBox255.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.TextBox255.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         Me.TextBox255.Value = "= Fields.FJ2"
-        formattingRules = New Telerik.Reporting.Drawing.FormattingRule(0) {}
-        formattingRules(0) = FormattingRule226
-        Me.TextBox256.ConditionalFormatting.AddRange(formattingRules)
+        Me.TextBox256.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {FormattingRule226})
         Me.TextBox256.Name = "TextBox256"
         Me.TextBox256.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox256.Style.BackgroundColor = System.Drawing.Color.Transparent
@@ -321,9 +276,7 @@ Partial Public Class Relatorio
         Me.TextBox256.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.TextBox256.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         Me.TextBox256.Value = "= Fields.FI2"
-        formattingRules = New Telerik.Reporting.Drawing.FormattingRule(0) {}
-        formattingRules(0) = FormattingRule226
-        Me.TextBox257.ConditionalFormatting.AddRange(formattingRules)
+        Me.TextBox257.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {FormattingRule226})
         Me.TextBox257.Name = "TextBox257"
         Me.TextBox257.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000003576278687R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox257.Style.BackgroundColor = System.Drawing.Color.Transparent
@@ -335,9 +288,7 @@ Partial Public Class Relatorio
         Me.TextBox257.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.TextBox257.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         Me.TextBox257.Value = "= Fields.CF2"
-        formattingRules = New Telerik.Reporting.Drawing.FormattingRule(0) {}
-        formattingRules(0) = FormattingRule226
-        Me.TextBox258.ConditionalFormatting.AddRange(formattingRules)
+        Me.TextBox258.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {FormattingRule226})
         Me.TextBox258.Name = "TextBox258"
         Me.TextBox258.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox258.Style.BackgroundColor = System.Drawing.Color.Transparent
@@ -349,9 +300,7 @@ Partial Public Class Relatorio
         Me.TextBox258.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.TextBox258.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         Me.TextBox258.Value = "= Fields.CI2"
-        formattingRules = New Telerik.Reporting.Drawing.FormattingRule(0) {}
-        formattingRules(0) = FormattingRule226
-        Me.TextBox259.ConditionalFormatting.AddRange(formattingRules)
+        Me.TextBox259.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {FormattingRule226})
         Me.TextBox259.Name = "TextBox259"
         Me.TextBox259.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.49999985098838806R))
         Me.TextBox259.Style.BackgroundColor = System.Drawing.Color.Transparent
@@ -363,9 +312,7 @@ Partial Public Class Relatorio
         Me.TextBox259.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.TextBox259.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         Me.TextBox259.Value = "= Fields.AV2"
-        formattingRules = New Telerik.Reporting.Drawing.FormattingRule(0) {}
-        formattingRules(0) = FormattingRule226
-        Me.TextBox260.ConditionalFormatting.AddRange(formattingRules)
+        Me.TextBox260.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {FormattingRule226})
         Me.TextBox260.Name = "TextBox260"
         Me.TextBox260.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox260.Style.BackgroundColor = System.Drawing.Color.Transparent
@@ -377,9 +324,7 @@ Partial Public Class Relatorio
         Me.TextBox260.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.TextBox260.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         Me.TextBox260.Value = "= Fields.FJ3"
-        formattingRules = New Telerik.Reporting.Drawing.FormattingRule(0) {}
-        formattingRules(0) = FormattingRule226
-        Me.TextBox261.ConditionalFormatting.AddRange(formattingRules)
+        Me.TextBox261.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {FormattingRule226})
         Me.TextBox261.Name = "TextBox261"
         Me.TextBox261.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox261.Style.BackgroundColor = System.Drawing.Color.Transparent
@@ -391,9 +336,7 @@ Partial Public Class Relatorio
         Me.TextBox261.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.TextBox261.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         Me.TextBox261.Value = "= Fields.FI3"
-        formattingRules = New Telerik.Reporting.Drawing.FormattingRule(0) {}
-        formattingRules(0) = FormattingRule226
-        Me.TextBox262.ConditionalFormatting.AddRange(formattingRules)
+        Me.TextBox262.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {FormattingRule226})
         Me.TextBox262.Name = "TextBox262"
         Me.TextBox262.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox262.Style.BackgroundColor = System.Drawing.Color.Transparent
@@ -405,9 +348,7 @@ Partial Public Class Relatorio
         Me.TextBox262.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.TextBox262.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         Me.TextBox262.Value = "= Fields.CF3"
-        formattingRules = New Telerik.Reporting.Drawing.FormattingRule(0) {}
-        formattingRules(0) = FormattingRule226
-        Me.TextBox263.ConditionalFormatting.AddRange(formattingRules)
+        Me.TextBox263.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {FormattingRule226})
         Me.TextBox263.Name = "TextBox263"
         Me.TextBox263.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox263.Style.BackgroundColor = System.Drawing.Color.Transparent
@@ -419,9 +360,7 @@ Partial Public Class Relatorio
         Me.TextBox263.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.TextBox263.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         Me.TextBox263.Value = "= Fields.CI3"
-        formattingRules = New Telerik.Reporting.Drawing.FormattingRule(0) {}
-        formattingRules(0) = FormattingRule226
-        Me.TextBox264.ConditionalFormatting.AddRange(formattingRules)
+        Me.TextBox264.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {FormattingRule226})
         Me.TextBox264.Name = "TextBox264"
         Me.TextBox264.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.49999991059303284R))
         Me.TextBox264.Style.BackgroundColor = System.Drawing.Color.Transparent
@@ -433,9 +372,7 @@ Partial Public Class Relatorio
         Me.TextBox264.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.TextBox264.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         Me.TextBox264.Value = "= Fields.AV3"
-        formattingRules = New Telerik.Reporting.Drawing.FormattingRule(0) {}
-        formattingRules(0) = FormattingRule226
-        Me.TextBox265.ConditionalFormatting.AddRange(formattingRules)
+        Me.TextBox265.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {FormattingRule226})
         Me.TextBox265.Name = "TextBox265"
         Me.TextBox265.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox265.Style.BackgroundColor = System.Drawing.Color.Transparent
@@ -447,9 +384,7 @@ Partial Public Class Relatorio
         Me.TextBox265.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.TextBox265.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         Me.TextBox265.Value = "= Fields.FJ4"
-        formattingRules = New Telerik.Reporting.Drawing.FormattingRule(0) {}
-        formattingRules(0) = FormattingRule226
-        Me.TextBox266.ConditionalFormatting.AddRange(formattingRules)
+        Me.TextBox266.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {FormattingRule226})
         Me.TextBox266.Name = "TextBox266"
         Me.TextBox266.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox266.Style.BackgroundColor = System.Drawing.Color.Transparent
@@ -461,9 +396,7 @@ Partial Public Class Relatorio
         Me.TextBox266.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.TextBox266.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         Me.TextBox266.Value = "= Fields.FI4"
-        formattingRules = New Telerik.Reporting.Drawing.FormattingRule(0) {}
-        formattingRules(0) = FormattingRule226
-        Me.TextBox267.ConditionalFormatting.AddRange(formattingRules)
+        Me.TextBox267.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {FormattingRule226})
         Me.TextBox267.Name = "TextBox267"
         Me.TextBox267.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox267.Style.BackgroundColor = System.Drawing.Color.Transparent
@@ -475,9 +408,7 @@ Partial Public Class Relatorio
         Me.TextBox267.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.TextBox267.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         Me.TextBox267.Value = "= Fields.CF4"
-        formattingRules = New Telerik.Reporting.Drawing.FormattingRule(0) {}
-        formattingRules(0) = FormattingRule226
-        Me.TextBox268.ConditionalFormatting.AddRange(formattingRules)
+        Me.TextBox268.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {FormattingRule226})
         Me.TextBox268.Name = "TextBox268"
         Me.TextBox268.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox268.Style.BackgroundColor = System.Drawing.Color.Transparent
@@ -489,9 +420,7 @@ Partial Public Class Relatorio
         Me.TextBox268.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.TextBox268.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         Me.TextBox268.Value = "= Fields.CI4"
-        formattingRules = New Telerik.Reporting.Drawing.FormattingRule(0) {}
-        formattingRules(0) = FormattingRule226
-        Me.TextBox269.ConditionalFormatting.AddRange(formattingRules)
+        Me.TextBox269.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {FormattingRule226})
         Me.TextBox269.Name = "TextBox269"
         Me.TextBox269.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.49999991059303284R))
         Me.TextBox269.Style.BackgroundColor = System.Drawing.Color.Transparent
@@ -503,9 +432,7 @@ Partial Public Class Relatorio
         Me.TextBox269.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.TextBox269.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         Me.TextBox269.Value = "= Fields.AV4"
-        formattingRules = New Telerik.Reporting.Drawing.FormattingRule(0) {}
-        formattingRules(0) = FormattingRule226
-        Me.TextBox270.ConditionalFormatting.AddRange(formattingRules)
+        Me.TextBox270.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {FormattingRule226})
         Me.TextBox270.Name = "TextBox270"
         Me.TextBox270.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox270.Style.BackgroundColor = System.Drawing.Color.Transparent
@@ -517,9 +444,7 @@ Partial Public Class Relatorio
         Me.TextBox270.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.TextBox270.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         Me.TextBox270.Value = "= Fields.FJ5"
-        formattingRules = New Telerik.Reporting.Drawing.FormattingRule(0) {}
-        formattingRules(0) = FormattingRule226
-        Me.TextBox271.ConditionalFormatting.AddRange(formattingRules)
+        Me.TextBox271.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {FormattingRule226})
         Me.TextBox271.Name = "TextBox271"
         Me.TextBox271.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox271.Style.BackgroundColor = System.Drawing.Color.Transparent
@@ -531,9 +456,7 @@ Partial Public Class Relatorio
         Me.TextBox271.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.TextBox271.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         Me.TextBox271.Value = "= Fields.FI5"
-        formattingRules = New Telerik.Reporting.Drawing.FormattingRule(0) {}
-        formattingRules(0) = FormattingRule226
-        Me.TextBox272.ConditionalFormatting.AddRange(formattingRules)
+        Me.TextBox272.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {FormattingRule226})
         Me.TextBox272.Name = "TextBox272"
         Me.TextBox272.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox272.Style.BackgroundColor = System.Drawing.Color.Transparent
@@ -545,9 +468,7 @@ Partial Public Class Relatorio
         Me.TextBox272.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.TextBox272.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         Me.TextBox272.Value = "= Fields.CF5"
-        formattingRules = New Telerik.Reporting.Drawing.FormattingRule(0) {}
-        formattingRules(0) = FormattingRule226
-        Me.TextBox273.ConditionalFormatting.AddRange(formattingRules)
+        Me.TextBox273.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {FormattingRule226})
         Me.TextBox273.Name = "TextBox273"
         Me.TextBox273.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox273.Style.BackgroundColor = System.Drawing.Color.Transparent
@@ -559,9 +480,7 @@ Partial Public Class Relatorio
         Me.TextBox273.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.TextBox273.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         Me.TextBox273.Value = "= Fields.CI5"
-        formattingRules = New Telerik.Reporting.Drawing.FormattingRule(0) {}
-        formattingRules(0) = FormattingRule226
-        Me.TextBox274.ConditionalFormatting.AddRange(formattingRules)
+        Me.TextBox274.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {FormattingRule226})
         Me.TextBox274.Name = "TextBox274"
         Me.TextBox274.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.49999991059303284R))
         Me.TextBox274.Style.BackgroundColor = System.Drawing.Color.Transparent
@@ -573,9 +492,7 @@ Partial Public Class Relatorio
         Me.TextBox274.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.TextBox274.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         Me.TextBox274.Value = "= Fields.AV5"
-        formattingRules = New Telerik.Reporting.Drawing.FormattingRule(0) {}
-        formattingRules(0) = FormattingRule226
-        Me.TextBox275.ConditionalFormatting.AddRange(formattingRules)
+        Me.TextBox275.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {FormattingRule226})
         Me.TextBox275.Name = "TextBox275"
         Me.TextBox275.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox275.Style.BackgroundColor = System.Drawing.Color.Transparent
@@ -587,9 +504,7 @@ Partial Public Class Relatorio
         Me.TextBox275.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.TextBox275.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         Me.TextBox275.Value = "= Fields.Al1"
-        formattingRules = New Telerik.Reporting.Drawing.FormattingRule(0) {}
-        formattingRules(0) = FormattingRule226
-        Me.TextBox276.ConditionalFormatting.AddRange(formattingRules)
+        Me.TextBox276.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {FormattingRule226})
         Me.TextBox276.Name = "TextBox276"
         Me.TextBox276.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox276.Style.BackgroundColor = System.Drawing.Color.Transparent
@@ -601,9 +516,7 @@ Partial Public Class Relatorio
         Me.TextBox276.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.TextBox276.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         Me.TextBox276.Value = "= Fields.Al2"
-        formattingRules = New Telerik.Reporting.Drawing.FormattingRule(0) {}
-        formattingRules(0) = FormattingRule226
-        Me.TextBox277.ConditionalFormatting.AddRange(formattingRules)
+        Me.TextBox277.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {FormattingRule226})
         Me.TextBox277.Name = "TextBox277"
         Me.TextBox277.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox277.Style.BackgroundColor = System.Drawing.Color.Transparent
@@ -615,9 +528,7 @@ Partial Public Class Relatorio
         Me.TextBox277.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.TextBox277.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         Me.TextBox277.Value = "= Fields.Al3"
-        formattingRules = New Telerik.Reporting.Drawing.FormattingRule(0) {}
-        formattingRules(0) = FormattingRule226
-        Me.TextBox278.ConditionalFormatting.AddRange(formattingRules)
+        Me.TextBox278.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {FormattingRule226})
         Me.TextBox278.Name = "TextBox278"
         Me.TextBox278.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.39999997615814209R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox278.Style.BackgroundColor = System.Drawing.Color.Transparent
@@ -629,9 +540,7 @@ Partial Public Class Relatorio
         Me.TextBox278.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.TextBox278.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         Me.TextBox278.Value = "= Fields.Al4"
-        formattingRules = New Telerik.Reporting.Drawing.FormattingRule(0) {}
-        formattingRules(0) = FormattingRule226
-        Me.TextBox279.ConditionalFormatting.AddRange(formattingRules)
+        Me.TextBox279.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {FormattingRule226})
         Me.TextBox279.Name = "TextBox279"
         Me.TextBox279.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.40000000596046448R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox279.Style.BackgroundColor = System.Drawing.Color.Transparent
@@ -643,9 +552,7 @@ Partial Public Class Relatorio
         Me.TextBox279.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.TextBox279.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         Me.TextBox279.Value = "= Fields.Al5"
-        formattingRules = New Telerik.Reporting.Drawing.FormattingRule(0) {}
-        formattingRules(0) = FormattingRule226
-        Me.TextBox280.ConditionalFormatting.AddRange(formattingRules)
+        Me.TextBox280.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {FormattingRule226})
         Me.TextBox280.Name = "TextBox280"
         Me.TextBox280.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.39999997615814209R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox280.Style.BackgroundColor = System.Drawing.Color.Transparent
@@ -657,9 +564,7 @@ Partial Public Class Relatorio
         Me.TextBox280.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.TextBox280.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         Me.TextBox280.Value = "= Fields.Al6"
-        formattingRules = New Telerik.Reporting.Drawing.FormattingRule(0) {}
-        formattingRules(0) = FormattingRule226
-        Me.TextBox281.ConditionalFormatting.AddRange(formattingRules)
+        Me.TextBox281.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {FormattingRule226})
     End Sub
 
 End Class
