@@ -32,7 +32,7 @@ Partial Class RelatorioA01C_SubTrimestral
         Me.TextBox706.Culture = New System.Globalization.CultureInfo("")
         Me.TextBox706.KeepTogether = False
         Me.TextBox706.Name = "TextBox706"
-        Me.TextBox706.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.41999995708465576, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.40569436550140381, Double)))
+        Me.TextBox706.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.41999995708465576), Telerik.Reporting.Drawing.Unit.Cm(0.40569436550140381))
         Me.TextBox706.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox706.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox706.Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.Solid
@@ -48,7 +48,7 @@ Partial Class RelatorioA01C_SubTrimestral
         Me.TextBox707.Culture = New System.Globalization.CultureInfo("")
         Me.TextBox707.KeepTogether = False
         Me.TextBox707.Name = "TextBox707"
-        Me.TextBox707.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.41999998688697815, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.40569436550140381, Double)))
+        Me.TextBox707.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.41999998688697815), Telerik.Reporting.Drawing.Unit.Cm(0.40569436550140381))
         Me.TextBox707.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox707.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox707.Style.BorderWidth.Bottom = Telerik.Reporting.Drawing.Unit.Point(0.5)
@@ -64,7 +64,7 @@ Partial Class RelatorioA01C_SubTrimestral
         Me.TextBox708.Culture = New System.Globalization.CultureInfo("")
         Me.TextBox708.KeepTogether = False
         Me.TextBox708.Name = "TextBox708"
-        Me.TextBox708.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.41999998688697815, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.40569436550140381, Double)))
+        Me.TextBox708.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.41999998688697815), Telerik.Reporting.Drawing.Unit.Cm(0.40569436550140381))
         Me.TextBox708.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox708.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox708.Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.Solid
@@ -80,7 +80,7 @@ Partial Class RelatorioA01C_SubTrimestral
         Me.TextBox709.Culture = New System.Globalization.CultureInfo("")
         Me.TextBox709.KeepTogether = False
         Me.TextBox709.Name = "TextBox709"
-        Me.TextBox709.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.41999995708465576, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.40569436550140381, Double)))
+        Me.TextBox709.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.41999995708465576), Telerik.Reporting.Drawing.Unit.Cm(0.40569436550140381))
         Me.TextBox709.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox709.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox709.Style.BorderWidth.Bottom = Telerik.Reporting.Drawing.Unit.Point(0.5)
@@ -93,7 +93,7 @@ Partial Class RelatorioA01C_SubTrimestral
         Me.TextBox710.Culture = New System.Globalization.CultureInfo("")
         Me.TextBox710.KeepTogether = False
         Me.TextBox710.Name = "TextBox710"
-        Me.TextBox710.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(1.4978356361389161, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.40569433569908142, Double)))
+        Me.TextBox710.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(1.4978356361389161), Telerik.Reporting.Drawing.Unit.Cm(0.40569433569908142))
         Me.TextBox710.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox710.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox710.Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.Solid
@@ -107,7 +107,7 @@ Partial Class RelatorioA01C_SubTrimestral
         Me.TextBox711.Culture = New System.Globalization.CultureInfo("")
         Me.TextBox711.KeepTogether = False
         Me.TextBox711.Name = "TextBox711"
-        Me.TextBox711.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(4.5199999809265137, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.40569430589675903, Double)))
+        Me.TextBox711.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(4.5199999809265137), Telerik.Reporting.Drawing.Unit.Cm(0.40569430589675903))
         Me.TextBox711.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox711.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox711.Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.Solid
@@ -128,7 +128,7 @@ Partial Class RelatorioA01C_SubTrimestral
         Me.TextBox712.Culture = New System.Globalization.CultureInfo("")
         Me.TextBox712.KeepTogether = False
         Me.TextBox712.Name = "TextBox712"
-        Me.TextBox712.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.41999998688697815, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.40569433569908142, Double)))
+        Me.TextBox712.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.41999998688697815), Telerik.Reporting.Drawing.Unit.Cm(0.40569433569908142))
         Me.TextBox712.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox712.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox712.Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.Solid
@@ -145,7 +145,7 @@ Partial Class RelatorioA01C_SubTrimestral
         Me.TextBox713.Culture = New System.Globalization.CultureInfo("")
         Me.TextBox713.KeepTogether = False
         Me.TextBox713.Name = "TextBox713"
-        Me.TextBox713.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.41999995708465576, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.40569430589675903, Double)))
+        Me.TextBox713.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.41999995708465576), Telerik.Reporting.Drawing.Unit.Cm(0.40569430589675903))
         Me.TextBox713.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox713.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox713.Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.Solid
@@ -160,7 +160,7 @@ Partial Class RelatorioA01C_SubTrimestral
         Me.TextBox714.Culture = New System.Globalization.CultureInfo("")
         Me.TextBox714.KeepTogether = False
         Me.TextBox714.Name = "TextBox714"
-        Me.TextBox714.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.42000001668930054, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.40569433569908142, Double)))
+        Me.TextBox714.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.42000001668930054), Telerik.Reporting.Drawing.Unit.Cm(0.40569433569908142))
         Me.TextBox714.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox714.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox714.Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.Solid
@@ -177,7 +177,7 @@ Partial Class RelatorioA01C_SubTrimestral
         Me.TextBox715.Culture = New System.Globalization.CultureInfo("")
         Me.TextBox715.KeepTogether = False
         Me.TextBox715.Name = "TextBox715"
-        Me.TextBox715.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.41999995708465576, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.40569433569908142, Double)))
+        Me.TextBox715.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.41999995708465576), Telerik.Reporting.Drawing.Unit.Cm(0.40569433569908142))
         Me.TextBox715.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox715.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox715.Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.Solid
@@ -192,7 +192,7 @@ Partial Class RelatorioA01C_SubTrimestral
         Me.TextBox716.Culture = New System.Globalization.CultureInfo("")
         Me.TextBox716.KeepTogether = False
         Me.TextBox716.Name = "TextBox716"
-        Me.TextBox716.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.41999998688697815, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.40569436550140381, Double)))
+        Me.TextBox716.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.41999998688697815), Telerik.Reporting.Drawing.Unit.Cm(0.40569436550140381))
         Me.TextBox716.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox716.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox716.Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.Solid
@@ -209,7 +209,7 @@ Partial Class RelatorioA01C_SubTrimestral
         Me.TextBox717.Culture = New System.Globalization.CultureInfo("")
         Me.TextBox717.KeepTogether = False
         Me.TextBox717.Name = "TextBox717"
-        Me.TextBox717.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.41999998688697815, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.40569436550140381, Double)))
+        Me.TextBox717.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.41999998688697815), Telerik.Reporting.Drawing.Unit.Cm(0.40569436550140381))
         Me.TextBox717.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox717.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox717.Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.Solid
@@ -225,7 +225,7 @@ Partial Class RelatorioA01C_SubTrimestral
         Me.TextBox718.Culture = New System.Globalization.CultureInfo("")
         Me.TextBox718.KeepTogether = False
         Me.TextBox718.Name = "TextBox718"
-        Me.TextBox718.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.41999998688697815, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.40569436550140381, Double)))
+        Me.TextBox718.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.41999998688697815), Telerik.Reporting.Drawing.Unit.Cm(0.40569436550140381))
         Me.TextBox718.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox718.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox718.Style.BorderWidth.Bottom = Telerik.Reporting.Drawing.Unit.Point(0.5)
@@ -241,7 +241,7 @@ Partial Class RelatorioA01C_SubTrimestral
         Me.TextBox719.Culture = New System.Globalization.CultureInfo("")
         Me.TextBox719.KeepTogether = False
         Me.TextBox719.Name = "TextBox719"
-        Me.TextBox719.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.41999998688697815, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.40569433569908142, Double)))
+        Me.TextBox719.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.41999998688697815), Telerik.Reporting.Drawing.Unit.Cm(0.40569433569908142))
         Me.TextBox719.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox719.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox719.Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.Solid
@@ -257,7 +257,7 @@ Partial Class RelatorioA01C_SubTrimestral
         Me.TextBox720.Culture = New System.Globalization.CultureInfo("")
         Me.TextBox720.KeepTogether = False
         Me.TextBox720.Name = "TextBox720"
-        Me.TextBox720.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.41999998688697815, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.40569436550140381, Double)))
+        Me.TextBox720.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.41999998688697815), Telerik.Reporting.Drawing.Unit.Cm(0.40569436550140381))
         Me.TextBox720.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox720.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox720.Style.BorderWidth.Bottom = Telerik.Reporting.Drawing.Unit.Point(0.5)
@@ -273,7 +273,7 @@ Partial Class RelatorioA01C_SubTrimestral
         Me.TextBox721.Culture = New System.Globalization.CultureInfo("")
         Me.TextBox721.KeepTogether = False
         Me.TextBox721.Name = "TextBox721"
-        Me.TextBox721.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.42000001668930054, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.40569436550140381, Double)))
+        Me.TextBox721.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.42000001668930054), Telerik.Reporting.Drawing.Unit.Cm(0.40569436550140381))
         Me.TextBox721.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox721.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox721.Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.Solid
@@ -289,7 +289,7 @@ Partial Class RelatorioA01C_SubTrimestral
         Me.TextBox722.Culture = New System.Globalization.CultureInfo("")
         Me.TextBox722.KeepTogether = False
         Me.TextBox722.Name = "TextBox722"
-        Me.TextBox722.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.41999998688697815, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.40569436550140381, Double)))
+        Me.TextBox722.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.41999998688697815), Telerik.Reporting.Drawing.Unit.Cm(0.40569436550140381))
         Me.TextBox722.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox722.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox722.Style.BorderWidth.Bottom = Telerik.Reporting.Drawing.Unit.Point(0.5)
@@ -305,7 +305,7 @@ Partial Class RelatorioA01C_SubTrimestral
         Me.TextBox723.Culture = New System.Globalization.CultureInfo("")
         Me.TextBox723.KeepTogether = False
         Me.TextBox723.Name = "TextBox723"
-        Me.TextBox723.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.41999995708465576, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.40569436550140381, Double)))
+        Me.TextBox723.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.41999995708465576), Telerik.Reporting.Drawing.Unit.Cm(0.40569436550140381))
         Me.TextBox723.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox723.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox723.Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.Solid
@@ -328,7 +328,7 @@ Partial Class RelatorioA01C_SubTrimestral
         Me.TextBox724.Culture = New System.Globalization.CultureInfo("")
         Me.TextBox724.KeepTogether = False
         Me.TextBox724.Name = "TextBox724"
-        Me.TextBox724.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.41999998688697815, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.40569433569908142, Double)))
+        Me.TextBox724.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.41999998688697815), Telerik.Reporting.Drawing.Unit.Cm(0.40569433569908142))
         Me.TextBox724.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox724.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox724.Style.BorderWidth.Bottom = Telerik.Reporting.Drawing.Unit.Point(0.5)
@@ -344,7 +344,7 @@ Partial Class RelatorioA01C_SubTrimestral
         Me.TextBox725.Culture = New System.Globalization.CultureInfo("")
         Me.TextBox725.KeepTogether = False
         Me.TextBox725.Name = "TextBox725"
-        Me.TextBox725.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.41999998688697815, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.40569433569908142, Double)))
+        Me.TextBox725.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.41999998688697815), Telerik.Reporting.Drawing.Unit.Cm(0.40569433569908142))
         Me.TextBox725.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox725.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox725.Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.Solid
@@ -360,7 +360,7 @@ Partial Class RelatorioA01C_SubTrimestral
         Me.TextBox726.Culture = New System.Globalization.CultureInfo("")
         Me.TextBox726.KeepTogether = False
         Me.TextBox726.Name = "TextBox726"
-        Me.TextBox726.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.41999998688697815, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.40569433569908142, Double)))
+        Me.TextBox726.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.41999998688697815), Telerik.Reporting.Drawing.Unit.Cm(0.40569433569908142))
         Me.TextBox726.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox726.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox726.Style.BorderWidth.Bottom = Telerik.Reporting.Drawing.Unit.Point(0.5)
@@ -376,7 +376,7 @@ Partial Class RelatorioA01C_SubTrimestral
         Me.TextBox727.Culture = New System.Globalization.CultureInfo("")
         Me.TextBox727.KeepTogether = False
         Me.TextBox727.Name = "TextBox727"
-        Me.TextBox727.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.41999998688697815, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.40569433569908142, Double)))
+        Me.TextBox727.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.41999998688697815), Telerik.Reporting.Drawing.Unit.Cm(0.40569433569908142))
         Me.TextBox727.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox727.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox727.Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.Solid
@@ -393,7 +393,7 @@ Partial Class RelatorioA01C_SubTrimestral
         Me.TextBox728.Culture = New System.Globalization.CultureInfo("")
         Me.TextBox728.KeepTogether = False
         Me.TextBox728.Name = "TextBox728"
-        Me.TextBox728.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.41999998688697815, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.40569433569908142, Double)))
+        Me.TextBox728.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.41999998688697815), Telerik.Reporting.Drawing.Unit.Cm(0.40569433569908142))
         Me.TextBox728.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox728.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox728.Style.BorderWidth.Bottom = Telerik.Reporting.Drawing.Unit.Point(0.5)
@@ -409,7 +409,7 @@ Partial Class RelatorioA01C_SubTrimestral
         Me.TextBox729.Culture = New System.Globalization.CultureInfo("")
         Me.TextBox729.KeepTogether = False
         Me.TextBox729.Name = "TextBox729"
-        Me.TextBox729.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.41999998688697815, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.40569433569908142, Double)))
+        Me.TextBox729.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.41999998688697815), Telerik.Reporting.Drawing.Unit.Cm(0.40569433569908142))
         Me.TextBox729.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox729.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox729.Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.Solid
@@ -425,7 +425,7 @@ Partial Class RelatorioA01C_SubTrimestral
         Me.TextBox730.Culture = New System.Globalization.CultureInfo("")
         Me.TextBox730.KeepTogether = False
         Me.TextBox730.Name = "TextBox730"
-        Me.TextBox730.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.41999998688697815, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.40569433569908142, Double)))
+        Me.TextBox730.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.41999998688697815), Telerik.Reporting.Drawing.Unit.Cm(0.40569433569908142))
         Me.TextBox730.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox730.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox730.Style.BorderWidth.Bottom = Telerik.Reporting.Drawing.Unit.Point(0.5)
@@ -441,7 +441,7 @@ Partial Class RelatorioA01C_SubTrimestral
         Me.TextBox731.Culture = New System.Globalization.CultureInfo("")
         Me.TextBox731.KeepTogether = False
         Me.TextBox731.Name = "TextBox731"
-        Me.TextBox731.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.41999998688697815, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.40569433569908142, Double)))
+        Me.TextBox731.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.41999998688697815), Telerik.Reporting.Drawing.Unit.Cm(0.40569433569908142))
         Me.TextBox731.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox731.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox731.Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.Solid

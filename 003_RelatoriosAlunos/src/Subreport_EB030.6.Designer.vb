@@ -194,12 +194,12 @@ Partial Public Class Subreport_EB030
         Me.tblTotais1a17.ColumnGroups.Add(TableGroup22)
         Me.tblTotais1a17.ColumnGroups.Add(TableGroup23)
         Me.tblTotais1a17.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.TextBox78, Me.TextBox79, Me.TextBox80, Me.TextBox81, Me.TextBox82, Me.TextBox83, Me.TextBox87, Me.TextBox88, Me.TextBox89, Me.TextBox94, Me.TextBox117, Me.TextBox119, Me.TextBox121, Me.TextBox123, Me.TextBox127, Me.TextBox129, Me.TextBox131, Me.TextBox155, Me.TextBox157, Me.TextBox180, Me.TextBox139, Me.TextBox141, Me.TextBox143, Me.TextBox179, Me.TextBox95, Me.TextBox96, Me.TextBox108, Me.TextBox109, Me.TextBox110, Me.TextBox111, Me.TextBox112, Me.TextBox113, Me.TextBox114, Me.TextBox115, Me.TextBox116, Me.TextBox118, Me.TextBox120, Me.TextBox124, Me.TextBox122, Me.TextBox130, Me.TextBox62, Me.TextBox128, Me.TextBox156, Me.TextBox136, Me.TextBox140, Me.TextBox142})
-        Me.tblTotais1a17.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.0R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(2.4002001285552979R, Double)))
+        Me.tblTotais1a17.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0.0R), Telerik.Reporting.Drawing.Unit.Cm(2.4002001285552979R))
         Me.tblTotais1a17.Name = "tblTotais1a17"
         TableGroup24.Groupings.Add(New Telerik.Reporting.Grouping(Nothing))
         TableGroup24.Name = "DetailGroup"
         Me.tblTotais1a17.RowGroups.Add(TableGroup24)
-        Me.tblTotais1a17.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Mm(CType(189.88999938964844R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.49999994039535522R, Double)))
+        Me.tblTotais1a17.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Mm(189.88999938964844R), Telerik.Reporting.Drawing.Unit.Cm(0.49999994039535522R))
         Me.tblTotais1a17.Style.Color = System.Drawing.Color.Gray
         Me.tblTotais1a17.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.tblTotais1a17.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
@@ -207,117 +207,117 @@ Partial Public Class Subreport_EB030
         'TextBox78
         '
         Me.TextBox78.Name = "TextBox78"
-        Me.TextBox78.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(5.8644986152648926R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.0R, Double)))
+        Me.TextBox78.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(5.8644986152648926R), Telerik.Reporting.Drawing.Unit.Cm(0.0R))
         '
         'TextBox79
         '
         Me.TextBox79.Name = "TextBox79"
-        Me.TextBox79.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.71899998188018799R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.0R, Double)))
+        Me.TextBox79.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.71899998188018799R), Telerik.Reporting.Drawing.Unit.Cm(0.0R))
         '
         'TextBox80
         '
         Me.TextBox80.Name = "TextBox80"
-        Me.TextBox80.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.49999997019767761R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.0R, Double)))
+        Me.TextBox80.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.49999997019767761R), Telerik.Reporting.Drawing.Unit.Cm(0.0R))
         '
         'TextBox81
         '
         Me.TextBox81.Name = "TextBox81"
-        Me.TextBox81.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.50000005960464478R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.0R, Double)))
+        Me.TextBox81.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.50000005960464478R), Telerik.Reporting.Drawing.Unit.Cm(0.0R))
         '
         'TextBox82
         '
         Me.TextBox82.Name = "TextBox82"
-        Me.TextBox82.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.5R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.0R, Double)))
+        Me.TextBox82.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5R), Telerik.Reporting.Drawing.Unit.Cm(0.0R))
         '
         'TextBox83
         '
         Me.TextBox83.Name = "TextBox83"
-        Me.TextBox83.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.5R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.0R, Double)))
+        Me.TextBox83.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5R), Telerik.Reporting.Drawing.Unit.Cm(0.0R))
         '
         'TextBox87
         '
         Me.TextBox87.Name = "TextBox87"
-        Me.TextBox87.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.50000005960464478R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.0R, Double)))
+        Me.TextBox87.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.50000005960464478R), Telerik.Reporting.Drawing.Unit.Cm(0.0R))
         '
         'TextBox88
         '
         Me.TextBox88.Name = "TextBox88"
-        Me.TextBox88.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.49999997019767761R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.0R, Double)))
+        Me.TextBox88.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.49999997019767761R), Telerik.Reporting.Drawing.Unit.Cm(0.0R))
         '
         'TextBox89
         '
         Me.TextBox89.Name = "TextBox89"
-        Me.TextBox89.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.49999997019767761R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.0R, Double)))
+        Me.TextBox89.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.49999997019767761R), Telerik.Reporting.Drawing.Unit.Cm(0.0R))
         '
         'TextBox94
         '
         Me.TextBox94.Name = "TextBox94"
-        Me.TextBox94.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.49999997019767761R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.0R, Double)))
+        Me.TextBox94.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.49999997019767761R), Telerik.Reporting.Drawing.Unit.Cm(0.0R))
         '
         'TextBox117
         '
         Me.TextBox117.Name = "TextBox117"
-        Me.TextBox117.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.5R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.0R, Double)))
+        Me.TextBox117.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5R), Telerik.Reporting.Drawing.Unit.Cm(0.0R))
         '
         'TextBox119
         '
         Me.TextBox119.Name = "TextBox119"
-        Me.TextBox119.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.5R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.0R, Double)))
+        Me.TextBox119.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5R), Telerik.Reporting.Drawing.Unit.Cm(0.0R))
         '
         'TextBox121
         '
         Me.TextBox121.Name = "TextBox121"
-        Me.TextBox121.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.5R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.0R, Double)))
+        Me.TextBox121.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5R), Telerik.Reporting.Drawing.Unit.Cm(0.0R))
         '
         'TextBox123
         '
         Me.TextBox123.Name = "TextBox123"
-        Me.TextBox123.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.50000005960464478R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.0R, Double)))
+        Me.TextBox123.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.50000005960464478R), Telerik.Reporting.Drawing.Unit.Cm(0.0R))
         '
         'TextBox127
         '
         Me.TextBox127.Name = "TextBox127"
-        Me.TextBox127.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.5R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.0R, Double)))
+        Me.TextBox127.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5R), Telerik.Reporting.Drawing.Unit.Cm(0.0R))
         '
         'TextBox129
         '
         Me.TextBox129.Name = "TextBox129"
-        Me.TextBox129.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.49999997019767761R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.0R, Double)))
+        Me.TextBox129.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.49999997019767761R), Telerik.Reporting.Drawing.Unit.Cm(0.0R))
         '
         'TextBox131
         '
         Me.TextBox131.Name = "TextBox131"
-        Me.TextBox131.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.5R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.0R, Double)))
+        Me.TextBox131.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5R), Telerik.Reporting.Drawing.Unit.Cm(0.0R))
         '
         'TextBox155
         '
         Me.TextBox155.Name = "TextBox155"
-        Me.TextBox155.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.49999997019767761R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.0R, Double)))
+        Me.TextBox155.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.49999997019767761R), Telerik.Reporting.Drawing.Unit.Cm(0.0R))
         '
         'TextBox157
         '
         Me.TextBox157.Name = "TextBox157"
-        Me.TextBox157.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.5R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.0R, Double)))
+        Me.TextBox157.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5R), Telerik.Reporting.Drawing.Unit.Cm(0.0R))
         '
         'TextBox180
         '
         Me.TextBox180.Name = "TextBox180"
-        Me.TextBox180.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(1.7214990854263306R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.0R, Double)))
+        Me.TextBox180.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(1.7214990854263306R), Telerik.Reporting.Drawing.Unit.Cm(0.0R))
         '
         'TextBox139
         '
         Me.TextBox139.Name = "TextBox139"
-        Me.TextBox139.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.5R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.0R, Double)))
+        Me.TextBox139.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5R), Telerik.Reporting.Drawing.Unit.Cm(0.0R))
         '
         'TextBox141
         '
         Me.TextBox141.Name = "TextBox141"
-        Me.TextBox141.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.49999997019767761R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.0R, Double)))
+        Me.TextBox141.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.49999997019767761R), Telerik.Reporting.Drawing.Unit.Cm(0.0R))
         '
         'TextBox143
         '
         Me.TextBox143.Name = "TextBox143"
-        Me.TextBox143.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(1.1840000152587891R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.0R, Double)))
+        Me.TextBox143.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(1.1840000152587891R), Telerik.Reporting.Drawing.Unit.Cm(0.0R))
         '
         'ObjectDataSource1
         '
@@ -326,30 +326,30 @@ Partial Public Class Subreport_EB030
         'Table5
         '
         Me.Table5.Bindings.Add(New Telerik.Reporting.Binding("DataSource", "=Fields.Notas"))
-        Me.Table5.Body.Columns.Add(New Telerik.Reporting.TableBodyColumn(Telerik.Reporting.Drawing.Unit.Mm(CType(16.950405120849609R, Double))))
-        Me.Table5.Body.Columns.Add(New Telerik.Reporting.TableBodyColumn(Telerik.Reporting.Drawing.Unit.Mm(CType(58.909561157226562R, Double))))
-        Me.Table5.Body.Columns.Add(New Telerik.Reporting.TableBodyColumn(Telerik.Reporting.Drawing.Unit.Mm(CType(7.1899981498718262R, Double))))
-        Me.Table5.Body.Columns.Add(New Telerik.Reporting.TableBodyColumn(Telerik.Reporting.Drawing.Unit.Mm(CType(5.0000042915344238R, Double))))
-        Me.Table5.Body.Columns.Add(New Telerik.Reporting.TableBodyColumn(Telerik.Reporting.Drawing.Unit.Mm(CType(5.0000042915344238R, Double))))
-        Me.Table5.Body.Columns.Add(New Telerik.Reporting.TableBodyColumn(Telerik.Reporting.Drawing.Unit.Mm(CType(5.0000042915344238R, Double))))
-        Me.Table5.Body.Columns.Add(New Telerik.Reporting.TableBodyColumn(Telerik.Reporting.Drawing.Unit.Mm(CType(5.0000042915344238R, Double))))
-        Me.Table5.Body.Columns.Add(New Telerik.Reporting.TableBodyColumn(Telerik.Reporting.Drawing.Unit.Mm(CType(5.0000004768371582R, Double))))
-        Me.Table5.Body.Columns.Add(New Telerik.Reporting.TableBodyColumn(Telerik.Reporting.Drawing.Unit.Mm(CType(5.0000004768371582R, Double))))
-        Me.Table5.Body.Columns.Add(New Telerik.Reporting.TableBodyColumn(Telerik.Reporting.Drawing.Unit.Mm(CType(5.0000004768371582R, Double))))
-        Me.Table5.Body.Columns.Add(New Telerik.Reporting.TableBodyColumn(Telerik.Reporting.Drawing.Unit.Mm(CType(5.0000042915344238R, Double))))
-        Me.Table5.Body.Columns.Add(New Telerik.Reporting.TableBodyColumn(Telerik.Reporting.Drawing.Unit.Mm(CType(5.0000042915344238R, Double))))
-        Me.Table5.Body.Columns.Add(New Telerik.Reporting.TableBodyColumn(Telerik.Reporting.Drawing.Unit.Mm(CType(5.0000042915344238R, Double))))
-        Me.Table5.Body.Columns.Add(New Telerik.Reporting.TableBodyColumn(Telerik.Reporting.Drawing.Unit.Mm(CType(5.0000042915344238R, Double))))
-        Me.Table5.Body.Columns.Add(New Telerik.Reporting.TableBodyColumn(Telerik.Reporting.Drawing.Unit.Mm(CType(5.0000042915344238R, Double))))
-        Me.Table5.Body.Columns.Add(New Telerik.Reporting.TableBodyColumn(Telerik.Reporting.Drawing.Unit.Mm(CType(5.0000004768371582R, Double))))
-        Me.Table5.Body.Columns.Add(New Telerik.Reporting.TableBodyColumn(Telerik.Reporting.Drawing.Unit.Mm(CType(5.0000004768371582R, Double))))
-        Me.Table5.Body.Columns.Add(New Telerik.Reporting.TableBodyColumn(Telerik.Reporting.Drawing.Unit.Mm(CType(5.0000009536743164R, Double))))
-        Me.Table5.Body.Columns.Add(New Telerik.Reporting.TableBodyColumn(Telerik.Reporting.Drawing.Unit.Mm(CType(5.0000009536743164R, Double))))
-        Me.Table5.Body.Columns.Add(New Telerik.Reporting.TableBodyColumn(Telerik.Reporting.Drawing.Unit.Mm(CType(5.0000009536743164R, Double))))
-        Me.Table5.Body.Columns.Add(New Telerik.Reporting.TableBodyColumn(Telerik.Reporting.Drawing.Unit.Mm(CType(5.0000028610229492R, Double))))
-        Me.Table5.Body.Columns.Add(New Telerik.Reporting.TableBodyColumn(Telerik.Reporting.Drawing.Unit.Mm(CType(5.0000028610229492R, Double))))
-        Me.Table5.Body.Columns.Add(New Telerik.Reporting.TableBodyColumn(Telerik.Reporting.Drawing.Unit.Mm(CType(11.579173088073731R, Double))))
-        Me.Table5.Body.Rows.Add(New Telerik.Reporting.TableBodyRow(Telerik.Reporting.Drawing.Unit.Cm(CType(0.0R, Double))))
+        Me.Table5.Body.Columns.Add(New Telerik.Reporting.TableBodyColumn(Telerik.Reporting.Drawing.Unit.Mm(16.950405120849609R)))
+        Me.Table5.Body.Columns.Add(New Telerik.Reporting.TableBodyColumn(Telerik.Reporting.Drawing.Unit.Mm(58.909561157226562R)))
+        Me.Table5.Body.Columns.Add(New Telerik.Reporting.TableBodyColumn(Telerik.Reporting.Drawing.Unit.Mm(7.1899981498718262R)))
+        Me.Table5.Body.Columns.Add(New Telerik.Reporting.TableBodyColumn(Telerik.Reporting.Drawing.Unit.Mm(5.0000042915344238R)))
+        Me.Table5.Body.Columns.Add(New Telerik.Reporting.TableBodyColumn(Telerik.Reporting.Drawing.Unit.Mm(5.0000042915344238R)))
+        Me.Table5.Body.Columns.Add(New Telerik.Reporting.TableBodyColumn(Telerik.Reporting.Drawing.Unit.Mm(5.0000042915344238R)))
+        Me.Table5.Body.Columns.Add(New Telerik.Reporting.TableBodyColumn(Telerik.Reporting.Drawing.Unit.Mm(5.0000042915344238R)))
+        Me.Table5.Body.Columns.Add(New Telerik.Reporting.TableBodyColumn(Telerik.Reporting.Drawing.Unit.Mm(5.0000004768371582R)))
+        Me.Table5.Body.Columns.Add(New Telerik.Reporting.TableBodyColumn(Telerik.Reporting.Drawing.Unit.Mm(5.0000004768371582R)))
+        Me.Table5.Body.Columns.Add(New Telerik.Reporting.TableBodyColumn(Telerik.Reporting.Drawing.Unit.Mm(5.0000004768371582R)))
+        Me.Table5.Body.Columns.Add(New Telerik.Reporting.TableBodyColumn(Telerik.Reporting.Drawing.Unit.Mm(5.0000042915344238R)))
+        Me.Table5.Body.Columns.Add(New Telerik.Reporting.TableBodyColumn(Telerik.Reporting.Drawing.Unit.Mm(5.0000042915344238R)))
+        Me.Table5.Body.Columns.Add(New Telerik.Reporting.TableBodyColumn(Telerik.Reporting.Drawing.Unit.Mm(5.0000042915344238R)))
+        Me.Table5.Body.Columns.Add(New Telerik.Reporting.TableBodyColumn(Telerik.Reporting.Drawing.Unit.Mm(5.0000042915344238R)))
+        Me.Table5.Body.Columns.Add(New Telerik.Reporting.TableBodyColumn(Telerik.Reporting.Drawing.Unit.Mm(5.0000042915344238R)))
+        Me.Table5.Body.Columns.Add(New Telerik.Reporting.TableBodyColumn(Telerik.Reporting.Drawing.Unit.Mm(5.0000004768371582R)))
+        Me.Table5.Body.Columns.Add(New Telerik.Reporting.TableBodyColumn(Telerik.Reporting.Drawing.Unit.Mm(5.0000004768371582R)))
+        Me.Table5.Body.Columns.Add(New Telerik.Reporting.TableBodyColumn(Telerik.Reporting.Drawing.Unit.Mm(5.0000009536743164R)))
+        Me.Table5.Body.Columns.Add(New Telerik.Reporting.TableBodyColumn(Telerik.Reporting.Drawing.Unit.Mm(5.0000009536743164R)))
+        Me.Table5.Body.Columns.Add(New Telerik.Reporting.TableBodyColumn(Telerik.Reporting.Drawing.Unit.Mm(5.0000009536743164R)))
+        Me.Table5.Body.Columns.Add(New Telerik.Reporting.TableBodyColumn(Telerik.Reporting.Drawing.Unit.Mm(5.0000028610229492R)))
+        Me.Table5.Body.Columns.Add(New Telerik.Reporting.TableBodyColumn(Telerik.Reporting.Drawing.Unit.Mm(5.0000028610229492R)))
+        Me.Table5.Body.Columns.Add(New Telerik.Reporting.TableBodyColumn(Telerik.Reporting.Drawing.Unit.Mm(11.579173088073731R)))
+        Me.Table5.Body.Rows.Add(New Telerik.Reporting.TableBodyRow(Telerik.Reporting.Drawing.Unit.Cm(0.0R)))
         Me.Table5.Body.SetCellContent(0, 1, Me.TextBox181)
         Me.Table5.Body.SetCellContent(0, 2, Me.TextBox182)
         Me.Table5.Body.SetCellContent(0, 3, Me.TextBox183)
@@ -512,161 +512,161 @@ Partial Public Class Subreport_EB030
         Me.Table5.ColumnGroups.Add(TableGroup46)
         Me.Table5.ColumnGroups.Add(TableGroup47)
         Me.Table5.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.TextBox181, Me.TextBox182, Me.TextBox183, Me.TextBox184, Me.TextBox185, Me.TextBox186, Me.TextBox187, Me.TextBox188, Me.TextBox189, Me.TextBox190, Me.TextBox191, Me.TextBox192, Me.TextBox193, Me.TextBox194, Me.TextBox195, Me.TextBox200, Me.TextBox145, Me.TextBox147, Me.TextBox149, Me.TextBox151, Me.TextBox153, Me.TextBox158, Me.TextBox160, Me.TextBox201, Me.TextBox202, Me.TextBox203, Me.TextBox221, Me.TextBox204, Me.TextBox206, Me.TextBox207, Me.TextBox208, Me.TextBox209, Me.TextBox210, Me.TextBox211, Me.TextBox212, Me.TextBox213, Me.TextBox214, Me.TextBox215, Me.TextBox216, Me.TextBox144, Me.TextBox146, Me.TextBox148, Me.TextBox150, Me.TextBox152, Me.TextBox154, Me.TextBox159})
-        Me.Table5.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.0R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(2.4601986408233643R, Double)))
+        Me.Table5.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0.0R), Telerik.Reporting.Drawing.Unit.Cm(2.4601986408233643R))
         Me.Table5.Name = "Table5"
         TableGroup48.Groupings.Add(New Telerik.Reporting.Grouping(Nothing))
         TableGroup48.Name = "DetailGroup"
         Me.Table5.RowGroups.Add(TableGroup48)
-        Me.Table5.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Mm(CType(189.62911987304688R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.49999994039535522R, Double)))
+        Me.Table5.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Mm(189.62911987304688R), Telerik.Reporting.Drawing.Unit.Cm(0.49999994039535522R))
         Me.Table5.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.Table5.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.Table5.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
         Me.Table5.Style.BorderStyle.Top = Telerik.Reporting.Drawing.BorderType.Solid
         Me.Table5.Style.Color = System.Drawing.Color.Gray
-        Me.Table5.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(CType(7.0R, Double))
+        Me.Table5.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(7.0R)
         Me.Table5.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.Table5.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         '
         'TextBox181
         '
         Me.TextBox181.Name = "TextBox181"
-        Me.TextBox181.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(5.8909525871276855R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.0R, Double)))
+        Me.TextBox181.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(5.8909525871276855R), Telerik.Reporting.Drawing.Unit.Cm(0.0R))
         '
         'TextBox182
         '
         Me.TextBox182.Name = "TextBox182"
-        Me.TextBox182.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.71899998188018799R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.0R, Double)))
+        Me.TextBox182.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.71899998188018799R), Telerik.Reporting.Drawing.Unit.Cm(0.0R))
         '
         'TextBox183
         '
         Me.TextBox183.Name = "TextBox183"
-        Me.TextBox183.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.49999997019767761R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.0R, Double)))
+        Me.TextBox183.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.49999997019767761R), Telerik.Reporting.Drawing.Unit.Cm(0.0R))
         '
         'TextBox184
         '
         Me.TextBox184.Name = "TextBox184"
-        Me.TextBox184.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.50000005960464478R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.0R, Double)))
+        Me.TextBox184.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.50000005960464478R), Telerik.Reporting.Drawing.Unit.Cm(0.0R))
         '
         'TextBox185
         '
         Me.TextBox185.Name = "TextBox185"
-        Me.TextBox185.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.5R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.0R, Double)))
+        Me.TextBox185.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5R), Telerik.Reporting.Drawing.Unit.Cm(0.0R))
         '
         'TextBox186
         '
         Me.TextBox186.Name = "TextBox186"
-        Me.TextBox186.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.5R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.0R, Double)))
+        Me.TextBox186.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5R), Telerik.Reporting.Drawing.Unit.Cm(0.0R))
         '
         'TextBox187
         '
         Me.TextBox187.Name = "TextBox187"
-        Me.TextBox187.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.50000005960464478R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.0R, Double)))
+        Me.TextBox187.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.50000005960464478R), Telerik.Reporting.Drawing.Unit.Cm(0.0R))
         '
         'TextBox188
         '
         Me.TextBox188.Name = "TextBox188"
-        Me.TextBox188.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.49999997019767761R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.0R, Double)))
+        Me.TextBox188.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.49999997019767761R), Telerik.Reporting.Drawing.Unit.Cm(0.0R))
         '
         'TextBox189
         '
         Me.TextBox189.Name = "TextBox189"
-        Me.TextBox189.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.49999997019767761R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.0R, Double)))
+        Me.TextBox189.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.49999997019767761R), Telerik.Reporting.Drawing.Unit.Cm(0.0R))
         '
         'TextBox190
         '
         Me.TextBox190.Name = "TextBox190"
-        Me.TextBox190.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.49999997019767761R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.0R, Double)))
+        Me.TextBox190.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.49999997019767761R), Telerik.Reporting.Drawing.Unit.Cm(0.0R))
         '
         'TextBox191
         '
         Me.TextBox191.Name = "TextBox191"
-        Me.TextBox191.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.5R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.0R, Double)))
+        Me.TextBox191.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5R), Telerik.Reporting.Drawing.Unit.Cm(0.0R))
         '
         'TextBox192
         '
         Me.TextBox192.Name = "TextBox192"
-        Me.TextBox192.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.5R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.0R, Double)))
+        Me.TextBox192.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5R), Telerik.Reporting.Drawing.Unit.Cm(0.0R))
         '
         'TextBox193
         '
         Me.TextBox193.Name = "TextBox193"
-        Me.TextBox193.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.5R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.0R, Double)))
+        Me.TextBox193.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5R), Telerik.Reporting.Drawing.Unit.Cm(0.0R))
         '
         'TextBox194
         '
         Me.TextBox194.Name = "TextBox194"
-        Me.TextBox194.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.50000005960464478R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.0R, Double)))
+        Me.TextBox194.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.50000005960464478R), Telerik.Reporting.Drawing.Unit.Cm(0.0R))
         '
         'TextBox195
         '
         Me.TextBox195.Name = "TextBox195"
-        Me.TextBox195.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.5R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.0R, Double)))
+        Me.TextBox195.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5R), Telerik.Reporting.Drawing.Unit.Cm(0.0R))
         '
         'TextBox200
         '
         Me.TextBox200.Name = "TextBox200"
-        Me.TextBox200.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(1.6950397491455078R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.0R, Double)))
+        Me.TextBox200.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(1.6950397491455078R), Telerik.Reporting.Drawing.Unit.Cm(0.0R))
         '
         'TextBox145
         '
         Me.TextBox145.Name = "TextBox145"
-        Me.TextBox145.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.49999997019767761R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.0R, Double)))
+        Me.TextBox145.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.49999997019767761R), Telerik.Reporting.Drawing.Unit.Cm(0.0R))
         '
         'TextBox147
         '
         Me.TextBox147.Name = "TextBox147"
-        Me.TextBox147.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.49999997019767761R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.0R, Double)))
+        Me.TextBox147.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.49999997019767761R), Telerik.Reporting.Drawing.Unit.Cm(0.0R))
         '
         'TextBox149
         '
         Me.TextBox149.Name = "TextBox149"
-        Me.TextBox149.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.5R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.0R, Double)))
+        Me.TextBox149.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5R), Telerik.Reporting.Drawing.Unit.Cm(0.0R))
         '
         'TextBox151
         '
         Me.TextBox151.Name = "TextBox151"
-        Me.TextBox151.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.5R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.0R, Double)))
+        Me.TextBox151.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5R), Telerik.Reporting.Drawing.Unit.Cm(0.0R))
         '
         'TextBox153
         '
         Me.TextBox153.Name = "TextBox153"
-        Me.TextBox153.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.5R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.0R, Double)))
+        Me.TextBox153.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.5R), Telerik.Reporting.Drawing.Unit.Cm(0.0R))
         '
         'TextBox158
         '
         Me.TextBox158.Name = "TextBox158"
-        Me.TextBox158.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.49999997019767761R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.0R, Double)))
+        Me.TextBox158.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.49999997019767761R), Telerik.Reporting.Drawing.Unit.Cm(0.0R))
         '
         'TextBox160
         '
         Me.TextBox160.Name = "TextBox160"
-        Me.TextBox160.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(1.1579166650772095R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.0R, Double)))
+        Me.TextBox160.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(1.1579166650772095R), Telerik.Reporting.Drawing.Unit.Cm(0.0R))
         '
         'ReportHeaderSection1
         '
-        Me.ReportHeaderSection1.Height = Telerik.Reporting.Drawing.Unit.Cm(CType(1.1999999284744263R, Double))
+        Me.ReportHeaderSection1.Height = Telerik.Reporting.Drawing.Unit.Cm(1.1999999284744263R)
         Me.ReportHeaderSection1.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.txtTextBox40})
         Me.ReportHeaderSection1.Name = "ReportHeaderSection1"
         '
         'txtTextBox40
         '
-        Me.txtTextBox40.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.0R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.0R, Double)))
+        Me.txtTextBox40.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0.0R), Telerik.Reporting.Drawing.Unit.Cm(0.0R))
         Me.txtTextBox40.Name = "txtTextBox40"
-        Me.txtTextBox40.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(18.999799728393555R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.74000000953674316R, Double)))
+        Me.txtTextBox40.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(18.999799728393555R), Telerik.Reporting.Drawing.Unit.Cm(0.74000000953674316R))
         Me.txtTextBox40.Style.Font.Bold = True
-        Me.txtTextBox40.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(CType(12.0R, Double))
+        Me.txtTextBox40.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(12.0R)
         Me.txtTextBox40.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.txtTextBox40.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         Me.txtTextBox40.Value = "Relação da turma com disciplinas"
         '
         'PageFooterSection1
         '
-        Me.PageFooterSection1.Height = Telerik.Reporting.Drawing.Unit.Cm(CType(0.92770099639892578R, Double))
+        Me.PageFooterSection1.Height = Telerik.Reporting.Drawing.Unit.Cm(0.92770099639892578R)
         Me.PageFooterSection1.Name = "PageFooterSection1"
         '
         'PageHeaderSection1
         '
-        Me.PageHeaderSection1.Height = Telerik.Reporting.Drawing.Unit.Cm(CType(0.80000007152557373R, Double))
+        Me.PageHeaderSection1.Height = Telerik.Reporting.Drawing.Unit.Cm(0.80000007152557373R)
         Me.PageHeaderSection1.Name = "PageHeaderSection1"
         Me.PageHeaderSection1.PrintOnFirstPage = False
         '
@@ -684,14 +684,14 @@ Partial Public Class Subreport_EB030
         Me.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.HeaderDisciplinas35a51, Me.FooterDisciplinas35a51, Me.HeaderDisciplinas18a34, Me.FooterDisciplinas18a34, Me.detail, Me.ReportHeaderSection1, Me.PageFooterSection1, Me.PageHeaderSection1})
         Me.Name = "RelatorioEB030"
         Me.PageSettings.Landscape = False
-        Me.PageSettings.Margins = New Telerik.Reporting.Drawing.MarginsU(Telerik.Reporting.Drawing.Unit.Mm(CType(10.0R, Double)), Telerik.Reporting.Drawing.Unit.Mm(CType(5.0R, Double)), Telerik.Reporting.Drawing.Unit.Mm(CType(0.0R, Double)), Telerik.Reporting.Drawing.Unit.Mm(CType(0.0R, Double)))
+        Me.PageSettings.Margins = New Telerik.Reporting.Drawing.MarginsU(Telerik.Reporting.Drawing.Unit.Mm(10.0R), Telerik.Reporting.Drawing.Unit.Mm(5.0R), Telerik.Reporting.Drawing.Unit.Mm(0.0R), Telerik.Reporting.Drawing.Unit.Mm(0.0R))
         Me.PageSettings.PaperKind = System.Drawing.Printing.PaperKind.A4
         Me.Style.BackgroundColor = System.Drawing.Color.White
         StyleRule1.Selectors.AddRange(New Telerik.Reporting.Drawing.ISelector() {New Telerik.Reporting.Drawing.TypeSelector(GetType(Telerik.Reporting.TextItemBase)), New Telerik.Reporting.Drawing.TypeSelector(GetType(Telerik.Reporting.HtmlTextBox))})
         StyleRule1.Style.Padding.Left = Telerik.Reporting.Drawing.Unit.Point(2.0R)
         StyleRule1.Style.Padding.Right = Telerik.Reporting.Drawing.Unit.Point(2.0R)
         Me.StyleSheet.AddRange(New Telerik.Reporting.Drawing.StyleRule() {StyleRule1})
-        Me.Width = Telerik.Reporting.Drawing.Unit.Cm(CType(19.0R, Double))
+        Me.Width = Telerik.Reporting.Drawing.Unit.Cm(19.0R)
         CType(Me, System.ComponentModel.ISupportInitialize).EndInit()
 
     End Sub

@@ -11,7 +11,7 @@ Partial Class Subreport_EB203
         Me.txtAluno27.StyleName = ""
         Me.txtNumProcesso27.Angle = 270
         Me.txtNumProcesso27.Name = "txtNumProcesso27"
-        Me.txtNumProcesso27.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.599999964237213, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(1.69999969005585, Double)))
+        Me.txtNumProcesso27.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.599999964237213), Telerik.Reporting.Drawing.Unit.Cm(1.69999969005585))
         Me.txtNumProcesso27.Style.BackgroundColor = System.Drawing.Color.Silver
         Me.txtNumProcesso27.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.txtNumProcesso27.Style.BorderColor.Left = System.Drawing.Color.White
@@ -25,7 +25,7 @@ Partial Class Subreport_EB203
         Me.txtNumProcesso27.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         Me.txtNumProcesso27.StyleName = ""
         Me.TextBox24.Name = "TextBox24"
-        Me.TextBox24.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.599999964237213, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.500001192092896, Double)))
+        Me.TextBox24.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.599999964237213), Telerik.Reporting.Drawing.Unit.Cm(0.500001192092896))
         Me.TextBox24.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox24.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox24.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
@@ -39,7 +39,7 @@ Partial Class Subreport_EB203
         Me.TextBox24.StyleName = ""
         Me.TextBox24.Value = "= IIF(Fields.F27 = 0,""--"",Fields.F27)"
         Me.TextBox26.Name = "TextBox26"
-        Me.TextBox26.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.599999964237213, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.500001192092896, Double)))
+        Me.TextBox26.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.599999964237213), Telerik.Reporting.Drawing.Unit.Cm(0.500001192092896))
         Me.TextBox26.Style.BackgroundColor = System.Drawing.Color.Silver
         Me.TextBox26.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox26.Style.BorderColor.Left = System.Drawing.Color.White
@@ -55,7 +55,7 @@ Partial Class Subreport_EB203
         Me.TextBox26.Value = " {Sum(Fields.F27)}"
         Me.txtAluno28.Angle = 270
         Me.txtAluno28.Name = "txtAluno28"
-        Me.txtAluno28.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.599999964237213, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(4.74999904632568, Double)))
+        Me.txtAluno28.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.599999964237213), Telerik.Reporting.Drawing.Unit.Cm(4.74999904632568))
         Me.txtAluno28.Style.BackgroundColor = System.Drawing.Color.Silver
         Me.txtAluno28.Style.BorderColor.Bottom = System.Drawing.Color.White
         Me.txtAluno28.Style.BorderColor.Default = System.Drawing.Color.Silver
@@ -68,7 +68,7 @@ Partial Class Subreport_EB203
         Me.txtAluno28.StyleName = ""
         Me.txtNumProcesso28.Angle = 270
         Me.txtNumProcesso28.Name = "txtNumProcesso28"
-        Me.txtNumProcesso28.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.599999964237213, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(1.69999969005585, Double)))
+        Me.txtNumProcesso28.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.599999964237213), Telerik.Reporting.Drawing.Unit.Cm(1.69999969005585))
         Me.txtNumProcesso28.Style.BackgroundColor = System.Drawing.Color.Silver
         Me.txtNumProcesso28.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.txtNumProcesso28.Style.BorderColor.Left = System.Drawing.Color.White
@@ -82,7 +82,7 @@ Partial Class Subreport_EB203
         Me.txtNumProcesso28.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         Me.txtNumProcesso28.StyleName = ""
         Me.TextBox30.Name = "TextBox30"
-        Me.TextBox30.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.599999964237213, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.500001192092896, Double)))
+        Me.TextBox30.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.599999964237213), Telerik.Reporting.Drawing.Unit.Cm(0.500001192092896))
         Me.TextBox30.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox30.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox30.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
@@ -96,7 +96,7 @@ Partial Class Subreport_EB203
         Me.TextBox30.StyleName = ""
         Me.TextBox30.Value = "= IIF(Fields.F28 = 0,""--"",Fields.F28)"
         Me.TextBox31.Name = "TextBox31"
-        Me.TextBox31.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.599999964237213, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.500001192092896, Double)))
+        Me.TextBox31.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.599999964237213), Telerik.Reporting.Drawing.Unit.Cm(0.500001192092896))
         Me.TextBox31.Style.BackgroundColor = System.Drawing.Color.Silver
         Me.TextBox31.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox31.Style.BorderColor.Left = System.Drawing.Color.White
@@ -112,7 +112,7 @@ Partial Class Subreport_EB203
         Me.TextBox31.Value = " {Sum(Fields.F28)}"
         Me.txtAluno30.Angle = 270
         Me.txtAluno30.Name = "txtAluno30"
-        Me.txtAluno30.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.600000023841858, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(4.74999904632568, Double)))
+        Me.txtAluno30.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.600000023841858), Telerik.Reporting.Drawing.Unit.Cm(4.74999904632568))
         Me.txtAluno30.Style.BackgroundColor = System.Drawing.Color.Silver
         Me.txtAluno30.Style.BorderColor.Bottom = System.Drawing.Color.White
         Me.txtAluno30.Style.BorderColor.Default = System.Drawing.Color.Silver
@@ -125,7 +125,7 @@ Partial Class Subreport_EB203
         Me.txtAluno30.StyleName = ""
         Me.txtNumProcesso30.Angle = 270
         Me.txtNumProcesso30.Name = "txtNumProcesso30"
-        Me.txtNumProcesso30.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.600000023841858, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(1.69999969005585, Double)))
+        Me.txtNumProcesso30.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.600000023841858), Telerik.Reporting.Drawing.Unit.Cm(1.69999969005585))
         Me.txtNumProcesso30.Style.BackgroundColor = System.Drawing.Color.Silver
         Me.txtNumProcesso30.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.txtNumProcesso30.Style.BorderColor.Left = System.Drawing.Color.White
@@ -139,7 +139,7 @@ Partial Class Subreport_EB203
         Me.txtNumProcesso30.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         Me.txtNumProcesso30.StyleName = ""
         Me.TextBox35.Name = "TextBox35"
-        Me.TextBox35.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.600000023841858, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.500001192092896, Double)))
+        Me.TextBox35.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.600000023841858), Telerik.Reporting.Drawing.Unit.Cm(0.500001192092896))
         Me.TextBox35.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox35.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox35.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
@@ -153,7 +153,7 @@ Partial Class Subreport_EB203
         Me.TextBox35.StyleName = ""
         Me.TextBox35.Value = "= IIF(Fields.F30 = 0,""--"",Fields.F30)"
         Me.TextBox36.Name = "TextBox36"
-        Me.TextBox36.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.600000023841858, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.500001192092896, Double)))
+        Me.TextBox36.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.600000023841858), Telerik.Reporting.Drawing.Unit.Cm(0.500001192092896))
         Me.TextBox36.Style.BackgroundColor = System.Drawing.Color.Silver
         Me.TextBox36.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox36.Style.BorderColor.Left = System.Drawing.Color.White
@@ -169,7 +169,7 @@ Partial Class Subreport_EB203
         Me.TextBox36.Value = " {Sum(Fields.F30)}"
         Me.txtAluno29.Angle = 270
         Me.txtAluno29.Name = "txtAluno29"
-        Me.txtAluno29.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.600000023841858, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(4.74999904632568, Double)))
+        Me.txtAluno29.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.600000023841858), Telerik.Reporting.Drawing.Unit.Cm(4.74999904632568))
         Me.txtAluno29.Style.BackgroundColor = System.Drawing.Color.Silver
         Me.txtAluno29.Style.BorderColor.Bottom = System.Drawing.Color.White
         Me.txtAluno29.Style.BorderColor.Default = System.Drawing.Color.Silver
@@ -182,7 +182,7 @@ Partial Class Subreport_EB203
         Me.txtAluno29.StyleName = ""
         Me.txtNumProcesso29.Angle = 270
         Me.txtNumProcesso29.Name = "txtNumProcesso29"
-        Me.txtNumProcesso29.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.600000023841858, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(1.69999969005585, Double)))
+        Me.txtNumProcesso29.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.600000023841858), Telerik.Reporting.Drawing.Unit.Cm(1.69999969005585))
         Me.txtNumProcesso29.Style.BackgroundColor = System.Drawing.Color.Silver
         Me.txtNumProcesso29.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.txtNumProcesso29.Style.BorderColor.Left = System.Drawing.Color.White
@@ -196,7 +196,7 @@ Partial Class Subreport_EB203
         Me.txtNumProcesso29.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         Me.txtNumProcesso29.StyleName = ""
         Me.TextBox39.Name = "TextBox39"
-        Me.TextBox39.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.600000023841858, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.500001192092896, Double)))
+        Me.TextBox39.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.600000023841858), Telerik.Reporting.Drawing.Unit.Cm(0.500001192092896))
         Me.TextBox39.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox39.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox39.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
@@ -210,7 +210,7 @@ Partial Class Subreport_EB203
         Me.TextBox39.StyleName = ""
         Me.TextBox39.Value = "= IIF(Fields.F29 = 0,""--"",Fields.F29)"
         Me.TextBox41.Name = "TextBox41"
-        Me.TextBox41.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.600000023841858, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.500001192092896, Double)))
+        Me.TextBox41.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.600000023841858), Telerik.Reporting.Drawing.Unit.Cm(0.500001192092896))
         Me.TextBox41.Style.BackgroundColor = System.Drawing.Color.Silver
         Me.TextBox41.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox41.Style.BorderColor.Left = System.Drawing.Color.White
@@ -226,7 +226,7 @@ Partial Class Subreport_EB203
         Me.TextBox41.Value = " {Sum(Fields.F29)}"
         Me.txtAluno31.Angle = 270
         Me.txtAluno31.Name = "txtAluno31"
-        Me.txtAluno31.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.600000023841858, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(4.74999904632568, Double)))
+        Me.txtAluno31.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.600000023841858), Telerik.Reporting.Drawing.Unit.Cm(4.74999904632568))
         Me.txtAluno31.Style.BackgroundColor = System.Drawing.Color.Silver
         Me.txtAluno31.Style.BorderColor.Bottom = System.Drawing.Color.White
         Me.txtAluno31.Style.BorderColor.Default = System.Drawing.Color.Silver
@@ -239,7 +239,7 @@ Partial Class Subreport_EB203
         Me.txtAluno31.StyleName = ""
         Me.txtNumProcesso31.Angle = 270
         Me.txtNumProcesso31.Name = "txtNumProcesso31"
-        Me.txtNumProcesso31.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.600000023841858, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(1.69999969005585, Double)))
+        Me.txtNumProcesso31.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.600000023841858), Telerik.Reporting.Drawing.Unit.Cm(1.69999969005585))
         Me.txtNumProcesso31.Style.BackgroundColor = System.Drawing.Color.Silver
         Me.txtNumProcesso31.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.txtNumProcesso31.Style.BorderColor.Left = System.Drawing.Color.White
@@ -253,7 +253,7 @@ Partial Class Subreport_EB203
         Me.txtNumProcesso31.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         Me.txtNumProcesso31.StyleName = ""
         Me.TextBox45.Name = "TextBox45"
-        Me.TextBox45.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.600000023841858, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.500001192092896, Double)))
+        Me.TextBox45.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.600000023841858), Telerik.Reporting.Drawing.Unit.Cm(0.500001192092896))
         Me.TextBox45.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox45.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox45.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
@@ -267,7 +267,7 @@ Partial Class Subreport_EB203
         Me.TextBox45.StyleName = ""
         Me.TextBox45.Value = "= IIF(Fields.F31 = 0,""--"",Fields.F31)"
         Me.TextBox47.Name = "TextBox47"
-        Me.TextBox47.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.600000023841858, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.500001192092896, Double)))
+        Me.TextBox47.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.600000023841858), Telerik.Reporting.Drawing.Unit.Cm(0.500001192092896))
         Me.TextBox47.Style.BackgroundColor = System.Drawing.Color.Silver
         Me.TextBox47.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox47.Style.BorderColor.Left = System.Drawing.Color.White
@@ -282,7 +282,7 @@ Partial Class Subreport_EB203
         Me.TextBox47.StyleName = ""
         Me.TextBox47.Value = " {Sum(Fields.F31)}"
         Me.TextBox1.Name = "TextBox1"
-        Me.TextBox1.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.600000023841858, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.500001192092896, Double)))
+        Me.TextBox1.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.600000023841858), Telerik.Reporting.Drawing.Unit.Cm(0.500001192092896))
         Me.TextBox1.Style.BackgroundColor = System.Drawing.Color.Silver
         Me.TextBox1.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox1.Style.BorderColor.Left = System.Drawing.Color.White

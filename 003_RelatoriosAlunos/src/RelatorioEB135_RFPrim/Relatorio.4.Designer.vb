@@ -26,9 +26,9 @@ Partial Public Class Relatorio
         '-- 
         '-- TextBox337
         '-- 
-        Me.TextBox337.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(CType(7.202614784240723, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.0R, Double)))
+        Me.TextBox337.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(7.202614784240723), Telerik.Reporting.Drawing.Unit.Cm(0.0R))
         Me.TextBox337.Name = "TextBox337"
-        Me.TextBox337.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.7967789769172668, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.41055455803871155, Double)))
+        Me.TextBox337.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.7967789769172668), Telerik.Reporting.Drawing.Unit.Cm(0.41055455803871155))
         Me.TextBox337.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox337.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
         Me.TextBox337.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(8.0R)
@@ -38,9 +38,9 @@ Partial Public Class Relatorio
         '-- 
         '-- TextBox338
         '-- 
-        Me.TextBox338.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(CType(8.00059700012207, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(9.904649050440639E-05, Double)))
+        Me.TextBox338.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(8.00059700012207), Telerik.Reporting.Drawing.Unit.Cm(9.904649050440639E-05))
         Me.TextBox338.Name = "TextBox338"
-        Me.TextBox338.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.7993983030319214, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.41055455803871155, Double)))
+        Me.TextBox338.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.7993983030319214), Telerik.Reporting.Drawing.Unit.Cm(0.41055455803871155))
         Me.TextBox338.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox338.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
         Me.TextBox338.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(8.0R)
@@ -50,9 +50,9 @@ Partial Public Class Relatorio
         '-- 
         '-- TextBox339
         '-- 
-        Me.TextBox339.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(CType(8.80019474029541, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.0R, Double)))
+        Me.TextBox339.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(8.80019474029541), Telerik.Reporting.Drawing.Unit.Cm(0.0R))
         Me.TextBox339.Name = "TextBox339"
-        Me.TextBox339.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.7993983030319214, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.41055455803871155, Double)))
+        Me.TextBox339.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.7993983030319214), Telerik.Reporting.Drawing.Unit.Cm(0.41055455803871155))
         Me.TextBox339.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox339.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
         Me.TextBox339.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(8.0R)
@@ -62,9 +62,9 @@ Partial Public Class Relatorio
         '-- 
         '-- TextBox340
         '-- 
-        Me.TextBox340.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(CType(9.59979248046875, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.0R, Double)))
+        Me.TextBox340.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(9.59979248046875), Telerik.Reporting.Drawing.Unit.Cm(0.0R))
         Me.TextBox340.Name = "TextBox340"
-        Me.TextBox340.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.7993983030319214, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.41055455803871155, Double)))
+        Me.TextBox340.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.7993983030319214), Telerik.Reporting.Drawing.Unit.Cm(0.41055455803871155))
         Me.TextBox340.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox340.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
         Me.TextBox340.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(8.0R)
@@ -74,9 +74,9 @@ Partial Public Class Relatorio
         '-- 
         '-- TextBox341
         '-- 
-        Me.TextBox341.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(CType(10.400593757629395, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.00010012308484874666, Double)))
+        Me.TextBox341.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(10.400593757629395), Telerik.Reporting.Drawing.Unit.Cm(0.00010012308484874666))
         Me.TextBox341.Name = "TextBox341"
-        Me.TextBox341.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.7993983030319214, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.41055455803871155, Double)))
+        Me.TextBox341.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.7993983030319214), Telerik.Reporting.Drawing.Unit.Cm(0.41055455803871155))
         Me.TextBox341.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox341.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
         Me.TextBox341.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(8.0R)
@@ -86,9 +86,9 @@ Partial Public Class Relatorio
         '-- 
         '-- TextBox342
         '-- 
-        Me.TextBox342.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(CType(11.200592994689941, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.00010012308484874666, Double)))
+        Me.TextBox342.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(11.200592994689941), Telerik.Reporting.Drawing.Unit.Cm(0.00010012308484874666))
         Me.TextBox342.Name = "TextBox342"
-        Me.TextBox342.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.7993983030319214, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.41055455803871155, Double)))
+        Me.TextBox342.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.7993983030319214), Telerik.Reporting.Drawing.Unit.Cm(0.41055455803871155))
         Me.TextBox342.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox342.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
         Me.TextBox342.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(8.0R)
@@ -98,9 +98,9 @@ Partial Public Class Relatorio
         '-- 
         '-- TextBox343
         '-- 
-        Me.TextBox343.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(CType(12.000593185424805, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.0R, Double)))
+        Me.TextBox343.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(12.000593185424805), Telerik.Reporting.Drawing.Unit.Cm(0.0R))
         Me.TextBox343.Name = "TextBox343"
-        Me.TextBox343.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.7993983030319214, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.41055455803871155, Double)))
+        Me.TextBox343.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.7993983030319214), Telerik.Reporting.Drawing.Unit.Cm(0.41055455803871155))
         Me.TextBox343.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox343.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
         Me.TextBox343.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(8.0R)
@@ -110,9 +110,9 @@ Partial Public Class Relatorio
         '-- 
         '-- TextBox344
         '-- 
-        Me.TextBox344.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(CType(12.800592422485352, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.00010012308484874666, Double)))
+        Me.TextBox344.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(12.800592422485352), Telerik.Reporting.Drawing.Unit.Cm(0.00010012308484874666))
         Me.TextBox344.Name = "TextBox344"
-        Me.TextBox344.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.7993966937065125, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.41055455803871155, Double)))
+        Me.TextBox344.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.7993966937065125), Telerik.Reporting.Drawing.Unit.Cm(0.41055455803871155))
         Me.TextBox344.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox344.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
         Me.TextBox344.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(8.0R)
@@ -122,9 +122,9 @@ Partial Public Class Relatorio
         '-- 
         '-- TextBox345
         '-- 
-        Me.TextBox345.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(CType(13.600190162658691, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.0R, Double)))
+        Me.TextBox345.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(13.600190162658691), Telerik.Reporting.Drawing.Unit.Cm(0.0R))
         Me.TextBox345.Name = "TextBox345"
-        Me.TextBox345.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.7974668741226196, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.41055455803871155, Double)))
+        Me.TextBox345.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.7974668741226196), Telerik.Reporting.Drawing.Unit.Cm(0.41055455803871155))
         Me.TextBox345.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox345.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
         Me.TextBox345.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(8.0R)
@@ -134,9 +134,9 @@ Partial Public Class Relatorio
         '-- 
         '-- TextBox346
         '-- 
-        Me.TextBox346.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(CType(10.190387725830078, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.0R, Double)))
+        Me.TextBox346.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(10.190387725830078), Telerik.Reporting.Drawing.Unit.Cm(0.0R))
         Me.TextBox346.Name = "TextBox346"
-        Me.TextBox346.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.7993983030319214, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.41055455803871155, Double)))
+        Me.TextBox346.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.7993983030319214), Telerik.Reporting.Drawing.Unit.Cm(0.41055455803871155))
         Me.TextBox346.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox346.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
         Me.TextBox346.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(8.0R)
@@ -146,9 +146,9 @@ Partial Public Class Relatorio
         '-- 
         '-- TextBox347
         '-- 
-        Me.TextBox347.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(CType(10.990387916564941, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.0R, Double)))
+        Me.TextBox347.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(10.990387916564941), Telerik.Reporting.Drawing.Unit.Cm(0.0R))
         Me.TextBox347.Name = "TextBox347"
-        Me.TextBox347.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.7993983030319214, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.41055455803871155, Double)))
+        Me.TextBox347.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.7993983030319214), Telerik.Reporting.Drawing.Unit.Cm(0.41055455803871155))
         Me.TextBox347.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox347.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
         Me.TextBox347.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(8.0R)
@@ -158,9 +158,9 @@ Partial Public Class Relatorio
         '-- 
         '-- TextBox348
         '-- 
-        Me.TextBox348.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(CType(11.790387153625488, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.0R, Double)))
+        Me.TextBox348.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(11.790387153625488), Telerik.Reporting.Drawing.Unit.Cm(0.0R))
         Me.TextBox348.Name = "TextBox348"
-        Me.TextBox348.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.7993983030319214, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.41055455803871155, Double)))
+        Me.TextBox348.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.7993983030319214), Telerik.Reporting.Drawing.Unit.Cm(0.41055455803871155))
         Me.TextBox348.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox348.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
         Me.TextBox348.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(8.0R)
@@ -170,9 +170,9 @@ Partial Public Class Relatorio
         '-- 
         '-- TextBox349
         '-- 
-        Me.TextBox349.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(CType(12.59999942779541, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.0R, Double)))
+        Me.TextBox349.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(12.59999942779541), Telerik.Reporting.Drawing.Unit.Cm(0.0R))
         Me.TextBox349.Name = "TextBox349"
-        Me.TextBox349.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.7993983030319214, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.41055455803871155, Double)))
+        Me.TextBox349.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.7993983030319214), Telerik.Reporting.Drawing.Unit.Cm(0.41055455803871155))
         Me.TextBox349.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox349.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
         Me.TextBox349.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(8.0R)
@@ -182,9 +182,9 @@ Partial Public Class Relatorio
         '-- 
         '-- TextBox350
         '-- 
-        Me.TextBox350.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(CType(13.39959716796875, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.0R, Double)))
+        Me.TextBox350.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(13.39959716796875), Telerik.Reporting.Drawing.Unit.Cm(0.0R))
         Me.TextBox350.Name = "TextBox350"
-        Me.TextBox350.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.7993983030319214, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.41055455803871155, Double)))
+        Me.TextBox350.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.7993983030319214), Telerik.Reporting.Drawing.Unit.Cm(0.41055455803871155))
         Me.TextBox350.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox350.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
         Me.TextBox350.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(8.0R)
@@ -194,9 +194,9 @@ Partial Public Class Relatorio
         '-- 
         '-- TextBox351
         '-- 
-        Me.TextBox351.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(CType(14.199197769165039, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.0R, Double)))
+        Me.TextBox351.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(14.199197769165039), Telerik.Reporting.Drawing.Unit.Cm(0.0R))
         Me.TextBox351.Name = "TextBox351"
-        Me.TextBox351.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.7993983030319214, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.41055455803871155, Double)))
+        Me.TextBox351.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.7993983030319214), Telerik.Reporting.Drawing.Unit.Cm(0.41055455803871155))
         Me.TextBox351.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox351.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
         Me.TextBox351.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(8.0R)
@@ -206,9 +206,9 @@ Partial Public Class Relatorio
         '-- 
         '-- TextBox352
         '-- 
-        Me.TextBox352.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(CType(14.998795509338379, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.0R, Double)))
+        Me.TextBox352.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(14.998795509338379), Telerik.Reporting.Drawing.Unit.Cm(0.0R))
         Me.TextBox352.Name = "TextBox352"
-        Me.TextBox352.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.7993983030319214, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.41055455803871155, Double)))
+        Me.TextBox352.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.7993983030319214), Telerik.Reporting.Drawing.Unit.Cm(0.41055455803871155))
         Me.TextBox352.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox352.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
         Me.TextBox352.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(8.0R)
@@ -218,9 +218,9 @@ Partial Public Class Relatorio
         '-- 
         '-- TextBox353
         '-- 
-        Me.TextBox353.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(CType(15.798396110534668, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.0R, Double)))
+        Me.TextBox353.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(15.798396110534668), Telerik.Reporting.Drawing.Unit.Cm(0.0R))
         Me.TextBox353.Name = "TextBox353"
-        Me.TextBox353.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.7911881804466248, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.41055455803871155, Double)))
+        Me.TextBox353.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.7911881804466248), Telerik.Reporting.Drawing.Unit.Cm(0.41055455803871155))
         Me.TextBox353.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox353.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
         Me.TextBox353.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(8.0R)
@@ -230,9 +230,9 @@ Partial Public Class Relatorio
         '-- 
         '-- TextBox354
         '-- 
-        Me.TextBox354.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(CType(16.58978271484375, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.0R, Double)))
+        Me.TextBox354.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(16.58978271484375), Telerik.Reporting.Drawing.Unit.Cm(0.0R))
         Me.TextBox354.Name = "TextBox354"
-        Me.TextBox354.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.8102174997329712, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.41055455803871155, Double)))
+        Me.TextBox354.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.8102174997329712), Telerik.Reporting.Drawing.Unit.Cm(0.41055455803871155))
         Me.TextBox354.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox354.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
         Me.TextBox354.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(8.0R)
@@ -255,9 +255,9 @@ Partial Public Class Relatorio
         '-- 
         '-- TextBox181
         '-- 
-        Me.TextBox181.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.0R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.5004006028175354, Double)))
+        Me.TextBox181.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0.0R), Telerik.Reporting.Drawing.Unit.Cm(0.5004006028175354))
         Me.TextBox181.Name = "TextBox181"
-        Me.TextBox181.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(12.0R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.5190736055374146, Double)))
+        Me.TextBox181.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(12.0R), Telerik.Reporting.Drawing.Unit.Cm(0.5190736055374146))
         Me.TextBox181.Style.Color = System.Drawing.Color.Navy
         Me.TextBox181.Style.Font.Bold = True
         Me.TextBox181.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(8.0R)
@@ -268,10 +268,10 @@ Partial Public Class Relatorio
         '-- Table5
         '-- 
         Me.Table5.Bindings.Add(New Telerik.Reporting.Binding("DataSource", "=Fields.ListaAnalisesEstatisticaTurma5b"))
-        Me.Table5.Body.Columns.Add(New Telerik.Reporting.TableBodyColumn(Telerik.Reporting.Drawing.Unit.Cm(CType(1.4816666841506958, Double))))
-        Me.Table5.Body.Columns.Add(New Telerik.Reporting.TableBodyColumn(Telerik.Reporting.Drawing.Unit.Cm(CType(1.4816666841506958, Double))))
-        Me.Table5.Body.Columns.Add(New Telerik.Reporting.TableBodyColumn(Telerik.Reporting.Drawing.Unit.Cm(CType(1.4816666841506958, Double))))
-        Me.Table5.Body.Rows.Add(New Telerik.Reporting.TableBodyRow(Telerik.Reporting.Drawing.Unit.Cm(CType(0.5414930582046509, Double))))
+        Me.Table5.Body.Columns.Add(New Telerik.Reporting.TableBodyColumn(Telerik.Reporting.Drawing.Unit.Cm(1.4816666841506958)))
+        Me.Table5.Body.Columns.Add(New Telerik.Reporting.TableBodyColumn(Telerik.Reporting.Drawing.Unit.Cm(1.4816666841506958)))
+        Me.Table5.Body.Columns.Add(New Telerik.Reporting.TableBodyColumn(Telerik.Reporting.Drawing.Unit.Cm(1.4816666841506958)))
+        Me.Table5.Body.Rows.Add(New Telerik.Reporting.TableBodyRow(Telerik.Reporting.Drawing.Unit.Cm(0.5414930582046509)))
         Me.Table5.Body.SetCellContent(0, 0, Me.TextBox189)
         Me.Table5.Body.SetCellContent(0, 1, Me.TextBox191)
         Me.Table5.Body.SetCellContent(0, 2, Me.TextBox193)
@@ -285,12 +285,12 @@ Partial Public Class Relatorio
         Me.Table5.ColumnGroups.Add(tableGroup13)
         Me.Table5.ColumnGroups.Add(tableGroup14)
         Me.Table5.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.TextBox189, Me.TextBox191, Me.TextBox193, Me.TextBox188, Me.TextBox190, Me.TextBox192})
-        Me.Table5.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(CType(3.1668734550476074, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(1.3999985456466675, Double)))
+        Me.Table5.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(3.1668734550476074), Telerik.Reporting.Drawing.Unit.Cm(1.3999985456466675))
         Me.Table5.Name = "Table5"
         detailTableGroup4.Groupings.Add(New Telerik.Reporting.Grouping(Nothing))
         detailTableGroup4.Name = "detailTableGroup4"
         Me.Table5.RowGroups.Add(detailTableGroup4)
-        Me.Table5.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(4.445000171661377, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(1.553934931755066, Double)))
+        Me.Table5.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(4.445000171661377), Telerik.Reporting.Drawing.Unit.Cm(1.553934931755066))
         Me.Table5.StyleName = ""
         '-- 
         '-- TextBox189
@@ -300,7 +300,7 @@ Partial Public Class Relatorio
         formattingRule19.Style.BorderStyle.Top = Telerik.Reporting.Drawing.BorderType.None
         Me.TextBox189.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule19})
         Me.TextBox189.Name = "TextBox189"
-        Me.TextBox189.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(1.4816668033599854, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.5414931178092957, Double)))
+        Me.TextBox189.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(1.4816668033599854), Telerik.Reporting.Drawing.Unit.Cm(0.5414931178092957))
         Me.TextBox189.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox189.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox189.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
@@ -317,7 +317,7 @@ Partial Public Class Relatorio
         formattingRule20.Style.BorderStyle.Top = Telerik.Reporting.Drawing.BorderType.None
         Me.TextBox191.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule20})
         Me.TextBox191.Name = "TextBox191"
-        Me.TextBox191.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(1.4816668033599854, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.5414931178092957, Double)))
+        Me.TextBox191.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(1.4816668033599854), Telerik.Reporting.Drawing.Unit.Cm(0.5414931178092957))
         Me.TextBox191.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox191.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox191.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
@@ -334,7 +334,7 @@ Partial Public Class Relatorio
         formattingRule21.Style.BorderStyle.Top = Telerik.Reporting.Drawing.BorderType.None
         Me.TextBox193.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule21})
         Me.TextBox193.Name = "TextBox193"
-        Me.TextBox193.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(1.4816668033599854, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.5414931178092957, Double)))
+        Me.TextBox193.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(1.4816668033599854), Telerik.Reporting.Drawing.Unit.Cm(0.5414931178092957))
         Me.TextBox193.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox193.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox193.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
@@ -359,9 +359,9 @@ Partial Public Class Relatorio
         '-- 
         '-- TextBox194
         '-- 
-        Me.TextBox194.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.02645823173224926, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.20040442049503326, Double)))
+        Me.TextBox194.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0.02645823173224926), Telerik.Reporting.Drawing.Unit.Cm(0.20040442049503326))
         Me.TextBox194.Name = "TextBox194"
-        Me.TextBox194.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(18.399900436401367, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.9997951984405518, Double)))
+        Me.TextBox194.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(18.399900436401367), Telerik.Reporting.Drawing.Unit.Cm(0.9997951984405518))
         Me.TextBox194.Style.Color = System.Drawing.Color.Navy
         Me.TextBox194.Style.Font.Bold = True
         Me.TextBox194.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(8.0R)
@@ -373,13 +373,13 @@ Partial Public Class Relatorio
         '-- Table6
         '-- 
         Me.Table6.Bindings.Add(New Telerik.Reporting.Binding("DataSource", "=Fields.ListaDistribAvaliacaoAlunosMaiorNivel"))
-        Me.Table6.Body.Columns.Add(New Telerik.Reporting.TableBodyColumn(Telerik.Reporting.Drawing.Unit.Cm(CType(5.297547817230225, Double))))
-        Me.Table6.Body.Columns.Add(New Telerik.Reporting.TableBodyColumn(Telerik.Reporting.Drawing.Unit.Cm(CType(1.4999996423721313, Double))))
-        Me.Table6.Body.Columns.Add(New Telerik.Reporting.TableBodyColumn(Telerik.Reporting.Drawing.Unit.Cm(CType(1.4999996423721313, Double))))
-        Me.Table6.Body.Columns.Add(New Telerik.Reporting.TableBodyColumn(Telerik.Reporting.Drawing.Unit.Cm(CType(1.4999996423721313, Double))))
-        Me.Table6.Body.Columns.Add(New Telerik.Reporting.TableBodyColumn(Telerik.Reporting.Drawing.Unit.Cm(CType(1.4999996423721313, Double))))
-        Me.Table6.Body.Columns.Add(New Telerik.Reporting.TableBodyColumn(Telerik.Reporting.Drawing.Unit.Cm(CType(1.4999996423721313, Double))))
-        Me.Table6.Body.Rows.Add(New Telerik.Reporting.TableBodyRow(Telerik.Reporting.Drawing.Unit.Cm(CType(0.5909026861190796, Double))))
+        Me.Table6.Body.Columns.Add(New Telerik.Reporting.TableBodyColumn(Telerik.Reporting.Drawing.Unit.Cm(5.297547817230225)))
+        Me.Table6.Body.Columns.Add(New Telerik.Reporting.TableBodyColumn(Telerik.Reporting.Drawing.Unit.Cm(1.4999996423721313)))
+        Me.Table6.Body.Columns.Add(New Telerik.Reporting.TableBodyColumn(Telerik.Reporting.Drawing.Unit.Cm(1.4999996423721313)))
+        Me.Table6.Body.Columns.Add(New Telerik.Reporting.TableBodyColumn(Telerik.Reporting.Drawing.Unit.Cm(1.4999996423721313)))
+        Me.Table6.Body.Columns.Add(New Telerik.Reporting.TableBodyColumn(Telerik.Reporting.Drawing.Unit.Cm(1.4999996423721313)))
+        Me.Table6.Body.Columns.Add(New Telerik.Reporting.TableBodyColumn(Telerik.Reporting.Drawing.Unit.Cm(1.4999996423721313)))
+        Me.Table6.Body.Rows.Add(New Telerik.Reporting.TableBodyRow(Telerik.Reporting.Drawing.Unit.Cm(0.5909026861190796)))
         Me.Table6.Body.SetCellContent(0, 0, Me.TextBox196)
         Me.Table6.Body.SetCellContent(0, 1, Me.TextBox198)
         Me.Table6.Body.SetCellContent(0, 2, Me.TextBox200)
@@ -406,12 +406,12 @@ Partial Public Class Relatorio
         Me.Table6.ColumnGroups.Add(group36)
         Me.Table6.ColumnHeadersPrintOnEveryPage = True
         Me.Table6.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.TextBox196, Me.TextBox198, Me.TextBox200, Me.TextBox203, Me.TextBox205, Me.TextBox207, Me.TextBox195, Me.TextBox197, Me.TextBox199, Me.TextBox202, Me.TextBox204, Me.TextBox206})
-        Me.Table6.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(CType(3.2883834838867188, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(2.0772857666015625, Double)))
+        Me.Table6.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(3.2883834838867188), Telerik.Reporting.Drawing.Unit.Cm(2.0772857666015625))
         Me.Table6.Name = "Table6"
         detailTableGroup5.Groupings.Add(New Telerik.Reporting.Grouping(Nothing))
         detailTableGroup5.Name = "detailTableGroup5"
         Me.Table6.RowGroups.Add(detailTableGroup5)
-        Me.Table6.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(12.79754638671875, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(1.4111111164093018, Double)))
+        Me.Table6.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(12.79754638671875), Telerik.Reporting.Drawing.Unit.Cm(1.4111111164093018))
         '-- 
         '-- TextBox196
         '-- 
@@ -422,7 +422,7 @@ Partial Public Class Relatorio
         formattingRule23.Style.BorderStyle.Top = Telerik.Reporting.Drawing.BorderType.None
         Me.TextBox196.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule22, formattingRule23})
         Me.TextBox196.Name = "TextBox196"
-        Me.TextBox196.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(5.29754638671875, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.5909027457237244, Double)))
+        Me.TextBox196.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(5.29754638671875), Telerik.Reporting.Drawing.Unit.Cm(0.5909027457237244))
         Me.TextBox196.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox196.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox196.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
@@ -436,7 +436,7 @@ Partial Public Class Relatorio
         '-- 
         Me.TextBox198.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule22, formattingRule23})
         Me.TextBox198.Name = "TextBox198"
-        Me.TextBox198.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(1.5000001192092896, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.5909027457237244, Double)))
+        Me.TextBox198.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(1.5000001192092896), Telerik.Reporting.Drawing.Unit.Cm(0.5909027457237244))
         Me.TextBox198.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox198.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox198.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
@@ -450,7 +450,7 @@ Partial Public Class Relatorio
         '-- 
         Me.TextBox200.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule22, formattingRule23})
         Me.TextBox200.Name = "TextBox200"
-        Me.TextBox200.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(1.5000001192092896, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.5909027457237244, Double)))
+        Me.TextBox200.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(1.5000001192092896), Telerik.Reporting.Drawing.Unit.Cm(0.5909027457237244))
         Me.TextBox200.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox200.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox200.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
@@ -464,7 +464,7 @@ Partial Public Class Relatorio
         '-- 
         Me.TextBox203.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule22, formattingRule23})
         Me.TextBox203.Name = "TextBox203"
-        Me.TextBox203.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(1.5, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.5909027457237244, Double)))
+        Me.TextBox203.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(1.5), Telerik.Reporting.Drawing.Unit.Cm(0.5909027457237244))
         Me.TextBox203.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox203.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox203.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
@@ -479,7 +479,7 @@ Partial Public Class Relatorio
         '-- 
         Me.TextBox205.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule22, formattingRule23})
         Me.TextBox205.Name = "TextBox205"
-        Me.TextBox205.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(1.5000001192092896, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.5909027457237244, Double)))
+        Me.TextBox205.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(1.5000001192092896), Telerik.Reporting.Drawing.Unit.Cm(0.5909027457237244))
         Me.TextBox205.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox205.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox205.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
@@ -494,7 +494,7 @@ Partial Public Class Relatorio
         '-- 
         Me.TextBox207.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule22, formattingRule23})
         Me.TextBox207.Name = "TextBox207"
-        Me.TextBox207.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(1.5, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.5909027457237244, Double)))
+        Me.TextBox207.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(1.5), Telerik.Reporting.Drawing.Unit.Cm(0.5909027457237244))
         Me.TextBox207.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox207.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox207.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
@@ -507,9 +507,9 @@ Partial Public Class Relatorio
         '-- 
         '-- TextBox201
         '-- 
-        Me.TextBox201.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(CType(3.2883834838867188, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(1.7314494848251343, Double)))
+        Me.TextBox201.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(3.2883834838867188), Telerik.Reporting.Drawing.Unit.Cm(1.7314494848251343))
         Me.TextBox201.Name = "TextBox201"
-        Me.TextBox201.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(4.599999904632568, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.2999989092350006, Double)))
+        Me.TextBox201.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(4.599999904632568), Telerik.Reporting.Drawing.Unit.Cm(0.2999989092350006))
         Me.TextBox201.Style.Color = System.Drawing.Color.Navy
         Me.TextBox201.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(8.0R)
         Me.TextBox201.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Left
@@ -518,9 +518,9 @@ Partial Public Class Relatorio
         '-- Panel12
         '-- 
         Me.Panel12.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.TextBox209, Me.TextBox210, Me.TextBox211, Me.TextBox212, Me.TextBox213, Me.TextBox208})
-        Me.Panel12.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(CType(3.2883834838867188, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(3.4885997772216797, Double)))
+        Me.Panel12.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(3.2883834838867188), Telerik.Reporting.Drawing.Unit.Cm(3.4885997772216797))
         Me.Panel12.Name = "Panel12"
-        Me.Panel12.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(12.800002098083496, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.49999961256980896, Double)))
+        Me.Panel12.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(12.800002098083496), Telerik.Reporting.Drawing.Unit.Cm(0.49999961256980896))
     End Sub
 End Class
 End Namespace

@@ -15,7 +15,7 @@ Partial Public Class Relatorio
         'TextBox85
         '
         Me.TextBox85.Name = "TextBox85"
-        Me.TextBox85.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.4499998986721039R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.2999999523162842R, Double)))
+        Me.TextBox85.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.4499998986721039R), Telerik.Reporting.Drawing.Unit.Cm(0.2999999523162842R))
         Me.TextBox85.Style.BackgroundColor = System.Drawing.Color.LightGray
         Me.TextBox85.Style.BorderColor.Default = System.Drawing.Color.White
         Me.TextBox85.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
@@ -34,7 +34,7 @@ Partial Public Class Relatorio
         'TextBox29
         '
         Me.TextBox29.Name = "TextBox29"
-        Me.TextBox29.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.44999995827674866R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.2999999523162842R, Double)))
+        Me.TextBox29.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.44999995827674866R), Telerik.Reporting.Drawing.Unit.Cm(0.2999999523162842R))
         Me.TextBox29.Style.BackgroundColor = System.Drawing.Color.LightGray
         Me.TextBox29.Style.BorderColor.Default = System.Drawing.Color.White
         Me.TextBox29.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
@@ -53,7 +53,7 @@ Partial Public Class Relatorio
         'TextBox91
         '
         Me.TextBox91.Name = "TextBox91"
-        Me.TextBox91.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.44999995827674866R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.2999999523162842R, Double)))
+        Me.TextBox91.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.44999995827674866R), Telerik.Reporting.Drawing.Unit.Cm(0.2999999523162842R))
         Me.TextBox91.Style.BackgroundColor = System.Drawing.Color.LightGray
         Me.TextBox91.Style.BorderColor.Default = System.Drawing.Color.White
         Me.TextBox91.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
@@ -72,7 +72,7 @@ Partial Public Class Relatorio
         'TextBox37
         '
         Me.TextBox37.Name = "TextBox37"
-        Me.TextBox37.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(2.6999995708465576R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.2999999523162842R, Double)))
+        Me.TextBox37.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(2.6999995708465576R), Telerik.Reporting.Drawing.Unit.Cm(0.2999999523162842R))
         Me.TextBox37.Style.BackgroundColor = System.Drawing.Color.LightGray
         Me.TextBox37.Style.BorderColor.Default = System.Drawing.Color.White
         Me.TextBox37.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
@@ -89,7 +89,7 @@ Partial Public Class Relatorio
         'TextBox22
         '
         Me.TextBox22.Name = "TextBox22"
-        Me.TextBox22.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(2.6999995708465576R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.2999999523162842R, Double)))
+        Me.TextBox22.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(2.6999995708465576R), Telerik.Reporting.Drawing.Unit.Cm(0.2999999523162842R))
         Me.TextBox22.Style.BackgroundColor = System.Drawing.Color.LightGray
         Me.TextBox22.Style.BorderColor.Default = System.Drawing.Color.White
         Me.TextBox22.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
@@ -106,7 +106,7 @@ Partial Public Class Relatorio
         'TextBox8
         '
         Me.TextBox8.Name = "TextBox8"
-        Me.TextBox8.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(2.1014835834503174R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.8999998569488525R, Double)))
+        Me.TextBox8.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(2.1014835834503174R), Telerik.Reporting.Drawing.Unit.Cm(0.8999998569488525R))
         Me.TextBox8.Style.BackgroundColor = System.Drawing.Color.LightGray
         Me.TextBox8.Style.BorderColor.Default = System.Drawing.Color.White
         Me.TextBox8.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
@@ -123,7 +123,7 @@ Partial Public Class Relatorio
         'TextBox16
         '
         Me.TextBox16.Name = "TextBox16"
-        Me.TextBox16.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.9406657218933105R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.8999998569488525R, Double)))
+        Me.TextBox16.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.9406657218933105R), Telerik.Reporting.Drawing.Unit.Cm(0.8999998569488525R))
         Me.TextBox16.Style.BackgroundColor = System.Drawing.Color.LightGray
         Me.TextBox16.Style.BorderColor.Default = System.Drawing.Color.White
         Me.TextBox16.Style.BorderColor.Right = System.Drawing.Color.LightGray
@@ -140,7 +140,7 @@ Partial Public Class Relatorio
         'TextBox164
         '
         Me.TextBox164.Name = "TextBox164"
-        Me.TextBox164.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(1.0807437896728516R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.8999998569488525R, Double)))
+        Me.TextBox164.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(1.0807437896728516R), Telerik.Reporting.Drawing.Unit.Cm(0.8999998569488525R))
         Me.TextBox164.Style.BackgroundColor = System.Drawing.Color.LightGray
         Me.TextBox164.Style.BorderColor.Default = System.Drawing.Color.White
         Me.TextBox164.Style.BorderColor.Left = System.Drawing.Color.LightGray
@@ -158,7 +158,7 @@ Partial Public Class Relatorio
         'TextBox165
         '
         Me.TextBox165.Name = "TextBox165"
-        Me.TextBox165.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(4.6775078773498535R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.8999997973442078R, Double)))
+        Me.TextBox165.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(4.6775078773498535R), Telerik.Reporting.Drawing.Unit.Cm(0.8999997973442078R))
         Me.TextBox165.Style.BackgroundColor = System.Drawing.Color.LightGray
         Me.TextBox165.Style.BorderColor.Default = System.Drawing.Color.White
         Me.TextBox165.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
@@ -175,7 +175,7 @@ Partial Public Class Relatorio
         'TextBox66
         '
         Me.TextBox66.Name = "TextBox66"
-        Me.TextBox66.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.4724999666213989R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.2999999523162842R, Double)))
+        Me.TextBox66.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.4724999666213989R), Telerik.Reporting.Drawing.Unit.Cm(0.2999999523162842R))
         Me.TextBox66.Style.BackgroundColor = System.Drawing.Color.LightGray
         Me.TextBox66.Style.BorderColor.Default = System.Drawing.Color.White
         Me.TextBox66.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
@@ -194,7 +194,7 @@ Partial Public Class Relatorio
         'TextBox160
         '
         Me.TextBox160.Name = "TextBox160"
-        Me.TextBox160.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.4724999666213989R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.2999999523162842R, Double)))
+        Me.TextBox160.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.4724999666213989R), Telerik.Reporting.Drawing.Unit.Cm(0.2999999523162842R))
         Me.TextBox160.Style.BackgroundColor = System.Drawing.Color.LightGray
         Me.TextBox160.Style.BorderColor.Default = System.Drawing.Color.White
         Me.TextBox160.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
@@ -213,7 +213,7 @@ Partial Public Class Relatorio
         'TextBox178
         '
         Me.TextBox178.Name = "TextBox178"
-        Me.TextBox178.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.4724999666213989R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.2999999523162842R, Double)))
+        Me.TextBox178.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.4724999666213989R), Telerik.Reporting.Drawing.Unit.Cm(0.2999999523162842R))
         Me.TextBox178.Style.BackgroundColor = System.Drawing.Color.LightGray
         Me.TextBox178.Style.BorderColor.Default = System.Drawing.Color.White
         Me.TextBox178.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
@@ -232,7 +232,7 @@ Partial Public Class Relatorio
         'TextBox174
         '
         Me.TextBox174.Name = "TextBox174"
-        Me.TextBox174.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.4724999666213989R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.2999999523162842R, Double)))
+        Me.TextBox174.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.4724999666213989R), Telerik.Reporting.Drawing.Unit.Cm(0.2999999523162842R))
         Me.TextBox174.Style.BackgroundColor = System.Drawing.Color.LightGray
         Me.TextBox174.Style.BorderColor.Default = System.Drawing.Color.White
         Me.TextBox174.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
@@ -251,7 +251,7 @@ Partial Public Class Relatorio
         'TextBox183
         '
         Me.TextBox183.Name = "TextBox183"
-        Me.TextBox183.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(1.8899999856948853R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.2999999523162842R, Double)))
+        Me.TextBox183.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(1.8899999856948853R), Telerik.Reporting.Drawing.Unit.Cm(0.2999999523162842R))
         Me.TextBox183.Style.BackgroundColor = System.Drawing.Color.LightGray
         Me.TextBox183.Style.BorderColor.Default = System.Drawing.Color.White
         Me.TextBox183.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
@@ -268,7 +268,7 @@ Partial Public Class Relatorio
         'TextBox184
         '
         Me.TextBox184.Name = "TextBox184"
-        Me.TextBox184.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(1.8899999856948853R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.2999999523162842R, Double)))
+        Me.TextBox184.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(1.8899999856948853R), Telerik.Reporting.Drawing.Unit.Cm(0.2999999523162842R))
         Me.TextBox184.Style.BackgroundColor = System.Drawing.Color.LightGray
         Me.TextBox184.Style.BorderColor.Default = System.Drawing.Color.White
         Me.TextBox184.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
@@ -285,7 +285,7 @@ Partial Public Class Relatorio
         'TextBox70
         '
         Me.TextBox70.Name = "TextBox70"
-        Me.TextBox70.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.47249990701675415R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.2999999523162842R, Double)))
+        Me.TextBox70.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.47249990701675415R), Telerik.Reporting.Drawing.Unit.Cm(0.2999999523162842R))
         Me.TextBox70.Style.BackgroundColor = System.Drawing.Color.LightGray
         Me.TextBox70.Style.BorderColor.Default = System.Drawing.Color.White
         Me.TextBox70.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
@@ -304,7 +304,7 @@ Partial Public Class Relatorio
         'TextBox120
         '
         Me.TextBox120.Name = "TextBox120"
-        Me.TextBox120.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.47249990701675415R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.2999999523162842R, Double)))
+        Me.TextBox120.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.47249990701675415R), Telerik.Reporting.Drawing.Unit.Cm(0.2999999523162842R))
         Me.TextBox120.Style.BackgroundColor = System.Drawing.Color.LightGray
         Me.TextBox120.Style.BorderColor.Default = System.Drawing.Color.White
         Me.TextBox120.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
@@ -323,7 +323,7 @@ Partial Public Class Relatorio
         'TextBox159
         '
         Me.TextBox159.Name = "TextBox159"
-        Me.TextBox159.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.47249990701675415R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.2999999523162842R, Double)))
+        Me.TextBox159.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.47249990701675415R), Telerik.Reporting.Drawing.Unit.Cm(0.2999999523162842R))
         Me.TextBox159.Style.BackgroundColor = System.Drawing.Color.LightGray
         Me.TextBox159.Style.BorderColor.Default = System.Drawing.Color.White
         Me.TextBox159.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
@@ -342,7 +342,7 @@ Partial Public Class Relatorio
         'TextBox187
         '
         Me.TextBox187.Name = "TextBox187"
-        Me.TextBox187.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.4724999666213989R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.2999999523162842R, Double)))
+        Me.TextBox187.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.4724999666213989R), Telerik.Reporting.Drawing.Unit.Cm(0.2999999523162842R))
         Me.TextBox187.Style.BackgroundColor = System.Drawing.Color.LightGray
         Me.TextBox187.Style.BorderColor.Default = System.Drawing.Color.White
         Me.TextBox187.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
@@ -361,7 +361,7 @@ Partial Public Class Relatorio
         'TextBox191
         '
         Me.TextBox191.Name = "TextBox191"
-        Me.TextBox191.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(1.8899998664855957R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.2999999523162842R, Double)))
+        Me.TextBox191.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(1.8899998664855957R), Telerik.Reporting.Drawing.Unit.Cm(0.2999999523162842R))
         Me.TextBox191.Style.BackgroundColor = System.Drawing.Color.LightGray
         Me.TextBox191.Style.BorderColor.Default = System.Drawing.Color.White
         Me.TextBox191.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
@@ -378,7 +378,7 @@ Partial Public Class Relatorio
         'TextBox192
         '
         Me.TextBox192.Name = "TextBox192"
-        Me.TextBox192.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(1.8899998664855957R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.2999999523162842R, Double)))
+        Me.TextBox192.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(1.8899998664855957R), Telerik.Reporting.Drawing.Unit.Cm(0.2999999523162842R))
         Me.TextBox192.Style.BackgroundColor = System.Drawing.Color.LightGray
         Me.TextBox192.Style.BorderColor.Default = System.Drawing.Color.White
         Me.TextBox192.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
@@ -395,7 +395,7 @@ Partial Public Class Relatorio
         'TextBox75
         '
         Me.TextBox75.Name = "TextBox75"
-        Me.TextBox75.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.4727586507797241R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.2999999523162842R, Double)))
+        Me.TextBox75.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.4727586507797241R), Telerik.Reporting.Drawing.Unit.Cm(0.2999999523162842R))
         Me.TextBox75.Style.BackgroundColor = System.Drawing.Color.LightGray
         Me.TextBox75.Style.BorderColor.Default = System.Drawing.Color.White
         Me.TextBox75.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
@@ -414,7 +414,7 @@ Partial Public Class Relatorio
         'TextBox122
         '
         Me.TextBox122.Name = "TextBox122"
-        Me.TextBox122.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.47275006771087646R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.2999999523162842R, Double)))
+        Me.TextBox122.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.47275006771087646R), Telerik.Reporting.Drawing.Unit.Cm(0.2999999523162842R))
         Me.TextBox122.Style.BackgroundColor = System.Drawing.Color.LightGray
         Me.TextBox122.Style.BorderColor.Default = System.Drawing.Color.White
         Me.TextBox122.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
@@ -433,7 +433,7 @@ Partial Public Class Relatorio
         'TextBox179
         '
         Me.TextBox179.Name = "TextBox179"
-        Me.TextBox179.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.4727415144443512R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.2999999523162842R, Double)))
+        Me.TextBox179.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.4727415144443512R), Telerik.Reporting.Drawing.Unit.Cm(0.2999999523162842R))
         Me.TextBox179.Style.BackgroundColor = System.Drawing.Color.LightGray
         Me.TextBox179.Style.BorderColor.Default = System.Drawing.Color.White
         Me.TextBox179.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
@@ -452,7 +452,7 @@ Partial Public Class Relatorio
         'TextBox188
         '
         Me.TextBox188.Name = "TextBox188"
-        Me.TextBox188.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.4727330505847931R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.2999999523162842R, Double)))
+        Me.TextBox188.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.4727330505847931R), Telerik.Reporting.Drawing.Unit.Cm(0.2999999523162842R))
         Me.TextBox188.Style.BackgroundColor = System.Drawing.Color.LightGray
         Me.TextBox188.Style.BorderColor.Default = System.Drawing.Color.White
         Me.TextBox188.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
@@ -471,7 +471,7 @@ Partial Public Class Relatorio
         'TextBox199
         '
         Me.TextBox199.Name = "TextBox199"
-        Me.TextBox199.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(1.8900001049041748R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.2999999523162842R, Double)))
+        Me.TextBox199.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(1.8900001049041748R), Telerik.Reporting.Drawing.Unit.Cm(0.2999999523162842R))
         Me.TextBox199.Style.BackgroundColor = System.Drawing.Color.LightGray
         Me.TextBox199.Style.BorderColor.Default = System.Drawing.Color.White
         Me.TextBox199.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
@@ -488,7 +488,7 @@ Partial Public Class Relatorio
         'TextBox200
         '
         Me.TextBox200.Name = "TextBox200"
-        Me.TextBox200.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(1.8900001049041748R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.2999999523162842R, Double)))
+        Me.TextBox200.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(1.8900001049041748R), Telerik.Reporting.Drawing.Unit.Cm(0.2999999523162842R))
         Me.TextBox200.Style.BackgroundColor = System.Drawing.Color.LightGray
         Me.TextBox200.Style.BorderColor.Default = System.Drawing.Color.White
         Me.TextBox200.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
@@ -505,7 +505,7 @@ Partial Public Class Relatorio
         'TextBox88
         '
         Me.TextBox88.Name = "TextBox88"
-        Me.TextBox88.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.4727244973182678R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.2999999523162842R, Double)))
+        Me.TextBox88.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.4727244973182678R), Telerik.Reporting.Drawing.Unit.Cm(0.2999999523162842R))
         Me.TextBox88.Style.BackgroundColor = System.Drawing.Color.LightGray
         Me.TextBox88.Style.BorderColor.Default = System.Drawing.Color.White
         Me.TextBox88.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
@@ -524,7 +524,7 @@ Partial Public Class Relatorio
         'TextBox127
         '
         Me.TextBox127.Name = "TextBox127"
-        Me.TextBox127.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.47271597385406494R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.2999999523162842R, Double)))
+        Me.TextBox127.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.47271597385406494R), Telerik.Reporting.Drawing.Unit.Cm(0.2999999523162842R))
         Me.TextBox127.Style.BackgroundColor = System.Drawing.Color.LightGray
         Me.TextBox127.Style.BorderColor.Default = System.Drawing.Color.White
         Me.TextBox127.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
@@ -543,7 +543,7 @@ Partial Public Class Relatorio
         'TextBox180
         '
         Me.TextBox180.Name = "TextBox180"
-        Me.TextBox180.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.4727074205875397R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.2999999523162842R, Double)))
+        Me.TextBox180.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.4727074205875397R), Telerik.Reporting.Drawing.Unit.Cm(0.2999999523162842R))
         Me.TextBox180.Style.BackgroundColor = System.Drawing.Color.LightGray
         Me.TextBox180.Style.BorderColor.Default = System.Drawing.Color.White
         Me.TextBox180.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
@@ -562,7 +562,7 @@ Partial Public Class Relatorio
         'TextBox189
         '
         Me.TextBox189.Name = "TextBox189"
-        Me.TextBox189.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.47269877791404724R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.2999999523162842R, Double)))
+        Me.TextBox189.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.47269877791404724R), Telerik.Reporting.Drawing.Unit.Cm(0.2999999523162842R))
         Me.TextBox189.Style.BackgroundColor = System.Drawing.Color.LightGray
         Me.TextBox189.Style.BorderColor.Default = System.Drawing.Color.White
         Me.TextBox189.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid

@@ -8,7 +8,7 @@ Partial Public Class Relatorio
         'TextBox59
         '
         Me.TextBox59.Name = "TextBox59"
-        Me.TextBox59.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.39999985694885254R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.3999999165534973R, Double)))
+        Me.TextBox59.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.39999985694885254R), Telerik.Reporting.Drawing.Unit.Cm(0.3999999165534973R))
         Me.TextBox59.Style.BackgroundColor = System.Drawing.Color.Transparent
         Me.TextBox59.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox59.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.None
