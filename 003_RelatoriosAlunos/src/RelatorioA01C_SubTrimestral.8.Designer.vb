@@ -3,18 +3,18 @@ Partial Public Class RelatorioA01C_SubTrimestral
     Inherits Telerik.Reporting.Report
 
     Private Sub InitializeComponentPart7()
-        Dim StyleRule739 As Telerik.Reporting.Drawing.FormattingRule = New Telerik.Reporting.Drawing.FormattingRule()
-        Dim StyleRule740 As Telerik.Reporting.Drawing.FormattingRule = New Telerik.Reporting.Drawing.FormattingRule()
-        Dim StyleRule741 As Telerik.Reporting.Drawing.FormattingRule = New Telerik.Reporting.Drawing.FormattingRule()
-        Dim StyleRule742 As Telerik.Reporting.Drawing.FormattingRule = New Telerik.Reporting.Drawing.FormattingRule()
-        Dim StyleRule743 As Telerik.Reporting.Drawing.FormattingRule = New Telerik.Reporting.Drawing.FormattingRule()
-        Dim StyleRule744 As Telerik.Reporting.Drawing.FormattingRule = New Telerik.Reporting.Drawing.FormattingRule()
-        Dim StyleRule745 As Telerik.Reporting.Drawing.FormattingRule = New Telerik.Reporting.Drawing.FormattingRule()
-        Dim StyleRule746 As Telerik.Reporting.Drawing.FormattingRule = New Telerik.Reporting.Drawing.FormattingRule()
-        Dim StyleRule747 As Telerik.Reporting.Drawing.FormattingRule = New Telerik.Reporting.Drawing.FormattingRule()
-        Dim StyleRule748 As Telerik.Reporting.Drawing.FormattingRule = New Telerik.Reporting.Drawing.FormattingRule()
-        Dim StyleRule749 As Telerik.Reporting.Drawing.FormattingRule = New Telerik.Reporting.Drawing.FormattingRule()
-        Dim StyleRule750 As Telerik.Reporting.Drawing.FormattingRule = New Telerik.Reporting.Drawing.FormattingRule()
+        Dim formattingRule739 As Telerik.Reporting.Drawing.FormattingRule = New Telerik.Reporting.Drawing.FormattingRule()
+        Dim formattingRule740 As Telerik.Reporting.Drawing.FormattingRule = New Telerik.Reporting.Drawing.FormattingRule()
+        Dim formattingRule741 As Telerik.Reporting.Drawing.FormattingRule = New Telerik.Reporting.Drawing.FormattingRule()
+        Dim formattingRule742 As Telerik.Reporting.Drawing.FormattingRule = New Telerik.Reporting.Drawing.FormattingRule()
+        Dim formattingRule743 As Telerik.Reporting.Drawing.FormattingRule = New Telerik.Reporting.Drawing.FormattingRule()
+        Dim formattingRule744 As Telerik.Reporting.Drawing.FormattingRule = New Telerik.Reporting.Drawing.FormattingRule()
+        Dim formattingRule745 As Telerik.Reporting.Drawing.FormattingRule = New Telerik.Reporting.Drawing.FormattingRule()
+        Dim formattingRule746 As Telerik.Reporting.Drawing.FormattingRule = New Telerik.Reporting.Drawing.FormattingRule()
+        Dim formattingRule747 As Telerik.Reporting.Drawing.FormattingRule = New Telerik.Reporting.Drawing.FormattingRule()
+        Dim formattingRule748 As Telerik.Reporting.Drawing.FormattingRule = New Telerik.Reporting.Drawing.FormattingRule()
+        Dim formattingRule749 As Telerik.Reporting.Drawing.FormattingRule = New Telerik.Reporting.Drawing.FormattingRule()
+        Dim formattingRule750 As Telerik.Reporting.Drawing.FormattingRule = New Telerik.Reporting.Drawing.FormattingRule()
         With Me.TextBox649
             .Style.BorderColor.Default = System.Drawing.Color.Silver
             .Style.BorderColor.Right = System.Drawing.Color.Silver
@@ -28,15 +28,15 @@ Partial Public Class RelatorioA01C_SubTrimestral
             .Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
             .Value = "= Fields.NumeroProcesso"
         End With
-        StyleRule739.Filters.Add(New Telerik.Reporting.Filter("= RowNumber()%2", Telerik.Reporting.FilterOperator.Equal, "0"))
-        StyleRule739.Style.BackgroundColor = System.Drawing.Color.Empty
-        StyleRule739.Style.Color = System.Drawing.Color.Navy
-        StyleRule740.Filters.Add(New Telerik.Reporting.Filter("Disciplina10_4_NotaDiferente", Telerik.Reporting.FilterOperator.Equal, "true"))
-        StyleRule740.Style.BackgroundColor = System.Drawing.Color.Salmon
-        StyleRule741.Filters.Add(New Telerik.Reporting.Filter("= RowNumber()", Telerik.Reporting.FilterOperator.Equal, "1"))
-        StyleRule741.Style.BorderColor.Top = System.Drawing.Color.Silver
-        StyleRule741.Style.BorderStyle.Top = Telerik.Reporting.Drawing.BorderType.Solid
-        Me.TextBox663.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {StyleRule739, StyleRule740, StyleRule741})
+        formattingRule739.Filters.Add(New Telerik.Reporting.Filter("= RowNumber()%2", Telerik.Reporting.FilterOperator.Equal, "0"))
+        formattingRule739.Style.BackgroundColor = System.Drawing.Color.Empty
+        formattingRule739.Style.Color = System.Drawing.Color.Navy
+        formattingRule740.Filters.Add(New Telerik.Reporting.Filter("Disciplina10_4_NotaDiferente", Telerik.Reporting.FilterOperator.Equal, "true"))
+        formattingRule740.Style.BackgroundColor = System.Drawing.Color.Salmon
+        formattingRule741.Filters.Add(New Telerik.Reporting.Filter("= RowNumber()", Telerik.Reporting.FilterOperator.Equal, "1"))
+        formattingRule741.Style.BorderColor.Top = System.Drawing.Color.Silver
+        formattingRule741.Style.BorderStyle.Top = Telerik.Reporting.Drawing.BorderType.Solid
+        Me.TextBox663.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule739, formattingRule740, formattingRule741})
         Me.TextBox663.Culture = New System.Globalization.CultureInfo("")
         Me.TextBox663.KeepTogether = False
         Me.TextBox663.Name = "TextBox663"
@@ -70,9 +70,9 @@ Partial Public Class RelatorioA01C_SubTrimestral
             .VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         End With
         Me.TextBox677.Value = "= GetValue(Fields.Disciplina10_4_Criterio)"
-        StyleRule742.Filters.Add(New Telerik.Reporting.Filter("Disciplina10_3_NotaDiferente", Telerik.Reporting.FilterOperator.Equal, "true"))
-        StyleRule742.Style.BackgroundColor = System.Drawing.Color.Salmon
-        Me.TextBox691.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {StyleRule742, StyleRule739, StyleRule741})
+        formattingRule742.Filters.Add(New Telerik.Reporting.Filter("Disciplina10_3_NotaDiferente", Telerik.Reporting.FilterOperator.Equal, "true"))
+        formattingRule742.Style.BackgroundColor = System.Drawing.Color.Salmon
+        Me.TextBox691.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule742, formattingRule739, formattingRule741})
         Me.TextBox691.Culture = New System.Globalization.CultureInfo("")
         Me.TextBox691.KeepTogether = False
         Me.TextBox691.Name = "TextBox691"
@@ -106,9 +106,9 @@ Partial Public Class RelatorioA01C_SubTrimestral
             .VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         End With
         Me.TextBox693.Value = "= GetValue(Fields.Disciplina10_3_Criterio)"
-        StyleRule743.Filters.Add(New Telerik.Reporting.Filter("Disciplina10_2_NotaDiferente", Telerik.Reporting.FilterOperator.Equal, "true"))
-        StyleRule743.Style.BackgroundColor = System.Drawing.Color.Salmon
-        Me.TextBox694.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {StyleRule743, StyleRule739, StyleRule741})
+        formattingRule743.Filters.Add(New Telerik.Reporting.Filter("Disciplina10_2_NotaDiferente", Telerik.Reporting.FilterOperator.Equal, "true"))
+        formattingRule743.Style.BackgroundColor = System.Drawing.Color.Salmon
+        Me.TextBox694.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule743, formattingRule739, formattingRule741})
         Me.TextBox694.Culture = New System.Globalization.CultureInfo("")
         Me.TextBox694.KeepTogether = False
         Me.TextBox694.Name = "TextBox694"
@@ -142,9 +142,9 @@ Partial Public Class RelatorioA01C_SubTrimestral
             .VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         End With
         Me.TextBox695.Value = "= GetValue(Fields.Disciplina10_2_Criterio)"
-        StyleRule744.Filters.Add(New Telerik.Reporting.Filter("Disciplina10_1_NotaDiferente", Telerik.Reporting.FilterOperator.Equal, "true"))
-        StyleRule744.Style.BackgroundColor = System.Drawing.Color.Salmon
-        Me.TextBox696.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {StyleRule744, StyleRule739, StyleRule741})
+        formattingRule744.Filters.Add(New Telerik.Reporting.Filter("Disciplina10_1_NotaDiferente", Telerik.Reporting.FilterOperator.Equal, "true"))
+        formattingRule744.Style.BackgroundColor = System.Drawing.Color.Salmon
+        Me.TextBox696.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule744, formattingRule739, formattingRule741})
         Me.TextBox696.Culture = New System.Globalization.CultureInfo("")
         Me.TextBox696.KeepTogether = False
         Me.TextBox696.Name = "TextBox696"
@@ -178,15 +178,15 @@ Partial Public Class RelatorioA01C_SubTrimestral
             .VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         End With
         Me.TextBox697.Value = "= GetValue(Fields.Disciplina10_1_Criterio)"
-        StyleRule745.Filters.Add(New Telerik.Reporting.Filter("= RowNumber()%2", Telerik.Reporting.FilterOperator.Equal, "0"))
-        StyleRule745.Style.BackgroundColor = System.Drawing.Color.Empty
-        StyleRule745.Style.Color = System.Drawing.Color.Navy
-        StyleRule746.Filters.Add(New Telerik.Reporting.Filter("Disciplina9_4_NotaDiferente", Telerik.Reporting.FilterOperator.Equal, "true"))
-        StyleRule746.Style.BackgroundColor = System.Drawing.Color.Salmon
-        StyleRule747.Filters.Add(New Telerik.Reporting.Filter("= RowNumber()", Telerik.Reporting.FilterOperator.Equal, "1"))
-        StyleRule747.Style.BorderColor.Top = System.Drawing.Color.Silver
-        StyleRule747.Style.BorderStyle.Top = Telerik.Reporting.Drawing.BorderType.Solid
-        Me.TextBox698.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {StyleRule745, StyleRule746, StyleRule747})
+        formattingRule745.Filters.Add(New Telerik.Reporting.Filter("= RowNumber()%2", Telerik.Reporting.FilterOperator.Equal, "0"))
+        formattingRule745.Style.BackgroundColor = System.Drawing.Color.Empty
+        formattingRule745.Style.Color = System.Drawing.Color.Navy
+        formattingRule746.Filters.Add(New Telerik.Reporting.Filter("Disciplina9_4_NotaDiferente", Telerik.Reporting.FilterOperator.Equal, "true"))
+        formattingRule746.Style.BackgroundColor = System.Drawing.Color.Salmon
+        formattingRule747.Filters.Add(New Telerik.Reporting.Filter("= RowNumber()", Telerik.Reporting.FilterOperator.Equal, "1"))
+        formattingRule747.Style.BorderColor.Top = System.Drawing.Color.Silver
+        formattingRule747.Style.BorderStyle.Top = Telerik.Reporting.Drawing.BorderType.Solid
+        Me.TextBox698.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule745, formattingRule746, formattingRule747})
         Me.TextBox698.Culture = New System.Globalization.CultureInfo("")
         Me.TextBox698.KeepTogether = False
         Me.TextBox698.Name = "TextBox698"
@@ -220,9 +220,9 @@ Partial Public Class RelatorioA01C_SubTrimestral
             .VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         End With
         Me.TextBox699.Value = "= GetValue(Fields.Disciplina9_4_Criterio)"
-        StyleRule748.Filters.Add(New Telerik.Reporting.Filter("Disciplina9_3_NotaDiferente", Telerik.Reporting.FilterOperator.Equal, "true"))
-        StyleRule748.Style.BackgroundColor = System.Drawing.Color.Salmon
-        Me.TextBox700.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {StyleRule748, StyleRule745, StyleRule747})
+        formattingRule748.Filters.Add(New Telerik.Reporting.Filter("Disciplina9_3_NotaDiferente", Telerik.Reporting.FilterOperator.Equal, "true"))
+        formattingRule748.Style.BackgroundColor = System.Drawing.Color.Salmon
+        Me.TextBox700.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule748, formattingRule745, formattingRule747})
         Me.TextBox700.Culture = New System.Globalization.CultureInfo("")
         Me.TextBox700.KeepTogether = False
         Me.TextBox700.Name = "TextBox700"
@@ -256,9 +256,9 @@ Partial Public Class RelatorioA01C_SubTrimestral
             .VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         End With
         Me.TextBox701.Value = "= GetValue(Fields.Disciplina9_3_Criterio)"
-        StyleRule749.Filters.Add(New Telerik.Reporting.Filter("Disciplina9_2_NotaDiferente", Telerik.Reporting.FilterOperator.Equal, "true"))
-        StyleRule749.Style.BackgroundColor = System.Drawing.Color.Salmon
-        Me.TextBox702.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {StyleRule749, StyleRule745, StyleRule747})
+        formattingRule749.Filters.Add(New Telerik.Reporting.Filter("Disciplina9_2_NotaDiferente", Telerik.Reporting.FilterOperator.Equal, "true"))
+        formattingRule749.Style.BackgroundColor = System.Drawing.Color.Salmon
+        Me.TextBox702.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule749, formattingRule745, formattingRule747})
         Me.TextBox702.Culture = New System.Globalization.CultureInfo("")
         Me.TextBox702.KeepTogether = False
         Me.TextBox702.Name = "TextBox702"
@@ -292,9 +292,9 @@ Partial Public Class RelatorioA01C_SubTrimestral
             .VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         End With
         Me.TextBox703.Value = "= GetValue(Fields.Disciplina9_2_Criterio)"
-        StyleRule750.Filters.Add(New Telerik.Reporting.Filter("Disciplina9_1_NotaDiferente", Telerik.Reporting.FilterOperator.Equal, "true"))
-        StyleRule750.Style.BackgroundColor = System.Drawing.Color.Salmon
-        Me.TextBox704.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {StyleRule750, StyleRule745, StyleRule747})
+        formattingRule750.Filters.Add(New Telerik.Reporting.Filter("Disciplina9_1_NotaDiferente", Telerik.Reporting.FilterOperator.Equal, "true"))
+        formattingRule750.Style.BackgroundColor = System.Drawing.Color.Salmon
+        Me.TextBox704.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule750, formattingRule745, formattingRule747})
         Me.TextBox704.Culture = New System.Globalization.CultureInfo("")
         Me.TextBox704.KeepTogether = False
         Me.TextBox704.Name = "TextBox704"

@@ -3,8 +3,8 @@ Partial Class Relatorio
 
     Inherits Telerik.Reporting.Report
     Private Sub InitializeComponentPart24()
-        Dim Style73 As Telerik.Reporting.Drawing.FormattingRule = New Telerik.Reporting.Drawing.FormattingRule()
-        Dim Style74 As Telerik.Reporting.Drawing.FormattingRule = New Telerik.Reporting.Drawing.FormattingRule()
+        Dim formattingRule73 As Telerik.Reporting.Drawing.FormattingRule = New Telerik.Reporting.Drawing.FormattingRule()
+        Dim formattingRule74 As Telerik.Reporting.Drawing.FormattingRule = New Telerik.Reporting.Drawing.FormattingRule()
         Dim TableGroup3 As Telerik.Reporting.TableGroup = New Telerik.Reporting.TableGroup()
         Dim TableGroup4 As Telerik.Reporting.TableGroup = New Telerik.Reporting.TableGroup()
         Dim TableGroup5 As Telerik.Reporting.TableGroup = New Telerik.Reporting.TableGroup()
@@ -129,11 +129,11 @@ Partial Class Relatorio
         Me.TextBox8.Style.BorderStyle.Top = Telerik.Reporting.Drawing.BorderType.None
         Me.TextBox8.Style.BorderWidth.Top = Telerik.Reporting.Drawing.Unit.Point(2.0R)
         Me.TextBox8.Value = " "
-        Style73.Filters.Add(New Telerik.Reporting.Filter("=Fields.ComSombreado", Telerik.Reporting.FilterOperator.Equal, "False"))
-        Style73.Style.Visible = False
-        Style74.Filters.Add(New Telerik.Reporting.Filter("=Fields.Maisde18Disciplinas", Telerik.Reporting.FilterOperator.Equal, "False"))
-        Style74.Style.Visible = False
-        Me.detail.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {Style73, Style74})
+        formattingRule73.Filters.Add(New Telerik.Reporting.Filter("=Fields.ComSombreado", Telerik.Reporting.FilterOperator.Equal, "False"))
+        formattingRule73.Style.Visible = False
+        formattingRule74.Filters.Add(New Telerik.Reporting.Filter("=Fields.Maisde18Disciplinas", Telerik.Reporting.FilterOperator.Equal, "False"))
+        formattingRule74.Style.Visible = False
+        Me.detail.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule73, formattingRule74})
         Me.detail.Height = Telerik.Reporting.Drawing.Unit.Cm(2.0405182838439941R)
         Me.detail.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.Table2})
         Me.detail.Name = "detail"

@@ -3,8 +3,8 @@ Partial Public Class Relatorio
     Inherits Telerik.Reporting.Report
 
     Private Sub InitializeComponentPart19()
-        Dim RF26 As New Telerik.Reporting.Drawing.FormattingRule
-        Dim RF27 As New Telerik.Reporting.Drawing.FormattingRule
+        Dim formattingRule26 As New Telerik.Reporting.Drawing.FormattingRule
+        Dim formattingRule27 As New Telerik.Reporting.Drawing.FormattingRule
         Dim TableGroup1 As New Telerik.Reporting.TableGroup()
         Dim TableGroup2 As New Telerik.Reporting.TableGroup()
         Dim TableGroup3 As New Telerik.Reporting.TableGroup()
@@ -78,11 +78,11 @@ Partial Public Class Relatorio
         Me.TextBox498.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.TextBox498.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         Me.TextBox498.Value = "= Fields.Al7"
-        RF26.Filters.Add(New Telerik.Reporting.Filter("=Fields.ComSombreado", Telerik.Reporting.FilterOperator.Equal, "False"))
-        RF26.Style.Visible = False
-        RF27.Filters.Add(New Telerik.Reporting.Filter("=Fields.Maisde7Disciplinas", Telerik.Reporting.FilterOperator.Equal, "False"))
-        RF27.Style.Visible = False
-        Me.GroupHeaderSection2.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {RF26, RF27})
+        formattingRule26.Filters.Add(New Telerik.Reporting.Filter("=Fields.ComSombreado", Telerik.Reporting.FilterOperator.Equal, "False"))
+        formattingRule26.Style.Visible = False
+        formattingRule27.Filters.Add(New Telerik.Reporting.Filter("=Fields.Maisde7Disciplinas", Telerik.Reporting.FilterOperator.Equal, "False"))
+        formattingRule27.Style.Visible = False
+        Me.GroupHeaderSection2.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule26, formattingRule27})
         Me.GroupHeaderSection2.Height = Telerik.Reporting.Drawing.Unit.Cm(2.1999998092651367R)
         Me.GroupHeaderSection2.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.Table2})
         Me.GroupHeaderSection2.Name = "GroupHeaderSection2"
