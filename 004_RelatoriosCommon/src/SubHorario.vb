@@ -163,8 +163,8 @@ Partial Public Class SubHorario
                 ' each cell's left-to-right slot. Distinct compares references, since
                 ' CelulaHorario does not override Equals.
                 Dim celulas = (From x In GetCelulasIntersects(celula, divisao.ToList) Distinct Order By x.HoraInicio, x.HoraFim).ToList
-                For Each location In celulas
-                    Dim horaInicio As TimeSpan = location.HoraInicio
+                For Each sobreposta In celulas
+                    Dim horaInicio As TimeSpan = sobreposta.HoraInicio
                     Dim hora As Integer = horaInicio.Hours
                     Dim horaInicioString As TimeSpan = TimeSpan.Parse(String.Format("{0}{1}:00", If(hora > 9, "", "0"), hora))
                     ' Example: a 2.95 cm column less 0.16 cm of margins leaves 2.79 cm. Two
@@ -172,9 +172,9 @@ Partial Public Class SubHorario
                     ' 0.08.
                     Dim larguraPorCelula As Double = maxWidthOfContainer / celulas.Count
                     Dim locationCell As PointU = GetLocation(horaInicio, horaInicioString, minHour, hora, larguraPorCelula, index)
-                    Dim size As SizeU = GetSize(location.HoraFim, horaInicio, larguraPorCelula)
+                    Dim size As SizeU = GetSize(sobreposta.HoraFim, horaInicio, larguraPorCelula)
 
-                    CriaCelula(pnl, location.Disciplina, locationCell, size)
+                    CriaCelula(pnl, sobreposta.Disciplina, locationCell, size)
 
                     index += 1
                 Next

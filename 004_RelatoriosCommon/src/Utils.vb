@@ -13,12 +13,12 @@ Friend Class Utils
     Public Shared Function CInteger(valor As String, ifCant As Integer) As Integer
         ' Empty, whitespace or unparseable text (after trimming) yields ifCant.
         If String.IsNullOrWhiteSpace(valor) Then Return ifCant
-        Dim ValueO As Integer
-        If Not Integer.TryParse(Trim(valor), ValueO) Then
+        Dim resultado As Integer
+        If Not Integer.TryParse(Trim(valor), resultado) Then
             Return ifCant
         End If
 
-        Return ValueO
+        Return resultado
     End Function
 
 
