@@ -137,7 +137,7 @@ Public Class Escola
     End Property
 
     ''' <summary>
-    ''' Never set, this defaults to Esquerda, the first Posicao member with value 0.
+    ''' When not set, this defaults to Esquerda, the first Posicao member with value 0.
     ''' </summary>
     Public Property PosicaoLogotipoFundoSocialEuropeu As Enums.Posicao
 
