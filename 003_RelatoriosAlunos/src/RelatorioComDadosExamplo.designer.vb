@@ -20,7 +20,7 @@ Public Class RelatorioComDadosExamplo
         ' Isto tem de ser repetido para cada escola caso existam varias dentro do mesmo objeto
 
         With layoutRelatorio
-            .DadosTitulo.Add(New RelatorioCaraterizacaoTurmas.LayoutReport.titulo With {.localizacao = "C"c, .zt = "Caraterização Turmas"})
+            .DadosTitulo.Add(New RelatorioCaraterizacaoTurmas.LayoutReport.titulo With {.localizacao = "C"c, .titulo = "Caraterização Turmas"})
             .Agrupamento = "Agrupamento de Escolas de JalleDor"
             .Morada = "Rua Principal, 1 - 1000-000 LOCALIDADE"
             .NomeRelatorio = "EB156" 'nome do relatório
@@ -34,16 +34,16 @@ Public Class RelatorioComDadosExamplo
 
 
         ' Isto tem de ser repetido para para cada escola caso existam varias dentro do mesmo objeto
-        Dim xx As New RelatorioCaraterizacaoTurmas.LayoutReport.TodosContatos
-        xx.telefone = "200000001"
-        xx.email = "secretaria.info@escola.example"
-        xx.fax = "200000002"
-        layoutRelatorio.Contatos.Add(xx)
+        Dim contato As New RelatorioCaraterizacaoTurmas.LayoutReport.TodosContatos
+        contato.telefone = "200000001"
+        contato.email = "secretaria.info@escola.example"
+        contato.fax = "200000002"
+        layoutRelatorio.Contatos.Add(contato)
 
         ' Apresentar resultado
         ' Desenhar
         Dim DesenharCaraterizacao As New RelatorioCaraterizacaoTurmas.AdicionarItemCaraterizacao
-        Return layoutRelatorio.LayoutRepor(DesenharCaraterizacao.ll(GrupoObjetos, layoutRelatorio.orientacaoFolha), layoutRelatorio, False)
+        Return layoutRelatorio.LayoutRepor(DesenharCaraterizacao.GerarRelatorio(GrupoObjetos, layoutRelatorio.orientacaoFolha), layoutRelatorio, False)
 
     End Function
 
@@ -52,9 +52,9 @@ Public Class RelatorioComDadosExamplo
 
 
         Dim grupoCaraterizacao As New RelatorioCaraterizacaoTurmas.CategoriaCaraterizacao
-        Dim AddVal As New RelatorioCaraterizacaoTurmas.CaraterizacaoTurmas_DataSource
-        AddVal.Ordem = 1
-        AddVal.Titulo = " Turma 9ºC"
+        Dim dadosTurma As New RelatorioCaraterizacaoTurmas.CaraterizacaoTurmas_DataSource
+        dadosTurma.Ordem = 1
+        dadosTurma.Titulo = " Turma 9ºC"
 
 
         grupoCaraterizacao.Opcoes.Add(New RelatorioCaraterizacaoTurmas.CategoriaCaraterizacao.OpcaoCaraterizacao With {.Designacao = "Feminino", .Valor = "17"})
@@ -62,14 +62,14 @@ Public Class RelatorioComDadosExamplo
         grupoCaraterizacao.Total = "28"
         grupoCaraterizacao.ExibirTotal = True
         grupoCaraterizacao.Titulo = "Distribuição por Género"
-        AddVal.Itens.Add(grupoCaraterizacao)
+        dadosTurma.Itens.Add(grupoCaraterizacao)
 
         grupoCaraterizacao = New RelatorioCaraterizacaoTurmas.CategoriaCaraterizacao
         grupoCaraterizacao.Opcoes.Add(New RelatorioCaraterizacaoTurmas.CategoriaCaraterizacao.OpcaoCaraterizacao With {.Designacao = "0", .Valor = "28"})
         grupoCaraterizacao.Total = "28"
         grupoCaraterizacao.ExibirTotal = True
         grupoCaraterizacao.Titulo = "Retenções"
-        AddVal.Itens.Add(grupoCaraterizacao)
+        dadosTurma.Itens.Add(grupoCaraterizacao)
 
 
         grupoCaraterizacao = New RelatorioCaraterizacaoTurmas.CategoriaCaraterizacao
@@ -92,7 +92,7 @@ Public Class RelatorioComDadosExamplo
         grupoCaraterizacao.Total = "28"
         grupoCaraterizacao.ExibirTotal = True
         grupoCaraterizacao.Titulo = "Distribuição por nacionalidade"
-        AddVal.Itens.Add(grupoCaraterizacao)
+        dadosTurma.Itens.Add(grupoCaraterizacao)
 
 
         grupoCaraterizacao = New RelatorioCaraterizacaoTurmas.CategoriaCaraterizacao
@@ -106,7 +106,7 @@ Public Class RelatorioComDadosExamplo
         grupoCaraterizacao.Media = 14.2
         grupoCaraterizacao.ExibirTotal = True
         grupoCaraterizacao.Titulo = "Distribuição por idade"
-        AddVal.Itens.Add(grupoCaraterizacao)
+        dadosTurma.Itens.Add(grupoCaraterizacao)
 
         grupoCaraterizacao = New RelatorioCaraterizacaoTurmas.CategoriaCaraterizacao
         grupoCaraterizacao.Opcoes.Add(New RelatorioCaraterizacaoTurmas.CategoriaCaraterizacao.OpcaoCaraterizacao With {.Designacao = "A", .Valor = "8"})
@@ -115,11 +115,11 @@ Public Class RelatorioComDadosExamplo
         grupoCaraterizacao.Total = "13"
         grupoCaraterizacao.Titulo = "Ase"
         grupoCaraterizacao.ExibirTotal = True
-        AddVal.Itens.Add(grupoCaraterizacao)
+        dadosTurma.Itens.Add(grupoCaraterizacao)
 
 
         ' depois de todas as turmas/escolas estarem preenchidas
-        GrupoObjetos.Add(AddVal)
+        GrupoObjetos.Add(dadosTurma)
 
     End Sub
 End Class
