@@ -558,15 +558,15 @@ Public Class RelatorioCaraterizacaoTurmas
                     ' and wrapping change the array in place, so without the copy the next panel
                     ' would start where the last one ended.
                     Dim painelTitulo As Short() = posicoes.Clone
-                    Dim t As New Telerik.Reporting.Panel
+                    Dim painelCategoria As New Telerik.Reporting.Panel
 
-                    With t
+                    With painelCategoria
                         .Name = celula.Legenda
                         .Height = Unit.Mm(4)
                         .Width = Unit.Mm(190)
                     End With
-                    PersonalizacaoPainel(t, orientacaoH)
-                    t = PosicionamentoComponentes(painelTitulo, celula, t, orientacaoH)
+                    PersonalizacaoPainel(painelCategoria, orientacaoH)
+                    painelCategoria = PosicionamentoComponentes(painelTitulo, celula, painelCategoria, orientacaoH)
                     Dim coordenadasRestantes(3) As Short
                     If orientacaoH = True Then
                         coordenadasRestantes(0) = 250
@@ -575,7 +575,7 @@ Public Class RelatorioCaraterizacaoTurmas
                         coordenadasRestantes(3) = 241
                         ' Landscape panels widen to 270 mm; portrait panels keep the 190 mm set
                         ' above.
-                        t.Width = Unit.Mm(270)
+                        painelCategoria.Width = Unit.Mm(270)
 
                     End If
                     If orientacaoH = False Then
@@ -593,8 +593,8 @@ Public Class RelatorioCaraterizacaoTurmas
                         ' 261 + 6 = 267 mm, inside 270 mm.
                         Dim caixaLabelTotal = CreateTextBox("Total", New System.Drawing.Point(coordenadasRestantes(0), painelTitulo(1)), New System.Drawing.Point(10, 8), True)
                         Dim tx = CreateTextBox(total.Item2, New System.Drawing.Point(coordenadasRestantes(1), painelTitulo(1)), New System.Drawing.Point(6, 10), False)
-                        t.Items.Add(caixaLabelTotal)
-                        t.Items.Add(tx)
+                        painelCategoria.Items.Add(caixaLabelTotal)
+                        painelCategoria.Items.Add(tx)
 
                     End If
                     ' An average of exactly 0 is treated as "no average" and its boxes are left
@@ -603,15 +603,15 @@ Public Class RelatorioCaraterizacaoTurmas
                     If media IsNot Nothing AndAlso CDbl(media.Item2) <> 0 Then
                         Dim caixaLabelMedia = CreateTextBox("Média", New System.Drawing.Point(coordenadasRestantes(2), painelTitulo(1)), New System.Drawing.Point(10, 8), True)
                         Dim tx = CreateTextBox(media.Item2, New System.Drawing.Point(coordenadasRestantes(3), painelTitulo(1)), New System.Drawing.Point(10, 10), False)
-                        t.Items.Add(caixaLabelMedia)
-                        t.Items.Add(tx)
+                        painelCategoria.Items.Add(caixaLabelMedia)
+                        painelCategoria.Items.Add(tx)
 
                     End If
 
 
                     ' Starts from the 4 mm set above plus any wrap growth, plus 10 mm for the last
                     ' row. Example: four options in portrait give 4 + 20 + 10 = 34 mm.
-                    t.Height = t.Height + Unit.Mm(10)
+                    painelCategoria.Height = painelCategoria.Height + Unit.Mm(10)
                     ' The category title covers the first 40 mm of the panel. That is why options
                     ' start at x = 40. Its height is only known once the panel height is final, so
                     ' it is added last.
@@ -619,12 +619,12 @@ Public Class RelatorioCaraterizacaoTurmas
                     With tb1
                         .Style.Color = Color.Navy
                         .Style.TextAlign = Drawing.HorizontalAlign.Center
-                        .Height = t.Height
+                        .Height = painelCategoria.Height
                         .Style.Font.Size = Unit.Point(10)
                         .Style.BackgroundColor = Color.Gainsboro
                     End With
-                    t.Items.Add(tb1)
-                    painelFinal.Paineis.Add(t)
+                    painelCategoria.Items.Add(tb1)
+                    painelFinal.Paineis.Add(painelCategoria)
                 Next
                 ' painelFinal is replaced after each section, so panels never carry over into the
                 ' next row.
@@ -632,12 +632,12 @@ Public Class RelatorioCaraterizacaoTurmas
                 painelFinal = New PainelObjeto
                 descobreSeContem = True
             Next
-            Dim panels As Telerik.Reporting.ReportItemBase
-            panels = relatorioCaraterizacao.Items.FirstOrDefault(Function(x) x.Name = "detail")
-            If panels Is Nothing Then
+            Dim detalhe As Telerik.Reporting.ReportItemBase
+            detalhe = relatorioCaraterizacao.Items.FirstOrDefault(Function(x) x.Name = "detail")
+            If detalhe Is Nothing Then
                 Return relatorioCaraterizacao
             End If
-            Dim panelprincipal = panels.Items.FirstOrDefault
+            Dim panelprincipal = detalhe.Items.FirstOrDefault
             If panelprincipal Is Nothing Then
                 Return relatorioCaraterizacao
             End If
