@@ -48,11 +48,11 @@ Namespace Relatorios.Alunos.SEC007_SemASESemRep
         ''' </summary>
         Public Sub SetCabecalhoDaTabela(ByVal item As Relatorios.Alunos.SEC007.Formula.Nota)
 
-            Dim temp = item.GetType().GetProperties().ToDictionary(Function(k) k.Name, Function(v) v)
+            Dim propriedades = item.GetType().GetProperties().ToDictionary(Function(k) k.Name, Function(v) v)
 
             For Each dest As Relatorios.Alunos.SEC007.Formula.Nota In Source.Notas
 
-                For Each kvp As KeyValuePair(Of String, Reflection.PropertyInfo) In temp
+                For Each kvp As KeyValuePair(Of String, Reflection.PropertyInfo) In propriedades
 
                     If Not kvp.Value.CanRead Then Continue For
                     If Not kvp.Value.CanWrite Then Continue For
