@@ -137,8 +137,7 @@ Partial Class Relatorio
         Me.detail.Height = Telerik.Reporting.Drawing.Unit.Cm(2.0405182838439941R)
         Me.detail.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.Table2})
         Me.detail.Name = "detail"
-        Dim Binding42 As Telerik.Reporting.Binding = New Telerik.Reporting.Binding("DataSource", "=Fields.Notas")
-        Me.Table2.Bindings.Add(Binding42)
+        Me.Table2.Bindings.Add(New Telerik.Reporting.Binding("DataSource", "=Fields.Notas"))
         Me.Table2.Body.Columns.Add(New Telerik.Reporting.TableBodyColumn(Telerik.Reporting.Drawing.Unit.Cm(1.0000005960464478R)))
         Me.Table2.Body.Columns.Add(New Telerik.Reporting.TableBodyColumn(Telerik.Reporting.Drawing.Unit.Cm(5.3050007820129395R)))
         Me.Table2.Body.Columns.Add(New Telerik.Reporting.TableBodyColumn(Telerik.Reporting.Drawing.Unit.Cm(0.40000030398368835R)))
