@@ -346,18 +346,12 @@ Public Class JImportarManuais
         If sheet Is Nothing Then Return New DataTable
 
 
-        ' The column count starts from row 0's cells and grows for wider rows. Blank rows are
-        ' skipped, and row 0 itself is also added as a data row.
+        ' The columns grow to the widest row read so far, starting with row 0's cells. Blank
+        ' rows are skipped, and row 0 itself is also added as a data row.
         For i As Integer = 0 To sheet.LastRowNum
 
             Dim row As NPOI.SS.UserModel.IRow = sheet.GetRow(i)
             If row Is Nothing Then Continue For
-            If i = 0 Then
-                For h = 0 To row.Cells.Count - 1
-                    dt.Columns.Add("Col " & (h + 1), GetType(String))
-                Next
-                dt.AcceptChanges()
-            End If
             While dt.Columns.Count < row.Cells.Count
                 dt.Columns.Add("Col " & (dt.Columns.Count + 1), GetType(String))
             End While
