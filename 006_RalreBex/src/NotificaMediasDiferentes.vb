@@ -284,6 +284,8 @@ Public Class NotificaMediasDiferentes
          Return 0
       End If
 
+      Dim media = Math.Round(somaNotas / Numberhabilitacoes, 1, MidpointRounding.AwayFromZero)
+
       If PortuguesRauziSaid20 > 0 Then
          ' These two round to whole numbers. For example, a sum of 135 over 9 gives MediaDoSeis
          ' 15. With 1006 graded 20, 155 / 10 = 15.5 rounds to 16, and (30 + 16) / 3 = 15.3 is
@@ -294,12 +296,12 @@ Public Class NotificaMediasDiferentes
          Dim MediaDoMeiaEMeia = Math.Round((DoubleMediaDoSeis + MediaDo12) / 3, 1, MidpointRounding.AwayFromZero)
          ' The threshold is the one-decimal average returned below, not the whole-number
          ' MediaDoSeis.
-         If MediaDoMeiaEMeia > Math.Round(somaNotas / Numberhabilitacoes, 1, MidpointRounding.AwayFromZero) Then
+         If MediaDoMeiaEMeia > media Then
             Return MediaDoMeiaEMeia
          End If
       End If
 
-      Return Math.Round(somaNotas / Numberhabilitacoes, 1, MidpointRounding.AwayFromZero)
+      Return media
 
    End Function
 #End Region
