@@ -296,10 +296,7 @@ Public Class Despesa
     End Sub
 
     Private Sub LimpaPainel(ByVal painel As Gizmox.WebGUI.Forms.Control)
-        Dim antigos As New List(Of Gizmox.WebGUI.Forms.Control)
-        For Each ctrl As Gizmox.WebGUI.Forms.Control In painel.Controls
-            antigos.Add(ctrl)
-        Next
+        Dim antigos = painel.Controls.Cast(Of Gizmox.WebGUI.Forms.Control).ToList()
         painel.Controls.Clear()
         For Each ctrl As Gizmox.WebGUI.Forms.Control In antigos
             ctrl.Dispose()
