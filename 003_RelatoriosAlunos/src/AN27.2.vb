@@ -1,5 +1,4 @@
 Imports System.Drawing
-Imports System.Runtime.InteropServices
 Imports MilaLia.Core.Extensions.Data
 Imports Telerik.Reporting
 
@@ -34,10 +33,6 @@ Partial Public Class AN27
     Private WithEvents FooterLegenda As Telerik.Reporting.GroupFooterSection
     Private WithEvents TextBox51 As Telerik.Reporting.TextBox
 
-    <DllImport("gdi32.dll")>
-    Private Shared Function DeleteObject(ByVal hObject As IntPtr) As Boolean
-    End Function
-
     Public Sub New(ByVal idrelatorio As String, ByVal anoLetivo As String, ByVal ano As String, ByVal escola As String, ByVal turma As String, ByVal legenda As String, ByVal dtNome As String, ByVal tituloDocente As String, ByVal nomeOrgaoGestao As String, _
                    ByVal escondeDiretor As Boolean, ByVal escondeDT As Boolean, ByVal valorSeVazio As String, ByVal legendaAlineas As String, ByVal legendaObservacoes As String, ByVal titulo As String,
                    ByVal textoColunaCE_CPE As String, ByVal mostraAssinaturaJuri As Boolean)
@@ -59,14 +54,7 @@ Partial Public Class AN27
         Source.Legenda = If(legenda = "", "", "<b>Legenda:</b> " + legenda.ToHtml() + ". ") + If(legendaAlineas = "", "", "<b>Alineas:</b> " + legendaAlineas.ToHtml() + ". ") +
             If(legendaObservacoes = "", "", "<b>Obs:</b> " + legendaObservacoes.ToHtml())
 
-        Using bmpLogo = My.Resources.governo_ang
-            Dim hBmpLogo = bmpLogo.GetHbitmap()
-            Try
-                LogoAngola.Value = Image.FromHbitmap(hBmpLogo)
-            Finally
-                If Environment.OSVersion.Platform = PlatformID.Win32NT Then DeleteObject(hBmpLogo)
-            End Try
-        End Using
+        LogoAngola.Value = Utils.ImagemDeBitmap(My.Resources.governo_ang)
 
         ' When hidden, the board signature panel is not rendered.
         PanelCorpoJuri.Visible = mostraAssinaturaJuri

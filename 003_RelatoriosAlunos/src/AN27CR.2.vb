@@ -70,21 +70,10 @@ Partial Public Class AN27CR
         Me.Source.Legenda = (If(legenda = "", "", "<b>Legenda:</b> " & Utils.ToHtml(legenda) & ". ") &
                              (If(legendaAlineas = "", "", "<b>Alineas:</b> " & Utils.ToHtml(legendaAlineas) & ". ")) &
                              (If(legendaObservacoes = "", "", "<b>Obs:</b> " & Utils.ToHtml(legendaObservacoes))))
-        Using logoBitmap As System.Drawing.Bitmap = My.Resources.governo_ang
-            Dim hLogo As IntPtr = logoBitmap.GetHbitmap()
-            Try
-                Me.LogoAngola.Value = System.Drawing.Image.FromHbitmap(hLogo)
-            Finally
-                If Environment.OSVersion.Platform = PlatformID.Win32NT Then DeleteObject(hLogo)
-            End Try
-        End Using
+        Me.LogoAngola.Value = Utils.ImagemDeBitmap(My.Resources.governo_ang)
         ' The jury signature area shows only when mostraAssinaturaJuri is True.
         PanelCorpoJuri.Visible = mostraAssinaturaJuri
     End Sub
-
-    <System.Runtime.InteropServices.DllImport("gdi32.dll")>
-    Private Shared Function DeleteObject(hObject As IntPtr) As Boolean
-    End Function
 
     ''' <summary>
     ''' All twelve header boxes get the same text.

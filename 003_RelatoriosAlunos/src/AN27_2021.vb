@@ -5,8 +5,6 @@ Namespace Relatorios.Alunos
 Partial Public Class AN27_2021
     Inherits Telerik.Reporting.Report
 
-    Private Declare Function DeleteObject Lib "gdi32" (hObject As IntPtr) As Boolean
-
 
         Public Sub New(idrelatorio As String,
                  anoLetivo As String,
@@ -57,14 +55,7 @@ Partial Public Class AN27_2021
             If(legendaAlineas = "", "", "<b>Alineas:</b> " & Utils.ToHtml(legendaAlineas) & ". ") &
                 If(legendaObservacoes = "", "", "<b>Obs:</b> " & Utils.ToHtml(legendaObservacoes))
 
-        Using logoBmp = My.Resources.governo_ang
-            Dim hLogo = logoBmp.GetHbitmap()
-            Try
-                LogoAngola.Value = Drawing.Image.FromHbitmap(hLogo)
-            Finally
-                If Environment.OSVersion.Platform = PlatformID.Win32NT Then DeleteObject(hLogo)
-            End Try
-        End Using
+        LogoAngola.Value = Utils.ImagemDeBitmap(My.Resources.governo_ang)
         PanelCorpoJuri.Visible = mostraAssinaturaJuri
     End Sub
 

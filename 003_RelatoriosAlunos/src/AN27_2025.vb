@@ -14,10 +14,6 @@ Partial Public Class AN27_2025
 
     Private Source As Formula
 
-    <System.Runtime.InteropServices.DllImport("gdi32.dll")>
-    Private Shared Function DeleteObject(hObject As IntPtr) As Boolean
-    End Function
-
     ''' <summary>
     ''' The order matters here. The placeholder is set first, then the common setup, then the model.
     ''' Rows come afterwards through AddRow, AddRows or AddSource, and SetToReport is called last.
@@ -56,14 +52,7 @@ Partial Public Class AN27_2025
         Source.Legenda = If(legenda = "", "", "<b>Legenda:</b> " & legenda.ToHtml() & ". ") +
                          If(legendaAlineas = "", "", "<b>Alineas:</b> " & legendaAlineas.ToHtml() & ". ") +
                          If(legendaObservacoes = "", "", "<b>Obs:</b> " & legendaObservacoes.ToHtml())
-        Using bmpLogo As System.Drawing.Bitmap = My.Resources.governo_ang
-            Dim hLogo As IntPtr = bmpLogo.GetHbitmap()
-            Try
-                LogoAngola.Value = System.Drawing.Image.FromHbitmap(hLogo)
-            Finally
-                If Environment.OSVersion.Platform = PlatformID.Win32NT Then DeleteObject(hLogo)
-            End Try
-        End Using
+        LogoAngola.Value = Utils.ImagemDeBitmap(My.Resources.governo_ang)
         PanelCorpoJuri.Visible = mostraAssinaturaJuri
     End Sub
 

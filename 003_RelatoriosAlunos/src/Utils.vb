@@ -21,5 +21,25 @@ Friend Class Utils
     Friend Shared Function ToHtmlTextBox(txt As String) As String
         Return ToHtml(txt)
     End Function
+
+    ''' <summary>
+    ''' A report image copied from a bitmap through its GDI handle, as the AN27 pautas show their
+    ''' logo. The bitmap is disposed and the handle freed; Mono's gdi32 has no DeleteObject, so
+    ''' there the handle is left to Mono.
+    ''' </summary>
+    Friend Shared Function ImagemDeBitmap(bitmap As System.Drawing.Bitmap) As System.Drawing.Image
+        Using bitmap
+            Dim handle = bitmap.GetHbitmap()
+            Try
+                Return System.Drawing.Image.FromHbitmap(handle)
+            Finally
+                If Environment.OSVersion.Platform = PlatformID.Win32NT Then DeleteObject(handle)
+            End Try
+        End Using
+    End Function
+
+    <System.Runtime.InteropServices.DllImport("gdi32.dll")>
+    Private Shared Function DeleteObject(hObject As IntPtr) As Boolean
+    End Function
 End Class
 End Namespace
