@@ -79,7 +79,7 @@ Namespace Relatorios.Alunos
             ' also matches 5. Blank headings are skipped. A heading with no "." or with a
             ' non-numeric piece there makes this line throw.
             Dim txtDia = GetTxtsDias.Find(Function(txtDia1) txtDia1 IsNot Nothing AndAlso Not String.IsNullOrWhiteSpace(txtDia1.Value) AndAlso txtDia1.Value.Split(".")(1) = dia)
-            If txtDia Is Nothing OrElse String.IsNullOrWhiteSpace(txtDia.Value) Then Return "" 'se não tem valor, não funciona.
+            If txtDia Is Nothing Then Return "" 'se não tem valor, não funciona.
             ' ToString uses the current culture, so 2.5 may show as "2,5".
             Return valor.ToString()
 
