@@ -352,7 +352,7 @@ Public Class RulesTests
         rel.AddSource({New CEF002.Formula With {.NomeAluno = "«ana»"}, New CEF002.Formula With {.NomeAluno = "«rui»"}})
         rel.SetToReport()
         Dim texto = TextRendering.Render(rel)
-        Assert.Equal(2, (texto.Length - texto.Replace("Escola Básica de Teste", "").Length) \ "Escola Básica de Teste".Length)
+        Assert.Equal(2, Text.RegularExpressions.Regex.Matches(texto, "Escola Básica de Teste").Count)
     End Sub
 
     ' Every text of the enrolment form prints, once: EBBM00 through SetFormula (which joins the phone
