@@ -106,6 +106,7 @@ Partial Public Class P078b
         _source.NotaFinalCurso = dados.NotaFinalCurso
         _source.NotaPAP = dados.NotaPAP
         _source.NotaMCDDecLei139 = dados.NotaMCDDecLei139
+        _source.NotaFinalCursoDecLei139 = dados.NotaFinalCursoDecLei139
         _source.DataMatricula = dados.DataMatricula
         _source.DataRenovacaoMatr1 = dados.DataRenovacaoMatr1
         _source.DataRenovacaoMatr2 = dados.DataRenovacaoMatr2

@@ -46,6 +46,12 @@ Public Class ReportFunctionsTests
     End Sub
 
     <Fact>
+    Public Sub P078b_keeps_the_final_course_grade_under_the_decree_law()
+        Dim rpt As New P078b(New P078b.Construtor() With {.NotaFinalCursoDecLei139 = "15"}, False)
+        Assert.True(rpt.Source.MostraSemEducFisica)
+    End Sub
+
+    <Fact>
     Public Sub P108_puts_the_enquadramento_line_third_in_the_guardian_table()
         Dim rpt As New P108(New P108.Construtor() With {.NomeMod = "P108"})
         Dim form As New P108.Formula() With {.NomeEE = "Maria", .ParentescoEE = "Mãe", .ResidenciaEE = "Rua A", .EnquadramentoEE = "Pai/Mãe", .MostraEnquadramento = True}
