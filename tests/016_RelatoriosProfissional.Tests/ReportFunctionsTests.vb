@@ -46,6 +46,18 @@ Public Class ReportFunctionsTests
     End Sub
 
     <Fact>
+    Public Sub P110_2022_has_a_body_column_under_each_header_column()
+        Dim rpt As New P110_2022(New P110_2022.Construtor(), True)
+        Dim folhas = 0
+        Dim nivel = rpt.Table2.ColumnGroups.ToList()
+        Do While nivel.Count > 0
+            folhas += nivel.Where(Function(g) g.ChildGroups.Count = 0).Count()
+            nivel = nivel.SelectMany(Function(g) g.ChildGroups).ToList()
+        Loop
+        Assert.Equal(folhas, rpt.Table2.Body.Columns.Count)
+    End Sub
+
+    <Fact>
     Public Sub P078b_keeps_the_final_course_grade_under_the_decree_law()
         Dim rpt As New P078b(New P078b.Construtor() With {.NotaFinalCursoDecLei139 = "15"}, False)
         Assert.True(rpt.Source.MostraSemEducFisica)
