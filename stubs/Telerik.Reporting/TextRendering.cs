@@ -5,7 +5,8 @@
 // inside text are resolved against the data
 // (the detail section once per row; a field the data lacks prints empty; a table or graph in a group's header or footer
 // bound to "= ReportItem.DataObject" takes the rows of that group instance); any other expression is printed as written. Bindings with a
-// plain Fields path are applied, and ItemDataBinding/ItemDataBound are raised for text items.
+// plain Fields path are applied, and ItemDataBinding/ItemDataBound are raised for text items (ItemDataBinding also
+// for the report itself, as its rendering begins).
 // It is not a renderer: no layout, no pages, no PDF.
 using System;
 using System.Collections;
@@ -33,6 +34,7 @@ namespace Telerik.Reporting
 
         private static void RenderReport(Report report, StringBuilder sb, string indent)
         {
+            report.OnItemDataBinding(report);
             if (report.DataSource == null) report.OnNeedDataSource(report);
             var rows = Rows(report.DataSource, null);
             var sections = report.Items.OfType<ReportSectionBase>().ToList();
