@@ -60,8 +60,16 @@ Partial Public Class P110_2022
         txtTituloRelatorio.Value = titulo
 
         ' Stored last, after the title is built from the same argument; this value is what
-        ' GetValor and MostrarFaltas return.
+        ' GetValor and MostrarFaltas return. The report keeps its own copy and puts it back when it
+        ' is rendered.
         _mostraFaltas = mostraFaltas
+        mostraFaltasDoRelatorio = mostraFaltas
+    End Sub
+
+    Private mostraFaltasDoRelatorio As Boolean
+
+    Private Sub P110_2022_ItemDataBinding(sender As Object, e As EventArgs) Handles Me.ItemDataBinding
+        _mostraFaltas = mostraFaltasDoRelatorio
     End Sub
 
     ''' <summary>
@@ -69,8 +77,8 @@ Partial Public Class P110_2022
     ''' so a hidden sheet prints blank cells instead of counts.
     ''' </summary>
     Public Shared Function GetValor(falta As String) As String
-        ' The flag is Shared, so every instance of this report reads the value set by the most
-        ' recently constructed one, not its own constructor argument.
+        ' The flag is set again from each report as its rendering begins, on the thread that
+        ' renders it, so a report reads its own constructor argument.
         If _mostraFaltas Then
             Return falta
         End If
@@ -81,7 +89,7 @@ Partial Public Class P110_2022
         Return _mostraFaltas
     End Function
 
-    Private Shared _mostraFaltas As Boolean
+    <ThreadStatic> Private Shared _mostraFaltas As Boolean
 
     Public Sub AddRow(item As Formula)
         Source.Add(item)

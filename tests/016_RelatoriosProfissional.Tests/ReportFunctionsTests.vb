@@ -41,8 +41,11 @@ Public Class ReportFunctionsTests
     Public Sub P110_2022_hides_absences_when_asked()
         Dim rpt As New P110_2022(New P110_2022.Construtor(), False)
         Assert.Equal("", P110_2022.GetValor("4"))
-        rpt = New P110_2022(New P110_2022.Construtor(), True)
+        Dim comFaltas As New P110_2022(New P110_2022.Construtor(), True)
         Assert.Equal("4", P110_2022.GetValor("4"))
+        ' The first report, rendered after the second was built, keeps its own setting.
+        Telerik.Reporting.TextRendering.Render(rpt)
+        Assert.Equal("", P110_2022.GetValor("4"))
     End Sub
 
     <Fact>
