@@ -6,8 +6,8 @@ Partial Public Class P110_2022_UFCD
 
     ''' <summary>
     ''' Returns the absence value unchanged when absences are shown, otherwise an empty string, so
-    ''' the absence cells print blank. The flag is Shared, so it reflects the most recently
-    ''' constructed report, not this instance.
+    ''' the absence cells print blank. The flag is set again from each report as its rendering
+    ''' begins, on the thread that renders it, so it reflects the report being rendered.
     ''' </summary>
     Public Shared Function GetValor(falta As String) As String
         If (MostraFaltas) Then
@@ -19,7 +19,7 @@ Partial Public Class P110_2022_UFCD
 
     ''' <summary>
     ''' Shared like GetValor, so it is callable without a report instance and reads the same
-    ''' process-wide flag.
+    ''' flag.
     ''' </summary>
     Public Shared Function MostrarFaltas() As Boolean
         Return MostraFaltas
@@ -42,8 +42,8 @@ Partial Public Class P110_2022_UFCD
 
 
     ''' <summary>
-    ''' exibirFaltas picks the title and sets the Shared absence flag, which affects every instance
-    ''' of this report.
+    ''' exibirFaltas picks the title and sets the absence flag, which the report puts back as its
+    ''' rendering begins.
     ''' </summary>
     Public Sub New(dados As Construtor, exibirFaltas As Boolean)
         InitializeComponent()
@@ -75,9 +75,16 @@ Partial Public Class P110_2022_UFCD
 
         txtTituloRelatorio.Value = tituloRelatorio
 
-        ' This is set last, after the title. Any report built afterwards overwrites it for all
-        ' instances.
+        ' This is set last, after the title. A report built afterwards overwrites it, so the
+        ' report keeps its own copy and puts it back when it is rendered.
         MostraFaltas = exibirFaltas
+        mostraFaltasDoRelatorio = exibirFaltas
+    End Sub
+
+    Private mostraFaltasDoRelatorio As Boolean
+
+    Private Sub P110_2022_UFCD_ItemDataBinding(sender As Object, e As EventArgs) Handles Me.ItemDataBinding
+        MostraFaltas = mostraFaltasDoRelatorio
     End Sub
 
     Public Sub AddRow(item As Formula)

@@ -69,9 +69,8 @@ Partial Public Class P110_2022_UFCD
     Friend WithEvents TextBox55 As Telerik.Reporting.TextBox
 
     ''' <summary>
-    ''' Because this flag is Shared, one value is seen by every instance of this report in the same
-    ''' AppDomain, including reports rendered at the same time; it starts as False until something
-    ''' sets it.
+    ''' One value per thread, set by the constructor and again by each report as its rendering
+    ''' begins; it starts as False until something sets it.
     ''' </summary>
-    Private Shared MostraFaltas As Boolean
+    <ThreadStatic> Private Shared MostraFaltas As Boolean
 End Class

@@ -46,6 +46,10 @@ Public Class ReportFunctionsTests
         ' The first report, rendered after the second was built, keeps its own setting.
         Telerik.Reporting.TextRendering.Render(rpt)
         Assert.Equal("", P110_2022.GetValor("4"))
+        Dim ufcd As New P110_2022_UFCD(New P110_2022_UFCD.Construtor(), False)
+        Dim ufcdComFaltas As New P110_2022_UFCD(New P110_2022_UFCD.Construtor(), True)
+        Telerik.Reporting.TextRendering.Render(ufcd)
+        Assert.Equal("", P110_2022_UFCD.GetValor("4"))
     End Sub
 
     <Fact>
