@@ -304,7 +304,7 @@ Partial Class P71
 
         Public ReadOnly Property T_FJ() As Integer
             Get
-                Return ListaDados.Sum(Function(x) x.FT_1 + x.FT_2 + x.FT_3 + x.FT_4 + x.FT_5 + x.FT_6 + x.FT_7 + x.FT_8 + x.FT_9 + x.FT_10 + x.FT_11 + x.FT_12 + x.FT_13 + x.FT_14 + x.FT_15 + x.FT_16 + x.FT_17 + x.FT_18 + x.FT_19 + x.FT_20 + x.FT_21 + x.FT_22 + x.FT_23 + x.FT_24 + x.FT_25 + x.FT_26 + x.FT_27 + x.FT_28 + x.FT_29 + x.FT_30)
+                Return ListaDados.Sum(Function(x) x.FJ_1 + x.FJ_2 + x.FJ_3 + x.FJ_4 + x.FJ_5 + x.FJ_6 + x.FJ_7 + x.FJ_8 + x.FJ_9 + x.FJ_10 + x.FJ_11 + x.FJ_12 + x.FJ_13 + x.FJ_14 + x.FJ_15 + x.FJ_16 + x.FJ_17 + x.FJ_18 + x.FJ_19 + x.FJ_20 + x.FJ_21 + x.FJ_22 + x.FJ_23 + x.FJ_24 + x.FJ_25 + x.FJ_26 + x.FJ_27 + x.FJ_28 + x.FJ_29 + x.FJ_30)
             End Get
         End Property
 

@@ -71,6 +71,14 @@ Public Class ReportFunctionsTests
     End Sub
 
     <Fact>
+    Public Sub P71_totals_justified_and_unjustified_absences_apart()
+        Dim form As New P71.Formula()
+        form.ListaDados.Add(New P71.Formula.Dados() With {.FJ_1 = 2, .FI_1 = 3, .FT_1 = 5, .FJ_30 = 1, .FT_30 = 1})
+        Assert.Equal(3, form.T_FJ)
+        Assert.Equal(6, form.T_FT)
+    End Sub
+
+    <Fact>
     Public Sub P108_puts_the_enquadramento_line_third_in_the_guardian_table()
         Dim rpt As New P108(New P108.Construtor() With {.NomeMod = "P108"})
         Dim form As New P108.Formula() With {.NomeEE = "Maria", .ParentescoEE = "Mãe", .ResidenciaEE = "Rua A", .EnquadramentoEE = "Pai/Mãe", .MostraEnquadramento = True}
