@@ -11,6 +11,7 @@ Public Class JShowDash
 
     Public Sub New(ByVal user As String, ByVal gestorPreferencias As IPreferences, ByVal ParamsBD As ParametrosLigacaoBD, ByVal AnoEconomico As Integer, ByVal Mes As Integer)
         InitializeComponent()
+        Me.d = PaContent
         Me.userName = user
         Me.gestorPreferencias = gestorPreferencias
         Me.ParamsBD = ParamsBD
