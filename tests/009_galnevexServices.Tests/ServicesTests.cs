@@ -39,7 +39,10 @@ public class AESEncryptionTests
         Assert.Throws<ArgumentNullException>(() => new AESEncryption(""));
         Assert.ThrowsAny<Exception>(() => new AESEncryption("curta").Encrypt("x"));
         Assert.Throws<ArgumentNullException>(() => new AESEncryption(Key).Encrypt(""));
-        Assert.ThrowsAny<Exception>(() => new AESEncryption("fedcba9876543210fedcba9876543210").Decrypt(new AESEncryption(Key).Encrypt("segredo")));
+        // The IV is random, so now and then a wrong key still meets valid padding: it must never give the text back.
+        string lido = null;
+        try { lido = new AESEncryption("fedcba9876543210fedcba9876543210").Decrypt(new AESEncryption(Key).Encrypt("segredo")); } catch (Exception) { }
+        Assert.NotEqual("segredo", lido);
     }
 }
 
