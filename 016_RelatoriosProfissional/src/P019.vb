@@ -7,10 +7,10 @@ Partial Public Class P019
 
     ''' <summary>
     ''' These are Shared because GetWatermark is Shared and is called from the watermark expression.
-    ''' The values from the most recently constructed P019 apply to every instance.
+    ''' One value per thread: each report puts its own values back as its rendering begins.
     ''' </summary>
-    Private Shared MediaCursoDL139 As Boolean
-    Private Shared SemOpcoes As Boolean
+    <ThreadStatic> Private Shared MediaCursoDL139 As Boolean
+    <ThreadStatic> Private Shared SemOpcoes As Boolean
 
     Public Class Construtor
 
@@ -81,6 +81,8 @@ Partial Public Class P019
         ' starts.
         MediaCursoDL139 = dados.MediaCursoDL139
         SemOpcoes = dados.SemOpcoes
+        mediaCursoDL139DoRelatorio = dados.MediaCursoDL139
+        semOpcoesDoRelatorio = dados.SemOpcoes
 
 
         ' SemOpcoes takes precedence over MediaCursoDL139. Otherwise MediaCursoDL139 chooses the
@@ -104,6 +106,14 @@ Partial Public Class P019
 
         Relatorio2.DataSource = SourceSubReport
 
+    End Sub
+
+    Private mediaCursoDL139DoRelatorio As Boolean
+    Private semOpcoesDoRelatorio As Boolean
+
+    Private Sub P019_ItemDataBinding(sender As Object, e As EventArgs) Handles Me.ItemDataBinding
+        MediaCursoDL139 = mediaCursoDL139DoRelatorio
+        SemOpcoes = semOpcoesDoRelatorio
     End Sub
 
     Public Sub AddRowSub(ByVal item As _SubP019.Formula)
