@@ -486,4 +486,16 @@ Public Class RulesTests
         Assert.Contains("«CFD6»", texto)
         Assert.Equal(mostra, texto.Contains("«P7»"))
     End Sub
+
+    ' A stored text of the EB008 form that begins with the expression sign prints as it is, not
+    ' evaluated.
+    <Theory>
+    <InlineData(GetType(EB008.Relatorio))>
+    Public Sub EB008PrintsAStoredTextThatBeginsWithTheExpressionSignAsItIs(tipo As Type)
+        Dim relatorio = DirectCast(Activator.CreateInstance(tipo), IRelatoriosEB008)
+        relatorio.SetConstrutor(New EB008.Construtor With {.Nome = "=Fields.NIF", .NIF = "«nif»"})
+        Dim texto = TextRendering.Render(DirectCast(relatorio, Report))
+        Assert.Contains("=Fields.NIF", texto)
+        Assert.Equal(1, Text.RegularExpressions.Regex.Matches(texto, "«nif»").Count)
+    End Sub
 End Class

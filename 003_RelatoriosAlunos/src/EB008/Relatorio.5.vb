@@ -13,166 +13,166 @@ Partial Public Class Relatorio
     End Sub
 
     ''' <summary>
-    ''' dados must not be Nothing, because the first line already reads a property from it and would
-    ''' throw a NullReferenceException. Calling this again overwrites every box assigned here with
+    ''' dados must not be Nothing, because IDRelatorio is read from it below and would throw a
+    ''' NullReferenceException. Calling this again overwrites every box assigned here with
     ''' the new object's values.
     ''' </summary>
     Public Sub SetConstrutor(dados As Construtor) Implements IRelatoriosEB008.SetConstrutor
-        ' Telerik reads a TextBox Value that begins with "=" as an expression. Data starting with
-        ' that sign is evaluated instead of printed as text.
-        txtCC.Value = dados.CC
-        txtDataNascimento.Value = dados.DataNascimento
-        txtNomeEE.Value = dados.NomeEE
-        txtNome.Value = dados.Nome
-        txtNomeMae.Value = dados.NomeMae
-        txtNomePai.Value = dados.NomePai
-        txtNacionalidade.Value = dados.Nacionalidade
-        txtNacionalidadeEE.Value = dados.NacionalidadeEE
-        txtNacionalidadeMae.Value = dados.NacionalidadeMae
-        txtNaturalidadePai.Value = dados.NaturalidadePai
-        txtNacionalidadePai.Value = dados.NacionalidadePai
-        txtNaturalidade.Value = dados.Naturalidade
-        txtNaturalidadeMae.Value = dados.NaturalidadeMae
-        txtNaturalidadeEE.Value = dados.NaturalidadeEE
+        ' Telerik reads a TextBox Value that begins with "=" as an expression, so each box is bound
+        ' to its field of dados instead of given the text: data starting with that sign is printed.
+        txtCC.Value = "= Fields.CC"
+        txtDataNascimento.Value = "= Fields.DataNascimento"
+        txtNomeEE.Value = "= Fields.NomeEE"
+        txtNome.Value = "= Fields.Nome"
+        txtNomeMae.Value = "= Fields.NomeMae"
+        txtNomePai.Value = "= Fields.NomePai"
+        txtNacionalidade.Value = "= Fields.Nacionalidade"
+        txtNacionalidadeEE.Value = "= Fields.NacionalidadeEE"
+        txtNacionalidadeMae.Value = "= Fields.NacionalidadeMae"
+        txtNaturalidadePai.Value = "= Fields.NaturalidadePai"
+        txtNacionalidadePai.Value = "= Fields.NacionalidadePai"
+        txtNaturalidade.Value = "= Fields.Naturalidade"
+        txtNaturalidadeMae.Value = "= Fields.NaturalidadeMae"
+        txtNaturalidadeEE.Value = "= Fields.NaturalidadeEE"
 
         ' Each status and level in this method fills three boxes, one each for Pai, Mae and EE.
         ' When adding a row, set all three, or that row stays blank in the missing column.
-        txtReformadoEE.Value = dados.ReformadoEE
-        txtReformadoMae.Value = dados.ReformadoMae
-        txtReformadoPai.Value = dados.ReformadoPai
+        txtReformadoEE.Value = "= Fields.ReformadoEE"
+        txtReformadoMae.Value = "= Fields.ReformadoMae"
+        txtReformadoPai.Value = "= Fields.ReformadoPai"
 
         ' The education levels are split between this block and the TerceiroCiclo, Dout and Bachar
         ' groups further down. The order of assignment does not matter here, because each line
         ' writes a different box.
-        txtPrimeiroCicloEE.Value = dados.PrimeiroCicloEE
-        txtPrimeiroCicloMae.Value = dados.PrimeiroCicloMae
-        txtPrimeiroCicloPai.Value = dados.PrimeiroCicloPai
-        txtSecEE.Value = dados.SecEE
-        txtSecMae.Value = dados.SecMae
-        txtSecPai.Value = dados.SecPai
-        txtSegundoCicloEE.Value = dados.SegundoCicloEE
-        txtSegundoCicloMae.Value = dados.SegundoCicloMae
-        txtSegundoCicloPai.Value = dados.SegundoCicloPai
-        txtSemHabEE.Value = dados.SemHabEE
-        txtSemHabMae.Value = dados.SemHabMae
-        txtSemHabPai.Value = dados.SemHabPai
-        txtLicencEE.Value = dados.LicenEE
-        txtLicencMae.Value = dados.LicenMae
-        txtLicencPai.Value = dados.LicenPai
-        txtPosGradEE.Value = dados.PosGradEE
-        txtPosGradMae.Value = dados.PosGradMae
-        txtPosGradPai.Value = dados.PosGradPai
-        txtMestrEE.Value = dados.MestrEE
-        txtMestrMae.Value = dados.MestrMae
-        txtMestrPai.Value = dados.MestrPai
+        txtPrimeiroCicloEE.Value = "= Fields.PrimeiroCicloEE"
+        txtPrimeiroCicloMae.Value = "= Fields.PrimeiroCicloMae"
+        txtPrimeiroCicloPai.Value = "= Fields.PrimeiroCicloPai"
+        txtSecEE.Value = "= Fields.SecEE"
+        txtSecMae.Value = "= Fields.SecMae"
+        txtSecPai.Value = "= Fields.SecPai"
+        txtSegundoCicloEE.Value = "= Fields.SegundoCicloEE"
+        txtSegundoCicloMae.Value = "= Fields.SegundoCicloMae"
+        txtSegundoCicloPai.Value = "= Fields.SegundoCicloPai"
+        txtSemHabEE.Value = "= Fields.SemHabEE"
+        txtSemHabMae.Value = "= Fields.SemHabMae"
+        txtSemHabPai.Value = "= Fields.SemHabPai"
+        txtLicencEE.Value = "= Fields.LicenEE"
+        txtLicencMae.Value = "= Fields.LicenMae"
+        txtLicencPai.Value = "= Fields.LicenPai"
+        txtPosGradEE.Value = "= Fields.PosGradEE"
+        txtPosGradMae.Value = "= Fields.PosGradMae"
+        txtPosGradPai.Value = "= Fields.PosGradPai"
+        txtMestrEE.Value = "= Fields.MestrEE"
+        txtMestrMae.Value = "= Fields.MestrMae"
+        txtMestrPai.Value = "= Fields.MestrPai"
 
-        txtCodigoPostal.Value = dados.CodigoPostal
-        txtResidencia.Value = dados.Residencia
-        txtMorada_Concelho.Value = dados.Morada_Concelho
-        txtMorada_Distrito.Value = dados.Morada_Distrito
+        txtCodigoPostal.Value = "= Fields.CodigoPostal"
+        txtResidencia.Value = "= Fields.Residencia"
+        txtMorada_Concelho.Value = "= Fields.Morada_Concelho"
+        txtMorada_Distrito.Value = "= Fields.Morada_Distrito"
         ' The box name has the Morada_ prefix, but the source property is plain Freguesia, unlike
         ' the district and municipality lines above it.
-        txtMorada_Freguesia.Value = dados.Freguesia
+        txtMorada_Freguesia.Value = "= Fields.Freguesia"
 
 
-        txtProfissaoEE.Value = dados.ProfissaoEE
-        txtProfissaoMae.Value = dados.ProfissaoMae
-        txtProfissaoPai.Value = dados.ProfissaoPai
+        txtProfissaoEE.Value = "= Fields.ProfissaoEE"
+        txtProfissaoMae.Value = "= Fields.ProfissaoMae"
+        txtProfissaoPai.Value = "= Fields.ProfissaoPai"
 
-        txtTelefoneEE.Value = dados.TelefoneEE
-        txtTelfMae.Value = dados.TelefoneMae
-        txtTelfPai.Value = dados.TelefonePai
+        txtTelefoneEE.Value = "= Fields.TelefoneEE"
+        txtTelfMae.Value = "= Fields.TelefoneMae"
+        txtTelfPai.Value = "= Fields.TelefonePai"
 
-        txtOutraEE.Value = dados.OutraEE
-        txtOutraHabEE.Value = dados.OutraHabEE
-        txtOutraHabPai.Value = dados.OutraHabPai
-        txtOutrHabMae.Value = dados.OutraHabMae
-        txtOutraMae.Value = dados.OutraMae
-        txtOutraPai.Value = dados.OutraPai
+        txtOutraEE.Value = "= Fields.OutraEE"
+        txtOutraHabEE.Value = "= Fields.OutraHabEE"
+        txtOutraHabPai.Value = "= Fields.OutraHabPai"
+        txtOutrHabMae.Value = "= Fields.OutraHabMae"
+        txtOutraMae.Value = "= Fields.OutraMae"
+        txtOutraPai.Value = "= Fields.OutraPai"
 
         ' The Outros boxes take the unsuffixed Telemovel, Telefone and EMAIL properties, not the
         ' Pai, Mae or EE ones.
-        txtOutrosTelemovel.Value = dados.Telemovel
-        txtOutrosTelf.Value = dados.Telefone
-        txtOutrosEmail.Value = dados.EMAIL
+        txtOutrosTelemovel.Value = "= Fields.Telemovel"
+        txtOutrosTelf.Value = "= Fields.Telefone"
+        txtOutrosEmail.Value = "= Fields.EMAIL"
 
-        txtEmailEE.Value = dados.EmailEE
-        txtEmailMae.Value = dados.EmailMae
-        txtEmailPai.Value = dados.EmailPai
+        txtEmailEE.Value = "= Fields.EmailEE"
+        txtEmailMae.Value = "= Fields.EmailMae"
+        txtEmailPai.Value = "= Fields.EmailPai"
 
         ' txtTemPC takes TCEC. Its companion txtTemNet is set further down from TIEC, so both
         ' names must be kept in step with Construtor.
-        txtTemPC.Value = dados.TCEC
+        txtTemPC.Value = "= Fields.TCEC"
 
 
-        txtTerceiroCicloEE.Value = dados.TerceiroCicloEE
-        txtTerceiroCicloMae.Value = dados.TerceiroCicloMae
-        txtTerceiroCicloPai.Value = dados.TerceiroCicloPai
+        txtTerceiroCicloEE.Value = "= Fields.TerceiroCicloEE"
+        txtTerceiroCicloMae.Value = "= Fields.TerceiroCicloMae"
+        txtTerceiroCicloPai.Value = "= Fields.TerceiroCicloPai"
 
 
-        txtTrabContaOutremEE.Value = dados.TrabContaOutremEE
-        txtTrabContaOutremMae.Value = dados.TrabContaOutremMae
-        txtTrabContaOutremPai.Value = dados.TrabContaOutremPai
+        txtTrabContaOutremEE.Value = "= Fields.TrabContaOutremEE"
+        txtTrabContaOutremMae.Value = "= Fields.TrabContaOutremMae"
+        txtTrabContaOutremPai.Value = "= Fields.TrabContaOutremPai"
 
-        txtTrabContaPropriaEmpEE.Value = dados.TrabContaPropriaEmpregadorEE
-        txtTrabContaPropriaEmpPai.Value = dados.TrabContaPropriaEmpregadorPai
-        txtTrabContaPropriaEmprMae.Value = dados.TrabContaPropriaEmpregadorMae
+        txtTrabContaPropriaEmpEE.Value = "= Fields.TrabContaPropriaEmpregadorEE"
+        txtTrabContaPropriaEmpPai.Value = "= Fields.TrabContaPropriaEmpregadorPai"
+        txtTrabContaPropriaEmprMae.Value = "= Fields.TrabContaPropriaEmpregadorMae"
 
-        txtTrabContaPropriaIsoladaEE.Value = dados.TrabContaPropriaIsoladoEE
-        txtTrabContaPropriaIsoladoMae.Value = dados.TrabContaPropriaIsoladoMae
-        txtTrabContaPropriaIsoladoPai.Value = dados.TrabContaPropriaIsoladoPai
+        txtTrabContaPropriaIsoladaEE.Value = "= Fields.TrabContaPropriaIsoladoEE"
+        txtTrabContaPropriaIsoladoMae.Value = "= Fields.TrabContaPropriaIsoladoMae"
+        txtTrabContaPropriaIsoladoPai.Value = "= Fields.TrabContaPropriaIsoladoPai"
 
-        txtDoutEE.Value = dados.DoutEE
-        txtDoutMae.Value = dados.DoutMae
-        txtDoutPai.Value = dados.DoutPai
+        txtDoutEE.Value = "= Fields.DoutEE"
+        txtDoutMae.Value = "= Fields.DoutMae"
+        txtDoutPai.Value = "= Fields.DoutPai"
 
-        txtDesempEE.Value = dados.DesemprEE
-        txtDesempMae.Value = dados.DesemprMae
-        txtDesempPai.Value = dados.DesemprPai
+        txtDesempEE.Value = "= Fields.DesemprEE"
+        txtDesempMae.Value = "= Fields.DesemprMae"
+        txtDesempPai.Value = "= Fields.DesemprPai"
 
-        txtDomesticaMae.Value = dados.DomesticoMae
-        txtDomesticoEE.Value = dados.DomesticoEE
-        txtDomesticoPai.Value = dados.DomesticoPai
+        txtDomesticaMae.Value = "= Fields.DomesticoMae"
+        txtDomesticoEE.Value = "= Fields.DomesticoEE"
+        txtDomesticoPai.Value = "= Fields.DomesticoPai"
 
 
-        txtBacharEE.Value = dados.BacharEE
-        txtBacharMae.Value = dados.BacharMae
-        txtBacharPai.Value = dados.BacharPai
+        txtBacharEE.Value = "= Fields.BacharEE"
+        txtBacharMae.Value = "= Fields.BacharMae"
+        txtBacharPai.Value = "= Fields.BacharPai"
 
-        txtSistemaSaude.Value = dados.SistemaSaude
-        txtNumBeneficiario.Value = dados.NumBeneficiario
-        txtNumCGA.Value = dados.NumCGA
+        txtSistemaSaude.Value = "= Fields.SistemaSaude"
+        txtNumBeneficiario.Value = "= Fields.NumBeneficiario"
+        txtNumCGA.Value = "= Fields.NumCGA"
 
-        txtValidade.Value = dados.ArquivoIdentificacao
-        txtNIF.Value = dados.NIF
-        txtNIFEE.Value = dados.NIFEE
-        txtNIFMae.Value = dados.NIFMae
-        txtNIFPai.Value = dados.NIFPai
+        txtValidade.Value = "= Fields.ArquivoIdentificacao"
+        txtNIF.Value = "= Fields.NIF"
+        txtNIFEE.Value = "= Fields.NIFEE"
+        txtNIFMae.Value = "= Fields.NIFMae"
+        txtNIFPai.Value = "= Fields.NIFPai"
 
-        txtNumProcesso.Value = dados.NumProcesso
-        txtNumSS.Value = dados.NumSS
+        txtNumProcesso.Value = "= Fields.NumProcesso"
+        txtNumSS.Value = "= Fields.NumSS"
 
-        txtEstudantEE.Value = dados.EstudanEE
-        txtEstudantMae.Value = dados.EstudanMae
-        txtEstudantPai.Value = dados.EstudanPai
+        txtEstudantEE.Value = "= Fields.EstudanEE"
+        txtEstudantMae.Value = "= Fields.EstudanMae"
+        txtEstudantPai.Value = "= Fields.EstudanPai"
 
-        txtEscola.Value = dados.Escola
+        txtEscola.Value = "= Fields.Escola"
 
         ' Residence and postal code are filled for Mae, Pai and EE, but an employer box is filled
         ' only for Mae and Pai.
-        txtCodPostalMae.Value = dados.CodPostalMae
-        txtCodPostalPai.Value = dados.CodPostalPai
-        txtResidenciaMae.Value = dados.ResidenciaMae
-        txtResidenciaPai.Value = dados.ResidenciaPai
-        txtObs.Value = dados.Obs
-        txtSexo.Value = dados.Sexo
-        txtEntEmpPai.Value = dados.EntidadeEmpregadoraPai
-        txtEntEmpMAe.Value = dados.EntidadeEmpregadoraMae
-        txtTemNet.Value = dados.TIEC
-        txtValidade.Value = dados.Validade
-        txtGrauParentesco.Value = dados.GrauParentescoEE
-        txtResidenciaEE.Value = dados.ResidenciaEE
-        txtCodigoPostalEE.Value = dados.CodPostalEE
+        txtCodPostalMae.Value = "= Fields.CodPostalMae"
+        txtCodPostalPai.Value = "= Fields.CodPostalPai"
+        txtResidenciaMae.Value = "= Fields.ResidenciaMae"
+        txtResidenciaPai.Value = "= Fields.ResidenciaPai"
+        txtObs.Value = "= Fields.Obs"
+        txtSexo.Value = "= Fields.Sexo"
+        txtEntEmpPai.Value = "= Fields.EntidadeEmpregadoraPai"
+        txtEntEmpMAe.Value = "= Fields.EntidadeEmpregadoraMae"
+        txtTemNet.Value = "= Fields.TIEC"
+        txtValidade.Value = "= Fields.Validade"
+        txtGrauParentesco.Value = "= Fields.GrauParentescoEE"
+        txtResidenciaEE.Value = "= Fields.ResidenciaEE"
+        txtCodigoPostalEE.Value = "= Fields.CodPostalEE"
         txtIDRelatorio.Value = dados.IDRelatorio
         ' Set after every box has its value, so this is the last step. Field expressions in the
         ' report definition resolve against the properties of dados. Those expressions are
