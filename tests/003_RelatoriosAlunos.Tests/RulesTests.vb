@@ -491,6 +491,7 @@ Public Class RulesTests
     ' evaluated.
     <Theory>
     <InlineData(GetType(EB008.Relatorio))>
+    <InlineData(GetType(EB008GarbeVex.Relatorio))>
     Public Sub EB008PrintsAStoredTextThatBeginsWithTheExpressionSignAsItIs(tipo As Type)
         Dim relatorio = DirectCast(Activator.CreateInstance(tipo), IRelatoriosEB008)
         relatorio.SetConstrutor(New EB008.Construtor With {.Nome = "=Fields.NIF", .NIF = "«nif»"})

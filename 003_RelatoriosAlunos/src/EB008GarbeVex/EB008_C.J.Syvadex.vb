@@ -69,86 +69,86 @@ Partial Public Class Relatorio
     End Sub
 
     ''' <summary>
-    ''' The text boxes get their values directly from dados, one by one. A new field on the sheet
-    ''' needs its own assignment here.
+    ''' The text boxes are bound to their fields of dados, one by one, so a stored text that begins
+    ''' with "=" prints as it is. A new field on the sheet needs its own assignment here.
     ''' </summary>
     Public Sub SetConstrutor(dados As EB008.Construtor) Implements IRelatoriosEB008.SetConstrutor
-        txtCC.Value = dados.CC
-        txtDataNascimento.Value = dados.DataNascimento
-        txtNomeEE.Value = dados.NomeEE
-        txtNome.Value = dados.Nome
-        txtNomeMae.Value = dados.NomeMae
-        txtNomePai.Value = dados.NomePai
-        txtNacionalidade.Value = dados.Nacionalidade
-        txtNaturalidade.Value = dados.Naturalidade
-        txtPrimeiroCicloEE.Value = dados.PrimeiroCicloEE
-        txtPrimeiroCicloMae.Value = dados.PrimeiroCicloMae
-        txtPrimeiroCicloPai.Value = dados.PrimeiroCicloPai
-        txtSecEE.Value = dados.SecEE
-        txtSecMae.Value = dados.SecMae
-        txtSecPai.Value = dados.SecPai
-        txtSegundoCicloEE.Value = dados.SegundoCicloEE
-        txtSegundoCicloMae.Value = dados.SegundoCicloMae
-        txtSegundoCicloPai.Value = dados.SegundoCicloPai
-        txtSemHabEE.Value = dados.SemHabEE
-        txtSemHabMae.Value = dados.SemHabMae
-        txtSemHabPai.Value = dados.SemHabPai
-        txtLicencEE.Value = dados.LicenEE
-        txtLicencMae.Value = dados.LicenMae
-        txtLicencPai.Value = dados.LicenPai
-        txtPosGradEE.Value = dados.PosGradEE
-        txtPosGradMae.Value = dados.PosGradMae
-        txtPosGradPai.Value = dados.PosGradPai
-        txtMestrEE.Value = dados.MestrEE
-        txtMestrMae.Value = dados.MestrMae
-        txtMestrPai.Value = dados.MestrPai
+        txtCC.Value = "= Fields.CC"
+        txtDataNascimento.Value = "= Fields.DataNascimento"
+        txtNomeEE.Value = "= Fields.NomeEE"
+        txtNome.Value = "= Fields.Nome"
+        txtNomeMae.Value = "= Fields.NomeMae"
+        txtNomePai.Value = "= Fields.NomePai"
+        txtNacionalidade.Value = "= Fields.Nacionalidade"
+        txtNaturalidade.Value = "= Fields.Naturalidade"
+        txtPrimeiroCicloEE.Value = "= Fields.PrimeiroCicloEE"
+        txtPrimeiroCicloMae.Value = "= Fields.PrimeiroCicloMae"
+        txtPrimeiroCicloPai.Value = "= Fields.PrimeiroCicloPai"
+        txtSecEE.Value = "= Fields.SecEE"
+        txtSecMae.Value = "= Fields.SecMae"
+        txtSecPai.Value = "= Fields.SecPai"
+        txtSegundoCicloEE.Value = "= Fields.SegundoCicloEE"
+        txtSegundoCicloMae.Value = "= Fields.SegundoCicloMae"
+        txtSegundoCicloPai.Value = "= Fields.SegundoCicloPai"
+        txtSemHabEE.Value = "= Fields.SemHabEE"
+        txtSemHabMae.Value = "= Fields.SemHabMae"
+        txtSemHabPai.Value = "= Fields.SemHabPai"
+        txtLicencEE.Value = "= Fields.LicenEE"
+        txtLicencMae.Value = "= Fields.LicenMae"
+        txtLicencPai.Value = "= Fields.LicenPai"
+        txtPosGradEE.Value = "= Fields.PosGradEE"
+        txtPosGradMae.Value = "= Fields.PosGradMae"
+        txtPosGradPai.Value = "= Fields.PosGradPai"
+        txtMestrEE.Value = "= Fields.MestrEE"
+        txtMestrMae.Value = "= Fields.MestrMae"
+        txtMestrPai.Value = "= Fields.MestrPai"
 
-        txtCodigoPostal.Value = dados.CodigoPostal
-        txtResidencia.Value = dados.Residencia
-        txtMorada_Concelho.Value = dados.Morada_Concelho
-        txtMorada_Distrito.Value = dados.Morada_Distrito
-        txtMorada_Freguesia.Value = dados.Freguesia
-        txtTelefoneEE.Value = dados.TelefoneEE
-        txtTelfMae.Value = dados.TelefoneMae
-        txtTelfPai.Value = dados.TelefonePai
-        txtOutraHabEE.Value = dados.OutraHabEE
-        txtOutraHabPai.Value = dados.OutraHabPai
-        txtOutrHabMae.Value = dados.OutraHabMae
-        txtEmailEE.Value = dados.EmailEE
-        txtEmailMae.Value = dados.EmailMae
-        txtEmailPai.Value = dados.EmailPai
+        txtCodigoPostal.Value = "= Fields.CodigoPostal"
+        txtResidencia.Value = "= Fields.Residencia"
+        txtMorada_Concelho.Value = "= Fields.Morada_Concelho"
+        txtMorada_Distrito.Value = "= Fields.Morada_Distrito"
+        txtMorada_Freguesia.Value = "= Fields.Freguesia"
+        txtTelefoneEE.Value = "= Fields.TelefoneEE"
+        txtTelfMae.Value = "= Fields.TelefoneMae"
+        txtTelfPai.Value = "= Fields.TelefonePai"
+        txtOutraHabEE.Value = "= Fields.OutraHabEE"
+        txtOutraHabPai.Value = "= Fields.OutraHabPai"
+        txtOutrHabMae.Value = "= Fields.OutraHabMae"
+        txtEmailEE.Value = "= Fields.EmailEE"
+        txtEmailMae.Value = "= Fields.EmailMae"
+        txtEmailPai.Value = "= Fields.EmailPai"
 
 
-        txtTerceiroCicloEE.Value = dados.TerceiroCicloEE
-        txtTerceiroCicloMae.Value = dados.TerceiroCicloMae
-        txtTerceiroCicloPai.Value = dados.TerceiroCicloPai
-        txtDoutEE.Value = dados.DoutEE
-        txtDoutMae.Value = dados.DoutMae
-        txtDoutPai.Value = dados.DoutPai
-        txtBacharEE.Value = dados.BacharEE
-        txtBacharMae.Value = dados.BacharMae
-        txtBacharPai.Value = dados.BacharPai
+        txtTerceiroCicloEE.Value = "= Fields.TerceiroCicloEE"
+        txtTerceiroCicloMae.Value = "= Fields.TerceiroCicloMae"
+        txtTerceiroCicloPai.Value = "= Fields.TerceiroCicloPai"
+        txtDoutEE.Value = "= Fields.DoutEE"
+        txtDoutMae.Value = "= Fields.DoutMae"
+        txtDoutPai.Value = "= Fields.DoutPai"
+        txtBacharEE.Value = "= Fields.BacharEE"
+        txtBacharMae.Value = "= Fields.BacharMae"
+        txtBacharPai.Value = "= Fields.BacharPai"
 
-        txtSistemaSaude.Value = dados.SistemaSaude
-        txtNumBeneficiario.Value = dados.NumBeneficiario
-        txtNumCGA.Value = dados.NumCGA
-        txtValidade.Value = dados.ArquivoIdentificacao
-        txtNIF.Value = dados.NIF
-        txtNumSS.Value = dados.NumSS
-        txtEscola.Value = dados.Escola
-        txtCodPostalMae.Value = dados.CodPostalMae
-        txtCodPostalPai.Value = dados.CodPostalPai
-        txtResidenciaMae.Value = dados.ResidenciaMae
-        txtResidenciaPai.Value = dados.ResidenciaPai
-        txtSexo.Value = dados.Sexo
-        txtValidade.Value = dados.Validade
+        txtSistemaSaude.Value = "= Fields.SistemaSaude"
+        txtNumBeneficiario.Value = "= Fields.NumBeneficiario"
+        txtNumCGA.Value = "= Fields.NumCGA"
+        txtValidade.Value = "= Fields.ArquivoIdentificacao"
+        txtNIF.Value = "= Fields.NIF"
+        txtNumSS.Value = "= Fields.NumSS"
+        txtEscola.Value = "= Fields.Escola"
+        txtCodPostalMae.Value = "= Fields.CodPostalMae"
+        txtCodPostalPai.Value = "= Fields.CodPostalPai"
+        txtResidenciaMae.Value = "= Fields.ResidenciaMae"
+        txtResidenciaPai.Value = "= Fields.ResidenciaPai"
+        txtSexo.Value = "= Fields.Sexo"
+        txtValidade.Value = "= Fields.Validade"
 
-        txtGrauParentesco.Value = dados.GrauParentescoEE
-        txtResidenciaEE.Value = dados.ResidenciaEE
-        txtCodigoPostalEE.Value = dados.CodPostalEE
+        txtGrauParentesco.Value = "= Fields.GrauParentescoEE"
+        txtResidenciaEE.Value = "= Fields.ResidenciaEE"
+        txtCodigoPostalEE.Value = "= Fields.CodPostalEE"
 
         txtIDRelatorio.Value = dados.IDRelatorio
-        txtNumProcesso.Value = dados.NumProcesso
+        txtNumProcesso.Value = "= Fields.NumProcesso"
 
         ' If the sibling table has not been filled yet, it gets only the four blank rows. If
         ' PreencheTabelaIrmaos is called later, it replaces the whole list. Either call order
