@@ -492,6 +492,7 @@ Public Class RulesTests
     <Theory>
     <InlineData(GetType(EB008.Relatorio))>
     <InlineData(GetType(EB008GarbeVex.Relatorio))>
+    <InlineData(GetType(EB008SELSATEC.Relatorio))>
     Public Sub EB008PrintsAStoredTextThatBeginsWithTheExpressionSignAsItIs(tipo As Type)
         Dim relatorio = DirectCast(Activator.CreateInstance(tipo), IRelatoriosEB008)
         relatorio.SetConstrutor(New EB008.Construtor With {.Nome = "=Fields.NIF", .NIF = "«nif»"})

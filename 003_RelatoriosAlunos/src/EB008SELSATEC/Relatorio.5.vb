@@ -48,93 +48,93 @@ Partial Public Class Relatorio
     End Sub
 
     ''' <summary>
-    ''' Copies each field of the record into its text box as a fixed value. dados must not be
-    ''' Nothing, because the first line already reads a property from it and would throw
-    ''' NullReferenceException.
+    ''' Binds each text box to its field of the record, so a stored text that begins with "=" prints
+    ''' as it is. dados must not be Nothing, because IDRelatorio is read from it below and would
+    ''' throw NullReferenceException.
     ''' </summary>
     Public Sub SetConstrutor(ByVal dados As Construtor) Implements IRelatoriosEB008.SetConstrutor
-        txtCC.Value = dados.CC
-        txtDataNascimento.Value = dados.DataNascimento
-        txtNomeEE.Value = dados.NomeEE
-        txtNome.Value = dados.Nome
-        txtNomeMae.Value = dados.NomeMae
-        txtNomePai.Value = dados.NomePai
-        txtNacionalidade.Value = dados.Nacionalidade
-        txtNacionalidadeEE.Value = dados.NacionalidadeEE
-        txtNacionalidadeMae.Value = dados.NacionalidadeMae
-        txtNaturalidadePai.Value = dados.NaturalidadePai
-        txtNacionalidadePai.Value = dados.NacionalidadePai
-        txtNaturalidade.Value = dados.Naturalidade
-        txtNaturalidadeMae.Value = dados.NaturalidadeMae
-        txtNaturalidadeEE.Value = dados.NaturalidadeEE
-        txtCodigoPostal.Value = dados.CodigoPostal
-        txtResidencia.Value = dados.Residencia
-        txtMorada_Concelho.Value = dados.Morada_Concelho
-        txtMorada_Distrito.Value = dados.Morada_Distrito
+        txtCC.Value = "= Fields.CC"
+        txtDataNascimento.Value = "= Fields.DataNascimento"
+        txtNomeEE.Value = "= Fields.NomeEE"
+        txtNome.Value = "= Fields.Nome"
+        txtNomeMae.Value = "= Fields.NomeMae"
+        txtNomePai.Value = "= Fields.NomePai"
+        txtNacionalidade.Value = "= Fields.Nacionalidade"
+        txtNacionalidadeEE.Value = "= Fields.NacionalidadeEE"
+        txtNacionalidadeMae.Value = "= Fields.NacionalidadeMae"
+        txtNaturalidadePai.Value = "= Fields.NaturalidadePai"
+        txtNacionalidadePai.Value = "= Fields.NacionalidadePai"
+        txtNaturalidade.Value = "= Fields.Naturalidade"
+        txtNaturalidadeMae.Value = "= Fields.NaturalidadeMae"
+        txtNaturalidadeEE.Value = "= Fields.NaturalidadeEE"
+        txtCodigoPostal.Value = "= Fields.CodigoPostal"
+        txtResidencia.Value = "= Fields.Residencia"
+        txtMorada_Concelho.Value = "= Fields.Morada_Concelho"
+        txtMorada_Distrito.Value = "= Fields.Morada_Distrito"
         ' The parish comes from Freguesia, not from a Morada_ property like the other address
         ' parts beside it.
-        txtMorada_Freguesia.Value = dados.Freguesia
-        txtProfissaoEE.Value = dados.ProfissaoEE
-        txtProfissaoMae.Value = dados.ProfissaoMae
-        txtProfissaoPai.Value = dados.ProfissaoPai
-        txtTelefoneEE.Value = dados.TelefoneEE
-        txtTelfMae.Value = dados.TelefoneMae
-        txtTelfPai.Value = dados.TelefonePai
-        txtOutrosTelemovel.Value = dados.Telemovel
-        txtOutrosTelf.Value = dados.Telefone
-        txtOutrosEmail.Value = dados.EMAIL
-        txtEmailEE.Value = dados.EmailEE
-        txtEmailMae.Value = dados.EmailMae
-        txtEmailPai.Value = dados.EmailPai
+        txtMorada_Freguesia.Value = "= Fields.Freguesia"
+        txtProfissaoEE.Value = "= Fields.ProfissaoEE"
+        txtProfissaoMae.Value = "= Fields.ProfissaoMae"
+        txtProfissaoPai.Value = "= Fields.ProfissaoPai"
+        txtTelefoneEE.Value = "= Fields.TelefoneEE"
+        txtTelfMae.Value = "= Fields.TelefoneMae"
+        txtTelfPai.Value = "= Fields.TelefonePai"
+        txtOutrosTelemovel.Value = "= Fields.Telemovel"
+        txtOutrosTelf.Value = "= Fields.Telefone"
+        txtOutrosEmail.Value = "= Fields.EMAIL"
+        txtEmailEE.Value = "= Fields.EmailEE"
+        txtEmailMae.Value = "= Fields.EmailMae"
+        txtEmailPai.Value = "= Fields.EmailPai"
         ' The computer box reads TCEC and the internet box, further down, reads TIEC. These names
         ' do not match the box names, so check this pairing when renaming either side.
-        txtTemPC.Value = dados.TCEC
-        txtSistemaSaude.Value = dados.SistemaSaude
-        txtNumBeneficiario.Value = dados.NumBeneficiario
-        txtNumCGA.Value = dados.NumCGA
-        txtValidade.Value = dados.ArquivoIdentificacao
-        txtNIF.Value = dados.NIF
-        txtNIFEE.Value = dados.NIFEE
-        txtNIFMae.Value = dados.NIFMae
-        txtNIFPai.Value = dados.NIFPai
-        txtNumProcesso.Value = dados.NumProcesso
-        txtNumSS.Value = dados.NumSS
-        txtEscola.Value = dados.Escola
-        txtCodPostalMae.Value = dados.CodPostalMae
-        txtCodPostalPai.Value = dados.CodPostalPai
-        txtResidenciaMae.Value = dados.ResidenciaMae
-        txtResidenciaPai.Value = dados.ResidenciaPai
-        txtObs.Value = dados.Obs
-        txtSexo.Value = dados.Sexo
-        txtEntEmpPai.Value = dados.EntidadeEmpregadoraPai
-        txtEntEmpMAe.Value = dados.EntidadeEmpregadoraMae
-        txtTemNet.Value = dados.TIEC
-        txtValidade.Value = dados.Validade
-        txtHabLiterariasPai.Value = dados.HabilitacoesLiterariasPai
-        txtHabLiterariasMae.Value = dados.HabilitacoesLiterariasMae
-        txtSituacaoProfissionalPai.Value = dados.SituacaoProfissionalPai
-        txtSituacaoProfissionalMae.Value = dados.SituacaoProfissionalMae
+        txtTemPC.Value = "= Fields.TCEC"
+        txtSistemaSaude.Value = "= Fields.SistemaSaude"
+        txtNumBeneficiario.Value = "= Fields.NumBeneficiario"
+        txtNumCGA.Value = "= Fields.NumCGA"
+        txtValidade.Value = "= Fields.ArquivoIdentificacao"
+        txtNIF.Value = "= Fields.NIF"
+        txtNIFEE.Value = "= Fields.NIFEE"
+        txtNIFMae.Value = "= Fields.NIFMae"
+        txtNIFPai.Value = "= Fields.NIFPai"
+        txtNumProcesso.Value = "= Fields.NumProcesso"
+        txtNumSS.Value = "= Fields.NumSS"
+        txtEscola.Value = "= Fields.Escola"
+        txtCodPostalMae.Value = "= Fields.CodPostalMae"
+        txtCodPostalPai.Value = "= Fields.CodPostalPai"
+        txtResidenciaMae.Value = "= Fields.ResidenciaMae"
+        txtResidenciaPai.Value = "= Fields.ResidenciaPai"
+        txtObs.Value = "= Fields.Obs"
+        txtSexo.Value = "= Fields.Sexo"
+        txtEntEmpPai.Value = "= Fields.EntidadeEmpregadoraPai"
+        txtEntEmpMAe.Value = "= Fields.EntidadeEmpregadoraMae"
+        txtTemNet.Value = "= Fields.TIEC"
+        txtValidade.Value = "= Fields.Validade"
+        txtHabLiterariasPai.Value = "= Fields.HabilitacoesLiterariasPai"
+        txtHabLiterariasMae.Value = "= Fields.HabilitacoesLiterariasMae"
+        txtSituacaoProfissionalPai.Value = "= Fields.SituacaoProfissionalPai"
+        txtSituacaoProfissionalMae.Value = "= Fields.SituacaoProfissionalMae"
         ' Each yes/no pair is filled from two separate properties, and nothing here keeps them
         ' exclusive. The record must supply consistent values, or both boxes may show a mark.
-        txtIrmaoSim.Value = dados.IrmaoSim
-        txtIrmaoNao.Value = dados.IrmaoNao
-        txtNomesIrmaos.Value = dados.NomesIrmaos
-        txtNatacaoFacultativaSim.Value = dados.NatacaoFacultativaSim
-        txtNatacaoFacultativaNao.Value = dados.NatacaoFacultativaNao
+        txtIrmaoSim.Value = "= Fields.IrmaoSim"
+        txtIrmaoNao.Value = "= Fields.IrmaoNao"
+        txtNomesIrmaos.Value = "= Fields.NomesIrmaos"
+        txtNatacaoFacultativaSim.Value = "= Fields.NatacaoFacultativaSim"
+        txtNatacaoFacultativaNao.Value = "= Fields.NatacaoFacultativaNao"
         ' The meal and transport choices likewise take one property per box. Any rule that only
         ' one option per group is marked has to hold in the data passed in.
-        txtSoAlmoco.Value = dados.SoAlmoco
-        txtCompleta.Value = dados.Completa
-        txttrazDeCasa.Value = dados.trazDeCasa
-        txtVaiACasa.Value = dados.VaiACasa
-        txtTransParticular.Value = dados.TransParticular
-        txtTransColegio.Value = dados.TransColegio
-        txtGrauParentesco.Value = dados.GrauParentescoEE
-        txtResidenciaEE.Value = dados.ResidenciaEE
-        txtCodigoPostalEE.Value = dados.CodPostalEE
+        txtSoAlmoco.Value = "= Fields.SoAlmoco"
+        txtCompleta.Value = "= Fields.Completa"
+        txttrazDeCasa.Value = "= Fields.trazDeCasa"
+        txtVaiACasa.Value = "= Fields.VaiACasa"
+        txtTransParticular.Value = "= Fields.TransParticular"
+        txtTransColegio.Value = "= Fields.TransColegio"
+        txtGrauParentesco.Value = "= Fields.GrauParentescoEE"
+        txtResidenciaEE.Value = "= Fields.ResidenciaEE"
+        txtCodigoPostalEE.Value = "= Fields.CodPostalEE"
         txtIDRelatorio.Value = dados.IDRelatorio
-        ' The record is bound as the report's data source after all boxes have their direct
-        ' values. Any expressions in the report definition then resolve against this same object.
+        ' The record is bound as the report's data source after all boxes have their fields. Those
+        ' and any expressions in the report definition then resolve against this same object.
         Me.DataSource = dados
     End Sub
 End Class
