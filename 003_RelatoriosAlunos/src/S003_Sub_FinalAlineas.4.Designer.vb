@@ -81,7 +81,6 @@ Partial Class S003_Sub_FinalAlineas
         Me.TableS015_Sem_PAT.Body.Columns.Add(New Telerik.Reporting.TableBodyColumn(Telerik.Reporting.Drawing.Unit.Cm(0.45000019669532776R)))
         Me.TableS015_Sem_PAT.Body.Columns.Add(New Telerik.Reporting.TableBodyColumn(Telerik.Reporting.Drawing.Unit.Cm(0.45000019669532776R)))
         Me.TableS015_Sem_PAT.Body.Columns.Add(New Telerik.Reporting.TableBodyColumn(Telerik.Reporting.Drawing.Unit.Cm(0.45000019669532776R)))
-        Me.TableS015_Sem_PAT.Body.Columns.Add(New Telerik.Reporting.TableBodyColumn(Telerik.Reporting.Drawing.Unit.Cm(0.45000019669532776R)))
         Me.TableS015_Sem_PAT.Body.Columns.Add(New Telerik.Reporting.TableBodyColumn(Telerik.Reporting.Drawing.Unit.Cm(0.3999999165534973R)))
         Me.TableS015_Sem_PAT.Body.Columns.Add(New Telerik.Reporting.TableBodyColumn(Telerik.Reporting.Drawing.Unit.Cm(0.3999999165534973R)))
         Me.TableS015_Sem_PAT.Body.Columns.Add(New Telerik.Reporting.TableBodyColumn(Telerik.Reporting.Drawing.Unit.Cm(0.45000019669532776R)))
