@@ -260,10 +260,9 @@ Public Class RelatorioCaraterizacaoTurmas
                 caixaEmail.Value = "Email:" & .email
                 caixafax.Value = "Fax:" & .fax
             End With
-            ' This branch reads the orientation already on the page settings. LayoutCabecalho sets
-            ' it from orientacaoFolha, so it must run first or the footer is laid out for the
-            ' wrong orientation.
-            If relatorio.PageSettings.Landscape = True Then
+            ' This branch reads the orientation asked for, so the footer may be laid out before
+            ' or after LayoutCabecalho.
+            If layoutREPORT.orientacaoFolha = True Then
                 dicionarioArray(0) = "1"
                 aplicaCaixaTexto(caixaFundo, 1, 280, 0, 0, Drawing.BorderType.Solid, Color.Black, dicionarioArray)
                 Array.Clear(dicionarioArray, 0, 3)
@@ -307,8 +306,7 @@ Public Class RelatorioCaraterizacaoTurmas
                 .Style.Font.Size = Unit.Mm(2.5)
             End With
 
-            ' Sets the same orientation as the header. The branch above has already used the
-            ' earlier value.
+            ' Sets the same orientation as the header.
             relatorio.PageSettings.Landscape = layoutREPORT.orientacaoFolha
             With relatorio.pageFooterSection1.Items
                 .AddRange(New ReportItemBase() {caixaFundo, caixaEmail, caixafax, caixadata, caixaMorada, caixaTitulo, caixaTelefone})

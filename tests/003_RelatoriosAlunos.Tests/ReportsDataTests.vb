@@ -1,6 +1,7 @@
 Imports System.Collections
 Imports System.Data
 Imports System.Reflection
+Imports Relatorios.Alunos
 Imports Telerik.Reporting
 
 ' Each top-level report is a job: the host builds it from its data (constructor arguments, the
@@ -203,4 +204,15 @@ Public Class ReportsDataTests
         Next
         Return obj
     End Function
+
+    ' A footer built before the header, as LayoutRepor's doc asks, takes the orientation asked for:
+    ' its rule spans the landscape page (280 mm), not the portrait one.
+    <Fact>
+    Public Sub CaraterizacaoTurmasFooterBuiltFirstTakesTheLandscapeLayout()
+        Dim rel As New RelatorioCaraterizacaoTurmas()
+        Dim layout As New RelatorioCaraterizacaoTurmas.LayoutReport With {.orientacaoFolha = True}
+        layout.Contatos.Add(New RelatorioCaraterizacaoTurmas.LayoutReport.TodosContatos With {.telefone = "210000000"})
+        layout.LayoutRodape(rel, layout)
+        Assert.Equal(280.0, rel.Items.OfType(Of PageFooterSection)().Single().Items.OfType(Of ReportItem)().Max(Function(i) i.Width.To(Telerik.Reporting.Drawing.UnitType.Mm).Value), 3)
+    End Sub
 End Class
