@@ -165,6 +165,12 @@ Partial Public Class EB232
         ' Moved right by the space the narrower evaluation panel leaves, so absences sit next to
         ' it.
         pnlFaltas.Location = New PointU(Telerik.Reporting.Drawing.Unit.Cm(13), pnlFaltas.Location.Y)
+        ' The absences, first-semester grade and classification move under their headings (the
+        ' classification's panel starts at 0.26 cm).
+        txtValJ.Location = New PointU(Telerik.Reporting.Drawing.Unit.Cm(13), txtValJ.Location.Y)
+        txtValI.Location = New PointU(Telerik.Reporting.Drawing.Unit.Cm(14.5), txtValI.Location.Y)
+        txtVal_1P.Location = New PointU(Telerik.Reporting.Drawing.Unit.Cm(16), txtVal_1P.Location.Y)
+        txtClassificacao1P.Location = New PointU(Telerik.Reporting.Drawing.Unit.Cm(15.74), txtClassificacao1P.Location.Y)
 
         ' Only the labels change; the bound fields stay the 1P and 3P ones.
         txt_1P.Value = "1.º S"

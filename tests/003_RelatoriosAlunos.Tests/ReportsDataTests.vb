@@ -215,4 +215,22 @@ Public Class ReportsDataTests
         layout.LayoutRodape(rel, layout)
         Assert.Equal(280.0, rel.Items.OfType(Of PageFooterSection)().Single().Items.OfType(Of ReportItem)().Max(Function(i) i.Width.To(Telerik.Reporting.Drawing.UnitType.Mm).Value), 3)
     End Sub
+    ' In the semester layout the absences and the first semester's values and classifications
+    ' stand under their headings, which move right as the second term's column goes.
+    <Fact>
+    Public Sub EB232SemesterValuesStandUnderTheirHeadings()
+        Dim rel As New EB232(New EB232.Cabecalho With {.EhSemestral = True}, New List(Of EB232.Linha))
+        Dim esquerda = Function(nome As String)
+                           Dim cm = 0.0
+                           Dim item = TryCast(rel.Items.Find(nome, True).Single(), ReportItem)
+                           While item IsNot Nothing
+                               cm += item.Location.X.To(Telerik.Reporting.Drawing.UnitType.Cm).Value
+                               item = TryCast(item.Parent, ReportItem)
+                           End While
+                           Return cm
+                       End Function
+        For Each par In {"TextBox1 txtValJ", "TextBox2 txtValI", "txt_1P txtVal_1P", "txt_1P txtClassificacao1P", "txt_3P txtVal_3P", "txt_3P txtClassificacao3P"}.Select(Function(p) p.Split(" "c))
+            Assert.True(Math.Abs(esquerda(par(0)) - esquerda(par(1))) < 0.01, par(1) & " at " & esquerda(par(1)) & " cm, its heading " & par(0) & " at " & esquerda(par(0)) & " cm")
+        Next
+    End Sub
 End Class
