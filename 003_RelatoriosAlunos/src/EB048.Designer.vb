@@ -188,7 +188,7 @@ Partial Class EB048
         Me.txtGrupo3.Style.Color = System.Drawing.Color.Navy
         Me.txtGrupo3.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.txtGrupo3.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
-        Me.txtGrupo3.Value = "= GetCabecalho(Fields.Ano, 8)"
+        Me.txtGrupo3.Value = "= GetCabecalho(ReportItem.ItemDefinition.Report, Fields.Ano, 8)"
         '
         'TextBox24
         '
@@ -214,7 +214,7 @@ Partial Class EB048
         Me.txtGrupo2.Style.Color = System.Drawing.Color.Navy
         Me.txtGrupo2.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.txtGrupo2.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
-        Me.txtGrupo2.Value = "= GetCabecalho(Fields.Ano, 7)"
+        Me.txtGrupo2.Value = "= GetCabecalho(ReportItem.ItemDefinition.Report, Fields.Ano, 7)"
         '
         'txtGrupo1
         '
@@ -229,7 +229,7 @@ Partial Class EB048
         Me.txtGrupo1.Style.Color = System.Drawing.Color.Navy
         Me.txtGrupo1.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.txtGrupo1.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
-        Me.txtGrupo1.Value = "= GetCabecalho(Fields.Ano, 6)"
+        Me.txtGrupo1.Value = "= GetCabecalho(ReportItem.ItemDefinition.Report, Fields.Ano, 6)"
         '
         'txtNota5
         '
@@ -244,7 +244,7 @@ Partial Class EB048
         Me.txtNota5.Style.Color = System.Drawing.Color.Navy
         Me.txtNota5.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.txtNota5.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
-        Me.txtNota5.Value = "= GetCabecalho(Fields.Ano, 5)"
+        Me.txtNota5.Value = "= GetCabecalho(ReportItem.ItemDefinition.Report, Fields.Ano, 5)"
         '
         'txtNota4
         '
@@ -259,7 +259,7 @@ Partial Class EB048
         Me.txtNota4.Style.Color = System.Drawing.Color.Navy
         Me.txtNota4.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.txtNota4.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
-        Me.txtNota4.Value = "= GetCabecalho(Fields.Ano, 4)"
+        Me.txtNota4.Value = "= GetCabecalho(ReportItem.ItemDefinition.Report, Fields.Ano, 4)"
         '
         'txtNota3
         '
@@ -274,7 +274,7 @@ Partial Class EB048
         Me.txtNota3.Style.Color = System.Drawing.Color.Navy
         Me.txtNota3.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.txtNota3.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
-        Me.txtNota3.Value = "= GetCabecalho(Fields.Ano, 3)"
+        Me.txtNota3.Value = "= GetCabecalho(ReportItem.ItemDefinition.Report, Fields.Ano, 3)"
         '
         'txtNota2
         '
@@ -289,7 +289,7 @@ Partial Class EB048
         Me.txtNota2.Style.Color = System.Drawing.Color.Navy
         Me.txtNota2.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.txtNota2.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
-        Me.txtNota2.Value = "= GetCabecalho(Fields.Ano, 2)"
+        Me.txtNota2.Value = "= GetCabecalho(ReportItem.ItemDefinition.Report, Fields.Ano, 2)"
         '
         'txtNota1
         '
@@ -304,7 +304,7 @@ Partial Class EB048
         Me.txtNota1.Style.Color = System.Drawing.Color.Navy
         Me.txtNota1.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.txtNota1.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
-        Me.txtNota1.Value = "= GetCabecalho(Fields.Ano, 1)"
+        Me.txtNota1.Value = "= GetCabecalho(ReportItem.ItemDefinition.Report, Fields.Ano, 1)"
         '
         'TextBox3
         '

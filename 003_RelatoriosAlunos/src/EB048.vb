@@ -24,10 +24,10 @@ Partial Public Class EB048
     End Sub
 
     ''' <summary>
-    ''' Shared, so every EB048 reads the Cabecalho passed to the most recent constructor.
-    ''' GetCabecalho reads it when the report renders, not when it is built.
+    ''' The Cabecalho passed to this report's constructor. GetCabecalho reads it when the report
+    ''' renders, not when it is built.
     ''' </summary>
-    Private Shared Property _cabecalho As Cabecalho
+    Private Property _cabecalho As Cabecalho
 
     Public Class Cabecalho
 
@@ -56,12 +56,14 @@ Partial Public Class EB048
     End Class
 
     ''' <summary>
-    ''' Called from the designer expressions "= GetCabecalho(Fields.Ano, n)", so it must stay Public
-    ''' Shared. Only "10.º", "11.º" and "12.º" take the Sec titles, and any other year, Nothing
+    ''' Called from the designer expressions "= GetCabecalho(ReportItem.ItemDefinition.Report,
+    ''' Fields.Ano, n)", so it must stay Public Shared; it reads the Cabecalho of the report given.
+    ''' Only "10.º", "11.º" and "12.º" take the Sec titles, and any other year, Nothing
     ''' included, takes Bas. Columns 1 to 5 give grade titles, 6 to 8 give group titles, and any
     ''' other column returns Nothing.
     ''' </summary>
-    Public Shared Function GetCabecalho(ano As String, coluna As Integer) As String
+    Public Shared Function GetCabecalho(relatorio As EB048, ano As String, coluna As Integer) As String
+        Dim _cabecalho = relatorio._cabecalho
         If ano = "10.º" Or ano = "11.º" Or ano = "12.º" Then
             If coluna = 1 Then Return "%{0}".FormatWith(_cabecalho.Nota1Sec)
             If coluna = 2 Then Return "%{0}".FormatWith(_cabecalho.Nota2Sec)

@@ -233,4 +233,12 @@ Public Class ReportsDataTests
             Assert.True(Math.Abs(esquerda(par(0)) - esquerda(par(1))) < 0.01, par(1) & " at " & esquerda(par(1)) & " cm, its heading " & par(0) & " at " & esquerda(par(0)) & " cm")
         Next
     End Sub
+    ' A report built before another keeps its own headers, placeholders and day headings, whatever
+    ' the other is built with.
+    <Fact>
+    Public Sub EB048KeepsItsOwnHeaderWhenAnotherIsBuilt()
+        Dim rel As New EB048(New EB048.Construtor(), New EB048.Cabecalho With {.Nota1Bas = "«primeiro»"})
+        Dim outro As New EB048(New EB048.Construtor(), New EB048.Cabecalho With {.Nota1Bas = "«segundo»"})
+        Assert.Equal("%«primeiro»", EB048.GetCabecalho(rel, "7.º", 1))
+    End Sub
 End Class
