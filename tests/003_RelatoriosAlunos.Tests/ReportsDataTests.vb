@@ -241,4 +241,17 @@ Public Class ReportsDataTests
         Dim outro As New EB048(New EB048.Construtor(), New EB048.Cabecalho With {.Nota1Bas = "«segundo»"})
         Assert.Equal("%«primeiro»", EB048.GetCabecalho(rel, "7.º", 1))
     End Sub
+    <Fact>
+    Public Sub EB092KeepsItsOwnMonthsWhenAnotherIsBuilt()
+        Dim rel As New EB092.Relatorio(New EB092.Construtor())
+        Dim outro As New EB092.Relatorio(New EB092.Construtor())
+        rel.setCabecalhoDaTabela(New EB092.Cabecalho With {.Mes1 = "«janeiro»"})
+        outro.setCabecalhoDaTabela(New EB092.Cabecalho With {.Mes1 = "«fevereiro»", .Mes2 = "«março»"})
+        rel.SetToReport()
+        Dim texto = TextRendering.Render(rel)
+        Assert.Contains("«janeiro»", texto)
+        Assert.DoesNotContain("«fevereiro»", texto)
+        Assert.Equal("2", EB092.Relatorio.GetValue(rel, 2, 1))
+        Assert.Equal("", EB092.Relatorio.GetValue(rel, 2, 2))
+    End Sub
 End Class

@@ -29,12 +29,11 @@ Partial Public Class Relatorio
     End Sub
 
     ''' <summary>
-    ''' A month's value shows only when its header box has text. A dia outside 1 to 7 finds no box
-    ''' and also gives blank.
+    ''' A month's value shows only when its header box in the report given has text. A dia outside
+    ''' 1 to 7 finds no box and also gives blank.
     ''' </summary>
-    Public Shared Function GetValue(valor As Double, dia As Integer) As String
-        ' The header boxes are Shared, so this check needs no report instance.
-        Dim txtDiaNumero = GetTxtsDias.Find(Function(x) x.Name = "txtCabMes" & dia)
+    Public Shared Function GetValue(relatorio As Relatorio, valor As Double, dia As Integer) As String
+        Dim txtDiaNumero = relatorio.GetTxtsDias.Find(Function(x) x.Name = "txtCabMes" & dia)
 
         If txtDiaNumero Is Nothing OrElse String.IsNullOrWhiteSpace(txtDiaNumero.Value) Then Return ""
 
@@ -42,7 +41,7 @@ Partial Public Class Relatorio
 
     End Function
 
-    Private Shared Function GetTxtsDias() As List(Of Telerik.Reporting.TextBox)
+    Private Function GetTxtsDias() As List(Of Telerik.Reporting.TextBox)
 
         Return {txtCabMes1, txtCabMes2, txtCabMes3, txtCabMes4, txtCabMes5, txtCabMes6, txtCabMes7}.ToList
 
@@ -134,13 +133,13 @@ Partial Public Class Relatorio
     Friend WithEvents TextBox81 As Telerik.Reporting.TextBox
 
 #Region "Variáveis no Ultimo Cabeçalho"
-    Private Shared WithEvents txtCabMes5 As Telerik.Reporting.TextBox
-    Private Shared WithEvents txtCabMes7 As Telerik.Reporting.TextBox
-    Private Shared WithEvents txtCabMes6 As Telerik.Reporting.TextBox
-    Private Shared WithEvents txtCabMes3 As Telerik.Reporting.TextBox
-    Private Shared WithEvents txtCabMes4 As Telerik.Reporting.TextBox
-    Private Shared WithEvents txtCabMes2 As Telerik.Reporting.TextBox
-    Private Shared WithEvents txtCabMes1 As Telerik.Reporting.TextBox
+    Private WithEvents txtCabMes5 As Telerik.Reporting.TextBox
+    Private WithEvents txtCabMes7 As Telerik.Reporting.TextBox
+    Private WithEvents txtCabMes6 As Telerik.Reporting.TextBox
+    Private WithEvents txtCabMes3 As Telerik.Reporting.TextBox
+    Private WithEvents txtCabMes4 As Telerik.Reporting.TextBox
+    Private WithEvents txtCabMes2 As Telerik.Reporting.TextBox
+    Private WithEvents txtCabMes1 As Telerik.Reporting.TextBox
 #End Region
 
 End Class

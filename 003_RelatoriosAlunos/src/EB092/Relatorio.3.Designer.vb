@@ -89,7 +89,7 @@ Partial Class Relatorio
         Me.TextBox42.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(6R)
         Me.TextBox42.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Left
         Me.TextBox42.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
-        Me.TextBox42.Value = "= GetValue(Fields.D5, 5)"
+        Me.TextBox42.Value = "= GetValue(ReportItem.ItemDefinition.Report, Fields.D5, 5)"
         Me.TextBox43.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {FormattingRule1})
         Me.TextBox43.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(18.918960571289062R), Telerik.Reporting.Drawing.Unit.Cm(2.6914807449429645E-07R))
         Me.TextBox43.Name = "TextBox43"
@@ -105,7 +105,7 @@ Partial Class Relatorio
         Me.TextBox43.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(6R)
         Me.TextBox43.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Left
         Me.TextBox43.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
-        Me.TextBox43.Value = "= GetValue(Fields.H5, 5)"
+        Me.TextBox43.Value = "= GetValue(ReportItem.ItemDefinition.Report, Fields.H5, 5)"
         Me.TextBox44.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {FormattingRule1})
         Me.TextBox44.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(18.10395050048828R), Telerik.Reporting.Drawing.Unit.Cm(2.6914807449429645E-07R))
         Me.TextBox44.Name = "TextBox44"
@@ -121,7 +121,7 @@ Partial Class Relatorio
         Me.TextBox44.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(6R)
         Me.TextBox44.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Left
         Me.TextBox44.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
-        Me.TextBox44.Value = "= GetValue(Fields.T5, 5)"
+        Me.TextBox44.Value = "= GetValue(ReportItem.ItemDefinition.Report, Fields.T5, 5)"
         Me.TextBox45.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {FormattingRule1})
         Me.TextBox45.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(22.886457443237305R), Telerik.Reporting.Drawing.Unit.Cm(2.6914807449429645E-07R))
         Me.TextBox45.Name = "TextBox45"
@@ -137,7 +137,7 @@ Partial Class Relatorio
         Me.TextBox45.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(6R)
         Me.TextBox45.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Left
         Me.TextBox45.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
-        Me.TextBox45.Value = "= GetValue(Fields.T7, 7)"
+        Me.TextBox45.Value = "= GetValue(ReportItem.ItemDefinition.Report, Fields.T7, 7)"
         Me.TextBox46.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {FormattingRule1})
         Me.TextBox46.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(23.68665885925293R), Telerik.Reporting.Drawing.Unit.Cm(2.6914807449429645E-07R))
         Me.TextBox46.Name = "TextBox46"
@@ -153,7 +153,7 @@ Partial Class Relatorio
         Me.TextBox46.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(6R)
         Me.TextBox46.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Left
         Me.TextBox46.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
-        Me.TextBox46.Value = "= GetValue(Fields.H7, 7)"
+        Me.TextBox46.Value = "= GetValue(ReportItem.ItemDefinition.Report, Fields.H7, 7)"
         Me.TextBox47.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {FormattingRule1})
         Me.TextBox47.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(24.506868362426758R), Telerik.Reporting.Drawing.Unit.Cm(2.6914807449429645E-07R))
         Me.TextBox47.Name = "TextBox47"
@@ -169,7 +169,7 @@ Partial Class Relatorio
         Me.TextBox47.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(6R)
         Me.TextBox47.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Left
         Me.TextBox47.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
-        Me.TextBox47.Value = "= GetValue(Fields.D7, 7)"
+        Me.TextBox47.Value = "= GetValue(ReportItem.ItemDefinition.Report, Fields.D7, 7)"
         Me.TextBox48.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {FormattingRule1})
         Me.TextBox48.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(22.099159240722656R), Telerik.Reporting.Drawing.Unit.Cm(2.6914807449429645E-07R))
         Me.TextBox48.Name = "TextBox48"
@@ -185,7 +185,7 @@ Partial Class Relatorio
         Me.TextBox48.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(6R)
         Me.TextBox48.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Left
         Me.TextBox48.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
-        Me.TextBox48.Value = "= GetValue(Fields.D6, 6)"
+        Me.TextBox48.Value = "= GetValue(ReportItem.ItemDefinition.Report, Fields.D6, 6)"
         Me.TextBox49.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {FormattingRule1})
         Me.TextBox49.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(21.300012588500977R), Telerik.Reporting.Drawing.Unit.Cm(2.6914807449429645E-07R))
         Me.TextBox49.Name = "TextBox49"
@@ -201,7 +201,7 @@ Partial Class Relatorio
         Me.TextBox49.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(6R)
         Me.TextBox49.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Left
         Me.TextBox49.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
-        Me.TextBox49.Value = "= GetValue(Fields.H6, 6)"
+        Me.TextBox49.Value = "= GetValue(ReportItem.ItemDefinition.Report, Fields.H6, 6)"
         Me.TextBox50.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {FormattingRule1})
         Me.TextBox50.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(20.478750228881836R), Telerik.Reporting.Drawing.Unit.Cm(2.6914807449429645E-07R))
         Me.TextBox50.Name = "TextBox50"
@@ -217,7 +217,7 @@ Partial Class Relatorio
         Me.TextBox50.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(6R)
         Me.TextBox50.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Left
         Me.TextBox50.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
-        Me.TextBox50.Value = "= GetValue(Fields.T6, 6)"
+        Me.TextBox50.Value = "= GetValue(ReportItem.ItemDefinition.Report, Fields.T6, 6)"
         Me.TextBox51.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {FormattingRule1})
         Me.TextBox51.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(13.282082557678223R), Telerik.Reporting.Drawing.Unit.Cm(2.6914807449429645E-07R))
         Me.TextBox51.Name = "TextBox51"
@@ -233,7 +233,7 @@ Partial Class Relatorio
         Me.TextBox51.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(6R)
         Me.TextBox51.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Left
         Me.TextBox51.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
-        Me.TextBox51.Value = "= GetValue(Fields.T3, 3)"
+        Me.TextBox51.Value = "= GetValue(ReportItem.ItemDefinition.Report, Fields.T3, 3)"
         FormattingRule2.Filters.Add(New Telerik.Reporting.Filter("= RowNumber() % 2", Telerik.Reporting.FilterOperator.Equal, "0"))
         FormattingRule2.Style.Color = System.Drawing.Color.Navy
         Me.TextBox52.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {FormattingRule2})
@@ -251,7 +251,7 @@ Partial Class Relatorio
         Me.TextBox52.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(6R)
         Me.TextBox52.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Left
         Me.TextBox52.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
-        Me.TextBox52.Value = "= GetValue(Fields.H3, 3)"
+        Me.TextBox52.Value = "= GetValue(ReportItem.ItemDefinition.Report, Fields.H3, 3)"
         Me.TextBox53.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {FormattingRule1})
         Me.TextBox53.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(14.896041870117188R), Telerik.Reporting.Drawing.Unit.Cm(2.6914807449429645E-07R))
         Me.TextBox53.Name = "TextBox53"
@@ -267,7 +267,7 @@ Partial Class Relatorio
         Me.TextBox53.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(6R)
         Me.TextBox53.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Left
         Me.TextBox53.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
-        Me.TextBox53.Value = "= GetValue(Fields.D3, 3)"
+        Me.TextBox53.Value = "= GetValue(ReportItem.ItemDefinition.Report, Fields.D3, 3)"
         FormattingRule3.Filters.Add(New Telerik.Reporting.Filter("= RowNumber() % 2", Telerik.Reporting.FilterOperator.Equal, "0"))
         FormattingRule3.Style.Color = System.Drawing.Color.Navy
         Me.TextBox54.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {FormattingRule3})
@@ -285,7 +285,7 @@ Partial Class Relatorio
         Me.TextBox54.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(6R)
         Me.TextBox54.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Left
         Me.TextBox54.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
-        Me.TextBox54.Value = "= GetValue(Fields.D4, 4)"
+        Me.TextBox54.Value = "= GetValue(ReportItem.ItemDefinition.Report, Fields.D4, 4)"
         Me.TextBox55.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {FormattingRule1})
         Me.TextBox55.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(16.510000228881836R), Telerik.Reporting.Drawing.Unit.Cm(2.6914807449429645E-07R))
         Me.TextBox55.Name = "TextBox55"
@@ -301,7 +301,7 @@ Partial Class Relatorio
         Me.TextBox55.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(6R)
         Me.TextBox55.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Left
         Me.TextBox55.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
-        Me.TextBox55.Value = "= GetValue(Fields.H4, 4)"
+        Me.TextBox55.Value = "= GetValue(ReportItem.ItemDefinition.Report, Fields.H4, 4)"
         Me.TextBox56.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {FormattingRule1})
         Me.TextBox56.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(15.689798355102539R), Telerik.Reporting.Drawing.Unit.Cm(2.6914807449429645E-07R))
         Me.TextBox56.Name = "TextBox56"
@@ -317,7 +317,7 @@ Partial Class Relatorio
         Me.TextBox56.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(6R)
         Me.TextBox56.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Left
         Me.TextBox56.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
-        Me.TextBox56.Value = "= GetValue(Fields.T4, 4)"
+        Me.TextBox56.Value = "= GetValue(ReportItem.ItemDefinition.Report, Fields.T4, 4)"
         Me.TextBox57.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {FormattingRule1})
         Me.TextBox57.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(10.893125534057617R), Telerik.Reporting.Drawing.Unit.Cm(2.6914807449429645E-07R))
         Me.TextBox57.Name = "TextBox57"
@@ -333,7 +333,7 @@ Partial Class Relatorio
         Me.TextBox57.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(6R)
         Me.TextBox57.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Left
         Me.TextBox57.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
-        Me.TextBox57.Value = "= GetValue(Fields.T2, 2)"
+        Me.TextBox57.Value = "= GetValue(ReportItem.ItemDefinition.Report, Fields.T2, 2)"
         Me.TextBox58.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {FormattingRule1})
         Me.TextBox58.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(11.69458293914795R), Telerik.Reporting.Drawing.Unit.Cm(2.6914807449429645E-07R))
         Me.TextBox58.Name = "TextBox58"
@@ -349,7 +349,7 @@ Partial Class Relatorio
         Me.TextBox58.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(6R)
         Me.TextBox58.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Left
         Me.TextBox58.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
-        Me.TextBox58.Value = "= GetValue(Fields.H2, 2)"
+        Me.TextBox58.Value = "= GetValue(ReportItem.ItemDefinition.Report, Fields.H2, 2)"
         Me.TextBox59.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {FormattingRule1})
         Me.TextBox59.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(12.494782447814941R), Telerik.Reporting.Drawing.Unit.Cm(2.6914807449429645E-07R))
         Me.TextBox59.Name = "TextBox59"
@@ -365,7 +365,7 @@ Partial Class Relatorio
         Me.TextBox59.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(6R)
         Me.TextBox59.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Left
         Me.TextBox59.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
-        Me.TextBox59.Value = "= GetValue(Fields.D2, 2)"
+        Me.TextBox59.Value = "= GetValue(ReportItem.ItemDefinition.Report, Fields.D2, 2)"
         Me.TextBox60.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {FormattingRule1})
         Me.TextBox60.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(10.080625534057617R), Telerik.Reporting.Drawing.Unit.Cm(2.6914807449429645E-07R))
         Me.TextBox60.Name = "TextBox60"
@@ -381,7 +381,7 @@ Partial Class Relatorio
         Me.TextBox60.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(6R)
         Me.TextBox60.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Left
         Me.TextBox60.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
-        Me.TextBox60.Value = "= GetValue(Fields.D1, 1)"
+        Me.TextBox60.Value = "= GetValue(ReportItem.ItemDefinition.Report, Fields.D1, 1)"
         Me.TextBox61.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {FormattingRule1})
         Me.TextBox61.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(9.286874771118164R), Telerik.Reporting.Drawing.Unit.Cm(2.6914807449429645E-07R))
         Me.TextBox61.Name = "TextBox61"
@@ -397,7 +397,7 @@ Partial Class Relatorio
         Me.TextBox61.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(6R)
         Me.TextBox61.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Left
         Me.TextBox61.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
-        Me.TextBox61.Value = "= GetValue(Fields.H1, 1)"
+        Me.TextBox61.Value = "= GetValue(ReportItem.ItemDefinition.Report, Fields.H1, 1)"
         Me.TextBox62.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {FormattingRule1})
         Me.TextBox62.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(8.5R), Telerik.Reporting.Drawing.Unit.Cm(2.6914807449429645E-07R))
         Me.TextBox62.Name = "TextBox62"
@@ -413,7 +413,7 @@ Partial Class Relatorio
         Me.TextBox62.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(6R)
         Me.TextBox62.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Left
         Me.TextBox62.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
-        Me.TextBox62.Value = "= GetValue(Fields.T1, 1)"
+        Me.TextBox62.Value = "= GetValue(ReportItem.ItemDefinition.Report, Fields.T1, 1)"
         Me.pageFooterSection1.Height = Telerik.Reporting.Drawing.Unit.Cm(1.9500000476837158R)
         Me.pageFooterSection1.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.TextBox96, Me.txtMoradaEscola, Me.pbImagemRodape, Me.txtIdRelatorio, Me.txtFaxEscola, Me.txtTelfEscola, Me.txtEmailEscola})
         Me.pageFooterSection1.Name = "pageFooterSection1"
