@@ -806,7 +806,7 @@ Partial Public Class EB085
         Me.TextBox35.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(7.0R)
         Me.TextBox35.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.TextBox35.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
-        Me.TextBox35.Value = "= GetValue(Fields.VigesimoDia, 20)"
+        Me.TextBox35.Value = "= GetValue(ReportItem.ItemDefinition.Report, Fields.VigesimoDia, 20)"
         '
         'formattingrule1
         '
@@ -847,7 +847,7 @@ Partial Public Class EB085
         Me.TextBox36.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(7.0R)
         Me.TextBox36.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.TextBox36.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
-        Me.TextBox36.Value = "= GetValue(Fields.VigesimoPrimeiroDia, 21)"
+        Me.TextBox36.Value = "= GetValue(ReportItem.ItemDefinition.Report, Fields.VigesimoPrimeiroDia, 21)"
         '
         'formattingrule8
         '
@@ -874,7 +874,7 @@ Partial Public Class EB085
         Me.TextBox37.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(7.0R)
         Me.TextBox37.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.TextBox37.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
-        Me.TextBox37.Value = "= GetValue(Fields.VigesimoTerceiroDia, 23)"
+        Me.TextBox37.Value = "= GetValue(ReportItem.ItemDefinition.Report, Fields.VigesimoTerceiroDia, 23)"
         '
         'formattingrule14
         '
@@ -901,7 +901,7 @@ Partial Public Class EB085
         Me.TextBox38.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(7.0R)
         Me.TextBox38.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.TextBox38.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
-        Me.TextBox38.Value = "= GetValue(Fields.VigesimoSegundoDia, 22)"
+        Me.TextBox38.Value = "= GetValue(ReportItem.ItemDefinition.Report, Fields.VigesimoSegundoDia, 22)"
         '
         'formattingrule17
         '
@@ -928,7 +928,7 @@ Partial Public Class EB085
         Me.TextBox39.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(7.0R)
         Me.TextBox39.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.TextBox39.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
-        Me.TextBox39.Value = "= GetValue(Fields.DecimoOitavoDia, 18)"
+        Me.TextBox39.Value = "= GetValue(ReportItem.ItemDefinition.Report, Fields.DecimoOitavoDia, 18)"
         '
         'formattingrule18
         '
@@ -955,7 +955,7 @@ Partial Public Class EB085
         Me.TextBox40.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(7.0R)
         Me.TextBox40.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.TextBox40.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
-        Me.TextBox40.Value = "= GetValue(Fields.DecimoNonoDia, 19)"
+        Me.TextBox40.Value = "= GetValue(ReportItem.ItemDefinition.Report, Fields.DecimoNonoDia, 19)"
         '
         'formattingrule3
         '
@@ -982,7 +982,7 @@ Partial Public Class EB085
         Me.TextBox41.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(7.0R)
         Me.TextBox41.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.TextBox41.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
-        Me.TextBox41.Value = "= GetValue(Fields.DecimoSetimoDia, 17)"
+        Me.TextBox41.Value = "= GetValue(ReportItem.ItemDefinition.Report, Fields.DecimoSetimoDia, 17)"
         '
         'formattingrule4
         '
@@ -1009,7 +1009,7 @@ Partial Public Class EB085
         Me.TextBox42.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(7.0R)
         Me.TextBox42.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.TextBox42.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
-        Me.TextBox42.Value = "= GetValue(Fields.NonoDia, 9)"
+        Me.TextBox42.Value = "= GetValue(ReportItem.ItemDefinition.Report, Fields.NonoDia, 9)"
         '
         'formattingrule9
         '
@@ -1042,7 +1042,7 @@ Partial Public Class EB085
         Me.TextBox43.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(7.0R)
         Me.TextBox43.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.TextBox43.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
-        Me.TextBox43.Value = "= GetValue(Fields.DecimoDia, 10)"
+        Me.TextBox43.Value = "= GetValue(ReportItem.ItemDefinition.Report, Fields.DecimoDia, 10)"
         '
         'formattingrule11
         '
@@ -1069,7 +1069,7 @@ Partial Public Class EB085
         Me.TextBox44.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(7.0R)
         Me.TextBox44.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.TextBox44.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
-        Me.TextBox44.Value = "= GetValue(Fields.DecimoSegundoDia, 12)"
+        Me.TextBox44.Value = "= GetValue(ReportItem.ItemDefinition.Report, Fields.DecimoSegundoDia, 12)"
         '
         'formattingrule5
         '
@@ -1096,7 +1096,7 @@ Partial Public Class EB085
         Me.TextBox45.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(7.0R)
         Me.TextBox45.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.TextBox45.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
-        Me.TextBox45.Value = "= GetValue(Fields.DecimoPrimeiroDia, 11)"
+        Me.TextBox45.Value = "= GetValue(ReportItem.ItemDefinition.Report, Fields.DecimoPrimeiroDia, 11)"
         '
         'formattingrule13
         '
@@ -1123,7 +1123,7 @@ Partial Public Class EB085
         Me.TextBox46.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(7.0R)
         Me.TextBox46.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.TextBox46.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
-        Me.TextBox46.Value = "= GetValue(Fields.DecimoQuintoDia, 15)"
+        Me.TextBox46.Value = "= GetValue(ReportItem.ItemDefinition.Report, Fields.DecimoQuintoDia, 15)"
         '
         'formattingrule6
         '
@@ -1150,7 +1150,7 @@ Partial Public Class EB085
         Me.TextBox47.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(7.0R)
         Me.TextBox47.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.TextBox47.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
-        Me.TextBox47.Value = "= GetValue(Fields.DecimoSextoDia, 16)"
+        Me.TextBox47.Value = "= GetValue(ReportItem.ItemDefinition.Report, Fields.DecimoSextoDia, 16)"
         '
         'formattingrule12
         '
@@ -1177,7 +1177,7 @@ Partial Public Class EB085
         Me.TextBox48.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(7.0R)
         Me.TextBox48.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.TextBox48.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
-        Me.TextBox48.Value = "= GetValue(Fields.DecimoQuartoDia, 14)"
+        Me.TextBox48.Value = "= GetValue(ReportItem.ItemDefinition.Report, Fields.DecimoQuartoDia, 14)"
         '
         'formattingrule10
         '
@@ -1210,7 +1210,7 @@ Partial Public Class EB085
         Me.TextBox49.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(7.0R)
         Me.TextBox49.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.TextBox49.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
-        Me.TextBox49.Value = "= GetValue(Fields.DecimoTerceiroDia, 13)"
+        Me.TextBox49.Value = "= GetValue(ReportItem.ItemDefinition.Report, Fields.DecimoTerceiroDia, 13)"
         '
         'formattingrule16
         '
@@ -1237,7 +1237,7 @@ Partial Public Class EB085
         Me.TextBox50.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(7.0R)
         Me.TextBox50.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.TextBox50.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
-        Me.TextBox50.Value = "= GetValue(Fields.QuintoDia, 5)"
+        Me.TextBox50.Value = "= GetValue(ReportItem.ItemDefinition.Report, Fields.QuintoDia, 5)"
         '
         'formattingrule19
         '
@@ -1264,7 +1264,7 @@ Partial Public Class EB085
         Me.TextBox51.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(7.0R)
         Me.TextBox51.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.TextBox51.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
-        Me.TextBox51.Value = "= GetValue(Fields.SextoDia, 6)"
+        Me.TextBox51.Value = "= GetValue(ReportItem.ItemDefinition.Report, Fields.SextoDia, 6)"
         '
         'formattingrule20
         '
@@ -1291,7 +1291,7 @@ Partial Public Class EB085
         Me.TextBox52.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(7.0R)
         Me.TextBox52.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.TextBox52.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
-        Me.TextBox52.Value = "= GetValue(Fields.OitavoDia, 8)"
+        Me.TextBox52.Value = "= GetValue(ReportItem.ItemDefinition.Report, Fields.OitavoDia, 8)"
         '
         'formattingrule21
         '
@@ -1318,7 +1318,7 @@ Partial Public Class EB085
         Me.TextBox53.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(7.0R)
         Me.TextBox53.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.TextBox53.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
-        Me.TextBox53.Value = "= GetValue(Fields.SetimoDia, 7)"
+        Me.TextBox53.Value = "= GetValue(ReportItem.ItemDefinition.Report, Fields.SetimoDia, 7)"
         '
         'formattingrule22
         '
@@ -1351,7 +1351,7 @@ Partial Public Class EB085
         Me.TextBox54.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(7.0R)
         Me.TextBox54.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.TextBox54.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
-        Me.TextBox54.Value = "= GetValue(Fields.TerceiroDia, 3)"
+        Me.TextBox54.Value = "= GetValue(ReportItem.ItemDefinition.Report, Fields.TerceiroDia, 3)"
         '
         'formattingrule24
         '
@@ -1378,7 +1378,7 @@ Partial Public Class EB085
         Me.TextBox55.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(7.0R)
         Me.TextBox55.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.TextBox55.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
-        Me.TextBox55.Value = "= GetValue(Fields.QuartoDia, 4)"
+        Me.TextBox55.Value = "= GetValue(ReportItem.ItemDefinition.Report, Fields.QuartoDia, 4)"
         '
         'formattingrule25
         '
@@ -1405,7 +1405,7 @@ Partial Public Class EB085
         Me.TextBox56.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(7.0R)
         Me.TextBox56.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.TextBox56.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
-        Me.TextBox56.Value = "= GetValue(Fields.SegundoDia, 2)"
+        Me.TextBox56.Value = "= GetValue(ReportItem.ItemDefinition.Report, Fields.SegundoDia, 2)"
         '
         'formattingrule26
         '
@@ -1432,7 +1432,7 @@ Partial Public Class EB085
         Me.TextBox57.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(7.0R)
         Me.TextBox57.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.TextBox57.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
-        Me.TextBox57.Value = "= GetValue(Fields.PrimeiroDia, 1)"
+        Me.TextBox57.Value = "= GetValue(ReportItem.ItemDefinition.Report, Fields.PrimeiroDia, 1)"
         '
         'formattingrule27
         '

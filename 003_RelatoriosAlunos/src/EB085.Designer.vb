@@ -43,33 +43,33 @@ Partial Public Class EB085
     Friend WithEvents groupHeaderSection As Telerik.Reporting.GroupHeaderSection
     Friend WithEvents groupFooterSection As Telerik.Reporting.GroupFooterSection
 
-    Friend Shared WithEvents pbLogoDireita As Telerik.Reporting.PictureBox
-    Friend Shared WithEvents pbLogoEsquerda As Telerik.Reporting.PictureBox
-    Friend Shared WithEvents pbLogoCentral As Telerik.Reporting.PictureBox
+    Friend WithEvents pbLogoDireita As Telerik.Reporting.PictureBox
+    Friend WithEvents pbLogoEsquerda As Telerik.Reporting.PictureBox
+    Friend WithEvents pbLogoCentral As Telerik.Reporting.PictureBox
 
-    Friend Shared WithEvents txtDia1 As Telerik.Reporting.TextBox
-    Friend Shared WithEvents txtDia2 As Telerik.Reporting.TextBox
-    Friend Shared WithEvents txtDia3 As Telerik.Reporting.TextBox
-    Friend Shared WithEvents txtDia4 As Telerik.Reporting.TextBox
-    Friend Shared WithEvents txtDia5 As Telerik.Reporting.TextBox
-    Friend Shared WithEvents txtDia6 As Telerik.Reporting.TextBox
-    Friend Shared WithEvents txtDia7 As Telerik.Reporting.TextBox
-    Friend Shared WithEvents txtDia8 As Telerik.Reporting.TextBox
-    Friend Shared WithEvents txtDia9 As Telerik.Reporting.TextBox
-    Friend Shared WithEvents txtDia10 As Telerik.Reporting.TextBox
-    Friend Shared WithEvents txtDia11 As Telerik.Reporting.TextBox
-    Friend Shared WithEvents txtDia12 As Telerik.Reporting.TextBox
-    Friend Shared WithEvents txtDia13 As Telerik.Reporting.TextBox
-    Friend Shared WithEvents txtDia14 As Telerik.Reporting.TextBox
-    Friend Shared WithEvents txtDia15 As Telerik.Reporting.TextBox
-    Friend Shared WithEvents txtDia16 As Telerik.Reporting.TextBox
-    Friend Shared WithEvents txtDia17 As Telerik.Reporting.TextBox
-    Friend Shared WithEvents txtDia18 As Telerik.Reporting.TextBox
-    Friend Shared WithEvents txtDia19 As Telerik.Reporting.TextBox
-    Friend Shared WithEvents txtDia20 As Telerik.Reporting.TextBox
-    Friend Shared WithEvents txtDia21 As Telerik.Reporting.TextBox
-    Friend Shared WithEvents txtDia22 As Telerik.Reporting.TextBox
-    Friend Shared WithEvents txtDia23 As Telerik.Reporting.TextBox
+    Friend WithEvents txtDia1 As Telerik.Reporting.TextBox
+    Friend WithEvents txtDia2 As Telerik.Reporting.TextBox
+    Friend WithEvents txtDia3 As Telerik.Reporting.TextBox
+    Friend WithEvents txtDia4 As Telerik.Reporting.TextBox
+    Friend WithEvents txtDia5 As Telerik.Reporting.TextBox
+    Friend WithEvents txtDia6 As Telerik.Reporting.TextBox
+    Friend WithEvents txtDia7 As Telerik.Reporting.TextBox
+    Friend WithEvents txtDia8 As Telerik.Reporting.TextBox
+    Friend WithEvents txtDia9 As Telerik.Reporting.TextBox
+    Friend WithEvents txtDia10 As Telerik.Reporting.TextBox
+    Friend WithEvents txtDia11 As Telerik.Reporting.TextBox
+    Friend WithEvents txtDia12 As Telerik.Reporting.TextBox
+    Friend WithEvents txtDia13 As Telerik.Reporting.TextBox
+    Friend WithEvents txtDia14 As Telerik.Reporting.TextBox
+    Friend WithEvents txtDia15 As Telerik.Reporting.TextBox
+    Friend WithEvents txtDia16 As Telerik.Reporting.TextBox
+    Friend WithEvents txtDia17 As Telerik.Reporting.TextBox
+    Friend WithEvents txtDia18 As Telerik.Reporting.TextBox
+    Friend WithEvents txtDia19 As Telerik.Reporting.TextBox
+    Friend WithEvents txtDia20 As Telerik.Reporting.TextBox
+    Friend WithEvents txtDia21 As Telerik.Reporting.TextBox
+    Friend WithEvents txtDia22 As Telerik.Reporting.TextBox
+    Friend WithEvents txtDia23 As Telerik.Reporting.TextBox
 
 End Class
 End Namespace

@@ -70,15 +70,15 @@ Namespace Relatorios.Alunos
         End Sub
 
         ''' <summary>
-        ''' Finds the day column whose heading has dia after its first ".". The cell gets valor as
-        ''' text only when that heading is found and not blank.
+        ''' Finds the day column of the report given whose heading has dia after its first ".". The
+        ''' cell gets valor as text only when that heading is found and not blank.
         ''' </summary>
-        Public Shared Function GetValue(ByVal valor As Double, ByVal dia As Integer) As String
+        Public Shared Function GetValue(ByVal relatorio As EB085, ByVal valor As Double, ByVal dia As Integer) As String
             ' Split breaks the heading at every ".", and (1) takes the piece after the first one,
             ' so "x.5.y" gives "5". That piece is compared to the Integer as a number, so "05"
             ' also matches 5. Blank headings are skipped. A heading with no "." or with a
             ' non-numeric piece there makes this line throw.
-            Dim txtDia = GetTxtsDias.Find(Function(txtDia1) txtDia1 IsNot Nothing AndAlso Not String.IsNullOrWhiteSpace(txtDia1.Value) AndAlso txtDia1.Value.Split(".")(1) = dia)
+            Dim txtDia = relatorio.GetTxtsDias.Find(Function(txtDia1) txtDia1 IsNot Nothing AndAlso Not String.IsNullOrWhiteSpace(txtDia1.Value) AndAlso txtDia1.Value.Split(".")(1) = dia)
             If txtDia Is Nothing Then Return "" 'se não tem valor, não funciona.
             ' ToString uses the current culture, so 2.5 may show as "2,5".
             Return valor.ToString()

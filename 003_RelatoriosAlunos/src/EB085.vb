@@ -11,15 +11,10 @@ Partial Public Class EB085
     Inherits Telerik.Reporting.Report
 
     ''' <summary>
-    ''' These text boxes are Shared, so every EB085 instance uses the same 23 references, and
-    ''' assigning one from any report changes it for all the others.
+    ''' Returns a new list of this report's day boxes ordered day 1 to 23, so index 0 is txtDia1.
+    ''' Any box not yet assigned appears as Nothing in its slot.
     ''' </summary>
-
-    ''' <summary>
-    ''' Returns a new list ordered day 1 to 23, so index 0 is txtDia1. Any box not yet assigned
-    ''' appears as Nothing in its slot.
-    ''' </summary>
-    Private Shared Function GetTxtsDias() As List(Of Telerik.Reporting.TextBox)
+    Private Function GetTxtsDias() As List(Of Telerik.Reporting.TextBox)
         Return {txtDia1, txtDia2, txtDia3, _
                 txtDia4, txtDia5, txtDia6, _
                 txtDia7, txtDia8, txtDia9, _

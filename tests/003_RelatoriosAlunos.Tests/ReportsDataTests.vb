@@ -254,4 +254,14 @@ Public Class ReportsDataTests
         Assert.Equal("2", EB092.Relatorio.GetValue(rel, 2, 1))
         Assert.Equal("", EB092.Relatorio.GetValue(rel, 2, 2))
     End Sub
+    <Fact>
+    Public Sub EB085KeepsItsOwnDayHeadingsWhenAnotherIsBuilt()
+        Dim rel As New EB085(New EB085.Construtor())
+        Dim outro As New EB085(New EB085.Construtor())
+        rel.SetCabecalhoDaTabela(New EB085.CabecalhoDias With {.Dia1 = "«Seg».3"})
+        outro.SetCabecalhoDaTabela(New EB085.CabecalhoDias With {.Dia1 = "«Ter».4"})
+        Assert.Contains("«Seg».3", TextRendering.Render(rel))
+        Assert.Equal("2", EB085.GetValue(rel, 2, 3))
+        Assert.Equal("", EB085.GetValue(rel, 2, 4))
+    End Sub
 End Class

@@ -103,8 +103,8 @@ Public Class RulesTests
     Public Sub EB085ShowsAValueUnderItsDayPastABlankHeading()
         Dim rel As New EB085(New EB085.Construtor())
         rel.SetCabecalhoDaTabela(New EB085.CabecalhoDias With {.Dia1 = "Seg.3", .Dia3 = "Qua.5"})
-        Assert.Equal("2", EB085.GetValue(2, 5))
-        Assert.Equal("", EB085.GetValue(2, 9))
+        Assert.Equal("2", EB085.GetValue(rel, 2, 5))
+        Assert.Equal("", EB085.GetValue(rel, 2, 9))
     End Sub
 
     <Fact>
