@@ -826,7 +826,7 @@ Partial Class EB088
         Me.TextBox57.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(8.0R)
         Me.TextBox57.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.TextBox57.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
-        Me.TextBox57.Value = "= GetValue(Fields.PrimeiroDia, 1)"
+        Me.TextBox57.Value = "= GetValue(ReportItem.ItemDefinition.Report, Fields.PrimeiroDia, 1)"
         '
         'TextBox56
         '
@@ -845,7 +845,7 @@ Partial Class EB088
         Me.TextBox56.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(8.0R)
         Me.TextBox56.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.TextBox56.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
-        Me.TextBox56.Value = "= GetValue(Fields.SegundoDia, 2)"
+        Me.TextBox56.Value = "= GetValue(ReportItem.ItemDefinition.Report, Fields.SegundoDia, 2)"
         '
         'TextBox55
         '
@@ -864,7 +864,7 @@ Partial Class EB088
         Me.TextBox55.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(8.0R)
         Me.TextBox55.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.TextBox55.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
-        Me.TextBox55.Value = "= GetValue(Fields.QuartoDia, 4)"
+        Me.TextBox55.Value = "= GetValue(ReportItem.ItemDefinition.Report, Fields.QuartoDia, 4)"
         '
         'TextBox54
         '
@@ -883,7 +883,7 @@ Partial Class EB088
         Me.TextBox54.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(8.0R)
         Me.TextBox54.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.TextBox54.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
-        Me.TextBox54.Value = "= GetValue(Fields.TerceiroDia, 3)"
+        Me.TextBox54.Value = "= GetValue(ReportItem.ItemDefinition.Report, Fields.TerceiroDia, 3)"
         '
         'TextBox53
         '
@@ -902,7 +902,7 @@ Partial Class EB088
         Me.TextBox53.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(8.0R)
         Me.TextBox53.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.TextBox53.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
-        Me.TextBox53.Value = "= GetValue(Fields.SetimoDia, 7)"
+        Me.TextBox53.Value = "= GetValue(ReportItem.ItemDefinition.Report, Fields.SetimoDia, 7)"
         '
         'TextBox52
         '
@@ -921,7 +921,7 @@ Partial Class EB088
         Me.TextBox52.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(8.0R)
         Me.TextBox52.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.TextBox52.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
-        Me.TextBox52.Value = "= GetValue(Fields.OitavoDia, 8)"
+        Me.TextBox52.Value = "= GetValue(ReportItem.ItemDefinition.Report, Fields.OitavoDia, 8)"
         '
         'TextBox51
         '
@@ -940,7 +940,7 @@ Partial Class EB088
         Me.TextBox51.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(8.0R)
         Me.TextBox51.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.TextBox51.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
-        Me.TextBox51.Value = "= GetValue(Fields.SextoDia, 6)"
+        Me.TextBox51.Value = "= GetValue(ReportItem.ItemDefinition.Report, Fields.SextoDia, 6)"
         '
         'TextBox50
         '
@@ -959,7 +959,7 @@ Partial Class EB088
         Me.TextBox50.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(8.0R)
         Me.TextBox50.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.TextBox50.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
-        Me.TextBox50.Value = "= GetValue(Fields.QuintoDia, 5)"
+        Me.TextBox50.Value = "= GetValue(ReportItem.ItemDefinition.Report, Fields.QuintoDia, 5)"
         '
         'TextBox49
         '
@@ -978,7 +978,7 @@ Partial Class EB088
         Me.TextBox49.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(8.0R)
         Me.TextBox49.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.TextBox49.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
-        Me.TextBox49.Value = "= GetValue(Fields.DecimoTerceiroDia, 13)"
+        Me.TextBox49.Value = "= GetValue(ReportItem.ItemDefinition.Report, Fields.DecimoTerceiroDia, 13)"
         '
         'TextBox48
         '
@@ -997,7 +997,7 @@ Partial Class EB088
         Me.TextBox48.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(8.0R)
         Me.TextBox48.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.TextBox48.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
-        Me.TextBox48.Value = "= GetValue(Fields.DecimoQuartoDia, 14)"
+        Me.TextBox48.Value = "= GetValue(ReportItem.ItemDefinition.Report, Fields.DecimoQuartoDia, 14)"
         '
         'TextBox47
         '
@@ -1016,7 +1016,7 @@ Partial Class EB088
         Me.TextBox47.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(8.0R)
         Me.TextBox47.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.TextBox47.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
-        Me.TextBox47.Value = "= GetValue(Fields.DecimoSextoDia, 16)"
+        Me.TextBox47.Value = "= GetValue(ReportItem.ItemDefinition.Report, Fields.DecimoSextoDia, 16)"
         '
         'TextBox46
         '
@@ -1035,7 +1035,7 @@ Partial Class EB088
         Me.TextBox46.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(8.0R)
         Me.TextBox46.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.TextBox46.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
-        Me.TextBox46.Value = "= GetValue(Fields.DecimoQuintoDia, 15)"
+        Me.TextBox46.Value = "= GetValue(ReportItem.ItemDefinition.Report, Fields.DecimoQuintoDia, 15)"
         '
         'TextBox45
         '
@@ -1054,7 +1054,7 @@ Partial Class EB088
         Me.TextBox45.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(8.0R)
         Me.TextBox45.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.TextBox45.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
-        Me.TextBox45.Value = "= GetValue(Fields.DecimoPrimeiroDia, 11)"
+        Me.TextBox45.Value = "= GetValue(ReportItem.ItemDefinition.Report, Fields.DecimoPrimeiroDia, 11)"
         '
         'TextBox44
         '
@@ -1073,7 +1073,7 @@ Partial Class EB088
         Me.TextBox44.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(8.0R)
         Me.TextBox44.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.TextBox44.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
-        Me.TextBox44.Value = "= GetValue(Fields.DecimoSegundoDia, 12)"
+        Me.TextBox44.Value = "= GetValue(ReportItem.ItemDefinition.Report, Fields.DecimoSegundoDia, 12)"
         '
         'TextBox43
         '
@@ -1092,7 +1092,7 @@ Partial Class EB088
         Me.TextBox43.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(8.0R)
         Me.TextBox43.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.TextBox43.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
-        Me.TextBox43.Value = "= GetValue(Fields.DecimoDia, 10)"
+        Me.TextBox43.Value = "= GetValue(ReportItem.ItemDefinition.Report, Fields.DecimoDia, 10)"
         '
         'TextBox42
         '
@@ -1111,7 +1111,7 @@ Partial Class EB088
         Me.TextBox42.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(8.0R)
         Me.TextBox42.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.TextBox42.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
-        Me.TextBox42.Value = "= GetValue(Fields.NonoDia, 9)"
+        Me.TextBox42.Value = "= GetValue(ReportItem.ItemDefinition.Report, Fields.NonoDia, 9)"
         '
         'TextBox41
         '
@@ -1130,7 +1130,7 @@ Partial Class EB088
         Me.TextBox41.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(8.0R)
         Me.TextBox41.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.TextBox41.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
-        Me.TextBox41.Value = "= GetValue(Fields.DecimoSetimoDia, 17)"
+        Me.TextBox41.Value = "= GetValue(ReportItem.ItemDefinition.Report, Fields.DecimoSetimoDia, 17)"
         '
         'TextBox40
         '
@@ -1149,7 +1149,7 @@ Partial Class EB088
         Me.TextBox40.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(8.0R)
         Me.TextBox40.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.TextBox40.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
-        Me.TextBox40.Value = "= GetValue(Fields.DecimoNonoDia, 19)"
+        Me.TextBox40.Value = "= GetValue(ReportItem.ItemDefinition.Report, Fields.DecimoNonoDia, 19)"
         '
         'TextBox39
         '
@@ -1168,7 +1168,7 @@ Partial Class EB088
         Me.TextBox39.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(8.0R)
         Me.TextBox39.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.TextBox39.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
-        Me.TextBox39.Value = "= GetValue(Fields.DecimoOitavoDia, 18)"
+        Me.TextBox39.Value = "= GetValue(ReportItem.ItemDefinition.Report, Fields.DecimoOitavoDia, 18)"
         '
         'TextBox38
         '
@@ -1187,7 +1187,7 @@ Partial Class EB088
         Me.TextBox38.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(8.0R)
         Me.TextBox38.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.TextBox38.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
-        Me.TextBox38.Value = "= GetValue(Fields.VigesimoSegundoDia, 22)"
+        Me.TextBox38.Value = "= GetValue(ReportItem.ItemDefinition.Report, Fields.VigesimoSegundoDia, 22)"
         '
         'TextBox37
         '
@@ -1206,7 +1206,7 @@ Partial Class EB088
         Me.TextBox37.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(8.0R)
         Me.TextBox37.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.TextBox37.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
-        Me.TextBox37.Value = "= GetValue(Fields.VigesimoTerceiroDia, 23)"
+        Me.TextBox37.Value = "= GetValue(ReportItem.ItemDefinition.Report, Fields.VigesimoTerceiroDia, 23)"
         '
         'TextBox36
         '
@@ -1225,7 +1225,7 @@ Partial Class EB088
         Me.TextBox36.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(8.0R)
         Me.TextBox36.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.TextBox36.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
-        Me.TextBox36.Value = "= GetValue(Fields.VigesimoPrimeiroDia, 21)"
+        Me.TextBox36.Value = "= GetValue(ReportItem.ItemDefinition.Report, Fields.VigesimoPrimeiroDia, 21)"
         '
         'TextBox35
         '
@@ -1244,7 +1244,7 @@ Partial Class EB088
         Me.TextBox35.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(8.0R)
         Me.TextBox35.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.TextBox35.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
-        Me.TextBox35.Value = "= GetValue(Fields.VigesimoDia, 20)"
+        Me.TextBox35.Value = "= GetValue(ReportItem.ItemDefinition.Report, Fields.VigesimoDia, 20)"
         '
         'TextBox34
         '

@@ -8,10 +8,10 @@ Namespace Relatorios.Alunos
 
 
         ''' <summary>
-        ''' Builds a new list on each call, in day order: index 0 is txtDia1 and index 22 is
-        ''' txtDia23. Callers can index it by day position minus one.
+        ''' Builds a new list of this report's day boxes on each call, in day order: index 0 is
+        ''' txtDia1 and index 22 is txtDia23. Callers can index it by day position minus one.
         ''' </summary>
-        Private Shared Function GetTxtsDias() As List(Of TextBox)
+        Private Function GetTxtsDias() As List(Of TextBox)
             Return {
                     txtDia1,
                     txtDia2,

@@ -43,28 +43,28 @@ Partial Class EB088
     Friend WithEvents groupFooterSection As Telerik.Reporting.GroupFooterSection
     Friend WithEvents Shape1 As Telerik.Reporting.Shape
     Friend WithEvents Shape2 As Telerik.Reporting.Shape
-    Friend Shared WithEvents txtDia1 As Telerik.Reporting.TextBox
-    Friend Shared WithEvents txtDia2 As Telerik.Reporting.TextBox
-    Friend Shared WithEvents txtDia3 As Telerik.Reporting.TextBox
-    Friend Shared WithEvents txtDia4 As Telerik.Reporting.TextBox
-    Friend Shared WithEvents txtDia5 As Telerik.Reporting.TextBox
-    Friend Shared WithEvents txtDia6 As Telerik.Reporting.TextBox
-    Friend Shared WithEvents txtDia7 As Telerik.Reporting.TextBox
-    Friend Shared WithEvents txtDia8 As Telerik.Reporting.TextBox
-    Friend Shared WithEvents txtDia9 As Telerik.Reporting.TextBox
-    Friend Shared WithEvents txtDia10 As Telerik.Reporting.TextBox
-    Friend Shared WithEvents txtDia11 As Telerik.Reporting.TextBox
-    Friend Shared WithEvents txtDia12 As Telerik.Reporting.TextBox
-    Friend Shared WithEvents txtDia13 As Telerik.Reporting.TextBox
-    Friend Shared WithEvents txtDia14 As Telerik.Reporting.TextBox
-    Friend Shared WithEvents txtDia15 As Telerik.Reporting.TextBox
-    Friend Shared WithEvents txtDia16 As Telerik.Reporting.TextBox
-    Friend Shared WithEvents txtDia17 As Telerik.Reporting.TextBox
-    Friend Shared WithEvents txtDia18 As Telerik.Reporting.TextBox
-    Friend Shared WithEvents txtDia19 As Telerik.Reporting.TextBox
-    Friend Shared WithEvents txtDia20 As Telerik.Reporting.TextBox
-    Friend Shared WithEvents txtDia21 As Telerik.Reporting.TextBox
-    Friend Shared WithEvents txtDia22 As Telerik.Reporting.TextBox
-    Friend Shared WithEvents txtDia23 As Telerik.Reporting.TextBox
+    Friend WithEvents txtDia1 As Telerik.Reporting.TextBox
+    Friend WithEvents txtDia2 As Telerik.Reporting.TextBox
+    Friend WithEvents txtDia3 As Telerik.Reporting.TextBox
+    Friend WithEvents txtDia4 As Telerik.Reporting.TextBox
+    Friend WithEvents txtDia5 As Telerik.Reporting.TextBox
+    Friend WithEvents txtDia6 As Telerik.Reporting.TextBox
+    Friend WithEvents txtDia7 As Telerik.Reporting.TextBox
+    Friend WithEvents txtDia8 As Telerik.Reporting.TextBox
+    Friend WithEvents txtDia9 As Telerik.Reporting.TextBox
+    Friend WithEvents txtDia10 As Telerik.Reporting.TextBox
+    Friend WithEvents txtDia11 As Telerik.Reporting.TextBox
+    Friend WithEvents txtDia12 As Telerik.Reporting.TextBox
+    Friend WithEvents txtDia13 As Telerik.Reporting.TextBox
+    Friend WithEvents txtDia14 As Telerik.Reporting.TextBox
+    Friend WithEvents txtDia15 As Telerik.Reporting.TextBox
+    Friend WithEvents txtDia16 As Telerik.Reporting.TextBox
+    Friend WithEvents txtDia17 As Telerik.Reporting.TextBox
+    Friend WithEvents txtDia18 As Telerik.Reporting.TextBox
+    Friend WithEvents txtDia19 As Telerik.Reporting.TextBox
+    Friend WithEvents txtDia20 As Telerik.Reporting.TextBox
+    Friend WithEvents txtDia21 As Telerik.Reporting.TextBox
+    Friend WithEvents txtDia22 As Telerik.Reporting.TextBox
+    Friend WithEvents txtDia23 As Telerik.Reporting.TextBox
 End Class
 End Namespace

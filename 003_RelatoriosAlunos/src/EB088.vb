@@ -63,11 +63,12 @@ Partial Public Class EB088
         txtDia23.Value = dia.Dia23
     End Sub
     ''' <summary>
-    ''' Returns the value only when the column for that day has a header. For example, with dia = 5
-    ''' it finds txtDia5. If that box is blank, the cell prints "" even when valor is 2.5.
+    ''' Returns the value only when the column for that day has a header in the report given. For
+    ''' example, with dia = 5 it finds txtDia5. If that box is blank, the cell prints "" even when
+    ''' valor is 2.5.
     ''' </summary>
-    Public Shared Function GetValue(ByVal valor As Double, ByVal dia As Integer) As String
-        Dim listaTextBox = GetTxtsDias()
+    Public Shared Function GetValue(ByVal relatorio As EB088, ByVal valor As Double, ByVal dia As Integer) As String
+        Dim listaTextBox = relatorio.GetTxtsDias()
         ' The day number comes from the box name. "txtDia12" becomes 12 after the prefix is
         ' removed. A box in the list whose name does not end in a number makes CInt throw.
         Dim txtBox As Telerik.Reporting.TextBox = listaTextBox.[Find](Function(n) (CInt(n.Name.Replace("txtDia", "")) = dia))

@@ -264,4 +264,14 @@ Public Class ReportsDataTests
         Assert.Equal("2", EB085.GetValue(rel, 2, 3))
         Assert.Equal("", EB085.GetValue(rel, 2, 4))
     End Sub
+    <Fact>
+    Public Sub EB088KeepsItsOwnDayHeadingsWhenAnotherIsBuilt()
+        Dim rel As New EB088(New EB088.Construtor())
+        Dim outro As New EB088(New EB088.Construtor())
+        rel.SetCabecalhoDaTabela(New EB088.CabecalhoMes With {.Dia1 = "«Seg. 1»"})
+        outro.SetCabecalhoDaTabela(New EB088.CabecalhoMes With {.Dia1 = "«Ter. 1»", .Dia2 = "«Qua. 2»"})
+        Assert.Contains("«Seg. 1»", TextRendering.Render(rel))
+        Assert.Equal("2", EB088.GetValue(rel, 2, 1))
+        Assert.Equal("", EB088.GetValue(rel, 2, 2))
+    End Sub
 End Class
