@@ -81,7 +81,7 @@ Partial Public Class AN12
     Friend WithEvents TextBox131 As Telerik.Reporting.TextBox
     Friend WithEvents TextBox219 As Telerik.Reporting.TextBox
     Friend WithEvents TextBox145 As Telerik.Reporting.TextBox
-    Friend Shared valor As String
+    Friend valor As String
     Private Source As Formula
 End Class
 End Namespace

@@ -69,8 +69,9 @@ Partial Public Class AN12
     End Sub
 
     Public Sub SetCabecalhoDaTabela(ByVal item As Formula.Nota)
-        ' Uses the shared placeholder, paired with the String type, so it reflects the most
-        ' recently constructed report.
+        ' Uses this report's placeholder, paired with the String type, so the header's blank cells
+        ' are not copied.
+        item.valor = valor
         Utils.FillPropertiesValues(item, Source.Notas, Tuple.Create(Of Type, Object)(GetType(String), valor))
     End Sub
 
@@ -80,6 +81,7 @@ Partial Public Class AN12
 
     Public Sub AddRows(ByVal items As IEnumerable(Of Formula.Nota))
         Source.Notas.AddRange(items)
+        Source.Notas.ForEach(Sub(n) n.valor = valor)
     End Sub
 
     ''' <summary>

@@ -46,6 +46,11 @@ Inherits Telerik.Reporting.Report
             Public Property ComSombreado As Boolean
 
             ''' <summary>
+            ''' The placeholder of the report the row is given to, which its blank columns read.
+            ''' </summary>
+            Friend valor As String
+
+            ''' <summary>
             ''' There are twenty backing fields for each prefix (CT, FT and FI), spread over several
             ''' declarations and not in numeric order. Each field belongs to exactly one property of
             ''' the same name. A new column needs both a field here and a property written in the
@@ -423,7 +428,7 @@ Inherits Telerik.Reporting.Report
             End Property
 
             ''' <summary>
-            ''' The FI columns use the same rule. FI1 to FI20 all read the shared valor, so a blank
+            ''' The FI columns use the same rule. FI1 to FI20 all read the row's valor, so a blank
             ''' in one column is filled the same way as in any other.
             ''' </summary>
             Public Property FI1 As String

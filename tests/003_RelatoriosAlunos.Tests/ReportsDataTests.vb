@@ -274,4 +274,23 @@ Public Class ReportsDataTests
         Assert.Equal("2", EB088.GetValue(rel, 2, 1))
         Assert.Equal("", EB088.GetValue(rel, 2, 2))
     End Sub
+    ' A pauta's blank cells print the placeholder (valorSeVazio) it was built with, also when another
+    ' is built with its own before it prints.
+    <Theory>
+    <InlineData(GetType(AN12))>
+    Public Sub PautaPrintsItsOwnPlaceholderWhenAnotherIsBuilt(tipo As Type)
+        Dim ctor = tipo.GetConstructors().OrderByDescending(Function(c) c.GetParameters().Length).First()
+        Dim criar = Function(vazio As String) ctor.Invoke(ctor.GetParameters().Select(Function(p) If(p.Name = "valorSeVazio", vazio, If(p.ParameterType Is GetType(String), CObj("«cabecalho»"), Activator.CreateInstance(p.ParameterType)))).ToArray())
+        Dim rel = criar("«vazio»")
+        Dim linha = Activator.CreateInstance(tipo.GetMethod("AddRow").GetParameters()(0).ParameterType)
+        linha.GetType().GetProperty("Nome").SetValue(linha, "«aluno»")
+        tipo.GetMethod("AddRow").Invoke(rel, {linha})
+        tipo.GetMethod("SetCabecalhoDaTabela").Invoke(rel, {Activator.CreateInstance(linha.GetType())})
+        tipo.GetMethod("SetToReport", Type.EmptyTypes).Invoke(rel, Nothing)
+        criar("«outro»")
+        Dim texto = TextRendering.Render(DirectCast(rel, Report))
+        Assert.Contains("«aluno»", texto)
+        Assert.Contains("«vazio»", texto)
+        Assert.DoesNotContain("«outro»", texto)
+    End Sub
 End Class
