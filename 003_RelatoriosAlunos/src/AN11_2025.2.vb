@@ -27,7 +27,6 @@ Partial Public Class AN11_2025
         ' This must run before any Nota getter or SetCabecalhoDaTabela reads the placeholder;
         ' values already read keep the old placeholder.
         valor = valorSeVazio
-        AN11.valor = valorSeVazio ' the rows' empty cells read AN11's
 
         SetDadosComuns(Me)
 
@@ -46,8 +45,9 @@ Partial Public Class AN11_2025
 
 
     Public Sub SetCabecalhoDaTabela(item As Formula.Nota)
-        ' Pairs the String type with the shared placeholder, so valor must already hold the value
+        ' Pairs the String type with this report's placeholder, so valor must already hold the value
         ' chosen in the constructor.
+        item.valor = valor
         Utils.FillPropertiesValues(item, Source.Notas, Tuple.Create(GetType(String), DirectCast(valor, Object)))
     End Sub
 
@@ -60,6 +60,7 @@ Partial Public Class AN11_2025
         ' Rows are appended in the given order and duplicates are kept. A Nothing sequence makes
         ' List.AddRange throw ArgumentNullException.
         Source.Notas.AddRange(items)
+        Source.Notas.ForEach(Sub(n) n.valor = valor)
     End Sub
 
     Public Sub AddSource(source As DataTable)
@@ -193,6 +194,11 @@ Partial Public Class AN11_2025
             Inherits Disciplina
 
             ''' <summary>
+            ''' The placeholder of the report the row is given to, which its blank columns read.
+            ''' </summary>
+            Friend valor As String
+
+            ''' <summary>
             ''' This is separate from Formula.ComSombreado, and the defaults differ: True per row,
             ''' False on the report.
             ''' </summary>
@@ -219,9 +225,9 @@ Partial Public Class AN11_2025
             Property MAC1 As String
                 Get
                     ' The placeholder is written back into the field, so after the first read this
-                    ' value no longer follows later changes to AN11.valor. Setting Nothing and
+                    ' value no longer follows later changes to valor. Setting Nothing and
                     ' reading again gives the placeholder, never Nothing.
-                    If _MAC1.NullOrWhiteSpace Then _MAC1 = AN11.valor
+                    If _MAC1.NullOrWhiteSpace Then _MAC1 = valor
                     Return _MAC1
                 End Get
                 Set(value As String)
@@ -230,7 +236,7 @@ Partial Public Class AN11_2025
             End Property
             Property MT1 As String
                 Get
-                    If _MT1.NullOrWhiteSpace Then _MT1 = AN11.valor
+                    If _MT1.NullOrWhiteSpace Then _MT1 = valor
                     Return _MT1
                 End Get
                 Set(value As String)
@@ -239,7 +245,7 @@ Partial Public Class AN11_2025
             End Property
             Property MAC2 As String
                 Get
-                    If _MAC2.NullOrWhiteSpace Then _MAC2 = AN11.valor
+                    If _MAC2.NullOrWhiteSpace Then _MAC2 = valor
                     Return _MAC2
                 End Get
                 Set(value As String)
@@ -248,7 +254,7 @@ Partial Public Class AN11_2025
             End Property
             Property MT2 As String
                 Get
-                    If _MT2.NullOrWhiteSpace Then _MT2 = AN11.valor
+                    If _MT2.NullOrWhiteSpace Then _MT2 = valor
                     Return _MT2
                 End Get
                 Set(value As String)
@@ -257,7 +263,7 @@ Partial Public Class AN11_2025
             End Property
             Property MAC3 As String
                 Get
-                    If _MAC3.NullOrWhiteSpace Then _MAC3 = AN11.valor
+                    If _MAC3.NullOrWhiteSpace Then _MAC3 = valor
                     Return _MAC3
                 End Get
                 Set(value As String)
@@ -266,7 +272,7 @@ Partial Public Class AN11_2025
             End Property
             Property MT3 As String
                 Get
-                    If _MT3.NullOrWhiteSpace Then _MT3 = AN11.valor
+                    If _MT3.NullOrWhiteSpace Then _MT3 = valor
                     Return _MT3
                 End Get
                 Set(value As String)
@@ -275,7 +281,7 @@ Partial Public Class AN11_2025
             End Property
             Property MAC4 As String
                 Get
-                    If _MAC4.NullOrWhiteSpace Then _MAC4 = AN11.valor
+                    If _MAC4.NullOrWhiteSpace Then _MAC4 = valor
                     Return _MAC4
                 End Get
                 Set(value As String)
@@ -284,7 +290,7 @@ Partial Public Class AN11_2025
             End Property
             Property MT4 As String
                 Get
-                    If _MT4.NullOrWhiteSpace Then _MT4 = AN11.valor
+                    If _MT4.NullOrWhiteSpace Then _MT4 = valor
                     Return _MT4
                 End Get
                 Set(value As String)
@@ -293,7 +299,7 @@ Partial Public Class AN11_2025
             End Property
             Property MAC5 As String
                 Get
-                    If _MAC5.NullOrWhiteSpace Then _MAC5 = AN11.valor
+                    If _MAC5.NullOrWhiteSpace Then _MAC5 = valor
                     Return _MAC5
                 End Get
                 Set(value As String)
@@ -302,7 +308,7 @@ Partial Public Class AN11_2025
             End Property
             Property MT5 As String
                 Get
-                    If _MT5.NullOrWhiteSpace Then _MT5 = AN11.valor
+                    If _MT5.NullOrWhiteSpace Then _MT5 = valor
                     Return _MT5
                 End Get
                 Set(value As String)
@@ -311,7 +317,7 @@ Partial Public Class AN11_2025
             End Property
             Property MAC6 As String
                 Get
-                    If _MAC6.NullOrWhiteSpace Then _MAC6 = AN11.valor
+                    If _MAC6.NullOrWhiteSpace Then _MAC6 = valor
                     Return _MAC6
                 End Get
                 Set(value As String)
@@ -320,7 +326,7 @@ Partial Public Class AN11_2025
             End Property
             Property MT6 As String
                 Get
-                    If _MT6.NullOrWhiteSpace Then _MT6 = AN11.valor
+                    If _MT6.NullOrWhiteSpace Then _MT6 = valor
                     Return _MT6
                 End Get
                 Set(value As String)
@@ -329,7 +335,7 @@ Partial Public Class AN11_2025
             End Property
             Property MAC7 As String
                 Get
-                    If _MAC7.NullOrWhiteSpace Then _MAC7 = AN11.valor
+                    If _MAC7.NullOrWhiteSpace Then _MAC7 = valor
                     Return _MAC7
                 End Get
                 Set(value As String)
@@ -338,7 +344,7 @@ Partial Public Class AN11_2025
             End Property
             Property MT7 As String
                 Get
-                    If _MT7.NullOrWhiteSpace Then _MT7 = AN11.valor
+                    If _MT7.NullOrWhiteSpace Then _MT7 = valor
                     Return _MT7
                 End Get
                 Set(value As String)
@@ -347,7 +353,7 @@ Partial Public Class AN11_2025
             End Property
             Property MAC8 As String
                 Get
-                    If _MAC8.NullOrWhiteSpace Then _MAC8 = AN11.valor
+                    If _MAC8.NullOrWhiteSpace Then _MAC8 = valor
                     Return _MAC8
                 End Get
                 Set(value As String)
@@ -356,7 +362,7 @@ Partial Public Class AN11_2025
             End Property
             Property MT8 As String
                 Get
-                    If _MT8.NullOrWhiteSpace Then _MT8 = AN11.valor
+                    If _MT8.NullOrWhiteSpace Then _MT8 = valor
                     Return _MT8
                 End Get
                 Set(value As String)
@@ -365,7 +371,7 @@ Partial Public Class AN11_2025
             End Property
             Property MAC9 As String
                 Get
-                    If _MAC9.NullOrWhiteSpace Then _MAC9 = AN11.valor
+                    If _MAC9.NullOrWhiteSpace Then _MAC9 = valor
                     Return _MAC9
                 End Get
                 Set(value As String)

@@ -102,7 +102,7 @@ Partial Public Class AN11_2025
 
             Public Property MT9 As String
                 Get
-                    If _MT9.NullOrWhiteSpace Then _MT9 = AN11.valor
+                    If _MT9.NullOrWhiteSpace Then _MT9 = valor
                     Return _MT9
                 End Get
                 Set(ByVal value As String)
@@ -112,7 +112,7 @@ Partial Public Class AN11_2025
 
             Public Property MAC10 As String
                 Get
-                    If _MAC10.NullOrWhiteSpace Then _MAC10 = AN11.valor
+                    If _MAC10.NullOrWhiteSpace Then _MAC10 = valor
                     Return _MAC10
                 End Get
                 Set(ByVal value As String)
@@ -122,7 +122,7 @@ Partial Public Class AN11_2025
 
             Public Property MT10 As String
                 Get
-                    If _MT10.NullOrWhiteSpace Then _MT10 = AN11.valor
+                    If _MT10.NullOrWhiteSpace Then _MT10 = valor
                     Return _MT10
                 End Get
                 Set(ByVal value As String)
@@ -132,7 +132,7 @@ Partial Public Class AN11_2025
 
             Public Property MAC11 As String
                 Get
-                    If _MAC11.NullOrWhiteSpace Then _MAC11 = AN11.valor
+                    If _MAC11.NullOrWhiteSpace Then _MAC11 = valor
                     Return _MAC11
                 End Get
                 Set(ByVal value As String)
@@ -142,7 +142,7 @@ Partial Public Class AN11_2025
 
             Public Property MT11 As String
                 Get
-                    If _MT11.NullOrWhiteSpace Then _MT11 = AN11.valor
+                    If _MT11.NullOrWhiteSpace Then _MT11 = valor
                     Return _MT11
                 End Get
                 Set(ByVal value As String)
@@ -152,7 +152,7 @@ Partial Public Class AN11_2025
 
             Public Property MAC12 As String
                 Get
-                    If _MAC12.NullOrWhiteSpace Then _MAC12 = AN11.valor
+                    If _MAC12.NullOrWhiteSpace Then _MAC12 = valor
                     Return _MAC12
                 End Get
                 Set(ByVal value As String)
@@ -162,7 +162,7 @@ Partial Public Class AN11_2025
 
             Public Property MT12 As String
                 Get
-                    If _MT12.NullOrWhiteSpace Then _MT12 = AN11.valor
+                    If _MT12.NullOrWhiteSpace Then _MT12 = valor
                     Return _MT12
                 End Get
                 Set(ByVal value As String)
@@ -172,7 +172,7 @@ Partial Public Class AN11_2025
 
             Public Property MAC13 As String
                 Get
-                    If _MAC13.NullOrWhiteSpace Then _MAC13 = AN11.valor
+                    If _MAC13.NullOrWhiteSpace Then _MAC13 = valor
                     Return _MAC13
                 End Get
                 Set(ByVal value As String)
@@ -182,7 +182,7 @@ Partial Public Class AN11_2025
 
             Public Property MT13 As String
                 Get
-                    If _MT13.NullOrWhiteSpace Then _MT13 = AN11.valor
+                    If _MT13.NullOrWhiteSpace Then _MT13 = valor
                     Return _MT13
                 End Get
                 Set(ByVal value As String)
@@ -192,7 +192,7 @@ Partial Public Class AN11_2025
 
             Public Property MAC14 As String
                 Get
-                    If _MAC14.NullOrWhiteSpace Then _MAC14 = AN11.valor
+                    If _MAC14.NullOrWhiteSpace Then _MAC14 = valor
                     Return _MAC14
                 End Get
                 Set(ByVal value As String)
@@ -202,7 +202,7 @@ Partial Public Class AN11_2025
 
             Public Property MT14 As String
                 Get
-                    If _MT14.NullOrWhiteSpace Then _MT14 = AN11.valor
+                    If _MT14.NullOrWhiteSpace Then _MT14 = valor
                     Return _MT14
                 End Get
                 Set(ByVal value As String)
@@ -212,7 +212,7 @@ Partial Public Class AN11_2025
 
             Public Property MAC15 As String
                 Get
-                    If _MAC15.NullOrWhiteSpace Then _MAC15 = AN11.valor
+                    If _MAC15.NullOrWhiteSpace Then _MAC15 = valor
                     Return _MAC15
                 End Get
                 Set(ByVal value As String)
@@ -222,7 +222,7 @@ Partial Public Class AN11_2025
 
             Public Property MT15 As String
                 Get
-                    If _MT15.NullOrWhiteSpace Then _MT15 = AN11.valor
+                    If _MT15.NullOrWhiteSpace Then _MT15 = valor
                     Return _MT15
                 End Get
                 Set(ByVal value As String)
@@ -232,7 +232,7 @@ Partial Public Class AN11_2025
 
             Public Property MAC16 As String
                 Get
-                    If _MAC16.NullOrWhiteSpace Then _MAC16 = AN11.valor
+                    If _MAC16.NullOrWhiteSpace Then _MAC16 = valor
                     Return _MAC16
                 End Get
                 Set(ByVal value As String)
@@ -242,7 +242,7 @@ Partial Public Class AN11_2025
 
             Public Property MT16 As String
                 Get
-                    If _MT16.NullOrWhiteSpace Then _MT16 = AN11.valor
+                    If _MT16.NullOrWhiteSpace Then _MT16 = valor
                     Return _MT16
                 End Get
                 Set(ByVal value As String)
@@ -252,7 +252,7 @@ Partial Public Class AN11_2025
 
             Public Property MAC17 As String
                 Get
-                    If _MAC17.NullOrWhiteSpace Then _MAC17 = AN11.valor
+                    If _MAC17.NullOrWhiteSpace Then _MAC17 = valor
                     Return _MAC17
                 End Get
                 Set(ByVal value As String)
@@ -262,7 +262,7 @@ Partial Public Class AN11_2025
 
             Public Property MT17 As String
                 Get
-                    If _MT17.NullOrWhiteSpace Then _MT17 = AN11.valor
+                    If _MT17.NullOrWhiteSpace Then _MT17 = valor
                     Return _MT17
                 End Get
                 Set(ByVal value As String)
@@ -272,7 +272,7 @@ Partial Public Class AN11_2025
 
             Public Property MAC18 As String
                 Get
-                    If _MAC18.NullOrWhiteSpace Then _MAC18 = AN11.valor
+                    If _MAC18.NullOrWhiteSpace Then _MAC18 = valor
                     Return _MAC18
                 End Get
                 Set(ByVal value As String)
@@ -282,7 +282,7 @@ Partial Public Class AN11_2025
 
             Public Property MT18 As String
                 Get
-                    If _MT18.NullOrWhiteSpace Then _MT18 = AN11.valor
+                    If _MT18.NullOrWhiteSpace Then _MT18 = valor
                     Return _MT18
                 End Get
                 Set(ByVal value As String)
@@ -292,7 +292,7 @@ Partial Public Class AN11_2025
 
             Public Property FT1 As String
                 Get
-                    If _FT1.NullOrWhiteSpace Then _FT1 = AN11.valor
+                    If _FT1.NullOrWhiteSpace Then _FT1 = valor
                     Return _FT1
                 End Get
                 Set(ByVal value As String)
@@ -302,7 +302,7 @@ Partial Public Class AN11_2025
 
             Public Property FT2 As String
                 Get
-                    If _FT2.NullOrWhiteSpace Then _FT2 = AN11.valor
+                    If _FT2.NullOrWhiteSpace Then _FT2 = valor
                     Return _FT2
                 End Get
                 Set(ByVal value As String)
@@ -312,7 +312,7 @@ Partial Public Class AN11_2025
 
             Public Property FT3 As String
                 Get
-                    If _FT3.NullOrWhiteSpace Then _FT3 = AN11.valor
+                    If _FT3.NullOrWhiteSpace Then _FT3 = valor
                     Return _FT3
                 End Get
                 Set(ByVal value As String)
@@ -322,7 +322,7 @@ Partial Public Class AN11_2025
 
             Public Property FT4 As String
                 Get
-                    If _FT4.NullOrWhiteSpace Then _FT4 = AN11.valor
+                    If _FT4.NullOrWhiteSpace Then _FT4 = valor
                     Return _FT4
                 End Get
                 Set(ByVal value As String)
@@ -332,7 +332,7 @@ Partial Public Class AN11_2025
 
             Public Property FT5 As String
                 Get
-                    If _FT5.NullOrWhiteSpace Then _FT5 = AN11.valor
+                    If _FT5.NullOrWhiteSpace Then _FT5 = valor
                     Return _FT5
                 End Get
                 Set(ByVal value As String)
@@ -342,7 +342,7 @@ Partial Public Class AN11_2025
 
             Public Property FT6 As String
                 Get
-                    If _FT6.NullOrWhiteSpace Then _FT6 = AN11.valor
+                    If _FT6.NullOrWhiteSpace Then _FT6 = valor
                     Return _FT6
                 End Get
                 Set(ByVal value As String)
@@ -352,7 +352,7 @@ Partial Public Class AN11_2025
 
             Public Property FT7 As String
                 Get
-                    If _FT7.NullOrWhiteSpace Then _FT7 = AN11.valor
+                    If _FT7.NullOrWhiteSpace Then _FT7 = valor
                     Return _FT7
                 End Get
                 Set(ByVal value As String)
@@ -362,7 +362,7 @@ Partial Public Class AN11_2025
 
             Public Property FT8 As String
                 Get
-                    If _FT8.NullOrWhiteSpace Then _FT8 = AN11.valor
+                    If _FT8.NullOrWhiteSpace Then _FT8 = valor
                     Return _FT8
                 End Get
                 Set(ByVal value As String)
@@ -372,7 +372,7 @@ Partial Public Class AN11_2025
 
             Public Property FT9 As String
                 Get
-                    If _FT9.NullOrWhiteSpace Then _FT9 = AN11.valor
+                    If _FT9.NullOrWhiteSpace Then _FT9 = valor
                     Return _FT9
                 End Get
                 Set(ByVal value As String)
@@ -382,7 +382,7 @@ Partial Public Class AN11_2025
 
             Public Property FT10 As String
                 Get
-                    If _FT10.NullOrWhiteSpace Then _FT10 = AN11.valor
+                    If _FT10.NullOrWhiteSpace Then _FT10 = valor
                     Return _FT10
                 End Get
                 Set(ByVal value As String)
@@ -392,7 +392,7 @@ Partial Public Class AN11_2025
 
             Public Property FT11 As String
                 Get
-                    If _FT11.NullOrWhiteSpace Then _FT11 = AN11.valor
+                    If _FT11.NullOrWhiteSpace Then _FT11 = valor
                     Return _FT11
                 End Get
                 Set(ByVal value As String)
@@ -402,7 +402,7 @@ Partial Public Class AN11_2025
 
             Public Property FT12 As String
                 Get
-                    If _FT12.NullOrWhiteSpace Then _FT12 = AN11.valor
+                    If _FT12.NullOrWhiteSpace Then _FT12 = valor
                     Return _FT12
                 End Get
                 Set(ByVal value As String)
@@ -412,7 +412,7 @@ Partial Public Class AN11_2025
 
             Public Property FT13 As String
                 Get
-                    If _FT13.NullOrWhiteSpace Then _FT13 = AN11.valor
+                    If _FT13.NullOrWhiteSpace Then _FT13 = valor
                     Return _FT13
                 End Get
                 Set(ByVal value As String)
@@ -422,7 +422,7 @@ Partial Public Class AN11_2025
 
             Public Property FT14 As String
                 Get
-                    If _FT14.NullOrWhiteSpace Then _FT14 = AN11.valor
+                    If _FT14.NullOrWhiteSpace Then _FT14 = valor
                     Return _FT14
                 End Get
                 Set(ByVal value As String)
@@ -432,7 +432,7 @@ Partial Public Class AN11_2025
 
             Public Property FT15 As String
                 Get
-                    If _FT15.NullOrWhiteSpace Then _FT15 = AN11.valor
+                    If _FT15.NullOrWhiteSpace Then _FT15 = valor
                     Return _FT15
                 End Get
                 Set(ByVal value As String)
@@ -442,7 +442,7 @@ Partial Public Class AN11_2025
 
             Public Property FT16 As String
                 Get
-                    If _FT16.NullOrWhiteSpace Then _FT16 = AN11.valor
+                    If _FT16.NullOrWhiteSpace Then _FT16 = valor
                     Return _FT16
                 End Get
                 Set(ByVal value As String)
@@ -452,7 +452,7 @@ Partial Public Class AN11_2025
 
             Public Property FI1 As String
                 Get
-                    If _FI1.NullOrWhiteSpace Then _FI1 = AN11.valor
+                    If _FI1.NullOrWhiteSpace Then _FI1 = valor
                     Return If(_FI1 = "0", "", _FI1)
                 End Get
                 Set(ByVal value As String)
@@ -462,7 +462,7 @@ Partial Public Class AN11_2025
 
             Public Property FI2 As String
                 Get
-                    If _FI2.NullOrWhiteSpace Then _FI2 = AN11.valor
+                    If _FI2.NullOrWhiteSpace Then _FI2 = valor
                     Return If(_FI2 = "0", "", _FI2)
                 End Get
                 Set(ByVal value As String)
@@ -472,7 +472,7 @@ Partial Public Class AN11_2025
 
             Public Property FI3 As String
                 Get
-                    If _FI3.NullOrWhiteSpace Then _FI3 = AN11.valor
+                    If _FI3.NullOrWhiteSpace Then _FI3 = valor
                     Return If(_FI3 = "0", "", _FI3)
                 End Get
                 Set(ByVal value As String)
@@ -482,7 +482,7 @@ Partial Public Class AN11_2025
 
             Public Property FI4 As String
                 Get
-                    If _FI4.NullOrWhiteSpace Then _FI4 = AN11.valor
+                    If _FI4.NullOrWhiteSpace Then _FI4 = valor
                     Return If(_FI4 = "0", "", _FI4)
                 End Get
                 Set(ByVal value As String)
@@ -492,7 +492,7 @@ Partial Public Class AN11_2025
 
             Public Property FI5 As String
                 Get
-                    If _FI5.NullOrWhiteSpace Then _FI5 = AN11.valor
+                    If _FI5.NullOrWhiteSpace Then _FI5 = valor
                     Return If(_FI5 = "0", "", _FI5)
                 End Get
                 Set(ByVal value As String)
@@ -502,7 +502,7 @@ Partial Public Class AN11_2025
 
             Public Property FI6 As String
                 Get
-                    If _FI6.NullOrWhiteSpace Then _FI6 = AN11.valor
+                    If _FI6.NullOrWhiteSpace Then _FI6 = valor
                     Return If(_FI6 = "0", "", _FI6)
                 End Get
                 Set(ByVal value As String)
@@ -512,7 +512,7 @@ Partial Public Class AN11_2025
 
             Public Property FI7 As String
                 Get
-                    If _FI7.NullOrWhiteSpace Then _FI7 = AN11.valor
+                    If _FI7.NullOrWhiteSpace Then _FI7 = valor
                     Return If(_FI7 = "0", "", _FI7)
                 End Get
                 Set(ByVal value As String)
@@ -522,7 +522,7 @@ Partial Public Class AN11_2025
 
             Public Property FI8 As String
                 Get
-                    If _FI8.NullOrWhiteSpace Then _FI8 = AN11.valor
+                    If _FI8.NullOrWhiteSpace Then _FI8 = valor
                     Return If(_FI8 = "0", "", _FI8)
                 End Get
                 Set(ByVal value As String)
@@ -532,7 +532,7 @@ Partial Public Class AN11_2025
 
             Public Property FI9 As String
                 Get
-                    If _FI9.NullOrWhiteSpace Then _FI9 = AN11.valor
+                    If _FI9.NullOrWhiteSpace Then _FI9 = valor
                     Return If(_FI9 = "0", "", _FI9)
                 End Get
                 Set(ByVal value As String)
@@ -542,7 +542,7 @@ Partial Public Class AN11_2025
 
             Public Property FI10 As String
                 Get
-                    If _FI10.NullOrWhiteSpace Then _FI10 = AN11.valor
+                    If _FI10.NullOrWhiteSpace Then _FI10 = valor
                     Return If(_FI10 = "0", "", _FI10)
                 End Get
                 Set(ByVal value As String)
@@ -552,7 +552,7 @@ Partial Public Class AN11_2025
 
             Public Property FI11 As String
                 Get
-                    If _FI11.NullOrWhiteSpace Then _FI11 = AN11.valor
+                    If _FI11.NullOrWhiteSpace Then _FI11 = valor
                     Return If(_FI11 = "0", "", _FI11)
                 End Get
                 Set(ByVal value As String)
@@ -562,7 +562,7 @@ Partial Public Class AN11_2025
 
             Public Property FI12 As String
                 Get
-                    If _FI12.NullOrWhiteSpace Then _FI12 = AN11.valor
+                    If _FI12.NullOrWhiteSpace Then _FI12 = valor
                     Return If(_FI12 = "0", "", _FI12)
                 End Get
                 Set(ByVal value As String)
@@ -572,7 +572,7 @@ Partial Public Class AN11_2025
 
             Public Property FI13 As String
                 Get
-                    If _FI13.NullOrWhiteSpace Then _FI13 = AN11.valor
+                    If _FI13.NullOrWhiteSpace Then _FI13 = valor
                     Return If(_FI13 = "0", "", _FI13)
                 End Get
                 Set(ByVal value As String)
@@ -582,7 +582,7 @@ Partial Public Class AN11_2025
 
             Public Property FI14 As String
                 Get
-                    If _FI14.NullOrWhiteSpace Then _FI14 = AN11.valor
+                    If _FI14.NullOrWhiteSpace Then _FI14 = valor
                     Return If(_FI14 = "0", "", _FI14)
                 End Get
                 Set(ByVal value As String)
@@ -592,7 +592,7 @@ Partial Public Class AN11_2025
 
             Public Property FI15 As String
                 Get
-                    If _FI15.NullOrWhiteSpace Then _FI15 = AN11.valor
+                    If _FI15.NullOrWhiteSpace Then _FI15 = valor
                     Return If(_FI15 = "0", "", _FI15)
                 End Get
                 Set(ByVal value As String)
@@ -602,7 +602,7 @@ Partial Public Class AN11_2025
 
             Public Property FI16 As String
                 Get
-                    If _FI16.NullOrWhiteSpace Then _FI16 = AN11.valor
+                    If _FI16.NullOrWhiteSpace Then _FI16 = valor
                     Return If(_FI16 = "0", "", _FI16)
                 End Get
                 Set(ByVal value As String)
@@ -612,7 +612,7 @@ Partial Public Class AN11_2025
 
             Public Property FI17 As String
                 Get
-                    If _FI17.NullOrWhiteSpace Then _FI17 = AN11.valor
+                    If _FI17.NullOrWhiteSpace Then _FI17 = valor
                     Return If(_FI17 = "0", "", _FI17)
                 End Get
                 Set(ByVal value As String)
@@ -622,7 +622,7 @@ Partial Public Class AN11_2025
 
             Public Property FI18 As String
                 Get
-                    If _FI18.NullOrWhiteSpace Then _FI18 = AN11.valor
+                    If _FI18.NullOrWhiteSpace Then _FI18 = valor
                     Return If(_FI18 = "0", "", _FI18)
                 End Get
                 Set(ByVal value As String)
@@ -632,7 +632,7 @@ Partial Public Class AN11_2025
 
             Public Property FT17 As String
                 Get
-                    If _FT17.NullOrWhiteSpace Then _FT17 = AN11.valor
+                    If _FT17.NullOrWhiteSpace Then _FT17 = valor
                     Return _FT17
                 End Get
                 Set(ByVal value As String)
@@ -642,7 +642,7 @@ Partial Public Class AN11_2025
 
             Public Property FT18 As String
                 Get
-                    If _FT18.NullOrWhiteSpace Then _FT18 = AN11.valor
+                    If _FT18.NullOrWhiteSpace Then _FT18 = valor
                     Return _FT18
                 End Get
                 Set(ByVal value As String)
@@ -653,7 +653,7 @@ Partial Public Class AN11_2025
 
             Public Property PT1 As String
                 Get
-                    If _PT1.NullOrWhiteSpace Then _PT1 = AN11.valor
+                    If _PT1.NullOrWhiteSpace Then _PT1 = valor
                     Return _PT1
                 End Get
                 Set(ByVal value As String)
@@ -663,7 +663,7 @@ Partial Public Class AN11_2025
 
             Public Property PT2 As String
                 Get
-                    If _PT2.NullOrWhiteSpace Then _PT2 = AN11.valor
+                    If _PT2.NullOrWhiteSpace Then _PT2 = valor
                     Return _PT2
                 End Get
                 Set(ByVal value As String)
@@ -673,7 +673,7 @@ Partial Public Class AN11_2025
 
             Public Property PT3 As String
                 Get
-                    If _PT3.NullOrWhiteSpace Then _PT3 = AN11.valor
+                    If _PT3.NullOrWhiteSpace Then _PT3 = valor
                     Return _PT3
                 End Get
                 Set(ByVal value As String)
@@ -683,7 +683,7 @@ Partial Public Class AN11_2025
 
             Public Property PT4 As String
                 Get
-                    If _PT4.NullOrWhiteSpace Then _PT4 = AN11.valor
+                    If _PT4.NullOrWhiteSpace Then _PT4 = valor
                     Return _PT4
                 End Get
                 Set(ByVal value As String)
@@ -693,7 +693,7 @@ Partial Public Class AN11_2025
 
             Public Property PT5 As String
                 Get
-                    If _PT5.NullOrWhiteSpace Then _PT5 = AN11.valor
+                    If _PT5.NullOrWhiteSpace Then _PT5 = valor
                     Return _PT5
                 End Get
                 Set(ByVal value As String)
@@ -703,7 +703,7 @@ Partial Public Class AN11_2025
 
             Public Property PT6 As String
                 Get
-                    If _PT6.NullOrWhiteSpace Then _PT6 = AN11.valor
+                    If _PT6.NullOrWhiteSpace Then _PT6 = valor
                     Return _PT6
                 End Get
                 Set(ByVal value As String)
@@ -713,7 +713,7 @@ Partial Public Class AN11_2025
 
             Public Property PT7 As String
                 Get
-                    If _PT7.NullOrWhiteSpace Then _PT7 = AN11.valor
+                    If _PT7.NullOrWhiteSpace Then _PT7 = valor
                     Return _PT7
                 End Get
                 Set(ByVal value As String)
@@ -723,7 +723,7 @@ Partial Public Class AN11_2025
 
             Public Property PT8 As String
                 Get
-                    If _PT8.NullOrWhiteSpace Then _PT8 = AN11.valor
+                    If _PT8.NullOrWhiteSpace Then _PT8 = valor
                     Return _PT8
                 End Get
                 Set(ByVal value As String)
@@ -733,7 +733,7 @@ Partial Public Class AN11_2025
 
             Public Property PT9 As String
                 Get
-                    If _PT9.NullOrWhiteSpace Then _PT9 = AN11.valor
+                    If _PT9.NullOrWhiteSpace Then _PT9 = valor
                     Return _PT9
                 End Get
                 Set(ByVal value As String)
@@ -743,7 +743,7 @@ Partial Public Class AN11_2025
 
             Public Property PT10 As String
                 Get
-                    If _PT10.NullOrWhiteSpace Then _PT10 = AN11.valor
+                    If _PT10.NullOrWhiteSpace Then _PT10 = valor
                     Return _PT10
                 End Get
                 Set(ByVal value As String)
@@ -753,7 +753,7 @@ Partial Public Class AN11_2025
 
             Public Property PT11 As String
                 Get
-                    If _PT11.NullOrWhiteSpace Then _PT11 = AN11.valor
+                    If _PT11.NullOrWhiteSpace Then _PT11 = valor
                     Return _PT11
                 End Get
                 Set(ByVal value As String)
@@ -763,7 +763,7 @@ Partial Public Class AN11_2025
 
             Public Property PT12 As String
                 Get
-                    If _PT12.NullOrWhiteSpace Then _PT12 = AN11.valor
+                    If _PT12.NullOrWhiteSpace Then _PT12 = valor
                     Return _PT12
                 End Get
                 Set(ByVal value As String)
@@ -773,7 +773,7 @@ Partial Public Class AN11_2025
 
             Public Property PT13 As String
                 Get
-                    If _PT13.NullOrWhiteSpace Then _PT13 = AN11.valor
+                    If _PT13.NullOrWhiteSpace Then _PT13 = valor
                     Return _PT13
                 End Get
                 Set(ByVal value As String)
@@ -783,7 +783,7 @@ Partial Public Class AN11_2025
 
             Public Property PT14 As String
                 Get
-                    If _PT14.NullOrWhiteSpace Then _PT14 = AN11.valor
+                    If _PT14.NullOrWhiteSpace Then _PT14 = valor
                     Return _PT14
                 End Get
                 Set(ByVal value As String)
@@ -793,7 +793,7 @@ Partial Public Class AN11_2025
 
             Public Property PT15 As String
                 Get
-                    If _PT15.NullOrWhiteSpace Then _PT15 = AN11.valor
+                    If _PT15.NullOrWhiteSpace Then _PT15 = valor
                     Return _PT15
                 End Get
                 Set(ByVal value As String)
@@ -803,7 +803,7 @@ Partial Public Class AN11_2025
 
             Public Property PT16 As String
                 Get
-                    If _PT16.NullOrWhiteSpace Then _PT16 = AN11.valor
+                    If _PT16.NullOrWhiteSpace Then _PT16 = valor
                     Return _PT16
                 End Get
                 Set(ByVal value As String)
@@ -813,7 +813,7 @@ Partial Public Class AN11_2025
 
             Public Property PT17 As String
                 Get
-                    If _PT17.NullOrWhiteSpace Then _PT17 = AN11.valor
+                    If _PT17.NullOrWhiteSpace Then _PT17 = valor
                     Return _PT17
                 End Get
                 Set(ByVal value As String)
@@ -823,7 +823,7 @@ Partial Public Class AN11_2025
 
             Public Property PT18 As String
                 Get
-                    If _PT18.NullOrWhiteSpace Then _PT18 = AN11.valor
+                    If _PT18.NullOrWhiteSpace Then _PT18 = valor
                     Return _PT18
                 End Get
                 Set(ByVal value As String)
@@ -833,7 +833,7 @@ Partial Public Class AN11_2025
 
             Public Property MFMFD1 As String
                 Get
-                    If _MFMFD1.NullOrWhiteSpace Then _MFMFD1 = AN11.valor
+                    If _MFMFD1.NullOrWhiteSpace Then _MFMFD1 = valor
                     Return _MFMFD1
                 End Get
                 Set(ByVal value As String)
@@ -843,7 +843,7 @@ Partial Public Class AN11_2025
 
             Public Property MFMFD2 As String
                 Get
-                    If _MFMFD2.NullOrWhiteSpace Then _MFMFD2 = AN11.valor
+                    If _MFMFD2.NullOrWhiteSpace Then _MFMFD2 = valor
                     Return _MFMFD2
                 End Get
                 Set(ByVal value As String)
@@ -853,7 +853,7 @@ Partial Public Class AN11_2025
 
             Public Property MFMFD3 As String
                 Get
-                    If _MFMFD3.NullOrWhiteSpace Then _MFMFD3 = AN11.valor
+                    If _MFMFD3.NullOrWhiteSpace Then _MFMFD3 = valor
                     Return _MFMFD3
                 End Get
                 Set(ByVal value As String)
@@ -863,7 +863,7 @@ Partial Public Class AN11_2025
 
             Public Property MFMFD4 As String
                 Get
-                    If _MFMFD4.NullOrWhiteSpace Then _MFMFD4 = AN11.valor
+                    If _MFMFD4.NullOrWhiteSpace Then _MFMFD4 = valor
                     Return _MFMFD4
                 End Get
                 Set(ByVal value As String)
@@ -873,7 +873,7 @@ Partial Public Class AN11_2025
 
             Public Property MFMFD5 As String
                 Get
-                    If _MFMFD5.NullOrWhiteSpace Then _MFMFD5 = AN11.valor
+                    If _MFMFD5.NullOrWhiteSpace Then _MFMFD5 = valor
                     Return _MFMFD5
                 End Get
                 Set(ByVal value As String)
@@ -883,7 +883,7 @@ Partial Public Class AN11_2025
 
             Public Property MFMFD6 As String
                 Get
-                    If _MFMFD6.NullOrWhiteSpace Then _MFMFD6 = AN11.valor
+                    If _MFMFD6.NullOrWhiteSpace Then _MFMFD6 = valor
                     Return _MFMFD6
                 End Get
                 Set(ByVal value As String)
@@ -893,7 +893,7 @@ Partial Public Class AN11_2025
 
             Public Property MFMFD7 As String
                 Get
-                    If _MFMFD7.NullOrWhiteSpace Then _MFMFD7 = AN11.valor
+                    If _MFMFD7.NullOrWhiteSpace Then _MFMFD7 = valor
                     Return _MFMFD7
                 End Get
                 Set(ByVal value As String)
@@ -903,7 +903,7 @@ Partial Public Class AN11_2025
 
             Public Property MFMFD8 As String
                 Get
-                    If _MFMFD8.NullOrWhiteSpace Then _MFMFD8 = AN11.valor
+                    If _MFMFD8.NullOrWhiteSpace Then _MFMFD8 = valor
                     Return _MFMFD8
                 End Get
                 Set(ByVal value As String)
@@ -913,7 +913,7 @@ Partial Public Class AN11_2025
 
             Public Property MFMFD9 As String
                 Get
-                    If _MFMFD9.NullOrWhiteSpace Then _MFMFD9 = AN11.valor
+                    If _MFMFD9.NullOrWhiteSpace Then _MFMFD9 = valor
                     Return _MFMFD9
                 End Get
                 Set(ByVal value As String)
@@ -923,7 +923,7 @@ Partial Public Class AN11_2025
 
             Public Property MFMFD10 As String
                 Get
-                    If _MFMFD10.NullOrWhiteSpace Then _MFMFD10 = AN11.valor
+                    If _MFMFD10.NullOrWhiteSpace Then _MFMFD10 = valor
                     Return _MFMFD10
                 End Get
                 Set(ByVal value As String)
@@ -933,7 +933,7 @@ Partial Public Class AN11_2025
 
             Public Property MFMFD11 As String
                 Get
-                    If _MFMFD11.NullOrWhiteSpace Then _MFMFD11 = AN11.valor
+                    If _MFMFD11.NullOrWhiteSpace Then _MFMFD11 = valor
                     Return _MFMFD11
                 End Get
                 Set(ByVal value As String)
@@ -943,7 +943,7 @@ Partial Public Class AN11_2025
 
             Public Property MFMFD12 As String
                 Get
-                    If _MFMFD12.NullOrWhiteSpace Then _MFMFD12 = AN11.valor
+                    If _MFMFD12.NullOrWhiteSpace Then _MFMFD12 = valor
                     Return _MFMFD12
                 End Get
                 Set(ByVal value As String)
@@ -953,7 +953,7 @@ Partial Public Class AN11_2025
 
             Public Property MFMFD13 As String
                 Get
-                    If _MFMFD13.NullOrWhiteSpace Then _MFMFD13 = AN11.valor
+                    If _MFMFD13.NullOrWhiteSpace Then _MFMFD13 = valor
                     Return _MFMFD13
                 End Get
                 Set(ByVal value As String)
@@ -963,7 +963,7 @@ Partial Public Class AN11_2025
 
             Public Property MFMFD14 As String
                 Get
-                    If _MFMFD14.NullOrWhiteSpace Then _MFMFD14 = AN11.valor
+                    If _MFMFD14.NullOrWhiteSpace Then _MFMFD14 = valor
                     Return _MFMFD14
                 End Get
                 Set(ByVal value As String)
@@ -973,7 +973,7 @@ Partial Public Class AN11_2025
 
             Public Property MFMFD15 As String
                 Get
-                    If _MFMFD15.NullOrWhiteSpace Then _MFMFD15 = AN11.valor
+                    If _MFMFD15.NullOrWhiteSpace Then _MFMFD15 = valor
                     Return _MFMFD15
                 End Get
                 Set(ByVal value As String)
@@ -983,7 +983,7 @@ Partial Public Class AN11_2025
 
             Public Property MFMFD16 As String
                 Get
-                    If _MFMFD16.NullOrWhiteSpace Then _MFMFD16 = AN11.valor
+                    If _MFMFD16.NullOrWhiteSpace Then _MFMFD16 = valor
                     Return _MFMFD16
                 End Get
                 Set(ByVal value As String)
@@ -993,7 +993,7 @@ Partial Public Class AN11_2025
 
             Public Property MFMFD17 As String
                 Get
-                    If _MFMFD17.NullOrWhiteSpace Then _MFMFD17 = AN11.valor
+                    If _MFMFD17.NullOrWhiteSpace Then _MFMFD17 = valor
                     Return _MFMFD17
                 End Get
                 Set(ByVal value As String)
@@ -1003,7 +1003,7 @@ Partial Public Class AN11_2025
 
             Public Property MFMFD18 As String
                 Get
-                    If _MFMFD18.NullOrWhiteSpace Then _MFMFD18 = AN11.valor
+                    If _MFMFD18.NullOrWhiteSpace Then _MFMFD18 = valor
                     Return _MFMFD18
                 End Get
                 Set(ByVal value As String)

@@ -179,8 +179,8 @@ Public Class RulesTests
         Assert.Contains("«dt»", texto)
     End Sub
 
-    ' AN11_2025's rows are AN11's (their empty cells read AN11's placeholder): an empty cell prints
-    ' the placeholder this report is given, and the header fills no cell of the rows.
+    ' An empty cell of AN11_2025's rows prints the placeholder this report is given, not an AN11's,
+    ' and the header fills no cell of the rows.
     <Fact>
     Public Sub AN11_2025PrintsItsOwnPlaceholderInEmptyCellsAndKeepsTheRowsMarks()
         Dim outra As New AN11("AN11", "", "", "", "", "", "", "", "", "", "", "", "", False, False, False, False, "«outro»", "", "", "")
