@@ -52,7 +52,6 @@ Partial Public Class AN11_2021
         ' Stored so that SetCabecalhoDaTabela can hand it to FillPropertiesValues as the value for
         ' String properties.
         valor = valorSeVazio
-        AN11.valor = valorSeVazio ' the rows' empty cells read AN11's
         Utils.SetDadosComuns(Me)
 
         Me.txtTitulo.Value = titulo
@@ -130,6 +129,7 @@ Partial Public Class AN11_2021
     ''' Uses the rows already in Notas, so call it after AddRow, AddRows or AddSource.
     ''' </summary>
     Public Sub SetCabecalhoDaTabela(ByVal item As Formula.Nota)
+        item.valor = valor
         Utils.FillPropertiesValues(item, Me.Source.Notas, Tuple.Create(Of Type, Object)(GetType(String), valor))
     End Sub
 
@@ -142,6 +142,7 @@ Partial Public Class AN11_2021
     ''' </summary>
     Public Sub AddRows(ByVal items As IEnumerable(Of Formula.Nota))
         Me.Source.Notas.AddRange(items)
+        Me.Source.Notas.ForEach(Sub(n) n.valor = valor)
     End Sub
 
     Public Overloads Sub AddSource(ByVal source As DataTable)

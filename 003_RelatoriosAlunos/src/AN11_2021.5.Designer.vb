@@ -162,7 +162,7 @@ Partial Public Class AN11_2021
 
             Public Property MAC1 As String
                 Get
-                    If _MAC1.NullOrWhiteSpace() Then _MAC1 = AN11.valor
+                    If _MAC1.NullOrWhiteSpace() Then _MAC1 = valor
                     Return _MAC1
                 End Get
                 Set(value As String)
@@ -171,7 +171,7 @@ Partial Public Class AN11_2021
             End Property
             Public Property PP1 As String
                 Get
-                    If _PP1.NullOrWhiteSpace() Then _PP1 = AN11.valor
+                    If _PP1.NullOrWhiteSpace() Then _PP1 = valor
                     Return _PP1
                 End Get
                 Set(value As String)
@@ -180,7 +180,7 @@ Partial Public Class AN11_2021
             End Property
             Public Property MT1 As String
                 Get
-                    If _MT1.NullOrWhiteSpace() Then _MT1 = AN11.valor
+                    If _MT1.NullOrWhiteSpace() Then _MT1 = valor
                     Return _MT1
                 End Get
                 Set(value As String)
@@ -189,7 +189,7 @@ Partial Public Class AN11_2021
             End Property
             Public Property MAC2 As String
                 Get
-                    If _MAC2.NullOrWhiteSpace() Then _MAC2 = AN11.valor
+                    If _MAC2.NullOrWhiteSpace() Then _MAC2 = valor
                     Return _MAC2
                 End Get
                 Set(value As String)
@@ -198,7 +198,7 @@ Partial Public Class AN11_2021
             End Property
             Public Property PP2 As String
                 Get
-                    If _PP2.NullOrWhiteSpace() Then _PP2 = AN11.valor
+                    If _PP2.NullOrWhiteSpace() Then _PP2 = valor
                     Return _PP2
                 End Get
                 Set(value As String)
@@ -207,7 +207,7 @@ Partial Public Class AN11_2021
             End Property
             Public Property MT2 As String
                 Get
-                    If _MT2.NullOrWhiteSpace() Then _MT2 = AN11.valor
+                    If _MT2.NullOrWhiteSpace() Then _MT2 = valor
                     Return _MT2
                 End Get
                 Set(value As String)
@@ -216,7 +216,7 @@ Partial Public Class AN11_2021
             End Property
             Public Property MAC3 As String
                 Get
-                    If _MAC3.NullOrWhiteSpace() Then _MAC3 = AN11.valor
+                    If _MAC3.NullOrWhiteSpace() Then _MAC3 = valor
                     Return _MAC3
                 End Get
                 Set(value As String)
@@ -225,7 +225,7 @@ Partial Public Class AN11_2021
             End Property
             Public Property PP3 As String
                 Get
-                    If _PP3.NullOrWhiteSpace() Then _PP3 = AN11.valor
+                    If _PP3.NullOrWhiteSpace() Then _PP3 = valor
                     Return _PP3
                 End Get
                 Set(value As String)
@@ -234,7 +234,7 @@ Partial Public Class AN11_2021
             End Property
             Public Property MT3 As String
                 Get
-                    If _MT3.NullOrWhiteSpace() Then _MT3 = AN11.valor
+                    If _MT3.NullOrWhiteSpace() Then _MT3 = valor
                     Return _MT3
                 End Get
                 Set(value As String)
@@ -243,7 +243,7 @@ Partial Public Class AN11_2021
             End Property
             Public Property MAC4 As String
                 Get
-                    If _MAC4.NullOrWhiteSpace() Then _MAC4 = AN11.valor
+                    If _MAC4.NullOrWhiteSpace() Then _MAC4 = valor
                     Return _MAC4
                 End Get
                 Set(value As String)
@@ -252,7 +252,7 @@ Partial Public Class AN11_2021
             End Property
             Public Property PP4 As String
                 Get
-                    If _PP4.NullOrWhiteSpace() Then _PP4 = AN11.valor
+                    If _PP4.NullOrWhiteSpace() Then _PP4 = valor
                     Return _PP4
                 End Get
                 Set(value As String)
@@ -261,7 +261,7 @@ Partial Public Class AN11_2021
             End Property
             Public Property MT4 As String
                 Get
-                    If _MT4.NullOrWhiteSpace() Then _MT4 = AN11.valor
+                    If _MT4.NullOrWhiteSpace() Then _MT4 = valor
                     Return _MT4
                 End Get
                 Set(value As String)
@@ -270,7 +270,7 @@ Partial Public Class AN11_2021
             End Property
             Public Property MAC5 As String
                 Get
-                    If _MAC5.NullOrWhiteSpace() Then _MAC5 = AN11.valor
+                    If _MAC5.NullOrWhiteSpace() Then _MAC5 = valor
                     Return _MAC5
                 End Get
                 Set(value As String)
@@ -279,7 +279,7 @@ Partial Public Class AN11_2021
             End Property
             Public Property PP5 As String
                 Get
-                    If _PP5.NullOrWhiteSpace() Then _PP5 = AN11.valor
+                    If _PP5.NullOrWhiteSpace() Then _PP5 = valor
                     Return _PP5
                 End Get
                 Set(value As String)
@@ -288,7 +288,7 @@ Partial Public Class AN11_2021
             End Property
             Public Property MT5 As String
                 Get
-                    If _MT5.NullOrWhiteSpace() Then _MT5 = AN11.valor
+                    If _MT5.NullOrWhiteSpace() Then _MT5 = valor
                     Return _MT5
                 End Get
                 Set(value As String)
@@ -297,7 +297,7 @@ Partial Public Class AN11_2021
             End Property
             Public Property MAC6 As String
                 Get
-                    If _MAC6.NullOrWhiteSpace() Then _MAC6 = AN11.valor
+                    If _MAC6.NullOrWhiteSpace() Then _MAC6 = valor
                     Return _MAC6
                 End Get
                 Set(value As String)
@@ -306,7 +306,7 @@ Partial Public Class AN11_2021
             End Property
             Public Property PP6 As String
                 Get
-                    If _PP6.NullOrWhiteSpace() Then _PP6 = AN11.valor
+                    If _PP6.NullOrWhiteSpace() Then _PP6 = valor
                     Return _PP6
                 End Get
                 Set(value As String)
@@ -315,7 +315,7 @@ Partial Public Class AN11_2021
             End Property
             Public Property MT6 As String
                 Get
-                    If _MT6.NullOrWhiteSpace() Then _MT6 = AN11.valor
+                    If _MT6.NullOrWhiteSpace() Then _MT6 = valor
                     Return _MT6
                 End Get
                 Set(value As String)
@@ -324,7 +324,7 @@ Partial Public Class AN11_2021
             End Property
             Public Property MAC7 As String
                 Get
-                    If _MAC7.NullOrWhiteSpace() Then _MAC7 = AN11.valor
+                    If _MAC7.NullOrWhiteSpace() Then _MAC7 = valor
                     Return _MAC7
                 End Get
                 Set(value As String)
@@ -333,7 +333,7 @@ Partial Public Class AN11_2021
             End Property
             Public Property PP7 As String
                 Get
-                    If _PP7.NullOrWhiteSpace() Then _PP7 = AN11.valor
+                    If _PP7.NullOrWhiteSpace() Then _PP7 = valor
                     Return _PP7
                 End Get
                 Set(value As String)
@@ -342,7 +342,7 @@ Partial Public Class AN11_2021
             End Property
             Public Property MT7 As String
                 Get
-                    If _MT7.NullOrWhiteSpace() Then _MT7 = AN11.valor
+                    If _MT7.NullOrWhiteSpace() Then _MT7 = valor
                     Return _MT7
                 End Get
                 Set(value As String)
@@ -351,7 +351,7 @@ Partial Public Class AN11_2021
             End Property
             Public Property MAC8 As String
                 Get
-                    If _MAC8.NullOrWhiteSpace() Then _MAC8 = AN11.valor
+                    If _MAC8.NullOrWhiteSpace() Then _MAC8 = valor
                     Return _MAC8
                 End Get
                 Set(value As String)
@@ -360,7 +360,7 @@ Partial Public Class AN11_2021
             End Property
             Public Property PP8 As String
                 Get
-                    If _PP8.NullOrWhiteSpace() Then _PP8 = AN11.valor
+                    If _PP8.NullOrWhiteSpace() Then _PP8 = valor
                     Return _PP8
                 End Get
                 Set(value As String)
@@ -369,7 +369,7 @@ Partial Public Class AN11_2021
             End Property
             Public Property MT8 As String
                 Get
-                    If _MT8.NullOrWhiteSpace() Then _MT8 = AN11.valor
+                    If _MT8.NullOrWhiteSpace() Then _MT8 = valor
                     Return _MT8
                 End Get
                 Set(value As String)
@@ -378,7 +378,7 @@ Partial Public Class AN11_2021
             End Property
             Public Property MAC9 As String
                 Get
-                    If _MAC9.NullOrWhiteSpace() Then _MAC9 = AN11.valor
+                    If _MAC9.NullOrWhiteSpace() Then _MAC9 = valor
                     Return _MAC9
                 End Get
                 Set(value As String)
@@ -387,7 +387,7 @@ Partial Public Class AN11_2021
             End Property
             Public Property PP9 As String
                 Get
-                    If _PP9.NullOrWhiteSpace() Then _PP9 = AN11.valor
+                    If _PP9.NullOrWhiteSpace() Then _PP9 = valor
                     Return _PP9
                 End Get
                 Set(value As String)
@@ -396,7 +396,7 @@ Partial Public Class AN11_2021
             End Property
             Public Property MT9 As String
                 Get
-                    If _MT9.NullOrWhiteSpace() Then _MT9 = AN11.valor
+                    If _MT9.NullOrWhiteSpace() Then _MT9 = valor
                     Return _MT9
                 End Get
                 Set(value As String)
@@ -405,7 +405,7 @@ Partial Public Class AN11_2021
             End Property
             Public Property MAC10 As String
                 Get
-                    If _MAC10.NullOrWhiteSpace() Then _MAC10 = AN11.valor
+                    If _MAC10.NullOrWhiteSpace() Then _MAC10 = valor
                     Return _MAC10
                 End Get
                 Set(value As String)
@@ -414,7 +414,7 @@ Partial Public Class AN11_2021
             End Property
             Public Property PP10 As String
                 Get
-                    If _PP10.NullOrWhiteSpace() Then _PP10 = AN11.valor
+                    If _PP10.NullOrWhiteSpace() Then _PP10 = valor
                     Return _PP10
                 End Get
                 Set(value As String)
@@ -423,7 +423,7 @@ Partial Public Class AN11_2021
             End Property
             Public Property MT10 As String
                 Get
-                    If _MT10.NullOrWhiteSpace() Then _MT10 = AN11.valor
+                    If _MT10.NullOrWhiteSpace() Then _MT10 = valor
                     Return _MT10
                 End Get
                 Set(value As String)
@@ -432,7 +432,7 @@ Partial Public Class AN11_2021
             End Property
             Public Property MAC11 As String
                 Get
-                    If _MAC11.NullOrWhiteSpace() Then _MAC11 = AN11.valor
+                    If _MAC11.NullOrWhiteSpace() Then _MAC11 = valor
                     Return _MAC11
                 End Get
                 Set(value As String)
@@ -441,7 +441,7 @@ Partial Public Class AN11_2021
             End Property
             Public Property PP11 As String
                 Get
-                    If _PP11.NullOrWhiteSpace() Then _PP11 = AN11.valor
+                    If _PP11.NullOrWhiteSpace() Then _PP11 = valor
                     Return _PP11
                 End Get
                 Set(value As String)
@@ -450,7 +450,7 @@ Partial Public Class AN11_2021
             End Property
             Public Property MT11 As String
                 Get
-                    If _MT11.NullOrWhiteSpace() Then _MT11 = AN11.valor
+                    If _MT11.NullOrWhiteSpace() Then _MT11 = valor
                     Return _MT11
                 End Get
                 Set(value As String)
@@ -459,7 +459,7 @@ Partial Public Class AN11_2021
             End Property
             Public Property MAC12 As String
                 Get
-                    If _MAC12.NullOrWhiteSpace() Then _MAC12 = AN11.valor
+                    If _MAC12.NullOrWhiteSpace() Then _MAC12 = valor
                     Return _MAC12
                 End Get
                 Set(value As String)
@@ -468,7 +468,7 @@ Partial Public Class AN11_2021
             End Property
             Public Property PP12 As String
                 Get
-                    If _PP12.NullOrWhiteSpace() Then _PP12 = AN11.valor
+                    If _PP12.NullOrWhiteSpace() Then _PP12 = valor
                     Return _PP12
                 End Get
                 Set(value As String)
@@ -477,7 +477,7 @@ Partial Public Class AN11_2021
             End Property
             Public Property MT12 As String
                 Get
-                    If _MT12.NullOrWhiteSpace() Then _MT12 = AN11.valor
+                    If _MT12.NullOrWhiteSpace() Then _MT12 = valor
                     Return _MT12
                 End Get
                 Set(value As String)
@@ -486,7 +486,7 @@ Partial Public Class AN11_2021
             End Property
             Public Property MAC13 As String
                 Get
-                    If _MAC13.NullOrWhiteSpace() Then _MAC13 = AN11.valor
+                    If _MAC13.NullOrWhiteSpace() Then _MAC13 = valor
                     Return _MAC13
                 End Get
                 Set(value As String)
@@ -495,7 +495,7 @@ Partial Public Class AN11_2021
             End Property
             Public Property PP13 As String
                 Get
-                    If _PP13.NullOrWhiteSpace() Then _PP13 = AN11.valor
+                    If _PP13.NullOrWhiteSpace() Then _PP13 = valor
                     Return _PP13
                 End Get
                 Set(value As String)
@@ -504,7 +504,7 @@ Partial Public Class AN11_2021
             End Property
             Public Property MT13 As String
                 Get
-                    If _MT13.NullOrWhiteSpace() Then _MT13 = AN11.valor
+                    If _MT13.NullOrWhiteSpace() Then _MT13 = valor
                     Return _MT13
                 End Get
                 Set(value As String)
@@ -513,7 +513,7 @@ Partial Public Class AN11_2021
             End Property
             Public Property MAC14 As String
                 Get
-                    If _MAC14.NullOrWhiteSpace() Then _MAC14 = AN11.valor
+                    If _MAC14.NullOrWhiteSpace() Then _MAC14 = valor
                     Return _MAC14
                 End Get
                 Set(value As String)
@@ -522,7 +522,7 @@ Partial Public Class AN11_2021
             End Property
             Public Property PP14 As String
                 Get
-                    If _PP14.NullOrWhiteSpace() Then _PP14 = AN11.valor
+                    If _PP14.NullOrWhiteSpace() Then _PP14 = valor
                     Return _PP14
                 End Get
                 Set(value As String)
@@ -531,7 +531,7 @@ Partial Public Class AN11_2021
             End Property
             Public Property MT14 As String
                 Get
-                    If _MT14.NullOrWhiteSpace() Then _MT14 = AN11.valor
+                    If _MT14.NullOrWhiteSpace() Then _MT14 = valor
                     Return _MT14
                 End Get
                 Set(value As String)
@@ -540,7 +540,7 @@ Partial Public Class AN11_2021
             End Property
             Public Property MAC15 As String
                 Get
-                    If _MAC15.NullOrWhiteSpace() Then _MAC15 = AN11.valor
+                    If _MAC15.NullOrWhiteSpace() Then _MAC15 = valor
                     Return _MAC15
                 End Get
                 Set(value As String)
@@ -549,7 +549,7 @@ Partial Public Class AN11_2021
             End Property
             Public Property PP15 As String
                 Get
-                    If _PP15.NullOrWhiteSpace() Then _PP15 = AN11.valor
+                    If _PP15.NullOrWhiteSpace() Then _PP15 = valor
                     Return _PP15
                 End Get
                 Set(value As String)
@@ -558,7 +558,7 @@ Partial Public Class AN11_2021
             End Property
             Public Property MT15 As String
                 Get
-                    If _MT15.NullOrWhiteSpace() Then _MT15 = AN11.valor
+                    If _MT15.NullOrWhiteSpace() Then _MT15 = valor
                     Return _MT15
                 End Get
                 Set(value As String)
@@ -567,7 +567,7 @@ Partial Public Class AN11_2021
             End Property
             Public Property MAC16 As String
                 Get
-                    If _MAC16.NullOrWhiteSpace() Then _MAC16 = AN11.valor
+                    If _MAC16.NullOrWhiteSpace() Then _MAC16 = valor
                     Return _MAC16
                 End Get
                 Set(value As String)
@@ -576,7 +576,7 @@ Partial Public Class AN11_2021
             End Property
             Public Property PP16 As String
                 Get
-                    If _PP16.NullOrWhiteSpace() Then _PP16 = AN11.valor
+                    If _PP16.NullOrWhiteSpace() Then _PP16 = valor
                     Return _PP16
                 End Get
                 Set(value As String)
@@ -585,7 +585,7 @@ Partial Public Class AN11_2021
             End Property
             Public Property MT16 As String
                 Get
-                    If _MT16.NullOrWhiteSpace() Then _MT16 = AN11.valor
+                    If _MT16.NullOrWhiteSpace() Then _MT16 = valor
                     Return _MT16
                 End Get
                 Set(value As String)
@@ -594,7 +594,7 @@ Partial Public Class AN11_2021
             End Property
             Public Property MAC17 As String
                 Get
-                    If _MAC17.NullOrWhiteSpace() Then _MAC17 = AN11.valor
+                    If _MAC17.NullOrWhiteSpace() Then _MAC17 = valor
                     Return _MAC17
                 End Get
                 Set(value As String)
@@ -603,7 +603,7 @@ Partial Public Class AN11_2021
             End Property
             Public Property PP17 As String
                 Get
-                    If _PP17.NullOrWhiteSpace() Then _PP17 = AN11.valor
+                    If _PP17.NullOrWhiteSpace() Then _PP17 = valor
                     Return _PP17
                 End Get
                 Set(value As String)
@@ -612,7 +612,7 @@ Partial Public Class AN11_2021
             End Property
             Public Property MT17 As String
                 Get
-                    If _MT17.NullOrWhiteSpace() Then _MT17 = AN11.valor
+                    If _MT17.NullOrWhiteSpace() Then _MT17 = valor
                     Return _MT17
                 End Get
                 Set(value As String)
@@ -621,7 +621,7 @@ Partial Public Class AN11_2021
             End Property
             Public Property MAC18 As String
                 Get
-                    If _MAC18.NullOrWhiteSpace() Then _MAC18 = AN11.valor
+                    If _MAC18.NullOrWhiteSpace() Then _MAC18 = valor
                     Return _MAC18
                 End Get
                 Set(value As String)
@@ -630,7 +630,7 @@ Partial Public Class AN11_2021
             End Property
             Public Property PP18 As String
                 Get
-                    If _PP18.NullOrWhiteSpace() Then _PP18 = AN11.valor
+                    If _PP18.NullOrWhiteSpace() Then _PP18 = valor
                     Return _PP18
                 End Get
                 Set(value As String)
@@ -639,7 +639,7 @@ Partial Public Class AN11_2021
             End Property
             Public Property MT18 As String
                 Get
-                    If _MT18.NullOrWhiteSpace() Then _MT18 = AN11.valor
+                    If _MT18.NullOrWhiteSpace() Then _MT18 = valor
                     Return _MT18
                 End Get
                 Set(value As String)
@@ -648,7 +648,7 @@ Partial Public Class AN11_2021
             End Property
             Public Property FT1 As String
                 Get
-                    If _FT1.NullOrWhiteSpace() Then _FT1 = AN11.valor
+                    If _FT1.NullOrWhiteSpace() Then _FT1 = valor
                     Return _FT1
                 End Get
                 Set(value As String)
@@ -657,7 +657,7 @@ Partial Public Class AN11_2021
             End Property
             Public Property FT2 As String
                 Get
-                    If _FT2.NullOrWhiteSpace() Then _FT2 = AN11.valor
+                    If _FT2.NullOrWhiteSpace() Then _FT2 = valor
                     Return _FT2
                 End Get
                 Set(value As String)
@@ -666,7 +666,7 @@ Partial Public Class AN11_2021
             End Property
             Public Property FT3 As String
                 Get
-                    If _FT3.NullOrWhiteSpace() Then _FT3 = AN11.valor
+                    If _FT3.NullOrWhiteSpace() Then _FT3 = valor
                     Return _FT3
                 End Get
                 Set(value As String)
@@ -675,7 +675,7 @@ Partial Public Class AN11_2021
             End Property
             Public Property FT4 As String
                 Get
-                    If _FT4.NullOrWhiteSpace() Then _FT4 = AN11.valor
+                    If _FT4.NullOrWhiteSpace() Then _FT4 = valor
                     Return _FT4
                 End Get
                 Set(value As String)
@@ -684,7 +684,7 @@ Partial Public Class AN11_2021
             End Property
             Public Property FT5 As String
                 Get
-                    If _FT5.NullOrWhiteSpace() Then _FT5 = AN11.valor
+                    If _FT5.NullOrWhiteSpace() Then _FT5 = valor
                     Return _FT5
                 End Get
                 Set(value As String)
@@ -693,7 +693,7 @@ Partial Public Class AN11_2021
             End Property
             Public Property FT6 As String
                 Get
-                    If _FT6.NullOrWhiteSpace() Then _FT6 = AN11.valor
+                    If _FT6.NullOrWhiteSpace() Then _FT6 = valor
                     Return _FT6
                 End Get
                 Set(value As String)
@@ -702,7 +702,7 @@ Partial Public Class AN11_2021
             End Property
             Public Property FT7 As String
                 Get
-                    If _FT7.NullOrWhiteSpace() Then _FT7 = AN11.valor
+                    If _FT7.NullOrWhiteSpace() Then _FT7 = valor
                     Return _FT7
                 End Get
                 Set(value As String)
@@ -711,7 +711,7 @@ Partial Public Class AN11_2021
             End Property
             Public Property FT8 As String
                 Get
-                    If _FT8.NullOrWhiteSpace() Then _FT8 = AN11.valor
+                    If _FT8.NullOrWhiteSpace() Then _FT8 = valor
                     Return _FT8
                 End Get
                 Set(value As String)
@@ -720,7 +720,7 @@ Partial Public Class AN11_2021
             End Property
             Public Property FT9 As String
                 Get
-                    If _FT9.NullOrWhiteSpace() Then _FT9 = AN11.valor
+                    If _FT9.NullOrWhiteSpace() Then _FT9 = valor
                     Return _FT9
                 End Get
                 Set(value As String)
@@ -729,7 +729,7 @@ Partial Public Class AN11_2021
             End Property
             Public Property FT10 As String
                 Get
-                    If _FT10.NullOrWhiteSpace() Then _FT10 = AN11.valor
+                    If _FT10.NullOrWhiteSpace() Then _FT10 = valor
                     Return _FT10
                 End Get
                 Set(value As String)
@@ -738,7 +738,7 @@ Partial Public Class AN11_2021
             End Property
             Public Property FT11 As String
                 Get
-                    If _FT11.NullOrWhiteSpace() Then _FT11 = AN11.valor
+                    If _FT11.NullOrWhiteSpace() Then _FT11 = valor
                     Return _FT11
                 End Get
                 Set(value As String)
@@ -747,7 +747,7 @@ Partial Public Class AN11_2021
             End Property
             Public Property FT12 As String
                 Get
-                    If _FT12.NullOrWhiteSpace() Then _FT12 = AN11.valor
+                    If _FT12.NullOrWhiteSpace() Then _FT12 = valor
                     Return _FT12
                 End Get
                 Set(value As String)
@@ -756,7 +756,7 @@ Partial Public Class AN11_2021
             End Property
             Public Property FT13 As String
                 Get
-                    If _FT13.NullOrWhiteSpace() Then _FT13 = AN11.valor
+                    If _FT13.NullOrWhiteSpace() Then _FT13 = valor
                     Return _FT13
                 End Get
                 Set(value As String)
@@ -765,7 +765,7 @@ Partial Public Class AN11_2021
             End Property
             Public Property FT14 As String
                 Get
-                    If _FT14.NullOrWhiteSpace() Then _FT14 = AN11.valor
+                    If _FT14.NullOrWhiteSpace() Then _FT14 = valor
                     Return _FT14
                 End Get
                 Set(value As String)
@@ -774,7 +774,7 @@ Partial Public Class AN11_2021
             End Property
             Public Property FT15 As String
                 Get
-                    If _FT15.NullOrWhiteSpace() Then _FT15 = AN11.valor
+                    If _FT15.NullOrWhiteSpace() Then _FT15 = valor
                     Return _FT15
                 End Get
                 Set(value As String)
@@ -783,7 +783,7 @@ Partial Public Class AN11_2021
             End Property
             Public Property FT16 As String
                 Get
-                    If _FT16.NullOrWhiteSpace() Then _FT16 = AN11.valor
+                    If _FT16.NullOrWhiteSpace() Then _FT16 = valor
                     Return _FT16
                 End Get
                 Set(value As String)
@@ -792,7 +792,7 @@ Partial Public Class AN11_2021
             End Property
             Public Property FI1 As String
                 Get
-                    If _FI1.NullOrWhiteSpace() Then _FI1 = AN11.valor
+                    If _FI1.NullOrWhiteSpace() Then _FI1 = valor
                     Return _FI1
                 End Get
                 Set(value As String)
@@ -801,7 +801,7 @@ Partial Public Class AN11_2021
             End Property
             Public Property FI2 As String
                 Get
-                    If _FI2.NullOrWhiteSpace() Then _FI2 = AN11.valor
+                    If _FI2.NullOrWhiteSpace() Then _FI2 = valor
                     Return _FI2
                 End Get
                 Set(value As String)
@@ -810,7 +810,7 @@ Partial Public Class AN11_2021
             End Property
             Public Property FI3 As String
                 Get
-                    If _FI3.NullOrWhiteSpace() Then _FI3 = AN11.valor
+                    If _FI3.NullOrWhiteSpace() Then _FI3 = valor
                     Return _FI3
                 End Get
                 Set(value As String)
@@ -819,7 +819,7 @@ Partial Public Class AN11_2021
             End Property
             Public Property FI4 As String
                 Get
-                    If _FI4.NullOrWhiteSpace() Then _FI4 = AN11.valor
+                    If _FI4.NullOrWhiteSpace() Then _FI4 = valor
                     Return _FI4
                 End Get
                 Set(value As String)
@@ -828,7 +828,7 @@ Partial Public Class AN11_2021
             End Property
             Public Property FI5 As String
                 Get
-                    If _FI5.NullOrWhiteSpace() Then _FI5 = AN11.valor
+                    If _FI5.NullOrWhiteSpace() Then _FI5 = valor
                     Return _FI5
                 End Get
                 Set(value As String)

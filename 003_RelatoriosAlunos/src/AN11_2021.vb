@@ -9,12 +9,9 @@ Partial Public Class AN11_2021
     Friend WithEvents TextBox86 As Telerik.Reporting.TextBox
 
     ''' <summary>
-    ''' Shared makes this one string per process, not one per report. Every instance of AN11_2021
-    ''' reads and writes the same value, including reports rendered at the same time, so a value set
-    ''' for one render is still there for the next until something overwrites it. It starts as
-    ''' Nothing.
+    ''' This report's placeholder, which its rows and header row are given. It starts as Nothing.
     ''' </summary>
-    Friend Shared valor As String
+    Friend valor As String
     ''' <summary>
     ''' Dim at class level declares a Private field. Unlike the Friend controls above, it cannot be
     ''' reached from other classes, and each report instance holds its own copy. It is not
