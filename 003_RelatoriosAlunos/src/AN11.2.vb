@@ -43,8 +43,7 @@ Partial Public Class AN11
         'Inicialização chamada pelo designer
         InitializeComponent()
 
-        ' This must be set before any row's marks are read. Getters read too early would store the
-        ' previous report's placeholder.
+        ' This must be set before any row is added or the header row is given: they take it.
         valor = valorSeVazio
 
         Utils.SetDadosComuns(Me)
@@ -84,6 +83,7 @@ Partial Public Class AN11
     Sub SetCabecalhoDaTabela(ByVal item As Formula.Nota)
         ' The placeholder is passed paired with the String type, together with the header row and
         ' the current row list.
+        item.valor = valor
         Utils.FillPropertiesValues(Of Formula.Nota, Formula.Nota)(item, Me.Source.Notas, New Tuple(Of Type, Object)() {Tuple.Create(Of Type, Object)(GetType(String), valor)})
     End Sub
 
@@ -95,6 +95,7 @@ Partial Public Class AN11
     Sub AddRows(ByVal items As IEnumerable(Of Formula.Nota))
         ' Rows are appended in the given order. Duplicates are kept and nothing is merged.
         Me.Source.Notas.AddRange(items)
+        Me.Source.Notas.ForEach(Sub(n) n.valor = valor)
     End Sub
 
     Sub AddSource(ByVal source As DataTable)
@@ -107,7 +108,7 @@ Partial Public Class AN11
         With New DecreaseFontSize(Me)
             .AddTextBox("txtAbcenses", 3, 1)
 
-            ' This local Integer hides the shared placeholder field inside this method. It has
+            ' This local Integer hides the placeholder field inside this method. It has
             ' nothing to do with blank marks.
             Dim valor = 23
 
@@ -197,6 +198,11 @@ Partial Public Class AN11
             Inherits Disciplina
 
             ''' <summary>
+            ''' The placeholder of the report the row is given to, which its blank columns read.
+            ''' </summary>
+            Friend valor As String
+
+            ''' <summary>
             ''' These hold three marks per subject, MAC, CPP and CT, for subjects 1 to 18, followed
             ''' by the FT and FI values per subject. The suffix number matches the DiscNdoCabecalho
             ''' heading.
@@ -224,11 +230,11 @@ Partial Public Class AN11
             ''' <summary>
             ''' Every mark getter follows this pattern. A blank mark is replaced by the placeholder
             ''' and written back into the field, so the first read fixes the value. A later change
-            ''' to AN11.valor does not alter a mark already read.
+            ''' to valor does not alter a mark already read.
             ''' </summary>
             Public Property MAC1 As String
                 Get
-                    If _MAC1.NullOrWhiteSpace() Then _MAC1 = Relatorios.Alunos.AN11.valor
+                    If _MAC1.NullOrWhiteSpace() Then _MAC1 = valor
                     Return _MAC1
                 End Get
                 Set(value As String)
@@ -237,7 +243,7 @@ Partial Public Class AN11
             End Property
             Public Property CPP1 As String
                 Get
-                    If _CPP1.NullOrWhiteSpace() Then _CPP1 = Relatorios.Alunos.AN11.valor
+                    If _CPP1.NullOrWhiteSpace() Then _CPP1 = valor
                     Return _CPP1
                 End Get
                 Set(value As String)
@@ -246,7 +252,7 @@ Partial Public Class AN11
             End Property
             Public Property CT1 As String
                 Get
-                    If _CT1.NullOrWhiteSpace() Then _CT1 = Relatorios.Alunos.AN11.valor
+                    If _CT1.NullOrWhiteSpace() Then _CT1 = valor
                     Return _CT1
                 End Get
                 Set(value As String)
@@ -255,7 +261,7 @@ Partial Public Class AN11
             End Property
             Public Property MAC2 As String
                 Get
-                    If _MAC2.NullOrWhiteSpace() Then _MAC2 = Relatorios.Alunos.AN11.valor
+                    If _MAC2.NullOrWhiteSpace() Then _MAC2 = valor
                     Return _MAC2
                 End Get
                 Set(value As String)
@@ -264,7 +270,7 @@ Partial Public Class AN11
             End Property
             Public Property CPP2 As String
                 Get
-                    If _CPP2.NullOrWhiteSpace() Then _CPP2 = Relatorios.Alunos.AN11.valor
+                    If _CPP2.NullOrWhiteSpace() Then _CPP2 = valor
                     Return _CPP2
                 End Get
                 Set(value As String)
@@ -273,7 +279,7 @@ Partial Public Class AN11
             End Property
             Public Property CT2 As String
                 Get
-                    If _CT2.NullOrWhiteSpace() Then _CT2 = Relatorios.Alunos.AN11.valor
+                    If _CT2.NullOrWhiteSpace() Then _CT2 = valor
                     Return _CT2
                 End Get
                 Set(value As String)
@@ -282,7 +288,7 @@ Partial Public Class AN11
             End Property
             Public Property MAC3 As String
                 Get
-                    If _MAC3.NullOrWhiteSpace() Then _MAC3 = Relatorios.Alunos.AN11.valor
+                    If _MAC3.NullOrWhiteSpace() Then _MAC3 = valor
                     Return _MAC3
                 End Get
                 Set(value As String)
@@ -291,7 +297,7 @@ Partial Public Class AN11
             End Property
             Public Property CPP3 As String
                 Get
-                    If _CPP3.NullOrWhiteSpace() Then _CPP3 = Relatorios.Alunos.AN11.valor
+                    If _CPP3.NullOrWhiteSpace() Then _CPP3 = valor
                     Return _CPP3
                 End Get
                 Set(value As String)
@@ -300,7 +306,7 @@ Partial Public Class AN11
             End Property
             Public Property CT3 As String
                 Get
-                    If _CT3.NullOrWhiteSpace() Then _CT3 = Relatorios.Alunos.AN11.valor
+                    If _CT3.NullOrWhiteSpace() Then _CT3 = valor
                     Return _CT3
                 End Get
                 Set(value As String)
@@ -309,7 +315,7 @@ Partial Public Class AN11
             End Property
             Public Property MAC4 As String
                 Get
-                    If _MAC4.NullOrWhiteSpace() Then _MAC4 = Relatorios.Alunos.AN11.valor
+                    If _MAC4.NullOrWhiteSpace() Then _MAC4 = valor
                     Return _MAC4
                 End Get
                 Set(value As String)
@@ -318,7 +324,7 @@ Partial Public Class AN11
             End Property
             Public Property CPP4 As String
                 Get
-                    If _CPP4.NullOrWhiteSpace() Then _CPP4 = Relatorios.Alunos.AN11.valor
+                    If _CPP4.NullOrWhiteSpace() Then _CPP4 = valor
                     Return _CPP4
                 End Get
                 Set(value As String)
@@ -327,7 +333,7 @@ Partial Public Class AN11
             End Property
             Public Property CT4 As String
                 Get
-                    If _CT4.NullOrWhiteSpace() Then _CT4 = Relatorios.Alunos.AN11.valor
+                    If _CT4.NullOrWhiteSpace() Then _CT4 = valor
                     Return _CT4
                 End Get
                 Set(value As String)
@@ -336,7 +342,7 @@ Partial Public Class AN11
             End Property
             Public Property MAC5 As String
                 Get
-                    If _MAC5.NullOrWhiteSpace() Then _MAC5 = Relatorios.Alunos.AN11.valor
+                    If _MAC5.NullOrWhiteSpace() Then _MAC5 = valor
                     Return _MAC5
                 End Get
                 Set(value As String)
@@ -345,7 +351,7 @@ Partial Public Class AN11
             End Property
             Public Property CPP5 As String
                 Get
-                    If _CPP5.NullOrWhiteSpace() Then _CPP5 = Relatorios.Alunos.AN11.valor
+                    If _CPP5.NullOrWhiteSpace() Then _CPP5 = valor
                     Return _CPP5
                 End Get
                 Set(value As String)
@@ -354,7 +360,7 @@ Partial Public Class AN11
             End Property
             Public Property CT5 As String
                 Get
-                    If _CT5.NullOrWhiteSpace() Then _CT5 = Relatorios.Alunos.AN11.valor
+                    If _CT5.NullOrWhiteSpace() Then _CT5 = valor
                     Return _CT5
                 End Get
                 Set(value As String)
@@ -363,7 +369,7 @@ Partial Public Class AN11
             End Property
             Public Property MAC6 As String
                 Get
-                    If _MAC6.NullOrWhiteSpace() Then _MAC6 = Relatorios.Alunos.AN11.valor
+                    If _MAC6.NullOrWhiteSpace() Then _MAC6 = valor
                     Return _MAC6
                 End Get
                 Set(value As String)
@@ -372,7 +378,7 @@ Partial Public Class AN11
             End Property
             Public Property CPP6 As String
                 Get
-                    If _CPP6.NullOrWhiteSpace() Then _CPP6 = Relatorios.Alunos.AN11.valor
+                    If _CPP6.NullOrWhiteSpace() Then _CPP6 = valor
                     Return _CPP6
                 End Get
                 Set(value As String)

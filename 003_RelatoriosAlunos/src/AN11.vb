@@ -3,11 +3,10 @@ Partial Public Class AN11
     Inherits Telerik.Reporting.Report
 
     ''' <summary>
-    ''' Shared, so one value is held for the whole process, not per report. Every AN11 instance
-    ''' reads and writes the same string, and a value set while one report renders is what any other
-    ''' AN11 rendering at the same time will see. It starts as Nothing until something assigns it.
+    ''' This report's placeholder, which its rows and header row are given. It starts as Nothing
+    ''' until something assigns it.
     ''' </summary>
-    Friend Shared valor As String
+    Friend valor As String
 
     ''' <summary>
     ''' Per-instance field, typed by the nested Formula of AN11. It has no initializer, so it is

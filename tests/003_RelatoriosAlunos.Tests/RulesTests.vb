@@ -6,8 +6,8 @@ Imports Relatorios.Alunos
 Imports Telerik.Reporting
 Imports Telerik.Reporting.Drawing
 
-' Reports such as AN11 keep their placeholder in a Shared field that every new instance sets, so
-' the test classes run one at a time.
+' Tests set shared state (DadosComuns' school, the SQL helper's connection strings), so the test
+' classes run one at a time.
 <Assembly: Xunit.CollectionBehavior(DisableTestParallelization:=True)>
 
 ' The rules the student reports rest on.
