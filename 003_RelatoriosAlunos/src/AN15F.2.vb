@@ -36,7 +36,6 @@ Partial Public Class AN15F
         ' Keep this before any call to SetCabecalhoDaTabela, which passes valor on and would
         ' otherwise pass Nothing.
         valor = valorSeVazio
-        AN15.valor = valorSeVazio ' the rows' empty cells read AN15's
         Utils.SetDadosComuns(Me)
 
         txtTitulo.Value = titulo
@@ -82,6 +81,7 @@ Partial Public Class AN15F
     End Sub
     Public Sub SetCabecalhoDaTabela(item As Formula.Nota)
         ' valor is the constructor's valorSeVazio, passed paired with the String type.
+        item.valor = valor
         Utils.FillPropertiesValues(Of Formula.Nota, Formula.Nota)(item, Source.Notas, {Tuple.Create(GetType(String), CType(valor, Object))})
     End Sub
 
@@ -93,6 +93,7 @@ Partial Public Class AN15F
     Public Sub AddRows(items As IEnumerable(Of Formula.Nota))
         ' This appends, so repeated calls add up and duplicate rows are kept.
         Source.Notas.AddRange(items)
+        Source.Notas.ForEach(Sub(n) n.valor = valor)
     End Sub
 
     Public Sub AddSource(source As DataTable)

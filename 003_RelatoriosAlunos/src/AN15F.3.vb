@@ -13,10 +13,10 @@ Partial Public Class AN15F
 
             Public Property CAP16 As String
                 Get
-                    ' When NullOrWhiteSpace holds, the getter writes AN15.valor into the field, so
-                    ' the first read fixes the value. Later changes to AN15.valor are not picked
+                    ' When NullOrWhiteSpace holds, the getter writes valor into the field, so
+                    ' the first read fixes the value. Later changes to valor are not picked
                     ' up unless the setter runs again.
-                    If _CAP16.NullOrWhiteSpace Then _CAP16 = AN15.valor
+                    If _CAP16.NullOrWhiteSpace Then _CAP16 = valor
                     Return _CAP16
                 End Get
                 Set(ByVal value As String)
@@ -27,7 +27,7 @@ Partial Public Class AN15F
             Public Property CAP17 As String
                 Get
                     ' Same fallback-and-store rule as CAP16.
-                    If _CAP17.NullOrWhiteSpace Then _CAP17 = AN15.valor
+                    If _CAP17.NullOrWhiteSpace Then _CAP17 = valor
                     Return _CAP17
                 End Get
                 Set(ByVal value As String)
@@ -37,7 +37,7 @@ Partial Public Class AN15F
             Public Property CAP18 As String
                 Get
                     ' Same fallback-and-store rule as CAP16.
-                    If _CAP18.NullOrWhiteSpace Then _CAP18 = AN15.valor
+                    If _CAP18.NullOrWhiteSpace Then _CAP18 = valor
                     Return _CAP18
                 End Get
                 Set(ByVal value As String)

@@ -14,6 +14,11 @@ Partial Public Class AN15F
         Partial Public Class Nota
             Inherits Disciplina
 
+            ''' <summary>
+            ''' The placeholder of the report the row is given to, which its blank columns read.
+            ''' </summary>
+            Friend valor As String
+
             Public Property ComSombreado As Boolean = True
 
 #Region " NO1 "
@@ -127,7 +132,7 @@ Partial Public Class AN15F
             Private _CAP18 As String
             Public Property MAC1 As String
                 Get
-                    If StringExt.NullOrWhiteSpace(_MAC1) Then _MAC1 = AN15.valor
+                    If StringExt.NullOrWhiteSpace(_MAC1) Then _MAC1 = valor
                     Return _MAC1
                 End Get
                 Set(value As String)
@@ -136,7 +141,7 @@ Partial Public Class AN15F
             End Property
             Public Property CPP1 As String
                 Get
-                    If StringExt.NullOrWhiteSpace(_CPP1) Then _CPP1 = AN15.valor
+                    If StringExt.NullOrWhiteSpace(_CPP1) Then _CPP1 = valor
                     Return _CPP1
                 End Get
                 Set(value As String)
@@ -145,7 +150,7 @@ Partial Public Class AN15F
             End Property
             Public Property CT1 As String
                 Get
-                    If StringExt.NullOrWhiteSpace(_CT1) Then _CT1 = AN15.valor
+                    If StringExt.NullOrWhiteSpace(_CT1) Then _CT1 = valor
                     Return _CT1
                 End Get
                 Set(value As String)
@@ -154,7 +159,7 @@ Partial Public Class AN15F
             End Property
             Public Property MAC2 As String
                 Get
-                    If StringExt.NullOrWhiteSpace(_MAC2) Then _MAC2 = AN15.valor
+                    If StringExt.NullOrWhiteSpace(_MAC2) Then _MAC2 = valor
                     Return _MAC2
                 End Get
                 Set(value As String)
@@ -163,7 +168,7 @@ Partial Public Class AN15F
             End Property
             Public Property CPP2 As String
                 Get
-                    If StringExt.NullOrWhiteSpace(_CPP2) Then _CPP2 = AN15.valor
+                    If StringExt.NullOrWhiteSpace(_CPP2) Then _CPP2 = valor
                     Return _CPP2
                 End Get
                 Set(value As String)
@@ -172,7 +177,7 @@ Partial Public Class AN15F
             End Property
             Public Property CT2 As String
                 Get
-                    If StringExt.NullOrWhiteSpace(_CT2) Then _CT2 = AN15.valor
+                    If StringExt.NullOrWhiteSpace(_CT2) Then _CT2 = valor
                     Return _CT2
                 End Get
                 Set(value As String)
@@ -181,7 +186,7 @@ Partial Public Class AN15F
             End Property
             Public Property MAC3 As String
                 Get
-                    If StringExt.NullOrWhiteSpace(_MAC3) Then _MAC3 = AN15.valor
+                    If StringExt.NullOrWhiteSpace(_MAC3) Then _MAC3 = valor
                     Return _MAC3
                 End Get
                 Set(value As String)
@@ -190,7 +195,7 @@ Partial Public Class AN15F
             End Property
             Public Property CPP3 As String
                 Get
-                    If StringExt.NullOrWhiteSpace(_CPP3) Then _CPP3 = AN15.valor
+                    If StringExt.NullOrWhiteSpace(_CPP3) Then _CPP3 = valor
                     Return _CPP3
                 End Get
                 Set(value As String)
@@ -199,7 +204,7 @@ Partial Public Class AN15F
             End Property
             Public Property CT3 As String
                 Get
-                    If StringExt.NullOrWhiteSpace(_CT3) Then _CT3 = AN15.valor
+                    If StringExt.NullOrWhiteSpace(_CT3) Then _CT3 = valor
                     Return _CT3
                 End Get
                 Set(value As String)
@@ -208,7 +213,7 @@ Partial Public Class AN15F
             End Property
             Public Property MAC4 As String
                 Get
-                    If StringExt.NullOrWhiteSpace(_MAC4) Then _MAC4 = AN15.valor
+                    If StringExt.NullOrWhiteSpace(_MAC4) Then _MAC4 = valor
                     Return _MAC4
                 End Get
                 Set(value As String)
@@ -217,7 +222,7 @@ Partial Public Class AN15F
             End Property
             Public Property CPP4 As String
                 Get
-                    If StringExt.NullOrWhiteSpace(_CPP4) Then _CPP4 = AN15.valor
+                    If StringExt.NullOrWhiteSpace(_CPP4) Then _CPP4 = valor
                     Return _CPP4
                 End Get
                 Set(value As String)
@@ -226,7 +231,7 @@ Partial Public Class AN15F
             End Property
             Public Property CT4 As String
                 Get
-                    If StringExt.NullOrWhiteSpace(_CT4) Then _CT4 = AN15.valor
+                    If StringExt.NullOrWhiteSpace(_CT4) Then _CT4 = valor
                     Return _CT4
                 End Get
                 Set(value As String)
@@ -235,7 +240,7 @@ Partial Public Class AN15F
             End Property
             Public Property MAC5 As String
                 Get
-                    If StringExt.NullOrWhiteSpace(_MAC5) Then _MAC5 = AN15.valor
+                    If StringExt.NullOrWhiteSpace(_MAC5) Then _MAC5 = valor
                     Return _MAC5
                 End Get
                 Set(value As String)
@@ -244,7 +249,7 @@ Partial Public Class AN15F
             End Property
             Public Property CPP5 As String
                 Get
-                    If StringExt.NullOrWhiteSpace(_CPP5) Then _CPP5 = AN15.valor
+                    If StringExt.NullOrWhiteSpace(_CPP5) Then _CPP5 = valor
                     Return _CPP5
                 End Get
                 Set(value As String)
@@ -253,7 +258,7 @@ Partial Public Class AN15F
             End Property
             Public Property CT5 As String
                 Get
-                    If StringExt.NullOrWhiteSpace(_CT5) Then _CT5 = AN15.valor
+                    If StringExt.NullOrWhiteSpace(_CT5) Then _CT5 = valor
                     Return _CT5
                 End Get
                 Set(value As String)
@@ -262,7 +267,7 @@ Partial Public Class AN15F
             End Property
             Public Property MAC6 As String
                 Get
-                    If StringExt.NullOrWhiteSpace(_MAC6) Then _MAC6 = AN15.valor
+                    If StringExt.NullOrWhiteSpace(_MAC6) Then _MAC6 = valor
                     Return _MAC6
                 End Get
                 Set(value As String)
@@ -271,7 +276,7 @@ Partial Public Class AN15F
             End Property
             Public Property CPP6 As String
                 Get
-                    If StringExt.NullOrWhiteSpace(_CPP6) Then _CPP6 = AN15.valor
+                    If StringExt.NullOrWhiteSpace(_CPP6) Then _CPP6 = valor
                     Return _CPP6
                 End Get
                 Set(value As String)
@@ -280,7 +285,7 @@ Partial Public Class AN15F
             End Property
             Public Property CT6 As String
                 Get
-                    If StringExt.NullOrWhiteSpace(_CT6) Then _CT6 = AN15.valor
+                    If StringExt.NullOrWhiteSpace(_CT6) Then _CT6 = valor
                     Return _CT6
                 End Get
                 Set(value As String)
@@ -289,7 +294,7 @@ Partial Public Class AN15F
             End Property
             Public Property MAC7 As String
                 Get
-                    If StringExt.NullOrWhiteSpace(_MAC7) Then _MAC7 = AN15.valor
+                    If StringExt.NullOrWhiteSpace(_MAC7) Then _MAC7 = valor
                     Return _MAC7
                 End Get
                 Set(value As String)
@@ -298,7 +303,7 @@ Partial Public Class AN15F
             End Property
             Public Property CPP7 As String
                 Get
-                    If StringExt.NullOrWhiteSpace(_CPP7) Then _CPP7 = AN15.valor
+                    If StringExt.NullOrWhiteSpace(_CPP7) Then _CPP7 = valor
                     Return _CPP7
                 End Get
                 Set(value As String)
@@ -307,7 +312,7 @@ Partial Public Class AN15F
             End Property
             Public Property CT7 As String
                 Get
-                    If StringExt.NullOrWhiteSpace(_CT7) Then _CT7 = AN15.valor
+                    If StringExt.NullOrWhiteSpace(_CT7) Then _CT7 = valor
                     Return _CT7
                 End Get
                 Set(value As String)
@@ -316,7 +321,7 @@ Partial Public Class AN15F
             End Property
             Public Property MAC8 As String
                 Get
-                    If StringExt.NullOrWhiteSpace(_MAC8) Then _MAC8 = AN15.valor
+                    If StringExt.NullOrWhiteSpace(_MAC8) Then _MAC8 = valor
                     Return _MAC8
                 End Get
                 Set(value As String)
@@ -325,7 +330,7 @@ Partial Public Class AN15F
             End Property
             Public Property CPP8 As String
                 Get
-                    If StringExt.NullOrWhiteSpace(_CPP8) Then _CPP8 = AN15.valor
+                    If StringExt.NullOrWhiteSpace(_CPP8) Then _CPP8 = valor
                     Return _CPP8
                 End Get
                 Set(value As String)
@@ -334,7 +339,7 @@ Partial Public Class AN15F
             End Property
             Public Property CT8 As String
                 Get
-                    If StringExt.NullOrWhiteSpace(_CT8) Then _CT8 = AN15.valor
+                    If StringExt.NullOrWhiteSpace(_CT8) Then _CT8 = valor
                     Return _CT8
                 End Get
                 Set(value As String)
@@ -343,7 +348,7 @@ Partial Public Class AN15F
             End Property
             Public Property MAC9 As String
                 Get
-                    If StringExt.NullOrWhiteSpace(_MAC9) Then _MAC9 = AN15.valor
+                    If StringExt.NullOrWhiteSpace(_MAC9) Then _MAC9 = valor
                     Return _MAC9
                 End Get
                 Set(value As String)
@@ -352,7 +357,7 @@ Partial Public Class AN15F
             End Property
             Public Property CPP9 As String
                 Get
-                    If StringExt.NullOrWhiteSpace(_CPP9) Then _CPP9 = AN15.valor
+                    If StringExt.NullOrWhiteSpace(_CPP9) Then _CPP9 = valor
                     Return _CPP9
                 End Get
                 Set(value As String)
@@ -361,7 +366,7 @@ Partial Public Class AN15F
             End Property
             Public Property CT9 As String
                 Get
-                    If StringExt.NullOrWhiteSpace(_CT9) Then _CT9 = AN15.valor
+                    If StringExt.NullOrWhiteSpace(_CT9) Then _CT9 = valor
                     Return _CT9
                 End Get
                 Set(value As String)
@@ -370,7 +375,7 @@ Partial Public Class AN15F
             End Property
             Public Property MAC10 As String
                 Get
-                    If StringExt.NullOrWhiteSpace(_MAC10) Then _MAC10 = AN15.valor
+                    If StringExt.NullOrWhiteSpace(_MAC10) Then _MAC10 = valor
                     Return _MAC10
                 End Get
                 Set(value As String)
@@ -379,7 +384,7 @@ Partial Public Class AN15F
             End Property
             Public Property CPP10 As String
                 Get
-                    If StringExt.NullOrWhiteSpace(_CPP10) Then _CPP10 = AN15.valor
+                    If StringExt.NullOrWhiteSpace(_CPP10) Then _CPP10 = valor
                     Return _CPP10
                 End Get
                 Set(value As String)
@@ -388,7 +393,7 @@ Partial Public Class AN15F
             End Property
             Public Property CT10 As String
                 Get
-                    If StringExt.NullOrWhiteSpace(_CT10) Then _CT10 = AN15.valor
+                    If StringExt.NullOrWhiteSpace(_CT10) Then _CT10 = valor
                     Return _CT10
                 End Get
                 Set(value As String)
@@ -397,7 +402,7 @@ Partial Public Class AN15F
             End Property
             Public Property MAC11 As String
                 Get
-                    If StringExt.NullOrWhiteSpace(_MAC11) Then _MAC11 = AN15.valor
+                    If StringExt.NullOrWhiteSpace(_MAC11) Then _MAC11 = valor
                     Return _MAC11
                 End Get
                 Set(value As String)
@@ -406,7 +411,7 @@ Partial Public Class AN15F
             End Property
             Public Property CPP11 As String
                 Get
-                    If StringExt.NullOrWhiteSpace(_CPP11) Then _CPP11 = AN15.valor
+                    If StringExt.NullOrWhiteSpace(_CPP11) Then _CPP11 = valor
                     Return _CPP11
                 End Get
                 Set(value As String)
@@ -415,7 +420,7 @@ Partial Public Class AN15F
             End Property
             Public Property CT11 As String
                 Get
-                    If StringExt.NullOrWhiteSpace(_CT11) Then _CT11 = AN15.valor
+                    If StringExt.NullOrWhiteSpace(_CT11) Then _CT11 = valor
                     Return _CT11
                 End Get
                 Set(value As String)
@@ -424,7 +429,7 @@ Partial Public Class AN15F
             End Property
             Public Property MAC12 As String
                 Get
-                    If StringExt.NullOrWhiteSpace(_MAC12) Then _MAC12 = AN15.valor
+                    If StringExt.NullOrWhiteSpace(_MAC12) Then _MAC12 = valor
                     Return _MAC12
                 End Get
                 Set(value As String)
@@ -433,7 +438,7 @@ Partial Public Class AN15F
             End Property
             Public Property CPP12 As String
                 Get
-                    If StringExt.NullOrWhiteSpace(_CPP12) Then _CPP12 = AN15.valor
+                    If StringExt.NullOrWhiteSpace(_CPP12) Then _CPP12 = valor
                     Return _CPP12
                 End Get
                 Set(value As String)
@@ -442,7 +447,7 @@ Partial Public Class AN15F
             End Property
             Public Property CT12 As String
                 Get
-                    If StringExt.NullOrWhiteSpace(_CT12) Then _CT12 = AN15.valor
+                    If StringExt.NullOrWhiteSpace(_CT12) Then _CT12 = valor
                     Return _CT12
                 End Get
                 Set(value As String)
@@ -451,7 +456,7 @@ Partial Public Class AN15F
             End Property
             Public Property MAC13 As String
                 Get
-                    If StringExt.NullOrWhiteSpace(_MAC13) Then _MAC13 = AN15.valor
+                    If StringExt.NullOrWhiteSpace(_MAC13) Then _MAC13 = valor
                     Return _MAC13
                 End Get
                 Set(value As String)
@@ -460,7 +465,7 @@ Partial Public Class AN15F
             End Property
             Public Property CPP13 As String
                 Get
-                    If StringExt.NullOrWhiteSpace(_CPP13) Then _CPP13 = AN15.valor
+                    If StringExt.NullOrWhiteSpace(_CPP13) Then _CPP13 = valor
                     Return _CPP13
                 End Get
                 Set(value As String)
@@ -469,7 +474,7 @@ Partial Public Class AN15F
             End Property
             Public Property CT13 As String
                 Get
-                    If StringExt.NullOrWhiteSpace(_CT13) Then _CT13 = AN15.valor
+                    If StringExt.NullOrWhiteSpace(_CT13) Then _CT13 = valor
                     Return _CT13
                 End Get
                 Set(value As String)
@@ -478,7 +483,7 @@ Partial Public Class AN15F
             End Property
             Public Property MAC14 As String
                 Get
-                    If StringExt.NullOrWhiteSpace(_MAC14) Then _MAC14 = AN15.valor
+                    If StringExt.NullOrWhiteSpace(_MAC14) Then _MAC14 = valor
                     Return _MAC14
                 End Get
                 Set(value As String)
@@ -487,7 +492,7 @@ Partial Public Class AN15F
             End Property
             Public Property CPP14 As String
                 Get
-                    If StringExt.NullOrWhiteSpace(_CPP14) Then _CPP14 = AN15.valor
+                    If StringExt.NullOrWhiteSpace(_CPP14) Then _CPP14 = valor
                     Return _CPP14
                 End Get
                 Set(value As String)
@@ -496,7 +501,7 @@ Partial Public Class AN15F
             End Property
             Public Property CT14 As String
                 Get
-                    If StringExt.NullOrWhiteSpace(_CT14) Then _CT14 = AN15.valor
+                    If StringExt.NullOrWhiteSpace(_CT14) Then _CT14 = valor
                     Return _CT14
                 End Get
                 Set(value As String)
@@ -505,7 +510,7 @@ Partial Public Class AN15F
             End Property
             Public Property MAC15 As String
                 Get
-                    If StringExt.NullOrWhiteSpace(_MAC15) Then _MAC15 = AN15.valor
+                    If StringExt.NullOrWhiteSpace(_MAC15) Then _MAC15 = valor
                     Return _MAC15
                 End Get
                 Set(value As String)
@@ -514,7 +519,7 @@ Partial Public Class AN15F
             End Property
             Public Property CPP15 As String
                 Get
-                    If StringExt.NullOrWhiteSpace(_CPP15) Then _CPP15 = AN15.valor
+                    If StringExt.NullOrWhiteSpace(_CPP15) Then _CPP15 = valor
                     Return _CPP15
                 End Get
                 Set(value As String)
@@ -523,7 +528,7 @@ Partial Public Class AN15F
             End Property
             Public Property CT15 As String
                 Get
-                    If StringExt.NullOrWhiteSpace(_CT15) Then _CT15 = AN15.valor
+                    If StringExt.NullOrWhiteSpace(_CT15) Then _CT15 = valor
                     Return _CT15
                 End Get
                 Set(value As String)
@@ -532,7 +537,7 @@ Partial Public Class AN15F
             End Property
             Public Property MAC16 As String
                 Get
-                    If StringExt.NullOrWhiteSpace(_MAC16) Then _MAC16 = AN15.valor
+                    If StringExt.NullOrWhiteSpace(_MAC16) Then _MAC16 = valor
                     Return _MAC16
                 End Get
                 Set(value As String)
@@ -541,7 +546,7 @@ Partial Public Class AN15F
             End Property
             Public Property CPP16 As String
                 Get
-                    If StringExt.NullOrWhiteSpace(_CPP16) Then _CPP16 = AN15.valor
+                    If StringExt.NullOrWhiteSpace(_CPP16) Then _CPP16 = valor
                     Return _CPP16
                 End Get
                 Set(value As String)
@@ -550,7 +555,7 @@ Partial Public Class AN15F
             End Property
             Public Property CT16 As String
                 Get
-                    If StringExt.NullOrWhiteSpace(_CT16) Then _CT16 = AN15.valor
+                    If StringExt.NullOrWhiteSpace(_CT16) Then _CT16 = valor
                     Return _CT16
                 End Get
                 Set(value As String)
@@ -559,7 +564,7 @@ Partial Public Class AN15F
             End Property
             Public Property MAC17 As String
                 Get
-                    If StringExt.NullOrWhiteSpace(_MAC17) Then _MAC17 = AN15.valor
+                    If StringExt.NullOrWhiteSpace(_MAC17) Then _MAC17 = valor
                     Return _MAC17
                 End Get
                 Set(value As String)
@@ -568,7 +573,7 @@ Partial Public Class AN15F
             End Property
             Public Property CPP17 As String
                 Get
-                    If StringExt.NullOrWhiteSpace(_CPP17) Then _CPP17 = AN15.valor
+                    If StringExt.NullOrWhiteSpace(_CPP17) Then _CPP17 = valor
                     Return _CPP17
                 End Get
                 Set(value As String)
@@ -577,7 +582,7 @@ Partial Public Class AN15F
             End Property
             Public Property CT17 As String
                 Get
-                    If StringExt.NullOrWhiteSpace(_CT17) Then _CT17 = AN15.valor
+                    If StringExt.NullOrWhiteSpace(_CT17) Then _CT17 = valor
                     Return _CT17
                 End Get
                 Set(value As String)
@@ -586,7 +591,7 @@ Partial Public Class AN15F
             End Property
             Public Property MAC18 As String
                 Get
-                    If StringExt.NullOrWhiteSpace(_MAC18) Then _MAC18 = AN15.valor
+                    If StringExt.NullOrWhiteSpace(_MAC18) Then _MAC18 = valor
                     Return _MAC18
                 End Get
                 Set(value As String)
@@ -595,7 +600,7 @@ Partial Public Class AN15F
             End Property
             Public Property CPP18 As String
                 Get
-                    If StringExt.NullOrWhiteSpace(_CPP18) Then _CPP18 = AN15.valor
+                    If StringExt.NullOrWhiteSpace(_CPP18) Then _CPP18 = valor
                     Return _CPP18
                 End Get
                 Set(value As String)
@@ -604,7 +609,7 @@ Partial Public Class AN15F
             End Property
             Public Property CT18 As String
                 Get
-                    If StringExt.NullOrWhiteSpace(_CT18) Then _CT18 = AN15.valor
+                    If StringExt.NullOrWhiteSpace(_CT18) Then _CT18 = valor
                     Return _CT18
                 End Get
                 Set(value As String)
@@ -613,7 +618,7 @@ Partial Public Class AN15F
             End Property
             Public Property CPE1 As String
                 Get
-                    If StringExt.NullOrWhiteSpace(_CPE1) Then _CPE1 = AN15.valor
+                    If StringExt.NullOrWhiteSpace(_CPE1) Then _CPE1 = valor
                     Return _CPE1
                 End Get
                 Set(value As String)
@@ -622,7 +627,7 @@ Partial Public Class AN15F
             End Property
             Public Property CPE2 As String
                 Get
-                    If StringExt.NullOrWhiteSpace(_CPE2) Then _CPE2 = AN15.valor
+                    If StringExt.NullOrWhiteSpace(_CPE2) Then _CPE2 = valor
                     Return _CPE2
                 End Get
                 Set(value As String)
@@ -631,7 +636,7 @@ Partial Public Class AN15F
             End Property
             Public Property CPE3 As String
                 Get
-                    If StringExt.NullOrWhiteSpace(_CPE3) Then _CPE3 = AN15.valor
+                    If StringExt.NullOrWhiteSpace(_CPE3) Then _CPE3 = valor
                     Return _CPE3
                 End Get
                 Set(value As String)
@@ -640,7 +645,7 @@ Partial Public Class AN15F
             End Property
             Public Property CPE4 As String
                 Get
-                    If StringExt.NullOrWhiteSpace(_CPE4) Then _CPE4 = AN15.valor
+                    If StringExt.NullOrWhiteSpace(_CPE4) Then _CPE4 = valor
                     Return _CPE4
                 End Get
                 Set(value As String)
@@ -649,7 +654,7 @@ Partial Public Class AN15F
             End Property
             Public Property CPE5 As String
                 Get
-                    If StringExt.NullOrWhiteSpace(_CPE5) Then _CPE5 = AN15.valor
+                    If StringExt.NullOrWhiteSpace(_CPE5) Then _CPE5 = valor
                     Return _CPE5
                 End Get
                 Set(value As String)
@@ -658,7 +663,7 @@ Partial Public Class AN15F
             End Property
             Public Property CPE6 As String
                 Get
-                    If StringExt.NullOrWhiteSpace(_CPE6) Then _CPE6 = AN15.valor
+                    If StringExt.NullOrWhiteSpace(_CPE6) Then _CPE6 = valor
                     Return _CPE6
                 End Get
                 Set(value As String)
@@ -667,7 +672,7 @@ Partial Public Class AN15F
             End Property
             Public Property CPE7 As String
                 Get
-                    If StringExt.NullOrWhiteSpace(_CPE7) Then _CPE7 = AN15.valor
+                    If StringExt.NullOrWhiteSpace(_CPE7) Then _CPE7 = valor
                     Return _CPE7
                 End Get
                 Set(value As String)
@@ -676,7 +681,7 @@ Partial Public Class AN15F
             End Property
             Public Property CPE8 As String
                 Get
-                    If StringExt.NullOrWhiteSpace(_CPE8) Then _CPE8 = AN15.valor
+                    If StringExt.NullOrWhiteSpace(_CPE8) Then _CPE8 = valor
                     Return _CPE8
                 End Get
                 Set(value As String)
@@ -685,7 +690,7 @@ Partial Public Class AN15F
             End Property
             Public Property CPE9 As String
                 Get
-                    If StringExt.NullOrWhiteSpace(_CPE9) Then _CPE9 = AN15.valor
+                    If StringExt.NullOrWhiteSpace(_CPE9) Then _CPE9 = valor
                     Return _CPE9
                 End Get
                 Set(value As String)
@@ -694,7 +699,7 @@ Partial Public Class AN15F
             End Property
             Public Property CPE10 As String
                 Get
-                    If StringExt.NullOrWhiteSpace(_CPE10) Then _CPE10 = AN15.valor
+                    If StringExt.NullOrWhiteSpace(_CPE10) Then _CPE10 = valor
                     Return _CPE10
                 End Get
                 Set(value As String)
@@ -703,7 +708,7 @@ Partial Public Class AN15F
             End Property
             Public Property CPE11 As String
                 Get
-                    If StringExt.NullOrWhiteSpace(_CPE11) Then _CPE11 = AN15.valor
+                    If StringExt.NullOrWhiteSpace(_CPE11) Then _CPE11 = valor
                     Return _CPE11
                 End Get
                 Set(value As String)
@@ -712,7 +717,7 @@ Partial Public Class AN15F
             End Property
             Public Property CPE12 As String
                 Get
-                    If StringExt.NullOrWhiteSpace(_CPE12) Then _CPE12 = AN15.valor
+                    If StringExt.NullOrWhiteSpace(_CPE12) Then _CPE12 = valor
                     Return _CPE12
                 End Get
                 Set(value As String)
@@ -721,7 +726,7 @@ Partial Public Class AN15F
             End Property
             Public Property CPE13 As String
                 Get
-                    If StringExt.NullOrWhiteSpace(_CPE13) Then _CPE13 = AN15.valor
+                    If StringExt.NullOrWhiteSpace(_CPE13) Then _CPE13 = valor
                     Return _CPE13
                 End Get
                 Set(value As String)
@@ -730,7 +735,7 @@ Partial Public Class AN15F
             End Property
             Public Property CPE14 As String
                 Get
-                    If StringExt.NullOrWhiteSpace(_CPE14) Then _CPE14 = AN15.valor
+                    If StringExt.NullOrWhiteSpace(_CPE14) Then _CPE14 = valor
                     Return _CPE14
                 End Get
                 Set(value As String)
@@ -739,7 +744,7 @@ Partial Public Class AN15F
             End Property
             Public Property CPE15 As String
                 Get
-                    If StringExt.NullOrWhiteSpace(_CPE15) Then _CPE15 = AN15.valor
+                    If StringExt.NullOrWhiteSpace(_CPE15) Then _CPE15 = valor
                     Return _CPE15
                 End Get
                 Set(value As String)
@@ -748,7 +753,7 @@ Partial Public Class AN15F
             End Property
             Public Property CPE16 As String
                 Get
-                    If StringExt.NullOrWhiteSpace(_CPE16) Then _CPE16 = AN15.valor
+                    If StringExt.NullOrWhiteSpace(_CPE16) Then _CPE16 = valor
                     Return _CPE16
                 End Get
                 Set(value As String)
@@ -757,7 +762,7 @@ Partial Public Class AN15F
             End Property
             Public Property CF1 As String
                 Get
-                    If StringExt.NullOrWhiteSpace(_CF1) Then _CF1 = AN15.valor
+                    If StringExt.NullOrWhiteSpace(_CF1) Then _CF1 = valor
                     Return _CF1
                 End Get
                 Set(value As String)
@@ -766,7 +771,7 @@ Partial Public Class AN15F
             End Property
             Public Property CF2 As String
                 Get
-                    If StringExt.NullOrWhiteSpace(_CF2) Then _CF2 = AN15.valor
+                    If StringExt.NullOrWhiteSpace(_CF2) Then _CF2 = valor
                     Return _CF2
                 End Get
                 Set(value As String)
@@ -775,7 +780,7 @@ Partial Public Class AN15F
             End Property
             Public Property CF3 As String
                 Get
-                    If StringExt.NullOrWhiteSpace(_CF3) Then _CF3 = AN15.valor
+                    If StringExt.NullOrWhiteSpace(_CF3) Then _CF3 = valor
                     Return _CF3
                 End Get
                 Set(value As String)
@@ -784,7 +789,7 @@ Partial Public Class AN15F
             End Property
             Public Property CF4 As String
                 Get
-                    If StringExt.NullOrWhiteSpace(_CF4) Then _CF4 = AN15.valor
+                    If StringExt.NullOrWhiteSpace(_CF4) Then _CF4 = valor
                     Return _CF4
                 End Get
                 Set(value As String)
@@ -793,7 +798,7 @@ Partial Public Class AN15F
             End Property
             Public Property CF5 As String
                 Get
-                    If StringExt.NullOrWhiteSpace(_CF5) Then _CF5 = AN15.valor
+                    If StringExt.NullOrWhiteSpace(_CF5) Then _CF5 = valor
                     Return _CF5
                 End Get
                 Set(value As String)
@@ -802,7 +807,7 @@ Partial Public Class AN15F
             End Property
             Public Property CF6 As String
                 Get
-                    If StringExt.NullOrWhiteSpace(_CF6) Then _CF6 = AN15.valor
+                    If StringExt.NullOrWhiteSpace(_CF6) Then _CF6 = valor
                     Return _CF6
                 End Get
                 Set(value As String)
@@ -811,7 +816,7 @@ Partial Public Class AN15F
             End Property
             Public Property CF7 As String
                 Get
-                    If StringExt.NullOrWhiteSpace(_CF7) Then _CF7 = AN15.valor
+                    If StringExt.NullOrWhiteSpace(_CF7) Then _CF7 = valor
                     Return _CF7
                 End Get
                 Set(value As String)
@@ -820,7 +825,7 @@ Partial Public Class AN15F
             End Property
             Public Property CF8 As String
                 Get
-                    If StringExt.NullOrWhiteSpace(_CF8) Then _CF8 = AN15.valor
+                    If StringExt.NullOrWhiteSpace(_CF8) Then _CF8 = valor
                     Return _CF8
                 End Get
                 Set(value As String)
@@ -829,7 +834,7 @@ Partial Public Class AN15F
             End Property
             Public Property CF9 As String
                 Get
-                    If StringExt.NullOrWhiteSpace(_CF9) Then _CF9 = AN15.valor
+                    If StringExt.NullOrWhiteSpace(_CF9) Then _CF9 = valor
                     Return _CF9
                 End Get
                 Set(value As String)
@@ -838,7 +843,7 @@ Partial Public Class AN15F
             End Property
             Public Property CF10 As String
                 Get
-                    If StringExt.NullOrWhiteSpace(_CF10) Then _CF10 = AN15.valor
+                    If StringExt.NullOrWhiteSpace(_CF10) Then _CF10 = valor
                     Return _CF10
                 End Get
                 Set(value As String)
@@ -847,7 +852,7 @@ Partial Public Class AN15F
             End Property
             Public Property CF11 As String
                 Get
-                    If StringExt.NullOrWhiteSpace(_CF11) Then _CF11 = AN15.valor
+                    If StringExt.NullOrWhiteSpace(_CF11) Then _CF11 = valor
                     Return _CF11
                 End Get
                 Set(value As String)
@@ -856,7 +861,7 @@ Partial Public Class AN15F
             End Property
             Public Property CF12 As String
                 Get
-                    If StringExt.NullOrWhiteSpace(_CF12) Then _CF12 = AN15.valor
+                    If StringExt.NullOrWhiteSpace(_CF12) Then _CF12 = valor
                     Return _CF12
                 End Get
                 Set(value As String)
@@ -865,7 +870,7 @@ Partial Public Class AN15F
             End Property
             Public Property CF13 As String
                 Get
-                    If StringExt.NullOrWhiteSpace(_CF13) Then _CF13 = AN15.valor
+                    If StringExt.NullOrWhiteSpace(_CF13) Then _CF13 = valor
                     Return _CF13
                 End Get
                 Set(value As String)
@@ -874,7 +879,7 @@ Partial Public Class AN15F
             End Property
             Public Property CF14 As String
                 Get
-                    If StringExt.NullOrWhiteSpace(_CF14) Then _CF14 = AN15.valor
+                    If StringExt.NullOrWhiteSpace(_CF14) Then _CF14 = valor
                     Return _CF14
                 End Get
                 Set(value As String)
@@ -883,7 +888,7 @@ Partial Public Class AN15F
             End Property
             Public Property CF15 As String
                 Get
-                    If StringExt.NullOrWhiteSpace(_CF15) Then _CF15 = AN15.valor
+                    If StringExt.NullOrWhiteSpace(_CF15) Then _CF15 = valor
                     Return _CF15
                 End Get
                 Set(value As String)
@@ -892,7 +897,7 @@ Partial Public Class AN15F
             End Property
             Public Property CF16 As String
                 Get
-                    If StringExt.NullOrWhiteSpace(_CF16) Then _CF16 = AN15.valor
+                    If StringExt.NullOrWhiteSpace(_CF16) Then _CF16 = valor
                     Return _CF16
                 End Get
                 Set(value As String)
@@ -901,7 +906,7 @@ Partial Public Class AN15F
             End Property
             Public Property CF17 As String
                 Get
-                    If StringExt.NullOrWhiteSpace(_CF17) Then _CF17 = AN15.valor
+                    If StringExt.NullOrWhiteSpace(_CF17) Then _CF17 = valor
                     Return _CF17
                 End Get
                 Set(value As String)
@@ -910,7 +915,7 @@ Partial Public Class AN15F
             End Property
             Public Property CF18 As String
                 Get
-                    If StringExt.NullOrWhiteSpace(_CF18) Then _CF18 = AN15.valor
+                    If StringExt.NullOrWhiteSpace(_CF18) Then _CF18 = valor
                     Return _CF18
                 End Get
                 Set(value As String)
@@ -919,7 +924,7 @@ Partial Public Class AN15F
             End Property
             Public Property CPE17 As String
                 Get
-                    If StringExt.NullOrWhiteSpace(_CPE17) Then _CPE17 = AN15.valor
+                    If StringExt.NullOrWhiteSpace(_CPE17) Then _CPE17 = valor
                     Return _CPE17
                 End Get
                 Set(value As String)
@@ -928,7 +933,7 @@ Partial Public Class AN15F
             End Property
             Public Property CPE18 As String
                 Get
-                    If StringExt.NullOrWhiteSpace(_CPE18) Then _CPE18 = AN15.valor
+                    If StringExt.NullOrWhiteSpace(_CPE18) Then _CPE18 = valor
                     Return _CPE18
                 End Get
                 Set(value As String)
@@ -937,7 +942,7 @@ Partial Public Class AN15F
             End Property
             Public Property CAP1 As String
                 Get
-                    If StringExt.NullOrWhiteSpace(_CAP1) Then _CAP1 = AN15.valor
+                    If StringExt.NullOrWhiteSpace(_CAP1) Then _CAP1 = valor
                     Return _CAP1
                 End Get
                 Set(value As String)
@@ -946,7 +951,7 @@ Partial Public Class AN15F
             End Property
             Public Property CAP2 As String
                 Get
-                    If StringExt.NullOrWhiteSpace(_CAP2) Then _CAP2 = AN15.valor
+                    If StringExt.NullOrWhiteSpace(_CAP2) Then _CAP2 = valor
                     Return _CAP2
                 End Get
                 Set(value As String)
@@ -955,7 +960,7 @@ Partial Public Class AN15F
             End Property
             Public Property CAP3 As String
                 Get
-                    If StringExt.NullOrWhiteSpace(_CAP3) Then _CAP3 = AN15.valor
+                    If StringExt.NullOrWhiteSpace(_CAP3) Then _CAP3 = valor
                     Return _CAP3
                 End Get
                 Set(value As String)
@@ -964,7 +969,7 @@ Partial Public Class AN15F
             End Property
             Public Property CAP4 As String
                 Get
-                    If StringExt.NullOrWhiteSpace(_CAP4) Then _CAP4 = AN15.valor
+                    If StringExt.NullOrWhiteSpace(_CAP4) Then _CAP4 = valor
                     Return _CAP4
                 End Get
                 Set(value As String)
@@ -973,7 +978,7 @@ Partial Public Class AN15F
             End Property
             Public Property CAP5 As String
                 Get
-                    If StringExt.NullOrWhiteSpace(_CAP5) Then _CAP5 = AN15.valor
+                    If StringExt.NullOrWhiteSpace(_CAP5) Then _CAP5 = valor
                     Return _CAP5
                 End Get
                 Set(value As String)
@@ -982,7 +987,7 @@ Partial Public Class AN15F
             End Property
             Public Property CAP6 As String
                 Get
-                    If StringExt.NullOrWhiteSpace(_CAP6) Then _CAP6 = AN15.valor
+                    If StringExt.NullOrWhiteSpace(_CAP6) Then _CAP6 = valor
                     Return _CAP6
                 End Get
                 Set(value As String)
@@ -991,7 +996,7 @@ Partial Public Class AN15F
             End Property
             Public Property CAP7 As String
                 Get
-                    If StringExt.NullOrWhiteSpace(_CAP7) Then _CAP7 = AN15.valor
+                    If StringExt.NullOrWhiteSpace(_CAP7) Then _CAP7 = valor
                     Return _CAP7
                 End Get
                 Set(value As String)
@@ -1000,7 +1005,7 @@ Partial Public Class AN15F
             End Property
             Public Property CAP8 As String
                 Get
-                    If StringExt.NullOrWhiteSpace(_CAP8) Then _CAP8 = AN15.valor
+                    If StringExt.NullOrWhiteSpace(_CAP8) Then _CAP8 = valor
                     Return _CAP8
                 End Get
                 Set(value As String)
@@ -1009,7 +1014,7 @@ Partial Public Class AN15F
             End Property
             Public Property CAP9 As String
                 Get
-                    If StringExt.NullOrWhiteSpace(_CAP9) Then _CAP9 = AN15.valor
+                    If StringExt.NullOrWhiteSpace(_CAP9) Then _CAP9 = valor
                     Return _CAP9
                 End Get
                 Set(value As String)
@@ -1018,7 +1023,7 @@ Partial Public Class AN15F
             End Property
             Public Property CAP10 As String
                 Get
-                    If StringExt.NullOrWhiteSpace(_CAP10) Then _CAP10 = AN15.valor
+                    If StringExt.NullOrWhiteSpace(_CAP10) Then _CAP10 = valor
                     Return _CAP10
                 End Get
                 Set(value As String)
@@ -1027,7 +1032,7 @@ Partial Public Class AN15F
             End Property
             Public Property CAP11 As String
                 Get
-                    If StringExt.NullOrWhiteSpace(_CAP11) Then _CAP11 = AN15.valor
+                    If StringExt.NullOrWhiteSpace(_CAP11) Then _CAP11 = valor
                     Return _CAP11
                 End Get
                 Set(value As String)
@@ -1036,7 +1041,7 @@ Partial Public Class AN15F
             End Property
             Public Property CAP12 As String
                 Get
-                    If StringExt.NullOrWhiteSpace(_CAP12) Then _CAP12 = AN15.valor
+                    If StringExt.NullOrWhiteSpace(_CAP12) Then _CAP12 = valor
                     Return _CAP12
                 End Get
                 Set(value As String)
@@ -1045,7 +1050,7 @@ Partial Public Class AN15F
             End Property
             Public Property CAP13 As String
                 Get
-                    If StringExt.NullOrWhiteSpace(_CAP13) Then _CAP13 = AN15.valor
+                    If StringExt.NullOrWhiteSpace(_CAP13) Then _CAP13 = valor
                     Return _CAP13
                 End Get
                 Set(value As String)
@@ -1054,7 +1059,7 @@ Partial Public Class AN15F
             End Property
             Public Property CAP14 As String
                 Get
-                    If StringExt.NullOrWhiteSpace(_CAP14) Then _CAP14 = AN15.valor
+                    If StringExt.NullOrWhiteSpace(_CAP14) Then _CAP14 = valor
                     Return _CAP14
                 End Get
                 Set(value As String)
@@ -1063,7 +1068,7 @@ Partial Public Class AN15F
             End Property
             Public Property CAP15 As String
                 Get
-                    If StringExt.NullOrWhiteSpace(_CAP15) Then _CAP15 = AN15.valor
+                    If StringExt.NullOrWhiteSpace(_CAP15) Then _CAP15 = valor
                     Return _CAP15
                 End Get
                 Set(value As String)

@@ -17,11 +17,10 @@ Partial Public Class AN15F
     ''' </summary>
     Friend WithEvents groupFooterSection As Telerik.Reporting.GroupFooterSection
     ''' <summary>
-    ''' Because this is Shared, every instance of AN15F in the application domain reads and writes
-    ''' this one string. Two reports built or rendered at the same time therefore see each other's
-    ''' value. It holds Nothing until something assigns it.
+    ''' This report's placeholder, which its rows and header row are given. It holds Nothing until
+    ''' something assigns it.
     ''' </summary>
-    Friend Shared valor As String
+    Friend valor As String
     ''' <summary>
     ''' This is private and not WithEvents, so no Handles clause can bind to it. It holds Nothing
     ''' until assigned, and any member call on it before then throws a NullReferenceException.
