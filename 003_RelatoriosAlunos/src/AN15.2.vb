@@ -117,13 +117,18 @@ Partial Public Class AN15
             Inherits Disciplina
 
             ''' <summary>
+            ''' The placeholder of the report the row is given to, which its blank columns read.
+            ''' </summary>
+            Friend valor As String
+
+            ''' <summary>
             ''' Rows default to True, while Formula.ComSombreado defaults to False. The two flags
             ''' are separate settings.
             ''' </summary>
             Public Property ComSombreado As Boolean = True
             Public Property MAC1 As String
                 Get
-                    ' A null, empty or whitespace mark is replaced by the shared fallback and
+                    ' A null, empty or whitespace mark is replaced by the row's fallback and
                     ' stored. Later reads return that stored value even if valor changes
                     ' afterwards. Only the setter can change it again.
                     If _MAC1.NullOrWhiteSpace Then
@@ -465,8 +470,8 @@ Partial Public Class AN15
         End Class
     End Class
    Public Sub SetCabecalhoDaTabela(ByVal item As Formula.Nota)
-        ' The tuple pairs the String type with the fallback that is current at the time of the
-        ' call. If a later report was constructed in between, its fallback is the one used.
+        ' The tuple pairs the String type with this report's fallback.
+        item.valor = valor
         item.FillPropertiesValues(Source.Notas, Tuple.Create(Of Type, Object)(GetType(String), valor))
     End Sub
     Public Sub AddRow(item As Formula.Nota)
@@ -478,6 +483,7 @@ Partial Public Class AN15
         ' Rows are appended in the given order after any rows already added, and duplicates are
         ' kept. Passing Nothing throws ArgumentNullException.
         Source.Notas.AddRange(items)
+        Source.Notas.ForEach(Sub(n) n.valor = valor)
     End Sub
 
     Public Sub AddSource(tabela As System.Data.DataTable)

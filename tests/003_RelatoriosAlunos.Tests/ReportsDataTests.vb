@@ -281,6 +281,7 @@ Public Class ReportsDataTests
     <InlineData(GetType(AN11_2021))>
     <InlineData(GetType(AN11_2025))>
     <InlineData(GetType(AN12))>
+    <InlineData(GetType(AN15))>
     <InlineData(GetType(AN15F))>
     Public Sub PautaPrintsItsOwnPlaceholderWhenAnotherIsBuilt(tipo As Type)
         Dim ctor = tipo.GetConstructors().OrderByDescending(Function(c) c.GetParameters().Length).First()
