@@ -40,7 +40,7 @@ Partial Public Class AN27
         InitializeComponent()
 
         ' SetCabecalhoDaTabela later passes this value as the filler for String properties.
-        AN16.valor = valorSeVazio
+        valor = valorSeVazio
         SetDadosComuns(Me)
         SetTextoColuna2Tabela(textoColunaCE_CPE)
 
@@ -72,7 +72,8 @@ Partial Public Class AN27
     End Function
 
     Public Sub SetCabecalhoDaTabela(ByVal item As Formula.Nota)
-        Utils.FillPropertiesValues(item, Source.Notas, Tuple.Create(Of Type, Object)(GetType(String), AN16.valor))
+        item.valor = valor
+        Utils.FillPropertiesValues(item, Source.Notas, Tuple.Create(Of Type, Object)(GetType(String), valor))
     End Sub
 
     Public Sub AddRow(item As Formula.Nota)
@@ -83,6 +84,7 @@ Partial Public Class AN27
         ' Rows are appended in order, with no duplicate check. A null sequence makes AddRange
         ' throw.
         Source.Notas.AddRange(items)
+        Source.Notas.ForEach(Sub(n) n.valor = valor)
     End Sub
 
     Public Sub AddSource(tabela As DataTable)

@@ -13,7 +13,7 @@ Partial Public Class AN27
 
             ''' <summary>
             ''' These header texts are plain auto-properties, with no fallback like the one the
-            ''' marks in Nota use. An unset header stays Nothing rather than taking AN16.valor. Nota
+            ''' marks in Nota use. An unset header stays Nothing rather than taking valor. Nota
             ''' inherits this class, so each mark row carries its own copy of the headers. Setting a
             ''' header on one row leaves the same header on other rows unchanged.
             ''' </summary>
@@ -25,6 +25,11 @@ Partial Public Class AN27
 
         Partial Public Class Nota
             Inherits Disciplina
+
+            ''' <summary>
+            ''' The placeholder of the report the row is given to, which its blank columns read.
+            ''' </summary>
+            Friend valor As String
 
             ''' <summary>
             ''' Backing fields start as Nothing, so a new Nota reads every mark as the fallback
@@ -149,7 +154,7 @@ Partial Public Class AN27
 
             ''' <summary>
             ''' Every mark property below has the same shape: a getter that fills a blank field from
-            ''' AN16.valor, and a plain setter. Reading therefore changes state. Anything that
+            ''' valor, and a plain setter. Reading therefore changes state. Anything that
             ''' touches a property, such as a debugger watch, a serializer or a report pass, can
             ''' write into the field. Values stay text throughout, with no parsing or range check,
             ''' so whatever string was assigned is what the report receives. Telerik Reporting reads
@@ -160,17 +165,17 @@ Partial Public Class AN27
                 Get
                     ' Null, empty and whitespace-only text all count as blank here, as
                     ' StringExt.NullOrWhiteSpace tests it, so a mark of "  " shows as the fallback
-                    ' rather than as spaces. If AN16.valor is itself blank when copied in, the
+                    ' rather than as spaces. If valor is itself blank when copied in, the
                     ' field stays blank. The next read then tests it again and takes whatever
-                    ' AN16.valor holds at that moment.
+                    ' valor holds at that moment.
                     If StringExt.NullOrWhiteSpace(_CAP1) Then
                         ' The fallback is written back into the field, not just returned, so it is
                         ' fixed at the first blank read. For example, if _CAP1 is Nothing and
-                        ' AN16.valor is "-", the first read of CAP1 stores and returns "-". If
-                        ' AN16.valor later becomes "0", CAP1 still returns "-". Every mark getter
-                        ' in this class writes back the same way, so AN16.valor has to hold its
+                        ' valor is "-", the first read of CAP1 stores and returns "-". If
+                        ' valor later becomes "0", CAP1 still returns "-". Every mark getter
+                        ' in this class writes back the same way, so valor has to hold its
                         ' intended value before the report first reads a row.
-                        _CAP1 = AN16.valor
+                        _CAP1 = valor
                     End If
                     ' A mark that is not blank comes back exactly as stored, with no trimming. " 7
                     ' " is returned with its spaces, because only a fully blank value triggers the
@@ -180,14 +185,14 @@ Partial Public Class AN27
                 Set(ByVal value As String)
                     ' The setter stores the value as given, blank included, and applies no
                     ' fallback of its own. Assigning Nothing or whitespace after a read undoes the
-                    ' stored fallback, so the next read fetches AN16.valor again.
+                    ' stored fallback, so the next read fetches valor again.
                     _CAP1 = value
                 End Set
             End Property
             Public Property CAP2 As String
                 Get
                     If StringExt.NullOrWhiteSpace(_CAP2) Then
-                        _CAP2 = AN16.valor
+                        _CAP2 = valor
                     End If
                     Return _CAP2
                 End Get
@@ -198,7 +203,7 @@ Partial Public Class AN27
             Public Property CAP3 As String
                 Get
                     If StringExt.NullOrWhiteSpace(_CAP3) Then
-                        _CAP3 = AN16.valor
+                        _CAP3 = valor
                     End If
                     Return _CAP3
                 End Get
@@ -209,7 +214,7 @@ Partial Public Class AN27
             Public Property CAP4 As String
                 Get
                     If StringExt.NullOrWhiteSpace(_CAP4) Then
-                        _CAP4 = AN16.valor
+                        _CAP4 = valor
                     End If
                     Return _CAP4
                 End Get
@@ -220,7 +225,7 @@ Partial Public Class AN27
             Public Property CAP5 As String
                 Get
                     If StringExt.NullOrWhiteSpace(_CAP5) Then
-                        _CAP5 = AN16.valor
+                        _CAP5 = valor
                     End If
                     Return _CAP5
                 End Get
@@ -231,7 +236,7 @@ Partial Public Class AN27
             Public Property CAP6 As String
                 Get
                     If StringExt.NullOrWhiteSpace(_CAP6) Then
-                        _CAP6 = AN16.valor
+                        _CAP6 = valor
                     End If
                     Return _CAP6
                 End Get
@@ -242,7 +247,7 @@ Partial Public Class AN27
             Public Property CAP7 As String
                 Get
                     If StringExt.NullOrWhiteSpace(_CAP7) Then
-                        _CAP7 = AN16.valor
+                        _CAP7 = valor
                     End If
                     Return _CAP7
                 End Get
@@ -253,7 +258,7 @@ Partial Public Class AN27
             Public Property CAP8 As String
                 Get
                     If StringExt.NullOrWhiteSpace(_CAP8) Then
-                        _CAP8 = AN16.valor
+                        _CAP8 = valor
                     End If
                     Return _CAP8
                 End Get
@@ -264,7 +269,7 @@ Partial Public Class AN27
             Public Property CAP9 As String
                 Get
                     If StringExt.NullOrWhiteSpace(_CAP9) Then
-                        _CAP9 = AN16.valor
+                        _CAP9 = valor
                     End If
                     Return _CAP9
                 End Get
@@ -275,7 +280,7 @@ Partial Public Class AN27
             Public Property CAP10 As String
                 Get
                     If StringExt.NullOrWhiteSpace(_CAP10) Then
-                        _CAP10 = AN16.valor
+                        _CAP10 = valor
                     End If
                     Return _CAP10
                 End Get
@@ -286,7 +291,7 @@ Partial Public Class AN27
             Public Property CAP11 As String
                 Get
                     If StringExt.NullOrWhiteSpace(_CAP11) Then
-                        _CAP11 = AN16.valor
+                        _CAP11 = valor
                     End If
                     Return _CAP11
                 End Get
@@ -297,7 +302,7 @@ Partial Public Class AN27
             Public Property CAP12 As String
                 Get
                     If StringExt.NullOrWhiteSpace(_CAP12) Then
-                        _CAP12 = AN16.valor
+                        _CAP12 = valor
                     End If
                     Return _CAP12
                 End Get
@@ -308,7 +313,7 @@ Partial Public Class AN27
             Public Property CAP13 As String
                 Get
                     If StringExt.NullOrWhiteSpace(_CAP13) Then
-                        _CAP13 = AN16.valor
+                        _CAP13 = valor
                     End If
                     Return _CAP13
                 End Get
@@ -319,7 +324,7 @@ Partial Public Class AN27
             Public Property CAP14 As String
                 Get
                     If StringExt.NullOrWhiteSpace(_CAP14) Then
-                        _CAP14 = AN16.valor
+                        _CAP14 = valor
                     End If
                     Return _CAP14
                 End Get
@@ -330,7 +335,7 @@ Partial Public Class AN27
             Public Property CAP15 As String
                 Get
                     If StringExt.NullOrWhiteSpace(_CAP15) Then
-                        _CAP15 = AN16.valor
+                        _CAP15 = valor
                     End If
                     Return _CAP15
                 End Get
@@ -341,7 +346,7 @@ Partial Public Class AN27
             Public Property CAP16 As String
                 Get
                     If StringExt.NullOrWhiteSpace(_CAP16) Then
-                        _CAP16 = AN16.valor
+                        _CAP16 = valor
                     End If
                     Return _CAP16
                 End Get
@@ -352,7 +357,7 @@ Partial Public Class AN27
             Public Property CAP17 As String
                 Get
                     If StringExt.NullOrWhiteSpace(_CAP17) Then
-                        _CAP17 = AN16.valor
+                        _CAP17 = valor
                     End If
                     Return _CAP17
                 End Get
@@ -363,7 +368,7 @@ Partial Public Class AN27
             Public Property CAP18 As String
                 Get
                     If StringExt.NullOrWhiteSpace(_CAP18) Then
-                        _CAP18 = AN16.valor
+                        _CAP18 = valor
                     End If
                     Return _CAP18
                 End Get
@@ -374,7 +379,7 @@ Partial Public Class AN27
             Public Property CAP19 As String
                 Get
                     If StringExt.NullOrWhiteSpace(_CAP19) Then
-                        _CAP19 = AN16.valor
+                        _CAP19 = valor
                     End If
                     Return _CAP19
                 End Get
@@ -385,7 +390,7 @@ Partial Public Class AN27
             Public Property CAP20 As String
                 Get
                     If StringExt.NullOrWhiteSpace(_CAP20) Then
-                        _CAP20 = AN16.valor
+                        _CAP20 = valor
                     End If
                     Return _CAP20
                 End Get
@@ -395,14 +400,14 @@ Partial Public Class AN27
             End Property
 
             ''' <summary>
-            ''' The CPE marks follow the CAP rule exactly. A blank slot takes AN16.valor at its
+            ''' The CPE marks follow the CAP rule exactly. A blank slot takes valor at its
             ''' first blank read and keeps that value until a setter replaces it. Slots 1 to 20 are
             ''' independent, so a blank CPE5 does not affect CPE6.
             ''' </summary>
             Public Property CPE1 As String
                 Get
                     If StringExt.NullOrWhiteSpace(_CPE1) Then
-                        _CPE1 = AN16.valor
+                        _CPE1 = valor
                     End If
                     Return _CPE1
                 End Get
@@ -413,7 +418,7 @@ Partial Public Class AN27
             Public Property CPE2 As String
                 Get
                     If StringExt.NullOrWhiteSpace(_CPE2) Then
-                        _CPE2 = AN16.valor
+                        _CPE2 = valor
                     End If
                     Return _CPE2
                 End Get
@@ -424,7 +429,7 @@ Partial Public Class AN27
             Public Property CPE3 As String
                 Get
                     If StringExt.NullOrWhiteSpace(_CPE3) Then
-                        _CPE3 = AN16.valor
+                        _CPE3 = valor
                     End If
                     Return _CPE3
                 End Get
@@ -435,7 +440,7 @@ Partial Public Class AN27
             Public Property CPE4 As String
                 Get
                     If StringExt.NullOrWhiteSpace(_CPE4) Then
-                        _CPE4 = AN16.valor
+                        _CPE4 = valor
                     End If
                     Return _CPE4
                 End Get
@@ -446,7 +451,7 @@ Partial Public Class AN27
             Public Property CPE5 As String
                 Get
                     If StringExt.NullOrWhiteSpace(_CPE5) Then
-                        _CPE5 = AN16.valor
+                        _CPE5 = valor
                     End If
                     Return _CPE5
                 End Get
@@ -457,7 +462,7 @@ Partial Public Class AN27
             Public Property CPE6 As String
                 Get
                     If StringExt.NullOrWhiteSpace(_CPE6) Then
-                        _CPE6 = AN16.valor
+                        _CPE6 = valor
                     End If
                     Return _CPE6
                 End Get
@@ -468,7 +473,7 @@ Partial Public Class AN27
             Public Property CPE7 As String
                 Get
                     If StringExt.NullOrWhiteSpace(_CPE7) Then
-                        _CPE7 = AN16.valor
+                        _CPE7 = valor
                     End If
                     Return _CPE7
                 End Get
@@ -479,7 +484,7 @@ Partial Public Class AN27
             Public Property CPE8 As String
                 Get
                     If StringExt.NullOrWhiteSpace(_CPE8) Then
-                        _CPE8 = AN16.valor
+                        _CPE8 = valor
                     End If
                     Return _CPE8
                 End Get
@@ -490,7 +495,7 @@ Partial Public Class AN27
             Public Property CPE9 As String
                 Get
                     If StringExt.NullOrWhiteSpace(_CPE9) Then
-                        _CPE9 = AN16.valor
+                        _CPE9 = valor
                     End If
                     Return _CPE9
                 End Get
@@ -501,7 +506,7 @@ Partial Public Class AN27
             Public Property CPE10 As String
                 Get
                     If StringExt.NullOrWhiteSpace(_CPE10) Then
-                        _CPE10 = AN16.valor
+                        _CPE10 = valor
                     End If
                     Return _CPE10
                 End Get
@@ -512,7 +517,7 @@ Partial Public Class AN27
             Public Property CPE11 As String
                 Get
                     If StringExt.NullOrWhiteSpace(_CPE11) Then
-                        _CPE11 = AN16.valor
+                        _CPE11 = valor
                     End If
                     Return _CPE11
                 End Get
@@ -523,7 +528,7 @@ Partial Public Class AN27
             Public Property CPE12 As String
                 Get
                     If StringExt.NullOrWhiteSpace(_CPE12) Then
-                        _CPE12 = AN16.valor
+                        _CPE12 = valor
                     End If
                     Return _CPE12
                 End Get
@@ -534,7 +539,7 @@ Partial Public Class AN27
             Public Property CPE13 As String
                 Get
                     If StringExt.NullOrWhiteSpace(_CPE13) Then
-                        _CPE13 = AN16.valor
+                        _CPE13 = valor
                     End If
                     Return _CPE13
                 End Get
@@ -545,7 +550,7 @@ Partial Public Class AN27
             Public Property CPE14 As String
                 Get
                     If StringExt.NullOrWhiteSpace(_CPE14) Then
-                        _CPE14 = AN16.valor
+                        _CPE14 = valor
                     End If
                     Return _CPE14
                 End Get
@@ -556,7 +561,7 @@ Partial Public Class AN27
             Public Property CPE15 As String
                 Get
                     If StringExt.NullOrWhiteSpace(_CPE15) Then
-                        _CPE15 = AN16.valor
+                        _CPE15 = valor
                     End If
                     Return _CPE15
                 End Get
@@ -567,7 +572,7 @@ Partial Public Class AN27
             Public Property CPE16 As String
                 Get
                     If StringExt.NullOrWhiteSpace(_CPE16) Then
-                        _CPE16 = AN16.valor
+                        _CPE16 = valor
                     End If
                     Return _CPE16
                 End Get
@@ -578,7 +583,7 @@ Partial Public Class AN27
             Public Property CPE17 As String
                 Get
                     If StringExt.NullOrWhiteSpace(_CPE17) Then
-                        _CPE17 = AN16.valor
+                        _CPE17 = valor
                     End If
                     Return _CPE17
                 End Get
@@ -589,7 +594,7 @@ Partial Public Class AN27
             Public Property CPE18 As String
                 Get
                     If StringExt.NullOrWhiteSpace(_CPE18) Then
-                        _CPE18 = AN16.valor
+                        _CPE18 = valor
                     End If
                     Return _CPE18
                 End Get
@@ -600,7 +605,7 @@ Partial Public Class AN27
             Public Property CPE19 As String
                 Get
                     If StringExt.NullOrWhiteSpace(_CPE19) Then
-                        _CPE19 = AN16.valor
+                        _CPE19 = valor
                     End If
                     Return _CPE19
                 End Get
@@ -611,7 +616,7 @@ Partial Public Class AN27
             Public Property CPE20 As String
                 Get
                     If StringExt.NullOrWhiteSpace(_CPE20) Then
-                        _CPE20 = AN16.valor
+                        _CPE20 = valor
                     End If
                     Return _CPE20
                 End Get
@@ -621,14 +626,14 @@ Partial Public Class AN27
             End Property
 
             ''' <summary>
-            ''' The CF marks use the same write-back fallback and the same AN16.valor source as CAP
-            ''' and CPE. Within one row, every blank mark in every group shows the text AN16.valor
+            ''' The CF marks use the same write-back fallback and the same valor source as CAP
+            ''' and CPE. Within one row, every blank mark in every group shows the text valor
             ''' held when that slot was first read.
             ''' </summary>
             Public Property CF1 As String
                 Get
                     If StringExt.NullOrWhiteSpace(_CF1) Then
-                        _CF1 = AN16.valor
+                        _CF1 = valor
                     End If
                     Return _CF1
                 End Get
@@ -639,7 +644,7 @@ Partial Public Class AN27
             Public Property CF2 As String
                 Get
                     If StringExt.NullOrWhiteSpace(_CF2) Then
-                        _CF2 = AN16.valor
+                        _CF2 = valor
                     End If
                     Return _CF2
                 End Get
@@ -650,7 +655,7 @@ Partial Public Class AN27
             Public Property CF3 As String
                 Get
                     If StringExt.NullOrWhiteSpace(_CF3) Then
-                        _CF3 = AN16.valor
+                        _CF3 = valor
                     End If
                     Return _CF3
                 End Get
@@ -661,7 +666,7 @@ Partial Public Class AN27
             Public Property CF4 As String
                 Get
                     If StringExt.NullOrWhiteSpace(_CF4) Then
-                        _CF4 = AN16.valor
+                        _CF4 = valor
                     End If
                     Return _CF4
                 End Get
@@ -672,7 +677,7 @@ Partial Public Class AN27
             Public Property CF5 As String
                 Get
                     If StringExt.NullOrWhiteSpace(_CF5) Then
-                        _CF5 = AN16.valor
+                        _CF5 = valor
                     End If
                     Return _CF5
                 End Get
@@ -683,7 +688,7 @@ Partial Public Class AN27
             Public Property CF6 As String
                 Get
                     If StringExt.NullOrWhiteSpace(_CF6) Then
-                        _CF6 = AN16.valor
+                        _CF6 = valor
                     End If
                     Return _CF6
                 End Get
@@ -694,7 +699,7 @@ Partial Public Class AN27
             Public Property CF7 As String
                 Get
                     If StringExt.NullOrWhiteSpace(_CF7) Then
-                        _CF7 = AN16.valor
+                        _CF7 = valor
                     End If
                     Return _CF7
                 End Get
@@ -705,7 +710,7 @@ Partial Public Class AN27
             Public Property CF8 As String
                 Get
                     If StringExt.NullOrWhiteSpace(_CF8) Then
-                        _CF8 = AN16.valor
+                        _CF8 = valor
                     End If
                     Return _CF8
                 End Get
@@ -716,7 +721,7 @@ Partial Public Class AN27
             Public Property CF9 As String
                 Get
                     If StringExt.NullOrWhiteSpace(_CF9) Then
-                        _CF9 = AN16.valor
+                        _CF9 = valor
                     End If
                     Return _CF9
                 End Get
@@ -727,7 +732,7 @@ Partial Public Class AN27
             Public Property CF10 As String
                 Get
                     If StringExt.NullOrWhiteSpace(_CF10) Then
-                        _CF10 = AN16.valor
+                        _CF10 = valor
                     End If
                     Return _CF10
                 End Get
@@ -738,7 +743,7 @@ Partial Public Class AN27
             Public Property CF11 As String
                 Get
                     If StringExt.NullOrWhiteSpace(_CF11) Then
-                        _CF11 = AN16.valor
+                        _CF11 = valor
                     End If
                     Return _CF11
                 End Get
@@ -749,7 +754,7 @@ Partial Public Class AN27
             Public Property CF12 As String
                 Get
                     If StringExt.NullOrWhiteSpace(_CF12) Then
-                        _CF12 = AN16.valor
+                        _CF12 = valor
                     End If
                     Return _CF12
                 End Get
@@ -760,7 +765,7 @@ Partial Public Class AN27
             Public Property CF13 As String
                 Get
                     If StringExt.NullOrWhiteSpace(_CF13) Then
-                        _CF13 = AN16.valor
+                        _CF13 = valor
                     End If
                     Return _CF13
                 End Get
@@ -771,7 +776,7 @@ Partial Public Class AN27
             Public Property CF14 As String
                 Get
                     If StringExt.NullOrWhiteSpace(_CF14) Then
-                        _CF14 = AN16.valor
+                        _CF14 = valor
                     End If
                     Return _CF14
                 End Get
@@ -782,7 +787,7 @@ Partial Public Class AN27
             Public Property CF15 As String
                 Get
                     If StringExt.NullOrWhiteSpace(_CF15) Then
-                        _CF15 = AN16.valor
+                        _CF15 = valor
                     End If
                     Return _CF15
                 End Get
@@ -793,7 +798,7 @@ Partial Public Class AN27
             Public Property CF16 As String
                 Get
                     If StringExt.NullOrWhiteSpace(_CF16) Then
-                        _CF16 = AN16.valor
+                        _CF16 = valor
                     End If
                     Return _CF16
                 End Get
@@ -804,7 +809,7 @@ Partial Public Class AN27
             Public Property CF17 As String
                 Get
                     If StringExt.NullOrWhiteSpace(_CF17) Then
-                        _CF17 = AN16.valor
+                        _CF17 = valor
                     End If
                     Return _CF17
                 End Get
@@ -815,7 +820,7 @@ Partial Public Class AN27
             Public Property CF18 As String
                 Get
                     If StringExt.NullOrWhiteSpace(_CF18) Then
-                        _CF18 = AN16.valor
+                        _CF18 = valor
                     End If
                     Return _CF18
                 End Get
@@ -826,7 +831,7 @@ Partial Public Class AN27
             Public Property CF19 As String
                 Get
                     If StringExt.NullOrWhiteSpace(_CF19) Then
-                        _CF19 = AN16.valor
+                        _CF19 = valor
                     End If
                     Return _CF19
                 End Get
@@ -837,7 +842,7 @@ Partial Public Class AN27
             Public Property CF20 As String
                 Get
                     If StringExt.NullOrWhiteSpace(_CF20) Then
-                        _CF20 = AN16.valor
+                        _CF20 = valor
                     End If
                     Return _CF20
                 End Get
@@ -848,13 +853,13 @@ Partial Public Class AN27
 
             ''' <summary>
             ''' The CR marks repeat the same rule. The fallback is copied per slot at its first
-            ''' blank read, so two blank slots in one row can show different text if AN16.valor
+            ''' blank read, so two blank slots in one row can show different text if valor
             ''' changed between those reads.
             ''' </summary>
             Public Property CR1 As String
                 Get
                     If StringExt.NullOrWhiteSpace(_CR1) Then
-                        _CR1 = AN16.valor
+                        _CR1 = valor
                     End If
                     Return _CR1
                 End Get
@@ -865,7 +870,7 @@ Partial Public Class AN27
             Public Property CR2 As String
                 Get
                     If StringExt.NullOrWhiteSpace(_CR2) Then
-                        _CR2 = AN16.valor
+                        _CR2 = valor
                     End If
                     Return _CR2
                 End Get
@@ -876,7 +881,7 @@ Partial Public Class AN27
             Public Property CR3 As String
                 Get
                     If StringExt.NullOrWhiteSpace(_CR3) Then
-                        _CR3 = AN16.valor
+                        _CR3 = valor
                     End If
                     Return _CR3
                 End Get
@@ -887,7 +892,7 @@ Partial Public Class AN27
             Public Property CR4 As String
                 Get
                     If StringExt.NullOrWhiteSpace(_CR4) Then
-                        _CR4 = AN16.valor
+                        _CR4 = valor
                     End If
                     Return _CR4
                 End Get
@@ -898,7 +903,7 @@ Partial Public Class AN27
             Public Property CR5 As String
                 Get
                     If StringExt.NullOrWhiteSpace(_CR5) Then
-                        _CR5 = AN16.valor
+                        _CR5 = valor
                     End If
                     Return _CR5
                 End Get
@@ -909,7 +914,7 @@ Partial Public Class AN27
             Public Property CR6 As String
                 Get
                     If StringExt.NullOrWhiteSpace(_CR6) Then
-                        _CR6 = AN16.valor
+                        _CR6 = valor
                     End If
                     Return _CR6
                 End Get
@@ -920,7 +925,7 @@ Partial Public Class AN27
             Public Property CR7 As String
                 Get
                     If StringExt.NullOrWhiteSpace(_CR7) Then
-                        _CR7 = AN16.valor
+                        _CR7 = valor
                     End If
                     Return _CR7
                 End Get
@@ -931,7 +936,7 @@ Partial Public Class AN27
             Public Property CR8 As String
                 Get
                     If StringExt.NullOrWhiteSpace(_CR8) Then
-                        _CR8 = AN16.valor
+                        _CR8 = valor
                     End If
                     Return _CR8
                 End Get
@@ -942,7 +947,7 @@ Partial Public Class AN27
             Public Property CR9 As String
                 Get
                     If StringExt.NullOrWhiteSpace(_CR9) Then
-                        _CR9 = AN16.valor
+                        _CR9 = valor
                     End If
                     Return _CR9
                 End Get
@@ -953,7 +958,7 @@ Partial Public Class AN27
             Public Property CR10 As String
                 Get
                     If StringExt.NullOrWhiteSpace(_CR10) Then
-                        _CR10 = AN16.valor
+                        _CR10 = valor
                     End If
                     Return _CR10
                 End Get
@@ -964,7 +969,7 @@ Partial Public Class AN27
             Public Property CR11 As String
                 Get
                     If StringExt.NullOrWhiteSpace(_CR11) Then
-                        _CR11 = AN16.valor
+                        _CR11 = valor
                     End If
                     Return _CR11
                 End Get
@@ -975,7 +980,7 @@ Partial Public Class AN27
             Public Property CR12 As String
                 Get
                     If StringExt.NullOrWhiteSpace(_CR12) Then
-                        _CR12 = AN16.valor
+                        _CR12 = valor
                     End If
                     Return _CR12
                 End Get
@@ -986,7 +991,7 @@ Partial Public Class AN27
             Public Property CR13 As String
                 Get
                     If StringExt.NullOrWhiteSpace(_CR13) Then
-                        _CR13 = AN16.valor
+                        _CR13 = valor
                     End If
                     Return _CR13
                 End Get
@@ -997,7 +1002,7 @@ Partial Public Class AN27
             Public Property CR14 As String
                 Get
                     If StringExt.NullOrWhiteSpace(_CR14) Then
-                        _CR14 = AN16.valor
+                        _CR14 = valor
                     End If
                     Return _CR14
                 End Get
@@ -1008,7 +1013,7 @@ Partial Public Class AN27
             Public Property CR15 As String
                 Get
                     If StringExt.NullOrWhiteSpace(_CR15) Then
-                        _CR15 = AN16.valor
+                        _CR15 = valor
                     End If
                     Return _CR15
                 End Get
@@ -1019,7 +1024,7 @@ Partial Public Class AN27
             Public Property CR16 As String
                 Get
                     If StringExt.NullOrWhiteSpace(_CR16) Then
-                        _CR16 = AN16.valor
+                        _CR16 = valor
                     End If
                     Return _CR16
                 End Get
@@ -1030,7 +1035,7 @@ Partial Public Class AN27
             Public Property CR17 As String
                 Get
                     If StringExt.NullOrWhiteSpace(_CR17) Then
-                        _CR17 = AN16.valor
+                        _CR17 = valor
                     End If
                     Return _CR17
                 End Get
@@ -1041,7 +1046,7 @@ Partial Public Class AN27
             Public Property CR18 As String
                 Get
                     If StringExt.NullOrWhiteSpace(_CR18) Then
-                        _CR18 = AN16.valor
+                        _CR18 = valor
                     End If
                     Return _CR18
                 End Get
@@ -1052,7 +1057,7 @@ Partial Public Class AN27
             Public Property CR19 As String
                 Get
                     If StringExt.NullOrWhiteSpace(_CR19) Then
-                        _CR19 = AN16.valor
+                        _CR19 = valor
                     End If
                     Return _CR19
                 End Get
@@ -1063,7 +1068,7 @@ Partial Public Class AN27
             Public Property CR20 As String
                 Get
                     If StringExt.NullOrWhiteSpace(_CR20) Then
-                        _CR20 = AN16.valor
+                        _CR20 = valor
                     End If
                     Return _CR20
                 End Get
@@ -1075,12 +1080,12 @@ Partial Public Class AN27
             ''' <summary>
             ''' The FT marks follow the same pattern: blank means null, empty or whitespace-only.
             ''' The stored fallback persists until a setter is called, and a blank assignment makes
-            ''' the next read fetch AN16.valor again.
+            ''' the next read fetch valor again.
             ''' </summary>
             Public Property FT1 As String
                 Get
                     If StringExt.NullOrWhiteSpace(_FT1) Then
-                        _FT1 = AN16.valor
+                        _FT1 = valor
                     End If
                     Return _FT1
                 End Get
@@ -1091,7 +1096,7 @@ Partial Public Class AN27
             Public Property FT2 As String
                 Get
                     If StringExt.NullOrWhiteSpace(_FT2) Then
-                        _FT2 = AN16.valor
+                        _FT2 = valor
                     End If
                     Return _FT2
                 End Get
@@ -1102,7 +1107,7 @@ Partial Public Class AN27
             Public Property FT3 As String
                 Get
                     If StringExt.NullOrWhiteSpace(_FT3) Then
-                        _FT3 = AN16.valor
+                        _FT3 = valor
                     End If
                     Return _FT3
                 End Get
@@ -1113,7 +1118,7 @@ Partial Public Class AN27
             Public Property FT4 As String
                 Get
                     If StringExt.NullOrWhiteSpace(_FT4) Then
-                        _FT4 = AN16.valor
+                        _FT4 = valor
                     End If
                     Return _FT4
                 End Get
@@ -1124,7 +1129,7 @@ Partial Public Class AN27
             Public Property FT5 As String
                 Get
                     If StringExt.NullOrWhiteSpace(_FT5) Then
-                        _FT5 = AN16.valor
+                        _FT5 = valor
                     End If
                     Return _FT5
                 End Get
@@ -1135,7 +1140,7 @@ Partial Public Class AN27
             Public Property FT6 As String
                 Get
                     If StringExt.NullOrWhiteSpace(_FT6) Then
-                        _FT6 = AN16.valor
+                        _FT6 = valor
                     End If
                     Return _FT6
                 End Get
@@ -1146,7 +1151,7 @@ Partial Public Class AN27
             Public Property FT7 As String
                 Get
                     If StringExt.NullOrWhiteSpace(_FT7) Then
-                        _FT7 = AN16.valor
+                        _FT7 = valor
                     End If
                     Return _FT7
                 End Get
@@ -1157,7 +1162,7 @@ Partial Public Class AN27
             Public Property FT8 As String
                 Get
                     If StringExt.NullOrWhiteSpace(_FT8) Then
-                        _FT8 = AN16.valor
+                        _FT8 = valor
                     End If
                     Return _FT8
                 End Get
@@ -1168,7 +1173,7 @@ Partial Public Class AN27
             Public Property FT9 As String
                 Get
                     If StringExt.NullOrWhiteSpace(_FT9) Then
-                        _FT9 = AN16.valor
+                        _FT9 = valor
                     End If
                     Return _FT9
                 End Get
@@ -1179,7 +1184,7 @@ Partial Public Class AN27
             Public Property FT10 As String
                 Get
                     If StringExt.NullOrWhiteSpace(_FT10) Then
-                        _FT10 = AN16.valor
+                        _FT10 = valor
                     End If
                     Return _FT10
                 End Get
@@ -1190,7 +1195,7 @@ Partial Public Class AN27
             Public Property FT11 As String
                 Get
                     If StringExt.NullOrWhiteSpace(_FT11) Then
-                        _FT11 = AN16.valor
+                        _FT11 = valor
                     End If
                     Return _FT11
                 End Get
@@ -1201,7 +1206,7 @@ Partial Public Class AN27
             Public Property FT12 As String
                 Get
                     If StringExt.NullOrWhiteSpace(_FT12) Then
-                        _FT12 = AN16.valor
+                        _FT12 = valor
                     End If
                     Return _FT12
                 End Get
@@ -1212,7 +1217,7 @@ Partial Public Class AN27
             Public Property FT13 As String
                 Get
                     If StringExt.NullOrWhiteSpace(_FT13) Then
-                        _FT13 = AN16.valor
+                        _FT13 = valor
                     End If
                     Return _FT13
                 End Get
@@ -1223,7 +1228,7 @@ Partial Public Class AN27
             Public Property FT14 As String
                 Get
                     If StringExt.NullOrWhiteSpace(_FT14) Then
-                        _FT14 = AN16.valor
+                        _FT14 = valor
                     End If
                     Return _FT14
                 End Get
@@ -1234,7 +1239,7 @@ Partial Public Class AN27
             Public Property FT15 As String
                 Get
                     If StringExt.NullOrWhiteSpace(_FT15) Then
-                        _FT15 = AN16.valor
+                        _FT15 = valor
                     End If
                     Return _FT15
                 End Get
@@ -1245,7 +1250,7 @@ Partial Public Class AN27
             Public Property FT16 As String
                 Get
                     If StringExt.NullOrWhiteSpace(_FT16) Then
-                        _FT16 = AN16.valor
+                        _FT16 = valor
                     End If
                     Return _FT16
                 End Get
@@ -1256,7 +1261,7 @@ Partial Public Class AN27
             Public Property FT17 As String
                 Get
                     If StringExt.NullOrWhiteSpace(_FT17) Then
-                        _FT17 = AN16.valor
+                        _FT17 = valor
                     End If
                     Return _FT17
                 End Get
@@ -1267,7 +1272,7 @@ Partial Public Class AN27
             Public Property FT18 As String
                 Get
                     If StringExt.NullOrWhiteSpace(_FT18) Then
-                        _FT18 = AN16.valor
+                        _FT18 = valor
                     End If
                     Return _FT18
                 End Get
@@ -1278,7 +1283,7 @@ Partial Public Class AN27
             Public Property FT19 As String
                 Get
                     If StringExt.NullOrWhiteSpace(_FT19) Then
-                        _FT19 = AN16.valor
+                        _FT19 = valor
                     End If
                     Return _FT19
                 End Get
@@ -1289,7 +1294,7 @@ Partial Public Class AN27
             Public Property FT20 As String
                 Get
                     If StringExt.NullOrWhiteSpace(_FT20) Then
-                        _FT20 = AN16.valor
+                        _FT20 = valor
                     End If
                     Return _FT20
                 End Get
@@ -1305,7 +1310,7 @@ Partial Public Class AN27
             Public Property FI1 As String
                 Get
                     If StringExt.NullOrWhiteSpace(_FI1) Then
-                        _FI1 = AN16.valor
+                        _FI1 = valor
                     End If
                     Return _FI1
                 End Get
@@ -1316,7 +1321,7 @@ Partial Public Class AN27
             Public Property FI2 As String
                 Get
                     If StringExt.NullOrWhiteSpace(_FI2) Then
-                        _FI2 = AN16.valor
+                        _FI2 = valor
                     End If
                     Return _FI2
                 End Get
@@ -1327,7 +1332,7 @@ Partial Public Class AN27
             Public Property FI3 As String
                 Get
                     If StringExt.NullOrWhiteSpace(_FI3) Then
-                        _FI3 = AN16.valor
+                        _FI3 = valor
                     End If
                     Return _FI3
                 End Get
@@ -1338,7 +1343,7 @@ Partial Public Class AN27
             Public Property FI4 As String
                 Get
                     If StringExt.NullOrWhiteSpace(_FI4) Then
-                        _FI4 = AN16.valor
+                        _FI4 = valor
                     End If
                     Return _FI4
                 End Get

@@ -13,6 +13,11 @@ Partial Public Class AN27
     Friend WithEvents Panel5 As Telerik.Reporting.Panel
 
     ''' <summary>
+    ''' This report's placeholder, which its rows and header row are given.
+    ''' </summary>
+    Friend valor As String
+
+    ''' <summary>
     ''' Private and declared without WithEvents, so only this class can reach it and no Handles
     ''' clause can bind to it. Any events it raises must be attached with AddHandler.
     ''' </summary>

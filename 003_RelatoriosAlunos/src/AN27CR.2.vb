@@ -44,9 +44,9 @@ Partial Public Class AN27CR
 
 
         InitializeComponent()
-        ' AN16.valor is set before any other setup, because SetCabecalhoDaTabela later uses it as
+        ' valor is set before any other setup, because SetCabecalhoDaTabela later uses it as
         ' the fill value for String properties.
-        AN16.valor = valorSeVazio
+        valor = valorSeVazio
         Utils.SetDadosComuns(Me)
         ' This needs the header boxes to exist, so it must stay after InitializeComponent.
         SetTextoColuna2Tabela(textoColunaCE_CPE)
@@ -97,11 +97,12 @@ Partial Public Class AN27CR
 
 
     ''' <summary>
-    ''' This depends on AN16.valor, which is set in the constructor, so the instance must be fully
+    ''' This depends on valor, which is set in the constructor, so the instance must be fully
     ''' constructed first.
     ''' </summary>
     Public Sub SetCabecalhoDaTabela(item As AN27.Formula.Nota)
-        Utils.FillPropertiesValues(item, Me.Source.Notas, Tuple.Create(GetType(String), CObj(AN16.valor)))
+        item.valor = valor
+        Utils.FillPropertiesValues(item, Me.Source.Notas, Tuple.Create(GetType(String), CObj(valor)))
     End Sub
 
     Public Sub AddRow(item As AN27.Formula.Nota)
@@ -111,6 +112,7 @@ Partial Public Class AN27CR
     Public Sub AddRows(items As IEnumerable(Of AN27.Formula.Nota))
         ' Rows are appended in call order, and duplicates are kept.
         Me.Source.Notas.AddRange(items)
+        Me.Source.Notas.ForEach(Sub(n) n.valor = valor)
     End Sub
 
     Public Sub AddSource(source As System.Data.DataTable)
