@@ -117,7 +117,7 @@ Namespace Relatorios.Alunos
 #Region "Propriedades"
                 Public Property EXA9 As String
                 Get
-                    If (StringExt.NullOrWhiteSpace(_EXA9)) Then _EXA9 = AN16.valor
+                    If (StringExt.NullOrWhiteSpace(_EXA9)) Then _EXA9 = valor
                     Return _EXA9
                 End Get
                 Set(value As String)
@@ -126,7 +126,7 @@ Namespace Relatorios.Alunos
                 End Property
                 Public Property EXA10 As String
                 Get
-                    If (StringExt.NullOrWhiteSpace(_EXA10)) Then _EXA10 = AN16.valor
+                    If (StringExt.NullOrWhiteSpace(_EXA10)) Then _EXA10 = valor
                     Return _EXA10
                 End Get
                 Set(value As String)
@@ -135,7 +135,7 @@ Namespace Relatorios.Alunos
                 End Property
                 Public Property EXA11 As String
                 Get
-                    If (StringExt.NullOrWhiteSpace(_EXA11)) Then _EXA11 = AN16.valor
+                    If (StringExt.NullOrWhiteSpace(_EXA11)) Then _EXA11 = valor
                     Return _EXA11
                 End Get
                 Set(value As String)
@@ -144,7 +144,7 @@ Namespace Relatorios.Alunos
                 End Property
                 Public Property EXA12 As String
                 Get
-                    If (StringExt.NullOrWhiteSpace(_EXA12)) Then _EXA12 = AN16.valor
+                    If (StringExt.NullOrWhiteSpace(_EXA12)) Then _EXA12 = valor
                     Return _EXA12
                 End Get
                 Set(value As String)
@@ -153,7 +153,7 @@ Namespace Relatorios.Alunos
                 End Property
                 Public Property EXA13 As String
                 Get
-                    If (StringExt.NullOrWhiteSpace(_EXA13)) Then _EXA13 = AN16.valor
+                    If (StringExt.NullOrWhiteSpace(_EXA13)) Then _EXA13 = valor
                     Return _EXA13
                 End Get
                 Set(value As String)
@@ -162,7 +162,7 @@ Namespace Relatorios.Alunos
                 End Property
                 Public Property EXA14 As String
                 Get
-                    If (StringExt.NullOrWhiteSpace(_EXA14)) Then _EXA14 = AN16.valor
+                    If (StringExt.NullOrWhiteSpace(_EXA14)) Then _EXA14 = valor
                     Return _EXA14
                 End Get
                 Set(value As String)
@@ -171,7 +171,7 @@ Namespace Relatorios.Alunos
                 End Property
                 Public Property EXA15 As String
                 Get
-                    If (StringExt.NullOrWhiteSpace(_EXA15)) Then _EXA15 = AN16.valor
+                    If (StringExt.NullOrWhiteSpace(_EXA15)) Then _EXA15 = valor
                     Return _EXA15
                 End Get
                 Set(value As String)
@@ -180,7 +180,7 @@ Namespace Relatorios.Alunos
                 End Property
                 Public Property EXA16 As String
                 Get
-                    If (StringExt.NullOrWhiteSpace(_EXA16)) Then _EXA16 = AN16.valor
+                    If (StringExt.NullOrWhiteSpace(_EXA16)) Then _EXA16 = valor
                     Return _EXA16
                 End Get
                 Set(value As String)
@@ -189,7 +189,7 @@ Namespace Relatorios.Alunos
                 End Property
                 Public Property EXA17 As String
                 Get
-                    If (StringExt.NullOrWhiteSpace(_EXA17)) Then _EXA17 = AN16.valor
+                    If (StringExt.NullOrWhiteSpace(_EXA17)) Then _EXA17 = valor
                     Return _EXA17
                 End Get
                 Set(value As String)
@@ -198,7 +198,7 @@ Namespace Relatorios.Alunos
                 End Property
                 Public Property EXA18 As String
                 Get
-                    If (StringExt.NullOrWhiteSpace(_EXA18)) Then _EXA18 = AN16.valor
+                    If (StringExt.NullOrWhiteSpace(_EXA18)) Then _EXA18 = valor
                     Return _EXA18
                 End Get
                 Set(value As String)
@@ -207,7 +207,7 @@ Namespace Relatorios.Alunos
                 End Property
                 Public Property EXA19 As String
                 Get
-                    If (StringExt.NullOrWhiteSpace(_EXA19)) Then _EXA19 = AN16.valor
+                    If (StringExt.NullOrWhiteSpace(_EXA19)) Then _EXA19 = valor
                     Return _EXA19
                 End Get
                 Set(value As String)
@@ -216,7 +216,7 @@ Namespace Relatorios.Alunos
                 End Property
                 Public Property EXA20 As String
                 Get
-                    If (StringExt.NullOrWhiteSpace(_EXA20)) Then _EXA20 = AN16.valor
+                    If (StringExt.NullOrWhiteSpace(_EXA20)) Then _EXA20 = valor
                     Return _EXA20
                 End Get
                 Set(value As String)
@@ -226,7 +226,7 @@ Namespace Relatorios.Alunos
 
                 Public Property EXAR1 As String
                 Get
-                    If (StringExt.NullOrWhiteSpace(_EXAR1)) Then _EXAR1 = AN16.valor
+                    If (StringExt.NullOrWhiteSpace(_EXAR1)) Then _EXAR1 = valor
                     Return _EXAR1
                 End Get
                 Set(value As String)
@@ -235,7 +235,7 @@ Namespace Relatorios.Alunos
                 End Property
                 Public Property EXAR2 As String
                 Get
-                    If (StringExt.NullOrWhiteSpace(_EXAR2)) Then _EXAR2 = AN16.valor
+                    If (StringExt.NullOrWhiteSpace(_EXAR2)) Then _EXAR2 = valor
                     Return _EXAR2
                 End Get
                 Set(value As String)
@@ -244,7 +244,7 @@ Namespace Relatorios.Alunos
                 End Property
                 Public Property EXAR3 As String
                 Get
-                    If (StringExt.NullOrWhiteSpace(_EXAR3)) Then _EXAR3 = AN16.valor
+                    If (StringExt.NullOrWhiteSpace(_EXAR3)) Then _EXAR3 = valor
                     Return _EXAR3
                 End Get
                 Set(value As String)
@@ -253,7 +253,7 @@ Namespace Relatorios.Alunos
                 End Property
                 Public Property EXAR4 As String
                 Get
-                    If (StringExt.NullOrWhiteSpace(_EXAR4)) Then _EXAR4 = AN16.valor
+                    If (StringExt.NullOrWhiteSpace(_EXAR4)) Then _EXAR4 = valor
                     Return _EXAR4
                 End Get
                 Set(value As String)
@@ -262,7 +262,7 @@ Namespace Relatorios.Alunos
                 End Property
                 Public Property EXAR5 As String
                 Get
-                    If (StringExt.NullOrWhiteSpace(_EXAR5)) Then _EXAR5 = AN16.valor
+                    If (StringExt.NullOrWhiteSpace(_EXAR5)) Then _EXAR5 = valor
                     Return _EXAR5
                 End Get
                 Set(value As String)
@@ -271,7 +271,7 @@ Namespace Relatorios.Alunos
                 End Property
                 Public Property EXAR6 As String
                 Get
-                    If (StringExt.NullOrWhiteSpace(_EXAR6)) Then _EXAR6 = AN16.valor
+                    If (StringExt.NullOrWhiteSpace(_EXAR6)) Then _EXAR6 = valor
                     Return _EXAR6
                 End Get
                 Set(value As String)
@@ -280,7 +280,7 @@ Namespace Relatorios.Alunos
                 End Property
                 Public Property EXAR7 As String
                 Get
-                    If (StringExt.NullOrWhiteSpace(_EXAR7)) Then _EXAR7 = AN16.valor
+                    If (StringExt.NullOrWhiteSpace(_EXAR7)) Then _EXAR7 = valor
                     Return _EXAR7
                 End Get
                 Set(value As String)
@@ -289,7 +289,7 @@ Namespace Relatorios.Alunos
                 End Property
                 Public Property EXAR8 As String
                 Get
-                    If (StringExt.NullOrWhiteSpace(_EXAR8)) Then _EXAR8 = AN16.valor
+                    If (StringExt.NullOrWhiteSpace(_EXAR8)) Then _EXAR8 = valor
                     Return _EXAR8
                 End Get
                 Set(value As String)
@@ -298,7 +298,7 @@ Namespace Relatorios.Alunos
                 End Property
                 Public Property EXAR9 As String
                 Get
-                    If (StringExt.NullOrWhiteSpace(_EXAR9)) Then _EXAR9 = AN16.valor
+                    If (StringExt.NullOrWhiteSpace(_EXAR9)) Then _EXAR9 = valor
                     Return _EXAR9
                 End Get
                 Set(value As String)
@@ -307,7 +307,7 @@ Namespace Relatorios.Alunos
                 End Property
                 Public Property EXAR10 As String
                 Get
-                    If (StringExt.NullOrWhiteSpace(_EXAR10)) Then _EXAR10 = AN16.valor
+                    If (StringExt.NullOrWhiteSpace(_EXAR10)) Then _EXAR10 = valor
                     Return _EXAR10
                 End Get
                 Set(value As String)
@@ -316,7 +316,7 @@ Namespace Relatorios.Alunos
                 End Property
                 Public Property EXAR11 As String
                 Get
-                    If (StringExt.NullOrWhiteSpace(_EXAR11)) Then _EXAR11 = AN16.valor
+                    If (StringExt.NullOrWhiteSpace(_EXAR11)) Then _EXAR11 = valor
                     Return _EXAR11
                 End Get
                 Set(value As String)
@@ -325,7 +325,7 @@ Namespace Relatorios.Alunos
                 End Property
                 Public Property EXAR12 As String
                 Get
-                    If (StringExt.NullOrWhiteSpace(_EXAR12)) Then _EXAR12 = AN16.valor
+                    If (StringExt.NullOrWhiteSpace(_EXAR12)) Then _EXAR12 = valor
                     Return _EXAR12
                 End Get
                 Set(value As String)
@@ -334,7 +334,7 @@ Namespace Relatorios.Alunos
                 End Property
                 Public Property EXAR13 As String
                 Get
-                    If (StringExt.NullOrWhiteSpace(_EXAR13)) Then _EXAR13 = AN16.valor
+                    If (StringExt.NullOrWhiteSpace(_EXAR13)) Then _EXAR13 = valor
                     Return _EXAR13
                 End Get
                 Set(value As String)
@@ -343,7 +343,7 @@ Namespace Relatorios.Alunos
                 End Property
                 Public Property EXAR14 As String
                 Get
-                    If (StringExt.NullOrWhiteSpace(_EXAR14)) Then _EXAR14 = AN16.valor
+                    If (StringExt.NullOrWhiteSpace(_EXAR14)) Then _EXAR14 = valor
                     Return _EXAR14
                 End Get
                 Set(value As String)
@@ -352,7 +352,7 @@ Namespace Relatorios.Alunos
                 End Property
                 Public Property EXAR15 As String
                 Get
-                    If (StringExt.NullOrWhiteSpace(_EXAR15)) Then _EXAR15 = AN16.valor
+                    If (StringExt.NullOrWhiteSpace(_EXAR15)) Then _EXAR15 = valor
                     Return _EXAR15
                 End Get
                 Set(value As String)
@@ -361,7 +361,7 @@ Namespace Relatorios.Alunos
                 End Property
                 Public Property EXAR16 As String
                 Get
-                    If (StringExt.NullOrWhiteSpace(_EXAR16)) Then _EXAR16 = AN16.valor
+                    If (StringExt.NullOrWhiteSpace(_EXAR16)) Then _EXAR16 = valor
                     Return _EXAR16
                 End Get
                 Set(value As String)
@@ -370,7 +370,7 @@ Namespace Relatorios.Alunos
                 End Property
                 Public Property EXAR17 As String
                 Get
-                    If (StringExt.NullOrWhiteSpace(_EXAR17)) Then _EXAR17 = AN16.valor
+                    If (StringExt.NullOrWhiteSpace(_EXAR17)) Then _EXAR17 = valor
                     Return _EXAR17
                 End Get
                 Set(value As String)
@@ -379,7 +379,7 @@ Namespace Relatorios.Alunos
                 End Property
                 Public Property EXAR18 As String
                 Get
-                    If (StringExt.NullOrWhiteSpace(_EXAR18)) Then _EXAR18 = AN16.valor
+                    If (StringExt.NullOrWhiteSpace(_EXAR18)) Then _EXAR18 = valor
                     Return _EXAR18
                 End Get
                 Set(value As String)
@@ -388,7 +388,7 @@ Namespace Relatorios.Alunos
                 End Property
                 Public Property EXAR19 As String
                 Get
-                    If (StringExt.NullOrWhiteSpace(_EXAR19)) Then _EXAR19 = AN16.valor
+                    If (StringExt.NullOrWhiteSpace(_EXAR19)) Then _EXAR19 = valor
                     Return _EXAR19
                 End Get
                 Set(value As String)
@@ -397,7 +397,7 @@ Namespace Relatorios.Alunos
                 End Property
                 Public Property EXAR20 As String
                 Get
-                    If (StringExt.NullOrWhiteSpace(_EXAR20)) Then _EXAR20 = AN16.valor
+                    If (StringExt.NullOrWhiteSpace(_EXAR20)) Then _EXAR20 = valor
                     Return _EXAR20
                 End Get
                 Set(value As String)
@@ -407,7 +407,7 @@ Namespace Relatorios.Alunos
 
                 Public Property MF1 As String
                 Get
-                    If (StringExt.NullOrWhiteSpace(_MF1)) Then _MF1 = AN16.valor
+                    If (StringExt.NullOrWhiteSpace(_MF1)) Then _MF1 = valor
                     Return _MF1
                 End Get
                 Set(value As String)
@@ -416,7 +416,7 @@ Namespace Relatorios.Alunos
                 End Property
                 Public Property MF2 As String
                 Get
-                    If (StringExt.NullOrWhiteSpace(_MF2)) Then _MF2 = AN16.valor
+                    If (StringExt.NullOrWhiteSpace(_MF2)) Then _MF2 = valor
                     Return _MF2
                 End Get
                 Set(value As String)
@@ -425,7 +425,7 @@ Namespace Relatorios.Alunos
                 End Property
                 Public Property MF3 As String
                 Get
-                    If (StringExt.NullOrWhiteSpace(_MF3)) Then _MF3 = AN16.valor
+                    If (StringExt.NullOrWhiteSpace(_MF3)) Then _MF3 = valor
                     Return _MF3
                 End Get
                 Set(value As String)
@@ -434,7 +434,7 @@ Namespace Relatorios.Alunos
                 End Property
                 Public Property MF4 As String
                 Get
-                    If (StringExt.NullOrWhiteSpace(_MF4)) Then _MF4 = AN16.valor
+                    If (StringExt.NullOrWhiteSpace(_MF4)) Then _MF4 = valor
                     Return _MF4
                 End Get
                 Set(value As String)
@@ -443,7 +443,7 @@ Namespace Relatorios.Alunos
                 End Property
                 Public Property MF5 As String
                 Get
-                    If (StringExt.NullOrWhiteSpace(_MF5)) Then _MF5 = AN16.valor
+                    If (StringExt.NullOrWhiteSpace(_MF5)) Then _MF5 = valor
                     Return _MF5
                 End Get
                 Set(value As String)
@@ -452,7 +452,7 @@ Namespace Relatorios.Alunos
                 End Property
                 Public Property MF6 As String
                 Get
-                    If (StringExt.NullOrWhiteSpace(_MF6)) Then _MF6 = AN16.valor
+                    If (StringExt.NullOrWhiteSpace(_MF6)) Then _MF6 = valor
                     Return _MF6
                 End Get
                 Set(value As String)
@@ -461,7 +461,7 @@ Namespace Relatorios.Alunos
                 End Property
                 Public Property MF7 As String
                 Get
-                    If (StringExt.NullOrWhiteSpace(_MF7)) Then _MF7 = AN16.valor
+                    If (StringExt.NullOrWhiteSpace(_MF7)) Then _MF7 = valor
                     Return _MF7
                 End Get
                 Set(value As String)
@@ -470,7 +470,7 @@ Namespace Relatorios.Alunos
                 End Property
                 Public Property MF8 As String
                 Get
-                    If (StringExt.NullOrWhiteSpace(_MF8)) Then _MF8 = AN16.valor
+                    If (StringExt.NullOrWhiteSpace(_MF8)) Then _MF8 = valor
                     Return _MF8
                 End Get
                 Set(value As String)
@@ -479,7 +479,7 @@ Namespace Relatorios.Alunos
                 End Property
                 Public Property MF9 As String
                 Get
-                    If (StringExt.NullOrWhiteSpace(_MF9)) Then _MF9 = AN16.valor
+                    If (StringExt.NullOrWhiteSpace(_MF9)) Then _MF9 = valor
                     Return _MF9
                 End Get
                 Set(value As String)
@@ -488,7 +488,7 @@ Namespace Relatorios.Alunos
                 End Property
                 Public Property MF10 As String
                 Get
-                    If (StringExt.NullOrWhiteSpace(_MF10)) Then _MF10 = AN16.valor
+                    If (StringExt.NullOrWhiteSpace(_MF10)) Then _MF10 = valor
                     Return _MF10
                 End Get
                 Set(value As String)
@@ -497,7 +497,7 @@ Namespace Relatorios.Alunos
                 End Property
                 Public Property MF11 As String
                 Get
-                    If (StringExt.NullOrWhiteSpace(_MF11)) Then _MF11 = AN16.valor
+                    If (StringExt.NullOrWhiteSpace(_MF11)) Then _MF11 = valor
                     Return _MF11
                 End Get
                 Set(value As String)
@@ -506,7 +506,7 @@ Namespace Relatorios.Alunos
                 End Property
                 Public Property MF12 As String
                 Get
-                    If (StringExt.NullOrWhiteSpace(_MF12)) Then _MF12 = AN16.valor
+                    If (StringExt.NullOrWhiteSpace(_MF12)) Then _MF12 = valor
                     Return _MF12
                 End Get
                 Set(value As String)
@@ -515,7 +515,7 @@ Namespace Relatorios.Alunos
                 End Property
                 Public Property MF13 As String
                 Get
-                    If (StringExt.NullOrWhiteSpace(_MF13)) Then _MF13 = AN16.valor
+                    If (StringExt.NullOrWhiteSpace(_MF13)) Then _MF13 = valor
                     Return _MF13
                 End Get
                 Set(value As String)
@@ -524,7 +524,7 @@ Namespace Relatorios.Alunos
                 End Property
                 Public Property MF14 As String
                 Get
-                    If (StringExt.NullOrWhiteSpace(_MF14)) Then _MF14 = AN16.valor
+                    If (StringExt.NullOrWhiteSpace(_MF14)) Then _MF14 = valor
                     Return _MF14
                 End Get
                 Set(value As String)
@@ -533,7 +533,7 @@ Namespace Relatorios.Alunos
                 End Property
                 Public Property MF15 As String
                 Get
-                    If (StringExt.NullOrWhiteSpace(_MF15)) Then _MF15 = AN16.valor
+                    If (StringExt.NullOrWhiteSpace(_MF15)) Then _MF15 = valor
                     Return _MF15
                 End Get
                 Set(value As String)
@@ -542,7 +542,7 @@ Namespace Relatorios.Alunos
                 End Property
                 Public Property MF16 As String
                 Get
-                    If (StringExt.NullOrWhiteSpace(_MF16)) Then _MF16 = AN16.valor
+                    If (StringExt.NullOrWhiteSpace(_MF16)) Then _MF16 = valor
                     Return _MF16
                 End Get
                 Set(value As String)
@@ -551,7 +551,7 @@ Namespace Relatorios.Alunos
                 End Property
                 Public Property MF17 As String
                 Get
-                    If (StringExt.NullOrWhiteSpace(_MF17)) Then _MF17 = AN16.valor
+                    If (StringExt.NullOrWhiteSpace(_MF17)) Then _MF17 = valor
                     Return _MF17
                 End Get
                 Set(value As String)
@@ -560,7 +560,7 @@ Namespace Relatorios.Alunos
                 End Property
                 Public Property MF18 As String
                 Get
-                    If (StringExt.NullOrWhiteSpace(_MF18)) Then _MF18 = AN16.valor
+                    If (StringExt.NullOrWhiteSpace(_MF18)) Then _MF18 = valor
                     Return _MF18
                 End Get
                 Set(value As String)
@@ -569,7 +569,7 @@ Namespace Relatorios.Alunos
                 End Property
                 Public Property MF19 As String
                 Get
-                    If (StringExt.NullOrWhiteSpace(_MF19)) Then _MF19 = AN16.valor
+                    If (StringExt.NullOrWhiteSpace(_MF19)) Then _MF19 = valor
                     Return _MF19
                 End Get
                 Set(value As String)
@@ -578,7 +578,7 @@ Namespace Relatorios.Alunos
                 End Property
                 Public Property MF20 As String
                 Get
-                    If (StringExt.NullOrWhiteSpace(_MF20)) Then _MF20 = AN16.valor
+                    If (StringExt.NullOrWhiteSpace(_MF20)) Then _MF20 = valor
                     Return _MF20
                 End Get
                 Set(value As String)
@@ -588,7 +588,7 @@ Namespace Relatorios.Alunos
 
                 Public Property FT1 As String
                 Get
-                    If (StringExt.NullOrWhiteSpace(_FT1)) Then _FT1 = AN16.valor
+                    If (StringExt.NullOrWhiteSpace(_FT1)) Then _FT1 = valor
                     Return _FT1
                 End Get
                 Set(value As String)
@@ -597,7 +597,7 @@ Namespace Relatorios.Alunos
                 End Property
                 Public Property FT2 As String
                 Get
-                    If (StringExt.NullOrWhiteSpace(_FT2)) Then _FT2 = AN16.valor
+                    If (StringExt.NullOrWhiteSpace(_FT2)) Then _FT2 = valor
                     Return _FT2
                 End Get
                 Set(value As String)
@@ -606,7 +606,7 @@ Namespace Relatorios.Alunos
                 End Property
                 Public Property FT3 As String
                 Get
-                    If (StringExt.NullOrWhiteSpace(_FT3)) Then _FT3 = AN16.valor
+                    If (StringExt.NullOrWhiteSpace(_FT3)) Then _FT3 = valor
                     Return _FT3
                 End Get
                 Set(value As String)
@@ -615,7 +615,7 @@ Namespace Relatorios.Alunos
                 End Property
                 Public Property FT4 As String
                 Get
-                    If (StringExt.NullOrWhiteSpace(_FT4)) Then _FT4 = AN16.valor
+                    If (StringExt.NullOrWhiteSpace(_FT4)) Then _FT4 = valor
                     Return _FT4
                 End Get
                 Set(value As String)
@@ -624,7 +624,7 @@ Namespace Relatorios.Alunos
                 End Property
                 Public Property FT5 As String
                 Get
-                    If (StringExt.NullOrWhiteSpace(_FT5)) Then _FT5 = AN16.valor
+                    If (StringExt.NullOrWhiteSpace(_FT5)) Then _FT5 = valor
                     Return _FT5
                 End Get
                 Set(value As String)
@@ -633,7 +633,7 @@ Namespace Relatorios.Alunos
                 End Property
                 Public Property FT6 As String
                 Get
-                    If (StringExt.NullOrWhiteSpace(_FT6)) Then _FT6 = AN16.valor
+                    If (StringExt.NullOrWhiteSpace(_FT6)) Then _FT6 = valor
                     Return _FT6
                 End Get
                 Set(value As String)
@@ -642,7 +642,7 @@ Namespace Relatorios.Alunos
                 End Property
                 Public Property FT7 As String
                 Get
-                    If (StringExt.NullOrWhiteSpace(_FT7)) Then _FT7 = AN16.valor
+                    If (StringExt.NullOrWhiteSpace(_FT7)) Then _FT7 = valor
                     Return _FT7
                 End Get
                 Set(value As String)
@@ -651,7 +651,7 @@ Namespace Relatorios.Alunos
                 End Property
                 Public Property FT8 As String
                 Get
-                    If (StringExt.NullOrWhiteSpace(_FT8)) Then _FT8 = AN16.valor
+                    If (StringExt.NullOrWhiteSpace(_FT8)) Then _FT8 = valor
                     Return _FT8
                 End Get
                 Set(value As String)
@@ -660,7 +660,7 @@ Namespace Relatorios.Alunos
                 End Property
                 Public Property FT9 As String
                 Get
-                    If (StringExt.NullOrWhiteSpace(_FT9)) Then _FT9 = AN16.valor
+                    If (StringExt.NullOrWhiteSpace(_FT9)) Then _FT9 = valor
                     Return _FT9
                 End Get
                 Set(value As String)
@@ -669,7 +669,7 @@ Namespace Relatorios.Alunos
                 End Property
                 Public Property FT10 As String
                 Get
-                    If (StringExt.NullOrWhiteSpace(_FT10)) Then _FT10 = AN16.valor
+                    If (StringExt.NullOrWhiteSpace(_FT10)) Then _FT10 = valor
                     Return _FT10
                 End Get
                 Set(value As String)
@@ -678,7 +678,7 @@ Namespace Relatorios.Alunos
                 End Property
                 Public Property FT11 As String
                 Get
-                    If (StringExt.NullOrWhiteSpace(_FT11)) Then _FT11 = AN16.valor
+                    If (StringExt.NullOrWhiteSpace(_FT11)) Then _FT11 = valor
                     Return _FT11
                 End Get
                 Set(value As String)
@@ -687,7 +687,7 @@ Namespace Relatorios.Alunos
                 End Property
                 Public Property FT12 As String
                 Get
-                    If (StringExt.NullOrWhiteSpace(_FT12)) Then _FT12 = AN16.valor
+                    If (StringExt.NullOrWhiteSpace(_FT12)) Then _FT12 = valor
                     Return _FT12
                 End Get
                 Set(value As String)
@@ -696,7 +696,7 @@ Namespace Relatorios.Alunos
                 End Property
                 Public Property FT13 As String
                 Get
-                    If (StringExt.NullOrWhiteSpace(_FT13)) Then _FT13 = AN16.valor
+                    If (StringExt.NullOrWhiteSpace(_FT13)) Then _FT13 = valor
                     Return _FT13
                 End Get
                 Set(value As String)
@@ -705,7 +705,7 @@ Namespace Relatorios.Alunos
                 End Property
                 Public Property FT14 As String
                 Get
-                    If (StringExt.NullOrWhiteSpace(_FT14)) Then _FT14 = AN16.valor
+                    If (StringExt.NullOrWhiteSpace(_FT14)) Then _FT14 = valor
                     Return _FT14
                 End Get
                 Set(value As String)
@@ -714,7 +714,7 @@ Namespace Relatorios.Alunos
                 End Property
                 Public Property FT15 As String
                 Get
-                    If (StringExt.NullOrWhiteSpace(_FT15)) Then _FT15 = AN16.valor
+                    If (StringExt.NullOrWhiteSpace(_FT15)) Then _FT15 = valor
                     Return _FT15
                 End Get
                 Set(value As String)
@@ -723,7 +723,7 @@ Namespace Relatorios.Alunos
                 End Property
                 Public Property FT16 As String
                 Get
-                    If (StringExt.NullOrWhiteSpace(_FT16)) Then _FT16 = AN16.valor
+                    If (StringExt.NullOrWhiteSpace(_FT16)) Then _FT16 = valor
                     Return _FT16
                 End Get
                 Set(value As String)
@@ -732,7 +732,7 @@ Namespace Relatorios.Alunos
                 End Property
                 Public Property FT17 As String
                 Get
-                    If (StringExt.NullOrWhiteSpace(_FT17)) Then _FT17 = AN16.valor
+                    If (StringExt.NullOrWhiteSpace(_FT17)) Then _FT17 = valor
                     Return _FT17
                 End Get
                 Set(value As String)
@@ -741,7 +741,7 @@ Namespace Relatorios.Alunos
                 End Property
                 Public Property FT18 As String
                 Get
-                    If (StringExt.NullOrWhiteSpace(_FT18)) Then _FT18 = AN16.valor
+                    If (StringExt.NullOrWhiteSpace(_FT18)) Then _FT18 = valor
                     Return _FT18
                 End Get
                 Set(value As String)
@@ -750,7 +750,7 @@ Namespace Relatorios.Alunos
                 End Property
                 Public Property FT19 As String
                 Get
-                    If (StringExt.NullOrWhiteSpace(_FT19)) Then _FT19 = AN16.valor
+                    If (StringExt.NullOrWhiteSpace(_FT19)) Then _FT19 = valor
                     Return _FT19
                 End Get
                 Set(value As String)
@@ -759,7 +759,7 @@ Namespace Relatorios.Alunos
                 End Property
                 Public Property FT20 As String
                 Get
-                    If (StringExt.NullOrWhiteSpace(_FT20)) Then _FT20 = AN16.valor
+                    If (StringExt.NullOrWhiteSpace(_FT20)) Then _FT20 = valor
                     Return _FT20
                 End Get
                 Set(value As String)
@@ -769,7 +769,7 @@ Namespace Relatorios.Alunos
 
                 Public Property FI1 As String
                 Get
-                    If (StringExt.NullOrWhiteSpace(_FI1)) Then _FI1 = AN16.valor
+                    If (StringExt.NullOrWhiteSpace(_FI1)) Then _FI1 = valor
                     Return _FI1
                 End Get
                 Set(value As String)
@@ -778,7 +778,7 @@ Namespace Relatorios.Alunos
                 End Property
                 Public Property FI2 As String
                 Get
-                    If (StringExt.NullOrWhiteSpace(_FI2)) Then _FI2 = AN16.valor
+                    If (StringExt.NullOrWhiteSpace(_FI2)) Then _FI2 = valor
                     Return _FI2
                 End Get
                 Set(value As String)
@@ -787,7 +787,7 @@ Namespace Relatorios.Alunos
                 End Property
                 Public Property FI3 As String
                 Get
-                    If (StringExt.NullOrWhiteSpace(_FI3)) Then _FI3 = AN16.valor
+                    If (StringExt.NullOrWhiteSpace(_FI3)) Then _FI3 = valor
                     Return _FI3
                 End Get
                 Set(value As String)
@@ -796,7 +796,7 @@ Namespace Relatorios.Alunos
                 End Property
                 Public Property FI4 As String
                 Get
-                    If (StringExt.NullOrWhiteSpace(_FI4)) Then _FI4 = AN16.valor
+                    If (StringExt.NullOrWhiteSpace(_FI4)) Then _FI4 = valor
                     Return _FI4
                 End Get
                 Set(value As String)
@@ -805,7 +805,7 @@ Namespace Relatorios.Alunos
                 End Property
                 Public Property FI5 As String
                 Get
-                    If (StringExt.NullOrWhiteSpace(_FI5)) Then _FI5 = AN16.valor
+                    If (StringExt.NullOrWhiteSpace(_FI5)) Then _FI5 = valor
                     Return _FI5
                 End Get
                 Set(value As String)
@@ -814,7 +814,7 @@ Namespace Relatorios.Alunos
                 End Property
                 Public Property FI6 As String
                 Get
-                    If (StringExt.NullOrWhiteSpace(_FI6)) Then _FI6 = AN16.valor
+                    If (StringExt.NullOrWhiteSpace(_FI6)) Then _FI6 = valor
                     Return _FI6
                 End Get
                 Set(value As String)
@@ -823,7 +823,7 @@ Namespace Relatorios.Alunos
                 End Property
                 Public Property FI7 As String
                 Get
-                    If (StringExt.NullOrWhiteSpace(_FI7)) Then _FI7 = AN16.valor
+                    If (StringExt.NullOrWhiteSpace(_FI7)) Then _FI7 = valor
                     Return _FI7
                 End Get
                 Set(value As String)
@@ -832,7 +832,7 @@ Namespace Relatorios.Alunos
                 End Property
                 Public Property FI8 As String
                 Get
-                    If (StringExt.NullOrWhiteSpace(_FI8)) Then _FI8 = AN16.valor
+                    If (StringExt.NullOrWhiteSpace(_FI8)) Then _FI8 = valor
                     Return _FI8
                 End Get
                 Set(value As String)
@@ -841,7 +841,7 @@ Namespace Relatorios.Alunos
                 End Property
                 Public Property FI9 As String
                 Get
-                    If (StringExt.NullOrWhiteSpace(_FI9)) Then _FI9 = AN16.valor
+                    If (StringExt.NullOrWhiteSpace(_FI9)) Then _FI9 = valor
                     Return _FI9
                 End Get
                 Set(value As String)
@@ -850,7 +850,7 @@ Namespace Relatorios.Alunos
                 End Property
                 Public Property FI10 As String
                 Get
-                    If (StringExt.NullOrWhiteSpace(_FI10)) Then _FI10 = AN16.valor
+                    If (StringExt.NullOrWhiteSpace(_FI10)) Then _FI10 = valor
                     Return _FI10
                 End Get
                 Set(value As String)
@@ -859,7 +859,7 @@ Namespace Relatorios.Alunos
                 End Property
                 Public Property FI11 As String
                 Get
-                    If (StringExt.NullOrWhiteSpace(_FI11)) Then _FI11 = AN16.valor
+                    If (StringExt.NullOrWhiteSpace(_FI11)) Then _FI11 = valor
                     Return _FI11
                 End Get
                 Set(value As String)
@@ -868,7 +868,7 @@ Namespace Relatorios.Alunos
                 End Property
                 Public Property FI12 As String
                 Get
-                    If (StringExt.NullOrWhiteSpace(_FI12)) Then _FI12 = AN16.valor
+                    If (StringExt.NullOrWhiteSpace(_FI12)) Then _FI12 = valor
                     Return _FI12
                 End Get
                 Set(value As String)
@@ -877,7 +877,7 @@ Namespace Relatorios.Alunos
                 End Property
                 Public Property FI13 As String
                 Get
-                    If (StringExt.NullOrWhiteSpace(_FI13)) Then _FI13 = AN16.valor
+                    If (StringExt.NullOrWhiteSpace(_FI13)) Then _FI13 = valor
                     Return _FI13
                 End Get
                 Set(value As String)
@@ -886,7 +886,7 @@ Namespace Relatorios.Alunos
                 End Property
                 Public Property FI14 As String
                 Get
-                    If (StringExt.NullOrWhiteSpace(_FI14)) Then _FI14 = AN16.valor
+                    If (StringExt.NullOrWhiteSpace(_FI14)) Then _FI14 = valor
                     Return _FI14
                 End Get
                 Set(value As String)
@@ -895,7 +895,7 @@ Namespace Relatorios.Alunos
                 End Property
                 Public Property FI15 As String
                 Get
-                    If (StringExt.NullOrWhiteSpace(_FI15)) Then _FI15 = AN16.valor
+                    If (StringExt.NullOrWhiteSpace(_FI15)) Then _FI15 = valor
                     Return _FI15
                 End Get
                 Set(value As String)
@@ -904,7 +904,7 @@ Namespace Relatorios.Alunos
                 End Property
                 Public Property FI16 As String
                 Get
-                    If (StringExt.NullOrWhiteSpace(_FI16)) Then _FI16 = AN16.valor
+                    If (StringExt.NullOrWhiteSpace(_FI16)) Then _FI16 = valor
                     Return _FI16
                 End Get
                 Set(value As String)
@@ -913,7 +913,7 @@ Namespace Relatorios.Alunos
                 End Property
                 Public Property FI17 As String
                 Get
-                    If (StringExt.NullOrWhiteSpace(_FI17)) Then _FI17 = AN16.valor
+                    If (StringExt.NullOrWhiteSpace(_FI17)) Then _FI17 = valor
                     Return _FI17
                 End Get
                 Set(value As String)
@@ -922,7 +922,7 @@ Namespace Relatorios.Alunos
                 End Property
                 Public Property FI18 As String
                 Get
-                    If (StringExt.NullOrWhiteSpace(_FI18)) Then _FI18 = AN16.valor
+                    If (StringExt.NullOrWhiteSpace(_FI18)) Then _FI18 = valor
                     Return _FI18
                 End Get
                 Set(value As String)
@@ -931,7 +931,7 @@ Namespace Relatorios.Alunos
                 End Property
                 Public Property FI19 As String
                 Get
-                    If (StringExt.NullOrWhiteSpace(_FI19)) Then _FI19 = AN16.valor
+                    If (StringExt.NullOrWhiteSpace(_FI19)) Then _FI19 = valor
                     Return _FI19
                 End Get
                 Set(value As String)
@@ -940,7 +940,7 @@ Namespace Relatorios.Alunos
                 End Property
                 Public Property FI20 As String
                 Get
-                    If (StringExt.NullOrWhiteSpace(_FI20)) Then _FI20 = AN16.valor
+                    If (StringExt.NullOrWhiteSpace(_FI20)) Then _FI20 = valor
                     Return _FI20
                 End Get
                 Set(value As String)

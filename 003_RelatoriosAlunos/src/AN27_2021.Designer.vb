@@ -16,6 +16,11 @@ Partial Class AN27_2021
     Friend WithEvents groupFooterSection2 As Telerik.Reporting.GroupFooterSection
     Friend WithEvents groupHeaderSection3 As Telerik.Reporting.GroupHeaderSection
     Friend WithEvents groupFooterSection3 As Telerik.Reporting.GroupFooterSection
+    ''' <summary>
+    ''' This report's placeholder, which its rows and header row are given.
+    ''' </summary>
+    Friend valor As String
+
     Private Source As Formula
 End Class
 End Namespace

@@ -24,10 +24,9 @@ Partial Public Class AN27_2021
                  mostraAssinaturaJuri As Boolean)
 
             InitializeComponent()
-        ' The Nota getters read AN16.valor at the moment a blank mark is first read. Assign it
-        ' here, before any row is added or read, or blank marks take whatever value was there
-        ' before.
-        AN16.valor = valorSeVazio
+        ' The rows take valor when added, and their getters read it when a blank mark is first
+        ' read. Assign it here, before any row is added.
+        valor = valorSeVazio
             ' Runs after InitializeComponent so the designer-created controls already exist when
             ' the shared data is applied.
             Utils.SetDadosComuns(Me)
@@ -61,10 +60,11 @@ Partial Public Class AN27_2021
 
     ''' <summary>
     ''' Only the rows already in Source.Notas at the time of this call are passed. The tuple pairs
-    ''' the String type with the current AN16.valor.
+    ''' the String type with this report's valor.
     ''' </summary>
     Public Sub SetCabecalhoDaTabela(item As Formula.Nota)
-            Utils.FillPropertiesValues(item, Source.Notas, Tuple.Create(Of Type, Object)(GetType(String), AN16.valor))
+            item.valor = valor
+            Utils.FillPropertiesValues(item, Source.Notas, Tuple.Create(Of Type, Object)(GetType(String), valor))
         End Sub
 
         Public Sub AddRow(item As Formula.Nota)
@@ -76,6 +76,7 @@ Partial Public Class AN27_2021
             ' Appends in the given order and keeps duplicates. List.AddRange throws
             ' ArgumentNullException when items is Nothing.
             Source.Notas.AddRange(items)
+            Source.Notas.ForEach(Sub(n) n.valor = valor)
         End Sub
 
         Public Sub AddSource(source As DataTable)
@@ -189,6 +190,11 @@ Partial Public Class AN27_2021
             Inherits AN27_2021.Formula.Disciplina
 
             ''' <summary>
+            ''' The placeholder of the report the row is given to, which its blank columns read.
+            ''' </summary>
+            Friend valor As String
+
+            ''' <summary>
             ''' Defaults to True per row, while Formula.ComSombreado defaults to False.
             ''' </summary>
             Public Property ComSombreado As Boolean = True
@@ -197,10 +203,10 @@ Partial Public Class AN27_2021
         Public Property MFD1 As String
             Get
                 ' The placeholder is written into the field, not just returned. After the first
-                ' read, the blank is gone and a later change to AN16.valor no longer affects this
+                ' read, the blank is gone and a later change to valor no longer affects this
                 ' row. Any reflection-based read of this property has the same effect.
                 If _MFD1.NullOrWhiteSpace() Then
-                    _MFD1 = AN16.valor
+                    _MFD1 = valor
                 End If
 
                 Return _MFD1
@@ -216,7 +222,7 @@ Partial Public Class AN27_2021
             Get
                 ' Same placeholder-on-first-read rule as MFD1.
                 If _MFD2.NullOrWhiteSpace() Then
-                    _MFD2 = AN16.valor
+                    _MFD2 = valor
                 End If
 
                 Return _MFD2
@@ -230,7 +236,7 @@ Partial Public Class AN27_2021
             Get
                 ' Same placeholder-on-first-read rule as MFD1.
                 If _MFD3.NullOrWhiteSpace() Then
-                    _MFD3 = AN16.valor
+                    _MFD3 = valor
                 End If
 
                 Return _MFD3
@@ -244,7 +250,7 @@ Partial Public Class AN27_2021
             Get
                 ' Same placeholder-on-first-read rule as MFD1.
                 If _MFD4.NullOrWhiteSpace() Then
-                    _MFD4 = AN16.valor
+                    _MFD4 = valor
                 End If
 
                 Return _MFD4
@@ -258,7 +264,7 @@ Partial Public Class AN27_2021
             Get
                 ' Same placeholder-on-first-read rule as MFD1.
                 If _MFD5.NullOrWhiteSpace() Then
-                    _MFD5 = AN16.valor
+                    _MFD5 = valor
                 End If
 
                 Return _MFD5
@@ -272,7 +278,7 @@ Partial Public Class AN27_2021
             Get
                 ' Same placeholder-on-first-read rule as MFD1.
                 If _MFD6.NullOrWhiteSpace() Then
-                    _MFD6 = AN16.valor
+                    _MFD6 = valor
                 End If
 
                 Return _MFD6
@@ -286,7 +292,7 @@ Partial Public Class AN27_2021
             Get
                 ' Same placeholder-on-first-read rule as MFD1.
                 If _MFD7.NullOrWhiteSpace() Then
-                    _MFD7 = AN16.valor
+                    _MFD7 = valor
                 End If
 
                 Return _MFD7
@@ -300,7 +306,7 @@ Partial Public Class AN27_2021
             Get
                 ' Same placeholder-on-first-read rule as MFD1.
                 If _MFD8.NullOrWhiteSpace() Then
-                    _MFD8 = AN16.valor
+                    _MFD8 = valor
                 End If
 
                 Return _MFD8
@@ -314,7 +320,7 @@ Partial Public Class AN27_2021
             Get
                 ' Same placeholder-on-first-read rule as MFD1.
                 If _MFD9.NullOrWhiteSpace() Then
-                    _MFD9 = AN16.valor
+                    _MFD9 = valor
                 End If
 
                 Return _MFD9
@@ -328,7 +334,7 @@ Partial Public Class AN27_2021
             Get
                 ' Same placeholder-on-first-read rule as MFD1.
                 If _MFD10.NullOrWhiteSpace() Then
-                    _MFD10 = AN16.valor
+                    _MFD10 = valor
                 End If
 
                 Return _MFD10
@@ -342,7 +348,7 @@ Partial Public Class AN27_2021
             Get
                 ' Same placeholder-on-first-read rule as MFD1.
                 If _MFD11.NullOrWhiteSpace() Then
-                    _MFD11 = AN16.valor
+                    _MFD11 = valor
                 End If
 
                 Return _MFD11
@@ -356,7 +362,7 @@ Partial Public Class AN27_2021
             Get
                 ' Same placeholder-on-first-read rule as MFD1.
                 If _MFD12.NullOrWhiteSpace() Then
-                    _MFD12 = AN16.valor
+                    _MFD12 = valor
                 End If
 
                 Return _MFD12
@@ -370,7 +376,7 @@ Partial Public Class AN27_2021
             Get
                 ' Same placeholder-on-first-read rule as MFD1.
                 If _MFD13.NullOrWhiteSpace() Then
-                    _MFD13 = AN16.valor
+                    _MFD13 = valor
                 End If
 
                 Return _MFD13
@@ -384,7 +390,7 @@ Partial Public Class AN27_2021
             Get
                 ' Same placeholder-on-first-read rule as MFD1.
                 If _MFD14.NullOrWhiteSpace() Then
-                    _MFD14 = AN16.valor
+                    _MFD14 = valor
                 End If
 
                 Return _MFD14
@@ -398,7 +404,7 @@ Partial Public Class AN27_2021
             Get
                 ' Same placeholder-on-first-read rule as MFD1.
                 If _MFD15.NullOrWhiteSpace() Then
-                    _MFD15 = AN16.valor
+                    _MFD15 = valor
                 End If
 
                 Return _MFD15
@@ -412,7 +418,7 @@ Partial Public Class AN27_2021
             Get
                 ' Same placeholder-on-first-read rule as MFD1.
                 If _MFD16.NullOrWhiteSpace() Then
-                    _MFD16 = AN16.valor
+                    _MFD16 = valor
                 End If
 
                 Return _MFD16
@@ -426,7 +432,7 @@ Partial Public Class AN27_2021
             Get
                 ' Same placeholder-on-first-read rule as MFD1.
                 If _MFD17.NullOrWhiteSpace() Then
-                    _MFD17 = AN16.valor
+                    _MFD17 = valor
                 End If
 
                 Return _MFD17
@@ -440,7 +446,7 @@ Partial Public Class AN27_2021
             Get
                 ' Same placeholder-on-first-read rule as MFD1.
                 If _MFD18.NullOrWhiteSpace() Then
-                    _MFD18 = AN16.valor
+                    _MFD18 = valor
                 End If
 
                 Return _MFD18
@@ -454,7 +460,7 @@ Partial Public Class AN27_2021
             Get
                 ' Same placeholder-on-first-read rule as MFD1.
                 If _MFD19.NullOrWhiteSpace() Then
-                    _MFD19 = AN16.valor
+                    _MFD19 = valor
                 End If
 
                 Return _MFD19
@@ -468,7 +474,7 @@ Partial Public Class AN27_2021
             Get
                 ' Same placeholder-on-first-read rule as MFD1.
                 If _MFD20.NullOrWhiteSpace() Then
-                    _MFD20 = AN16.valor
+                    _MFD20 = valor
                 End If
 
                 Return _MFD20
@@ -480,10 +486,10 @@ Partial Public Class AN27_2021
         Private _EXA1 As String
         Public Property EXA1 As String
             Get
-                ' Exam marks follow the same rule: a blank field is replaced by AN16.valor on
+                ' Exam marks follow the same rule: a blank field is replaced by valor on
                 ' first read and keeps that value afterwards.
                 If _EXA1.NullOrWhiteSpace() Then
-                    _EXA1 = AN16.valor
+                    _EXA1 = valor
                 End If
 
                 Return _EXA1
@@ -496,7 +502,7 @@ Partial Public Class AN27_2021
         Public Property EXA2 As String
             Get
                 If _EXA2.NullOrWhiteSpace() Then
-                    _EXA2 = AN16.valor
+                    _EXA2 = valor
                 End If
 
                 Return _EXA2
@@ -509,7 +515,7 @@ Partial Public Class AN27_2021
         Public Property EXA3 As String
             Get
                 If _EXA3.NullOrWhiteSpace() Then
-                    _EXA3 = AN16.valor
+                    _EXA3 = valor
                 End If
 
                 Return _EXA3
@@ -522,7 +528,7 @@ Partial Public Class AN27_2021
         Public Property EXA4 As String
             Get
                 If _EXA4.NullOrWhiteSpace() Then
-                    _EXA4 = AN16.valor
+                    _EXA4 = valor
                 End If
 
                 Return _EXA4
@@ -535,7 +541,7 @@ Partial Public Class AN27_2021
         Public Property EXA5 As String
             Get
                 If _EXA5.NullOrWhiteSpace() Then
-                    _EXA5 = AN16.valor
+                    _EXA5 = valor
                 End If
 
                 Return _EXA5
@@ -548,7 +554,7 @@ Partial Public Class AN27_2021
         Public Property EXA6 As String
             Get
                 If _EXA6.NullOrWhiteSpace() Then
-                    _EXA6 = AN16.valor
+                    _EXA6 = valor
                 End If
 
                 Return _EXA6
@@ -561,7 +567,7 @@ Partial Public Class AN27_2021
         Public Property EXA7 As String
             Get
                 If _EXA7.NullOrWhiteSpace() Then
-                    _EXA7 = AN16.valor
+                    _EXA7 = valor
                 End If
 
                 Return _EXA7
@@ -574,7 +580,7 @@ Partial Public Class AN27_2021
         Public Property EXA8 As String
             Get
                 If _EXA8.NullOrWhiteSpace() Then
-                    _EXA8 = AN16.valor
+                    _EXA8 = valor
                 End If
 
                 Return _EXA8
