@@ -108,7 +108,7 @@ Partial Public Class AN27_2025
 
             Public Property EXA9 As String
                 Get
-                    If _EXA9.NullOrWhiteSpace() Then _EXA9 = AN16.valor
+                    If _EXA9.NullOrWhiteSpace() Then _EXA9 = valor
                     Return _EXA9
                 End Get
                 Set(value As String)
@@ -117,7 +117,7 @@ Partial Public Class AN27_2025
             End Property
             Public Property EXA10 As String
                 Get
-                    If _EXA10.NullOrWhiteSpace() Then _EXA10 = AN16.valor
+                    If _EXA10.NullOrWhiteSpace() Then _EXA10 = valor
                     Return _EXA10
                 End Get
                 Set(value As String)
@@ -126,7 +126,7 @@ Partial Public Class AN27_2025
             End Property
             Public Property EXA11 As String
                 Get
-                    If _EXA11.NullOrWhiteSpace() Then _EXA11 = AN16.valor
+                    If _EXA11.NullOrWhiteSpace() Then _EXA11 = valor
                     Return _EXA11
                 End Get
                 Set(value As String)
@@ -135,7 +135,7 @@ Partial Public Class AN27_2025
             End Property
             Public Property EXA12 As String
                 Get
-                    If _EXA12.NullOrWhiteSpace() Then _EXA12 = AN16.valor
+                    If _EXA12.NullOrWhiteSpace() Then _EXA12 = valor
                     Return _EXA12
                 End Get
                 Set(value As String)
@@ -144,7 +144,7 @@ Partial Public Class AN27_2025
             End Property
             Public Property EXA13 As String
                 Get
-                    If _EXA13.NullOrWhiteSpace() Then _EXA13 = AN16.valor
+                    If _EXA13.NullOrWhiteSpace() Then _EXA13 = valor
                     Return _EXA13
                 End Get
                 Set(value As String)
@@ -153,7 +153,7 @@ Partial Public Class AN27_2025
             End Property
             Public Property EXA14 As String
                 Get
-                    If _EXA14.NullOrWhiteSpace() Then _EXA14 = AN16.valor
+                    If _EXA14.NullOrWhiteSpace() Then _EXA14 = valor
                     Return _EXA14
                 End Get
                 Set(value As String)
@@ -162,7 +162,7 @@ Partial Public Class AN27_2025
             End Property
             Public Property EXA15 As String
                 Get
-                    If _EXA15.NullOrWhiteSpace() Then _EXA15 = AN16.valor
+                    If _EXA15.NullOrWhiteSpace() Then _EXA15 = valor
                     Return _EXA15
                 End Get
                 Set(value As String)
@@ -171,7 +171,7 @@ Partial Public Class AN27_2025
             End Property
             Public Property EXA16 As String
                 Get
-                    If _EXA16.NullOrWhiteSpace() Then _EXA16 = AN16.valor
+                    If _EXA16.NullOrWhiteSpace() Then _EXA16 = valor
                     Return _EXA16
                 End Get
                 Set(value As String)
@@ -180,7 +180,7 @@ Partial Public Class AN27_2025
             End Property
             Public Property EXA17 As String
                 Get
-                    If _EXA17.NullOrWhiteSpace() Then _EXA17 = AN16.valor
+                    If _EXA17.NullOrWhiteSpace() Then _EXA17 = valor
                     Return _EXA17
                 End Get
                 Set(value As String)
@@ -189,7 +189,7 @@ Partial Public Class AN27_2025
             End Property
             Public Property EXA18 As String
                 Get
-                    If _EXA18.NullOrWhiteSpace() Then _EXA18 = AN16.valor
+                    If _EXA18.NullOrWhiteSpace() Then _EXA18 = valor
                     Return _EXA18
                 End Get
                 Set(value As String)
@@ -198,7 +198,7 @@ Partial Public Class AN27_2025
             End Property
             Public Property EXA19 As String
                 Get
-                    If _EXA19.NullOrWhiteSpace() Then _EXA19 = AN16.valor
+                    If _EXA19.NullOrWhiteSpace() Then _EXA19 = valor
                     Return _EXA19
                 End Get
                 Set(value As String)
@@ -207,7 +207,7 @@ Partial Public Class AN27_2025
             End Property
             Public Property EXA20 As String
                 Get
-                    If _EXA20.NullOrWhiteSpace() Then _EXA20 = AN16.valor
+                    If _EXA20.NullOrWhiteSpace() Then _EXA20 = valor
                     Return _EXA20
                 End Get
                 Set(value As String)
@@ -217,7 +217,7 @@ Partial Public Class AN27_2025
 
             Public Property EXAR1 As String
                 Get
-                    If _EXAR1.NullOrWhiteSpace() Then _EXAR1 = AN16.valor
+                    If _EXAR1.NullOrWhiteSpace() Then _EXAR1 = valor
                     Return _EXAR1
                 End Get
                 Set(value As String)
@@ -226,7 +226,7 @@ Partial Public Class AN27_2025
             End Property
             Public Property EXAR2 As String
                 Get
-                    If _EXAR2.NullOrWhiteSpace() Then _EXAR2 = AN16.valor
+                    If _EXAR2.NullOrWhiteSpace() Then _EXAR2 = valor
                     Return _EXAR2
                 End Get
                 Set(value As String)
@@ -235,7 +235,7 @@ Partial Public Class AN27_2025
             End Property
             Public Property EXAR3 As String
                 Get
-                    If _EXAR3.NullOrWhiteSpace() Then _EXAR3 = AN16.valor
+                    If _EXAR3.NullOrWhiteSpace() Then _EXAR3 = valor
                     Return _EXAR3
                 End Get
                 Set(value As String)
@@ -244,7 +244,7 @@ Partial Public Class AN27_2025
             End Property
             Public Property EXAR4 As String
                 Get
-                    If _EXAR4.NullOrWhiteSpace() Then _EXAR4 = AN16.valor
+                    If _EXAR4.NullOrWhiteSpace() Then _EXAR4 = valor
                     Return _EXAR4
                 End Get
                 Set(value As String)
@@ -253,7 +253,7 @@ Partial Public Class AN27_2025
             End Property
             Public Property EXAR5 As String
                 Get
-                    If _EXAR5.NullOrWhiteSpace() Then _EXAR5 = AN16.valor
+                    If _EXAR5.NullOrWhiteSpace() Then _EXAR5 = valor
                     Return _EXAR5
                 End Get
                 Set(value As String)
@@ -262,7 +262,7 @@ Partial Public Class AN27_2025
             End Property
             Public Property EXAR6 As String
                 Get
-                    If _EXAR6.NullOrWhiteSpace() Then _EXAR6 = AN16.valor
+                    If _EXAR6.NullOrWhiteSpace() Then _EXAR6 = valor
                     Return _EXAR6
                 End Get
                 Set(value As String)
@@ -271,7 +271,7 @@ Partial Public Class AN27_2025
             End Property
             Public Property EXAR7 As String
                 Get
-                    If _EXAR7.NullOrWhiteSpace() Then _EXAR7 = AN16.valor
+                    If _EXAR7.NullOrWhiteSpace() Then _EXAR7 = valor
                     Return _EXAR7
                 End Get
                 Set(value As String)
@@ -280,7 +280,7 @@ Partial Public Class AN27_2025
             End Property
             Public Property EXAR8 As String
                 Get
-                    If _EXAR8.NullOrWhiteSpace() Then _EXAR8 = AN16.valor
+                    If _EXAR8.NullOrWhiteSpace() Then _EXAR8 = valor
                     Return _EXAR8
                 End Get
                 Set(value As String)
@@ -289,7 +289,7 @@ Partial Public Class AN27_2025
             End Property
             Public Property EXAR9 As String
                 Get
-                    If _EXAR9.NullOrWhiteSpace() Then _EXAR9 = AN16.valor
+                    If _EXAR9.NullOrWhiteSpace() Then _EXAR9 = valor
                     Return _EXAR9
                 End Get
                 Set(value As String)
@@ -298,7 +298,7 @@ Partial Public Class AN27_2025
             End Property
             Public Property EXAR10 As String
                 Get
-                    If _EXAR10.NullOrWhiteSpace() Then _EXAR10 = AN16.valor
+                    If _EXAR10.NullOrWhiteSpace() Then _EXAR10 = valor
                     Return _EXAR10
                 End Get
                 Set(value As String)
@@ -307,7 +307,7 @@ Partial Public Class AN27_2025
             End Property
             Public Property EXAR11 As String
                 Get
-                    If _EXAR11.NullOrWhiteSpace() Then _EXAR11 = AN16.valor
+                    If _EXAR11.NullOrWhiteSpace() Then _EXAR11 = valor
                     Return _EXAR11
                 End Get
                 Set(value As String)
@@ -316,7 +316,7 @@ Partial Public Class AN27_2025
             End Property
             Public Property EXAR12 As String
                 Get
-                    If _EXAR12.NullOrWhiteSpace() Then _EXAR12 = AN16.valor
+                    If _EXAR12.NullOrWhiteSpace() Then _EXAR12 = valor
                     Return _EXAR12
                 End Get
                 Set(value As String)
@@ -325,7 +325,7 @@ Partial Public Class AN27_2025
             End Property
             Public Property EXAR13 As String
                 Get
-                    If _EXAR13.NullOrWhiteSpace() Then _EXAR13 = AN16.valor
+                    If _EXAR13.NullOrWhiteSpace() Then _EXAR13 = valor
                     Return _EXAR13
                 End Get
                 Set(value As String)
@@ -334,7 +334,7 @@ Partial Public Class AN27_2025
             End Property
             Public Property EXAR14 As String
                 Get
-                    If _EXAR14.NullOrWhiteSpace() Then _EXAR14 = AN16.valor
+                    If _EXAR14.NullOrWhiteSpace() Then _EXAR14 = valor
                     Return _EXAR14
                 End Get
                 Set(value As String)
@@ -343,7 +343,7 @@ Partial Public Class AN27_2025
             End Property
             Public Property EXAR15 As String
                 Get
-                    If _EXAR15.NullOrWhiteSpace() Then _EXAR15 = AN16.valor
+                    If _EXAR15.NullOrWhiteSpace() Then _EXAR15 = valor
                     Return _EXAR15
                 End Get
                 Set(value As String)
@@ -352,7 +352,7 @@ Partial Public Class AN27_2025
             End Property
             Public Property EXAR16 As String
                 Get
-                    If _EXAR16.NullOrWhiteSpace() Then _EXAR16 = AN16.valor
+                    If _EXAR16.NullOrWhiteSpace() Then _EXAR16 = valor
                     Return _EXAR16
                 End Get
                 Set(value As String)
@@ -361,7 +361,7 @@ Partial Public Class AN27_2025
             End Property
             Public Property EXAR17 As String
                 Get
-                    If _EXAR17.NullOrWhiteSpace() Then _EXAR17 = AN16.valor
+                    If _EXAR17.NullOrWhiteSpace() Then _EXAR17 = valor
                     Return _EXAR17
                 End Get
                 Set(value As String)
@@ -370,7 +370,7 @@ Partial Public Class AN27_2025
             End Property
             Public Property EXAR18 As String
                 Get
-                    If _EXAR18.NullOrWhiteSpace() Then _EXAR18 = AN16.valor
+                    If _EXAR18.NullOrWhiteSpace() Then _EXAR18 = valor
                     Return _EXAR18
                 End Get
                 Set(value As String)
@@ -379,7 +379,7 @@ Partial Public Class AN27_2025
             End Property
             Public Property EXAR19 As String
                 Get
-                    If _EXAR19.NullOrWhiteSpace() Then _EXAR19 = AN16.valor
+                    If _EXAR19.NullOrWhiteSpace() Then _EXAR19 = valor
                     Return _EXAR19
                 End Get
                 Set(value As String)
@@ -388,7 +388,7 @@ Partial Public Class AN27_2025
             End Property
             Public Property EXAR20 As String
                 Get
-                    If _EXAR20.NullOrWhiteSpace() Then _EXAR20 = AN16.valor
+                    If _EXAR20.NullOrWhiteSpace() Then _EXAR20 = valor
                     Return _EXAR20
                 End Get
                 Set(value As String)
@@ -398,7 +398,7 @@ Partial Public Class AN27_2025
 
             Public Property MF1 As String
                 Get
-                    If _MF1.NullOrWhiteSpace() Then _MF1 = AN16.valor
+                    If _MF1.NullOrWhiteSpace() Then _MF1 = valor
                     Return _MF1
                 End Get
                 Set(value As String)
@@ -407,7 +407,7 @@ Partial Public Class AN27_2025
             End Property
             Public Property MF2 As String
                 Get
-                    If _MF2.NullOrWhiteSpace() Then _MF2 = AN16.valor
+                    If _MF2.NullOrWhiteSpace() Then _MF2 = valor
                     Return _MF2
                 End Get
                 Set(value As String)
@@ -416,7 +416,7 @@ Partial Public Class AN27_2025
             End Property
             Public Property MF3 As String
                 Get
-                    If _MF3.NullOrWhiteSpace() Then _MF3 = AN16.valor
+                    If _MF3.NullOrWhiteSpace() Then _MF3 = valor
                     Return _MF3
                 End Get
                 Set(value As String)
@@ -425,7 +425,7 @@ Partial Public Class AN27_2025
             End Property
             Public Property MF4 As String
                 Get
-                    If _MF4.NullOrWhiteSpace() Then _MF4 = AN16.valor
+                    If _MF4.NullOrWhiteSpace() Then _MF4 = valor
                     Return _MF4
                 End Get
                 Set(value As String)
@@ -434,7 +434,7 @@ Partial Public Class AN27_2025
             End Property
             Public Property MF5 As String
                 Get
-                    If _MF5.NullOrWhiteSpace() Then _MF5 = AN16.valor
+                    If _MF5.NullOrWhiteSpace() Then _MF5 = valor
                     Return _MF5
                 End Get
                 Set(value As String)
@@ -443,7 +443,7 @@ Partial Public Class AN27_2025
             End Property
             Public Property MF6 As String
                 Get
-                    If _MF6.NullOrWhiteSpace() Then _MF6 = AN16.valor
+                    If _MF6.NullOrWhiteSpace() Then _MF6 = valor
                     Return _MF6
                 End Get
                 Set(value As String)
@@ -452,7 +452,7 @@ Partial Public Class AN27_2025
             End Property
             Public Property MF7 As String
                 Get
-                    If _MF7.NullOrWhiteSpace() Then _MF7 = AN16.valor
+                    If _MF7.NullOrWhiteSpace() Then _MF7 = valor
                     Return _MF7
                 End Get
                 Set(value As String)
@@ -461,7 +461,7 @@ Partial Public Class AN27_2025
             End Property
             Public Property MF8 As String
                 Get
-                    If _MF8.NullOrWhiteSpace() Then _MF8 = AN16.valor
+                    If _MF8.NullOrWhiteSpace() Then _MF8 = valor
                     Return _MF8
                 End Get
                 Set(value As String)
@@ -470,7 +470,7 @@ Partial Public Class AN27_2025
             End Property
             Public Property MF9 As String
                 Get
-                    If _MF9.NullOrWhiteSpace() Then _MF9 = AN16.valor
+                    If _MF9.NullOrWhiteSpace() Then _MF9 = valor
                     Return _MF9
                 End Get
                 Set(value As String)
@@ -479,7 +479,7 @@ Partial Public Class AN27_2025
             End Property
             Public Property MF10 As String
                 Get
-                    If _MF10.NullOrWhiteSpace() Then _MF10 = AN16.valor
+                    If _MF10.NullOrWhiteSpace() Then _MF10 = valor
                     Return _MF10
                 End Get
                 Set(value As String)
@@ -488,7 +488,7 @@ Partial Public Class AN27_2025
             End Property
             Public Property MF11 As String
                 Get
-                    If _MF11.NullOrWhiteSpace() Then _MF11 = AN16.valor
+                    If _MF11.NullOrWhiteSpace() Then _MF11 = valor
                     Return _MF11
                 End Get
                 Set(value As String)
@@ -497,7 +497,7 @@ Partial Public Class AN27_2025
             End Property
             Public Property MF12 As String
                 Get
-                    If _MF12.NullOrWhiteSpace() Then _MF12 = AN16.valor
+                    If _MF12.NullOrWhiteSpace() Then _MF12 = valor
                     Return _MF12
                 End Get
                 Set(value As String)
@@ -506,7 +506,7 @@ Partial Public Class AN27_2025
             End Property
             Public Property MF13 As String
                 Get
-                    If _MF13.NullOrWhiteSpace() Then _MF13 = AN16.valor
+                    If _MF13.NullOrWhiteSpace() Then _MF13 = valor
                     Return _MF13
                 End Get
                 Set(value As String)
@@ -515,7 +515,7 @@ Partial Public Class AN27_2025
             End Property
             Public Property MF14 As String
                 Get
-                    If _MF14.NullOrWhiteSpace() Then _MF14 = AN16.valor
+                    If _MF14.NullOrWhiteSpace() Then _MF14 = valor
                     Return _MF14
                 End Get
                 Set(value As String)
@@ -524,7 +524,7 @@ Partial Public Class AN27_2025
             End Property
             Public Property MF15 As String
                 Get
-                    If _MF15.NullOrWhiteSpace() Then _MF15 = AN16.valor
+                    If _MF15.NullOrWhiteSpace() Then _MF15 = valor
                     Return _MF15
                 End Get
                 Set(value As String)
@@ -533,7 +533,7 @@ Partial Public Class AN27_2025
             End Property
             Public Property MF16 As String
                 Get
-                    If _MF16.NullOrWhiteSpace() Then _MF16 = AN16.valor
+                    If _MF16.NullOrWhiteSpace() Then _MF16 = valor
                     Return _MF16
                 End Get
                 Set(value As String)
@@ -542,7 +542,7 @@ Partial Public Class AN27_2025
             End Property
             Public Property MF17 As String
                 Get
-                    If _MF17.NullOrWhiteSpace() Then _MF17 = AN16.valor
+                    If _MF17.NullOrWhiteSpace() Then _MF17 = valor
                     Return _MF17
                 End Get
                 Set(value As String)
@@ -551,7 +551,7 @@ Partial Public Class AN27_2025
             End Property
             Public Property MF18 As String
                 Get
-                    If _MF18.NullOrWhiteSpace() Then _MF18 = AN16.valor
+                    If _MF18.NullOrWhiteSpace() Then _MF18 = valor
                     Return _MF18
                 End Get
                 Set(value As String)
@@ -560,7 +560,7 @@ Partial Public Class AN27_2025
             End Property
             Public Property MF19 As String
                 Get
-                    If _MF19.NullOrWhiteSpace() Then _MF19 = AN16.valor
+                    If _MF19.NullOrWhiteSpace() Then _MF19 = valor
                     Return _MF19
                 End Get
                 Set(value As String)
@@ -569,7 +569,7 @@ Partial Public Class AN27_2025
             End Property
             Public Property MF20 As String
                 Get
-                    If _MF20.NullOrWhiteSpace() Then _MF20 = AN16.valor
+                    If _MF20.NullOrWhiteSpace() Then _MF20 = valor
                     Return _MF20
                 End Get
                 Set(value As String)
@@ -579,7 +579,7 @@ Partial Public Class AN27_2025
 
             Public Property FT1 As String
                 Get
-                    If _FT1.NullOrWhiteSpace() Then _FT1 = AN16.valor
+                    If _FT1.NullOrWhiteSpace() Then _FT1 = valor
                     Return _FT1
                 End Get
                 Set(value As String)
@@ -588,7 +588,7 @@ Partial Public Class AN27_2025
             End Property
             Public Property FT2 As String
                 Get
-                    If _FT2.NullOrWhiteSpace() Then _FT2 = AN16.valor
+                    If _FT2.NullOrWhiteSpace() Then _FT2 = valor
                     Return _FT2
                 End Get
                 Set(value As String)
@@ -597,7 +597,7 @@ Partial Public Class AN27_2025
             End Property
             Public Property FT3 As String
                 Get
-                    If _FT3.NullOrWhiteSpace() Then _FT3 = AN16.valor
+                    If _FT3.NullOrWhiteSpace() Then _FT3 = valor
                     Return _FT3
                 End Get
                 Set(value As String)
@@ -606,7 +606,7 @@ Partial Public Class AN27_2025
             End Property
             Public Property FT4 As String
                 Get
-                    If _FT4.NullOrWhiteSpace() Then _FT4 = AN16.valor
+                    If _FT4.NullOrWhiteSpace() Then _FT4 = valor
                     Return _FT4
                 End Get
                 Set(value As String)
@@ -615,7 +615,7 @@ Partial Public Class AN27_2025
             End Property
             Public Property FT5 As String
                 Get
-                    If _FT5.NullOrWhiteSpace() Then _FT5 = AN16.valor
+                    If _FT5.NullOrWhiteSpace() Then _FT5 = valor
                     Return _FT5
                 End Get
                 Set(value As String)
@@ -624,7 +624,7 @@ Partial Public Class AN27_2025
             End Property
             Public Property FT6 As String
                 Get
-                    If _FT6.NullOrWhiteSpace() Then _FT6 = AN16.valor
+                    If _FT6.NullOrWhiteSpace() Then _FT6 = valor
                     Return _FT6
                 End Get
                 Set(value As String)
@@ -633,7 +633,7 @@ Partial Public Class AN27_2025
             End Property
             Public Property FT7 As String
                 Get
-                    If _FT7.NullOrWhiteSpace() Then _FT7 = AN16.valor
+                    If _FT7.NullOrWhiteSpace() Then _FT7 = valor
                     Return _FT7
                 End Get
                 Set(value As String)
@@ -642,7 +642,7 @@ Partial Public Class AN27_2025
             End Property
             Public Property FT8 As String
                 Get
-                    If _FT8.NullOrWhiteSpace() Then _FT8 = AN16.valor
+                    If _FT8.NullOrWhiteSpace() Then _FT8 = valor
                     Return _FT8
                 End Get
                 Set(value As String)
@@ -651,7 +651,7 @@ Partial Public Class AN27_2025
             End Property
             Public Property FT9 As String
                 Get
-                    If _FT9.NullOrWhiteSpace() Then _FT9 = AN16.valor
+                    If _FT9.NullOrWhiteSpace() Then _FT9 = valor
                     Return _FT9
                 End Get
                 Set(value As String)
@@ -660,7 +660,7 @@ Partial Public Class AN27_2025
             End Property
             Public Property FT10 As String
                 Get
-                    If _FT10.NullOrWhiteSpace() Then _FT10 = AN16.valor
+                    If _FT10.NullOrWhiteSpace() Then _FT10 = valor
                     Return _FT10
                 End Get
                 Set(value As String)
@@ -669,7 +669,7 @@ Partial Public Class AN27_2025
             End Property
             Public Property FT11 As String
                 Get
-                    If _FT11.NullOrWhiteSpace() Then _FT11 = AN16.valor
+                    If _FT11.NullOrWhiteSpace() Then _FT11 = valor
                     Return _FT11
                 End Get
                 Set(value As String)
@@ -678,7 +678,7 @@ Partial Public Class AN27_2025
             End Property
             Public Property FT12 As String
                 Get
-                    If _FT12.NullOrWhiteSpace() Then _FT12 = AN16.valor
+                    If _FT12.NullOrWhiteSpace() Then _FT12 = valor
                     Return _FT12
                 End Get
                 Set(value As String)
@@ -687,7 +687,7 @@ Partial Public Class AN27_2025
             End Property
             Public Property FT13 As String
                 Get
-                    If _FT13.NullOrWhiteSpace() Then _FT13 = AN16.valor
+                    If _FT13.NullOrWhiteSpace() Then _FT13 = valor
                     Return _FT13
                 End Get
                 Set(value As String)
@@ -696,7 +696,7 @@ Partial Public Class AN27_2025
             End Property
             Public Property FT14 As String
                 Get
-                    If _FT14.NullOrWhiteSpace() Then _FT14 = AN16.valor
+                    If _FT14.NullOrWhiteSpace() Then _FT14 = valor
                     Return _FT14
                 End Get
                 Set(value As String)
@@ -705,7 +705,7 @@ Partial Public Class AN27_2025
             End Property
             Public Property FT15 As String
                 Get
-                    If _FT15.NullOrWhiteSpace() Then _FT15 = AN16.valor
+                    If _FT15.NullOrWhiteSpace() Then _FT15 = valor
                     Return _FT15
                 End Get
                 Set(value As String)
@@ -714,7 +714,7 @@ Partial Public Class AN27_2025
             End Property
             Public Property FT16 As String
                 Get
-                    If _FT16.NullOrWhiteSpace() Then _FT16 = AN16.valor
+                    If _FT16.NullOrWhiteSpace() Then _FT16 = valor
                     Return _FT16
                 End Get
                 Set(value As String)
@@ -723,7 +723,7 @@ Partial Public Class AN27_2025
             End Property
             Public Property FT17 As String
                 Get
-                    If _FT17.NullOrWhiteSpace() Then _FT17 = AN16.valor
+                    If _FT17.NullOrWhiteSpace() Then _FT17 = valor
                     Return _FT17
                 End Get
                 Set(value As String)
@@ -732,7 +732,7 @@ Partial Public Class AN27_2025
             End Property
             Public Property FT18 As String
                 Get
-                    If _FT18.NullOrWhiteSpace() Then _FT18 = AN16.valor
+                    If _FT18.NullOrWhiteSpace() Then _FT18 = valor
                     Return _FT18
                 End Get
                 Set(value As String)
@@ -741,7 +741,7 @@ Partial Public Class AN27_2025
             End Property
             Public Property FT19 As String
                 Get
-                    If _FT19.NullOrWhiteSpace() Then _FT19 = AN16.valor
+                    If _FT19.NullOrWhiteSpace() Then _FT19 = valor
                     Return _FT19
                 End Get
                 Set(value As String)
@@ -750,7 +750,7 @@ Partial Public Class AN27_2025
             End Property
             Public Property FT20 As String
                 Get
-                    If _FT20.NullOrWhiteSpace() Then _FT20 = AN16.valor
+                    If _FT20.NullOrWhiteSpace() Then _FT20 = valor
                     Return _FT20
                 End Get
                 Set(value As String)
@@ -760,7 +760,7 @@ Partial Public Class AN27_2025
 
             Public Property FI1 As String
                 Get
-                    If _FI1.NullOrWhiteSpace() Then _FI1 = AN16.valor
+                    If _FI1.NullOrWhiteSpace() Then _FI1 = valor
                     Return _FI1
                 End Get
                 Set(value As String)
@@ -769,7 +769,7 @@ Partial Public Class AN27_2025
             End Property
             Public Property FI2 As String
                 Get
-                    If _FI2.NullOrWhiteSpace() Then _FI2 = AN16.valor
+                    If _FI2.NullOrWhiteSpace() Then _FI2 = valor
                     Return _FI2
                 End Get
                 Set(value As String)
@@ -778,7 +778,7 @@ Partial Public Class AN27_2025
             End Property
             Public Property FI3 As String
                 Get
-                    If _FI3.NullOrWhiteSpace() Then _FI3 = AN16.valor
+                    If _FI3.NullOrWhiteSpace() Then _FI3 = valor
                     Return _FI3
                 End Get
                 Set(value As String)
@@ -787,7 +787,7 @@ Partial Public Class AN27_2025
             End Property
             Public Property FI4 As String
                 Get
-                    If _FI4.NullOrWhiteSpace() Then _FI4 = AN16.valor
+                    If _FI4.NullOrWhiteSpace() Then _FI4 = valor
                     Return _FI4
                 End Get
                 Set(value As String)
@@ -796,7 +796,7 @@ Partial Public Class AN27_2025
             End Property
             Public Property FI5 As String
                 Get
-                    If _FI5.NullOrWhiteSpace() Then _FI5 = AN16.valor
+                    If _FI5.NullOrWhiteSpace() Then _FI5 = valor
                     Return _FI5
                 End Get
                 Set(value As String)
@@ -805,7 +805,7 @@ Partial Public Class AN27_2025
             End Property
             Public Property FI6 As String
                 Get
-                    If _FI6.NullOrWhiteSpace() Then _FI6 = AN16.valor
+                    If _FI6.NullOrWhiteSpace() Then _FI6 = valor
                     Return _FI6
                 End Get
                 Set(value As String)
@@ -814,7 +814,7 @@ Partial Public Class AN27_2025
             End Property
             Public Property FI7 As String
                 Get
-                    If _FI7.NullOrWhiteSpace() Then _FI7 = AN16.valor
+                    If _FI7.NullOrWhiteSpace() Then _FI7 = valor
                     Return _FI7
                 End Get
                 Set(value As String)
@@ -823,7 +823,7 @@ Partial Public Class AN27_2025
             End Property
             Public Property FI8 As String
                 Get
-                    If _FI8.NullOrWhiteSpace() Then _FI8 = AN16.valor
+                    If _FI8.NullOrWhiteSpace() Then _FI8 = valor
                     Return _FI8
                 End Get
                 Set(value As String)
@@ -832,7 +832,7 @@ Partial Public Class AN27_2025
             End Property
             Public Property FI9 As String
                 Get
-                    If _FI9.NullOrWhiteSpace() Then _FI9 = AN16.valor
+                    If _FI9.NullOrWhiteSpace() Then _FI9 = valor
                     Return _FI9
                 End Get
                 Set(value As String)
@@ -841,7 +841,7 @@ Partial Public Class AN27_2025
             End Property
             Public Property FI10 As String
                 Get
-                    If _FI10.NullOrWhiteSpace() Then _FI10 = AN16.valor
+                    If _FI10.NullOrWhiteSpace() Then _FI10 = valor
                     Return _FI10
                 End Get
                 Set(value As String)
@@ -850,7 +850,7 @@ Partial Public Class AN27_2025
             End Property
             Public Property FI11 As String
                 Get
-                    If _FI11.NullOrWhiteSpace() Then _FI11 = AN16.valor
+                    If _FI11.NullOrWhiteSpace() Then _FI11 = valor
                     Return _FI11
                 End Get
                 Set(value As String)
@@ -859,7 +859,7 @@ Partial Public Class AN27_2025
             End Property
             Public Property FI12 As String
                 Get
-                    If _FI12.NullOrWhiteSpace() Then _FI12 = AN16.valor
+                    If _FI12.NullOrWhiteSpace() Then _FI12 = valor
                     Return _FI12
                 End Get
                 Set(value As String)
@@ -868,7 +868,7 @@ Partial Public Class AN27_2025
             End Property
             Public Property FI13 As String
                 Get
-                    If _FI13.NullOrWhiteSpace() Then _FI13 = AN16.valor
+                    If _FI13.NullOrWhiteSpace() Then _FI13 = valor
                     Return _FI13
                 End Get
                 Set(value As String)
@@ -877,7 +877,7 @@ Partial Public Class AN27_2025
             End Property
             Public Property FI14 As String
                 Get
-                    If _FI14.NullOrWhiteSpace() Then _FI14 = AN16.valor
+                    If _FI14.NullOrWhiteSpace() Then _FI14 = valor
                     Return _FI14
                 End Get
                 Set(value As String)
@@ -886,7 +886,7 @@ Partial Public Class AN27_2025
             End Property
             Public Property FI15 As String
                 Get
-                    If _FI15.NullOrWhiteSpace() Then _FI15 = AN16.valor
+                    If _FI15.NullOrWhiteSpace() Then _FI15 = valor
                     Return _FI15
                 End Get
                 Set(value As String)
@@ -895,7 +895,7 @@ Partial Public Class AN27_2025
             End Property
             Public Property FI16 As String
                 Get
-                    If _FI16.NullOrWhiteSpace() Then _FI16 = AN16.valor
+                    If _FI16.NullOrWhiteSpace() Then _FI16 = valor
                     Return _FI16
                 End Get
                 Set(value As String)
@@ -904,7 +904,7 @@ Partial Public Class AN27_2025
             End Property
             Public Property FI17 As String
                 Get
-                    If _FI17.NullOrWhiteSpace() Then _FI17 = AN16.valor
+                    If _FI17.NullOrWhiteSpace() Then _FI17 = valor
                     Return _FI17
                 End Get
                 Set(value As String)
@@ -913,7 +913,7 @@ Partial Public Class AN27_2025
             End Property
             Public Property FI18 As String
                 Get
-                    If _FI18.NullOrWhiteSpace() Then _FI18 = AN16.valor
+                    If _FI18.NullOrWhiteSpace() Then _FI18 = valor
                     Return _FI18
                 End Get
                 Set(value As String)
@@ -922,7 +922,7 @@ Partial Public Class AN27_2025
             End Property
             Public Property FI19 As String
                 Get
-                    If _FI19.NullOrWhiteSpace() Then _FI19 = AN16.valor
+                    If _FI19.NullOrWhiteSpace() Then _FI19 = valor
                     Return _FI19
                 End Get
                 Set(value As String)
@@ -931,7 +931,7 @@ Partial Public Class AN27_2025
             End Property
             Public Property FI20 As String
                 Get
-                    If _FI20.NullOrWhiteSpace() Then _FI20 = AN16.valor
+                    If _FI20.NullOrWhiteSpace() Then _FI20 = valor
                     Return _FI20
                 End Get
                 Set(value As String)

@@ -12,6 +12,11 @@ Namespace Relatorios.Alunos
 Partial Public Class AN27_2025
     Inherits Telerik.Reporting.Report
 
+    ''' <summary>
+    ''' This report's placeholder, which its rows and header row are given.
+    ''' </summary>
+    Friend valor As String
+
     Private Source As Formula
 
     ''' <summary>
@@ -23,10 +28,9 @@ Partial Public Class AN27_2025
                    valorSeVazio As String, legendaAlineas As String, legendaObservacoes As String, titulo As String, mostraAssinaturaJuri As Boolean)
 
         InitializeComponent()
-        ' This is assigned before any row is built because every mark getter and
-        ' SetCabecalhoDaTabela read AN16.valor. A value set later would only reach fields that
-        ' have not been read yet.
-        AN16.valor = valorSeVazio
+        ' This is assigned before any row is added because the rows and SetCabecalhoDaTabela take
+        ' valor, which every mark getter reads.
+        valor = valorSeVazio
         SetDadosComuns(Me)
         txtTitulo.Value = titulo
 
@@ -57,9 +61,10 @@ Partial Public Class AN27_2025
     End Sub
 
     Public Sub SetCabecalhoDaTabela(item As Formula.Nota)
-        ' Receives Source.Notas together with the String type paired with AN16.valor. It depends
+        ' Receives Source.Notas together with the String type paired with valor. It depends
         ' on the rows already added and on the placeholder set in the constructor.
-        item.FillPropertiesValues(Source.Notas, {Tuple.Create(Of Type, Object)(GetType(String), AN16.valor)})
+        item.valor = valor
+        item.FillPropertiesValues(Source.Notas, {Tuple.Create(Of Type, Object)(GetType(String), valor)})
     End Sub
 
     Public Sub AddRow(item As Formula.Nota)
@@ -69,6 +74,7 @@ Partial Public Class AN27_2025
         ' Rows keep the order given, and duplicates are kept. A Nothing collection makes AddRange
         ' throw ArgumentNullException.
         Source.Notas.AddRange(items)
+        Source.Notas.ForEach(Sub(n) n.valor = valor)
     End Sub
     Public Sub AddSource(source As DataTable)
         Me.AddRows(source.ToTypedList(Of Formula.Nota)())
@@ -178,6 +184,11 @@ Partial Public Class AN27_2025
             Inherits Disciplina
 
             ''' <summary>
+            ''' The placeholder of the report the row is given to, which its blank columns read.
+            ''' </summary>
+            Friend valor As String
+
+            ''' <summary>
             ''' These are backing fields for twenty subjects per kind. The MFD and EXA fields are
             ''' read through getters that turn blanks into the placeholder.
             ''' </summary>
@@ -220,12 +231,12 @@ Partial Public Class AN27_2025
 
             Public Property MFD1 As String
                 Get
-                    ' A blank field is replaced by AN16.valor on the first read, and the
-                    ' placeholder is then kept in the field. Changing AN16.valor afterwards does
+                    ' A blank field is replaced by valor on the first read, and the
+                    ' placeholder is then kept in the field. Changing valor afterwards does
                     ' not alter marks that were already read. Setting a blank value makes the next
                     ' read store the placeholder again. Example: with a placeholder of "-", an
                     ' MFD1 of "" reads as "-", and so does Nothing.
-                    If _MFD1.NullOrWhiteSpace() Then _MFD1 = AN16.valor
+                    If _MFD1.NullOrWhiteSpace() Then _MFD1 = valor
                     Return _MFD1
                 End Get
                 Set(value As String)
@@ -234,7 +245,7 @@ Partial Public Class AN27_2025
             End Property
             Public Property MFD2 As String
                 Get
-                    If _MFD2.NullOrWhiteSpace() Then _MFD2 = AN16.valor
+                    If _MFD2.NullOrWhiteSpace() Then _MFD2 = valor
                     Return _MFD2
                 End Get
                 Set(value As String)
@@ -243,7 +254,7 @@ Partial Public Class AN27_2025
             End Property
             Public Property MFD3 As String
                 Get
-                    If _MFD3.NullOrWhiteSpace() Then _MFD3 = AN16.valor
+                    If _MFD3.NullOrWhiteSpace() Then _MFD3 = valor
                     Return _MFD3
                 End Get
                 Set(value As String)
@@ -252,7 +263,7 @@ Partial Public Class AN27_2025
             End Property
             Public Property MFD4 As String
                 Get
-                    If _MFD4.NullOrWhiteSpace() Then _MFD4 = AN16.valor
+                    If _MFD4.NullOrWhiteSpace() Then _MFD4 = valor
                     Return _MFD4
                 End Get
                 Set(value As String)
@@ -261,7 +272,7 @@ Partial Public Class AN27_2025
             End Property
             Public Property MFD5 As String
                 Get
-                    If _MFD5.NullOrWhiteSpace() Then _MFD5 = AN16.valor
+                    If _MFD5.NullOrWhiteSpace() Then _MFD5 = valor
                     Return _MFD5
                 End Get
                 Set(value As String)
@@ -270,7 +281,7 @@ Partial Public Class AN27_2025
             End Property
             Public Property MFD6 As String
                 Get
-                    If _MFD6.NullOrWhiteSpace() Then _MFD6 = AN16.valor
+                    If _MFD6.NullOrWhiteSpace() Then _MFD6 = valor
                     Return _MFD6
                 End Get
                 Set(value As String)
@@ -279,7 +290,7 @@ Partial Public Class AN27_2025
             End Property
             Public Property MFD7 As String
                 Get
-                    If _MFD7.NullOrWhiteSpace() Then _MFD7 = AN16.valor
+                    If _MFD7.NullOrWhiteSpace() Then _MFD7 = valor
                     Return _MFD7
                 End Get
                 Set(value As String)
@@ -288,7 +299,7 @@ Partial Public Class AN27_2025
             End Property
             Public Property MFD8 As String
                 Get
-                    If _MFD8.NullOrWhiteSpace() Then _MFD8 = AN16.valor
+                    If _MFD8.NullOrWhiteSpace() Then _MFD8 = valor
                     Return _MFD8
                 End Get
                 Set(value As String)
@@ -297,7 +308,7 @@ Partial Public Class AN27_2025
             End Property
             Public Property MFD9 As String
                 Get
-                    If _MFD9.NullOrWhiteSpace() Then _MFD9 = AN16.valor
+                    If _MFD9.NullOrWhiteSpace() Then _MFD9 = valor
                     Return _MFD9
                 End Get
                 Set(value As String)
@@ -306,7 +317,7 @@ Partial Public Class AN27_2025
             End Property
             Public Property MFD10 As String
                 Get
-                    If _MFD10.NullOrWhiteSpace() Then _MFD10 = AN16.valor
+                    If _MFD10.NullOrWhiteSpace() Then _MFD10 = valor
                     Return _MFD10
                 End Get
                 Set(value As String)
@@ -315,7 +326,7 @@ Partial Public Class AN27_2025
             End Property
             Public Property MFD11 As String
                 Get
-                    If _MFD11.NullOrWhiteSpace() Then _MFD11 = AN16.valor
+                    If _MFD11.NullOrWhiteSpace() Then _MFD11 = valor
                     Return _MFD11
                 End Get
                 Set(value As String)
@@ -324,7 +335,7 @@ Partial Public Class AN27_2025
             End Property
             Public Property MFD12 As String
                 Get
-                    If _MFD12.NullOrWhiteSpace() Then _MFD12 = AN16.valor
+                    If _MFD12.NullOrWhiteSpace() Then _MFD12 = valor
                     Return _MFD12
                 End Get
                 Set(value As String)
@@ -333,7 +344,7 @@ Partial Public Class AN27_2025
             End Property
             Public Property MFD13 As String
                 Get
-                    If _MFD13.NullOrWhiteSpace() Then _MFD13 = AN16.valor
+                    If _MFD13.NullOrWhiteSpace() Then _MFD13 = valor
                     Return _MFD13
                 End Get
                 Set(value As String)
@@ -342,7 +353,7 @@ Partial Public Class AN27_2025
             End Property
             Public Property MFD14 As String
                 Get
-                    If _MFD14.NullOrWhiteSpace() Then _MFD14 = AN16.valor
+                    If _MFD14.NullOrWhiteSpace() Then _MFD14 = valor
                     Return _MFD14
                 End Get
                 Set(value As String)
@@ -351,7 +362,7 @@ Partial Public Class AN27_2025
             End Property
             Public Property MFD15 As String
                 Get
-                    If _MFD15.NullOrWhiteSpace() Then _MFD15 = AN16.valor
+                    If _MFD15.NullOrWhiteSpace() Then _MFD15 = valor
                     Return _MFD15
                 End Get
                 Set(value As String)
@@ -360,7 +371,7 @@ Partial Public Class AN27_2025
             End Property
             Public Property MFD16 As String
                 Get
-                    If _MFD16.NullOrWhiteSpace() Then _MFD16 = AN16.valor
+                    If _MFD16.NullOrWhiteSpace() Then _MFD16 = valor
                     Return _MFD16
                 End Get
                 Set(value As String)
@@ -369,7 +380,7 @@ Partial Public Class AN27_2025
             End Property
             Public Property MFD17 As String
                 Get
-                    If _MFD17.NullOrWhiteSpace() Then _MFD17 = AN16.valor
+                    If _MFD17.NullOrWhiteSpace() Then _MFD17 = valor
                     Return _MFD17
                 End Get
                 Set(value As String)
@@ -378,7 +389,7 @@ Partial Public Class AN27_2025
             End Property
             Public Property MFD18 As String
                 Get
-                    If _MFD18.NullOrWhiteSpace() Then _MFD18 = AN16.valor
+                    If _MFD18.NullOrWhiteSpace() Then _MFD18 = valor
                     Return _MFD18
                 End Get
                 Set(value As String)
@@ -387,7 +398,7 @@ Partial Public Class AN27_2025
             End Property
             Public Property MFD19 As String
                 Get
-                    If _MFD19.NullOrWhiteSpace() Then _MFD19 = AN16.valor
+                    If _MFD19.NullOrWhiteSpace() Then _MFD19 = valor
                     Return _MFD19
                 End Get
                 Set(value As String)
@@ -396,7 +407,7 @@ Partial Public Class AN27_2025
             End Property
             Public Property MFD20 As String
                 Get
-                    If _MFD20.NullOrWhiteSpace() Then _MFD20 = AN16.valor
+                    If _MFD20.NullOrWhiteSpace() Then _MFD20 = valor
                     Return _MFD20
                 End Get
                 Set(value As String)
@@ -409,7 +420,7 @@ Partial Public Class AN27_2025
             ''' </summary>
             Public Property EXA1 As String
                 Get
-                    If _EXA1.NullOrWhiteSpace() Then _EXA1 = AN16.valor
+                    If _EXA1.NullOrWhiteSpace() Then _EXA1 = valor
                     Return _EXA1
                 End Get
                 Set(value As String)
@@ -418,7 +429,7 @@ Partial Public Class AN27_2025
             End Property
             Public Property EXA2 As String
                 Get
-                    If _EXA2.NullOrWhiteSpace() Then _EXA2 = AN16.valor
+                    If _EXA2.NullOrWhiteSpace() Then _EXA2 = valor
                     Return _EXA2
                 End Get
                 Set(value As String)
@@ -427,7 +438,7 @@ Partial Public Class AN27_2025
             End Property
             Public Property EXA3 As String
                 Get
-                    If _EXA3.NullOrWhiteSpace() Then _EXA3 = AN16.valor
+                    If _EXA3.NullOrWhiteSpace() Then _EXA3 = valor
                     Return _EXA3
                 End Get
                 Set(value As String)
@@ -436,7 +447,7 @@ Partial Public Class AN27_2025
             End Property
             Public Property EXA4 As String
                 Get
-                    If _EXA4.NullOrWhiteSpace() Then _EXA4 = AN16.valor
+                    If _EXA4.NullOrWhiteSpace() Then _EXA4 = valor
                     Return _EXA4
                 End Get
                 Set(value As String)
@@ -445,7 +456,7 @@ Partial Public Class AN27_2025
             End Property
             Public Property EXA5 As String
                 Get
-                    If _EXA5.NullOrWhiteSpace() Then _EXA5 = AN16.valor
+                    If _EXA5.NullOrWhiteSpace() Then _EXA5 = valor
                     Return _EXA5
                 End Get
                 Set(value As String)
@@ -454,7 +465,7 @@ Partial Public Class AN27_2025
             End Property
             Public Property EXA6 As String
                 Get
-                    If _EXA6.NullOrWhiteSpace() Then _EXA6 = AN16.valor
+                    If _EXA6.NullOrWhiteSpace() Then _EXA6 = valor
                     Return _EXA6
                 End Get
                 Set(value As String)
@@ -463,7 +474,7 @@ Partial Public Class AN27_2025
             End Property
             Public Property EXA7 As String
                 Get
-                    If _EXA7.NullOrWhiteSpace() Then _EXA7 = AN16.valor
+                    If _EXA7.NullOrWhiteSpace() Then _EXA7 = valor
                     Return _EXA7
                 End Get
                 Set(value As String)
@@ -472,7 +483,7 @@ Partial Public Class AN27_2025
             End Property
             Public Property EXA8 As String
                 Get
-                    If _EXA8.NullOrWhiteSpace() Then _EXA8 = AN16.valor
+                    If _EXA8.NullOrWhiteSpace() Then _EXA8 = valor
                     Return _EXA8
                 End Get
                 Set(value As String)
