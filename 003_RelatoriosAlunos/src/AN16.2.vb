@@ -131,6 +131,7 @@ Partial Public Class AN16
     End Function
 
     Public Sub SetCabecalhoDaTabela(item As Formula.Nota)
+        item.valor = valor
         Utils.FillPropertiesValues(Of Formula.Nota, Formula.Nota)(item, Source.Notas, Tuple.Create(Of Type, Object)(GetType(String), valor))
     End Sub
 
@@ -144,6 +145,7 @@ Partial Public Class AN16
     ''' </summary>
     Public Sub AddRows(items As IEnumerable(Of Formula.Nota))
         Source.Notas.AddRange(items)
+        Source.Notas.ForEach(Sub(n) n.valor = valor)
     End Sub
 
     ''' <summary>

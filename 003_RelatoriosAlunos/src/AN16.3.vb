@@ -45,6 +45,11 @@ Partial Public Class AN16
             Inherits Disciplina
 
             ''' <summary>
+            ''' The placeholder of the report the row is given to, which its blank columns read.
+            ''' </summary>
+            Friend valor As String
+
+            ''' <summary>
             ''' The flag starts as True for every new row, so a caller that wants a row without it
             ''' must set it to False explicitly. Nothing in this class reads the flag.
             ''' </summary>
@@ -52,9 +57,9 @@ Partial Public Class AN16
 
             ''' <summary>
             ''' All backing fields start as Nothing. Until a caller sets a mark, any read of it
-            ''' returns AN16.valor rather than Nothing. Code that reads these properties to test
+            ''' returns valor rather than Nothing. Code that reads these properties to test
             ''' whether a mark was supplied will never see an empty value from them unless
-            ''' AN16.valor is empty.
+            ''' valor is empty.
             ''' </summary>
             Private _CAP1 As String
             Private _CAP2 As String
@@ -144,9 +149,9 @@ Partial Public Class AN16
 
             ''' <summary>
             ''' Every mark getter in Nota works the same way. When the field is empty, the getter
-            ''' replaces it with AN16.valor and returns that. The replacement is written into the
+            ''' replaces it with valor and returns that. The replacement is written into the
             ''' field, so reading a mark changes the object's state. Example: set CAP1 to "   ",
-            ''' then read CAP1. The read returns AN16.valor, and from then on the field holds that
+            ''' then read CAP1. The read returns valor, and from then on the field holds that
             ''' value instead of the spaces.
             ''' </summary>
             Public Property CAP1() As String
@@ -155,10 +160,10 @@ Partial Public Class AN16
                     ' and an unset mark are treated the same, and both show the default.
                     If _CAP1.NullOrWhiteSpace Then
                         ' This assignment fixes the default at the moment of the first read. If
-                        ' AN16.valor changes later, a mark already read keeps the old value until
-                        ' it is set empty again. If AN16.valor is itself empty, the field stays
+                        ' valor changes later, a mark already read keeps the old value until
+                        ' it is set empty again. If valor is itself empty, the field stays
                         ' empty and every read falls back again.
-                        _CAP1 = AN16.valor
+                        _CAP1 = valor
                     End If
                     Return _CAP1
                 End Get
@@ -166,8 +171,8 @@ Partial Public Class AN16
                 Set(ByVal value As String)
                     ' The setter stores the value exactly as given, with no trimming or checking.
                     ' Assigning Nothing or a blank string does not stick: the next read brings
-                    ' back AN16.valor. So a caller cannot make a mark read back as blank while
-                    ' AN16.valor holds text.
+                    ' back valor. So a caller cannot make a mark read back as blank while
+                    ' valor holds text.
                     _CAP1 = value
                 End Set
             End Property
@@ -176,7 +181,7 @@ Partial Public Class AN16
                     ' The same check as in CAP1: a blank CAP2 is replaced on read and keeps the
                     ' replacement.
                     If _CAP2.NullOrWhiteSpace Then
-                        _CAP2 = AN16.valor
+                        _CAP2 = valor
                     End If
                     Return _CAP2
                 End Get
@@ -188,7 +193,7 @@ Partial Public Class AN16
             Public Property CAP3() As String
                 Get
                     If _CAP3.NullOrWhiteSpace Then
-                        _CAP3 = AN16.valor
+                        _CAP3 = valor
                     End If
                     Return _CAP3
                 End Get
@@ -200,7 +205,7 @@ Partial Public Class AN16
             Public Property CAP4() As String
                 Get
                     If _CAP4.NullOrWhiteSpace Then
-                        _CAP4 = AN16.valor
+                        _CAP4 = valor
                     End If
                     Return _CAP4
                 End Get
@@ -211,7 +216,7 @@ Partial Public Class AN16
             Public Property CAP5() As String
                 Get
                     If _CAP5.NullOrWhiteSpace Then
-                        _CAP5 = AN16.valor
+                        _CAP5 = valor
                     End If
                     Return _CAP5
                 End Get
@@ -222,7 +227,7 @@ Partial Public Class AN16
             Public Property CAP6() As String
                 Get
                     If _CAP6.NullOrWhiteSpace Then
-                        _CAP6 = AN16.valor
+                        _CAP6 = valor
                     End If
                     Return _CAP6
                 End Get
@@ -233,7 +238,7 @@ Partial Public Class AN16
             Public Property CAP7() As String
                 Get
                     If _CAP7.NullOrWhiteSpace Then
-                        _CAP7 = AN16.valor
+                        _CAP7 = valor
                     End If
                     Return _CAP7
                 End Get
@@ -244,7 +249,7 @@ Partial Public Class AN16
             Public Property CAP8() As String
                 Get
                     If _CAP8.NullOrWhiteSpace Then
-                        _CAP8 = AN16.valor
+                        _CAP8 = valor
                     End If
                     Return _CAP8
                 End Get
@@ -255,7 +260,7 @@ Partial Public Class AN16
             Public Property CAP9() As String
                 Get
                     If _CAP9.NullOrWhiteSpace Then
-                        _CAP9 = AN16.valor
+                        _CAP9 = valor
                     End If
                     Return _CAP9
                 End Get
@@ -266,7 +271,7 @@ Partial Public Class AN16
             Public Property CAP10() As String
                 Get
                     If _CAP10.NullOrWhiteSpace Then
-                        _CAP10 = AN16.valor
+                        _CAP10 = valor
                     End If
                     Return _CAP10
                 End Get
@@ -277,7 +282,7 @@ Partial Public Class AN16
             Public Property CAP11() As String
                 Get
                     If _CAP11.NullOrWhiteSpace Then
-                        _CAP11 = AN16.valor
+                        _CAP11 = valor
                     End If
                     Return _CAP11
                 End Get
@@ -288,7 +293,7 @@ Partial Public Class AN16
             Public Property CAP12() As String
                 Get
                     If _CAP12.NullOrWhiteSpace Then
-                        _CAP12 = AN16.valor
+                        _CAP12 = valor
                     End If
                     Return _CAP12
                 End Get
@@ -299,7 +304,7 @@ Partial Public Class AN16
             Public Property CAP13() As String
                 Get
                     If _CAP13.NullOrWhiteSpace Then
-                        _CAP13 = AN16.valor
+                        _CAP13 = valor
                     End If
                     Return _CAP13
                 End Get
@@ -310,7 +315,7 @@ Partial Public Class AN16
             Public Property CAP14() As String
                 Get
                     If _CAP14.NullOrWhiteSpace Then
-                        _CAP14 = AN16.valor
+                        _CAP14 = valor
                     End If
                     Return _CAP14
                 End Get
@@ -321,7 +326,7 @@ Partial Public Class AN16
             Public Property CAP15() As String
                 Get
                     If _CAP15.NullOrWhiteSpace Then
-                        _CAP15 = AN16.valor
+                        _CAP15 = valor
                     End If
                     Return _CAP15
                 End Get
@@ -332,7 +337,7 @@ Partial Public Class AN16
             Public Property CAP16() As String
                 Get
                     If _CAP16.NullOrWhiteSpace Then
-                        _CAP16 = AN16.valor
+                        _CAP16 = valor
                     End If
                     Return _CAP16
                 End Get
@@ -343,7 +348,7 @@ Partial Public Class AN16
             Public Property CAP17() As String
                 Get
                     If _CAP17.NullOrWhiteSpace Then
-                        _CAP17 = AN16.valor
+                        _CAP17 = valor
                     End If
                     Return _CAP17
                 End Get
@@ -358,7 +363,7 @@ Partial Public Class AN16
             Public Property CAP18() As String
                 Get
                     If _CAP18.NullOrWhiteSpace Then
-                        _CAP18 = AN16.valor
+                        _CAP18 = valor
                     End If
                     Return _CAP18
                 End Get
@@ -368,12 +373,12 @@ Partial Public Class AN16
             End Property
             ''' <summary>
             ''' Start of the CPE group. It follows the same rule as the CAP getters: an empty field
-            ''' is filled with AN16.valor on read and keeps that value afterwards.
+            ''' is filled with valor on read and keeps that value afterwards.
             ''' </summary>
             Public Property CPE1() As String
                 Get
                     If _CPE1.NullOrWhiteSpace Then
-                        _CPE1 = AN16.valor
+                        _CPE1 = valor
                     End If
                     Return _CPE1
                 End Get
@@ -384,7 +389,7 @@ Partial Public Class AN16
             Public Property CPE2() As String
                 Get
                     If _CPE2.NullOrWhiteSpace Then
-                        _CPE2 = AN16.valor
+                        _CPE2 = valor
                     End If
                     Return _CPE2
                 End Get
@@ -395,7 +400,7 @@ Partial Public Class AN16
             Public Property CPE3() As String
                 Get
                     If _CPE3.NullOrWhiteSpace Then
-                        _CPE3 = AN16.valor
+                        _CPE3 = valor
                     End If
                     Return _CPE3
                 End Get
@@ -406,7 +411,7 @@ Partial Public Class AN16
             Public Property CPE4() As String
                 Get
                     If _CPE4.NullOrWhiteSpace Then
-                        _CPE4 = AN16.valor
+                        _CPE4 = valor
                     End If
                     Return _CPE4
                 End Get
@@ -417,7 +422,7 @@ Partial Public Class AN16
             Public Property CPE5() As String
                 Get
                     If _CPE5.NullOrWhiteSpace Then
-                        _CPE5 = AN16.valor
+                        _CPE5 = valor
                     End If
                     Return _CPE5
                 End Get
@@ -428,7 +433,7 @@ Partial Public Class AN16
             Public Property CPE6() As String
                 Get
                     If _CPE6.NullOrWhiteSpace Then
-                        _CPE6 = AN16.valor
+                        _CPE6 = valor
                     End If
                     Return _CPE6
                 End Get
@@ -439,7 +444,7 @@ Partial Public Class AN16
             Public Property CPE7() As String
                 Get
                     If _CPE7.NullOrWhiteSpace Then
-                        _CPE7 = AN16.valor
+                        _CPE7 = valor
                     End If
                     Return _CPE7
                 End Get
@@ -450,7 +455,7 @@ Partial Public Class AN16
             Public Property CPE8() As String
                 Get
                     If _CPE8.NullOrWhiteSpace Then
-                        _CPE8 = AN16.valor
+                        _CPE8 = valor
                     End If
                     Return _CPE8
                 End Get
@@ -461,7 +466,7 @@ Partial Public Class AN16
             Public Property CPE9() As String
                 Get
                     If _CPE9.NullOrWhiteSpace Then
-                        _CPE9 = AN16.valor
+                        _CPE9 = valor
                     End If
                     Return _CPE9
                 End Get
@@ -472,7 +477,7 @@ Partial Public Class AN16
             Public Property CPE10() As String
                 Get
                     If _CPE10.NullOrWhiteSpace Then
-                        _CPE10 = AN16.valor
+                        _CPE10 = valor
                     End If
                     Return _CPE10
                 End Get
@@ -483,7 +488,7 @@ Partial Public Class AN16
             Public Property CPE11() As String
                 Get
                     If _CPE11.NullOrWhiteSpace Then
-                        _CPE11 = AN16.valor
+                        _CPE11 = valor
                     End If
                     Return _CPE11
                 End Get
@@ -494,7 +499,7 @@ Partial Public Class AN16
             Public Property CPE12() As String
                 Get
                     If _CPE12.NullOrWhiteSpace Then
-                        _CPE12 = AN16.valor
+                        _CPE12 = valor
                     End If
                     Return _CPE12
                 End Get
@@ -505,7 +510,7 @@ Partial Public Class AN16
             Public Property CPE13() As String
                 Get
                     If _CPE13.NullOrWhiteSpace Then
-                        _CPE13 = AN16.valor
+                        _CPE13 = valor
                     End If
                     Return _CPE13
                 End Get
@@ -516,7 +521,7 @@ Partial Public Class AN16
             Public Property CPE14() As String
                 Get
                     If _CPE14.NullOrWhiteSpace Then
-                        _CPE14 = AN16.valor
+                        _CPE14 = valor
                     End If
                     Return _CPE14
                 End Get
@@ -527,7 +532,7 @@ Partial Public Class AN16
             Public Property CPE15() As String
                 Get
                     If _CPE15.NullOrWhiteSpace Then
-                        _CPE15 = AN16.valor
+                        _CPE15 = valor
                     End If
                     Return _CPE15
                 End Get
@@ -538,7 +543,7 @@ Partial Public Class AN16
             Public Property CPE16() As String
                 Get
                     If _CPE16.NullOrWhiteSpace Then
-                        _CPE16 = AN16.valor
+                        _CPE16 = valor
                     End If
                     Return _CPE16
                 End Get
@@ -547,13 +552,13 @@ Partial Public Class AN16
                 End Set
             End Property
             ''' <summary>
-            ''' Start of the CF group. A blank or unset CF mark reads as AN16.valor, and reading it
+            ''' Start of the CF group. A blank or unset CF mark reads as valor, and reading it
             ''' stores that value in the field.
             ''' </summary>
             Public Property CF1() As String
                 Get
                     If _CF1.NullOrWhiteSpace Then
-                        _CF1 = AN16.valor
+                        _CF1 = valor
                     End If
                     Return _CF1
                 End Get
@@ -564,7 +569,7 @@ Partial Public Class AN16
             Public Property CF2() As String
                 Get
                     If _CF2.NullOrWhiteSpace Then
-                        _CF2 = AN16.valor
+                        _CF2 = valor
                     End If
                     Return _CF2
                 End Get
@@ -575,7 +580,7 @@ Partial Public Class AN16
             Public Property CF3() As String
                 Get
                     If _CF3.NullOrWhiteSpace Then
-                        _CF3 = AN16.valor
+                        _CF3 = valor
                     End If
                     Return _CF3
                 End Get
@@ -586,7 +591,7 @@ Partial Public Class AN16
             Public Property CF4() As String
                 Get
                     If _CF4.NullOrWhiteSpace Then
-                        _CF4 = AN16.valor
+                        _CF4 = valor
                     End If
                     Return _CF4
                 End Get
@@ -597,7 +602,7 @@ Partial Public Class AN16
             Public Property CF5() As String
                 Get
                     If _CF5.NullOrWhiteSpace Then
-                        _CF5 = AN16.valor
+                        _CF5 = valor
                     End If
                     Return _CF5
                 End Get
@@ -608,7 +613,7 @@ Partial Public Class AN16
             Public Property CF6() As String
                 Get
                     If _CF6.NullOrWhiteSpace Then
-                        _CF6 = AN16.valor
+                        _CF6 = valor
                     End If
                     Return _CF6
                 End Get
@@ -619,7 +624,7 @@ Partial Public Class AN16
             Public Property CF7() As String
                 Get
                     If _CF7.NullOrWhiteSpace Then
-                        _CF7 = AN16.valor
+                        _CF7 = valor
                     End If
                     Return _CF7
                 End Get
@@ -630,7 +635,7 @@ Partial Public Class AN16
             Public Property CF8() As String
                 Get
                     If _CF8.NullOrWhiteSpace Then
-                        _CF8 = AN16.valor
+                        _CF8 = valor
                     End If
                     Return _CF8
                 End Get
@@ -641,7 +646,7 @@ Partial Public Class AN16
             Public Property CF9() As String
                 Get
                     If _CF9.NullOrWhiteSpace Then
-                        _CF9 = AN16.valor
+                        _CF9 = valor
                     End If
                     Return _CF9
                 End Get
@@ -652,7 +657,7 @@ Partial Public Class AN16
             Public Property CF10() As String
                 Get
                     If _CF10.NullOrWhiteSpace Then
-                        _CF10 = AN16.valor
+                        _CF10 = valor
                     End If
                     Return _CF10
                 End Get
@@ -663,7 +668,7 @@ Partial Public Class AN16
             Public Property CF11() As String
                 Get
                     If _CF11.NullOrWhiteSpace Then
-                        _CF11 = AN16.valor
+                        _CF11 = valor
                     End If
                     Return _CF11
                 End Get
@@ -674,7 +679,7 @@ Partial Public Class AN16
             Public Property CF12() As String
                 Get
                     If _CF12.NullOrWhiteSpace Then
-                        _CF12 = AN16.valor
+                        _CF12 = valor
                     End If
                     Return _CF12
                 End Get
@@ -685,7 +690,7 @@ Partial Public Class AN16
             Public Property CF13() As String
                 Get
                     If _CF13.NullOrWhiteSpace Then
-                        _CF13 = AN16.valor
+                        _CF13 = valor
                     End If
                     Return _CF13
                 End Get
@@ -696,7 +701,7 @@ Partial Public Class AN16
             Public Property CF14() As String
                 Get
                     If _CF14.NullOrWhiteSpace Then
-                        _CF14 = AN16.valor
+                        _CF14 = valor
                     End If
                     Return _CF14
                 End Get
@@ -707,7 +712,7 @@ Partial Public Class AN16
             Public Property CF15() As String
                 Get
                     If _CF15.NullOrWhiteSpace Then
-                        _CF15 = AN16.valor
+                        _CF15 = valor
                     End If
                     Return _CF15
                 End Get
@@ -718,7 +723,7 @@ Partial Public Class AN16
             Public Property CF16() As String
                 Get
                     If _CF16.NullOrWhiteSpace Then
-                        _CF16 = AN16.valor
+                        _CF16 = valor
                     End If
                     Return _CF16
                 End Get
@@ -729,7 +734,7 @@ Partial Public Class AN16
             Public Property CF17() As String
                 Get
                     If _CF17.NullOrWhiteSpace Then
-                        _CF17 = AN16.valor
+                        _CF17 = valor
                     End If
                     Return _CF17
                 End Get
@@ -740,7 +745,7 @@ Partial Public Class AN16
             Public Property CF18() As String
                 Get
                     If _CF18.NullOrWhiteSpace Then
-                        _CF18 = AN16.valor
+                        _CF18 = valor
                     End If
                     Return _CF18
                 End Get
@@ -755,7 +760,7 @@ Partial Public Class AN16
             Public Property CPE17() As String
                 Get
                     If _CPE17.NullOrWhiteSpace Then
-                        _CPE17 = AN16.valor
+                        _CPE17 = valor
                     End If
                     Return _CPE17
                 End Get
@@ -766,7 +771,7 @@ Partial Public Class AN16
             Public Property CPE18() As String
                 Get
                     If _CPE18.NullOrWhiteSpace Then
-                        _CPE18 = AN16.valor
+                        _CPE18 = valor
                     End If
                     Return _CPE18
                 End Get
@@ -776,12 +781,12 @@ Partial Public Class AN16
             End Property
             ''' <summary>
             ''' CAP19 and CAP20 complete the CAP group that starts with CAP1. Their getters store
-            ''' AN16.valor in the field on the first read of an empty field, like the others.
+            ''' valor in the field on the first read of an empty field, like the others.
             ''' </summary>
             Public Property CAP19() As String
                 Get
                     If _CAP19.NullOrWhiteSpace Then
-                        _CAP19 = AN16.valor
+                        _CAP19 = valor
                     End If
                     Return _CAP19
                 End Get
@@ -792,7 +797,7 @@ Partial Public Class AN16
             Public Property CAP20() As String
                 Get
                     If _CAP20.NullOrWhiteSpace Then
-                        _CAP20 = AN16.valor
+                        _CAP20 = valor
                     End If
                     Return _CAP20
                 End Get
@@ -807,7 +812,7 @@ Partial Public Class AN16
             Public Property CF19() As String
                 Get
                     If _CF19.NullOrWhiteSpace Then
-                        _CF19 = AN16.valor
+                        _CF19 = valor
                     End If
                     Return _CF19
                 End Get
@@ -818,7 +823,7 @@ Partial Public Class AN16
             Public Property CF20() As String
                 Get
                     If _CF20.NullOrWhiteSpace Then
-                        _CF20 = AN16.valor
+                        _CF20 = valor
                     End If
                     Return _CF20
                 End Get
@@ -833,7 +838,7 @@ Partial Public Class AN16
             Public Property CPE19() As String
                 Get
                     If _CPE19.NullOrWhiteSpace Then
-                        _CPE19 = AN16.valor
+                        _CPE19 = valor
                     End If
                     Return _CPE19
                 End Get
@@ -844,7 +849,7 @@ Partial Public Class AN16
             Public Property CPE20() As String
                 Get
                     If _CPE20.NullOrWhiteSpace Then
-                        _CPE20 = AN16.valor
+                        _CPE20 = valor
                     End If
                     Return _CPE20
                 End Get
@@ -854,12 +859,12 @@ Partial Public Class AN16
             End Property
             ''' <summary>
             ''' Start of the CR group, indexes 1 to 20. Like every other mark, an empty CR field
-            ''' reads as AN16.valor and keeps that value once read.
+            ''' reads as valor and keeps that value once read.
             ''' </summary>
             Public Property CR1() As String
                 Get
                     If _CR1.NullOrWhiteSpace Then
-                        _CR1 = AN16.valor
+                        _CR1 = valor
                     End If
                     Return _CR1
                 End Get
@@ -870,7 +875,7 @@ Partial Public Class AN16
             Public Property CR2() As String
                 Get
                     If _CR2.NullOrWhiteSpace Then
-                        _CR2 = AN16.valor
+                        _CR2 = valor
                     End If
                     Return _CR2
                 End Get
@@ -881,7 +886,7 @@ Partial Public Class AN16
             Public Property CR3() As String
                 Get
                     If _CR3.NullOrWhiteSpace Then
-                        _CR3 = AN16.valor
+                        _CR3 = valor
                     End If
                     Return _CR3
                 End Get
@@ -892,7 +897,7 @@ Partial Public Class AN16
             Public Property CR4() As String
                 Get
                     If _CR4.NullOrWhiteSpace Then
-                        _CR4 = AN16.valor
+                        _CR4 = valor
                     End If
                     Return _CR4
                 End Get
@@ -903,7 +908,7 @@ Partial Public Class AN16
             Public Property CR5() As String
                 Get
                     If _CR5.NullOrWhiteSpace Then
-                        _CR5 = AN16.valor
+                        _CR5 = valor
                     End If
                     Return _CR5
                 End Get
@@ -914,7 +919,7 @@ Partial Public Class AN16
             Public Property CR6() As String
                 Get
                     If _CR6.NullOrWhiteSpace Then
-                        _CR6 = AN16.valor
+                        _CR6 = valor
                     End If
                     Return _CR6
                 End Get
@@ -925,7 +930,7 @@ Partial Public Class AN16
             Public Property CR7() As String
                 Get
                     If _CR7.NullOrWhiteSpace Then
-                        _CR7 = AN16.valor
+                        _CR7 = valor
                     End If
                     Return _CR7
                 End Get
@@ -936,7 +941,7 @@ Partial Public Class AN16
             Public Property CR8() As String
                 Get
                     If _CR8.NullOrWhiteSpace Then
-                        _CR8 = AN16.valor
+                        _CR8 = valor
                     End If
                     Return _CR8
                 End Get
@@ -947,7 +952,7 @@ Partial Public Class AN16
             Public Property CR9() As String
                 Get
                     If _CR9.NullOrWhiteSpace Then
-                        _CR9 = AN16.valor
+                        _CR9 = valor
                     End If
                     Return _CR9
                 End Get
@@ -958,7 +963,7 @@ Partial Public Class AN16
             Public Property CR10() As String
                 Get
                     If _CR10.NullOrWhiteSpace Then
-                        _CR10 = AN16.valor
+                        _CR10 = valor
                     End If
                     Return _CR10
                 End Get
@@ -969,7 +974,7 @@ Partial Public Class AN16
             Public Property CR11() As String
                 Get
                     If _CR11.NullOrWhiteSpace Then
-                        _CR11 = AN16.valor
+                        _CR11 = valor
                     End If
                     Return _CR11
                 End Get
@@ -980,7 +985,7 @@ Partial Public Class AN16
             Public Property CR12() As String
                 Get
                     If _CR12.NullOrWhiteSpace Then
-                        _CR12 = AN16.valor
+                        _CR12 = valor
                     End If
                     Return _CR12
                 End Get
@@ -991,7 +996,7 @@ Partial Public Class AN16
             Public Property CR13() As String
                 Get
                     If _CR13.NullOrWhiteSpace Then
-                        _CR13 = AN16.valor
+                        _CR13 = valor
                     End If
                     Return _CR13
                 End Get
@@ -1002,7 +1007,7 @@ Partial Public Class AN16
             Public Property CR14() As String
                 Get
                     If _CR14.NullOrWhiteSpace Then
-                        _CR14 = AN16.valor
+                        _CR14 = valor
                     End If
                     Return _CR14
                 End Get
@@ -1013,7 +1018,7 @@ Partial Public Class AN16
             Public Property CR15() As String
                 Get
                     If _CR15.NullOrWhiteSpace Then
-                        _CR15 = AN16.valor
+                        _CR15 = valor
                     End If
                     Return _CR15
                 End Get
@@ -1024,7 +1029,7 @@ Partial Public Class AN16
             Public Property CR16() As String
                 Get
                     If _CR16.NullOrWhiteSpace Then
-                        _CR16 = AN16.valor
+                        _CR16 = valor
                     End If
                     Return _CR16
                 End Get
@@ -1035,7 +1040,7 @@ Partial Public Class AN16
             Public Property CR17() As String
                 Get
                     If _CR17.NullOrWhiteSpace Then
-                        _CR17 = AN16.valor
+                        _CR17 = valor
                     End If
                     Return _CR17
                 End Get
@@ -1046,7 +1051,7 @@ Partial Public Class AN16
             Public Property CR18() As String
                 Get
                     If _CR18.NullOrWhiteSpace Then
-                        _CR18 = AN16.valor
+                        _CR18 = valor
                     End If
                     Return _CR18
                 End Get
@@ -1057,7 +1062,7 @@ Partial Public Class AN16
             Public Property CR19() As String
                 Get
                     If _CR19.NullOrWhiteSpace Then
-                        _CR19 = AN16.valor
+                        _CR19 = valor
                     End If
                     Return _CR19
                 End Get
@@ -1068,12 +1073,12 @@ Partial Public Class AN16
             Public Property CR20() As String
                 Get
                     If _CR20.NullOrWhiteSpace Then
-                        _CR20 = AN16.valor
+                        _CR20 = valor
                     End If
                     Return _CR20
                 End Get
                 Set(ByVal value As String)
-                    ' Storing a blank CR20 only lasts until the next read, which puts AN16.valor
+                    ' Storing a blank CR20 only lasts until the next read, which puts valor
                     ' back in its place.
                     _CR20 = value
                 End Set
@@ -1081,7 +1086,7 @@ Partial Public Class AN16
 
             ''' <summary>
             ''' These three properties have no fallback. They read as Nothing until set, and a blank
-            ''' value is returned as stored, not replaced by AN16.valor.
+            ''' value is returned as stored, not replaced by valor.
             ''' </summary>
             Property Averbamentos() As String
             Property Num_Matricula() As String

@@ -283,6 +283,7 @@ Public Class ReportsDataTests
     <InlineData(GetType(AN12))>
     <InlineData(GetType(AN15))>
     <InlineData(GetType(AN15F))>
+    <InlineData(GetType(AN16))>
     <InlineData(GetType(AN27))>
     <InlineData(GetType(AN27CR))>
     <InlineData(GetType(AN27_2021))>
