@@ -95,7 +95,7 @@ Partial Public Class AN10
     Public Sub New(idrelatorio As String, anoLetivo As String, ano As String, escola As String, periodo As String, turma As String, legenda As String, tituloSecretario As String, secretario As String, dtNome As String, tituloDocente As String, nomeOrgaoGestao As String, orgaoGestao As String,
                    comSombreado As Boolean, escondeData As Boolean, escondeDiretor As Boolean, escondeDT As Boolean, escondeSecretario As Boolean, valorSeVazio As String, legendaAlineas As String, legendaObservacoes As String, titulo As String)
         InitializeComponent()
-        ' Stored in a Shared field, so it replaces the value for any other live AN10 instance.
+        ' The rows and the header row take it when they are given.
         valor = valorSeVazio
 
 
@@ -134,8 +134,8 @@ Partial Public Class AN10
     End Sub
 
     Public Sub SetCabecalhoDaTabela(item As Formula.Nota)
-        ' Reads the shared valor rather than a per-instance value, so it follows the last
-        ' constructor call.
+        ' Reads this report's valor.
+        item.valor = valor
         Utils.FillPropertiesValues(item, Me.Source.Notas, New Tuple(Of Type, Object)() {Tuple.Create(Of Type, Object)(GetType(String), valor)})
     End Sub
 
@@ -147,6 +147,7 @@ Partial Public Class AN10
         ' Appends to the existing rows. Nothing is cleared or de-duplicated, so repeated calls
         ' accumulate rows.
         Me.Source.Notas.AddRange(items)
+        Me.Source.Notas.ForEach(Sub(n) n.valor = valor)
     End Sub
 
     Public Sub AddSource(source As DataTable)

@@ -9,6 +9,11 @@ Namespace Relatorios.Alunos
             Public Class Nota
                 Inherits Disciplina
 
+                ''' <summary>
+                ''' The placeholder of the report the row is given to, which its blank columns read.
+                ''' </summary>
+                Friend valor As String
+
                 Private _CAP1 As String
                 Private _CPE1 As String
                 Private _CF1 As String
@@ -68,7 +73,7 @@ Namespace Relatorios.Alunos
 
                 Public Property CAP1 As String
                     Get
-                        If Me._CAP1.NullOrWhiteSpace Then Me._CAP1 = AN10.valor
+                        If Me._CAP1.NullOrWhiteSpace Then Me._CAP1 = valor
                         Return _CAP1
                     End Get
                     Set(value As String)
@@ -78,7 +83,7 @@ Namespace Relatorios.Alunos
 
                 Public Property CPE1 As String
                     Get
-                        If Me._CPE1.NullOrWhiteSpace Then Me._CPE1 = AN10.valor
+                        If Me._CPE1.NullOrWhiteSpace Then Me._CPE1 = valor
                         Return _CPE1
                     End Get
                     Set(value As String)
@@ -88,7 +93,7 @@ Namespace Relatorios.Alunos
 
                 Public Property CF1 As String
                     Get
-                        If Me._CF1.NullOrWhiteSpace Then Me._CF1 = AN10.valor
+                        If Me._CF1.NullOrWhiteSpace Then Me._CF1 = valor
                         Return _CF1
                     End Get
                     Set(value As String)
@@ -101,7 +106,7 @@ Namespace Relatorios.Alunos
 #Region "Sufixo 2"
                 Public Property CAP2 As String
                     Get
-                        If Me._CAP2.NullOrWhiteSpace Then Me._CAP2 = AN10.valor
+                        If Me._CAP2.NullOrWhiteSpace Then Me._CAP2 = valor
                         Return _CAP2
                     End Get
                     Set(value As String)
@@ -111,7 +116,7 @@ Namespace Relatorios.Alunos
 
                 Public Property CPE2 As String
                     Get
-                        If Me._CPE2.NullOrWhiteSpace Then Me._CPE2 = AN10.valor
+                        If Me._CPE2.NullOrWhiteSpace Then Me._CPE2 = valor
                         Return _CPE2
                     End Get
                     Set(value As String)
@@ -121,7 +126,7 @@ Namespace Relatorios.Alunos
 
                 Public Property CF2 As String
                     Get
-                        If Me._CF2.NullOrWhiteSpace Then Me._CF2 = AN10.valor
+                        If Me._CF2.NullOrWhiteSpace Then Me._CF2 = valor
                         Return _CF2
                     End Get
                     Set(value As String)
@@ -135,7 +140,7 @@ Namespace Relatorios.Alunos
 
                 Public Property CAP3 As String
                     Get
-                        If Me._CAP3.NullOrWhiteSpace Then Me._CAP3 = AN10.valor
+                        If Me._CAP3.NullOrWhiteSpace Then Me._CAP3 = valor
                         Return _CAP3
                     End Get
                     Set(value As String)
@@ -145,7 +150,7 @@ Namespace Relatorios.Alunos
 
                 Public Property CPE3 As String
                     Get
-                        If Me._CPE3.NullOrWhiteSpace Then Me._CPE3 = AN10.valor
+                        If Me._CPE3.NullOrWhiteSpace Then Me._CPE3 = valor
                         Return _CPE3
                     End Get
                     Set(value As String)
@@ -155,7 +160,7 @@ Namespace Relatorios.Alunos
 
                 Public Property CF3 As String
                     Get
-                        If Me._CF3.NullOrWhiteSpace Then Me._CF3 = AN10.valor
+                        If Me._CF3.NullOrWhiteSpace Then Me._CF3 = valor
                         Return _CF3
                     End Get
                     Set(value As String)
@@ -169,7 +174,7 @@ Namespace Relatorios.Alunos
 
                 Public Property CAP4 As String
                     Get
-                        If Me._CAP4.NullOrWhiteSpace Then Me._CAP4 = AN10.valor
+                        If Me._CAP4.NullOrWhiteSpace Then Me._CAP4 = valor
                         Return _CAP4
                     End Get
                     Set(value As String)
@@ -179,7 +184,7 @@ Namespace Relatorios.Alunos
 
                 Public Property CPE4 As String
                     Get
-                        If Me._CPE4.NullOrWhiteSpace Then Me._CPE4 = AN10.valor
+                        If Me._CPE4.NullOrWhiteSpace Then Me._CPE4 = valor
                         Return _CPE4
                     End Get
                     Set(value As String)
@@ -189,7 +194,7 @@ Namespace Relatorios.Alunos
 
                 Public Property CF4 As String
                     Get
-                        If Me._CF4.NullOrWhiteSpace Then Me._CF4 = AN10.valor
+                        If Me._CF4.NullOrWhiteSpace Then Me._CF4 = valor
                         Return _CF4
                     End Get
                     Set(value As String)
@@ -203,7 +208,7 @@ Namespace Relatorios.Alunos
 
                 Public Property CAP5 As String
                     Get
-                        If Me._CAP5.NullOrWhiteSpace Then Me._CAP5 = AN10.valor
+                        If Me._CAP5.NullOrWhiteSpace Then Me._CAP5 = valor
                         Return _CAP5
                     End Get
                     Set(value As String)
@@ -213,7 +218,7 @@ Namespace Relatorios.Alunos
 
                 Public Property CPE5 As String
                     Get
-                        If Me._CPE5.NullOrWhiteSpace Then Me._CPE5 = AN10.valor
+                        If Me._CPE5.NullOrWhiteSpace Then Me._CPE5 = valor
                         Return _CPE5
                     End Get
                     Set(value As String)
@@ -223,7 +228,7 @@ Namespace Relatorios.Alunos
 
                 Public Property CF5 As String
                     Get
-                        If Me._CF5.NullOrWhiteSpace Then Me._CF5 = AN10.valor
+                        If Me._CF5.NullOrWhiteSpace Then Me._CF5 = valor
                         Return _CF5
                     End Get
                     Set(value As String)
@@ -237,7 +242,7 @@ Namespace Relatorios.Alunos
 
                 Public Property CAP6 As String
                     Get
-                        If Me._CAP6.NullOrWhiteSpace Then Me._CAP6 = AN10.valor
+                        If Me._CAP6.NullOrWhiteSpace Then Me._CAP6 = valor
                         Return _CAP6
                     End Get
                     Set(value As String)
@@ -247,7 +252,7 @@ Namespace Relatorios.Alunos
 
                 Public Property CPE6 As String
                     Get
-                        If Me._CPE6.NullOrWhiteSpace Then Me._CPE6 = AN10.valor
+                        If Me._CPE6.NullOrWhiteSpace Then Me._CPE6 = valor
                         Return _CPE6
                     End Get
                     Set(value As String)
@@ -257,7 +262,7 @@ Namespace Relatorios.Alunos
 
                 Public Property CF6 As String
                     Get
-                        If Me._CF6.NullOrWhiteSpace Then Me._CF6 = AN10.valor
+                        If Me._CF6.NullOrWhiteSpace Then Me._CF6 = valor
                         Return _CF6
                     End Get
                     Set(value As String)
@@ -270,7 +275,7 @@ Namespace Relatorios.Alunos
 #Region "Sufixo 7"
                 Public Property CAP7 As String
                     Get
-                        If Me._CAP7.NullOrWhiteSpace Then Me._CAP7 = AN10.valor
+                        If Me._CAP7.NullOrWhiteSpace Then Me._CAP7 = valor
                         Return _CAP7
                     End Get
                     Set(value As String)
@@ -280,7 +285,7 @@ Namespace Relatorios.Alunos
 
                 Public Property CPE7 As String
                     Get
-                        If Me._CPE7.NullOrWhiteSpace Then Me._CPE7 = AN10.valor
+                        If Me._CPE7.NullOrWhiteSpace Then Me._CPE7 = valor
                         Return _CPE7
                     End Get
                     Set(value As String)
@@ -290,7 +295,7 @@ Namespace Relatorios.Alunos
 
                 Public Property CF7 As String
                     Get
-                        If Me._CF7.NullOrWhiteSpace Then Me._CF7 = AN10.valor
+                        If Me._CF7.NullOrWhiteSpace Then Me._CF7 = valor
                         Return _CF7
                     End Get
                     Set(value As String)
@@ -303,7 +308,7 @@ Namespace Relatorios.Alunos
 #Region "Sufixo 8"
                 Public Property CAP8 As String
                     Get
-                        If Me._CAP8.NullOrWhiteSpace Then Me._CAP8 = AN10.valor
+                        If Me._CAP8.NullOrWhiteSpace Then Me._CAP8 = valor
                         Return _CAP8
                     End Get
                     Set(value As String)
@@ -313,7 +318,7 @@ Namespace Relatorios.Alunos
 
                 Public Property CPE8 As String
                     Get
-                        If Me._CPE8.NullOrWhiteSpace Then Me._CPE8 = AN10.valor
+                        If Me._CPE8.NullOrWhiteSpace Then Me._CPE8 = valor
                         Return _CPE8
                     End Get
                     Set(value As String)
@@ -323,7 +328,7 @@ Namespace Relatorios.Alunos
 
                 Public Property CF8 As String
                     Get
-                        If Me._CF8.NullOrWhiteSpace Then Me._CF8 = AN10.valor
+                        If Me._CF8.NullOrWhiteSpace Then Me._CF8 = valor
                         Return _CF8
                     End Get
                     Set(value As String)
@@ -337,7 +342,7 @@ Namespace Relatorios.Alunos
 
                 Public Property CAP9 As String
                     Get
-                        If Me._CAP9.NullOrWhiteSpace Then Me._CAP9 = AN10.valor
+                        If Me._CAP9.NullOrWhiteSpace Then Me._CAP9 = valor
                         Return _CAP9
                     End Get
                     Set(value As String)
@@ -347,7 +352,7 @@ Namespace Relatorios.Alunos
 
                 Public Property CPE9 As String
                     Get
-                        If Me._CPE9.NullOrWhiteSpace Then Me._CPE9 = AN10.valor
+                        If Me._CPE9.NullOrWhiteSpace Then Me._CPE9 = valor
                         Return _CPE9
                     End Get
                     Set(value As String)
@@ -357,7 +362,7 @@ Namespace Relatorios.Alunos
 
                 Public Property CF9 As String
                     Get
-                        If Me._CF9.NullOrWhiteSpace Then Me._CF9 = AN10.valor
+                        If Me._CF9.NullOrWhiteSpace Then Me._CF9 = valor
                         Return _CF9
                     End Get
                     Set(value As String)
@@ -367,7 +372,7 @@ Namespace Relatorios.Alunos
 
                 Public Property CAP10 As String
                     Get
-                        If Me._CAP10.NullOrWhiteSpace Then Me._CAP10 = AN10.valor
+                        If Me._CAP10.NullOrWhiteSpace Then Me._CAP10 = valor
                         Return _CAP10
                     End Get
                     Set(value As String)
@@ -377,7 +382,7 @@ Namespace Relatorios.Alunos
 
                 Public Property CPE10 As String
                     Get
-                        If Me._CPE10.NullOrWhiteSpace Then Me._CPE10 = AN10.valor
+                        If Me._CPE10.NullOrWhiteSpace Then Me._CPE10 = valor
                         Return _CPE10
                     End Get
                     Set(value As String)
@@ -387,7 +392,7 @@ Namespace Relatorios.Alunos
 
                 Public Property CF10 As String
                     Get
-                        If Me._CF10.NullOrWhiteSpace Then Me._CF10 = AN10.valor
+                        If Me._CF10.NullOrWhiteSpace Then Me._CF10 = valor
                         Return _CF10
                     End Get
                     Set(value As String)
@@ -398,7 +403,7 @@ Namespace Relatorios.Alunos
 
                 Public Property CAP11 As String
                     Get
-                        If Me._CAP11.NullOrWhiteSpace Then Me._CAP11 = AN10.valor
+                        If Me._CAP11.NullOrWhiteSpace Then Me._CAP11 = valor
                         Return _CAP11
                     End Get
                     Set(value As String)
@@ -408,7 +413,7 @@ Namespace Relatorios.Alunos
 
                 Public Property CPE11 As String
                     Get
-                        If Me._CPE11.NullOrWhiteSpace Then Me._CPE11 = AN10.valor
+                        If Me._CPE11.NullOrWhiteSpace Then Me._CPE11 = valor
                         Return _CPE11
                     End Get
                     Set(value As String)
@@ -418,7 +423,7 @@ Namespace Relatorios.Alunos
 
                 Public Property CF11 As String
                     Get
-                        If Me._CF11.NullOrWhiteSpace Then Me._CF11 = AN10.valor
+                        If Me._CF11.NullOrWhiteSpace Then Me._CF11 = valor
                         Return _CF11
                     End Get
                     Set(value As String)
@@ -429,7 +434,7 @@ Namespace Relatorios.Alunos
 
                 Public Property CAP12 As String
                     Get
-                        If Me._CAP12.NullOrWhiteSpace Then Me._CAP12 = AN10.valor
+                        If Me._CAP12.NullOrWhiteSpace Then Me._CAP12 = valor
                         Return _CAP12
                     End Get
                     Set(value As String)
@@ -439,7 +444,7 @@ Namespace Relatorios.Alunos
 
                 Public Property CPE12 As String
                     Get
-                        If Me._CPE12.NullOrWhiteSpace Then Me._CPE12 = AN10.valor
+                        If Me._CPE12.NullOrWhiteSpace Then Me._CPE12 = valor
                         Return _CPE12
                     End Get
                     Set(value As String)
@@ -449,7 +454,7 @@ Namespace Relatorios.Alunos
 
                 Public Property CF12 As String
                     Get
-                        If Me._CF12.NullOrWhiteSpace Then Me._CF12 = AN10.valor
+                        If Me._CF12.NullOrWhiteSpace Then Me._CF12 = valor
                         Return _CF12
                     End Get
                     Set(value As String)
@@ -460,7 +465,7 @@ Namespace Relatorios.Alunos
 
                 Public Property CAP13 As String
                     Get
-                        If Me._CAP13.NullOrWhiteSpace Then Me._CAP13 = AN10.valor
+                        If Me._CAP13.NullOrWhiteSpace Then Me._CAP13 = valor
                         Return _CAP13
                     End Get
                     Set(value As String)
@@ -470,7 +475,7 @@ Namespace Relatorios.Alunos
 
                 Public Property CPE13 As String
                     Get
-                        If Me._CPE13.NullOrWhiteSpace Then Me._CPE13 = AN10.valor
+                        If Me._CPE13.NullOrWhiteSpace Then Me._CPE13 = valor
                         Return _CPE13
                     End Get
                     Set(value As String)
@@ -480,7 +485,7 @@ Namespace Relatorios.Alunos
 
                 Public Property CF13 As String
                     Get
-                        If Me._CF13.NullOrWhiteSpace Then Me._CF13 = AN10.valor
+                        If Me._CF13.NullOrWhiteSpace Then Me._CF13 = valor
                         Return _CF13
                     End Get
                     Set(value As String)
@@ -490,7 +495,7 @@ Namespace Relatorios.Alunos
 
                 Public Property CAP14 As String
                     Get
-                        If Me._CAP14.NullOrWhiteSpace Then Me._CAP14 = AN10.valor
+                        If Me._CAP14.NullOrWhiteSpace Then Me._CAP14 = valor
                         Return _CAP14
                     End Get
                     Set(value As String)
@@ -500,7 +505,7 @@ Namespace Relatorios.Alunos
 
                 Public Property CPE14 As String
                     Get
-                        If Me._CPE14.NullOrWhiteSpace Then Me._CPE14 = AN10.valor
+                        If Me._CPE14.NullOrWhiteSpace Then Me._CPE14 = valor
                         Return _CPE14
                     End Get
                     Set(value As String)
@@ -510,7 +515,7 @@ Namespace Relatorios.Alunos
 
                 Public Property CF14 As String
                     Get
-                        If Me._CF14.NullOrWhiteSpace Then Me._CF14 = AN10.valor
+                        If Me._CF14.NullOrWhiteSpace Then Me._CF14 = valor
                         Return _CF14
                     End Get
                     Set(value As String)
@@ -521,7 +526,7 @@ Namespace Relatorios.Alunos
 
                 Public Property CAP15 As String
                     Get
-                        If Me._CAP15.NullOrWhiteSpace Then Me._CAP15 = AN10.valor
+                        If Me._CAP15.NullOrWhiteSpace Then Me._CAP15 = valor
                         Return _CAP15
                     End Get
                     Set(value As String)
@@ -531,7 +536,7 @@ Namespace Relatorios.Alunos
 
                 Public Property CPE15 As String
                     Get
-                        If Me._CPE15.NullOrWhiteSpace Then Me._CPE15 = AN10.valor
+                        If Me._CPE15.NullOrWhiteSpace Then Me._CPE15 = valor
                         Return _CPE15
                     End Get
                     Set(value As String)
@@ -541,7 +546,7 @@ Namespace Relatorios.Alunos
 
                 Public Property CF15 As String
                     Get
-                        If Me._CF15.NullOrWhiteSpace Then Me._CF15 = AN10.valor
+                        If Me._CF15.NullOrWhiteSpace Then Me._CF15 = valor
                         Return _CF15
                     End Get
                     Set(value As String)
@@ -552,7 +557,7 @@ Namespace Relatorios.Alunos
 
                 Public Property CAP16 As String
                     Get
-                        If Me._CAP16.NullOrWhiteSpace Then Me._CAP16 = AN10.valor
+                        If Me._CAP16.NullOrWhiteSpace Then Me._CAP16 = valor
                         Return _CAP16
                     End Get
                     Set(value As String)
@@ -562,7 +567,7 @@ Namespace Relatorios.Alunos
 
                 Public Property CPE16 As String
                     Get
-                        If Me._CPE16.NullOrWhiteSpace Then Me._CPE16 = AN10.valor
+                        If Me._CPE16.NullOrWhiteSpace Then Me._CPE16 = valor
                         Return _CPE16
                     End Get
                     Set(value As String)
@@ -572,7 +577,7 @@ Namespace Relatorios.Alunos
 
                 Public Property CF16 As String
                     Get
-                        If Me._CF16.NullOrWhiteSpace Then Me._CF16 = AN10.valor
+                        If Me._CF16.NullOrWhiteSpace Then Me._CF16 = valor
                         Return _CF16
                     End Get
                     Set(value As String)

@@ -9,12 +9,10 @@ Namespace Relatorios.Alunos
 Partial Public Class AN10
     Inherits Telerik.Reporting.Report
     ''' <summary>
-    ''' Shared, so there is a single valor for the whole process, not one per AN10. A value written
-    ''' for one report is seen by every other AN10, including reports rendering at the same time on
-    ''' other threads. Friend lets any code in the assembly read or write it without an instance. It
-    ''' holds Nothing until assigned, so readers must allow for Nothing.
+    ''' This report's placeholder, which its rows and header row are given. It holds Nothing until
+    ''' assigned, so readers must allow for Nothing.
     ''' </summary>
-    Friend Shared valor As String
+    Friend valor As String
     ''' <summary>
     ''' Private and per instance, so each AN10 keeps its own Source, and it holds Nothing until
     ''' assigned. Unlike the controls above it is not WithEvents, so no Handles clause can bind to

@@ -277,6 +277,7 @@ Public Class ReportsDataTests
     ' A pauta's blank cells print the placeholder (valorSeVazio) it was built with, also when another
     ' is built with its own before it prints.
     <Theory>
+    <InlineData(GetType(AN10))>
     <InlineData(GetType(AN11))>
     <InlineData(GetType(AN11_2021))>
     <InlineData(GetType(AN11_2025))>
