@@ -103,6 +103,7 @@ Partial Public Class EA031_PautaFrequencia_cAlinea
     Public Sub SetCabecalhoDaTabela(ByVal item As Formula.Nota)
         ' String properties are filled with valor, while the Niveis call passes no substitute
         ' value.
+        item.valor = valor
         Utils.FillPropertiesValues(item, Source.Notas, _
                              Tuple.Create(Of Type, Object)(GetType(String), valor))
         Utils.FillPropertiesValues(item, Source.Niveis, Nothing)
@@ -116,10 +117,12 @@ Partial Public Class EA031_PautaFrequencia_cAlinea
 
     Public Sub AddRow(ByVal item As Formula.Nota)
         Me.Source.Notas.Add(item)
+        item.valor = valor
     End Sub
 
     Public Sub AddRows(ByVal items As IEnumerable(Of Formula.Nota))
         Me.Source.Notas.AddRange(items)
+        Me.Source.Notas.ForEach(Sub(n) n.valor = valor)
     End Sub
 
     ''' <summary>
@@ -133,10 +136,12 @@ Partial Public Class EA031_PautaFrequencia_cAlinea
 
     Public Sub AddSubRow(ByVal item As Formula.Percentagem)
         Me.Source.Percentagens.Add(item)
+        item.valor = valor
     End Sub
 
     Public Sub AddSubRows(ByVal items As IEnumerable(Of Formula.Percentagem))
         Me.Source.Percentagens.AddRange(items)
+        Me.Source.Percentagens.ForEach(Sub(p) p.valor = valor)
     End Sub
 
     Public Sub AddSubSource(ByVal source As DataTable)

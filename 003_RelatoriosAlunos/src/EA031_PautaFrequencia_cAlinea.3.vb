@@ -102,6 +102,11 @@ Partial Public Class EA031_PautaFrequencia_cAlinea
             Inherits Disciplina
 
             ''' <summary>
+            ''' The placeholder of the report the row is given to, which its blank columns read.
+            ''' </summary>
+            Friend valor As String
+
+            ''' <summary>
             ''' Nota inherits Disciplina, so every row object carries its own copy of the twelve
             ''' header texts next to its values. Headers set on one row are not shared with any
             ''' other row.
@@ -210,7 +215,7 @@ Partial Public Class EA031_PautaFrequencia_cAlinea
                         ' the field holds whatever valor was at that moment, so a later change to
                         ' valor does not reach rows already read, and this field no longer counts
                         ' as blank.
-                        Me._FT1 = EA031_PautaFrequencia_cAlinea.valor
+                        Me._FT1 = valor
                     End If
                     Return Me._FT1
                 End Get
@@ -223,7 +228,7 @@ Partial Public Class EA031_PautaFrequencia_cAlinea
             Public Property FI1 As String
                 Get
                     If Me._FI1.NullOrWhiteSpace Then
-                        Me._FI1 = EA031_PautaFrequencia_cAlinea.valor
+                        Me._FI1 = valor
                     End If
                     Return Me._FI1
                 End Get
@@ -234,7 +239,7 @@ Partial Public Class EA031_PautaFrequencia_cAlinea
             Public Property NV1 As String
                 Get
                     If Me._NV1.NullOrWhiteSpace Then
-                        Me._NV1 = EA031_PautaFrequencia_cAlinea.valor
+                        Me._NV1 = valor
                     End If
                     Return Me._NV1
                 End Get
@@ -246,7 +251,7 @@ Partial Public Class EA031_PautaFrequencia_cAlinea
             Public Property FT2 As String
                 Get
                     If Me._FT2.NullOrWhiteSpace Then
-                        Me._FT2 = EA031_PautaFrequencia_cAlinea.valor
+                        Me._FT2 = valor
                     End If
                     Return Me._FT2
                 End Get
@@ -257,7 +262,7 @@ Partial Public Class EA031_PautaFrequencia_cAlinea
             Public Property FI2 As String
                 Get
                     If Me._FI2.NullOrWhiteSpace Then
-                        Me._FI2 = EA031_PautaFrequencia_cAlinea.valor
+                        Me._FI2 = valor
                     End If
                     Return Me._FI2
                 End Get
@@ -268,7 +273,7 @@ Partial Public Class EA031_PautaFrequencia_cAlinea
             Public Property NV2 As String
                 Get
                     If Me._NV2.NullOrWhiteSpace Then
-                        Me._NV2 = EA031_PautaFrequencia_cAlinea.valor
+                        Me._NV2 = valor
                     End If
                     Return Me._NV2
                 End Get
@@ -280,7 +285,7 @@ Partial Public Class EA031_PautaFrequencia_cAlinea
             Public Property FT3 As String
                 Get
                     If Me._FT3.NullOrWhiteSpace Then
-                        Me._FT3 = EA031_PautaFrequencia_cAlinea.valor
+                        Me._FT3 = valor
                     End If
                     Return Me._FT3
                 End Get
@@ -291,7 +296,7 @@ Partial Public Class EA031_PautaFrequencia_cAlinea
             Public Property FI3 As String
                 Get
                     If Me._FI3.NullOrWhiteSpace Then
-                        Me._FI3 = EA031_PautaFrequencia_cAlinea.valor
+                        Me._FI3 = valor
                     End If
                     Return Me._FI3
                 End Get
@@ -302,7 +307,7 @@ Partial Public Class EA031_PautaFrequencia_cAlinea
             Public Property NV3 As String
                 Get
                     If Me._NV3.NullOrWhiteSpace Then
-                        Me._NV3 = EA031_PautaFrequencia_cAlinea.valor
+                        Me._NV3 = valor
                     End If
                     Return Me._NV3
                 End Get
@@ -314,7 +319,7 @@ Partial Public Class EA031_PautaFrequencia_cAlinea
             Public Property FT4 As String
                 Get
                     If Me._FT4.NullOrWhiteSpace Then
-                        Me._FT4 = EA031_PautaFrequencia_cAlinea.valor
+                        Me._FT4 = valor
                     End If
                     Return Me._FT4
                 End Get
@@ -325,7 +330,7 @@ Partial Public Class EA031_PautaFrequencia_cAlinea
             Public Property FI4 As String
                 Get
                     If Me._FI4.NullOrWhiteSpace Then
-                        Me._FI4 = EA031_PautaFrequencia_cAlinea.valor
+                        Me._FI4 = valor
                     End If
                     Return Me._FI4
                 End Get
@@ -336,7 +341,7 @@ Partial Public Class EA031_PautaFrequencia_cAlinea
             Public Property NV4 As String
                 Get
                     If Me._NV4.NullOrWhiteSpace Then
-                        Me._NV4 = EA031_PautaFrequencia_cAlinea.valor
+                        Me._NV4 = valor
                     End If
                     Return Me._NV4
                 End Get
@@ -348,7 +353,7 @@ Partial Public Class EA031_PautaFrequencia_cAlinea
             Public Property FT5 As String
                 Get
                     If Me._FT5.NullOrWhiteSpace Then
-                        Me._FT5 = EA031_PautaFrequencia_cAlinea.valor
+                        Me._FT5 = valor
                     End If
                     Return Me._FT5
                 End Get
@@ -359,7 +364,7 @@ Partial Public Class EA031_PautaFrequencia_cAlinea
             Public Property FI5 As String
                 Get
                     If Me._FI5.NullOrWhiteSpace Then
-                        Me._FI5 = EA031_PautaFrequencia_cAlinea.valor
+                        Me._FI5 = valor
                     End If
                     Return Me._FI5
                 End Get
@@ -370,7 +375,7 @@ Partial Public Class EA031_PautaFrequencia_cAlinea
             Public Property NV5 As String
                 Get
                     If Me._NV5.NullOrWhiteSpace Then
-                        Me._NV5 = EA031_PautaFrequencia_cAlinea.valor
+                        Me._NV5 = valor
                     End If
                     Return Me._NV5
                 End Get
@@ -382,7 +387,7 @@ Partial Public Class EA031_PautaFrequencia_cAlinea
             Public Property FT6 As String
                 Get
                     If Me._FT6.NullOrWhiteSpace Then
-                        Me._FT6 = EA031_PautaFrequencia_cAlinea.valor
+                        Me._FT6 = valor
                     End If
                     Return Me._FT6
                 End Get
@@ -393,7 +398,7 @@ Partial Public Class EA031_PautaFrequencia_cAlinea
             Public Property FI6 As String
                 Get
                     If Me._FI6.NullOrWhiteSpace Then
-                        Me._FI6 = EA031_PautaFrequencia_cAlinea.valor
+                        Me._FI6 = valor
                     End If
                     Return Me._FI6
                 End Get
@@ -404,7 +409,7 @@ Partial Public Class EA031_PautaFrequencia_cAlinea
             Public Property NV6 As String
                 Get
                     If Me._NV6.NullOrWhiteSpace Then
-                        Me._NV6 = EA031_PautaFrequencia_cAlinea.valor
+                        Me._NV6 = valor
                     End If
                     Return Me._NV6
                 End Get
@@ -416,7 +421,7 @@ Partial Public Class EA031_PautaFrequencia_cAlinea
             Public Property FT7 As String
                 Get
                     If Me._FT7.NullOrWhiteSpace Then
-                        Me._FT7 = EA031_PautaFrequencia_cAlinea.valor
+                        Me._FT7 = valor
                     End If
                     Return Me._FT7
                 End Get
@@ -427,7 +432,7 @@ Partial Public Class EA031_PautaFrequencia_cAlinea
             Public Property FI7 As String
                 Get
                     If Me._FI7.NullOrWhiteSpace Then
-                        Me._FI7 = EA031_PautaFrequencia_cAlinea.valor
+                        Me._FI7 = valor
                     End If
                     Return Me._FI7
                 End Get
@@ -438,7 +443,7 @@ Partial Public Class EA031_PautaFrequencia_cAlinea
             Public Property NV7 As String
                 Get
                     If Me._NV7.NullOrWhiteSpace Then
-                        Me._NV7 = EA031_PautaFrequencia_cAlinea.valor
+                        Me._NV7 = valor
                     End If
                     Return Me._NV7
                 End Get
@@ -450,7 +455,7 @@ Partial Public Class EA031_PautaFrequencia_cAlinea
             Public Property FT8 As String
                 Get
                     If Me._FT8.NullOrWhiteSpace Then
-                        Me._FT8 = EA031_PautaFrequencia_cAlinea.valor
+                        Me._FT8 = valor
                     End If
                     Return Me._FT8
                 End Get
@@ -461,7 +466,7 @@ Partial Public Class EA031_PautaFrequencia_cAlinea
             Public Property FI8 As String
                 Get
                     If Me._FI8.NullOrWhiteSpace Then
-                        Me._FI8 = EA031_PautaFrequencia_cAlinea.valor
+                        Me._FI8 = valor
                     End If
                     Return Me._FI8
                 End Get
@@ -472,7 +477,7 @@ Partial Public Class EA031_PautaFrequencia_cAlinea
             Public Property NV8 As String
                 Get
                     If Me._NV8.NullOrWhiteSpace Then
-                        Me._NV8 = EA031_PautaFrequencia_cAlinea.valor
+                        Me._NV8 = valor
                     End If
                     Return Me._NV8
                 End Get
@@ -484,7 +489,7 @@ Partial Public Class EA031_PautaFrequencia_cAlinea
             Public Property FT9 As String
                 Get
                     If Me._FT9.NullOrWhiteSpace Then
-                        Me._FT9 = EA031_PautaFrequencia_cAlinea.valor
+                        Me._FT9 = valor
                     End If
                     Return Me._FT9
                 End Get
@@ -495,7 +500,7 @@ Partial Public Class EA031_PautaFrequencia_cAlinea
             Public Property FI9 As String
                 Get
                     If Me._FI9.NullOrWhiteSpace Then
-                        Me._FI9 = EA031_PautaFrequencia_cAlinea.valor
+                        Me._FI9 = valor
                     End If
                     Return Me._FI9
                 End Get
@@ -506,7 +511,7 @@ Partial Public Class EA031_PautaFrequencia_cAlinea
             Public Property NV9 As String
                 Get
                     If Me._NV9.NullOrWhiteSpace Then
-                        Me._NV9 = EA031_PautaFrequencia_cAlinea.valor
+                        Me._NV9 = valor
                     End If
                     Return Me._NV9
                 End Get
@@ -518,7 +523,7 @@ Partial Public Class EA031_PautaFrequencia_cAlinea
             Public Property FT10 As String
                 Get
                     If Me._FT10.NullOrWhiteSpace Then
-                        Me._FT10 = EA031_PautaFrequencia_cAlinea.valor
+                        Me._FT10 = valor
                     End If
                     Return Me._FT10
                 End Get
@@ -529,7 +534,7 @@ Partial Public Class EA031_PautaFrequencia_cAlinea
             Public Property FI10 As String
                 Get
                     If Me._FI10.NullOrWhiteSpace Then
-                        Me._FI10 = EA031_PautaFrequencia_cAlinea.valor
+                        Me._FI10 = valor
                     End If
                     Return Me._FI10
                 End Get
@@ -540,7 +545,7 @@ Partial Public Class EA031_PautaFrequencia_cAlinea
             Public Property NV10 As String
                 Get
                     If Me._NV10.NullOrWhiteSpace Then
-                        Me._NV10 = EA031_PautaFrequencia_cAlinea.valor
+                        Me._NV10 = valor
                     End If
                     Return Me._NV10
                 End Get
@@ -552,7 +557,7 @@ Partial Public Class EA031_PautaFrequencia_cAlinea
             Public Property FT11 As String
                 Get
                     If Me._FT11.NullOrWhiteSpace Then
-                        Me._FT11 = EA031_PautaFrequencia_cAlinea.valor
+                        Me._FT11 = valor
                     End If
                     Return Me._FT11
                 End Get
@@ -563,7 +568,7 @@ Partial Public Class EA031_PautaFrequencia_cAlinea
             Public Property FI11 As String
                 Get
                     If Me._FI11.NullOrWhiteSpace Then
-                        Me._FI11 = EA031_PautaFrequencia_cAlinea.valor
+                        Me._FI11 = valor
                     End If
                     Return Me._FI11
                 End Get
@@ -574,7 +579,7 @@ Partial Public Class EA031_PautaFrequencia_cAlinea
             Public Property NV11 As String
                 Get
                     If Me._NV11.NullOrWhiteSpace Then
-                        Me._NV11 = EA031_PautaFrequencia_cAlinea.valor
+                        Me._NV11 = valor
                     End If
                     Return Me._NV11
                 End Get
@@ -586,7 +591,7 @@ Partial Public Class EA031_PautaFrequencia_cAlinea
             Public Property FT12 As String
                 Get
                     If Me._FT12.NullOrWhiteSpace Then
-                        Me._FT12 = EA031_PautaFrequencia_cAlinea.valor
+                        Me._FT12 = valor
                     End If
                     Return Me._FT12
                 End Get
@@ -597,7 +602,7 @@ Partial Public Class EA031_PautaFrequencia_cAlinea
             Public Property FI12 As String
                 Get
                     If Me._FI12.NullOrWhiteSpace Then
-                        Me._FI12 = EA031_PautaFrequencia_cAlinea.valor
+                        Me._FI12 = valor
                     End If
                     Return Me._FI12
                 End Get
@@ -608,7 +613,7 @@ Partial Public Class EA031_PautaFrequencia_cAlinea
             Public Property NV12 As String
                 Get
                     If Me._NV12.NullOrWhiteSpace Then
-                        Me._NV12 = EA031_PautaFrequencia_cAlinea.valor
+                        Me._NV12 = valor
                     End If
                     Return Me._NV12
                 End Get
@@ -623,7 +628,7 @@ Partial Public Class EA031_PautaFrequencia_cAlinea
             Public Property FJ1 As String
                 Get
                     If Me._FJ1.NullOrWhiteSpace Then
-                        Me._FJ1 = EA031_PautaFrequencia_cAlinea.valor
+                        Me._FJ1 = valor
                     End If
                     Return Me._FJ1
                 End Get
@@ -634,7 +639,7 @@ Partial Public Class EA031_PautaFrequencia_cAlinea
             Public Property CF1 As String
                 Get
                     If Me._CF1.NullOrWhiteSpace Then
-                        Me._CF1 = EA031_PautaFrequencia_cAlinea.valor
+                        Me._CF1 = valor
                     End If
                     Return Me._CF1
                 End Get
@@ -645,7 +650,7 @@ Partial Public Class EA031_PautaFrequencia_cAlinea
             Public Property FJ2 As String
                 Get
                     If Me._FJ2.NullOrWhiteSpace Then
-                        Me._FJ2 = EA031_PautaFrequencia_cAlinea.valor
+                        Me._FJ2 = valor
                     End If
                     Return Me._FJ2
                 End Get

@@ -13,7 +13,7 @@ Partial Class EA031_PautaFrequencia_cAlinea
             Private _CD05 As String
             Public Property CD05() As String
                 Get
-                    If _CD05.NullOrWhiteSpace Then _CD05 = EA031.valor
+                    If _CD05.NullOrWhiteSpace Then _CD05 = valor
                     Return _CD05
                 End Get
                 Set(ByVal value As String)
@@ -24,7 +24,7 @@ Partial Class EA031_PautaFrequencia_cAlinea
             Private _CD06 As String
             Public Property CD06() As String
                 Get
-                    If _CD06.NullOrWhiteSpace Then _CD06 = EA031.valor
+                    If _CD06.NullOrWhiteSpace Then _CD06 = valor
                     Return _CD06
                 End Get
                 Set(ByVal value As String)
@@ -35,7 +35,7 @@ Partial Class EA031_PautaFrequencia_cAlinea
             Private _CD07 As String
             Public Property CD07() As String
                 Get
-                    If _CD07.NullOrWhiteSpace Then _CD07 = EA031.valor
+                    If _CD07.NullOrWhiteSpace Then _CD07 = valor
                     Return _CD07
                 End Get
                 Set(ByVal value As String)
@@ -46,7 +46,7 @@ Partial Class EA031_PautaFrequencia_cAlinea
             Private _CD08 As String
             Public Property CD08() As String
                 Get
-                    If _CD08.NullOrWhiteSpace Then _CD08 = EA031.valor
+                    If _CD08.NullOrWhiteSpace Then _CD08 = valor
                     Return _CD08
                 End Get
                 Set(ByVal value As String)
@@ -57,7 +57,7 @@ Partial Class EA031_PautaFrequencia_cAlinea
             Private _CD09 As String
             Public Property CD09() As String
                 Get
-                    If _CD09.NullOrWhiteSpace Then _CD09 = EA031.valor
+                    If _CD09.NullOrWhiteSpace Then _CD09 = valor
                     Return _CD09
                 End Get
                 Set(ByVal value As String)
@@ -68,7 +68,7 @@ Partial Class EA031_PautaFrequencia_cAlinea
             Private _CD10 As String
             Public Property CD10() As String
                 Get
-                    If _CD10.NullOrWhiteSpace Then _CD10 = EA031.valor
+                    If _CD10.NullOrWhiteSpace Then _CD10 = valor
                     Return _CD10
                 End Get
                 Set(ByVal value As String)
@@ -79,7 +79,7 @@ Partial Class EA031_PautaFrequencia_cAlinea
             Private _CD11 As String
             Public Property CD11() As String
                 Get
-                    If _CD11.NullOrWhiteSpace Then _CD11 = EA031.valor
+                    If _CD11.NullOrWhiteSpace Then _CD11 = valor
                     Return _CD11
                 End Get
                 Set(ByVal value As String)
@@ -90,7 +90,7 @@ Partial Class EA031_PautaFrequencia_cAlinea
             Private _CD12 As String
             Public Property CD12() As String
                 Get
-                    If _CD12.NullOrWhiteSpace Then _CD12 = EA031.valor
+                    If _CD12.NullOrWhiteSpace Then _CD12 = valor
                     Return _CD12
                 End Get
                 Set(ByVal value As String)
@@ -101,7 +101,7 @@ Partial Class EA031_PautaFrequencia_cAlinea
             Private _GR01 As String
             Public Property GR01() As String
                 Get
-                    If _GR01.NullOrWhiteSpace Then _GR01 = EA031.valor
+                    If _GR01.NullOrWhiteSpace Then _GR01 = valor
                     Return _GR01
                 End Get
                 Set(ByVal value As String)
@@ -112,7 +112,7 @@ Partial Class EA031_PautaFrequencia_cAlinea
             Private _GR02 As String
             Public Property GR02() As String
                 Get
-                    If _GR02.NullOrWhiteSpace Then _GR02 = EA031.valor
+                    If _GR02.NullOrWhiteSpace Then _GR02 = valor
                     Return _GR02
                 End Get
                 Set(ByVal value As String)
@@ -123,7 +123,7 @@ Partial Class EA031_PautaFrequencia_cAlinea
             Private _GR03 As String
             Public Property GR03() As String
                 Get
-                    If _GR03.NullOrWhiteSpace Then _GR03 = EA031.valor
+                    If _GR03.NullOrWhiteSpace Then _GR03 = valor
                     Return _GR03
                 End Get
                 Set(ByVal value As String)
@@ -134,7 +134,7 @@ Partial Class EA031_PautaFrequencia_cAlinea
             Private _GR04 As String
             Public Property GR04() As String
                 Get
-                    If _GR04.NullOrWhiteSpace Then _GR04 = EA031.valor
+                    If _GR04.NullOrWhiteSpace Then _GR04 = valor
                     Return _GR04
                 End Get
                 Set(ByVal value As String)
@@ -145,7 +145,7 @@ Partial Class EA031_PautaFrequencia_cAlinea
             Private _GR05 As String
             Public Property GR05() As String
                 Get
-                    If _GR05.NullOrWhiteSpace Then _GR05 = EA031.valor
+                    If _GR05.NullOrWhiteSpace Then _GR05 = valor
                     Return _GR05
                 End Get
                 Set(ByVal value As String)
@@ -156,7 +156,7 @@ Partial Class EA031_PautaFrequencia_cAlinea
             Private _GR06 As String
             Public Property GR06() As String
                 Get
-                    If _GR06.NullOrWhiteSpace Then _GR06 = EA031.valor
+                    If _GR06.NullOrWhiteSpace Then _GR06 = valor
                     Return _GR06
                 End Get
                 Set(ByVal value As String)
@@ -167,7 +167,7 @@ Partial Class EA031_PautaFrequencia_cAlinea
             Private _GR07 As String
             Public Property GR07() As String
                 Get
-                    If _GR07.NullOrWhiteSpace Then _GR07 = EA031.valor
+                    If _GR07.NullOrWhiteSpace Then _GR07 = valor
                     Return _GR07
                 End Get
                 Set(ByVal value As String)
@@ -178,7 +178,7 @@ Partial Class EA031_PautaFrequencia_cAlinea
             Private _GR08 As String
             Public Property GR08() As String
                 Get
-                    If _GR08.NullOrWhiteSpace Then _GR08 = EA031.valor
+                    If _GR08.NullOrWhiteSpace Then _GR08 = valor
                     Return _GR08
                 End Get
                 Set(ByVal value As String)
@@ -189,7 +189,7 @@ Partial Class EA031_PautaFrequencia_cAlinea
             Private _GR09 As String
             Public Property GR09() As String
                 Get
-                    If _GR09.NullOrWhiteSpace Then _GR09 = EA031.valor
+                    If _GR09.NullOrWhiteSpace Then _GR09 = valor
                     Return _GR09
                 End Get
                 Set(ByVal value As String)
@@ -200,7 +200,7 @@ Partial Class EA031_PautaFrequencia_cAlinea
             Private _GR10 As String
             Public Property GR10() As String
                 Get
-                    If _GR10.NullOrWhiteSpace Then _GR10 = EA031.valor
+                    If _GR10.NullOrWhiteSpace Then _GR10 = valor
                     Return _GR10
                 End Get
                 Set(ByVal value As String)
@@ -211,7 +211,7 @@ Partial Class EA031_PautaFrequencia_cAlinea
             Private _GR11 As String
             Public Property GR11() As String
                 Get
-                    If _GR11.NullOrWhiteSpace Then _GR11 = EA031.valor
+                    If _GR11.NullOrWhiteSpace Then _GR11 = valor
                     Return _GR11
                 End Get
                 Set(ByVal value As String)
@@ -222,7 +222,7 @@ Partial Class EA031_PautaFrequencia_cAlinea
             Private _GR12 As String
             Public Property GR12() As String
                 Get
-                    If _GR12.NullOrWhiteSpace Then _GR12 = EA031.valor
+                    If _GR12.NullOrWhiteSpace Then _GR12 = valor
                     Return _GR12
                 End Get
                 Set(ByVal value As String)

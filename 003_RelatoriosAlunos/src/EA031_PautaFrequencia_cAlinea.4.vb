@@ -24,11 +24,11 @@ Partial Public Class EA031_PautaFrequencia_cAlinea
             Public Property CF2() As String
                 Get
                     ' Reading the property has a side effect: if the field is blank, the getter
-                    ' copies the current EA031_PautaFrequencia_cAlinea.valor into the field before
+                    ' copies the current valor into the field before
                     ' returning it. The first blank read fixes the value. If valor changes later,
                     ' this row still returns the value copied at that first read. The same holds
                     ' for every FJ, CF and AL property below.
-                    If Me._CF2.NullOrWhiteSpace Then Me._CF2 = EA031_PautaFrequencia_cAlinea.valor
+                    If Me._CF2.NullOrWhiteSpace Then Me._CF2 = valor
                     Return Me._CF2
                 End Get
                 Set(ByVal value As String)
@@ -46,7 +46,7 @@ Partial Public Class EA031_PautaFrequencia_cAlinea
             ''' </summary>
             Public Property FJ3() As String
                 Get
-                    If Me._FJ3.NullOrWhiteSpace Then Me._FJ3 = EA031_PautaFrequencia_cAlinea.valor
+                    If Me._FJ3.NullOrWhiteSpace Then Me._FJ3 = valor
                     Return Me._FJ3
                 End Get
                 Set(ByVal value As String)
@@ -56,7 +56,7 @@ Partial Public Class EA031_PautaFrequencia_cAlinea
 
             Public Property CF3() As String
                 Get
-                    If Me._CF3.NullOrWhiteSpace Then Me._CF3 = EA031_PautaFrequencia_cAlinea.valor
+                    If Me._CF3.NullOrWhiteSpace Then Me._CF3 = valor
                     Return Me._CF3
                 End Get
                 Set(ByVal value As String)
@@ -66,7 +66,7 @@ Partial Public Class EA031_PautaFrequencia_cAlinea
 
             Public Property FJ4() As String
                 Get
-                    If Me._FJ4.NullOrWhiteSpace Then Me._FJ4 = EA031_PautaFrequencia_cAlinea.valor
+                    If Me._FJ4.NullOrWhiteSpace Then Me._FJ4 = valor
                     Return Me._FJ4
                 End Get
                 Set(ByVal value As String)
@@ -76,7 +76,7 @@ Partial Public Class EA031_PautaFrequencia_cAlinea
 
             Public Property CF4() As String
                 Get
-                    If Me._CF4.NullOrWhiteSpace Then Me._CF4 = EA031_PautaFrequencia_cAlinea.valor
+                    If Me._CF4.NullOrWhiteSpace Then Me._CF4 = valor
                     Return Me._CF4
                 End Get
                 Set(ByVal value As String)
@@ -86,7 +86,7 @@ Partial Public Class EA031_PautaFrequencia_cAlinea
 
             Public Property FJ5() As String
                 Get
-                    If Me._FJ5.NullOrWhiteSpace Then Me._FJ5 = EA031_PautaFrequencia_cAlinea.valor
+                    If Me._FJ5.NullOrWhiteSpace Then Me._FJ5 = valor
                     Return Me._FJ5
                 End Get
                 Set(ByVal value As String)
@@ -96,7 +96,7 @@ Partial Public Class EA031_PautaFrequencia_cAlinea
 
             Public Property CF5() As String
                 Get
-                    If Me._CF5.NullOrWhiteSpace Then Me._CF5 = EA031_PautaFrequencia_cAlinea.valor
+                    If Me._CF5.NullOrWhiteSpace Then Me._CF5 = valor
                     Return Me._CF5
                 End Get
                 Set(ByVal value As String)
@@ -106,7 +106,7 @@ Partial Public Class EA031_PautaFrequencia_cAlinea
 
             Public Property FJ6() As String
                 Get
-                    If Me._FJ6.NullOrWhiteSpace Then Me._FJ6 = EA031_PautaFrequencia_cAlinea.valor
+                    If Me._FJ6.NullOrWhiteSpace Then Me._FJ6 = valor
                     Return Me._FJ6
                 End Get
                 Set(ByVal value As String)
@@ -116,7 +116,7 @@ Partial Public Class EA031_PautaFrequencia_cAlinea
 
             Public Property CF6() As String
                 Get
-                    If Me._CF6.NullOrWhiteSpace Then Me._CF6 = EA031_PautaFrequencia_cAlinea.valor
+                    If Me._CF6.NullOrWhiteSpace Then Me._CF6 = valor
                     Return Me._CF6
                 End Get
                 Set(ByVal value As String)
@@ -126,7 +126,7 @@ Partial Public Class EA031_PautaFrequencia_cAlinea
 
             Public Property FJ7() As String
                 Get
-                    If Me._FJ7.NullOrWhiteSpace Then Me._FJ7 = EA031_PautaFrequencia_cAlinea.valor
+                    If Me._FJ7.NullOrWhiteSpace Then Me._FJ7 = valor
                     Return Me._FJ7
                 End Get
                 Set(ByVal value As String)
@@ -136,7 +136,7 @@ Partial Public Class EA031_PautaFrequencia_cAlinea
 
             Public Property CF7() As String
                 Get
-                    If Me._CF7.NullOrWhiteSpace Then Me._CF7 = EA031_PautaFrequencia_cAlinea.valor
+                    If Me._CF7.NullOrWhiteSpace Then Me._CF7 = valor
                     Return Me._CF7
                 End Get
                 Set(ByVal value As String)
@@ -146,7 +146,7 @@ Partial Public Class EA031_PautaFrequencia_cAlinea
 
             Public Property FJ8() As String
                 Get
-                    If Me._FJ8.NullOrWhiteSpace Then Me._FJ8 = EA031_PautaFrequencia_cAlinea.valor
+                    If Me._FJ8.NullOrWhiteSpace Then Me._FJ8 = valor
                     Return Me._FJ8
                 End Get
                 Set(ByVal value As String)
@@ -156,7 +156,7 @@ Partial Public Class EA031_PautaFrequencia_cAlinea
 
             Public Property CF8() As String
                 Get
-                    If Me._CF8.NullOrWhiteSpace Then Me._CF8 = EA031_PautaFrequencia_cAlinea.valor
+                    If Me._CF8.NullOrWhiteSpace Then Me._CF8 = valor
                     Return Me._CF8
                 End Get
                 Set(ByVal value As String)
@@ -166,7 +166,7 @@ Partial Public Class EA031_PautaFrequencia_cAlinea
 
             Public Property FJ9() As String
                 Get
-                    If Me._FJ9.NullOrWhiteSpace Then Me._FJ9 = EA031_PautaFrequencia_cAlinea.valor
+                    If Me._FJ9.NullOrWhiteSpace Then Me._FJ9 = valor
                     Return Me._FJ9
                 End Get
                 Set(ByVal value As String)
@@ -176,7 +176,7 @@ Partial Public Class EA031_PautaFrequencia_cAlinea
 
             Public Property CF9() As String
                 Get
-                    If Me._CF9.NullOrWhiteSpace Then Me._CF9 = EA031_PautaFrequencia_cAlinea.valor
+                    If Me._CF9.NullOrWhiteSpace Then Me._CF9 = valor
                     Return Me._CF9
                 End Get
                 Set(ByVal value As String)
@@ -186,7 +186,7 @@ Partial Public Class EA031_PautaFrequencia_cAlinea
 
             Public Property FJ10() As String
                 Get
-                    If Me._FJ10.NullOrWhiteSpace Then Me._FJ10 = EA031_PautaFrequencia_cAlinea.valor
+                    If Me._FJ10.NullOrWhiteSpace Then Me._FJ10 = valor
                     Return Me._FJ10
                 End Get
                 Set(ByVal value As String)
@@ -196,7 +196,7 @@ Partial Public Class EA031_PautaFrequencia_cAlinea
 
             Public Property CF10() As String
                 Get
-                    If Me._CF10.NullOrWhiteSpace Then Me._CF10 = EA031_PautaFrequencia_cAlinea.valor
+                    If Me._CF10.NullOrWhiteSpace Then Me._CF10 = valor
                     Return Me._CF10
                 End Get
                 Set(ByVal value As String)
@@ -206,7 +206,7 @@ Partial Public Class EA031_PautaFrequencia_cAlinea
 
             Public Property FJ11() As String
                 Get
-                    If Me._FJ11.NullOrWhiteSpace Then Me._FJ11 = EA031_PautaFrequencia_cAlinea.valor
+                    If Me._FJ11.NullOrWhiteSpace Then Me._FJ11 = valor
                     Return Me._FJ11
                 End Get
                 Set(ByVal value As String)
@@ -216,7 +216,7 @@ Partial Public Class EA031_PautaFrequencia_cAlinea
 
             Public Property CF11() As String
                 Get
-                    If Me._CF11.NullOrWhiteSpace Then Me._CF11 = EA031_PautaFrequencia_cAlinea.valor
+                    If Me._CF11.NullOrWhiteSpace Then Me._CF11 = valor
                     Return Me._CF11
                 End Get
                 Set(ByVal value As String)
@@ -226,7 +226,7 @@ Partial Public Class EA031_PautaFrequencia_cAlinea
 
             Public Property FJ12() As String
                 Get
-                    If Me._FJ12.NullOrWhiteSpace Then Me._FJ12 = EA031_PautaFrequencia_cAlinea.valor
+                    If Me._FJ12.NullOrWhiteSpace Then Me._FJ12 = valor
                     Return Me._FJ12
                 End Get
                 Set(ByVal value As String)
@@ -236,7 +236,7 @@ Partial Public Class EA031_PautaFrequencia_cAlinea
 
             Public Property CF12() As String
                 Get
-                    If Me._CF12.NullOrWhiteSpace Then Me._CF12 = EA031_PautaFrequencia_cAlinea.valor
+                    If Me._CF12.NullOrWhiteSpace Then Me._CF12 = valor
                     Return Me._CF12
                 End Get
                 Set(ByVal value As String)
@@ -248,12 +248,12 @@ Partial Public Class EA031_PautaFrequencia_cAlinea
 #Region " Formação Extra-Curricular "
             ''' <summary>
             ''' The AL properties for extra-curricular subjects fill in the same
-            ''' EA031_PautaFrequencia_cAlinea.valor as the per-subject marks. There is no separate
+            ''' valor as the per-subject marks. There is no separate
             ''' default for this block.
             ''' </summary>
             Public Property AL1() As String
                 Get
-                    If Me._AL1.NullOrWhiteSpace Then Me._AL1 = EA031_PautaFrequencia_cAlinea.valor
+                    If Me._AL1.NullOrWhiteSpace Then Me._AL1 = valor
                     Return Me._AL1
                 End Get
                 Set(ByVal value As String)
@@ -263,7 +263,7 @@ Partial Public Class EA031_PautaFrequencia_cAlinea
 
             Public Property AL2() As String
                 Get
-                    If Me._AL2.NullOrWhiteSpace Then Me._AL2 = EA031_PautaFrequencia_cAlinea.valor
+                    If Me._AL2.NullOrWhiteSpace Then Me._AL2 = valor
                     Return Me._AL2
                 End Get
                 Set(ByVal value As String)
@@ -273,7 +273,7 @@ Partial Public Class EA031_PautaFrequencia_cAlinea
 
             Public Property AL3() As String
                 Get
-                    If Me._AL3.NullOrWhiteSpace Then Me._AL3 = EA031_PautaFrequencia_cAlinea.valor
+                    If Me._AL3.NullOrWhiteSpace Then Me._AL3 = valor
                     Return Me._AL3
                 End Get
                 Set(ByVal value As String)
@@ -283,7 +283,7 @@ Partial Public Class EA031_PautaFrequencia_cAlinea
 
             Public Property AL4() As String
                 Get
-                    If Me._AL4.NullOrWhiteSpace Then Me._AL4 = EA031_PautaFrequencia_cAlinea.valor
+                    If Me._AL4.NullOrWhiteSpace Then Me._AL4 = valor
                     Return Me._AL4
                 End Get
                 Set(ByVal value As String)
@@ -293,7 +293,7 @@ Partial Public Class EA031_PautaFrequencia_cAlinea
 
             Public Property AL5() As String
                 Get
-                    If Me._AL5.NullOrWhiteSpace Then Me._AL5 = EA031_PautaFrequencia_cAlinea.valor
+                    If Me._AL5.NullOrWhiteSpace Then Me._AL5 = valor
                     Return Me._AL5
                 End Get
                 Set(ByVal value As String)
@@ -303,7 +303,7 @@ Partial Public Class EA031_PautaFrequencia_cAlinea
 
             Public Property AL6() As String
                 Get
-                    If Me._AL6.NullOrWhiteSpace Then Me._AL6 = EA031_PautaFrequencia_cAlinea.valor
+                    If Me._AL6.NullOrWhiteSpace Then Me._AL6 = valor
                     Return Me._AL6
                 End Get
                 Set(ByVal value As String)
@@ -313,7 +313,7 @@ Partial Public Class EA031_PautaFrequencia_cAlinea
 
             Public Property AL7() As String
                 Get
-                    If Me._AL7.NullOrWhiteSpace Then Me._AL7 = EA031_PautaFrequencia_cAlinea.valor
+                    If Me._AL7.NullOrWhiteSpace Then Me._AL7 = valor
                     Return Me._AL7
                 End Get
                 Set(ByVal value As String)
@@ -323,7 +323,7 @@ Partial Public Class EA031_PautaFrequencia_cAlinea
 
             Public Property AL8() As String
                 Get
-                    If Me._AL8.NullOrWhiteSpace Then Me._AL8 = EA031_PautaFrequencia_cAlinea.valor
+                    If Me._AL8.NullOrWhiteSpace Then Me._AL8 = valor
                     Return Me._AL8
                 End Get
                 Set(ByVal value As String)
@@ -333,7 +333,7 @@ Partial Public Class EA031_PautaFrequencia_cAlinea
 
             Public Property AL9() As String
                 Get
-                    If Me._AL9.NullOrWhiteSpace Then Me._AL9 = EA031_PautaFrequencia_cAlinea.valor
+                    If Me._AL9.NullOrWhiteSpace Then Me._AL9 = valor
                     Return Me._AL9
                 End Get
                 Set(ByVal value As String)
@@ -343,7 +343,7 @@ Partial Public Class EA031_PautaFrequencia_cAlinea
 
             Public Property AL10() As String
                 Get
-                    If Me._AL10.NullOrWhiteSpace Then Me._AL10 = EA031_PautaFrequencia_cAlinea.valor
+                    If Me._AL10.NullOrWhiteSpace Then Me._AL10 = valor
                     Return Me._AL10
                 End Get
                 Set(ByVal value As String)
@@ -353,7 +353,7 @@ Partial Public Class EA031_PautaFrequencia_cAlinea
 
             Public Property AL11() As String
                 Get
-                    If Me._AL11.NullOrWhiteSpace Then Me._AL11 = EA031_PautaFrequencia_cAlinea.valor
+                    If Me._AL11.NullOrWhiteSpace Then Me._AL11 = valor
                     Return Me._AL11
                 End Get
                 Set(ByVal value As String)
@@ -363,7 +363,7 @@ Partial Public Class EA031_PautaFrequencia_cAlinea
 
             Public Property AL12() As String
                 Get
-                    If Me._AL12.NullOrWhiteSpace Then Me._AL12 = EA031_PautaFrequencia_cAlinea.valor
+                    If Me._AL12.NullOrWhiteSpace Then Me._AL12 = valor
                     Return Me._AL12
                 End Get
                 Set(ByVal value As String)
@@ -555,6 +555,11 @@ Partial Public Class EA031_PautaFrequencia_cAlinea
         End Class
 
         Partial Public Class Percentagem
+
+            ''' <summary>
+            ''' The placeholder of the report the row is given to, which its blank columns read.
+            ''' </summary>
+            Friend valor As String
 
             ''' <summary>
             ''' Percentagem does not inherit Formula.Disciplina, so it has none of the members Nota
@@ -1072,15 +1077,14 @@ Partial Public Class EA031_PautaFrequencia_cAlinea
 #Region " Condução, Civilidade e Pontualidade (modelo A) "
 
             ''' <summary>
-            ''' Only CD01 to CD04 have accessors in this class. Each one fills from EA031.valor when
+            ''' Only CD01 to CD04 have accessors in this class. Each one fills from valor when
             ''' blank and keeps that value after the first read.
             ''' </summary>
             Public Property CD01() As String
                 Get
-                    ' The CD properties take their default from EA031.valor, not from
-                    ' EA031_PautaFrequencia_cAlinea.valor as the Nota properties do. A change to
-                    ' one of those defaults does not carry over to the other.
-                    If Me._CD01.NullOrWhiteSpace Then Me._CD01 = EA031.valor
+                    ' The CD properties take their default from the row's valor, as the Nota
+                    ' properties do.
+                    If Me._CD01.NullOrWhiteSpace Then Me._CD01 = valor
                     Return Me._CD01
                 End Get
                 Set(ByVal value As String)
@@ -1090,7 +1094,7 @@ Partial Public Class EA031_PautaFrequencia_cAlinea
 
             Public Property CD02() As String
                 Get
-                    If Me._CD02.NullOrWhiteSpace Then Me._CD02 = EA031.valor
+                    If Me._CD02.NullOrWhiteSpace Then Me._CD02 = valor
                     Return Me._CD02
                 End Get
                 Set(ByVal value As String)
@@ -1100,7 +1104,7 @@ Partial Public Class EA031_PautaFrequencia_cAlinea
 
             Public Property CD03() As String
                 Get
-                    If Me._CD03.NullOrWhiteSpace Then Me._CD03 = EA031.valor
+                    If Me._CD03.NullOrWhiteSpace Then Me._CD03 = valor
                     Return Me._CD03
                 End Get
                 Set(ByVal value As String)
@@ -1110,7 +1114,7 @@ Partial Public Class EA031_PautaFrequencia_cAlinea
 
             Public Property CD04() As String
                 Get
-                    If Me._CD04.NullOrWhiteSpace Then Me._CD04 = EA031.valor
+                    If Me._CD04.NullOrWhiteSpace Then Me._CD04 = valor
                     Return Me._CD04
                 End Get
                 Set(ByVal value As String)

@@ -42,13 +42,10 @@ Partial Public Class EA031_PautaFrequencia_cAlinea
     Friend WithEvents TextBox71 As Telerik.Reporting.TextBox
 
     ''' <summary>
-    ''' Shared, so there is one value per application domain, not one per report. Every instance of
-    ''' EA031_PautaFrequencia_cAlinea reads and writes this same field. A value set while building
-    ''' one report is still present when the next one is built, and two reports built at the same
-    ''' time see each other's writes. It holds Nothing, not an empty string, until something assigns
-    ''' it.
+    ''' This report's placeholder, which its rows, header row and percentage rows are given. It
+    ''' holds Nothing, not an empty string, until something assigns it.
     ''' </summary>
-    Friend Shared valor As String
+    Friend valor As String
 
     ''' <summary>
     ''' This is an instance field, unlike valor, so each report object keeps its own setting. As a
