@@ -50,7 +50,7 @@ Partial Public Class EA031SemFaltas
         InitializeComponent()
 
         ' Add any initialization after the InitializeComponent() call.
-        EA031SemFaltas.valor = valorSeVazio
+        valor = valorSeVazio
 
         SetDadosComuns(Me)
 
@@ -92,8 +92,8 @@ Partial Public Class EA031SemFaltas
     ''' time of the call.
     ''' </summary>
     Public Sub SetCabecalhoDaTabela(ByVal item As Formula.Nota)
-        ' This reads the Shared valor, so it depends on the last report constructed, which may not
-        ' be this one.
+        ' This reads this report's valor.
+        item.valor = valor
         item.FillPropertiesValues(Me.Source.Notas, {Tuple.Create(Of Type, Object)(GetType(String), valor)})
         item.FillPropertiesValues(Of Formula.Nivel)(Me.Source.Niveis, Nothing)
     End Sub
@@ -107,6 +107,7 @@ Partial Public Class EA031SemFaltas
 
     Public Sub AddRows(ByVal items As IEnumerable(Of Formula.Nota))
         Me.Source.Notas.AddRange(items)
+        Me.Source.Notas.ForEach(Sub(n) n.valor = valor)
     End Sub
 
     Public Sub AddSource(ByVal source As DataTable)
@@ -205,6 +206,11 @@ Partial Public Class EA031SemFaltas
 
         Partial Public Class Nota
             Inherits Formula.Disciplina
+
+            ''' <summary>
+            ''' The placeholder of the report the row is given to, which its blank columns read.
+            ''' </summary>
+            Friend valor As String
 
             ''' <summary>
             ''' For each of subjects 1 to 16 there is one field per prefix, matching the sixteen

@@ -13,7 +13,7 @@ Partial Class EA031SemFaltas
 
 			Public Property FJ1 As String
 				Get
-					If _FJ1.NullOrWhiteSpace Then _FJ1 = EA031SemFaltas.valor
+					If _FJ1.NullOrWhiteSpace Then _FJ1 = valor
 
 					Return _FJ1
 				End Get
@@ -24,7 +24,7 @@ Partial Class EA031SemFaltas
 
 			Public Property FI1 As String
 				Get
-					If _FI1.NullOrWhiteSpace Then _FI1 = EA031SemFaltas.valor
+					If _FI1.NullOrWhiteSpace Then _FI1 = valor
 
 					Return _FI1
 				End Get
@@ -35,7 +35,7 @@ Partial Class EA031SemFaltas
 
 			Public Property CF1 As String
 				Get
-					If _CF1.NullOrWhiteSpace Then _CF1 = EA031SemFaltas.valor
+					If _CF1.NullOrWhiteSpace Then _CF1 = valor
 
 					Return _CF1
 				End Get
@@ -46,7 +46,7 @@ Partial Class EA031SemFaltas
 
 			Public Property FJ2 As String
 				Get
-					If _FJ2.NullOrWhiteSpace Then _FJ2 = EA031SemFaltas.valor
+					If _FJ2.NullOrWhiteSpace Then _FJ2 = valor
 
 					Return _FJ2
 				End Get
@@ -57,7 +57,7 @@ Partial Class EA031SemFaltas
 
 			Public Property FI2 As String
 				Get
-					If _FI2.NullOrWhiteSpace Then _FI2 = EA031SemFaltas.valor
+					If _FI2.NullOrWhiteSpace Then _FI2 = valor
 
 					Return _FI2
 				End Get
@@ -68,7 +68,7 @@ Partial Class EA031SemFaltas
 
 			Public Property CF2 As String
 				Get
-					If _CF2.NullOrWhiteSpace Then _CF2 = EA031SemFaltas.valor
+					If _CF2.NullOrWhiteSpace Then _CF2 = valor
 
 					Return _CF2
 				End Get
@@ -79,7 +79,7 @@ Partial Class EA031SemFaltas
 
 			Public Property FJ3 As String
 				Get
-					If _FJ3.NullOrWhiteSpace Then _FJ3 = EA031SemFaltas.valor
+					If _FJ3.NullOrWhiteSpace Then _FJ3 = valor
 
 					Return _FJ3
 				End Get
@@ -90,7 +90,7 @@ Partial Class EA031SemFaltas
 
 			Public Property FI3 As String
 				Get
-					If _FI3.NullOrWhiteSpace Then _FI3 = EA031SemFaltas.valor
+					If _FI3.NullOrWhiteSpace Then _FI3 = valor
 
 					Return _FI3
 				End Get
@@ -101,7 +101,7 @@ Partial Class EA031SemFaltas
 
 			Public Property CF3 As String
 				Get
-					If _CF3.NullOrWhiteSpace Then _CF3 = EA031SemFaltas.valor
+					If _CF3.NullOrWhiteSpace Then _CF3 = valor
 
 					Return _CF3
 				End Get
@@ -112,7 +112,7 @@ Partial Class EA031SemFaltas
 
 			Public Property FJ4 As String
 				Get
-					If _FJ4.NullOrWhiteSpace Then _FJ4 = EA031SemFaltas.valor
+					If _FJ4.NullOrWhiteSpace Then _FJ4 = valor
 
 					Return _FJ4
 				End Get
@@ -122,7 +122,7 @@ Partial Class EA031SemFaltas
 			End Property
 			Public Property FI4 As String
 				Get
-					If _FI4.NullOrWhiteSpace Then _FI4 = EA031SemFaltas.valor
+					If _FI4.NullOrWhiteSpace Then _FI4 = valor
 
 					Return _FI4
 				End Get
@@ -132,7 +132,7 @@ Partial Class EA031SemFaltas
 			End Property
 			Public Property CF4 As String
 				Get
-					If _CF4.NullOrWhiteSpace Then _CF4 = EA031SemFaltas.valor
+					If _CF4.NullOrWhiteSpace Then _CF4 = valor
 
 					Return _CF4
 				End Get
@@ -142,7 +142,7 @@ Partial Class EA031SemFaltas
 			End Property
 			Public Property FJ5 As String
 				Get
-					If _FJ5.NullOrWhiteSpace Then _FJ5 = EA031SemFaltas.valor
+					If _FJ5.NullOrWhiteSpace Then _FJ5 = valor
 
 					Return _FJ5
 				End Get
@@ -152,7 +152,7 @@ Partial Class EA031SemFaltas
 			End Property
 			Public Property FI5 As String
 				Get
-					If _FI5.NullOrWhiteSpace Then _FI5 = EA031SemFaltas.valor
+					If _FI5.NullOrWhiteSpace Then _FI5 = valor
 
 					Return _FI5
 				End Get
@@ -162,7 +162,7 @@ Partial Class EA031SemFaltas
 			End Property
 			Public Property CF5 As String
 				Get
-					If _CF5.NullOrWhiteSpace Then _CF5 = EA031SemFaltas.valor
+					If _CF5.NullOrWhiteSpace Then _CF5 = valor
 
 					Return _CF5
 				End Get
@@ -172,7 +172,7 @@ Partial Class EA031SemFaltas
 			End Property
 			Public Property FJ6 As String
 				Get
-					If _FJ6.NullOrWhiteSpace Then _FJ6 = EA031SemFaltas.valor
+					If _FJ6.NullOrWhiteSpace Then _FJ6 = valor
 
 					Return _FJ6
 				End Get
@@ -183,7 +183,7 @@ Partial Class EA031SemFaltas
 
 			Public Property FI6 As String
 				Get
-					If _FI6.NullOrWhiteSpace Then _FI6 = EA031SemFaltas.valor
+					If _FI6.NullOrWhiteSpace Then _FI6 = valor
 
 					Return _FI6
 				End Get
@@ -194,7 +194,7 @@ Partial Class EA031SemFaltas
 
 			Public Property CF6 As String
 				Get
-					If _CF6.NullOrWhiteSpace Then _CF6 = EA031SemFaltas.valor
+					If _CF6.NullOrWhiteSpace Then _CF6 = valor
 
 					Return _CF6
 				End Get
@@ -205,7 +205,7 @@ Partial Class EA031SemFaltas
 
 			Public Property FJ7 As String
 				Get
-					If _FJ7.NullOrWhiteSpace Then _FJ7 = EA031SemFaltas.valor
+					If _FJ7.NullOrWhiteSpace Then _FJ7 = valor
 
 					Return _FJ7
 				End Get
@@ -216,7 +216,7 @@ Partial Class EA031SemFaltas
 
 			Public Property FI7 As String
 				Get
-					If _FI7.NullOrWhiteSpace Then _FI7 = EA031SemFaltas.valor
+					If _FI7.NullOrWhiteSpace Then _FI7 = valor
 
 					Return _FI7
 				End Get
@@ -227,7 +227,7 @@ Partial Class EA031SemFaltas
 
 			Public Property CF7 As String
 				Get
-					If _CF7.NullOrWhiteSpace Then _CF7 = EA031SemFaltas.valor
+					If _CF7.NullOrWhiteSpace Then _CF7 = valor
 
 					Return _CF7
 				End Get
@@ -238,7 +238,7 @@ Partial Class EA031SemFaltas
 
 			Public Property FJ8 As String
 				Get
-					If _FJ8.NullOrWhiteSpace Then _FJ8 = EA031SemFaltas.valor
+					If _FJ8.NullOrWhiteSpace Then _FJ8 = valor
 
 					Return _FJ8
 				End Get
@@ -249,7 +249,7 @@ Partial Class EA031SemFaltas
 
 			Public Property FI8 As String
 				Get
-					If _FI8.NullOrWhiteSpace Then _FI8 = EA031SemFaltas.valor
+					If _FI8.NullOrWhiteSpace Then _FI8 = valor
 
 					Return _FI8
 				End Get
@@ -260,7 +260,7 @@ Partial Class EA031SemFaltas
 
 			Public Property CF8 As String
 				Get
-					If _CF8.NullOrWhiteSpace Then _CF8 = EA031SemFaltas.valor
+					If _CF8.NullOrWhiteSpace Then _CF8 = valor
 
 					Return _CF8
 				End Get
@@ -271,7 +271,7 @@ Partial Class EA031SemFaltas
 
 			Public Property FJ9 As String
 				Get
-					If _FJ9.NullOrWhiteSpace Then _FJ9 = EA031SemFaltas.valor
+					If _FJ9.NullOrWhiteSpace Then _FJ9 = valor
 
 					Return _FJ9
 				End Get
@@ -282,7 +282,7 @@ Partial Class EA031SemFaltas
 
 			Public Property FI9 As String
 				Get
-					If _FI9.NullOrWhiteSpace Then _FI9 = EA031SemFaltas.valor
+					If _FI9.NullOrWhiteSpace Then _FI9 = valor
 
 					Return _FI9
 				End Get
@@ -293,7 +293,7 @@ Partial Class EA031SemFaltas
 
 			Public Property CF9 As String
 				Get
-					If _CF9.NullOrWhiteSpace Then _CF9 = EA031SemFaltas.valor
+					If _CF9.NullOrWhiteSpace Then _CF9 = valor
 
 					Return _CF9
 				End Get
@@ -304,7 +304,7 @@ Partial Class EA031SemFaltas
 
 			Public Property FJ10 As String
 				Get
-					If _FJ10.NullOrWhiteSpace Then _FJ10 = EA031SemFaltas.valor
+					If _FJ10.NullOrWhiteSpace Then _FJ10 = valor
 
 					Return _FJ10
 				End Get
@@ -315,7 +315,7 @@ Partial Class EA031SemFaltas
 
 			Public Property FI10 As String
 				Get
-					If _FI10.NullOrWhiteSpace Then _FI10 = EA031SemFaltas.valor
+					If _FI10.NullOrWhiteSpace Then _FI10 = valor
 
 					Return _FI10
 				End Get
@@ -326,7 +326,7 @@ Partial Class EA031SemFaltas
 
 			Public Property CF10 As String
 				Get
-					If _CF10.NullOrWhiteSpace Then _CF10 = EA031SemFaltas.valor
+					If _CF10.NullOrWhiteSpace Then _CF10 = valor
 
 					Return _CF10
 				End Get
@@ -337,7 +337,7 @@ Partial Class EA031SemFaltas
 
 			Public Property FJ11 As String
 				Get
-					If _FJ11.NullOrWhiteSpace Then _FJ11 = EA031SemFaltas.valor
+					If _FJ11.NullOrWhiteSpace Then _FJ11 = valor
 
 					Return _FJ11
 				End Get
@@ -348,7 +348,7 @@ Partial Class EA031SemFaltas
 
 			Public Property FI11 As String
 				Get
-					If _FI11.NullOrWhiteSpace Then _FI11 = EA031SemFaltas.valor
+					If _FI11.NullOrWhiteSpace Then _FI11 = valor
 
 					Return _FI11
 				End Get
@@ -359,7 +359,7 @@ Partial Class EA031SemFaltas
 
 			Public Property CF11 As String
 				Get
-					If _CF11.NullOrWhiteSpace Then _CF11 = EA031SemFaltas.valor
+					If _CF11.NullOrWhiteSpace Then _CF11 = valor
 
 					Return _CF11
 				End Get
@@ -370,7 +370,7 @@ Partial Class EA031SemFaltas
 
 			Public Property FJ12 As String
 				Get
-					If _FJ12.NullOrWhiteSpace Then _FJ12 = EA031SemFaltas.valor
+					If _FJ12.NullOrWhiteSpace Then _FJ12 = valor
 
 					Return _FJ12
 				End Get
@@ -381,7 +381,7 @@ Partial Class EA031SemFaltas
 
 			Public Property FI12 As String
 				Get
-					If _FI12.NullOrWhiteSpace Then _FI12 = EA031SemFaltas.valor
+					If _FI12.NullOrWhiteSpace Then _FI12 = valor
 
 					Return _FI12
 				End Get
@@ -392,7 +392,7 @@ Partial Class EA031SemFaltas
 
 			Public Property CF12 As String
 				Get
-					If _CF12.NullOrWhiteSpace Then _CF12 = EA031SemFaltas.valor
+					If _CF12.NullOrWhiteSpace Then _CF12 = valor
 
 					Return _CF12
 				End Get
@@ -403,7 +403,7 @@ Partial Class EA031SemFaltas
 
 			Public Property FJ13 As String
 				Get
-					If _FJ13.NullOrWhiteSpace Then _FJ13 = EA031SemFaltas.valor
+					If _FJ13.NullOrWhiteSpace Then _FJ13 = valor
 
 					Return _FJ13
 				End Get
@@ -414,7 +414,7 @@ Partial Class EA031SemFaltas
 
 			Public Property FI13 As String
 				Get
-					If _FI13.NullOrWhiteSpace Then _FI13 = EA031SemFaltas.valor
+					If _FI13.NullOrWhiteSpace Then _FI13 = valor
 
 					Return _FI13
 				End Get
@@ -425,7 +425,7 @@ Partial Class EA031SemFaltas
 
 			Public Property CF13 As String
 				Get
-					If _CF13.NullOrWhiteSpace Then _CF13 = EA031SemFaltas.valor
+					If _CF13.NullOrWhiteSpace Then _CF13 = valor
 
 					Return _CF13
 				End Get
@@ -436,7 +436,7 @@ Partial Class EA031SemFaltas
 
 			Public Property FJ14 As String
 				Get
-					If _FJ14.NullOrWhiteSpace Then _FJ14 = EA031SemFaltas.valor
+					If _FJ14.NullOrWhiteSpace Then _FJ14 = valor
 
 					Return _FJ14
 				End Get
@@ -447,7 +447,7 @@ Partial Class EA031SemFaltas
 
 			Public Property FI14 As String
 				Get
-					If _FI14.NullOrWhiteSpace Then _FI14 = EA031SemFaltas.valor
+					If _FI14.NullOrWhiteSpace Then _FI14 = valor
 
 					Return _FI14
 				End Get
@@ -458,7 +458,7 @@ Partial Class EA031SemFaltas
 
 			Public Property CF14 As String
 				Get
-					If _CF14.NullOrWhiteSpace Then _CF14 = EA031SemFaltas.valor
+					If _CF14.NullOrWhiteSpace Then _CF14 = valor
 
 					Return _CF14
 				End Get
@@ -469,7 +469,7 @@ Partial Class EA031SemFaltas
 
 			Public Property FJ15 As String
 				Get
-					If _FJ15.NullOrWhiteSpace Then _FJ15 = EA031SemFaltas.valor
+					If _FJ15.NullOrWhiteSpace Then _FJ15 = valor
 
 					Return _FJ15
 				End Get
@@ -480,7 +480,7 @@ Partial Class EA031SemFaltas
 
 			Public Property FI15 As String
 				Get
-					If _FI15.NullOrWhiteSpace Then _FI15 = EA031SemFaltas.valor
+					If _FI15.NullOrWhiteSpace Then _FI15 = valor
 
 					Return _FI15
 				End Get
@@ -491,7 +491,7 @@ Partial Class EA031SemFaltas
 
 			Public Property CF15 As String
 				Get
-					If _CF15.NullOrWhiteSpace Then _CF15 = EA031SemFaltas.valor
+					If _CF15.NullOrWhiteSpace Then _CF15 = valor
 
 					Return _CF15
 				End Get
@@ -502,7 +502,7 @@ Partial Class EA031SemFaltas
 
 			Public Property FJ16 As String
 				Get
-					If _FJ16.NullOrWhiteSpace Then _FJ16 = EA031SemFaltas.valor
+					If _FJ16.NullOrWhiteSpace Then _FJ16 = valor
 
 					Return _FJ16
 				End Get
@@ -513,7 +513,7 @@ Partial Class EA031SemFaltas
 
 			Public Property FI16 As String
 				Get
-					If _FI16.NullOrWhiteSpace Then _FI16 = EA031SemFaltas.valor
+					If _FI16.NullOrWhiteSpace Then _FI16 = valor
 
 					Return _FI16
 				End Get
@@ -524,7 +524,7 @@ Partial Class EA031SemFaltas
 
 			Public Property CF16 As String
 				Get
-					If _CF16.NullOrWhiteSpace Then _CF16 = EA031SemFaltas.valor
+					If _CF16.NullOrWhiteSpace Then _CF16 = valor
 
 					Return _CF16
 				End Get
@@ -535,7 +535,7 @@ Partial Class EA031SemFaltas
 
 			Public Property GR1 As String
 				Get
-					If _GR1.NullOrWhiteSpace Then _GR1 = EA031SemFaltas.valor
+					If _GR1.NullOrWhiteSpace Then _GR1 = valor
 
 					Return _GR1
 				End Get
@@ -546,7 +546,7 @@ Partial Class EA031SemFaltas
 
 			Public Property GR2 As String
 				Get
-					If _GR2.NullOrWhiteSpace Then _GR2 = EA031SemFaltas.valor
+					If _GR2.NullOrWhiteSpace Then _GR2 = valor
 
 					Return _GR2
 				End Get
@@ -557,7 +557,7 @@ Partial Class EA031SemFaltas
 
 			Public Property GR3 As String
 				Get
-					If _GR3.NullOrWhiteSpace Then _GR3 = EA031SemFaltas.valor
+					If _GR3.NullOrWhiteSpace Then _GR3 = valor
 
 					Return _GR3
 				End Get
@@ -568,7 +568,7 @@ Partial Class EA031SemFaltas
 
 			Public Property GR4 As String
 				Get
-					If _GR4.NullOrWhiteSpace Then _GR4 = EA031SemFaltas.valor
+					If _GR4.NullOrWhiteSpace Then _GR4 = valor
 
 					Return _GR4
 				End Get
@@ -579,7 +579,7 @@ Partial Class EA031SemFaltas
 
 			Public Property GR5 As String
 				Get
-					If _GR5.NullOrWhiteSpace Then _GR5 = EA031SemFaltas.valor
+					If _GR5.NullOrWhiteSpace Then _GR5 = valor
 
 					Return _GR5
 				End Get
@@ -590,7 +590,7 @@ Partial Class EA031SemFaltas
 
 			Public Property GR6 As String
 				Get
-					If _GR6.NullOrWhiteSpace Then _GR6 = EA031SemFaltas.valor
+					If _GR6.NullOrWhiteSpace Then _GR6 = valor
 
 					Return _GR6
 				End Get
@@ -601,7 +601,7 @@ Partial Class EA031SemFaltas
 
 			Public Property GR7 As String
 				Get
-					If _GR7.NullOrWhiteSpace Then _GR7 = EA031SemFaltas.valor
+					If _GR7.NullOrWhiteSpace Then _GR7 = valor
 
 					Return _GR7
 				End Get
@@ -612,7 +612,7 @@ Partial Class EA031SemFaltas
 
 			Public Property GR8 As String
 				Get
-					If _GR8.NullOrWhiteSpace Then _GR8 = EA031SemFaltas.valor
+					If _GR8.NullOrWhiteSpace Then _GR8 = valor
 
 					Return _GR8
 				End Get
@@ -623,7 +623,7 @@ Partial Class EA031SemFaltas
 
 			Public Property GR9 As String
 				Get
-					If _GR9.NullOrWhiteSpace Then _GR9 = EA031SemFaltas.valor
+					If _GR9.NullOrWhiteSpace Then _GR9 = valor
 
 					Return _GR9
 				End Get
@@ -634,7 +634,7 @@ Partial Class EA031SemFaltas
 
 			Public Property GR10 As String
 				Get
-					If _GR10.NullOrWhiteSpace Then _GR10 = EA031SemFaltas.valor
+					If _GR10.NullOrWhiteSpace Then _GR10 = valor
 
 					Return _GR10
 				End Get
@@ -645,7 +645,7 @@ Partial Class EA031SemFaltas
 
 			Public Property GR11 As String
 				Get
-					If _GR11.NullOrWhiteSpace Then _GR11 = EA031SemFaltas.valor
+					If _GR11.NullOrWhiteSpace Then _GR11 = valor
 
 					Return _GR11
 				End Get
@@ -656,7 +656,7 @@ Partial Class EA031SemFaltas
 
 			Public Property GR12 As String
 				Get
-					If _GR12.NullOrWhiteSpace Then _GR12 = EA031SemFaltas.valor
+					If _GR12.NullOrWhiteSpace Then _GR12 = valor
 
 					Return _GR12
 				End Get
@@ -666,7 +666,7 @@ Partial Class EA031SemFaltas
 			End Property
 			Public Property GR13 As String
 				Get
-					If _GR13.NullOrWhiteSpace Then _GR13 = EA031SemFaltas.valor
+					If _GR13.NullOrWhiteSpace Then _GR13 = valor
 
 					Return _GR13
 				End Get
@@ -676,7 +676,7 @@ Partial Class EA031SemFaltas
 			End Property
 			Public Property GR14 As String
 				Get
-					If _GR14.NullOrWhiteSpace Then _GR14 = EA031SemFaltas.valor
+					If _GR14.NullOrWhiteSpace Then _GR14 = valor
 
 					Return _GR14
 				End Get
@@ -686,7 +686,7 @@ Partial Class EA031SemFaltas
 			End Property
 			Public Property GR15 As String
 				Get
-					If _GR15.NullOrWhiteSpace Then _GR15 = EA031SemFaltas.valor
+					If _GR15.NullOrWhiteSpace Then _GR15 = valor
 
 					Return _GR15
 				End Get
@@ -696,7 +696,7 @@ Partial Class EA031SemFaltas
 			End Property
 			Public Property GR16 As String
 				Get
-					If _GR16.NullOrWhiteSpace Then _GR16 = EA031SemFaltas.valor
+					If _GR16.NullOrWhiteSpace Then _GR16 = valor
 
 					Return _GR16
 				End Get
@@ -706,7 +706,7 @@ Partial Class EA031SemFaltas
 			End Property
 			Public Property CD1 As String
 				Get
-					If _CD1.NullOrWhiteSpace Then _CD1 = EA031SemFaltas.valor
+					If _CD1.NullOrWhiteSpace Then _CD1 = valor
 
 					Return _CD1
 				End Get
@@ -716,7 +716,7 @@ Partial Class EA031SemFaltas
 			End Property
 			Public Property CD2 As String
 				Get
-					If _CD2.NullOrWhiteSpace Then _CD2 = EA031SemFaltas.valor
+					If _CD2.NullOrWhiteSpace Then _CD2 = valor
 
 					Return _CD2
 				End Get
@@ -726,7 +726,7 @@ Partial Class EA031SemFaltas
 			End Property
 			Public Property CD3 As String
 				Get
-					If _CD3.NullOrWhiteSpace Then _CD3 = EA031SemFaltas.valor
+					If _CD3.NullOrWhiteSpace Then _CD3 = valor
 
 					Return _CD3
 				End Get
@@ -736,7 +736,7 @@ Partial Class EA031SemFaltas
 			End Property
 			Public Property CD4 As String
 				Get
-					If _CD4.NullOrWhiteSpace Then _CD4 = EA031SemFaltas.valor
+					If _CD4.NullOrWhiteSpace Then _CD4 = valor
 
 					Return _CD4
 				End Get
@@ -746,7 +746,7 @@ Partial Class EA031SemFaltas
 			End Property
 			Public Property CD5 As String
 				Get
-					If _CD5.NullOrWhiteSpace Then _CD5 = EA031SemFaltas.valor
+					If _CD5.NullOrWhiteSpace Then _CD5 = valor
 
 					Return _CD5
 				End Get
@@ -756,7 +756,7 @@ Partial Class EA031SemFaltas
 			End Property
 			Public Property CD6 As String
 				Get
-					If _CD6.NullOrWhiteSpace Then _CD6 = EA031SemFaltas.valor
+					If _CD6.NullOrWhiteSpace Then _CD6 = valor
 
 					Return _CD6
 				End Get
@@ -766,7 +766,7 @@ Partial Class EA031SemFaltas
 			End Property
 			Public Property CD7 As String
 				Get
-					If _CD7.NullOrWhiteSpace Then _CD7 = EA031SemFaltas.valor
+					If _CD7.NullOrWhiteSpace Then _CD7 = valor
 
 					Return _CD7
 				End Get
@@ -776,7 +776,7 @@ Partial Class EA031SemFaltas
 			End Property
 			Public Property CD8 As String
 				Get
-					If _CD8.NullOrWhiteSpace Then _CD8 = EA031SemFaltas.valor
+					If _CD8.NullOrWhiteSpace Then _CD8 = valor
 
 					Return _CD8
 				End Get
@@ -786,7 +786,7 @@ Partial Class EA031SemFaltas
 			End Property
 			Public Property CD9 As String
 				Get
-					If _CD9.NullOrWhiteSpace Then _CD9 = EA031SemFaltas.valor
+					If _CD9.NullOrWhiteSpace Then _CD9 = valor
 
 					Return _CD9
 				End Get
@@ -796,7 +796,7 @@ Partial Class EA031SemFaltas
 			End Property
 			Public Property CD10 As String
 				Get
-					If _CD10.NullOrWhiteSpace Then _CD10 = EA031SemFaltas.valor
+					If _CD10.NullOrWhiteSpace Then _CD10 = valor
 
 					Return _CD10
 				End Get
@@ -806,7 +806,7 @@ Partial Class EA031SemFaltas
 			End Property
 			Public Property CD11 As String
 				Get
-					If _CD11.NullOrWhiteSpace Then _CD11 = EA031SemFaltas.valor
+					If _CD11.NullOrWhiteSpace Then _CD11 = valor
 
 					Return _CD11
 				End Get
@@ -816,7 +816,7 @@ Partial Class EA031SemFaltas
 			End Property
 			Public Property CD12 As String
 				Get
-					If _CD12.NullOrWhiteSpace Then _CD12 = EA031SemFaltas.valor
+					If _CD12.NullOrWhiteSpace Then _CD12 = valor
 
 					Return _CD12
 				End Get
@@ -826,7 +826,7 @@ Partial Class EA031SemFaltas
 			End Property
 			Public Property CD13 As String
 				Get
-					If _CD13.NullOrWhiteSpace Then _CD13 = EA031SemFaltas.valor
+					If _CD13.NullOrWhiteSpace Then _CD13 = valor
 
 					Return _CD13
 				End Get
@@ -836,7 +836,7 @@ Partial Class EA031SemFaltas
 			End Property
 			Public Property CD14 As String
 				Get
-					If _CD14.NullOrWhiteSpace Then _CD14 = EA031SemFaltas.valor
+					If _CD14.NullOrWhiteSpace Then _CD14 = valor
 
 					Return _CD14
 				End Get
@@ -846,7 +846,7 @@ Partial Class EA031SemFaltas
 			End Property
 			Public Property CD15 As String
 				Get
-					If _CD15.NullOrWhiteSpace Then _CD15 = EA031SemFaltas.valor
+					If _CD15.NullOrWhiteSpace Then _CD15 = valor
 
 					Return _CD15
 				End Get
@@ -856,7 +856,7 @@ Partial Class EA031SemFaltas
 			End Property
 			Public Property CD16 As String
 				Get
-					If _CD16.NullOrWhiteSpace Then _CD16 = EA031SemFaltas.valor
+					If _CD16.NullOrWhiteSpace Then _CD16 = valor
 
 					Return _CD16
 				End Get

@@ -290,6 +290,7 @@ Public Class ReportsDataTests
     <InlineData(GetType(AN27_2021))>
     <InlineData(GetType(AN27_2025))>
     <InlineData(GetType(EA031_PautaFrequencia_cAlinea))>
+    <InlineData(GetType(EA031SemFaltas))>
     Public Sub PautaPrintsItsOwnPlaceholderWhenAnotherIsBuilt(tipo As Type)
         Dim ctor = tipo.GetConstructors().OrderByDescending(Function(c) c.GetParameters().Length).First()
         Dim criar = Function(vazio As String) ctor.Invoke(ctor.GetParameters().Select(Function(p) If(p.Name = "valorSeVazio", vazio, If(p.ParameterType Is GetType(String), CObj("«cabecalho»"), Activator.CreateInstance(p.ParameterType)))).ToArray())
