@@ -111,6 +111,7 @@ Partial Public Class EA031
     ''' with Nothing, so it gets no filler text.
     ''' </summary>
     Public Sub SetCabecalhoDaTabela(item As Formula.Nota)
+        item.valor = Me.valor
         Utils.FillPropertiesValues(item, Me.Source.Notas, Tuple.Create(Of Type, Object)(GetType(String), Me.valor))
         Utils.FillPropertiesValues(item, Me.Source.Niveis, Nothing)
     End Sub
@@ -127,6 +128,7 @@ Partial Public Class EA031
     ''' </summary>
     Public Sub AddRows(items As IEnumerable(Of Formula.Nota))
         Me.Source.Notas.AddRange(items)
+        Me.Source.Notas.ForEach(Sub(n) n.valor = Me.valor)
     End Sub
 
     ''' <summary>

@@ -92,6 +92,11 @@ Partial Public Class EA031
         Partial Public Class Nota
             Inherits Disciplina
 
+            ''' <summary>
+            ''' The placeholder of the report the row is given to, which its blank columns read.
+            ''' </summary>
+            Friend valor As String
+
             Public Property ComSombreado As Boolean = True
 
             Private _FJ1 As String

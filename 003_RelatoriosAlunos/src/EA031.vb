@@ -29,12 +29,10 @@ Partial Public Class EA031
     Friend WithEvents TextBox52 As Telerik.Reporting.TextBox
 
     ''' <summary>
-    ''' This field is Shared, so one value serves every EA031 in the process. A value set while
-    ''' building one report is read by every other instance, including ones rendered at the same
-    ''' time, until it is assigned again. It is Nothing until first assigned, so code that reads it
-    ''' must allow for that.
+    ''' This report's placeholder, which its rows and header row are given. It is Nothing until
+    ''' first assigned, so code that reads it must allow for that.
     ''' </summary>
-    Friend Shared valor As String
+    Friend valor As String
     ''' <summary>
     ''' This field belongs to each instance and is Nothing until assigned, so any member access
     ''' through it before then throws a NullReferenceException. EA031.Formula names a type nested in

@@ -289,6 +289,7 @@ Public Class ReportsDataTests
     <InlineData(GetType(AN27CR))>
     <InlineData(GetType(AN27_2021))>
     <InlineData(GetType(AN27_2025))>
+    <InlineData(GetType(EA031))>
     <InlineData(GetType(EA031_PautaFrequencia_cAlinea))>
     <InlineData(GetType(EA031SemFaltas))>
     Public Sub PautaPrintsItsOwnPlaceholderWhenAnotherIsBuilt(tipo As Type)
