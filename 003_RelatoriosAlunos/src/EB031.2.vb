@@ -84,6 +84,7 @@ Partial Public Class EB031
     Public Sub SetCabecalhoDaTabela(item As Formula.Nota)
         ' The tuple pairs the String type with valor. The Niveis call below passes Nothing
         ' instead, so no such String value is given for levels.
+        item.valor = valor
         Utils.FillPropertiesValues(Of Formula.Nota, Formula.Nota)(item, Me.Source.Notas,
                                                                   Tuple.Create(Of Type, Object)(GetType(String), valor))
         Utils.FillPropertiesValues(Of Formula.Nota, Formula.Nivel)(item, Me.Source.Niveis, Nothing)
@@ -99,6 +100,7 @@ Partial Public Class EB031
     ''' </summary>
     Public Sub AddRows(items As IEnumerable(Of Formula.Nota))
         Me.Source.Notas.AddRange(items)
+        Me.Source.Notas.ForEach(Sub(n) n.valor = valor)
     End Sub
 
     Public Sub AddSource(source As DataTable)

@@ -30,6 +30,11 @@ Partial Public Class EB031
         Public Class Nota
             Inherits Disciplina
 
+            ''' <summary>
+            ''' The placeholder of the report the row is given to, which its blank columns read.
+            ''' </summary>
+            Friend valor As String
+
             Public Sub New()
                 ComSombreado = True
             End Sub

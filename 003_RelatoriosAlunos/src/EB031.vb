@@ -20,13 +20,11 @@ Partial Public Class EB031
     Friend WithEvents txtNomeEscola As Telerik.Reporting.TextBox
 
     ''' <summary>
-    ''' This field is Shared, so every EB031 instance in the process reads and writes one value.
-    ''' Assigning it in one report run changes what every other instance sees, including one that is
-    ''' rendering at the same time. It holds Nothing until it is first assigned. Calling a String
-    ''' method on it before then raises NullReferenceException, while VB's &amp; and = operators
-    ''' treat it as an empty string.
+    ''' This report's placeholder, which its rows and header row are given. It holds Nothing until
+    ''' it is first assigned. Calling a String method on it before then raises
+    ''' NullReferenceException, while VB's &amp; and = operators treat it as an empty string.
     ''' </summary>
-    Friend Shared valor As String
+    Friend valor As String
 
     ''' <summary>
     ''' This field is Private and not Shared, so each report instance holds its own reference. Every

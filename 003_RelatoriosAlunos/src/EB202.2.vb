@@ -25,7 +25,7 @@ Partial Public Class EB202
         InitializeComponent()
         ' Stored before the header fill because SetCabecalhoDaTabela passes this value along for
         ' String properties.
-        EB031.valor = valorSeVazio
+        valor = valorSeVazio
         Utils.SetDadosComuns(Me)
 
         Source = New EB031.Formula() With {
@@ -57,10 +57,11 @@ Partial Public Class EB202
     End Sub
 
     ''' <summary>
-    ''' Notas get EB031.valor paired with the String type, while Niveis get no such pair.
+    ''' Notas get valor paired with the String type, while Niveis get no such pair.
     ''' </summary>
     Public Sub SetCabecalhoDaTabela(item As EB031.Formula.Nota)
-        Utils.FillPropertiesValues(Of EB031.Formula.Nota, EB031.Formula.Nota)(item, Source.Notas, Tuple.Create(GetType(String), CObj(EB031.valor)))
+        item.valor = valor
+        Utils.FillPropertiesValues(Of EB031.Formula.Nota, EB031.Formula.Nota)(item, Source.Notas, Tuple.Create(GetType(String), CObj(valor)))
         Utils.FillPropertiesValues(Of EB031.Formula.Nota, EB031.Formula.Nivel)(item, Source.Niveis, Nothing)
     End Sub
 
@@ -74,6 +75,7 @@ Partial Public Class EB202
 
     Public Sub AddRows(items As IEnumerable(Of EB031.Formula.Nota))
         Source.Notas.AddRange(items)
+        Source.Notas.ForEach(Sub(n) n.valor = valor)
     End Sub
 
     Public Sub AddSource(source As DataTable)

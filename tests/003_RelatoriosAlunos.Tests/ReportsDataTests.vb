@@ -292,6 +292,8 @@ Public Class ReportsDataTests
     <InlineData(GetType(EA031))>
     <InlineData(GetType(EA031_PautaFrequencia_cAlinea))>
     <InlineData(GetType(EA031SemFaltas))>
+    <InlineData(GetType(EB031))>
+    <InlineData(GetType(EB202))>
     Public Sub PautaPrintsItsOwnPlaceholderWhenAnotherIsBuilt(tipo As Type)
         Dim ctor = tipo.GetConstructors().OrderByDescending(Function(c) c.GetParameters().Length).First()
         Dim criar = Function(vazio As String) ctor.Invoke(ctor.GetParameters().Select(Function(p) If(p.Name = "valorSeVazio", vazio, If(p.ParameterType Is GetType(String), CObj("«cabecalho»"), Activator.CreateInstance(p.ParameterType)))).ToArray())
