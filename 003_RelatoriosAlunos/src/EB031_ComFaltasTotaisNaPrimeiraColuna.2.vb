@@ -51,6 +51,11 @@ Partial Public Class EB031_ComFaltasTotaisNaPrimeiraColuna
         Public Class Nota : Inherits Disciplina
 
             ''' <summary>
+            ''' The placeholder of the report the row is given to, which its blank columns read.
+            ''' </summary>
+            Friend valor As String
+
+            ''' <summary>
             ''' Starts as True, so a new row has this flag set unless the caller clears it.
             ''' </summary>
             Public Property EscondeColunas As Boolean = True

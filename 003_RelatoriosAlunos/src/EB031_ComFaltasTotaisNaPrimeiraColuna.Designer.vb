@@ -6,7 +6,7 @@ Namespace Relatorios.Alunos
     Partial Public Class EB031_ComFaltasTotaisNaPrimeiraColuna
         Inherits Telerik.Reporting.Report
         'Variável valor
-        Friend Shared valor As String
+        Friend valor As String
         Private Source As EB031_ComFaltasTotaisNaPrimeiraColuna.Formula
     End Class
 End Namespace

@@ -117,6 +117,7 @@ Partial Public Class EB031_ComFaltasTotaisNaPrimeiraColuna
     ''' replacement values.
     ''' </summary>
     Public Sub SetCabecalhoDaTabela(ByVal item As Formula.Nota)
+        item.valor = valor
         Utils.FillPropertiesValues(item, Source.Notas, {Tuple.Create(Of Type, Object)(GetType(String), valor)})
         Utils.FillPropertiesValues(item, Source.Niveis, Nothing)
     End Sub
@@ -125,10 +126,12 @@ Partial Public Class EB031_ComFaltasTotaisNaPrimeiraColuna
     ''' </summary>
     Public Sub AddRow(ByVal item As Formula.Nota)
         Source.Notas.Add(item)
+        item.valor = valor
     End Sub
 
     Public Sub AddRows(ByVal items As IEnumerable(Of Formula.Nota))
         Source.Notas.AddRange(items)
+        Source.Notas.ForEach(Sub(n) n.valor = valor)
     End Sub
 
     ''' <summary>
