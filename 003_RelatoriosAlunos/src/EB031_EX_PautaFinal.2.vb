@@ -49,8 +49,7 @@ Partial Public Class EB031_EX_PautaFinal
     Public Sub New(idrelatorio As String, anoLetivo As String, ano As String, escola As String, periodo as String, turma As String, legenda As String, tituloSecretario As String, secretario As String, dtNome As String, tituloDocente As String, nomeOrgaoGestao As String, orgaoGestao As String, mostraEstatistica as boolean, semFaltas As Boolean, escondeData As Boolean, escondeDiretor As Boolean, escondeDT As Boolean, escondeSecretario As Boolean, ex as string, valorSeVazio as String, legendaAlineas As String, legendaObservacoes As String)
         InitializeComponent()
         Me.cabecalhoEx = ex
-        ' Shared field, so every instance reads the value passed to the most recently constructed
-        ' report, not necessarily its own.
+        ' The rows and the header row take it when they are given.
         valor = valorSeVazio
         
         Utils.SetDadosComuns(Me)
@@ -90,17 +89,20 @@ Partial Public Class EB031_EX_PautaFinal
     Public Sub SetCabecalhoDaTabela(item as Formula.Nota)
         ' Every existing note gets the same header text from the constructor's ex argument.
         Source.Notas.ForEach(Sub(x) x.EX = cabecalhoEx)
-        ' The value given for String properties is the shared valor set by the constructor.
+        ' The value given for String properties is the valor set by the constructor.
+        item.valor = valor
         Utils.FillPropertiesValues(Of Formula.Nota, Formula.Nota)(item, Source.Notas, New Tuple(Of Type, Object)() {Tuple.Create(Of Type, Object)(GetType(String), valor)})
         Utils.FillPropertiesValues(Of Formula.Nota, Formula.Nivel)(item, Source.Niveis, Nothing)
     End Sub
     
     Public Sub AddRow(item As Formula.Nota)
         Me.Source.Notas.Add(item)
+        item.valor = valor
     End Sub
 
     Public Sub AddRows(items As IEnumerable(Of Formula.Nota))
         Me.Source.Notas.AddRange(items)
+        Me.Source.Notas.ForEach(Sub(n) n.valor = valor)
 
     End Sub
     

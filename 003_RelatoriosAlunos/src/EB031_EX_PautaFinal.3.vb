@@ -11,6 +11,11 @@ Partial Public Class EB031_EX_PautaFinal
         Partial Public Class Nota
             Inherits Disciplina
 
+            ''' <summary>
+            ''' The placeholder of the report the row is given to, which its blank columns read.
+            ''' </summary>
+            Friend valor As String
+
             Public Property EX15 As String
                 Get
                     If (_EX15.NullOrWhiteSpace) Then

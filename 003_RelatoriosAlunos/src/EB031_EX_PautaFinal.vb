@@ -13,13 +13,9 @@ Partial Public Class EB031_EX_PautaFinal
     ''' </summary>
     Dim cabecalhoEx As String
     ''' <summary>
-    ''' Shared means one value per application domain, not one per report object. Every instance of
-    ''' EB031_EX_PautaFinal reads and writes this same string, including instances rendered at the
-    ''' same time on other threads. A value written for one report stays in place for the next
-    ''' report until something overwrites it. Friend makes it writable from anywhere in the assembly
-    ''' without an instance.
+    ''' This report's placeholder, which its rows and header row are given.
     ''' </summary>
-    Friend Shared valor As String
+    Friend valor As String
     ''' <summary>
     ''' Source is Private and holds Nothing until code in this class assigns it. Any member called
     ''' on it before then throws NullReferenceException.

@@ -294,6 +294,7 @@ Public Class ReportsDataTests
     <InlineData(GetType(EA031SemFaltas))>
     <InlineData(GetType(EB031))>
     <InlineData(GetType(EB031_ComFaltasTotaisNaPrimeiraColuna))>
+    <InlineData(GetType(EB031_EX_PautaFinal))>
     <InlineData(GetType(EB202))>
     Public Sub PautaPrintsItsOwnPlaceholderWhenAnotherIsBuilt(tipo As Type)
         Dim ctor = tipo.GetConstructors().OrderByDescending(Function(c) c.GetParameters().Length).First()
