@@ -76,6 +76,7 @@ Partial Public Class EB031_PautaFrequencia_cAlinea
         ' Rows are filled from the header item together with a (String, valor) pair, while Niveis
         ' is filled with no such pair. Both lists should already hold their rows before this is
         ' called.
+        item.valor = valor
         Utils.FillPropertiesValues(Of Formula.Nota, Formula.Nota)(item, Source.Notas, Tuple.Create(Of Type, Object)(GetType(String), valor))
         Utils.FillPropertiesValues(Of Formula.Nota, Formula.Nivel)(item, Source.Niveis, Nothing)
 
@@ -93,10 +94,12 @@ Partial Public Class EB031_PautaFrequencia_cAlinea
     ''' </summary>
     Public Sub AddRow(item As Formula.Nota)
         Source.Notas.Add(item)
+        item.valor = valor
     End Sub
 
     Public Sub AddRows(items As IEnumerable(Of Formula.Nota))
         Source.Notas.AddRange(items)
+        Source.Notas.ForEach(Sub(n) n.valor = valor)
     End Sub
 
     ''' <summary>
@@ -212,6 +215,11 @@ Partial Public Class EB031_PautaFrequencia_cAlinea
 
         Partial Public Class Nota
             Inherits Disciplina
+
+            ''' <summary>
+            ''' The placeholder of the report the row is given to, which its blank columns read.
+            ''' </summary>
+            Friend valor As String
 
             ''' <summary>
             ''' Defaults to True for every row unless the data sets it.

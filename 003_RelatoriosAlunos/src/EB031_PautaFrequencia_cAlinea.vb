@@ -7,11 +7,9 @@ Partial Public Class EB031_PautaFrequencia_cAlinea
     Inherits Telerik.Reporting.Report
 
     ''' <summary>
-    ''' Shared, so only one value exists for all instances of this report in the application domain.
-    ''' A value written while one report renders is seen by every other instance, including ones
-    ''' rendering at the same time.
+    ''' This report's placeholder, which its rows and header row are given.
     ''' </summary>
-    Friend Shared valor As String
+    Friend valor As String
 
     ''' <summary>
     ''' Friend, so other code in the same assembly can set it before rendering. As a Boolean field

@@ -295,6 +295,7 @@ Public Class ReportsDataTests
     <InlineData(GetType(EB031))>
     <InlineData(GetType(EB031_ComFaltasTotaisNaPrimeiraColuna))>
     <InlineData(GetType(EB031_EX_PautaFinal))>
+    <InlineData(GetType(EB031_PautaFrequencia_cAlinea))>
     <InlineData(GetType(EB202))>
     Public Sub PautaPrintsItsOwnPlaceholderWhenAnotherIsBuilt(tipo As Type)
         Dim ctor = tipo.GetConstructors().OrderByDescending(Function(c) c.GetParameters().Length).First()
