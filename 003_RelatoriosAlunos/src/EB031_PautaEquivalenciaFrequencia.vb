@@ -19,10 +19,9 @@ Partial Public Class EB031_PautaEquivalenciaFrequencia
     Friend WithEvents lblObservacoes As Telerik.Reporting.TextBox
 
     ''' <summary>
-    ''' Being Shared, this one value is held for the whole process, not per report. Every instance
-    ''' of this report sees the last value written, including reports rendered concurrently.
+    ''' This report's placeholder, which SetCabecalhoDaTabela pairs with the String type.
     ''' </summary>
-    Friend Shared valor As String
+    Friend valor As String
 
     ''' <summary>
     ''' Starts as False on each new instance until code sets it.
