@@ -15,7 +15,7 @@ namespace Caracterizacao.Tests
     /// A 7th-year class of 2023 in regular education (Ana repeats the year, Bruno speaks
     /// Portuguese as a second language and failed Mathematics's exam in 2022, Carlos has
     /// articulated teaching) and a 10th-year vocational class (Duarte repeats it; his mother
-    /// works, his guardian does not).
+    /// works, his guardian does not; his classmate repeated the vocational 12th year in 2022).
     /// </summary>
     [Collection("db")]
     public class CaracterizacaoTurmaTests
@@ -44,12 +44,12 @@ namespace Caracterizacao.Tests
                 "insert into I_IdentAluno (PK_IdentAluno, NumeroProcesso, SEXO, NASCIMENTO, ID_Nacionalidade, ID_SituacaoEmp_Mae) values (51, 201, 'M', '2007-05-05', 1, 1), (52, 202, 'F', '2006-02-02', 1, null)",
                 "insert into SituacaoEmprego_MISI values (1, 'Empregada'), (2, 'Desempregado')");
             StandInDatabases.X(BdItem.Profissional,
-                "insert into M_Turma values (20, 2023, 14), (19, 2022, 14)",
-                "insert into M_OfertaCurricular values (20, 20), (19, 19)",
-                "insert into M_OfertaTurno values (20, 20), (19, 19)",
-                "insert into M_Matricula (PK_Matricula, FK_Aluno, EscalaoAse, AlunoComNEE, TemComputador, TemInternet, AlunoRepetente, EncarregadoEducacao) values (2001, 51, '<S/D>', 0, 1, 1, 1, 5), (2002, 52, 'A', 1, 1, 0, 0, null), (1901, 51, 'A', 0, 1, 1, 0, 5)",
+                "insert into M_Turma values (20, 2023, 14), (19, 2022, 14), (18, 2022, 16)",
+                "insert into M_OfertaCurricular values (20, 20), (19, 19), (18, 18)",
+                "insert into M_OfertaTurno values (20, 20), (19, 19), (18, 18)",
+                "insert into M_Matricula (PK_Matricula, FK_Aluno, EscalaoAse, AlunoComNEE, TemComputador, TemInternet, AlunoRepetente, EncarregadoEducacao) values (2001, 51, '<S/D>', 0, 1, 1, 1, 5), (2002, 52, 'A', 1, 1, 0, 0, null), (1901, 51, 'A', 0, 1, 1, 0, 5), (1802, 52, 'A', 1, 1, 0, 1, null)",
                 "insert into D_EncarregadoEducacao (Pk_EncarregadoEducacao, FK_SituacaoEmprego) values (5, 2)",
-                "insert into M_LinhaMatricula values (21, 2001, 20, 1), (22, 2002, 20, 1), (23, 1901, 19, 1)");
+                "insert into M_LinhaMatricula values (21, 2001, 20, 1), (22, 2002, 20, 1), (23, 1901, 19, 1), (24, 1802, 18, 1)");
             DadosExtraService.SaveExtras("101", 2023, Respostas("Entre 8 e 9 horas"));
             DadosExtraService.SaveExtras("102", 2023, Respostas("Entre 8 e 9 horas"));
             DadosExtraService.SaveExtras("103", 2023, Respostas("Menos do que 7 horas"));
@@ -110,6 +110,7 @@ namespace Caracterizacao.Tests
             Assert.Equal("Desempregado", duarte.Valor("Sit. Emprego do Encarregado de Educação"));
             Assert.Equal(new[] { "10º(Pro)" }, JsonSerializer.DeserializeFromString<List<string>>(duarte.Valor("Ano de escolaridade das retenções")));
             Assert.Equal("0", alunos["202"].Valor("Retenções no ano de escolaridade atual"));
+            Assert.Equal(new[] { "12º(Pro)" }, JsonSerializer.DeserializeFromString<List<string>>(alunos["202"].Valor("Ano de escolaridade das retenções")));
             Assert.Equal("Sim", alunos["202"].Valor("NEE"));
         }
 

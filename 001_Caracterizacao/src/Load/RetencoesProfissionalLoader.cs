@@ -95,12 +95,11 @@ order by FK_Aluno";
             var hash = new Dictionary<int, List<string>>();
             if (lIDsAlunos.Count() == 0) return hash;
             var nameAnos = GetAnosProfissional();
-            // These ids are sent to the query. Only 14 and 15 have labels, so rows for 13 add ""
-            // to the list.
+            // These ids, the vocational years named above, are sent to the query.
             int[] lAnos = {
-                13,
                 14,
-                15
+                15,
+                16
             };
             var fetch = FETCH_HISTORICO_GLOBAL.FormatWith(string.Join(",", lAnos), string.Join(",", lIDsAlunos));
             var t = SQL.Q(BdItem.Profissional, fetch, SQL.EmptyParam);
