@@ -51,15 +51,15 @@ Partial Public Class P172
 
       Public Property BL19 As Int32
 
-      Public Property TotalH As Int32
+      Public Property TotalH As Double
 
-      Public Property TotalBL As Int32
+      Public Property TotalBL As Double
 
       Public Property TotalMes As Int32
 
       ''' <summary>
-      ''' Unlike the Int32 counts above, this and Diferenca are Double, so they can hold fractions
-      ''' that an Int32 figure cannot.
+      ''' Like TotalH and TotalBL, this and Diferenca are Double, so they can hold fractions that
+      ''' an Int32 figure cannot.
       ''' </summary>
       Public Property TotalAcumulado As Double
 

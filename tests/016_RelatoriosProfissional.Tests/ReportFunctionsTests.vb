@@ -128,6 +128,23 @@ Public Class ReportFunctionsTests
     End Sub
 
     <Fact>
+    Public Sub P172_shows_each_rows_share_of_the_hours_with_its_decimals()
+        Dim culture = Thread.CurrentThread.CurrentCulture
+        Thread.CurrentThread.CurrentCulture = CultureInfo.InvariantCulture
+        Try
+            Dim dados As New P172.Formula()
+            dados.Tabela.Add(New P172.Formula.Dados() With {.Formador = "Ana", .H1 = 3, .BL1 = 1})
+            dados.Tabela.Add(New P172.Formula.Dados() With {.Formador = "Rui", .H1 = 5, .BL1 = 2})
+            Dim text = Telerik.Reporting.TextRendering.Render(New P172(dados))
+            For Each share In {"37.5", "62.5", "33.33", "66.67"}
+                Assert.True(text.Contains(share), text)
+            Next
+        Finally
+            Thread.CurrentThread.CurrentCulture = culture
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub P36b_shows_each_years_figures_in_their_own_column()
         ' Each cell calls VerificaDados on a field of the row; it is worked out here as the renderer would.
         Dim row As New P36b.Formula()
