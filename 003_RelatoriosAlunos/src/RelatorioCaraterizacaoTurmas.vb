@@ -254,12 +254,14 @@ Public Class RelatorioCaraterizacaoTurmas
             caixaMorada.Value = layoutREPORT.Morada
             ' The date is concatenated with the current culture's default format.
             caixadata.Value = "Impresso em:" & DateTime.Now
-            ' Only the first contact is shown. An empty Contatos list throws here.
-            With layoutREPORT.Contatos.Item(0)
-                caixaTelefone.Value = "Tel:" & .telefone
-                caixaEmail.Value = "Email:" & .email
-                caixafax.Value = "Fax:" & .fax
-            End With
+            ' Only the first contact is shown. With no contacts the contact boxes stay empty.
+            If layoutREPORT.Contatos.Count > 0 Then
+                With layoutREPORT.Contatos.Item(0)
+                    caixaTelefone.Value = "Tel:" & .telefone
+                    caixaEmail.Value = "Email:" & .email
+                    caixafax.Value = "Fax:" & .fax
+                End With
+            End If
             ' This branch reads the orientation asked for, so the footer may be laid out before
             ' or after LayoutCabecalho.
             If layoutREPORT.orientacaoFolha = True Then

@@ -284,9 +284,12 @@ Public Class RulesTests
         Next
         Dim turma As New CaraterizacaoTurma(cnn("Ident"), cnn("Misi"), cnn("Regular"), cnn("Regular"), cnn("Regular"), {101, 102, 103}, 2023, TipoDeEnsino.Regular, "994DE5B7-023B-4505-A3C0-F2693879F9C9")
 
-        Dim layout As New RelatorioCaraterizacaoTurmas.LayoutReport With {.Escola = "Escola de Teste", .Turma = "7ºA", .AnoLetivo = "2023/2024"}
-        Dim texto = Text.Encoding.UTF8.GetString(layout.LayoutRepor(New RelatorioCaraterizacaoTurmas.AdicionarItemCaraterizacao().GerarRelatorio(turma.GetLines(), False), layout))
-        For Each esperado In {"Dados dos Alunos", "Género", "masculino 2", "feminino 1", "Total 3", "ucraniana 1", "Média", "Escola de Teste"}
+        Dim layout As New RelatorioCaraterizacaoTurmas.LayoutReport With {.Escola = "Escola de Teste", .Turma = "7ºA", .AnoLetivo = "2023/2024", .Morada = "Rua da Escola, 1", .NomeRelatorio = "EB156"}
+        Dim rel = New RelatorioCaraterizacaoTurmas.AdicionarItemCaraterizacao().GerarRelatorio(turma.GetLines(), False)
+        ' The footer first, as LayoutRepor's doc asks: with no contacts given it still prints.
+        layout.LayoutRodape(rel, layout)
+        Dim texto = Text.Encoding.UTF8.GetString(layout.LayoutRepor(rel, layout))
+        For Each esperado In {"Dados dos Alunos", "Género", "masculino 2", "feminino 1", "Total 3", "ucraniana 1", "Média", "Escola de Teste", "Rua da Escola, 1", "EB156"}
             Assert.Contains(esperado, texto)
         Next
         ' Each section adds the detail to the report again: it is still one item and prints once.
