@@ -162,7 +162,7 @@ Public Class RelatorioCaraterizacaoTurmas
                 aplicaCaixaTexto(caixaFundoSub, 1, 275, 0, 25, Drawing.BorderType.Solid, Color.Gray, dicionarioArray)
                 Array.Clear(dicionarioArray, 0, 3)
                 caixacentro.Value = layoutREPORT.Agrupamento
-                aplicaCaixaTexto(caixacentro, 10, 280, 0, 20, Drawing.BorderType.None, Color.Gray, dicionarioArray)
+                aplicaCaixaTexto(caixacentro, 10, 275, 0, 20, Drawing.BorderType.None, Color.Gray, dicionarioArray)
 
                 ' The school name starts 16 mm in, just right of the 15 mm wide "Escola :" label.
                 Const distanciaInicioLetras As Short = 16
@@ -266,7 +266,7 @@ Public Class RelatorioCaraterizacaoTurmas
             ' or after LayoutCabecalho.
             If layoutREPORT.orientacaoFolha = True Then
                 dicionarioArray(0) = "1"
-                aplicaCaixaTexto(caixaFundo, 1, 280, 0, 0, Drawing.BorderType.Solid, Color.Black, dicionarioArray)
+                aplicaCaixaTexto(caixaFundo, 1, 275, 0, 0, Drawing.BorderType.Solid, Color.Black, dicionarioArray)
                 Array.Clear(dicionarioArray, 0, 3)
 
                 aplicaCaixaTexto(caixaMorada, 5, 120, 70, 1, Drawing.BorderType.None, Color.AliceBlue, dicionarioArray)
@@ -277,7 +277,7 @@ Public Class RelatorioCaraterizacaoTurmas
                 aplicaCaixaTexto(caixaEmail, 3, 60, 215, 7, Drawing.BorderType.None, Color.AliceBlue, dicionarioArray)
             Else
                 dicionarioArray(0) = "1"
-                aplicaCaixaTexto(caixaFundo, 1, 210, 0, 0, Drawing.BorderType.Solid, Color.Black, dicionarioArray)
+                aplicaCaixaTexto(caixaFundo, 1, 190, 0, 0, Drawing.BorderType.Solid, Color.Black, dicionarioArray)
                 Array.Clear(dicionarioArray, 0, 3)
 
                 aplicaCaixaTexto(caixaMorada, 5, 120, 30, 1, Drawing.BorderType.None, Color.AliceBlue, dicionarioArray)

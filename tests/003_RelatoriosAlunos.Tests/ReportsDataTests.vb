@@ -206,14 +206,19 @@ Public Class ReportsDataTests
     End Function
 
     ' A footer built before the header, as LayoutRepor's doc asks, takes the orientation asked for:
-    ' its rule spans the landscape page (280 mm), not the portrait one.
+    ' its rule spans the landscape page (275 mm), not the portrait one. With the header laid out
+    ' after it, every box ends within the landscape page's 277 mm printable width.
     <Fact>
     Public Sub CaraterizacaoTurmasFooterBuiltFirstTakesTheLandscapeLayout()
         Dim rel As New RelatorioCaraterizacaoTurmas()
         Dim layout As New RelatorioCaraterizacaoTurmas.LayoutReport With {.orientacaoFolha = True}
         layout.Contatos.Add(New RelatorioCaraterizacaoTurmas.LayoutReport.TodosContatos With {.telefone = "210000000"})
         layout.LayoutRodape(rel, layout)
-        Assert.Equal(280.0, rel.Items.OfType(Of PageFooterSection)().Single().Items.OfType(Of ReportItem)().Max(Function(i) i.Width.To(Telerik.Reporting.Drawing.UnitType.Mm).Value), 3)
+        Assert.Equal(275.0, rel.Items.OfType(Of PageFooterSection)().Single().Items.OfType(Of ReportItem)().Max(Function(i) i.Width.To(Telerik.Reporting.Drawing.UnitType.Mm).Value), 3)
+        layout.LayoutCabecalho(rel, layout)
+        For Each item In rel.Items.OfType(Of PageSection)().SelectMany(Function(s) s.Items.OfType(Of ReportItem)())
+            Assert.True(item.Bounds.Right.To(Telerik.Reporting.Drawing.UnitType.Mm).Value <= 277.001, item.Bounds.Right.ToString() & " " & CStr(TryCast(item, TextBox)?.Value))
+        Next
     End Sub
     ' In the semester layout the absences and the first semester's values and classifications
     ' stand under their headings, which move right as the second term's column goes.
