@@ -176,10 +176,10 @@ Public Class RelatorioCaraterizacaoTurmas
                 End With
                 aplicaCaixaTexto(caixaRotuloEscola, 1, 15, 0, 37, Drawing.BorderType.None, Color.White, dicionarioArray)
                 caixaRotuloEscola.Value = "Escola :"
-                aplicaCaixaTexto(caixaEscola, 1, 175, distanciaInicioLetras, 37, Drawing.BorderType.None, Color.White, dicionarioArray)
+                aplicaCaixaTexto(caixaEscola, 1, 260, distanciaInicioLetras, 37, Drawing.BorderType.None, Color.White, dicionarioArray)
                 caixaEscola.Value = layoutREPORT.Escola
 
-                aplicaCaixaTexto(caixaAno, 1, 175, 0, 43, Drawing.BorderType.None, Color.White, dicionarioArray)
+                aplicaCaixaTexto(caixaAno, 1, 260, 0, 43, Drawing.BorderType.None, Color.White, dicionarioArray)
                 caixaAno.Value = "Ano : " + layoutREPORT.Ano + "    /    Turma : " + layoutREPORT.Turma + "    /    Ano Letivo : " + layoutREPORT.AnoLetivo
                 aplicaImagem(layoutREPORT.ImagemCentro, 125, relatorio)
                 aplicaImagem(layoutREPORT.ImagemDireita, 255, relatorio)
@@ -207,9 +207,9 @@ Public Class RelatorioCaraterizacaoTurmas
                 Const distanciaInicioLetras As Short = 16
                 aplicaCaixaTexto(caixaRotuloEscola, 1, 15, 0, 37, Drawing.BorderType.None, Color.White, dicionarioArray)
                 caixaRotuloEscola.Value = "Escola :"
-                aplicaCaixaTexto(caixaEscola, 1, 260, distanciaInicioLetras, 37, Drawing.BorderType.None, Color.White, dicionarioArray)
+                aplicaCaixaTexto(caixaEscola, 1, 174, distanciaInicioLetras, 37, Drawing.BorderType.None, Color.White, dicionarioArray)
                 caixaEscola.Value = layoutREPORT.Escola
-                aplicaCaixaTexto(caixaAno, 1, 260, 0, 43, Drawing.BorderType.None, Color.White, dicionarioArray)
+                aplicaCaixaTexto(caixaAno, 1, 175, 0, 43, Drawing.BorderType.None, Color.White, dicionarioArray)
                 caixaAno.Value = "Ano : " + layoutREPORT.Ano + "    /    Turma : " + layoutREPORT.Turma + "    /    Ano Letivo : " + layoutREPORT.AnoLetivo
 
                 aplicaImagem(layoutREPORT.ImagemCentro, 80, relatorio)

@@ -292,6 +292,10 @@ Public Class RulesTests
         For Each esperado In {"Dados dos Alunos", "Género", "masculino 2", "feminino 1", "Total 3", "ucraniana 1", "Média", "Escola de Teste", "Rua da Escola, 1", "EB156"}
             Assert.Contains(esperado, texto)
         Next
+        ' Every header and footer box ends within the portrait page's 190 mm printable width.
+        For Each item In rel.Items.OfType(Of PageSection)().SelectMany(Function(s) s.Items.OfType(Of ReportItem)())
+            Assert.True(item.Bounds.Right.To(UnitType.Mm).Value <= 190.001, item.Bounds.Right.ToString() & " " & CStr(TryCast(item, TextBox)?.Value))
+        Next
         ' Each section adds the detail to the report again: it is still one item and prints once.
         Assert.Equal(texto.IndexOf("masculino 2"), texto.LastIndexOf("masculino 2"))
     End Sub
